@@ -1,0 +1,55 @@
+Partial Class iscrAltro
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents SiglaEst As MyTextBox
+    Public WithEvents Locn As MyTextBox
+    Public WithEvents Cittadi As MyTextBox
+    Public WithEvents Nom As MyTextBox
+    Public WithEvents cog As MyTextBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Public WithEvents PROVR As System.Windows.Forms.ComboBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents STAEST As System.Windows.Forms.ComboBox
+    Public WithEvents PROVN As System.Windows.Forms.ComboBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Abilitaz As System.Windows.Forms.GroupBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents PanAbilit As System.Windows.Forms.Panel
+    Friend WithEvents dataAM As GarbeTo.MiaData
+    Friend WithEvents ann5DE As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4DE As System.Windows.Forms.ComboBox
+    Friend WithEvents ann5D1E As System.Windows.Forms.ComboBox
+    Friend WithEvents ann3DE As System.Windows.Forms.ComboBox
+    Friend WithEvents ann2DE As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4D1E As System.Windows.Forms.ComboBox
+    Friend WithEvents ann1DE As System.Windows.Forms.ComboBox
+    Friend WithEvents dataDE As GarbeTo.MiaData
+    Friend WithEvents ann5CE As System.Windows.Forms.ComboBox
+    Friend WithEvents CBpDE As System.Windows.Forms.CheckBox
+    Friend WithEvents ann3D1E As System.Windows.Forms.ComboBox
+    Friend WithEvents ann2D1E As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4CE As System.Windows.Forms.ComboBox
+    Friend WithEvents ann1D1E As System.Windows.Forms.ComboBox
+    Friend WithEvents dataD1E As GarbeTo.MiaData
+    Friend WithEvents ann5C1E As System.Windows.Forms.ComboBox
+    Friend WithEvents CBpD1E As System.Windows.Forms.CheckBox
+    Friend WithEvents ann3CE As System.Windows.Forms.ComboBox
+    Friend WithEvents ann2CE As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4C1E As System.Windows.Forms.ComboBox
+    Friend WithEvents ann1CE As System.Windows.Forms.ComboBox
+End Class

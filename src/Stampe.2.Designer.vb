@@ -1,0 +1,55 @@
+Partial Class Stampe
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BtnStampanti As System.Windows.Forms.Button
+    Friend WithEvents vedianteprima As System.Windows.Forms.PrintPreviewControl
+    Friend WithEvents EleDocumenti As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents BtnBack As System.Windows.Forms.Button
+    Friend WithEvents StaDocPdfvuoti As System.Windows.Forms.Button
+    Friend WithEvents StaDocPdf As System.Windows.Forms.Button
+    Friend WithEvents BtnAnteprima As System.Windows.Forms.Button
+    Friend WithEvents documentodastampare As System.Drawing.Printing.PrintDocument
+    Friend WithEvents impostapagina As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents finestrastampa As System.Windows.Forms.PrintDialog
+    Friend WithEvents finestraanteprima As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents stafirma As System.Windows.Forms.CheckBox
+    Friend WithEvents eledocumentipdf As System.Windows.Forms.ComboBox
+    Friend WithEvents staautentica As System.Windows.Forms.CheckBox
+    Friend WithEvents testolibero As MyTextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents stanumero As System.Windows.Forms.CheckBox
+    Friend WithEvents nostamcurante As System.Windows.Forms.CheckBox
+    Friend WithEvents eledocAnteprime As System.Windows.Forms.ComboBox
+    Friend WithEvents panbollettino As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents intestazione As MyTextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents nccp As MyTextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ImpCentesimi As MyTextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents tipBollettino As System.Windows.Forms.ComboBox
+    Friend WithEvents ImpEuro As MyTextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents mSin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mSup As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnSalvaMarg As System.Windows.Forms.Button
+    Friend WithEvents singolo2112 As System.Windows.Forms.CheckBox
+    Friend WithEvents staregcqc As System.Windows.Forms.CheckBox
+    Friend WithEvents singolo746c As System.Windows.Forms.CheckBox
+    Friend WithEvents pict1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pict2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pict3 As System.Windows.Forms.PictureBox
+    Friend WithEvents pantt2112 As System.Windows.Forms.Panel
+    Friend WithEvents panCertMed As System.Windows.Forms.Panel
+    Friend WithEvents pictAuten As System.Windows.Forms.PictureBox
+    Friend WithEvents pictcurante As System.Windows.Forms.PictureBox
+    Friend WithEvents panCQC As System.Windows.Forms.Panel
+    Friend WithEvents pictCQC As System.Windows.Forms.PictureBox
+    Friend WithEvents pan746 As System.Windows.Forms.Panel
+    Friend WithEvents pan746Altro As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmRiepilogo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ann2C1 As MyTextBox
+    Friend WithEvents ann3C1 As MyTextBox
+    Friend WithEvents ann4C1 As MyTextBox
+    Friend WithEvents ann5C1 As MyTextBox
+    Friend WithEvents ann5C As MyTextBox
+    Friend WithEvents ann4C As MyTextBox
+    Friend WithEvents ann3C As MyTextBox
+    Friend WithEvents ann2C As MyTextBox
+    Friend WithEvents ann1DE As MyTextBox
+    Friend WithEvents ann1D1E As MyTextBox
+    Friend WithEvents ann1CE As MyTextBox
+    Friend WithEvents ann1C1E As MyTextBox
+    Friend WithEvents ann1BE As MyTextBox
+    Friend WithEvents ann2DE As MyTextBox
+    Friend WithEvents ann2D1E As MyTextBox
+    Friend WithEvents ann1D As MyTextBox
+    Friend WithEvents ann2D1 As MyTextBox
+    Friend WithEvents ann1D1 As MyTextBox
+    Friend WithEvents ann1C1 As MyTextBox
+    Friend WithEvents ann1C As MyTextBox
+    Friend WithEvents ann1B As MyTextBox
+    Friend WithEvents ann3AM As MyTextBox
+    Friend WithEvents ann4AM As MyTextBox
+    Friend WithEvents ann1A1 As MyTextBox
+    Friend WithEvents ann2A1 As MyTextBox
+    Friend WithEvents ann3A1 As MyTextBox
+    Friend WithEvents ann4A1 As MyTextBox
+    Friend WithEvents ann1A2 As MyTextBox
+    Friend WithEvents ann2A2 As MyTextBox
+    Friend WithEvents ann3A2 As MyTextBox
+    Friend WithEvents ann4A2 As MyTextBox
+    Friend WithEvents ann1A As MyTextBox
+    Friend WithEvents ann2A As MyTextBox
+    Friend WithEvents ann3A As MyTextBox
+    Friend WithEvents ann4A As MyTextBox
+    Friend WithEvents ann5AM As MyTextBox
+    Friend WithEvents ann5A1 As MyTextBox
+    Friend WithEvents ann5A2 As MyTextBox
+    Friend WithEvents ann5A As MyTextBox
+    Friend WithEvents ann1B1 As MyTextBox
+    Friend WithEvents ann2B1 As MyTextBox
+    Friend WithEvents ann3B1 As MyTextBox
+    Friend WithEvents ann4B1 As MyTextBox
+    Friend WithEvents ann5B1 As MyTextBox
+    Friend WithEvents ann2AM As MyTextBox
+    Friend WithEvents ann1AM As MyTextBox
+    Friend WithEvents statorichiestacodR As System.Windows.Forms.ComboBox
+    Friend WithEvents statorichiestaR As System.Windows.Forms.ComboBox
+    Public WithEvents abieli As MyTextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmRiepilogo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CBpA1 As CheckBox
+    Friend WithEvents CBrAM As CheckBox
+    Friend WithEvents CBpAM As CheckBox
+    Friend WithEvents GroupAbilitazioni As GroupBox
+    Friend WithEvents dataDE As MyTextBox
+    Friend WithEvents dataD1E As MyTextBox
+    Friend WithEvents dataCE As MyTextBox
+    Friend WithEvents dataD As MyTextBox
+    Friend WithEvents dataBE As MyTextBox
+    Friend WithEvents dataC1E As MyTextBox
+    Friend WithEvents dataB1 As MyTextBox
+    Friend WithEvents dataB As MyTextBox
+    Friend WithEvents dataC1 As MyTextBox
+    Friend WithEvents dataC As MyTextBox
+    Friend WithEvents dataD1 As MyTextBox
+    Friend WithEvents dataA As MyTextBox
+    Friend WithEvents dataA2 As MyTextBox
+    Friend WithEvents dataA1 As MyTextBox
+    Friend WithEvents dataAM As MyTextBox
+    Friend WithEvents ann5CE As MyTextBox
+    Friend WithEvents ann4D As MyTextBox
+    Friend WithEvents ann4BE As MyTextBox
+    Friend WithEvents ann4C1E As MyTextBox
+    Friend WithEvents ann5D As MyTextBox
+    Friend WithEvents ann5BE As MyTextBox
+    Friend WithEvents ann5C1E As MyTextBox
+    Friend WithEvents ann3DE As MyTextBox
+    Friend WithEvents ann4DE As MyTextBox
+    Friend WithEvents ann5DE As MyTextBox
+    Friend WithEvents ann3D1E As MyTextBox
+    Friend WithEvents ann4D1E As MyTextBox
+    Friend WithEvents ann5D1E As MyTextBox
+    Friend WithEvents ann2CE As MyTextBox
+    Friend WithEvents ann3CE As MyTextBox
+    Friend WithEvents ann2C1E As MyTextBox
+    Friend WithEvents ann2BE As MyTextBox
+    Friend WithEvents ann3C1E As MyTextBox
+    Friend WithEvents ann4CE As MyTextBox
+    Friend WithEvents ann3BE As MyTextBox
+    Friend WithEvents ann2D As MyTextBox
+    Friend WithEvents ann3D1 As MyTextBox
+    Friend WithEvents ann3D As MyTextBox
+    Friend WithEvents ann4D1 As MyTextBox
+    Friend WithEvents ann5D1 As MyTextBox
+    Friend WithEvents ann2B As MyTextBox
+    Friend WithEvents ann3B As MyTextBox
+    Friend WithEvents ann4B As MyTextBox
+    Friend WithEvents ann5B As MyTextBox
+End Class

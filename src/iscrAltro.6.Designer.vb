@@ -1,0 +1,57 @@
+Partial Class iscrAltro
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BASE As Panel
+    Friend WithEvents cercPortale As Button
+    Friend WithEvents btmback As Button
+    Friend WithEvents btmconf As Button
+    Friend WithEvents btmStampe As Button
+    Friend WithEvents btmNote As Button
+    Friend WithEvents attesa As GroupBox
+    Friend WithEvents Label148 As Label
+    Friend WithEvents schede As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents GroupArchivio As GroupBox
+    Friend WithEvents Label2 As Label
+    Public WithEvents emiss As MiaData
+    Public WithEvents scad As MiaData
+    Public WithEvents luogo As MyTextBox
+    Friend WithEvents Label71 As Label
+    Friend WithEvents Label72 As Label
+    Friend WithEvents Label73 As Label
+    Friend WithEvents Label74 As Label
+    Public WithEvents npatposs As MyTextBox
+    Friend WithEvents autoscuola As GroupBox
+    Public WithEvents filefoto As Label
+    Public WithEvents filefirma As Label
+    Public WithEvents TIPOISCR As ComboBox
+    Public WithEvents codautos As ComboBox
+    Friend WithEvents Label51 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents datiscr As MiaData
+    Friend WithEvents AnaRes As GroupBox
+    Friend WithEvents btnCF As Button
+    Public WithEvents azione As Label
+    Public WithEvents CODCODF As Label
+    Public WithEvents SESSO As ComboBox
+    Public WithEvents datn As MiaData
+    Friend WithEvents Ntel2 As MyTextBox
+    Friend WithEvents GroupScans As GroupBox
+    Public WithEvents Label50 As Label
+    Public WithEvents Label49 As Label
+    Public WithEvents delfirma As Button
+    Public WithEvents delfoto As Button
+    Public WithEvents firma As PictureBox
+    Public WithEvents foto As PictureBox
+    Friend WithEvents Ntel1 As MyTextBox
+    Friend WithEvents Dtel2 As MyTextBox
+    Friend WithEvents Dtel1 As MyTextBox
+    Public WithEvents NCIVR As MyTextBox
+    Public WithEvents Indr As MyTextBox
+    Public WithEvents Topr As MyTextBox
+    Public WithEvents Capr As MyTextBox
+    Public WithEvents Locr As MyTextBox
+    Public WithEvents Codf As MyTextBox
+    Public WithEvents Loce As MyTextBox
+End Class

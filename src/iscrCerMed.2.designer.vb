@@ -1,0 +1,56 @@
+Partial Class iscrCerMed
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BASE As System.Windows.Forms.Panel
+    Friend WithEvents BtnRecuperadati As System.Windows.Forms.Button
+    Friend WithEvents btmback As System.Windows.Forms.Button
+    Friend WithEvents btmconf As System.Windows.Forms.Button
+    Friend WithEvents btmStampe As System.Windows.Forms.Button
+    Friend WithEvents btmNote As System.Windows.Forms.Button
+    Friend WithEvents btmTrasm As System.Windows.Forms.Button
+    Friend WithEvents schede As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Groupdocum As System.Windows.Forms.GroupBox
+    Public WithEvents filefoto As System.Windows.Forms.Label
+    Public WithEvents scaddoc As GarbeTo.MiaData
+    Public WithEvents rildoc As GarbeTo.MiaData
+    Public WithEvents luogodoc As GarbeTo.MyTextBox
+    Public WithEvents Ndoc As GarbeTo.MyTextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents tipdoc As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Public WithEvents codautos As System.Windows.Forms.ComboBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents datiscr As GarbeTo.MiaData
+    Friend WithEvents AnaRes As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCF As System.Windows.Forms.Button
+    Public WithEvents azione As System.Windows.Forms.Label
+    Public WithEvents CODCODF As System.Windows.Forms.Label
+    Public WithEvents SESSO As System.Windows.Forms.ComboBox
+    Public WithEvents datn As GarbeTo.MiaData
+    Friend WithEvents GroupScans As System.Windows.Forms.GroupBox
+    Public WithEvents Label50 As System.Windows.Forms.Label
+    Public WithEvents Label49 As System.Windows.Forms.Label
+    Public WithEvents delfirma As System.Windows.Forms.Button
+    Public WithEvents delfoto As System.Windows.Forms.Button
+    Public WithEvents firma As System.Windows.Forms.PictureBox
+    Public WithEvents foto As System.Windows.Forms.PictureBox
+    Public WithEvents Codf As GarbeTo.MyTextBox
+    Public WithEvents Loce As GarbeTo.MyTextBox
+    Public WithEvents SiglaEst As GarbeTo.MyTextBox
+    Public WithEvents Locn As GarbeTo.MyTextBox
+    Public WithEvents Nom As GarbeTo.MyTextBox
+    Public WithEvents cog As GarbeTo.MyTextBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Public WithEvents STAEST As System.Windows.Forms.ComboBox
+    Public WithEvents PROVN As System.Windows.Forms.ComboBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+End Class

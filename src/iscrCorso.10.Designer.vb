@@ -1,0 +1,54 @@
+Partial Class iscrCorso
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ann3A2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4A1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann2A2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann5AM As System.Windows.Forms.ComboBox
+    Friend WithEvents ann3A1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4AM As System.Windows.Forms.ComboBox
+    Friend WithEvents ann2A1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann1A1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann1A2 As System.Windows.Forms.ComboBox
+    Friend WithEvents dataA1 As GarbeTo.MiaData
+    Friend WithEvents ann3AM As System.Windows.Forms.ComboBox
+    Friend WithEvents CBpA1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ann2AM As System.Windows.Forms.ComboBox
+    Friend WithEvents CBpAM As System.Windows.Forms.CheckBox
+    Friend WithEvents ann1AM As System.Windows.Forms.ComboBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label190 As System.Windows.Forms.Label
+    Friend WithEvents moti11 As GarbeTo.MyTextBox
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents cost11 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Public WithEvents emiss As GarbeTo.MiaData
+    Public WithEvents scad As GarbeTo.MiaData
+    Public WithEvents luogo As GarbeTo.MyTextBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Public WithEvents npatposs As GarbeTo.MyTextBox
+    Public WithEvents TIPCORSO As System.Windows.Forms.ComboBox
+    Friend WithEvents PanRecupero As System.Windows.Forms.Panel
+    Public WithEvents nCorso As System.Windows.Forms.Label
+    Public WithEvents dIniCorso As System.Windows.Forms.Label
+    Public WithEvents dFineCorso As System.Windows.Forms.Label
+    Friend WithEvents MostraRegistri As System.Windows.Forms.Button
+    Public WithEvents filefirma As System.Windows.Forms.Label
+    Public WithEvents filefoto As System.Windows.Forms.Label
+    Public WithEvents oresvolte As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents TIPOISCRSIGLE As System.Windows.Forms.ComboBox
+    Public WithEvents orecorso As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Public WithEvents PUNTI As GarbeTo.MyTextBox
+    Friend WithEvents lPunti As System.Windows.Forms.Label
+    Public WithEvents tipocorsosigle As System.Windows.Forms.ComboBox
+    Public WithEvents tPatPoss As GarbeTo.MyTextBox
+    Public WithEvents tipcqc As System.Windows.Forms.ComboBox
+End Class

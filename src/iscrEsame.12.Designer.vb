@@ -1,0 +1,50 @@
+Partial Class iscrEsame
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cog As GarbeTo.MyTextBox
+    Public WithEvents Cittadi As GarbeTo.MyTextBox
+    Public WithEvents SESSO As System.Windows.Forms.ComboBox
+    Public WithEvents datn As GarbeTo.MiaData
+    Public WithEvents NCIVR As GarbeTo.MyTextBox
+    Public WithEvents Indr As GarbeTo.MyTextBox
+    Public WithEvents Topr As GarbeTo.MyTextBox
+    Public WithEvents Capr As GarbeTo.MyTextBox
+    Public WithEvents Locr As GarbeTo.MyTextBox
+    Public WithEvents Codf As GarbeTo.MyTextBox
+    Public WithEvents Loce As GarbeTo.MyTextBox
+    Public WithEvents Locn As GarbeTo.MyTextBox
+    Public WithEvents Nom As GarbeTo.MyTextBox
+    Public WithEvents PROVR As System.Windows.Forms.ComboBox
+    Public WithEvents STAEST As System.Windows.Forms.ComboBox
+    Public WithEvents PROVN As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents MostraRegistri As System.Windows.Forms.Button
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents GroupMedico As System.Windows.Forms.GroupBox
+    Friend WithEvents groupPatente As System.Windows.Forms.GroupBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Public WithEvents azione As System.Windows.Forms.Label
+    Public WithEvents PROTOCO As System.Windows.Forms.MaskedTextBox
+    Public WithEvents TIPPAG As System.Windows.Forms.ComboBox
+    Public WithEvents codautos As System.Windows.Forms.ComboBox
+    Public WithEvents datemi As GarbeTo.MiaData
+    Public WithEvents datreg As GarbeTo.MiaData
+    Public WithEvents ldatreg As System.Windows.Forms.Label
+    Public WithEvents scadins As GarbeTo.MiaData
+    Public WithEvents lprotoco As System.Windows.Forms.Label
+    Public WithEvents ldatemi As System.Windows.Forms.Label
+    Public WithEvents lscadins As System.Windows.Forms.Label
+    Public WithEvents nreg As GarbeTo.MyTextBox
+    Public WithEvents lnreg As System.Windows.Forms.Label
+    Public WithEvents emifr As GarbeTo.MiaData
+    Public WithEvents lemifr As System.Windows.Forms.Label
+    Public WithEvents lcodcan As System.Windows.Forms.Label
+    Public WithEvents lstatorichiesta As System.Windows.Forms.Label
+    Public WithEvents statorichiesta As System.Windows.Forms.ComboBox
+    Public WithEvents CodCan As System.Windows.Forms.MaskedTextBox
+    Public WithEvents scadfr As GarbeTo.MiaData
+    Public WithEvents lscademi As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class iscrEsame
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents privCb2ok As System.Windows.Forms.CheckBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents privCb1no As System.Windows.Forms.CheckBox
+    Friend WithEvents privCb1ok As System.Windows.Forms.CheckBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents BtnNotaInf As System.Windows.Forms.Button
+    Friend WithEvents documentodastampare As System.Drawing.Printing.PrintDocument
+    Friend WithEvents finestrastampa As System.Windows.Forms.PrintDialog
+    Friend WithEvents protocoprima As System.Windows.Forms.Label
+    Friend WithEvents oldnreg As System.Windows.Forms.Label
+    Public WithEvents dataaccold As GarbeTo.MiaData
+    Public WithEvents cmbCausaliCod As System.Windows.Forms.ComboBox
+    Public WithEvents txtCausale As GarbeTo.MyTextBox
+    Public WithEvents impoold As System.Windows.Forms.TextBox
+    Public WithEvents siglaCia As GarbeTo.MyTextBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Public WithEvents provCia As System.Windows.Forms.ComboBox
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Public WithEvents teoriaguida As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents protmedico As GarbeTo.MyTextBox
+    Public WithEvents newscad As GarbeTo.MiaData
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Public WithEvents PRESTEC8 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC7 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC6 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC5 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC4 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC3 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC2 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC1 As System.Windows.Forms.ComboBox
+    Public WithEvents presteccod1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Public WithEvents txtdistanza As GarbeTo.MyTextBox
+    Public WithEvents txtvelocita As GarbeTo.MyTextBox
+    Public WithEvents noteSani As GarbeTo.MyTextBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Public WithEvents Ntel2 As GarbeTo.MyTextBox
+    Public WithEvents Ntel1 As GarbeTo.MyTextBox
+    Public WithEvents INDIEMAIL As GarbeTo.MyTextBox
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents GroupProtRinn As System.Windows.Forms.GroupBox
+    Public WithEvents cmCodautos As System.Windows.Forms.ComboBox
+    Public WithEvents idRichiesta As GarbeTo.MyTextBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class iscrPATCQC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BASE As System.Windows.Forms.Panel
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btmback As System.Windows.Forms.Button
+    Friend WithEvents btmconf As System.Windows.Forms.Button
+    Friend WithEvents btmStampe As System.Windows.Forms.Button
+    Friend WithEvents btmNote As System.Windows.Forms.Button
+    Friend WithEvents btmTrasm As System.Windows.Forms.Button
+    Friend WithEvents schede As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Groupdocum As System.Windows.Forms.GroupBox
+    Friend WithEvents att51 As System.Windows.Forms.Label
+    Public WithEvents filefoto As System.Windows.Forms.Label
+    Public WithEvents scaddoc As MiaData
+    Public WithEvents rildoc As MiaData
+    Public WithEvents luogodoc As MyTextBox
+    Public WithEvents Ndoc As MyTextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents tipdoc As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents autoscuola As System.Windows.Forms.GroupBox
+    Public WithEvents tipoiscr As System.Windows.Forms.ComboBox
+    Public WithEvents codautos As System.Windows.Forms.ComboBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents datiscr As MiaData
+    Friend WithEvents AnaRes As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCF As System.Windows.Forms.Button
+    Public WithEvents azione As System.Windows.Forms.Label
+    Public WithEvents CODCODF As System.Windows.Forms.Label
+    Public WithEvents SESSO As System.Windows.Forms.ComboBox
+    Public WithEvents datn As MiaData
+    Friend WithEvents Ntel2 As MyTextBox
+    Friend WithEvents GroupScans As System.Windows.Forms.GroupBox
+    Public WithEvents Label50 As System.Windows.Forms.Label
+    Public WithEvents Label49 As System.Windows.Forms.Label
+    Public WithEvents delfirma As System.Windows.Forms.Button
+    Public WithEvents delfoto As System.Windows.Forms.Button
+    Public WithEvents firma As System.Windows.Forms.PictureBox
+    Public WithEvents foto As System.Windows.Forms.PictureBox
+    Friend WithEvents Ntel1 As MyTextBox
+    Friend WithEvents Dtel2 As MyTextBox
+    Friend WithEvents Dtel1 As MyTextBox
+    Public WithEvents NCIVR As MyTextBox
+    Public WithEvents Indr As MyTextBox
+    Public WithEvents Topr As MyTextBox
+    Public WithEvents Capr As MyTextBox
+    Public WithEvents Locr As MyTextBox
+    Public WithEvents Codf As MyTextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class iscrPATCQC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label74 As Label
+    Friend WithEvents GroupPag As GroupBox
+    Friend WithEvents RitPag As Button
+    Friend WithEvents BtnRicCre As Button
+    Public WithEvents filefirma As Label
+    Friend WithEvents BtnSalCred As Button
+    Public WithEvents TIPPAG As ComboBox
+    Friend WithEvents Label46 As Label
+    Public WithEvents idpagass As MyTextBox
+    Friend WithEvents Label43 As Label
+    Friend WithEvents labpagpat As Label
+    Friend WithEvents Pannopag As Panel
+    Friend WithEvents Label156 As Label
+    Friend WithEvents Panrecucre As Panel
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Label147 As Label
+    Friend WithEvents Label45 As Label
+    Public WithEvents protrecucre As MyTextBox
+    Public WithEvents idpagrecu As MyTextBox
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents Abilitaz As GroupBox
+    Friend WithEvents PanAbilit As Panel
+    Friend WithEvents dataAM As MiaData
+    Friend WithEvents ann5DE As ComboBox
+    Friend WithEvents ann4DE As ComboBox
+    Friend WithEvents ann5D1E As ComboBox
+    Friend WithEvents ann3DE As ComboBox
+    Friend WithEvents ann2DE As ComboBox
+    Friend WithEvents ann4D1E As ComboBox
+    Friend WithEvents ann1DE As ComboBox
+    Friend WithEvents dataDE As MiaData
+    Friend WithEvents ann5CE As ComboBox
+    Friend WithEvents CBpDE As CheckBox
+    Friend WithEvents ann3D1E As ComboBox
+    Friend WithEvents ann2D1E As ComboBox
+    Friend WithEvents ann4CE As ComboBox
+    Friend WithEvents ann1D1E As ComboBox
+    Friend WithEvents dataD1E As MiaData
+    Friend WithEvents ann5C1E As ComboBox
+    Friend WithEvents CBpD1E As CheckBox
+    Friend WithEvents ann3CE As ComboBox
+    Friend WithEvents ann2CE As ComboBox
+    Friend WithEvents ann4C1E As ComboBox
+    Friend WithEvents ann1CE As ComboBox
+    Friend WithEvents dataCE As MiaData
+    Friend WithEvents CBpCE As CheckBox
+    Friend WithEvents ann3C1E As ComboBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class iscrRinnovo
+  Inherits System.Windows.Forms.Form
+
+  Friend WithEvents BASE As Panel
+  Friend WithEvents BtnRecuperadati As Button
+  Friend WithEvents btmback As Button
+  Friend WithEvents btmconf As Button
+  Friend WithEvents btmStampe As Button
+  Friend WithEvents btmNote As Button
+  Friend WithEvents btmTrasm As Button
+  Friend WithEvents schede As TabControl
+  Friend WithEvents TabPage1 As TabPage
+  Friend WithEvents Groupdocum As GroupBox
+  Friend WithEvents att51 As Label
+  Public WithEvents filefoto As Label
+  Public WithEvents scaddoc As MiaData
+  Public WithEvents rildoc As MiaData
+  Public WithEvents luogodoc As MyTextBox
+  Public WithEvents Ndoc As MyTextBox
+  Friend WithEvents Label25 As Label
+  Friend WithEvents Label24 As Label
+  Friend WithEvents Label23 As Label
+  Friend WithEvents Label22 As Label
+  Public WithEvents tipdoc As ComboBox
+  Friend WithEvents Label21 As Label
+  Friend WithEvents autoscuola As GroupBox
+  Public WithEvents tipoiscr As ComboBox
+  Public WithEvents codautos As ComboBox
+  Friend WithEvents Label51 As Label
+  Friend WithEvents Label3 As Label
+  Friend WithEvents Label1 As Label
+  Friend WithEvents datiscr As MiaData
+  Friend WithEvents AnaRes As GroupBox
+  Friend WithEvents btnCF As Button
+  Public WithEvents azione As Label
+  Public WithEvents CODCODF As Label
+  Public WithEvents SESSO As ComboBox
+  Public WithEvents datn As MiaData
+  Public WithEvents Label50 As Label
+  Public WithEvents Label49 As Label
+  Public WithEvents delfirma As Button
+  Public WithEvents delfoto As Button
+  Public WithEvents firma As PictureBox
+  Public WithEvents foto As PictureBox
+  Friend WithEvents Dtel2 As MyTextBox
+  Friend WithEvents Dtel1 As MyTextBox
+  Public WithEvents NCIVR As MyTextBox
+  Public WithEvents Indr As MyTextBox
+  Public WithEvents Topr As MyTextBox
+  Public WithEvents Capr As MyTextBox
+  Public WithEvents Locr As MyTextBox
+  Public WithEvents Codf As MyTextBox
+  Public WithEvents Loce As MyTextBox
+  Public WithEvents SiglaEst As MyTextBox
+End Class

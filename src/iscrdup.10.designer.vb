@@ -1,0 +1,55 @@
+Partial Class iscrdup
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Label174 As Label
+    Friend WithEvents Label173 As Label
+    Friend WithEvents Label172 As Label
+    Friend WithEvents Label171 As Label
+    Friend WithEvents Label170 As Label
+    Friend WithEvents Label169 As Label
+    Friend WithEvents Label168 As Label
+    Friend WithEvents Label167 As Label
+    Friend WithEvents Label29 As Label
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents Abilitaz As GroupBox
+    Friend WithEvents btnVediAnnot As Button
+    Friend WithEvents PanAbilit As Panel
+    Friend WithEvents dataAM As MiaData
+    Friend WithEvents CBeDE As CheckBox
+    Friend WithEvents CBeD1E As CheckBox
+    Friend WithEvents ann5DE As ComboBox
+    Friend WithEvents CBeCE As CheckBox
+    Friend WithEvents ann4DE As ComboBox
+    Friend WithEvents ann5D1E As ComboBox
+    Friend WithEvents ann3DE As ComboBox
+    Friend WithEvents CBeC1E As CheckBox
+    Friend WithEvents ann2DE As ComboBox
+    Friend WithEvents ann4D1E As ComboBox
+    Friend WithEvents ann1DE As ComboBox
+    Friend WithEvents CBrDE As CheckBox
+    Friend WithEvents dataDE As MiaData
+    Friend WithEvents ann5CE As ComboBox
+    Friend WithEvents CBpDE As CheckBox
+    Friend WithEvents ann3D1E As ComboBox
+    Friend WithEvents ann2D1E As ComboBox
+    Friend WithEvents ann4CE As ComboBox
+    Friend WithEvents ann1D1E As ComboBox
+    Friend WithEvents CBrD1E As CheckBox
+    Friend WithEvents dataD1E As MiaData
+    Friend WithEvents ann5C1E As ComboBox
+    Friend WithEvents CBpD1E As CheckBox
+    Friend WithEvents ann3CE As ComboBox
+    Friend WithEvents CBrBE As CheckBox
+    Friend WithEvents ann2CE As ComboBox
+    Friend WithEvents ann4C1E As ComboBox
+    Friend WithEvents ann1CE As ComboBox
+    Friend WithEvents CBrCE As CheckBox
+    Friend WithEvents dataCE As MiaData
+    Friend WithEvents CBeBE As CheckBox
+    Friend WithEvents CBpCE As CheckBox
+    Friend WithEvents ann3C1E As ComboBox
+    Friend WithEvents CBpBE As CheckBox
+    Friend WithEvents ann2C1E As ComboBox
+    Friend WithEvents CBpD As CheckBox
+End Class

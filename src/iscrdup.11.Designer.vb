@@ -1,0 +1,50 @@
+Partial Class iscrdup
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ann1C1E As ComboBox
+    Friend WithEvents CBrC1E As CheckBox
+    Friend WithEvents CBpC1E As CheckBox
+    Friend WithEvents ann5BE As ComboBox
+    Friend WithEvents CBrD As CheckBox
+    Friend WithEvents dataC1E As GarbeTo.MiaData
+    Friend WithEvents ann4BE As ComboBox
+    Friend WithEvents ann3BE As ComboBox
+    Friend WithEvents CBeD As CheckBox
+    Friend WithEvents ann2BE As ComboBox
+    Friend WithEvents CBrD1 As CheckBox
+    Friend WithEvents ann5D As ComboBox
+    Friend WithEvents ann1BE As ComboBox
+    Friend WithEvents CBeD1 As CheckBox
+    Friend WithEvents dataBE As GarbeTo.MiaData
+    Friend WithEvents ann4D As ComboBox
+    Friend WithEvents ann3D As ComboBox
+    Friend WithEvents CBpD1 As CheckBox
+    Friend WithEvents ann2D As ComboBox
+    Friend WithEvents CBrC As CheckBox
+    Friend WithEvents ann5D1 As ComboBox
+    Friend WithEvents ann1D As ComboBox
+    Friend WithEvents CBeC As CheckBox
+    Friend WithEvents dataD As GarbeTo.MiaData
+    Friend WithEvents ann4D1 As ComboBox
+    Friend WithEvents ann3D1 As ComboBox
+    Friend WithEvents CBpC As CheckBox
+    Friend WithEvents ann2D1 As ComboBox
+    Friend WithEvents CBeC1 As CheckBox
+    Friend WithEvents ann5C As ComboBox
+    Friend WithEvents ann1D1 As ComboBox
+    Friend WithEvents ann5B As ComboBox
+    Friend WithEvents dataD1 As GarbeTo.MiaData
+    Friend WithEvents ann4C As ComboBox
+    Friend WithEvents ann5C1 As ComboBox
+    Friend WithEvents ann3C As ComboBox
+    Friend WithEvents CBeB As CheckBox
+    Friend WithEvents ann2C As ComboBox
+    Friend WithEvents ann4C1 As ComboBox
+    Friend WithEvents ann4B As ComboBox
+    Friend WithEvents ann1C As ComboBox
+    Friend WithEvents ann3C1 As ComboBox
+    Friend WithEvents dataC As GarbeTo.MiaData
+    Friend WithEvents ann5B1 As ComboBox
+    Friend WithEvents ann2C1 As ComboBox
+    Friend WithEvents ann3B As ComboBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class iscrdup
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ann1C1 As System.Windows.Forms.ComboBox
+    Friend WithEvents CBrC1 As System.Windows.Forms.CheckBox
+    Friend WithEvents dataC1 As GarbeTo.MiaData
+    Friend WithEvents CBeB1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CBpC1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ann2B As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4B1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann1B As System.Windows.Forms.ComboBox
+    Friend WithEvents CBpA As System.Windows.Forms.CheckBox
+    Friend WithEvents dataB As GarbeTo.MiaData
+    Friend WithEvents ann3B1 As System.Windows.Forms.ComboBox
+    Friend WithEvents CBrB As System.Windows.Forms.CheckBox
+    Friend WithEvents CBrA As System.Windows.Forms.CheckBox
+    Friend WithEvents CBpB As System.Windows.Forms.CheckBox
+    Friend WithEvents ann2B1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann1B1 As System.Windows.Forms.ComboBox
+    Friend WithEvents CBeA As System.Windows.Forms.CheckBox
+    Friend WithEvents dataB1 As GarbeTo.MiaData
+    Friend WithEvents CBpA2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CBrB1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ann5A As System.Windows.Forms.ComboBox
+    Friend WithEvents CBpB1 As System.Windows.Forms.CheckBox
+    Friend WithEvents dataA As GarbeTo.MiaData
+    Friend WithEvents CBrA2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ann4A As System.Windows.Forms.ComboBox
+    Friend WithEvents ann3A As System.Windows.Forms.ComboBox
+    Friend WithEvents CBeA2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ann2A As System.Windows.Forms.ComboBox
+    Friend WithEvents CBeA1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CBeAM As System.Windows.Forms.CheckBox
+    Friend WithEvents ann1A As System.Windows.Forms.ComboBox
+    Friend WithEvents dataA2 As GarbeTo.MiaData
+    Friend WithEvents ann5A2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann5A1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4A2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann3A2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4A1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann2A2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann5AM As System.Windows.Forms.ComboBox
+    Friend WithEvents ann3A1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann4AM As System.Windows.Forms.ComboBox
+    Friend WithEvents ann2A1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann1A1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ann1A2 As System.Windows.Forms.ComboBox
+    Friend WithEvents CBrA1 As System.Windows.Forms.CheckBox
+    Friend WithEvents dataA1 As GarbeTo.MiaData
+End Class

@@ -1,0 +1,55 @@
+Partial Class iscrdup
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents presteccod1 As System.Windows.Forms.ComboBox
+    Friend WithEvents request As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupProtRinn As System.Windows.Forms.GroupBox
+    Public WithEvents cmCodautos As System.Windows.Forms.ComboBox
+    Public WithEvents idRichiesta As MyTextBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents cmAggStato As System.Windows.Forms.Button
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Public WithEvents cmStatorichCod As System.Windows.Forms.ComboBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Public WithEvents cmdatid As MiaData
+    Public WithEvents cmStatorich As System.Windows.Forms.ComboBox
+    Public WithEvents provv As System.Windows.Forms.ComboBox
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Public WithEvents Locv As MyTextBox
+    Public WithEvents cmbRiclass As System.Windows.Forms.ComboBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Public WithEvents btnMFF As System.Windows.Forms.Button
+    Public WithEvents btnRCM As System.Windows.Forms.Button
+    Public WithEvents btnVCM As System.Windows.Forms.Button
+    Public WithEvents btnCCM As System.Windows.Forms.Button
+    Public WithEvents btnPF As System.Windows.Forms.Button
+    Public WithEvents btnMSF As System.Windows.Forms.Button
+    Public WithEvents btnSF As System.Windows.Forms.Button
+    Public WithEvents btnMPF As System.Windows.Forms.Button
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmRitPag As System.Windows.Forms.Button
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Public WithEvents Label66 As System.Windows.Forms.Label
+    Public WithEvents Label36 As System.Windows.Forms.Label
+    Public WithEvents cmPagam As System.Windows.Forms.ComboBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Public WithEvents cmIdPagam As MyTextBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents panCMnopag As System.Windows.Forms.Panel
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents panCMselPag As System.Windows.Forms.Panel
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Public WithEvents PRESTEC1 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC2 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC3 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC4 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC5 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC6 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC7 As System.Windows.Forms.ComboBox
+    Public WithEvents PRESTEC8 As System.Windows.Forms.ComboBox
+    Friend WithEvents response As System.Windows.Forms.RichTextBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class iscrdup
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BASE As System.Windows.Forms.Panel
+    Friend WithEvents Button3 As Button
+    Friend WithEvents btmback As System.Windows.Forms.Button
+    Friend WithEvents btmconf As System.Windows.Forms.Button
+    Friend WithEvents btmStampe As System.Windows.Forms.Button
+    Friend WithEvents btmNote As System.Windows.Forms.Button
+    Friend WithEvents btmTrasm As System.Windows.Forms.Button
+    Friend WithEvents schede As TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Groupdocum As GroupBox
+    Friend WithEvents att51 As Label
+    Public WithEvents filefoto As Label
+    Public WithEvents scaddoc As MiaData
+    Public WithEvents rildoc As MiaData
+    Public WithEvents luogodoc As MyTextBox
+    Public WithEvents Ndoc As MyTextBox
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label22 As Label
+    Public WithEvents tipdoc As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents autoscuola As System.Windows.Forms.GroupBox
+    Public WithEvents codautos As System.Windows.Forms.ComboBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents datiscr As MiaData
+    Friend WithEvents AnaRes As GroupBox
+    Friend WithEvents btnCF As Button
+    Public WithEvents azione As System.Windows.Forms.Label
+    Public WithEvents CODCODF As System.Windows.Forms.Label
+    Public WithEvents SESSO As System.Windows.Forms.ComboBox
+    Public WithEvents datn As MiaData
+    Public WithEvents Label50 As Label
+    Public WithEvents Label49 As Label
+    Public WithEvents delfirma As Button
+    Public WithEvents delfoto As Button
+    Public WithEvents firma As PictureBox
+    Public WithEvents foto As PictureBox
+    Friend WithEvents Dtel2 As MyTextBox
+    Friend WithEvents Dtel1 As MyTextBox
+    Public WithEvents NCIVR As MyTextBox
+    Public WithEvents Indr As MyTextBox
+    Public WithEvents Topr As MyTextBox
+    Public WithEvents Capr As MyTextBox
+    Public WithEvents Locr As MyTextBox
+    Public WithEvents Codf As MyTextBox
+    Public WithEvents Loce As MyTextBox
+    Public WithEvents SiglaEst As MyTextBox
+    Public WithEvents Locn As MyTextBox
+End Class

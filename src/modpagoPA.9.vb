@@ -1,0 +1,102 @@
+Imports System.IO
+Imports System.Xml
+Imports Newtonsoft.Json
+
+Partial Module modpagoPA
+
+    ''' <summary>
+    ''' Returns "KO" only when token regeneration fails; otherwise the task result is Nothing.
+    ''' </summary>
+    Async Function verificatoken(nposaut As Object) As Task(Of String)
+        'se il token della posizione è scaduto lo rigenero
+        If modulo.scadtoken(nposaut) < Now() Then
+            'generazione token pagopa
+            If Await generatokenpagopa(nposaut) = "KO" Then
+                Return "KO"
+            End If
+        End If
+    End Function
+
+    ''' <summary>
+    ''' visualizza avviso di pagamento pagopa (per la stampa)
+    ''' </summary>
+    ''' <param name="nposaut">N. posizione del token</param>
+    ''' <param name="strIdRich">Id richiesta pagamento (ottenuta da pagamentoonline)</param>
+    Async Function stampaavvisopag(nposaut As Integer, strIdRich As String) As Task(Of String)
+        'se il token della posizione è scaduto lo rigenero
+        If modulo.scadtoken(nposaut) < Now() Then
+            'generazione token pagopa
+            If Await generatokenpagopa(nposaut) = "KO" Then
+                ' On token failure this returns Nothing and shows no message.
+                Exit Function
+            End If
+        End If
+
+        Dim jp As New JsonPost
+        Dim strTmp As String = "", out As String = ""
+        Try
+            jp = New JsonPost("https://www.portale-pagamenti.example/")
+            strTmp = jp.getDatapago("pagamenti/sh/v1/cassetto/" & strIdRich, pagoToken(nposaut))
+
+            strTmp = jp.getDatapago("pagamenti/sh/v1/cassetto/" & strIdRich, pagoToken(nposaut))
+        Catch ex As Exception
+            out = "Errore durante l'invio della richiesta :" & ex.Message
+        End Try
+        jp.Dispose()
+
+        If out = "" Then
+            ' The reply counts as a portal answer only if it contains "ESITO" in any case;
+            ' otherwise the raw text is shown as unexpected.
+            If InStr(strTmp.ToUpper, "ESITO") Then
+                ' Wrapping the JSON under "root" lets fields be found by tag name; Item(0) takes
+                ' the first match anywhere in the tree.
+                Dim xRespAvv As XmlDocument = JsonConvert.DeserializeXmlNode(strTmp, "root")
+                If xRespAvv.GetElementsByTagName("codice").Item(0).InnerText = "KO" Then
+                    out = "La richiesta non è andata a buon fine." & Chr(10) &
+                        "'" & xRespAvv.GetElementsByTagName("descrizione").Item(0).InnerText & "'"
+                End If
+
+                If xRespAvv.GetElementsByTagName("codice").Item(0).InnerText = "OK" Then
+                    If xRespAvv.GetElementsByTagName("file").Item(0).InnerText = "" Then
+                        out = "Attenzione il sitema non ha restituito l'Avviso di Pagamento." & Chr(10) &
+                            "Probabilmente lo stato della richiesta non è più 'DA PAGARE'."
+                    Else
+                        Dim percorsoPDF As String = modulo.CreateTemporaryFile("gec")
+                        ' This drops a four-character extension and adds ".pdf", e.g. "gec1.tmp"
+                        ' becomes "gec1.pdf", so the shell opens it in the PDF viewer.
+                        percorsoPDF = Mid(percorsoPDF, 1, Len(percorsoPDF) - 4)
+                        percorsoPDF &= ".pdf"
+
+                        ' The "file" field holds Base64 text; FileMode.Create below overwrites it
+                        ' with the decoded bytes.
+                        File.WriteAllText(percorsoPDF, xRespAvv.GetElementsByTagName("file").Item(0).InnerText)
+                        Dim oReader As New StreamReader(percorsoPDF)
+                        Dim bBinary As Byte()
+                        Dim sBase64 As String = oReader.ReadToEnd()
+                        oReader.Close()
+                        oReader.Dispose()
+
+                        bBinary = Convert.FromBase64String(sBase64)
+                        Dim bBinaryWriter As New BinaryWriter(File.Open(percorsoPDF, FileMode.Create))
+                        bBinaryWriter.Write(bBinary)
+                        bBinaryWriter.Close()
+
+                        System.Windows.Forms.Application.DoEvents()
+                        Process.Start(percorsoPDF)
+                    End If
+                End If
+            Else
+                out = "Il sistema di pagamento ha restituito un messaggio inaspettato." & Chr(10) & strTmp
+
+            End If
+        End If
+
+        ' Any error or warning collected above ends here in the message window.
+        If out <> "" Then
+            msgeca.avviso.Text = out
+            msgeca.ShowDialog()
+        End If
+
+    End Function
+
+End Module

@@ -1,0 +1,62 @@
+Partial Class visced
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupRicerca As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupEsame As System.Windows.Forms.Panel
+    Friend WithEvents ricstatorich As System.Windows.Forms.ComboBox
+    Friend WithEvents LABESA4 As System.Windows.Forms.Label
+    Friend WithEvents LABESA3 As System.Windows.Forms.Label
+    Friend WithEvents ricprot As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents LABESA2 As System.Windows.Forms.Label
+    Friend WithEvents backCand As System.Windows.Forms.Button
+    Friend WithEvents codautos As System.Windows.Forms.ComboBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents TIPOISCR As System.Windows.Forms.ComboBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents eleRicerca As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btmTrasm As System.Windows.Forms.Button
+    Friend WithEvents attesa As System.Windows.Forms.GroupBox
+    Friend WithEvents msgattesa As System.Windows.Forms.Label
+    Friend WithEvents ricstatorichcod As System.Windows.Forms.ComboBox
+    Friend WithEvents lRisultatiTOT As System.Windows.Forms.Label
+    Friend WithEvents base1 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupPatente As System.Windows.Forms.Panel
+    Friend WithEvents ricstatorichpatcod As System.Windows.Forms.ComboBox
+    Friend WithEvents ricstatorichpat As System.Windows.Forms.ComboBox
+    Friend WithEvents LABPAT3 As System.Windows.Forms.Label
+    Friend WithEvents ricprotpat As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents LABPAT1 As System.Windows.Forms.Label
+    Friend WithEvents LABPAT2 As System.Windows.Forms.Label
+    Friend WithEvents AlPat As MiaData
+    Friend WithEvents dalPat As MiaData
+    Friend WithEvents LABPAT5 As System.Windows.Forms.Label
+    Friend WithEvents LABPAT4 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBase As System.Windows.Forms.Panel
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents cognoPat As MyTextBox
+    Friend WithEvents GroupRinnovo As System.Windows.Forms.Panel
+    Friend WithEvents AlRinn As MiaData
+    Friend WithEvents DalRinn As MiaData
+    Friend WithEvents LABRIN5 As System.Windows.Forms.Label
+    Friend WithEvents LABRIN4 As System.Windows.Forms.Label
+    Friend WithEvents ricstatorichrinn As System.Windows.Forms.ComboBox
+    Friend WithEvents LABRIN3 As System.Windows.Forms.Label
+    Friend WithEvents ricpatenterinn As MyTextBox
+    Friend WithEvents LABRIN2 As System.Windows.Forms.Label
+
+End Class
