@@ -6,7 +6,7 @@ Partial Module Mostampe
     ''' formcall, and returns the same e. formcall is untyped, so each of its controls is looked up
     ''' at run time.
     ''' </summary>
-    Public Function anamnesticorinnovo(ByVal e As PrintPageEventArgs, formcall) As PrintPageEventArgs
+    Public Function anamnesticorinnovo(ByVal e As PrintPageEventArgs, formcall As Object) As PrintPageEventArgs
         ' Any statement that fails, such as a control formcall lacks, is skipped and the rest of
         ' the page still prints. A failed step leaves its part blank with no error shown.
         On Error Resume Next

@@ -16,7 +16,7 @@ Imports GarbeTo.modulo
 Imports Newtonsoft.Json
 Imports CIE.MRTD.SDK
 Imports System.Drawing.Imaging
-Imports System.Threading.TimerCallback
+
 Imports Microsoft.VisualBasic.FileIO
 Imports System.Web
 

@@ -195,18 +195,6 @@ Partial Public Class conteggi
     Friend WithEvents lTR As Label
     Friend WithEvents Label40 As Label
 
-    ''' <summary>
-    ''' System-command values carried in the wParam of WM_SYSCOMMAND. Windows uses the low four bits
-    ''' of wParam itself, so compare as (wParam And &amp;HFFF0) against these, or a match can be
-    ''' missed.
-    ''' </summary>
-    Private Const SC_MINIMIZE As Integer = &HF020
-    Private Const SC_CLOSE As Integer = &HF060
-    ''' <summary>
-    ''' Message a window receives when a command is chosen from the window menu or the title-bar
-    ''' buttons, including minimize and close.
-    ''' </summary>
-    Private Const WM_SYSCOMMAND As Integer = &H112
 
     ''' <summary>
     ''' Each BindingSource is a separate field. A grid bound to one keeps its own reference, so

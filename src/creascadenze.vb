@@ -140,23 +140,6 @@ Partial Public Class creascadenze
     Friend WithEvents elemessagi As DataGridViewTextBoxColumn
 
 #Region "Comandi di Sistema per Toglie Bordo"
-    ''' <summary>
-    ''' Win32 SC_MINIMIZE command code (0xF020), carried in wParam of WM_SYSCOMMAND. Windows uses
-    ''' the low four bits of wParam internally, so wParam should be masked with &amp;HFFF0 before
-    ''' comparing it with this value.
-    ''' </summary>
-    Const SC_MINIMIZE As Integer = 61472
-    ''' <summary>
-    ''' Win32 SC_CLOSE command code (0xF060). The same &amp;HFFF0 mask rule applies when comparing
-    ''' wParam with it.
-    ''' </summary>
-    Const SC_CLOSE As Integer = 61536
-    ''' <summary>
-    ''' Win32 WM_SYSCOMMAND message number (0x0112). All three values must match the Windows
-    ''' definitions exactly, because a different number means a different message or command to
-    ''' Windows.
-    ''' </summary>
-    Const WM_SYSCOMMAND As Integer = 274
 #End Region
 
     ''' <summary>

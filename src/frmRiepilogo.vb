@@ -133,7 +133,6 @@ Partial Public Class frmRiepilogo
     ''' compare (wParam And &amp;HFFF0) with these values. For example, &amp;HF063 And &amp;HFFF0
     ''' gives &amp;HF060.
     ''' </summary>
-    Const SC_CLOSE As Integer = &HF060&
     ''' <summary>
     ''' WM_SYSCOMMAND is &amp;H112 (274). It carries the system-menu commands, including the
     ''' title-bar close button and Alt+F4. Form.Close called from code sends WM_CLOSE, not this

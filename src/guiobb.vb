@@ -91,17 +91,5 @@ Partial Public Class guiobb
     ''' This also starts at 0, a valid index, so it cannot tell "first item" apart from "never set".
     ''' </summary>
     Dim autoscuolaindex As Integer
-    ''' <summary>
-    ''' These values match the Win32 system-command codes SC_MINIMIZE (&amp;HF020) and SC_CLOSE
-    ''' (&amp;HF060). The system uses the low four bits of wParam for its own purposes, so a
-    ''' comparison against these codes holds only after masking wParam with &amp;HFFF0.
-    ''' </summary>
-    Private Const SC_MINIMIZE As Integer = 61472
-    Private Const SC_CLOSE As Integer = 61536
-    ''' <summary>
-    ''' This is the Win32 WM_SYSCOMMAND message number (&amp;H112). It arrives with the SC_ code in
-    ''' wParam, and a window procedure sees it before the form acts on minimize or close.
-    ''' </summary>
-    Private Const WM_SYSCOMMAND As Integer = 274
 
 End Class

@@ -96,8 +96,8 @@ Partial Public Class iscrCerMed
     ''' opens of the same file can fail, depending on the share mode used.
     ''' </summary>
     Dim filstr As System.IO.FileStream
-    Dim ConnData As Data.OleDb.OleDbConnection
-    Dim DataAdapter As Data.OleDb.OleDbDataAdapter
+    Dim ConnData As OleDb.OleDbConnection
+    Dim DataAdapter As OleDb.OleDbDataAdapter
 
     Dim Itipdoc As Integer 'impostato dal cambio valore, indica quale è il tipo documento scelto
     Dim SEX As String  'cambiato da result al click

@@ -176,16 +176,6 @@ Partial Public Class iscrCorso
     Private tuttelepat() As abilitPat
 
 
-    ''' <summary>
-    ''' These three constants are the standard Win32 values for the system-menu message and its
-    ''' minimize and close commands. Messages are matched against them by value, so changing any of
-    ''' them stops the match. The system uses the low four bits of the command's wParam itself, so a
-    ''' command should be compared after masking wParam with &amp;HFFF0. &amp;HF020 and &amp;HF060
-    ''' already have those four bits clear, so they survive the mask.
-    ''' </summary>
-    Private Const SC_MINIMIZE As Integer = &HF020
-    Private Const SC_CLOSE As Integer = &HF060
-    Private Const WM_SYSCOMMAND As Integer = &H112
 
 
 End Class

@@ -27,7 +27,7 @@ Partial Module modpagoPA
     ''' esito code of KO. Everything else returns "OK", including replies with no esito and database
     ''' errors.
     ''' </summary>
-    Public Async Function recRichieste(ByVal stridCarrello As String, ByVal nposAut As Integer, formch) As Task(Of String)
+    Public Async Function recRichieste(ByVal stridCarrello As String, ByVal nposAut As Integer, formch As Object) As Task(Of String)
 
         ' The token for position nposAut is read further down, so an expired one must be renewed
         ' before the request is built.

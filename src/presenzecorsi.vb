@@ -189,15 +189,6 @@ Partial Public Class PRESENZECORSI
     Friend WithEvents parte As GarbeTo.MyTextBox
     Friend WithEvents txtNomebreve As GarbeTo.MyTextBox
 
-    ''' <summary>
-    ''' These are the standard Win32 values. WM_SYSCOMMAND (0x112) is the message Windows sends when
-    ''' a window-menu or title-bar command is chosen. SC_MINIMIZE (0xF020 = 61472) and SC_CLOSE
-    ''' (0xF060 = 61536) are its command codes. They must stay equal to the Windows values, or a
-    ''' comparison against the incoming message will never match.
-    ''' </summary>
-    Private Const SC_MINIMIZE As Int32 = 61472
-    Private Const SC_CLOSE As Int32 = 61536
-    Private Const WM_SYSCOMMAND As Int32 = &H112
     Private domandanew As Boolean
     Private rigosele As Integer
     Private messag As String
