@@ -1,0 +1,85 @@
+Imports System.Threading
+
+''' <summary>
+''' Set-up shared by the tests: the globals that the menu sets at start and at login, queries on
+''' the school's archive (db1001 of db/schema.sql, loaded by .ci/run), and a watcher that closes
+''' the modal dialogs a job opens, keeping what they said.
+''' </summary>
+Public Module TestSupport
+
+    Public Const ConnString As String = "allowuservariables=True;server=localhost;userid=garbeto;password=garbeto;database=db1001;old guids=True"
+
+    ''' <summary>The state after the menu's start and a login of operator 1 at the given level.</summary>
+    Public Sub LoginAsOperator(Optional level As Integer = 3)
+        GarbeTo.modulo.codserver = "localhost"
+        GarbeTo.modulo.usserver = "garbeto"
+        GarbeTo.modulo.paserver = "garbeto"
+        GarbeTo.modulo.strMySqlConn = ConnString
+        GarbeTo.modulo.strconncitta = GarbeTo.My.Settings.strconncitta
+        GarbeTo.modulo.CoOper = 1
+        GarbeTo.modulo.livcooper = level
+    End Sub
+
+    ''' <summary>Runs a query on db1001 (parameters @p0, @p1, ...) and returns its rows.</summary>
+    Public Function Sql(query As String, ParamArray args As Object()) As DataTable
+        Dim dt As New DataTable
+        Using conn As New MySqlConnection(ConnString), cmd As New MySqlCommand(query, conn)
+            For i = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            conn.Open()
+            Using r = cmd.ExecuteReader()
+                dt.Load(r)
+            End Using
+        End Using
+        Return dt
+    End Function
+End Module
+
+''' <summary>
+''' While it lives, closes every modal dialog shown on this thread (msgeca, MsgBox, a form opened
+''' with ShowDialog) and records "title|message" for each, in order. Use it around a call that
+''' opens dialogs: Using w As New DialogWatcher ... End Using, then look at w.Seen.
+''' </summary>
+Public NotInheritable Class DialogWatcher
+    Implements IDisposable
+
+    Public ReadOnly Seen As New List(Of String)
+    Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 150}
+    Private ReadOnly keepOpen As Func(Of Form, Boolean)
+
+    ''' <param name="keepOpen">Dialogs for which it returns True are left open (the test drives them).</param>
+    Public Sub New(Optional keepOpen As Func(Of Form, Boolean) = Nothing)
+        Me.keepOpen = keepOpen
+        timer.Start()
+    End Sub
+
+    Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+            If keepOpen IsNot Nothing AndAlso keepOpen(f) Then Continue For
+            Seen.Add(f.Text & "|" & MessageOf(f))
+            f.Close()
+        Next
+    End Sub
+
+    ''' <summary>The text of a dialog: msgeca's avviso, or the labels of a message box.</summary>
+    Public Shared Function MessageOf(f As Form) As String
+        Dim avviso = f.Controls.Find("avviso", True)
+        If avviso.Length > 0 Then Return avviso(0).Text
+        Return String.Join(" ", AllControls(f).Select(Function(c) c.Text).Where(Function(t) t <> ""))
+    End Function
+
+    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+        For Each x As Control In c.Controls
+            Yield x
+            For Each y In AllControls(x)
+                Yield y
+            Next
+        Next
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Stop()
+        timer.Dispose()
+    End Sub
+End Class
