@@ -481,14 +481,15 @@ Partial Public Class cassa
         System.Windows.Forms.Application.DoEvents()
 
         Try
-            Dim message As New System.Net.Mail.MailMessage("documenticommerciali@mailservice.example", txtemail.Text.Trim)
+            Dim message As New System.Net.Mail.MailMessage(My.Settings.smtpcassautente, txtemail.Text.Trim)
             message.Subject = sDenom & " - " & "Scontrino Elettronico N° " & txtIdade.Text
             message.IsBodyHtml = True
             message.Body = msgTesta
 
             Dim SmtpMail As New System.Net.Mail.SmtpClient()
-            Dim basicAuthenticationInfo As New System.Net.NetworkCredential("documenticommerciali@mailservice.example", "<SMTP_PASSWORD>")
-            SmtpMail.Host = "smtp.mailservice.example"
+            Dim basicAuthenticationInfo As New System.Net.NetworkCredential(My.Settings.smtpcassautente, My.Settings.smtpcassapassword)
+            SmtpMail.Host = My.Settings.smtpcassa
+            SmtpMail.Port = CInt(My.Settings.smtpcassaporta)
             ' UseDefaultCredentials must be set before Credentials. Setting it to True replaces
             ' the credentials with the default ones, so in the reverse order the explicit login
             ' would be lost.

@@ -26,16 +26,16 @@ Partial Module Mostampe
 
         Dim myfontPic10 As New Font("Times New Roman", 8)
         Dim myfontPic12 As New Font("Times New Roman", 9)
-        Dim myfont12B As New Drawing.Font("Times New Roman", 9, FontStyle.Bold)
-        Dim myfont18 As New Drawing.Font("Times New Roman", 15, FontStyle.Bold)
-        Dim myfont18SottoL As New Drawing.Font("Times New Roman", 15, FontStyle.Bold Or FontStyle.Underline)
-        Dim myfont14B As New Drawing.Font("Times New Roman", 10, FontStyle.Bold)
-        Dim myfont14BSottoL As New Drawing.Font("Times New Roman", 10, FontStyle.Bold Or FontStyle.Underline)
-        Dim myfont14 As New Drawing.Font("Times New Roman", 10)
-        Dim myfont16 As New Drawing.Font("Times New Roman", 13)
+        Dim myfont12B As New System.Drawing.Font("Times New Roman", 9, FontStyle.Bold)
+        Dim myfont18 As New System.Drawing.Font("Times New Roman", 15, FontStyle.Bold)
+        Dim myfont18SottoL As New System.Drawing.Font("Times New Roman", 15, FontStyle.Bold Or FontStyle.Underline)
+        Dim myfont14B As New System.Drawing.Font("Times New Roman", 10, FontStyle.Bold)
+        Dim myfont14BSottoL As New System.Drawing.Font("Times New Roman", 10, FontStyle.Bold Or FontStyle.Underline)
+        Dim myfont14 As New System.Drawing.Font("Times New Roman", 10)
+        Dim myfont16 As New System.Drawing.Font("Times New Roman", 13)
 
-        Dim myfont18B As New Drawing.Font("Times New Roman", 12, FontStyle.Bold)
-        Dim myfont13 As New Drawing.Font("Times New Roman", 11, FontStyle.Bold)
+        Dim myfont18B As New System.Drawing.Font("Times New Roman", 12, FontStyle.Bold)
+        Dim myfont13 As New System.Drawing.Font("Times New Roman", 11, FontStyle.Bold)
 
         Dim My_Pen As New Pen(Color.Black, 0.5F)
 

@@ -66,7 +66,7 @@ Partial Public Class NAVIGATOREnew
             If TipoEsame.SelectedItem = "QUIZ" Then
                 If arresta = True Then Exit Sub
                 'esegui inserimento candidato QUIZ
-                result1 = Await prenotacandidato("https://www.ilportaledellautomobilista.it/prenotazione/disponibilitaSessioneEsameEP/Select_listCandidati.action", "NEW")
+                result1 = Await prenotacandidato(My.Settings.urlministero & "prenotazione/disponibilitaSessioneEsameEP/Select_listCandidati.action", "NEW")
                 If arresta = True Then Exit Sub
                 If result1 = True Then
                     cosa = "ok"
@@ -77,7 +77,7 @@ Partial Public Class NAVIGATOREnew
             End If
             If TipoEsame.SelectedItem = "CQC" Then
                 If arresta = True Then Exit Sub
-                result1 = Await prenotacandidato("https://www.ilportaledellautomobilista.it/prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_viewNewCandidato.action", "NEW")
+                result1 = Await prenotacandidato(My.Settings.urlministero & "prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_viewNewCandidato.action", "NEW")
                 If arresta = True Then Exit Sub
                 If result1 = True Then
                     cosa = "ok"
@@ -86,7 +86,7 @@ Partial Public Class NAVIGATOREnew
             End If
             If TipoEsame.SelectedItem = "GUIDA" Then
                 If arresta = True Then Exit Sub
-                result1 = Await prenotacandidato("https://www.ilportaledellautomobilista.it/prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_viewNewCandidato.action", "NEW")
+                result1 = Await prenotacandidato(My.Settings.urlministero & "prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_viewNewCandidato.action", "NEW")
                 If arresta = True Then Exit Sub
                 If result1 = True Then
                     cosa = "ok"
@@ -106,19 +106,19 @@ Partial Public Class NAVIGATOREnew
             If TipoEsame.SelectedItem = "QUIZ" Then
                 If arresta = True Then Exit Sub
                 ' Edits use the same portal action for all three exam types.
-                result1 = Await prenotacandidato("https://www.ilportaledellautomobilista.it/prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_editElementCandidato.action", "EDIT")
+                result1 = Await prenotacandidato(My.Settings.urlministero & "prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_editElementCandidato.action", "EDIT")
                 If arresta = True Then Exit Sub
                 If result1 = True Then cosa = "ok"
             End If
             If TipoEsame.SelectedItem = "CQC" Then
                 If arresta = True Then Exit Sub
-                result1 = Await prenotacandidato("https://www.ilportaledellautomobilista.it/prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_editElementCandidato.action", "EDIT")
+                result1 = Await prenotacandidato(My.Settings.urlministero & "prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_editElementCandidato.action", "EDIT")
                 If arresta = True Then Exit Sub
                 If result1 = True Then cosa = "ok"
             End If
             If TipoEsame.SelectedItem = "GUIDA" Then
                 If arresta = True Then Exit Sub
-                result1 = Await prenotacandidato("https://www.ilportaledellautomobilista.it/prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_editElementCandidato.action", "EDIT")
+                result1 = Await prenotacandidato(My.Settings.urlministero & "prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_editElementCandidato.action", "EDIT")
                 If arresta = True Then Exit Sub
                 If result1 = True Then cosa = "ok"
             End If
@@ -132,7 +132,7 @@ Partial Public Class NAVIGATOREnew
             attesa.Visible = True
             If TipoEsame.SelectedItem = "QUIZ" Then
                 If arresta = True Then Exit Sub
-                result1 = Await prenotacandidato("https://www.ilportaledellautomobilista.it/prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_viewSostituisciCandidato.action", "SOSTITUISCI")
+                result1 = Await prenotacandidato(My.Settings.urlministero & "prenotazione/disponibilitaSessioneEsameEP/SelectCandidato_viewSostituisciCandidato.action", "SOSTITUISCI")
                 If arresta = True Then Exit Sub
                 If result1 = True Then
                     cosa = "ok"

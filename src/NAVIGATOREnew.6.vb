@@ -22,7 +22,7 @@ Partial Public Class NAVIGATOREnew
             ' The session ids are kept per week. The detail loop below reads only this week's
             ' list.
             cbelencosessioni.Items.Clear()
-            Dim percorso As String = "https://www.ilportaledellautomobilista.it/prenotazione/sessioneEsameAbilitazioneEP/Read_initActionVerbaliSvoltiConseguimento.action"
+            Dim percorso As String = My.Settings.urlministero & "prenotazione/sessioneEsameAbilitazioneEP/Read_initActionVerbaliSvoltiConseguimento.action"
             listvalue.Clear()
 
             listvalue.Add("sessioneEsameAbilitazioneEPView.indicatoreTipoSessione=VSC")
@@ -118,7 +118,7 @@ Partial Public Class NAVIGATOREnew
             If cbelencosessioni.Items.Count > 0 Then
                 For i As Integer = 0 To cbelencosessioni.Items.Count - 1
 
-                    Dim percorsodettaglio As String = "https://www.ilportaledellautomobilista.it/prenotazione/sessioneEsameAbilitazioneEP/ReadConseguimento_pagingConseguimento.action"
+                    Dim percorsodettaglio As String = My.Settings.urlministero & "prenotazione/sessioneEsameAbilitazioneEP/ReadConseguimento_pagingConseguimento.action"
                     listvalue.Clear()
 
                     listvalue.Add("sessioneEsameAbilitazioneEPView.indicatoreTipoSessione=VSC")
@@ -343,7 +343,7 @@ Partial Public Class NAVIGATOREnew
         Catch ee As Exception
         End Try
         datat.Dispose()
-        Dim lapag As String = "https://www.ilportaledellautomobilista.it/RichiestaPatenti"
+        Dim lapag As String = My.Settings.urlministero & "RichiestaPatenti"
         Dim apri As New connessioneportalenew
         ' The portal credentials come from the dAutoscuole row at codautos' index, not
         ' cmbAutosCan's.

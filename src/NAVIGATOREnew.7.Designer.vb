@@ -1,5 +1,182 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class NAVIGATOREnew
     Inherits System.Windows.Forms.Form
+
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents nessunaseduta As System.Windows.Forms.Label
+    Friend WithEvents btmback As System.Windows.Forms.Button
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents codautos As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BtnConnect As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents StatoEsame As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tipoEsaCodApe As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents tipoEsaCodApp As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents data As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents codiceseduta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents limite As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tipo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents turni As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cturno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents totposti As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents postiautoscuola2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents totprenotati As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents prenotati As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents loccod As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents localita As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btmedit As System.Windows.Forms.Button
+    Friend WithEvents btmdel As System.Windows.Forms.Button
+    Friend WithEvents SostCand As System.Windows.Forms.Button
+    Friend WithEvents BtnPrenAut As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents pictNavig As System.Windows.Forms.PictureBox
+    Friend WithEvents msgattesa As System.Windows.Forms.Label
+    Friend WithEvents Dettaglio As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lSede As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents tOrario As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents sDurata As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents sTotTempo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Sliberi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents sPrenotati As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents sResiduo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents sPossibili As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents sUfficio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents lAutosc As System.Windows.Forms.Label
+    Friend WithEvents lUfficio As System.Windows.Forms.Label
+    Friend WithEvents BtmBackDettaglio As System.Windows.Forms.Button
+    Friend WithEvents lAula As System.Windows.Forms.Label
+    Friend WithEvents lOra As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lTurnoAutosc As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents lTotPosti As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents lTotTurni As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lTurni As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents lTipo As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ldata As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents EleCandidati As System.Windows.Forms.DataGridView
+    Friend WithEvents turno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents idstatin As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents autosc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cognome As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents nome As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents protocollo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Patente As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents audio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents lingua As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents modpagamento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents idpagamento As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents codiceinternet As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eleCQCR As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eleTipoP As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eleNquiz As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents codicecandidatogeca As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eleCert As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents picMinuto As System.Windows.Forms.PictureBox
+    Friend WithEvents cbMinuto As System.Windows.Forms.CheckBox
+    Friend WithEvents cLinguaSigla As System.Windows.Forms.ComboBox
+    Friend WithEvents cAudioSigla As System.Windows.Forms.ComboBox
+    Friend WithEvents cbValueTurno As System.Windows.Forms.ComboBox
+    Friend WithEvents dgvDettAut As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvDettDEsame As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvDettFO As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvDettTurno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvDettLoc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvDettCogn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvDettNom As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvDettProt As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvDettScad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents drecuperi As System.Windows.Forms.DataGridView
+    Friend WithEvents veAutos As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents veCodana As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents veFascia As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents veEsamin As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents veProtocollo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents veEsito As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents veTipo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents vePat As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents veSede As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents veMessaggio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents richModifica As System.Windows.Forms.RichTextBox
+    Friend WithEvents cbelencosessioni As System.Windows.Forms.ComboBox
+    Friend WithEvents gbNewAutom As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents newDg As System.Windows.Forms.DataGridView
+    Friend WithEvents newDgNom As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents newDgidcand As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents newDgCodCand As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents newDGlingua As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents newDgaudio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents newDgturno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents newDgEsito As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents btnBackNew As System.Windows.Forms.Button
+    Friend WithEvents btnStop As System.Windows.Forms.Button
+    Friend WithEvents labOpincorso As System.Windows.Forms.Label
+    Friend WithEvents pictOp As System.Windows.Forms.PictureBox
+    Friend WithEvents labNominativo As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn77 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn78 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn79 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn80 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn81 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn82 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn83 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn84 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn85 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn86 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn87 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn88 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn89 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn90 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn91 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn92 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn93 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn94 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn95 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn96 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn97 As System.Windows.Forms.DataGridViewTextBoxColumn
 
     Friend WithEvents btmadd As System.Windows.Forms.Button
     Friend WithEvents BtnStampa As System.Windows.Forms.Button

@@ -244,11 +244,11 @@ Partial Public Class Stampe
         If EleDocumenti.SelectedItem.ToString = "DOMANDA PER MOTORIZZAZIONE" Then
             ' In SICILIA the "sic" variant of the template is used.
             If TipTap = "SICILIA" Then
-                e = modnaut(posizione2 & "\pdf\" & eledocumentipdf.Items(EleDocumenti.SelectedIndex).ToString & "sic.pdf", "VUOTO", formCallante)
+                e = domanautmctc(posizione2 & "\pdf\" & eledocumentipdf.Items(EleDocumenti.SelectedIndex).ToString & "sic.pdf", "VUOTO", formCallante)
 
             Else
 
-                e = modnaut(posizione2 & "\pdf\" & eledocumentipdf.Items(EleDocumenti.SelectedIndex).ToString & ".pdf", "VUOTO", formCallante)
+                e = domanautmctc(posizione2 & "\pdf\" & eledocumentipdf.Items(EleDocumenti.SelectedIndex).ToString & ".pdf", "VUOTO", formCallante)
             End If
         End If
         If EleDocumenti.SelectedItem.ToString = "DISPONIBILITA' ESAMI" Then
@@ -318,7 +318,7 @@ Partial Public Class Stampe
     ''' Every open form is set back to Normal and made visible. On an error, the loop stops and the
     ''' message is shown.
     ''' </summary>
-    Private Sub Stampe_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Stampe_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
 
         On Error GoTo hand

@@ -57,7 +57,7 @@ Partial Public Class Trasmiss
             msgattesa.Text = "Verifica Presenza Connessione Attiva"
             blnbusy = True
             cosa = ""
-            WEBVIS.Navigate("https://www.ilportaledellautomobilista.it/RichiestaPatenti")
+            WEBVIS.Navigate(My.Settings.urlministero & "RichiestaPatenti")
 
             Do While blnbusy = True
                 If arresta = True Then
@@ -185,17 +185,17 @@ Partial Public Class Trasmiss
 
         linkfinale = ""
         If formchiamante.azione.text = "PATENTECQC" Then
-            linkfinale = "https://www.ilportaledellautomobilista.it/RichiestaPatenti/prenotazioneCqc/SelectAgenziaPatItaCqc_viewElementPatItaCqcAg.action?prenotazionePatenteCqcView.prenotazioneCartaQualificazioneConducenteEPFrom.selectRowIdWithStato="
+            linkfinale = My.Settings.urlministero & "RichiestaPatenti/prenotazioneCqc/SelectAgenziaPatItaCqc_viewElementPatItaCqcAg.action?prenotazionePatenteCqcView.prenotazioneCartaQualificazioneConducenteEPFrom.selectRowIdWithStato="
             ' Protocol pieces are reordered as chars 4-9, 2-3, 0-1, so "1234567890" becomes
             ' "567890|34|12". The protocol needs at least 10 characters.
             linkfinale = linkfinale + sProtocol.ToString.Substring(4, 6) + "|" + sProtocol.ToString.Substring(2, 2) + "|" + sProtocol.ToString.Substring(0, 2)
         End If
         If formchiamante.azione.text = "PATENTE" Then
-            linkfinale = "https://www.ilportaledellautomobilista.it/RichiestaPatenti/prenotazionePatente/Read_initAction.action?action:Read_paging=Ricerca&prenotazionePatenteView.prenotazionePatenteFrom.marcaOperativa="
+            linkfinale = My.Settings.urlministero & "RichiestaPatenti/prenotazionePatente/Read_initAction.action?action:Read_paging=Ricerca&prenotazionePatenteView.prenotazionePatenteFrom.marcaOperativa="
             linkfinale = linkfinale + sProtocol
         End If
         If formchiamante.azione.text = "ESAME" Then
-            linkfinale = "https://www.ilportaledellautomobilista.it/RichiestaPatenti/richiestaEsame/Read_paging.action?richiestaPerEsameView.richiestaFrom.idAutAg="
+            linkfinale = My.Settings.urlministero & "RichiestaPatenti/richiestaEsame/Read_paging.action?richiestaPerEsameView.richiestaFrom.idAutAg="
             linkfinale = linkfinale & iscrEsame.codautos.SelectedItem & "&richiestaPerEsameView.richiestaFrom.theUfficioMctcOperativo.codiceUffOperativo="
             linkfinale = linkfinale + iscrEsame.prefprot.Text + "&richiestaPerEsameView.richiestaFrom.marcaOperativa=" + sProtocol
         End If
@@ -222,7 +222,7 @@ Partial Public Class Trasmiss
     Private Sub scollega()
         On Error Resume Next
         blnbusy = True
-        WEBVIS.Navigate("https://www.ilportaledellautomobilista.it/c/portal/logout")
+        WEBVIS.Navigate(My.Settings.urlministero & "c/portal/logout")
 
         ' This loop has no arresta check, so only clearing blnbusy ends it.
         Do While blnbusy = True

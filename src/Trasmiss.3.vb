@@ -30,7 +30,7 @@ Partial Public Class Trasmiss
             Return ""
         End If
         blnbusy = True
-        WEBVIS.Navigate("https://www.ilportaledellautomobilista.it/SSO/SSOLogin/Login_initAction.action")
+        WEBVIS.Navigate(My.Settings.urlministero & "SSO/SSOLogin/Login_initAction.action")
         If arresta Then
             Return ""
         End If
@@ -111,7 +111,7 @@ ESCI:
                 ' On the logged-in page, the user box must hold text and link to the professional
                 ' home page. An empty login-user element is ignored.
                 If htmlEle.Id = "login-user" And Not Trim(htmlEle.OuterText) = "" Then
-                    If InStr(htmlEle.InnerHtml.ToString, "https://www.ilportaledellautomobilista.it/web/portale-automobilista/homepage-professionista") Then
+                    If InStr(htmlEle.InnerHtml.ToString, My.Settings.urlministero & "web/portale-automobilista/homepage-professionista") Then
                         TROVX1 = True
                         cosa = "loggato"
                         GoTo ESCI1
@@ -146,7 +146,7 @@ ESCI1:
                 Return ""
             End If
             If htmlEle.Id = "login-user" And Not Trim(htmlEle.OuterText) = "" Then
-                If InStr(htmlEle.InnerHtml.ToString, "https://www.ilportaledellautomobilista.it/web/portale-automobilista/homepage-professionista") Then
+                If InStr(htmlEle.InnerHtml.ToString, My.Settings.urlministero & "web/portale-automobilista/homepage-professionista") Then
                     TROVX1 = True
                     cosa = "loggato"
                     Exit For
@@ -196,7 +196,7 @@ ESCI1:
         If arresta Then
             Return ""
         End If
-        WEBVIS.Navigate("https://www.ilportaledellautomobilista.it/RichiestaPatenti")
+        WEBVIS.Navigate(My.Settings.urlministero & "RichiestaPatenti")
         If arresta Then
             Return ""
         End If

@@ -182,7 +182,7 @@ Partial Public Class Trasmiss
                         connettiPortalenew.userp.Text = frmmenu.dAutoscuole("usport", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'userp
                         connettiPortalenew.passp.Text = frmmenu.dAutoscuole("pasportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'passp
                         connettiPortalenew.pinp.Text = frmmenu.dAutoscuole("pinportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'pinp
-                        connettiPortalenew.linkdestinazione.Text = "https://www.ilportaledellautomobilista.it/RichiestaPatenti"
+                        connettiPortalenew.linkdestinazione.Text = My.Settings.urlministero & "RichiestaPatenti"
                         connettiPortalenew.azione.Text = "PATENTEANEW"
                         connettiPortalenew.ShowDialog(Me)
 
@@ -411,7 +411,7 @@ Partial Public Class Trasmiss
                         connettiPortalenew.userp.Text = frmmenu.dAutoscuole("usport", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'userp
                         connettiPortalenew.passp.Text = frmmenu.dAutoscuole("pasportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'passp
                         connettiPortalenew.pinp.Text = frmmenu.dAutoscuole("pinportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'pinp
-                        connettiPortalenew.linkdestinazione.Text = "https://www.ilportaledellautomobilista.it/RichiestaPatenti"
+                        connettiPortalenew.linkdestinazione.Text = My.Settings.urlministero & "RichiestaPatenti"
                         connettiPortalenew.azione.Text = "PATENTEAMOD"
                         connettiPortalenew.ShowDialog(Me)
 
@@ -757,7 +757,7 @@ Partial Public Class Trasmiss
                         connettiPortalenew.userp.Text = frmmenu.dAutoscuole("usport", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'userp
                         connettiPortalenew.passp.Text = frmmenu.dAutoscuole("pasportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'passp
                         connettiPortalenew.pinp.Text = frmmenu.dAutoscuole("pinportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'pinp
-                        connettiPortalenew.linkdestinazione.Text = "https://www.ilportaledellautomobilista.it/RichiestaPatenti"
+                        connettiPortalenew.linkdestinazione.Text = My.Settings.urlministero & "RichiestaPatenti"
                         connettiPortalenew.azione.Text = "PATENTEADEL"
                         connettiPortalenew.ShowDialog(Me)
 
@@ -1315,7 +1315,7 @@ Partial Public Class Trasmiss
                         connettiPortalenew.userp.Text = frmmenu.dAutoscuole("usport", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'userp
                         connettiPortalenew.passp.Text = frmmenu.dAutoscuole("pasportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'passp
                         connettiPortalenew.pinp.Text = frmmenu.dAutoscuole("pinportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'pinp
-                        connettiPortalenew.linkdestinazione.Text = "https://www.ilportaledellautomobilista.it/RichiestaPatenti"
+                        connettiPortalenew.linkdestinazione.Text = My.Settings.urlministero & "RichiestaPatenti"
                         connettiPortalenew.azione.Text = "ADDCIA"
                         connettiPortalenew.ShowDialog(Me)
 
@@ -1461,7 +1461,7 @@ Partial Public Class Trasmiss
                         fallaEsame.userp.Text = frmmenu.dAutoscuole("usport", iscrEsame.codautos.SelectedIndex - 1).Value.ToString   'userp
                         fallaEsame.passp.Text = frmmenu.dAutoscuole("pasportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'passp
                         fallaEsame.pinp.Text = frmmenu.dAutoscuole("pinportdec", iscrEsame.codautos.SelectedIndex - 1).Value.ToString  'pinp
-                        fallaEsame.linkdestinazione.Text = "https://www.ilportaledellautomobilista.it/RichiestaPatenti"
+                        fallaEsame.linkdestinazione.Text = My.Settings.urlministero & "RichiestaPatenti"
                         fallaEsame.azione.Text = "STAMPAFRPATA"
                         fallaEsame.ShowDialog(Me)
 

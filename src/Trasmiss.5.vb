@@ -202,7 +202,7 @@ Partial Public Class Trasmiss
             If WEBVIS.Document.GetElementById("noTastoInvio_richiestaCertificatoMedicoView_richiestaCertificatoMedicoFrom_theTipoStatoRichiestaCertMedico_desStaRicCerMed").GetAttribute("value") = "PRIMA FASE" Then
                 ' The request number comes trimmed from iscrCerMed and is appended to the query
                 ' string unencoded.
-                WEBVIS.Navigate("https://www.ilportaledellautomobilista.it/RichiestaPatenti/richiestaCertificatoMedico/SelectFunctionDetail_printRicevutaPrimaFaseRichCertMed.action?richiestaCertificatoMedicoView.richiestaCertificatoMedicoFrom.prgRicCerMed=" & iscrCerMed.idRichiesta.Text.Trim)
+                WEBVIS.Navigate(My.Settings.urlministero & "RichiestaPatenti/richiestaCertificatoMedico/SelectFunctionDetail_printRicevutaPrimaFaseRichCertMed.action?richiestaCertificatoMedicoView.richiestaCertificatoMedicoFrom.prgRicCerMed=" & iscrCerMed.idRichiesta.Text.Trim)
 
             Else
                 msgeca.avviso.Text = "Attenzione, lo stato della richiesta risulta essere " & WEBVIS.Document.GetElementById("noTastoInvio_richiestaCertificatoMedicoView_richiestaCertificatoMedicoFrom_theTipoStatoRichiestaCertMedico_desStaRicCerMed").GetAttribute("value") & " per cui non è possibile stampare per il completamenteo della 'SECONDA FASE'."

@@ -1,5 +1,45 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Trasmiss
     Inherits System.Windows.Forms.Form
+
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents Picoperaz9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Picoperaz8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Picoperaz7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Picoperaz6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Picoperaz3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents request As System.Windows.Forms.RichTextBox
+    Friend WithEvents response As System.Windows.Forms.RichTextBox
+    Friend WithEvents annulla As System.Windows.Forms.Button
+    Friend WithEvents invio As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents CancCredMedico As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents rispostaced As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents prgProgress As System.Windows.Forms.ProgressBar
+    Friend WithEvents picopmed11 As System.Windows.Forms.PictureBox
+    Friend WithEvents picopmed7 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents btnBackWebbrowser As System.Windows.Forms.Button
+    Friend WithEvents response2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents request2 As System.Windows.Forms.RichTextBox
 
     Friend WithEvents Picoperaz5 As System.Windows.Forms.PictureBox
     Friend WithEvents Picoperaz2 As System.Windows.Forms.PictureBox

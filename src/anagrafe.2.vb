@@ -12,7 +12,7 @@ Partial Public Class anagrafe
     ''' choice is never reused. Branches that dispose this form let the caller read the result
     ''' afterwards. Branches that open a dialog keep the picker open.
     ''' </summary>
-    Private Sub BtnSeleziona_Click(sender As Object, e As EventArgs)
+    Private Sub BtnSeleziona_Click(sender As Object, e As EventArgs) Handles BtnSeleziona.Click
         ' An empty grid has no CurrentRow, so the method stops before reading it.
         If eleIscritti.RowCount = 0 Then Exit Sub
         codicecandidatoricerca = 0
@@ -245,21 +245,21 @@ RW2:
         End If
     End Sub
 
-    Private Sub btmedit_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub btmedit_KeyDown(sender As Object, e As KeyEventArgs) Handles btmedit.KeyDown
         ' Keys pressed while this button has focus raise no KeyPress or KeyUp.
         e.SuppressKeyPress = True
     End Sub
-    Private Sub btmadd_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub btmadd_KeyDown(sender As Object, e As KeyEventArgs) Handles btmadd.KeyDown
         e.SuppressKeyPress = True
     End Sub
-    Private Sub btmedit_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub btmedit_KeyPress(sender As Object, e As KeyPressEventArgs) Handles btmedit.KeyPress
         e.Handled = False
     End Sub
-    Private Sub btmadd_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub btmadd_KeyPress(sender As Object, e As KeyPressEventArgs) Handles btmadd.KeyPress
         e.Handled = False
     End Sub
 
-    Private Sub btnFoglirosa_Click(sender As Object, e As EventArgs)
+    Private Sub btnFoglirosa_Click(sender As Object, e As EventArgs) Handles btnFoglirosa.Click
         ' Any failing assignment is skipped, and the dialog still opens with whatever fields were
         ' filled.
         On Error Resume Next
@@ -278,7 +278,7 @@ RW2:
     End Sub
 
 
-    Private Sub btnPatenti_Click(sender As Object, e As EventArgs)
+    Private Sub btnPatenti_Click(sender As Object, e As EventArgs) Handles btnPatenti.Click
         codicecandidatoricerca = 0
         If eleIscritti.Rows.GetRowCount(DataGridViewElementStates.Visible) = 0 Then Exit Sub
         codicecandidatoricerca = eleIscritti("codcand", eleIscritti.CurrentRow.Index).Value
@@ -286,14 +286,14 @@ RW2:
         codicecandidatoricerca = 0
     End Sub
 
-    Private Sub anagrafe_Shown(sender As Object, e As EventArgs)
+    Private Sub anagrafe_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' The selection handler is run by hand so the details and photo match the initial row
         ' before the surname field gets focus.
         eleIscritti_SelectionChanged(eleIscritti, New EventArgs)
         cogno.Focus()
     End Sub
 
-    Private Sub eleIscritti_MouseWheel(sender As Object, e As MouseEventArgs)
+    Private Sub eleIscritti_MouseWheel(sender As Object, e As MouseEventArgs) Handles eleIscritti.MouseWheel
         ' Each wheel event moves exactly one row up or down, whatever the size of Delta. The
         ' keystroke goes to whichever control has focus.
         If e.Delta > 0 Then
@@ -303,14 +303,14 @@ RW2:
         End If
     End Sub
 
-    Private Sub eleIscritti_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub eleIscritti_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles eleIscritti.CellDoubleClick
         ' Double-click opens editing only while the registration panel is shown.
         If PanIscriz.Visible Then
             btmedit_Click(btmedit, New EventArgs)
         End If
     End Sub
 
-    Private Sub btnRiepilogo_Click(sender As Object, e As EventArgs)
+    Private Sub btnRiepilogo_Click(sender As Object, e As EventArgs) Handles btnRiepilogo.Click
         If eleIscritti.Rows.GetRowCount(DataGridViewElementStates.Visible) = 0 Then Exit Sub
         If IsDBNullOrEmpty(eleIscritti("codcand", eleIscritti.CurrentRow.Index).Value.ToString) Then Exit Sub
 
@@ -319,7 +319,7 @@ RW2:
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If eleIscritti.RowCount = 0 Then Exit Sub
         ' The picker is disabled while the summary is open. RW re-enables it even when the row has
         ' no code.
@@ -331,7 +331,7 @@ RW:
         Me.Enabled = True
     End Sub
 
-    Private Sub anagrafe_Activated(sender As Object, e As EventArgs)
+    Private Sub anagrafe_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         On Error Resume Next
         ' Every open form is restored and made visible whenever this one is activated. Errors from
         ' single forms are ignored so the rest are still restored.

@@ -18,7 +18,7 @@ Partial Public Class anagrafe
     Friend WithEvents cmbTipi As System.Windows.Forms.ComboBox
 
 
-    Private Sub brnArchiviaRipristina_Click(sender As Object, e As EventArgs)
+    Private Sub brnArchiviaRipristina_Click(sender As Object, e As EventArgs) Handles brnArchiviaRipristina.Click
 
         If eleIscritti.Rows.GetRowCount(DataGridViewElementStates.Visible) = 0 Then
             Exit Sub
@@ -177,7 +177,7 @@ Partial Public Class anagrafe
         eleIscritti_SelectionChanged(eleIscritti, New System.EventArgs)
     End Sub
 
-    Private Sub tipArch_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub tipArch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tipArch.SelectedIndexChanged
         If FATTO = False Then
             Exit Sub
         End If
@@ -190,7 +190,7 @@ Partial Public Class anagrafe
     ''' The two pictures act as the visible checkbox for CheckCaptcha. Checking it enables mesiScad
     ''' so a month range can be chosen.
     ''' </summary>
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles picunCheckCaptcha.Click
         CheckCaptcha.Checked = True
         picCheckCaptcha.Visible = True
         picCheckCaptcha.BringToFront()
@@ -198,7 +198,7 @@ Partial Public Class anagrafe
         mesiScad.Enabled = True
     End Sub
 
-    Private Sub picCheckCaptcha_Click(sender As Object, e As EventArgs)
+    Private Sub picCheckCaptcha_Click(sender As Object, e As EventArgs) Handles picCheckCaptcha.Click
         CheckCaptcha.Checked = False
         picunCheckCaptcha.Visible = True
         picunCheckCaptcha.BringToFront()
@@ -206,12 +206,12 @@ Partial Public Class anagrafe
         mesiScad.Enabled = False
     End Sub
 
-    Private Sub CheckCaptcha_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckCaptcha_CheckedChanged(sender As Object, e As EventArgs) Handles CheckCaptcha.CheckedChanged
         FATTO = False
         CaricaDatiGriglia()
         eleIscritti_SelectionChanged(eleIscritti, New System.EventArgs)
     End Sub
-    Private Sub mesiScad_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub mesiScad_SelectedIndexChanged(sender As Object, e As EventArgs) Handles mesiScad.SelectedIndexChanged
         ' Month changes matter only while the expiry filter is switched on.
         If CheckCaptcha.Checked = False Then
             Exit Sub
@@ -220,10 +220,10 @@ Partial Public Class anagrafe
         CaricaDatiGriglia()
         eleIscritti_SelectionChanged(eleIscritti, New System.EventArgs)
     End Sub
-    Private Sub eleIscritti_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub eleIscritti_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles eleIscritti.CellContentClick
     End Sub
 
-    Private Sub cmbTipi_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbTipi_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTipi.SelectedIndexChanged
         If FATTO = False Then
             Exit Sub
         End If
@@ -250,7 +250,7 @@ Partial Public Class anagrafe
         eleIscritti_SelectionChanged(eleIscritti, New System.EventArgs)
     End Sub
 
-    Private Sub anagrafe_Resize(sender As Object, e As EventArgs)
+    Private Sub anagrafe_Resize(sender As Object, e As EventArgs) Handles Me.Resize
     End Sub
 
     Private Sub BTMRECU_Click(sender As Object, e As EventArgs) Handles BTMRECU.Click

@@ -114,8 +114,8 @@ Partial Public Class cassa
             End If
             Dim i As Integer
             Try
-                Const test_url As String = "https://ivaservizi.agenziaentrate.gov.it/portale/web/guest"
-                Const WEB_URL As String = "https://ivaservizi.agenziaentrate.gov.it/dp/api?v="
+                Dim test_url As String = My.Settings.urlade & "portale/web/guest"
+                Dim WEB_URL As String = My.Settings.urlade & "dp/api?v="
                 Dim LOGIN_URL As String = ""
                 Dim response As HttpResponseMessage
                 Dim done As Boolean = False
@@ -187,7 +187,7 @@ Partial Public Class cassa
 
                     '**********************************************************
                     '************************ login **************************
-                    LOGIN_URL = "https://ivaservizi.agenziaentrate.gov.it/portale/home?p_p_id=58&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_pos=3&p_p_col_count=4&_58_struts_action=%2Flogin%2Flogin"
+                    LOGIN_URL = My.Settings.urlade & "portale/home?p_p_id=58&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_pos=3&p_p_col_count=4&_58_struts_action=%2Flogin%2Flogin"
                     Dim request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Post, LOGIN_URL)
                     Using request
                         Dim loginCredentials = New List(Of String)()
@@ -288,7 +288,7 @@ insleggi:
                     If gridAutos("tiputdc", indaut).Value.ToString.Trim = "1" Then
                         If messag = "" Then
                             messag = ""
-                            request = New HttpRequestMessage(HttpMethod.[Get], "https://ivaservizi.agenziaentrate.gov.it/portale/scelta-utenza-lavoro")
+                            request = New HttpRequestMessage(HttpMethod.[Get], My.Settings.urlade & "portale/scelta-utenza-lavoro")
                             Using request
                                 response = Await httpClient.SendAsync(request)
                             End Using
@@ -328,10 +328,10 @@ insleggi:
                         ' tiputdc "2" posts incarichiAction, acting on behalf of the school. Both
                         ' URLs carry the token read at login as p_auth.
                         If gridAutos("tiputdc", indaut).Value.ToString.Trim = "1" Then
-                            UrlLavoro = "https://ivaservizi.agenziaentrate.gov.it/portale/scelta-utenza-lavoro?p_auth=" & logauth & "&p_p_id=SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_count=1&_SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet_javax.portlet.action=meStessoAction"
+                            UrlLavoro = My.Settings.urlade & "portale/scelta-utenza-lavoro?p_auth=" & logauth & "&p_p_id=SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_count=1&_SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet_javax.portlet.action=meStessoAction"
                         End If
                         If gridAutos("tiputdc", indaut).Value.ToString.Trim = "2" Then
-                            UrlLavoro = "https://ivaservizi.agenziaentrate.gov.it/portale/scelta-utenza-lavoro?p_auth=" & logauth & "&p_p_id=SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_count=1&_SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet_javax.portlet.action=incarichiAction"
+                            UrlLavoro = My.Settings.urlade & "portale/scelta-utenza-lavoro?p_auth=" & logauth & "&p_p_id=SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_count=1&_SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet_javax.portlet.action=incarichiAction"
                         End If
                         Dim request2 As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Post, UrlLavoro)
                         Using request2
@@ -402,7 +402,7 @@ insleggi:
                     If messag = "" Then
                         '***********************************************************
                         ' controllo l'adesione al servizio fatture in cloud
-                        request = New HttpRequestMessage(HttpMethod.[Get], "https://ivaservizi.agenziaentrate.gov.it/ser/api/fatture/v1/ul/me/adesione/stato/")
+                        request = New HttpRequestMessage(HttpMethod.[Get], My.Settings.urlade & "ser/api/fatture/v1/ul/me/adesione/stato/")
                         Using request
                             response = Await httpClient.SendAsync(request)
                         End Using
@@ -424,10 +424,10 @@ insleggi:
                             ' Only the first page of up to 100 results is requested. Format with
                             ' "MM/dd/yyyy" puts the month first, so 5 March is sent as 03/05
                             ' followed by the year.
-                            UrlLavoro = "https://ivaservizi.agenziaentrate.gov.it/ser/api/documenti/v1/doc/documenti/?" & "dataDal=" & Format(datainizioric, "MM/dd/yyyy") & "&" & "dataInvioAl=" & Format(datafinericA, "MM/dd/yyyy") & "&page=1&pages=0&perPage=100&start=1&v="
+                            UrlLavoro = My.Settings.urlade & "ser/api/documenti/v1/doc/documenti/?" & "dataDal=" & Format(datainizioric, "MM/dd/yyyy") & "&" & "dataInvioAl=" & Format(datafinericA, "MM/dd/yyyy") & "&page=1&pages=0&perPage=100&start=1&v="
                         ElseIf txtnscontrino.Text.Trim <> "" Then
                             ' Searching by receipt number sends no dates at all.
-                            UrlLavoro = "https://ivaservizi.agenziaentrate.gov.it/ser/api/documenti/v1/doc/documenti/?" & "numeroProgressivo=" & txtnscontrino.Text.Trim & "&page=1&pages=0&perPage=100&start=1&v="
+                            UrlLavoro = My.Settings.urlade & "ser/api/documenti/v1/doc/documenti/?" & "numeroProgressivo=" & txtnscontrino.Text.Trim & "&page=1&pages=0&perPage=100&start=1&v="
                         End If
                         request = New HttpRequestMessage(HttpMethod.[Get], UrlLavoro & unixTime())
                         Using request
@@ -564,8 +564,8 @@ insleggi:
                 Dim responseString As String
                 Dim br1 As HttpClientHandler = New HttpClientHandler()
                 Using httpClient As HttpClient = New HttpClient(br1)
-                    Const test_url As String = "https://ivaservizi.agenziaentrate.gov.it/portale/web/guest"
-                    Const WEB_URL As String = "https://ivaservizi.agenziaentrate.gov.it/dp/api?v="
+                    Dim test_url As String = My.Settings.urlade & "portale/web/guest"
+                    Dim WEB_URL As String = My.Settings.urlade & "dp/api?v="
                     Dim LOGIN_URL As String = ""
                     Dim response As HttpResponseMessage
                     Dim content As String
@@ -583,7 +583,7 @@ insleggi:
                     End If
                     '**********************************************************
                     '************************ login **************************
-                    LOGIN_URL = "https://ivaservizi.agenziaentrate.gov.it/portale/home?p_p_id=58&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_pos=3&p_p_col_count=4&_58_struts_action=%2Flogin%2Flogin"
+                    LOGIN_URL = My.Settings.urlade & "portale/home?p_p_id=58&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_pos=3&p_p_col_count=4&_58_struts_action=%2Flogin%2Flogin"
                     Dim request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Post, LOGIN_URL)
                     Using request
                         Dim loginCredentials = New List(Of String)()
@@ -664,7 +664,7 @@ insResoconto:
                     If gridAutos("tiputdc", indaut).Value.ToString.Trim = "1" Then
                         If messag = "" Then
                             messag = ""
-                            request = New HttpRequestMessage(HttpMethod.[Get], "https://ivaservizi.agenziaentrate.gov.it/portale/scelta-utenza-lavoro")
+                            request = New HttpRequestMessage(HttpMethod.[Get], My.Settings.urlade & "portale/scelta-utenza-lavoro")
                             Using request
                                 response = Await httpClient.SendAsync(request)
                             End Using
@@ -698,10 +698,10 @@ insResoconto:
                         'InterOperabilità servizio scelta utente
                         Dim UrlLavoro As String = ""
                         If gridAutos("tiputdc", indaut).Value.ToString.Trim = "1" Then
-                            UrlLavoro = "https://ivaservizi.agenziaentrate.gov.it/portale/scelta-utenza-lavoro?p_auth=" & logauth & "&p_p_id=SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_count=1&_SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet_javax.portlet.action=meStessoAction"
+                            UrlLavoro = My.Settings.urlade & "portale/scelta-utenza-lavoro?p_auth=" & logauth & "&p_p_id=SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_count=1&_SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet_javax.portlet.action=meStessoAction"
                         End If
                         If gridAutos("tiputdc", indaut).Value.ToString.Trim = "2" Then
-                            UrlLavoro = "https://ivaservizi.agenziaentrate.gov.it/portale/scelta-utenza-lavoro?p_auth=" & logauth & "&p_p_id=SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_count=1&_SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet_javax.portlet.action=incarichiAction"
+                            UrlLavoro = My.Settings.urlade & "portale/scelta-utenza-lavoro?p_auth=" & logauth & "&p_p_id=SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_count=1&_SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet_javax.portlet.action=incarichiAction"
                         End If
                         Dim request1 As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Post, UrlLavoro)
                         Using request1
@@ -763,7 +763,7 @@ insResoconto:
                         '******************************************
                         ' controllo l'adesione al servizio fatture in cloud
                         If messag = "" Then
-                            request = New HttpRequestMessage(HttpMethod.[Get], "https://ivaservizi.agenziaentrate.gov.it/ser/api/fatture/v1/ul/me/adesione/stato/")
+                            request = New HttpRequestMessage(HttpMethod.[Get], My.Settings.urlade & "ser/api/fatture/v1/ul/me/adesione/stato/")
                             Using request
                                 response = Await httpClient.SendAsync(request)
                             End Using
@@ -777,7 +777,7 @@ insResoconto:
                         '*******************************************
                         ' recupero token e cookie B2B
                         If messag = "" Then
-                            request = New HttpRequestMessage(HttpMethod.[Get], "https://ivaservizi.agenziaentrate.gov.it/cons/cons-services/sc/tokenB2BCookie/get?v=" & unixTime())
+                            request = New HttpRequestMessage(HttpMethod.[Get], My.Settings.urlade & "cons/cons-services/sc/tokenB2BCookie/get?v=" & unixTime())
                             Using request
                                 response = Await httpClient.SendAsync(request)
                             End Using
@@ -798,7 +798,7 @@ insResoconto:
                         ' imposto data di ricerca e effettuo richiesta
 errogiornaliera:
                         '*******************************************
-                        Dim REPORT_URL As String = "https://ivaservizi.agenziaentrate.gov.it/cons/cons-services/rs/corrispettivi/dc/dettaglio/" & ricsing2.MyDate.Text.Replace("/", "") & "IT" & gridAutos("piva", indaut).Value.ToString & "?v=" & unixTime()
+                        Dim REPORT_URL As String = My.Settings.urlade & "cons/cons-services/rs/corrispettivi/dc/dettaglio/" & ricsing2.MyDate.Text.Replace("/", "") & "IT" & gridAutos("piva", indaut).Value.ToString & "?v=" & unixTime()
                         Dim request3 As HttpRequestMessage = New HttpRequestMessage(HttpMethod.[Get], REPORT_URL)
                         Using request3
                             ' The token and cookie taken from the tokenB2BCookie response are sent

@@ -214,7 +214,7 @@ Partial Public Class connessioneportalenew
             If azione.Text = "DATEEDESAMI" Then
                 If arresta Then Exit Function
                 Dim documento As String = ""
-                documento = Await InviaGetRequest("https://www.ilportaledellautomobilista.it/prenotazione/sessioneEsameAbilitazioneEP/Read_initActionVerbaliSvoltiConseguimento.action?pageStatus=SEARCH", "Home Page Esami")
+                documento = Await InviaGetRequest(My.Settings.urlministero & "prenotazione/sessioneEsameAbilitazioneEP/Read_initActionVerbaliSvoltiConseguimento.action?pageStatus=SEARCH", "Home Page Esami")
                 If arresta = False Then
                     If documento <> "" Then
                         documHttp.LoadHtml(documento)
@@ -306,7 +306,7 @@ Partial Public Class connessioneportalenew
                 Dim partenza As Integer
                 partenza = 0
                 tot = 0
-                documento = Await InviaGetRequest("https://www.ilportaledellautomobilista.it/prenotazione/sessioneEsameAbilitazioneEP/Read_initActionVerbaliSvoltiConseguimento.action?pageStatus=SEARCH", "Home Page Esami")
+                documento = Await InviaGetRequest(My.Settings.urlministero & "prenotazione/sessioneEsameAbilitazioneEP/Read_initActionVerbaliSvoltiConseguimento.action?pageStatus=SEARCH", "Home Page Esami")
                 If arresta = False Then
                     If documento <> "" Then
                         documHttp.LoadHtml(documento)

@@ -71,4 +71,64 @@ Partial Class creaarchivio
     Friend WithEvents picCheck As PictureBox
     Friend WithEvents picunCheck As PictureBox
     Friend WithEvents elecodELAB As DataGridViewTextBoxColumn
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents cmbtipodoc As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ELEISCRITTIELAB As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ncolELAB As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn29 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eleemisselab As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents elescadelab As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents codcand As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents annorilascio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eleCognome As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eleNome As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents elenpatente As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eledatascad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eledataelab As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eletel1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eledesc1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eleemail As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ELEMESSAGI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents elepatente2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents codicifiscali As System.Windows.Forms.ListBox
+    Friend WithEvents dataAM As GarbeTo.MiaData
+    Friend WithEvents dataDE As GarbeTo.MiaData
+    Friend WithEvents dataD1E As GarbeTo.MiaData
+    Friend WithEvents dataCE As GarbeTo.MiaData
+    Friend WithEvents dataC1E As GarbeTo.MiaData
+    Friend WithEvents dataBE As GarbeTo.MiaData
+    Friend WithEvents dataD As GarbeTo.MiaData
+    Friend WithEvents dataD1 As GarbeTo.MiaData
+    Friend WithEvents dataC As GarbeTo.MiaData
+    Friend WithEvents dataC1 As GarbeTo.MiaData
+    Friend WithEvents dataB As GarbeTo.MiaData
+    Friend WithEvents dataB1 As GarbeTo.MiaData
+    Friend WithEvents dataA As GarbeTo.MiaData
+    Friend WithEvents dataA2 As GarbeTo.MiaData
+    Friend WithEvents dataA1 As GarbeTo.MiaData
+    Friend WithEvents scadp As GarbeTo.MiaData
+    Friend WithEvents scadm As GarbeTo.MiaData
+    Friend WithEvents tipocqc As GarbeTo.MyTextBox
+    Friend WithEvents apriFile As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents elencolELAB2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    ' Fields the code of creaarchivio reads (issue 11)
+    Private messag As String = ""
+    Private BsPat As New BindingSource
+    Private filtrobsAna As String = ""
+    Public matrPatPData As New List(Of MiaData)
+    Public matrPatP As New List(Of CheckBox)
 End Class

@@ -1,3 +1,4 @@
+Imports MySql.Data
 Imports MySql.Data.MySqlClient
 Imports GarbeTo.isplWebRequest
 

@@ -197,7 +197,7 @@ Partial Public Class frmmenu
     End Sub
 
     Private Sub btmLogout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btmLogout.Click
-        If strMySqlConn = "CONNESSO" Then
+        If strMySqlConn <> "NONCONNESSO" Then
             SALVALOG(CoOper, "DISCONNESSIONE DA GE.C.A.", 0, "LG")
         End If
         ' Logout restores the no-operator value, disables the same controls that login enabled,

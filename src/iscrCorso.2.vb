@@ -10,6 +10,7 @@ Partial Public Class iscrCorso
 
     Private Const SC_MINIMIZE As Integer = 61472
     Private Const SC_CLOSE As Integer = 61536
+    Private Const WM_SYSCOMMAND As Integer = &H112
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Select Case m.Msg
             Case WM_SYSCOMMAND

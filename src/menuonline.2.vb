@@ -319,8 +319,8 @@ fineattesa2:
         Dim risu As Object
         risu = CreateObject("WinHttp.WinHttpRequest.5.1")
         '                                                       https://www.ilportaledellautomobilista.it/eai/sicurezza-ws-pass/services/<servizio>
-        risu.open("POST", "https://www.ilportaledellautomobilista.it/eai/sicurezza-ws-pass/services/cambioPassword", False)
-        risu.setRequestHeader("Host", "www.ilportaledellautomobilista.it")
+        risu.open("POST", My.Settings.urlministero & "eai/sicurezza-ws-pass/services/cambioPassword", False)
+        risu.setRequestHeader("Host", New Uri(My.Settings.urlministero).Authority)
         Dim dati As String
         dati = "<?xml version=""1.0"" encoding=""utf-8"" ?>"
         dati = dati & vbLf & "<SOAP-ENV:Envelope"

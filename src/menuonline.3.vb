@@ -360,7 +360,7 @@ Partial Public Class menuonline
             Exit Sub
         End If
 
-        radicex1 = "https://www.ilportaledellautomobilista.it/RichiestaPatenti"
+        radicex1 = My.Settings.urlministero & "RichiestaPatenti"
 
         Dim DettCarta As New connessioneportalenew
         ' SelectedIndex - 1 turns the list position into the dAutoscuole row. For example,

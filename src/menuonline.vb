@@ -295,7 +295,7 @@ Partial Public Class menuonline
             blnbusy = True
             msgattesa.Text = "Caricamento RCA Portale in corso ....."
             If arresta = False Then
-                webvis.Navigate("https://www.ilportaledellautomobilista.it/web/portale-automobilista/ext/verifica-copertura-rc")
+                webvis.Navigate(My.Settings.urlministero & "web/portale-automobilista/ext/verifica-copertura-rc")
                 If arresta = True Then
                     Exit Sub
                 End If

@@ -21,7 +21,7 @@ Partial Module modpagoPA
         Dim strresp As String = ""
         Dim stresito As String = ""
         Try
-            json = New JsonPost("https://www.ilportaledeltrasporto.it/")
+            json = New JsonPost(My.Settings.urlpagopa)
             strresp = json.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idRichiesta=" + strIdRich, pagoToken(nposaut))
         Catch ex As Exception
             stresito = "Errore durante l'invio della richiesta :" + ex.Message
@@ -30,7 +30,7 @@ Partial Module modpagoPA
         If stresito = "" Then
             ' An empty response exits silently.
             If strresp = "" Then
-                eliminapagopaCM = ""
+                Return ""
                 GoTo uscita
             End If
             ' Only bodies containing "ESITO", in any case, are parsed. Anything else ends with no
@@ -59,7 +59,7 @@ Partial Module modpagoPA
                         Try
                             ' A new JsonPost is needed because the first one was disposed after
                             ' the search.
-                            json = New JsonPost("https://www.ilportaledeltrasporto.it/")
+                            json = New JsonPost(My.Settings.urlpagopa)
                             strresp = json.putDatapagopa("pagamenti/sh/v1/cassetto/cancellarichiesta/" + strIdRich, pagoToken(nposaut))
                         Catch ex As Exception
                             stresito = "Errore durante l'invio della richiesta :" + ex.Message
@@ -68,7 +68,7 @@ Partial Module modpagoPA
                         If stresito = "" Then
                             ' An empty cancel response exits without clearing the caller's fields.
                             If strresp = "" Then
-                                eliminapagopaCM = ""
+                                Return ""
                                 GoTo uscita
                             End If
                             ' fmchiamante is late-bound, so the caller's form must expose cmIdRich
@@ -85,8 +85,44 @@ Partial Module modpagoPA
             msgeca.avviso.Text = stresito
             msgeca.ShowDialog()
         End If
-        eliminapagopaCM = ""
+        Return ""
 uscita:
+    End Function
+
+    ''' <summary>
+    ''' Deletes a candidate's pagoPA request from the enrolment forms: the same search and
+    ''' cancellation as eliminapagopaCM, then clears the caller's request id, idRichPA (tipo "0") or
+    ''' IdRichpaes (tipo "21"). A paid request is not cancelled.
+    ''' </summary>
+    Public Async Function eliminapagopaPRA(strIdRich As String, nposaut As Integer, fmchiamante As Object, tipo As String) As Task(Of String)
+        If Date.Compare(scadtoken(nposaut), Now) < 0 Then
+            If Await generatokenpagopa(nposaut) = "KO" Then Return ""
+        End If
+        Dim stresito As String = ""
+        Try
+            Using json As New JsonPost(My.Settings.urlpagopa)
+                Dim strresp As String = json.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idRichiesta=" + strIdRich, pagoToken(nposaut))
+                If InStr(strresp.ToUpper, "ESITO") = 0 Then Return ""
+                Dim xmlresp As System.Xml.XmlDocument = JsonConvert.DeserializeXmlNode(strresp, "root")
+                If xmlresp.GetElementsByTagName("codice").Item(0).InnerText = "KO" Then
+                    stresito = "La richiesta non è andata a buon fine." + vbLf + "'" + xmlresp.GetElementsByTagName("descrizione").Item(0).InnerText + "'"
+                ElseIf xmlresp.GetElementsByTagName("statoRichiesta").Count > 0 AndAlso xmlresp.GetElementsByTagName("statoRichiesta").Item(0).InnerText = "PAGATA" Then
+                    stresito = "Attenzione, la richiesta con Identificativo " + strIdRich + " risulta con stato 'PAGATA' e per tanto non verrà cancellata fino a quando non verrà bruciata."
+                Else
+                    strresp = json.putDatapagopa("pagamenti/sh/v1/cassetto/cancellarichiesta/" + strIdRich, pagoToken(nposaut))
+                    If strresp <> "" Then
+                        If tipo = "21" Then fmchiamante.IdRichpaes.Text = "" Else fmchiamante.idRichPA.Text = ""
+                    End If
+                End If
+            End Using
+        Catch ex As Exception
+            stresito = "Errore durante l'invio della richiesta :" + ex.Message
+        End Try
+        If stresito <> "" Then
+            msgeca.avviso.Text = stresito
+            msgeca.ShowDialog()
+        End If
+        Return ""
     End Function
 
     Public Async Function genereIUVESAMEAsyncPR(nrigo As Integer, causalePagamento As String, codiceTipoPratica As String, nposAut As Integer, abbman As String, strTariffario As String) As Task(Of String)
@@ -95,7 +131,7 @@ uscita:
         If Date.Compare(scadtoken(nposAut), Now) < 0 Then
             Dim esitotoken As String = Await generatokenpagopa(nposAut)
             If esitotoken = "KO" Then
-                genereIUVESAMEAsyncPR = "KO"
+                Return "KO"
                 GoTo Uscita
             End If
         End If
@@ -359,7 +395,7 @@ uscita:
             ' response.
             Dim arrayByte As Byte() = utf8.GetBytes(JsonConvert.SerializeObject(listari, Newtonsoft.Json.Formatting.None))
             responJson = utf8.GetString(arrayByte)
-            risposta = requestPost.UploadData("https://www.ilportaledeltrasporto.it/pagamenti/sh/v1/cassetto/inserimentospontaneosync", "post", arrayByte)
+            risposta = requestPost.UploadData(My.Settings.urlpagopa & "pagamenti/sh/v1/cassetto/inserimentospontaneosync", "post", arrayByte)
             responJson = utf8.GetString(risposta)
         Catch ex As Exception
             stmessaggio = "Errore durante l'invio della richiesta :" + vbLf + ex.Message
@@ -367,7 +403,7 @@ uscita:
         requestPost.Dispose()
         If stmessaggio = "" Then
             If responJson = "" Then
-                genereIUVESAMEAsyncPR = ""
+                Return ""
                 GoTo Uscita
             End If
             If InStr(responJson.ToUpper, "ESITO") Then
@@ -381,7 +417,7 @@ uscita:
                     idCarr = xmlresp.GetElementsByTagName("idCarrello").Item(0).InnerText
                     satispay.idcarrello.Text = idCarr
                     Try
-                        json = New JsonPost("https://www.ilportaledeltrasporto.it/")
+                        json = New JsonPost(My.Settings.urlpagopa)
                         responData = json.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" + idCarr, pagoToken(nposAut))
                     Catch ex As Exception
                         stmessaggio = "Errore durante l'invio della richiesta :" + ex.Message
@@ -416,7 +452,7 @@ uscita:
             End If
         End If
         If stmessaggio = "" Then
-            genereIUVESAMEAsyncPR = ""
+            Return ""
         Else
             ' BtmMsg is hidden for every message this method shows, both errors and successes.
             msgeca.BtmMsg.Visible = False
@@ -426,9 +462,9 @@ uscita:
             ' "Paga con Satispay", so only they return "OK". Rewording those messages changes what
             ' the caller receives.
             If InStr(stmessaggio, "Paga con Satispay") Then
-                genereIUVESAMEAsyncPR = "OK"
+                Return "OK"
             Else
-                genereIUVESAMEAsyncPR = ""
+                Return ""
             End If
         End If
 Uscita:

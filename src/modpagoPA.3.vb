@@ -137,7 +137,7 @@ Partial Module modpagoPA
             requestJson = Text.Encoding.Default.GetString(requestBytes)
 
             'Upload the JSON string with UploadData() method
-            response = webClient.UploadData("https://www.ilportaledeltrasporto.it/pagamenti/sh/v1/cassetto/inserimentospontaneosync/contoterzi", "post", requestBytes)
+            response = webClient.UploadData(My.Settings.urlpagopa & "pagamenti/sh/v1/cassetto/inserimentospontaneosync/contoterzi", "post", requestBytes)
 
             textreply = System.Text.Encoding.Default.GetString(response)
 
@@ -203,7 +203,7 @@ Partial Module modpagoPA
                                     satispay.dgCT.Rows.Add()
                                     ' Text builds up across pages, so lines from earlier pages are
                                     ' matched again for each new row.
-                                    PDFSrc &= iTextSharp.text.pdf.parser.PdfTextExtractor.GetTextFromPage(reader, page)
+                                    PDFSrc &= UglyToad.PdfPig.DocumentLayoutAnalysis.TextExtractor.ContentOrderTextExtractor.GetText(UglyToad.PdfPig.PdfDocument.Open(arrData).GetPage(page))
 
                                     ' split the text by linebreak to an array of strings
                                     Dim pdflines() = PDFSrc.Split(New String() {vbCrLf, vbCr, vbLf}, StringSplitOptions.None)

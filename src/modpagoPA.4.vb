@@ -162,7 +162,7 @@ Partial Module modpagoPA
 
             ' WebClient throws on a non-success HTTP status, so such replies surface through the
             ' Catch as a message.
-            Dim responseData As Byte() = CliIUV.UploadData("https://www.ilportaledeltrasporto.it/pagamenti/sh/v1/cassetto/inserimentospontaneosync", "post", requestData)
+            Dim responseData As Byte() = CliIUV.UploadData(My.Settings.urlpagopa & "pagamenti/sh/v1/cassetto/inserimentospontaneosync", "post", requestData)
             jsonResponse = Encoding.Default.GetString(responseData)
 
         Catch ex As Exception
@@ -194,7 +194,7 @@ Partial Module modpagoPA
 
                         Try
 
-                            JP = New JsonPost("https://www.ilportaledeltrasporto.it/")
+                            JP = New JsonPost(My.Settings.urlpagopa)
                             ' A second call looks up the request created for this cart to obtain
                             ' idRichiesta.
                             datapago = JP.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & idCarrello, pagoToken(nposAut))

@@ -140,12 +140,12 @@ Partial Module modpagoPA
     Try
       objWebClient.Headers("content-type") = "application/json"
       objWebClient.Headers(HttpRequestHeader.Authorization) = "Bearer " & pagoToken(nposAut)
-      Dim js As String = JsonConvert.SerializeObject(root, Formatting.None)
+      Dim js As String = JsonConvert.SerializeObject(root, Newtonsoft.Json.Formatting.None)
       ' Encoding.Default is the system ANSI code page, used both to encode the body and to decode
       ' the reply.
       Dim data() As Byte = Encoding.Default.GetBytes(js)
       strrestituito = Encoding.Default.GetString(data)
-      result = objWebClient.UploadData("https://www.ilportaledeltrasporto.it/pagamenti/sh/v1/cassetto/inserimentospontaneosync", "post", data)
+      result = objWebClient.UploadData(My.Settings.urlpagopa & "pagamenti/sh/v1/cassetto/inserimentospontaneosync", "post", data)
       strrestituito = Encoding.Default.GetString(result)
     Catch ex As Exception
       xMsg = "Errore durante l'invio della richiesta :" & Chr(10) & ex.Message
@@ -171,7 +171,7 @@ Partial Module modpagoPA
             strIdcarrello = xmlDoc.GetElementsByTagName("idCarrello").Item(0).InnerText
             satispay.lidcarrello.Text = strIdcarrello
             Try
-              JsonPost = New JsonPost("https://www.ilportaledeltrasporto.it/")
+              JsonPost = New JsonPost(My.Settings.urlpagopa)
               ' The insert reply only gives the cart id, so the request id is fetched with a
               ' second call.
               resultID = JsonPost.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & strIdcarrello, pagoToken(nposAut))

@@ -15,7 +15,7 @@ Partial Module modpagoPA
     Public Async Function generatokenpagopa(nposcodautos As Integer) As Task(Of String)
         Dim serror As String = ""
         Dim baseURL As String
-        baseURL = "https://sso.ilportaledeltrasporto.it"
+        baseURL = My.Settings.urlpagopasso.TrimEnd("/"c)
         ' The slot is cleared and marked as expiring now, so any failure below leaves an empty,
         ' already expired token for this index.
         pagoToken(nposcodautos) = ""

@@ -25,7 +25,7 @@ Partial Module modpagoPA
         Dim esito As String = ""
 
         Try
-            client = New JsonPost("https://www.ilportaledeltrasporto.it/")
+            client = New JsonPost(My.Settings.urlpagopa)
             ' When both ids are given, the cart id wins and the request id is ignored.
             If stridcarr <> "" Then
                 jsonpsp = client.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & stridcarr, pagoToken(nposAut))
@@ -283,7 +283,7 @@ Partial Module modpagoPA
         Dim esito As String = ""
 
         Try
-            client = New JsonPost("https://www.ilportaledeltrasporto.it/")
+            client = New JsonPost(My.Settings.urlpagopa)
             jsonpsp = client.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idRichiesta=" & stridRich, pagoToken(nposAut))
         Catch ex As Exception
             esito = "Errore durante l'invio della richiesta :" + ex.Message

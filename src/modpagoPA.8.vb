@@ -46,7 +46,7 @@ Partial Module modpagoPA
 
 
         Try
-            Json = New JsonPost("https://www.ilportaledeltrasporto.it/")
+            Json = New JsonPost(My.Settings.urlpagopa)
             strJson = Json.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & stridCarrello, pagoToken(nposAut))
         Catch ex As Exception
             strTest = "Errore durante l'invio della richiesta :" & ex.Message
@@ -344,7 +344,7 @@ Partial Module modpagoPA
         Dim strTest As String = ""
 
         Try
-            Json = New JsonPost("https://www.ilportaledeltrasporto.it/")
+            Json = New JsonPost(My.Settings.urlpagopa)
             strJson = Json.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & stridCarrello, pagoToken(nposAut))
         Catch ex As Exception
             strTest = "Errore durante l'invio della richiesta :" & ex.Message

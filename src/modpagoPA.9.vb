@@ -35,7 +35,7 @@ Partial Module modpagoPA
         Dim jp As New JsonPost
         Dim strTmp As String = "", out As String = ""
         Try
-            jp = New JsonPost("https://www.portale-pagamenti.example/")
+            jp = New JsonPost(My.Settings.urlpagopa)
             strTmp = jp.getDatapago("pagamenti/sh/v1/cassetto/" & strIdRich, pagoToken(nposaut))
 
             strTmp = jp.getDatapago("pagamenti/sh/v1/cassetto/" & strIdRich, pagoToken(nposaut))

@@ -105,10 +105,10 @@ Partial Module modpagoPA
         Dim nTotPagato As Double = 0.0
         Dim nTotDapagare As Double = 0.0
         Try
-            poster = New JsonPost("https://www.ilportaledeltrasporto.it/")
+            poster = New JsonPost(My.Settings.urlpagopa)
             ' pagoToken is indexed by nposAut, so the caller picks which stored token authorises
             ' the call.
-            x = poster.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & stridCarrello, pagoToken.Item(nposAut))
+            x = poster.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & stridCarrello, pagoToken(nposAut))
         Catch ex As Exception
             chi = "Errore durante l'invio della richiesta :" & ex.Message
         End Try
@@ -350,8 +350,8 @@ Partial Module modpagoPA
         Dim nTotDapagare As Double = 0.0
         chi = ""
         Try
-            poster = New JsonPost("https://www.ilportaledeltrasporto.it/")
-            x = poster.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & stridCarrello, pagoToken.Item(nposAut))
+            poster = New JsonPost(My.Settings.urlpagopa)
+            x = poster.getDatapago("pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & stridCarrello, pagoToken(nposAut))
         Catch ex As Exception
             chi = "Errore durante l'invio della richiesta :" & ex.Message
         End Try

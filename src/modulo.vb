@@ -44,9 +44,556 @@ Public Module modulo
     Public dcscadtoken(5) As Date
 
 #Region "common functions (issue 2)"
+    ''' <summary>True when the value is Nothing, DBNull or an empty text.</summary>
+    Public Function IsDBNullOrEmpty(valore As Object) As Boolean
+        Return valore Is Nothing OrElse IsDBNull(valore) OrElse valore.ToString() = ""
+    End Function
+
+    ''' <summary>Folder of the program.</summary>
+    Public Function GetPath() As String
+        Return Application.StartupPath
+    End Function
+
+    Public Function FileExist(percorso As String) As Boolean
+        Return File.Exists(percorso)
+    End Function
+
+    ''' <summary>True while another process holds the file open.</summary>
+    Public Function FileInUse(percorso As String) As Boolean
+        Try
+            Using fs As New FileStream(percorso, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            End Using
+            Return False
+        Catch ex As IOException
+            Return File.Exists(percorso)
+        End Try
+    End Function
+
+    ''' <summary>Creates an empty file in the temporary folder, its name starting with the prefix, and returns its path.</summary>
+    Public Function CreateTemporaryFile(prefisso As String) As String
+        Dim percorso = Path.Combine(Path.GetTempPath(), prefisso & Guid.NewGuid().ToString("N") & ".tmp")
+        File.WriteAllBytes(percorso, New Byte() {})
+        Return percorso
+    End Function
+
+    ''' <summary>Loads an image from a file without keeping the file open; copia gives a detached bitmap.</summary>
+    Public Function CaricaImmagine(percorso As String, copia As Boolean) As Image
+        Dim img = Image.FromStream(New MemoryStream(File.ReadAllBytes(percorso)))
+        If copia Then Return New Bitmap(img)
+        Return img
+    End Function
+
+    Public Function GetImageFromByteArray(bytes As Object) As Image
+        Return Image.FromStream(New MemoryStream(CType(bytes, Byte())))
+    End Function
+
+    Public Function CopyImageToByteArray(img As Image) As Byte()
+        Using ms As New MemoryStream()
+            img.Save(ms, Imaging.ImageFormat.Jpeg)
+            Return ms.ToArray()
+        End Using
+    End Function
+
+    Public Function base64toimg(testo As String) As Image
+        Return GetImageFromByteArray(Convert.FromBase64String(testo))
+    End Function
+
+    ''' <summary>The text between the first occurrence of inizio and the next occurrence of fine ("" if absent).</summary>
+    Public Function getBetween(testo As String, inizio As String, fine As String) As String
+        Dim a = testo.IndexOf(inizio)
+        If a < 0 Then Return ""
+        a += inizio.Length
+        Dim b = testo.IndexOf(fine, a)
+        If b < 0 Then Return ""
+        Return testo.Substring(a, b - a)
+    End Function
+
+    ''' <summary>Milliseconds since 1/1/1970 (UTC).</summary>
+    Public Function unixTime() As Long
+        Return CLng((DateTime.UtcNow - New DateTime(1970, 1, 1)).TotalMilliseconds)
+    End Function
+
+    Public Function ValidaEmail(email As String) As Boolean
+        Return Text.RegularExpressions.Regex.IsMatch(email, "^[^@\s]+@[^@\s]+\.[^@\s]+$")
+    End Function
+
+    ''' <summary>Age in whole years, at the date alla, of one born on nato.</summary>
+    Public Function CalcolaEtascad(nato As Date, alla As Date) As Integer
+        Dim eta = alla.Year - nato.Year
+        If alla.Month < nato.Month OrElse (alla.Month = nato.Month AndAlso alla.Day < nato.Day) Then eta -= 1
+        Return eta
+    End Function
+
+    ''' <summary>Italian fiscal code from surname, name, birth date, sex (M/F) and cadastral code of the birthplace.</summary>
+    Public Function CalcCF(cognome As String, nome As String, datan As Date, sesso As String, codcat As String) As String
+        Dim cf = TreLettere(cognome, False) & TreLettere(nome, True) & Format(datan, "yy") & "ABCDEHLMPRST".Substring(datan.Month - 1, 1)
+        cf &= Format(datan.Day + If(sesso.Trim.ToUpper = "F", 40, 0), "00") & codcat.Trim.ToUpper
+        Return cf & CarattereControllo(cf)
+    End Function
+
+    Private Function TreLettere(testo As String, nome As Boolean) As String
+        Dim t = New String(testo.ToUpper.Normalize(Text.NormalizationForm.FormD).Where(Function(c) c >= "A"c AndAlso c <= "Z"c).ToArray())
+        Dim cons = New String(t.Where(Function(c) "AEIOU".IndexOf(c) < 0).ToArray())
+        Dim voc = New String(t.Where(Function(c) "AEIOU".IndexOf(c) >= 0).ToArray())
+        If nome AndAlso cons.Length > 3 Then cons = cons.Substring(0, 1) & cons.Substring(2)
+        Return (cons & voc & "XXX").Substring(0, 3)
+    End Function
+
+    Private Function CarattereControllo(cf15 As String) As Char
+        Dim dispari = {1, 0, 5, 7, 9, 13, 15, 17, 19, 21, 2, 4, 18, 20, 11, 3, 6, 8, 12, 14, 16, 10, 22, 25, 24, 23}
+        Dim somma = 0
+        For i = 0 To 14
+            Dim c = cf15(i)
+            Dim v = If(Char.IsDigit(c), AscW(c) - 48, AscW(c) - 65)
+            somma += If(i Mod 2 = 0, dispari(v), v)
+        Next
+        Return ChrW(65 + somma Mod 26)
+    End Function
+
+    ''' <summary>True when the text is a well-formed fiscal code (16 characters with the right check letter, digits possibly replaced by letters for homonyms) or an 11-digit VAT number.</summary>
+    Public Function ValidCF(cf As String) As Boolean
+        cf = cf.Trim.ToUpper
+        If Text.RegularExpressions.Regex.IsMatch(cf, "^[0-9]{11}$") Then Return True
+        If Not Text.RegularExpressions.Regex.IsMatch(cf, "^[A-Z]{6}[0-9LMNPQRSTUV]{2}[ABCDEHLMPRST][0-9LMNPQRSTUV]{2}[A-Z][0-9LMNPQRSTUV]{3}[A-Z]$") Then Return False
+        Return CarattereControllo(cf.Substring(0, 15)) = cf(15)
+    End Function
+
+    ''' <summary>A whole number in Italian words, e.g. 21 = "ventuno", 1200 = "milleduecento".</summary>
+    Public Function NumToLet(numero As Integer) As String
+        Dim unita = {"zero", "uno", "due", "tre", "quattro", "cinque", "sei", "sette", "otto", "nove", "dieci", "undici", "dodici", "tredici", "quattordici", "quindici", "sedici", "diciassette", "diciotto", "diciannove"}
+        Dim decine = {"", "", "venti", "trenta", "quaranta", "cinquanta", "sessanta", "settanta", "ottanta", "novanta"}
+        If numero < 20 Then Return unita(numero)
+        If numero < 100 Then
+            Dim d = decine(numero \ 10)
+            Dim u = numero Mod 10
+            If u = 1 OrElse u = 8 Then d = d.Substring(0, d.Length - 1)
+            Return d & If(u = 0, "", If(u = 3, "tré", unita(u)))
+        End If
+        If numero < 1000 Then Return If(numero < 200, "cento", unita(numero \ 100) & "cento") & If(numero Mod 100 = 0, "", NumToLet(numero Mod 100))
+        If numero < 1000000 Then Return If(numero < 2000, "mille", NumToLet(numero \ 1000) & "mila") & If(numero Mod 1000 = 0, "", NumToLet(numero Mod 1000))
+        Return If(numero < 2000000, "unmilione", NumToLet(numero \ 1000000) & "milioni") & If(numero Mod 1000000 = 0, "", NumToLet(numero Mod 1000000))
+    End Function
+
+    ''' <summary>Code 128 barcode (code set "A" or "B") of the text, as an image 60 pixels high.</summary>
+    Public Function Code128(testo As String, setCodici As String) As Image
+        ' Bar/space widths of the 107 symbols (0-105 and the stop, which has a final bar of 2).
+        Dim modelli = ("212222 222122 222221 121223 121322 131222 122213 122312 132212 221213 221312 231212 112232 122132 122231 113222 123122 123221 223211 221132 " &
+            "221231 213212 223112 312131 311222 321122 321221 312212 322112 322211 212123 212321 232121 111323 131123 131321 112313 132113 132311 211313 " &
+            "231113 231311 112133 112331 132131 113123 113321 133121 313121 211331 231131 213113 213311 213131 311123 311321 331121 312113 312311 332111 " &
+            "314111 221411 431111 111224 111422 121124 121421 141122 141221 112214 112412 122114 122411 142112 142211 241211 221114 413111 241112 134111 " &
+            "111242 121142 121241 114212 124112 124211 411212 421112 421211 212141 214121 412121 111143 111341 131141 114113 114311 411113 411311 113141 " &
+            "114131 311141 411131 211412 211214 211232 2331112").Split(" "c)
+        Dim avvio = If(setCodici.ToUpper = "B", 104, 103)
+        Dim codici As New List(Of Integer) From {avvio}
+        For Each c In testo
+            Dim v = AscW(c)
+            codici.Add(If(avvio = 103 AndAlso v < 32, v + 64, v - 32))
+        Next
+        Dim somma = avvio
+        For i = 1 To codici.Count - 1
+            somma += codici(i) * i
+        Next
+        codici.Add(somma Mod 103)
+        codici.Add(106)
+        Dim larghezza = codici.Sum(Function(k) modelli(k).Sum(Function(ch) AscW(ch) - 48)) + 20
+        Dim bmp As New Bitmap(larghezza * 2, 60)
+        Using g = Graphics.FromImage(bmp)
+            g.Clear(Color.White)
+            Dim x = 20
+            For Each k In codici
+                For j = 0 To modelli(k).Length - 1
+                    Dim w = (AscW(modelli(k)(j)) - 48) * 2
+                    If j Mod 2 = 0 Then g.FillRectangle(Brushes.Black, x, 0, w, 60)
+                    x += w
+                Next
+            Next
+        End Using
+        Return bmp
+    End Function
+
+    ''' <summary>Opens the connection once to see that the archive answers; on failure tells why and returns False.</summary>
+    Public Function VerificaConnessioneMySql(connessione As String) As Boolean
+        Try
+            Using conn As New MySqlConnection(connessione)
+                conn.Open()
+            End Using
+            Return True
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore Connessione Archivi :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>Runs a query on the school's archive and returns its rows (values as parameters @p0, @p1, ...).</summary>
+    Private Function LeggiTabella(query As String, ParamArray valori As Object()) As DataTable
+        Dim dt As New DataTable
+        Using conn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand(query, conn)
+            For i = 0 To valori.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valori(i))
+            Next
+            conn.Open()
+            Using r = cmd.ExecuteReader()
+                dt.Load(r)
+            End Using
+        End Using
+        Return dt
+    End Function
+
+    ''' <summary>Loads the schools (autoscuole) into frmmenu.dAutoscuole and the operators into frmmenu.doperatori.</summary>
+    Public Function caricaautoscuole(chiamante As Form) As Boolean
+        Try
+            chiamante.Cursor = Cursors.WaitCursor
+            frmmenu.dAutoscuole.DataSource = LeggiTabella("SELECT * FROM autoscuole ORDER BY idautoscuole")
+            frmmenu.doperatori.DataSource = LeggiTabella("SELECT idoperatori, nominativo, livello, codpin, scadenza, cancellato FROM operatori ORDER BY idoperatori")
+            Return True
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore durante il caricamento dei dati dell'autoscuola :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+            Return False
+        Finally
+            chiamante.Cursor = Cursors.Default
+        End Try
+    End Function
+
+    ''' <summary>Loads the highlights whose activation date has come into frmmenu.eleEvidenze.</summary>
+    Public Sub caricaevidenze()
+        If strMySqlConn = "" OrElse strMySqlConn = "NONCONNESSO" Then Exit Sub
+        Try
+            Dim dt = LeggiTabella("SELECT idevidenza, idsorgente, tipologia, descrizione, dataattivazione FROM evidenze WHERE dataattivazione <= CURDATE() ORDER BY dataattivazione, idevidenza")
+            frmmenu.eleEvidenze.Rows.Clear()
+            For Each r As DataRow In dt.Rows
+                frmmenu.eleEvidenze.Rows.Add(Format(r("dataattivazione"), "dd/MM/yyyy"), r("tipologia"), r("descrizione"), r("idsorgente"), r("idevidenza"))
+            Next
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore durante il caricamento delle evidenze :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+        End Try
+    End Sub
+
+    ''' <summary>Writes an operator's action into the log (logope).</summary>
+    Public Sub SALVALOG(idoperatore As Integer, azione As String, idsoggetto As Object, operazione As String)
+        Try
+            Using conn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand("INSERT INTO logope (operatore, azione, idoperatore, idsoggetto, operazione) VALUES (@operatore, @azione, @idoperatore, @idsoggetto, @operazione)", conn)
+                cmd.Parameters.AddWithValue("@operatore", frmmenu.Lutente.Text)
+                cmd.Parameters.AddWithValue("@azione", azione)
+                cmd.Parameters.AddWithValue("@idoperatore", idoperatore)
+                cmd.Parameters.AddWithValue("@idsoggetto", If(IsNumeric(idsoggetto), CInt(idsoggetto), 0))
+                cmd.Parameters.AddWithValue("@operazione", operazione)
+                conn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore durante la registrazione dell'operazione :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Licence check of the copy. Without verifica it only looks at what is held here (a serial is
+    ''' set); with verifica it asks the licence server (setting urllicenze) whether the serial is
+    ''' licensed, and tells the answer when it is not.
+    ''' </summary>
+    Public Function faipartire(verifica As Boolean) As Boolean
+        If frmmenu.codseri.Text.Trim = "" Then Return False
+        If Not verifica Then Return True
+        Dim risposta As String
+        Try
+            Using client As New Net.WebClient()
+                risposta = client.DownloadString(My.Settings.urllicenze & "verifica?seriale=" & Uri.EscapeDataString(frmmenu.codseri.Text.Trim) & "&versione=" & Application.ProductVersion)
+            End Using
+        Catch ex As Exception
+            risposta = ex.Message
+        End Try
+        If risposta.Trim = "OK" Then Return True
+        msgeca.avviso.Text = "Licenza non verificata per il seriale " & frmmenu.codseri.Text.Trim & " :" & vbLf & risposta
+        msgeca.ShowDialog()
+        Return False
+    End Function
 #End Region
 
 #Region "enrolment and candidate register (issues 3, 4)"
+    ''' <summary>The control called nome on the form (in any of its containers), or Nothing.</summary>
+    Public Function ctlis(frm As Form, nome As String) As Control
+        Dim c = frm.Controls.Find(nome, True)
+        If c.Length > 0 Then Return c(0)
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Value of the control nome as the enrolment saves store it: a date field as a Date, a combo
+    ''' as its chosen item (index 0 is "none"), a text trimmed; DBNull when empty or missing.
+    ''' </summary>
+    Public Function valis(frm As Form, nome As String) As Object
+        Dim c = ctlis(frm, nome)
+        If c Is Nothing Then Return DBNull.Value
+        If TypeOf c Is MiaData Then
+            If CType(c, MiaData).MyDate.Text = "  /  /    " Then Return DBNull.Value
+            Return CDate(CType(c, MiaData).MyDate.Text)
+        End If
+        If TypeOf c Is ComboBox Then
+            If CType(c, ComboBox).SelectedIndex <= 0 Then Return DBNull.Value
+            Return CType(c, ComboBox).SelectedItem.ToString
+        End If
+        If c.Text.Trim = "" Then Return DBNull.Value
+        Return c.Text.Trim
+    End Function
+
+    ''' <summary>Shows v in the control nome: a date in a MiaData, the matching item in a combo, a text otherwise. NULL or empty leaves the control as it is.</summary>
+    Public Sub mostrais(frm As Form, nome As String, v As Object)
+        Dim c = ctlis(frm, nome)
+        If c Is Nothing OrElse IsDBNullOrEmpty(v) Then Return
+        If TypeOf c Is MiaData Then
+            CType(c, MiaData).MyDate.Text = Format(CDate(v), "dd/MM/yyyy")
+        Else
+            c.Text = v.ToString.Trim
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the lists the enrolment forms share: schools (codautos, "****" first, the only school
+    ''' preselected), birth states (STAEST, prompt first, row i+1 = frmmenu.Desteri row i),
+    ''' provinces (PROVN, PROVR and the companions' provna1-3); no sex chosen, enrolment date today.
+    ''' </summary>
+    Public Sub listeiscr(frm As Form)
+        Dim cod As ComboBox = ctlis(frm, "codautos")
+        cod.Items.Clear()
+        cod.Items.Add("****")
+        For riga As Integer = 0 To frmmenu.dAutoscuole.RowCount - 1
+            If frmmenu.dAutoscuole.Item("codaut", riga).Value IsNot Nothing Then cod.Items.Add(frmmenu.dAutoscuole.Item("codaut", riga).Value.ToString)
+        Next
+        cod.SelectedIndex = If(cod.Items.Count > 2, 0, cod.Items.Count - 1)
+        Dim sta As ComboBox = ctlis(frm, "STAEST")
+        sta.Items.Clear()
+        sta.Items.Add("*** SELEZIONARE STATO DI NASCITA ***")
+        For riga As Integer = 0 To frmmenu.Desteri.RowCount - 1
+            If frmmenu.Desteri.Item("statoestero", riga).Value IsNot Nothing Then sta.Items.Add(frmmenu.Desteri.Item("statoestero", riga).Value.ToString)
+        Next
+        sta.SelectedIndex = 0
+        For Each nome In {"PROVN", "PROVR", "provna1", "provna2", "provna3"}
+            Dim p As ComboBox = ctlis(frm, nome)
+            If p Is Nothing Then Continue For
+            p.Items.Clear()
+            For riga As Integer = 0 To frmmenu.Dprovince.RowCount - 1
+                If frmmenu.Dprovince.Item("sigla", riga).Value IsNot Nothing Then p.Items.Add(frmmenu.Dprovince.Item("sigla", riga).Value.ToString)
+            Next
+            If p.Items.Count > 0 Then p.SelectedIndex = 0
+        Next
+        CType(ctlis(frm, "SESSO"), ComboBox).SelectedIndex = 0
+        mostrais(frm, "datiscr", Today)
+        chiamante = frm
+    End Sub
+
+    ''' <summary>
+    ''' Reads candidate coda (iscritti with interno, documenti, patentiposs, fotodb, note,
+    ''' recapititel, altro, daticqc, pagamesami), shows the personal data the enrolment forms share
+    ''' and the price list (dgPrezzi; the "EV" variation in cost11/moti11/txtidvariaz), and returns
+    ''' the row for the form's own fields. archiviato is True when the candidate is not in iscritnew.
+    ''' </summary>
+    Public Function caricaiscr(frm As Form, coda As Long, ByRef archiviato As Boolean) As DataRow
+        Dim t As New DataTable, pr As New DataTable
+        Using cn As New MySqlConnection(strMySqlConn)
+            cn.Open()
+            Using cmd = cn.CreateCommand
+                cmd.Parameters.AddWithValue("@coda", coda)
+                cmd.CommandText = "select cogn,nom,diacri,datan,cittan,provn,cittadinanza,cittae,stat,statoesteso,sess,codfis,topo,indi,nciv,cittar,provr,capr," &
+                    "codautos,tipoiscrn,rich,datiscr,datareg,nreg,priv1,priv2,categpat,patrich,cambio,anoes,patapp,teogui,datpagopa," &
+                    "iddocum,tipdoc,ndocum,emiss,scadenza,luogo,idpatposs,npatposs,emisspat,scadpat,luogopat,foto,firma,idnota,txtnote," &
+                    "tel1,tel2,ubi1,ubi2,email,punti,mctc,cqcrich,protrichpat,statoestero,tipocqc,ncqccard,allpagopa from iscritti " &
+                    "LEFT JOIN interno on cod_ana = interno.iscritti_cod_ana LEFT JOIN documenti on cod_ana = documenti.iscritti_cod_ana " &
+                    "LEFT JOIN patentiposs on cod_ana = patentiposs.iscritti_cod_ana LEFT JOIN fotodb on cod_ana = fotodb.iscritti_cod_ana " &
+                    "LEFT JOIN note on cod_ana = note.iscritti_cod_ana LEFT JOIN recapititel on cod_ana = recapititel.iscritti_cod_ana " &
+                    "LEFT JOIN altro on cod_ana = altro.iscritti_cod_ana LEFT JOIN daticqc on cod_ana = daticqc.iscritti_cod_ana " &
+                    "LEFT JOIN pagamesami on cod_ana = pagamesami.iscritti_cod_ana WHERE cod_ana = @coda"
+                Using r = cmd.ExecuteReader : t.Load(r) : End Using
+                cmd.CommandText = "select * from newprezzi where iscritti_cod_ana = @coda"
+                Using r = cmd.ExecuteReader : pr.Load(r) : End Using
+                cmd.CommandText = "select count(*) from iscritnew where iscritti_cod_ana = @coda"
+                archiviato = CInt(cmd.ExecuteScalar) = 0
+            End Using
+        End Using
+        If t.Rows.Count = 0 Then Throw New Exception("Iscritto " & coda & " non presente in archivio.")
+        Dim d = t.Rows(0)
+        For Each c In {"cog|cogn", "Nom|nom", "datn|datan", "Locn|cittan", "PROVN|provn", "Cittadi|cittadinanza", "Loce|cittae", "SiglaEst|stat",
+                       "Codf|codfis", "Topr|topo", "Indr|indi", "NCIVR|nciv", "Locr|cittar", "PROVR|provr", "Capr|capr", "codautos|codautos",
+                       "datiscr|datiscr", "datreg|datareg", "patApp|patapp", "Ndoc|ndocum", "rildoc|emiss", "scaddoc|scadenza", "luogodoc|luogo",
+                       "npatposs|npatposs", "emiss|emisspat", "scad|scadpat", "luogo|luogopat", "txtNote|txtnote", "Ntel1|tel1", "Ntel2|tel2",
+                       "Dtel1|ubi1", "Dtel2|ubi2", "INDIEMAIL|email", "STAEST|statoesteso"}
+            mostrais(frm, c.Split("|"c)(0), d(c.Split("|"c)(1)))
+        Next
+        If Not IsDBNullOrEmpty(d("nreg")) AndAlso CInt(d("nreg")) > 0 Then mostrais(frm, "nreg", d("nreg"))
+        If Not IsDBNullOrEmpty(d("tipdoc")) AndAlso ctlis(frm, "tipdoc") IsNot Nothing Then CType(ctlis(frm, "tipdoc"), ComboBox).SelectedIndex = CInt(d("tipdoc"))
+        If Not IsDBNullOrEmpty(d("diacri")) Then CType(ctlis(frm, "diacritico"), CheckBox).Checked = True
+        If d("sess").ToString = "M" Then ctlis(frm, "SESSO").Text = "UOMO"
+        If d("sess").ToString = "F" Then ctlis(frm, "SESSO").Text = "DONNA"
+        For Each p In {"1", "2"}
+            If d("priv" & p).ToString = "SI" Then CType(ctlis(frm, "privCb" & p & "ok"), CheckBox).Checked = True
+            If d("priv" & p).ToString = "NO" Then CType(ctlis(frm, "privCb" & p & "no"), CheckBox).Checked = True
+        Next
+        If Not IsDBNullOrEmpty(d("txtnote")) Then ctlis(frm, "btmNote").BackColor = Color.Chartreuse
+        If Not IsDBNullOrEmpty(d("datpagopa")) Then
+            mostrais(frm, "idRichPA", d("datpagopa").ToString.Split("|"c)(0))
+            If d("datpagopa").ToString.Contains("|") Then mostrais(frm, "pagopa", d("datpagopa").ToString.Split("|"c)(1))
+        End If
+        For Each f In {"foto|Label49", "firma|Label50"}
+            If Not IsDBNull(d(f.Split("|"c)(0))) Then
+                CType(ctlis(frm, f.Split("|"c)(0)), PictureBox).Image = GetImageFromByteArray(d(f.Split("|"c)(0)))
+                If ctlis(frm, f.Split("|"c)(1)) IsNot Nothing Then ctlis(frm, f.Split("|"c)(1)).Visible = False
+            End If
+        Next
+        Dim dg As DataGridView = ctlis(frm, "dgPrezzi")
+        For Each r As DataRow In pr.Rows
+            If r("coddett").ToString = "EV" Then
+                ctlis(frm, "cost11").Text = CDbl(r("importo")).ToString("C")
+                mostrais(frm, "moti11", r("descr"))
+                ctlis(frm, "txtidvariaz").Text = r("idnewprezzi").ToString
+            ElseIf dg IsNot Nothing Then
+                Dim i = dg.Rows.Add()
+                dg.Item("dgDescr", i).Value = If(IsDBNull(r("descr")), Nothing, r("descr"))
+                dg.Item("dgImp", i).Value = If(IsDBNull(r("importo")), Nothing, r("importo"))
+                dg.Item("dgMulti", i).Value = If(IsDBNull(r("coddett")), Nothing, r("coddett"))
+                dg.Item("dgCompr", i).Value = If(IsDBNull(r("escl")), Nothing, r("escl"))
+                dg.Item("dgIdDett", i).Value = r("idnewprezzi")
+            End If
+        Next
+        Return d
+    End Function
+
+    ''' <summary>
+    ''' Writes, under cmd's open transaction, the personal data the enrolment forms share: iscritti
+    ''' (a new candidate when idquell is 0; the new key is returned), iscritnew unless archived,
+    ''' note (deleted when emptied), recapititel, and a photo/signature changed by scansione
+    ''' (delfoto/delfirma Tag "S" = new image, "E" = deleted).
+    ''' </summary>
+    Public Function salvaiscr(cmd As MySqlCommand, frm As Form, idquell As Integer, sex As String, archiviato As Boolean) As Integer
+        Dim colonne = {"cogn|cog", "nom|Nom", "datan|datn", "cittan|Locn", "provn|PROVN", "cittae|Loce", "stat|SiglaEst", "statoesteso|STAEST",
+                       "codfis|Codf", "indi|Indr", "cittar|Locr", "capr|Capr", "provr|PROVR", "cittadinanza|Cittadi", "topo|Topr", "nciv|NCIVR"}
+        cmd.Parameters.Clear()
+        For Each c In colonne
+            cmd.Parameters.AddWithValue("@" & c.Split("|"c)(0), valis(frm, c.Split("|"c)(1)))
+        Next
+        cmd.Parameters.AddWithValue("@diacri", If(CType(ctlis(frm, "diacritico"), CheckBox).Checked, "S", CObj(DBNull.Value)))
+        cmd.Parameters.AddWithValue("@sess", sex)
+        cmd.Parameters.AddWithValue("@cod_ana", idquell)
+        Dim nomi = String.Join(",", colonne.Select(Function(c) c.Split("|"c)(0))) & ",diacri,sess"
+        If idquell = 0 Then
+            cmd.CommandText = "INSERT INTO iscritti (" & nomi & ") VALUES (" & String.Join(",", nomi.Split(","c).Select(Function(n) "@" & n)) & ")"
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "SELECT @@IDENTITY"
+            idquell = CInt(cmd.ExecuteScalar)
+            cmd.Parameters("@cod_ana").Value = idquell
+        Else
+            cmd.CommandText = "UPDATE iscritti SET " & String.Join(",", nomi.Split(","c).Select(Function(n) n & "=@" & n)) & " WHERE cod_ana=@cod_ana"
+            cmd.ExecuteNonQuery()
+        End If
+        If Not archiviato Then
+            cmd.CommandText = "INSERT INTO iscritnew (iscritti_cod_ana, cogn, nom, datan) VALUES (@cod_ana,@cogn,@nom,@datan) ON DUPLICATE KEY UPDATE cogn=VALUES(cogn), nom=VALUES(nom), datan=VALUES(datan)"
+            cmd.ExecuteNonQuery()
+        End If
+        cmd.Parameters.AddWithValue("@txtnote", valis(frm, "txtNote"))
+        cmd.CommandText = If(IsDBNull(cmd.Parameters("@txtnote").Value), "DELETE FROM note WHERE iscritti_cod_ana=@cod_ana",
+                             "INSERT INTO note (iscritti_cod_ana, txtnote) VALUES (@cod_ana,@txtnote) ON DUPLICATE KEY UPDATE txtnote=VALUES(txtnote)")
+        cmd.ExecuteNonQuery()
+        For Each c In {"tel1|Ntel1", "tel2|Ntel2", "ubi1|Dtel1", "ubi2|Dtel2", "email|INDIEMAIL"}
+            cmd.Parameters.AddWithValue("@" & c.Split("|"c)(0), valis(frm, c.Split("|"c)(1)))
+        Next
+        cmd.CommandText = "INSERT INTO recapititel (iscritti_cod_ana, tel1, tel2, ubi1, ubi2, email) VALUES (@cod_ana,@tel1,@tel2,@ubi1,@ubi2,@email) " &
+            "ON DUPLICATE KEY UPDATE tel1=VALUES(tel1),tel2=VALUES(tel2),ubi1=VALUES(ubi1),ubi2=VALUES(ubi2),email=VALUES(email)"
+        cmd.ExecuteNonQuery()
+        For Each f In {"foto|delfoto", "firma|delfirma"}
+            Dim img = CType(ctlis(frm, f.Split("|"c)(0)), PictureBox).Image
+            Dim tag = CStr(ctlis(frm, f.Split("|"c)(1)).Tag)
+            If (tag = "S" And img IsNot Nothing) Or (tag = "E" And img Is Nothing) Then
+                cmd.Parameters.AddWithValue("@img", If(img Is Nothing, CObj(DBNull.Value), CopyImageToByteArray(img)))
+                cmd.CommandText = "INSERT INTO fotodb (" & f.Split("|"c)(0) & ",iscritti_cod_ana) VALUES (@img,@cod_ana) ON DUPLICATE KEY UPDATE " & f.Split("|"c)(0) & "=VALUES(" & f.Split("|"c)(0) & ")"
+                cmd.ExecuteNonQuery()
+                cmd.Parameters.RemoveAt("@img")
+            End If
+        Next
+        Return idquell
+    End Function
+
+    ''' <summary>Writes the operator log row (logope, operazione "GA") of an enrolment saved under cmd's transaction.</summary>
+    Public Sub logiscr(cmd As MySqlCommand, azione As String, idsoggetto As Integer)
+        cmd.Parameters.Clear()
+        cmd.CommandText = "INSERT INTO logope (operatore, azione, idoperatore, idsoggetto, operazione) VALUES (@o,@a,@i,@s,'GA')"
+        cmd.Parameters.AddWithValue("@o", frmmenu.Lutente.Text)
+        cmd.Parameters.AddWithValue("@a", azione)
+        cmd.Parameters.AddWithValue("@i", CoOper)
+        cmd.Parameters.AddWithValue("@s", idsoggetto)
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>
+    ''' Looks up the place typed in sender (Locn birth, Locr residence, locnaN a companion's birth)
+    ''' in the cities database, by exact name and then by prefix. One match fills the field and its
+    ''' province (plus the cadastral code for Locn, the CAP for Locr); several open riccomuni; none
+    ''' warns and returns False. Used by the enrolment forms' LOCN_Validaloca.
+    ''' </summary>
+    Public Function validaloca(frm As Form, sender As Control) As Boolean
+        Dim nome As String = sender.Name
+        Dim prov As ComboBox = ctlis(frm, If(nome = "Locr", "PROVR", If(nome = "Locn", "PROVN", "provna" & nome.Substring(5))))
+        If nome = "Locn" Then
+            Dim sta As ComboBox = ctlis(frm, "STAEST")
+            If sta.SelectedIndex > 0 Then
+                If MsgBox("Attenzione. Risulta selezionato uno 'Stato Estero' di nascita. Si desidera cancellare lo 'Stato Estero' per selezionare una 'Località Italiana'", vbYesNoCancel) = vbYes Then
+                    sta.SelectedIndex = 0 : ctlis(frm, "Loce").Text = "" : ctlis(frm, "SiglaEst").Text = ""
+                Else
+                    sender.Text = "" : prov.SelectedIndex = 0
+                    Return True
+                End If
+            End If
+            ctlis(frm, "CODCODF").Text = ""
+        End If
+        Dim valore = sender.Text.Trim
+        If valore = "" Then Return True
+        Dim dt As New DataTable
+        Try
+            Using conn As New OleDb.OleDbConnection(strconncitta)
+                conn.Open()
+                For Each modo In {"=", "Like"}
+                    Using cmd As New OleDb.OleDbCommand("SELECT cittaecod.comesteso, cittaecod.comune, cittaecod.cap, cittaecod.codf, province.sigla, dal, al " &
+                        "from cittaecod INNER JOIN province on cittaecod.codprov = province.codprov where comesteso " & modo & " ? or comune " & modo & " ? order by comesteso", conn)
+                        cmd.Parameters.AddWithValue("?", If(modo = "=", valore, valore & "%"))
+                        cmd.Parameters.AddWithValue("?", If(modo = "=", valore, valore & "%"))
+                        Using r = cmd.ExecuteReader : dt.Load(r) : End Using
+                    End Using
+                    If dt.Rows.Count > 0 Then Exit For
+                Next
+            End Using
+        Catch ex As Exception
+            msgeca.avviso.Text = "Caricamento Località e Province : " & vbLf & ex.Message
+            msgeca.ShowDialog()
+            Return True
+        End Try
+        If dt.Rows.Count = 0 Then
+            msgeca.avviso.Text = "Nessuna corrispondenza in archivio località, provare a digitate le lettere iniziali per visualizzare un elenco."
+            msgeca.ShowDialog()
+            Return False
+        End If
+        If dt.Rows.Count > 1 Then
+            riccomuni.posizione.Text = If(nome = "Locn", "0", If(nome = "Locr", "1", nome))
+            riccomuni.eleComuni.DataSource = dt
+            riccomuni.ShowDialog(frm)
+            Return prov.SelectedIndex > 0
+        End If
+        sender.Text = dt.Rows(0)("comune").ToString
+        If Not IsDBNull(dt.Rows(0)("sigla")) Then prov.Text = dt.Rows(0)("sigla").ToString
+        If nome = "Locn" And Not IsDBNull(dt.Rows(0)("codf")) Then ctlis(frm, "CODCODF").Text = dt.Rows(0)("codf").ToString
+        If nome = "Locr" And Not IsDBNull(dt.Rows(0)("cap")) Then ctlis(frm, "Capr").Text = dt.Rows(0)("cap").ToString
+        Return True
+    End Function
+
+    ''' <summary>Shows a price-list row's code (dgMulti) as text and the included quantity (dgCompr) with its unit, for the dgPrezzi grids.</summary>
+    Public Sub formattaprezzi(dg As DataGridView, e As DataGridViewCellFormattingEventArgs)
+        Dim cod = If(e.RowIndex >= 0, CStr(If(dg.Item("dgMulti", e.RowIndex).Value, "")), "")
+        Dim testi As New Dictionary(Of String, String) From {{"PA", "PER OGNI PROTOCOLLO OLTRE IL PRIMO|PROTOCOLLO/I"}, {"SG", "PER OGNI ESERCITAZIONE GUIDA|GUIDA/E"},
+            {"GE", "PER OGNI GUIDA ESAME REGISTRATA|GUIDA/E D'ESAME"}, {"PG", "PER OGNI PRENOTAZIONE ESAME (GENERICA)|PRENOTAZIONE/I GENERICA"},
+            {"PT", "PER OGNI PRENOTAZIONE ESAME TEORICO|PRENOTAZIONE/I ESAME"}, {"PP", "PER OGNI PRENOTAZIONE ESAME PRATICO|PRENOTAZIONE/I ESAME"}, {"TL", "UNA SINGOLA VOLTA|"}}
+        If Not testi.ContainsKey(cod) Then Return
+        If dg.Columns(e.ColumnIndex).Name = "dgMulti" Then e.Value = testi(cod).Split("|"c)(0)
+        If dg.Columns(e.ColumnIndex).Name = "dgCompr" AndAlso e.Value IsNot Nothing AndAlso cod <> "TL" Then e.Value = e.Value.ToString & " " & testi(cod).Split("|"c)(1)
+    End Sub
 #End Region
 
 #Region "licence practices (issue 5)"
@@ -59,9 +606,365 @@ Public Module modulo
 #End Region
 
 #Region "cash desk and payments (issues 8, 9)"
+    ' OAuth client of the transport portal's sign-on (modpagoPA.generatokenpagopa), from the settings.
+    Public pagoSH As String = My.Settings.pagopaclientid
+    Public pagoPW As String = My.Settings.pagopaclientsecret
+
+    ''' <summary>
+    ''' Portal password/PIN stored in datifatt (passdc, pindc). datifisc stores them as typed, so
+    ''' the stored text is returned as it is: the program's original cipher is not written here.
+    ''' </summary>
+    Public Function DecryptData(testo As String) As String
+        Return testo
+    End Function
 #End Region
 
 #Region "ministry web services and portal (issue 10)"
+    ' Set by sistArchivi to stop a run of web-service calls.
+    Public stoppaws As Boolean = False
+
+    ''' <summary>
+    ''' Sends one PrenotaPatenteWS request: sBody (the dtt: request element) goes in a SOAP envelope
+    ''' with the school's portal credentials in the WS-Security header, posted to the ministry's
+    ''' address (setting urlministero) plus sPath. Returns the reply text, or the error text when
+    ''' the call fails (the callers show any reply without a SOAP envelope as it is).
+    ''' </summary>
+    Public Function inviows(sPath As String, sBody As String, sUser As String, sPass As String) As String
+        Dim env As String = "<?xml version=""1.0"" encoding=""UTF-8""?>" & vbLf &
+            "<SOAP-ENV:Envelope xmlns:SOAP-ENV=""http://schemas.xmlsoap.org/soap/envelope/"">" & vbLf &
+            "<SOAP-ENV:Header><wsse:Security xmlns:wsse=""http://docs.oasis-open.org/wss/2004/01/oasis-200401-wss-wssecurity-secext-1.0.xsd"">" &
+            "<wsse:UsernameToken><wsse:Username>" & System.Security.SecurityElement.Escape(Trim(sUser)) & "</wsse:Username>" &
+            "<wsse:Password>" & System.Security.SecurityElement.Escape(Trim(sPass)) & "</wsse:Password></wsse:UsernameToken></wsse:Security></SOAP-ENV:Header>" & vbLf &
+            "<SOAP-ENV:Body>" & vbLf & sBody & vbLf & "</SOAP-ENV:Body>" & vbLf & "</SOAP-ENV:Envelope>"
+        Try
+            Using wc As New System.Net.WebClient()
+                wc.Encoding = System.Text.Encoding.UTF8
+                wc.Headers(System.Net.HttpRequestHeader.ContentType) = "text/xml; charset=UTF-8"
+                wc.Headers.Add("SOAPAction", """" & sPath & """")
+                Return wc.UploadString(My.Settings.urlministero & "PrenotaPatenteWS" & sPath, env)
+            End Using
+        Catch ex As System.Net.WebException
+            If ex.Response IsNot Nothing Then
+                Using sr As New StreamReader(ex.Response.GetResponseStream())
+                    Dim testo As String = sr.ReadToEnd()
+                    If testo <> "" Then Return testo
+                End Using
+            End If
+            Return "Errore durante l'invio dei dati al C.E.D. :" & vbLf & ex.Message
+        End Try
+    End Function
+
+    ''' <summary>The error text of a PrenotaPatenteWS reply (fault or pren:errore), "" when there is none.</summary>
+    Public Function wsErrore(risposta As String) As String
+        If risposta = "" Then Return "I Web Service hanno risposto con un messaggio vuoto."
+        If InStr(risposta, "<SOAP-ENV:Envelope") = 0 Then Return risposta
+        Dim doc As New Xml.XmlDocument
+        Try
+            doc.LoadXml(risposta)
+        Catch ex As Exception
+            Return "Risposta del C.E.D. non leggibile: " & ex.Message
+        End Try
+        If doc.GetElementsByTagName("faultstring").Count > 0 Then Return doc.GetElementsByTagName("faultstring")(0).InnerText
+        If doc.GetElementsByTagName("pren:errore").Count > 0 Then
+            Dim msg As String = ""
+            For Each n As Xml.XmlNode In doc.GetElementsByTagName("pren:descrizioneErrore")
+                msg &= n.InnerText & vbLf
+            Next
+            If msg = "" Then msg = "I Web Service del CED hanno risposto che si è verificato un errore senza specificarne il tipo."
+            Return msg.Trim
+        End If
+        Return ""
+    End Function
+
+    ''' <summary>The text of the first element named sTag (e.g. "pren:protocollo") of a reply, "" if absent.</summary>
+    Public Function wsValore(risposta As String, sTag As String) As String
+        Dim doc As New Xml.XmlDocument
+        Try
+            doc.LoadXml(risposta)
+        Catch
+            Return ""
+        End Try
+        Dim l = doc.GetElementsByTagName(sTag)
+        If l.Count = 0 Then Return ""
+        Return l(0).InnerText.Trim
+    End Function
+
+    ''' <summary>Shows a reply's error in msgeca; True when the reply has none.</summary>
+    Private Function wsOk(risposta As String) As Boolean
+        Dim errore As String = wsErrore(risposta)
+        If errore = "" Then Return True
+        msgeca.avviso.Text = errore
+        msgeca.ShowDialog()
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Writes the base64 document of a reply (element sTag, e.g. "pren:documento") to a temporary
+    ''' PDF and opens it. Returns the file, or "" when the reply has no document.
+    ''' </summary>
+    Public Function wsApriDocumento(risposta As String, sTag As String) As String
+        Dim b64 As String = wsValore(risposta, sTag)
+        If b64 = "" Then Return ""
+        Dim percorso As String = Path.Combine(Path.GetTempPath(), "GarbeTo_" & Format(Now, "yyyyMMddHHmmssfff") & ".pdf")
+        File.WriteAllBytes(percorso, Convert.FromBase64String(b64))
+        Try
+            Process.Start(percorso)
+        Catch ex As Exception
+            ' No viewer on this machine: the file stays in the temporary folder.
+        End Try
+        Return percorso
+    End Function
+
+    ''' <summary>
+    ''' Reads a ricercaRichiestaEsame reply. CONTARECORD returns "&lt;total&gt;OK"; ELENCO fills
+    ''' visced.eleRicerca with one row per request; RICERCAPROTOCOLLO returns "OK" followed by the
+    ''' protocol (10 characters) and the request id (10 characters). "NO" on error.
+    ''' </summary>
+    Public Function LeggiWsEsami(risposta As String, sTipo As String, sModo As String, sRisposta As String, sElenco As String) As String
+        If Not wsOk(risposta) Then Return "NO"
+        Dim doc As New Xml.XmlDocument
+        doc.LoadXml(risposta)
+        Dim elenco = doc.GetElementsByTagName(sElenco)
+        If sModo = "CONTARECORD" Then
+            Dim tot As String = wsValore(risposta, "pren:numeroRecordTotali")
+            If tot = "" Then tot = elenco.Count.ToString
+            Return tot & "OK"
+        End If
+        If elenco.Count = 0 Then
+            msgeca.avviso.Text = "Nessuna richiesta trovata."
+            msgeca.ShowDialog()
+            Return "NO"
+        End If
+        If sModo = "RICERCAPROTOCOLLO" Then
+            Dim n As Xml.XmlNode = elenco(0)
+            Return "OK" & LeggiNodo(n, "pren:marcaOperativa").PadRight(10).Substring(0, 10) & LeggiNodo(n, "pren:idRichiesta").PadRight(10).Substring(0, 10)
+        End If
+        If sModo = "ELENCO" Then
+            visced.eleRicerca.Rows.Clear()
+            For Each n As Xml.XmlNode In elenco
+                Dim r As Integer = visced.eleRicerca.Rows.Add()
+                visced.eleRicerca("elenumero", r).Value = (r + 1).ToString
+                visced.eleRicerca("eleautosc", r).Value = LeggiNodo(n, "pren:codiceOperatore")
+                visced.eleRicerca("elecognome", r).Value = LeggiNodo(n, "pren:cognome")
+                visced.eleRicerca("elenome", r).Value = LeggiNodo(n, "pren:nome")
+                visced.eleRicerca("eleprotocollo", r).Value = LeggiNodo(n, "pren:marcaOperativa")
+                visced.eleRicerca("eleidrichiesta", r).Value = LeggiNodo(n, "pren:idRichiesta")
+                visced.eleRicerca("eledata", r).Value = LeggiNodo(n, "pren:dataInserimento")
+                visced.eleRicerca("elestato", r).Value = LeggiNodo(n, "pren:stato")
+            Next
+        End If
+        Return "OK"
+    End Function
+
+    Private Function LeggiNodo(n As Xml.XmlNode, sTag As String) As String
+        For Each c As Xml.XmlNode In n.SelectNodes(".//*")
+            If c.Name = sTag Then Return c.InnerText.Trim
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Reads a replies of the driving-lesson services for guiobb: INSERISCI and CANCELLA report
+    ''' the outcome, VISUALIZZA fills guiobb.eleguideced with the lessons the CED holds, STAMPA
+    ''' opens the certificate.
+    ''' </summary>
+    Public Function LeggiWsGO(risposta As String, sModo As String, sRisposta As String, sTag As String) As String
+        If Not wsOk(risposta) Then Return "NO"
+        If sModo = "STAMPA" Then
+            If wsApriDocumento(risposta, sTag) = "" Then Return "NO"
+            Return "OK"
+        End If
+        If sModo = "VISUALIZZA" Then
+            Dim doc As New Xml.XmlDocument
+            doc.LoadXml(risposta)
+            guiobb.eleguideced.Rows.Clear()
+            For Each n As Xml.XmlNode In doc.GetElementsByTagName("pren:Esercitazioni")
+                Dim r As Integer = guiobb.eleguideced.Rows.Add()
+                Dim inizio As String = LeggiNodo(n, "pren:oraInizioEsercitazione")
+                Dim durata As Integer = CInt(Val(LeggiNodo(n, "pren:durataEsercitazione")))
+                guiobb.eleguideced("eletterac", r).Value = LeggiNodo(n, "pren:tipoEsercitazione")
+                guiobb.eleguideced("eleprogrc", r).Value = LeggiNodo(n, "pren:progressivoOra")
+                guiobb.eleguideced("eleupc", r).Value = LeggiNodo(n, "pren:codUffAutoscuola")
+                guiobb.eleguideced("elecodautc", r).Value = LeggiNodo(n, "pren:codAutoscuolaAgenzia")
+                guiobb.eleguideced("eletargac", r).Value = LeggiNodo(n, "pren:targaVeicolo")
+                guiobb.eleguideced("eledatac", r).Value = Format(CDate(LeggiNodo(n, "pren:dataEsercitazione")), "dd/MM/yyyy")
+                guiobb.eleguideced("eleorainic", r).Value = inizio
+                guiobb.eleguideced("eleduratac", r).Value = durata
+                If IsDate(inizio) Then guiobb.eleguideced("eleorafinec", r).Value = Format(CDate(inizio).AddMinutes(durata), "HH:mm")
+                guiobb.eleguideced("elecognomec", r).Value = LeggiNodo(n, "pren:cognomeIstruttore")
+                guiobb.eleguideced("elenomec", r).Value = LeggiNodo(n, "pren:nomeIstruttore")
+            Next
+            Return "OK"
+        End If
+        Dim msg As String = wsValore(risposta, "pren:descrizioneMessaggio")
+        If msg = "" Then msg = If(sModo = "CANCELLA", "Cancellazione esercitazioni effettuata.", "Inserimento esercitazioni effettuato.")
+        msgeca.avviso.Text = msg
+        msgeca.ShowDialog()
+        Return "OK"
+    End Function
+
+    ''' <summary>Reads a renewal-service reply; STAMPAPRIMEFASI opens the list document (sTag).</summary>
+    Public Function leggiWsRinnovo(risposta As String, sTipo As String, sModo As String, sRisposta As String, sTag As String) As String
+        If Not wsOk(risposta) Then Return "NO"
+        If wsApriDocumento(risposta, sTag) = "" Then
+            msgeca.avviso.Text = "Il C.E.D. non ha restituito alcun documento."
+            msgeca.ShowDialog()
+            Return "NO"
+        End If
+        Return "OK"
+    End Function
+
+    ''' <summary>
+    ''' Reads the reply of the photographer's / customer-file services (SOAP 1.2, soap: prefix):
+    ''' the text of element sRisposta + sResult, e.g. "passafotoResponse" + "/passafotoResult".
+    ''' </summary>
+    Public Function leggitrasmwsfot(risposta As String, sRisposta As String, sResult As String) As String
+        Dim doc As New Xml.XmlDocument
+        Try
+            doc.LoadXml(risposta)
+        Catch ex As Exception
+            Return "KO" & ex.Message
+        End Try
+        Dim l = doc.GetElementsByTagName(sResult.TrimStart("/"c))
+        If l.Count = 0 Then Return "KONessuna risposta dal servizio " & sRisposta
+        Return l(0).InnerText
+    End Function
+
+    ' The shared HTTP session of the portal pages (cookies kept between calls), cancelled by stoppaconnecthttp.
+    Public portaleCookie As New System.Net.CookieContainer
+    Public portaleStop As New Threading.CancellationTokenSource
+
+    ''' <summary>Stops the portal requests in progress (NAVIGATOREnew, scansione).</summary>
+    Public Sub stoppaconnecthttp()
+        portaleStop.Cancel()
+        portaleStop = New Threading.CancellationTokenSource
+    End Sub
+
+    ''' <summary>
+    ''' Asks the CED for the current state of a request and stores it: "CM" medical certificate
+    ''' (sParametro = dtt: element with the request id or protocol), "PC"/"CC" CQC licence/card
+    ''' (sParametro = protocol).
+    ''' </summary>
+    Public Function aggiornarichiesta(sTipo As String, sParametro As String, sUser As String, sPass As String) As String
+        Dim sPath As String = "/services/dettaglioPrenotazionePatentiCqc"
+        Dim corpo As String = "<dtt:protocollo>" & sParametro & "</dtt:protocollo>"
+        If sTipo = "CM" Then
+            sPath = "/services/dettaglioRichiestaCertificatoMedico"
+            corpo = sParametro
+        End If
+        If sTipo = "CC" Then sPath = "/services/dettaglioPrenotazioneCQC"
+        Dim risp As String = inviows(sPath, wsRichiesta(sPath.Substring(10) & "Request", corpo), sUser, sPass)
+        If Not wsOk(risp) Then Return "NO"
+        Dim stato As String = wsValore(risp, "pren:stato")
+        Dim frm As Object = If(sTipo = "CM", CObj(iscrCerMed), CObj(iscrPATCQC))
+        frm.statorichiesta.SelectedItem = stato
+        msgeca.avviso.Text = "Stato della richiesta: " & stato
+        msgeca.ShowDialog()
+        Return stato
+    End Function
+
+    ''' <summary>The dtt: request element sNome with the empty login block and the given children.</summary>
+    Public Function wsRichiesta(sNome As String, sCorpo As String) As String
+        Return "<dtt:" & sNome & " xmlns:dtt=""http://www.dtt.it/xsd/PrenotaPatenteWS"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:schemaLocation=""http://www.dtt.it/xsd/PrenotaPatenteWS"">" & vbLf &
+            "<dtt:login>" & vbLf & "<dtt:codicePin></dtt:codicePin>" & vbLf & "</dtt:login>" & vbLf & sCorpo & vbLf & "</dtt:" & sNome & ">"
+    End Function
+
+    ''' <summary>Asks the CED to retry the pagoPA payment of the current request (sTipo = caller's azione).</summary>
+    Public Function ritentapag(sUser As String, sPass As String, sTipo As String) As String
+        Dim frm As Object = If(sTipo = "CERTIFICATO", CObj(iscrCerMed), CObj(iscrPATCQC))
+        Dim corpo As String = "<dtt:tipoPratica>" & sTipo & "</dtt:tipoPratica>" & vbLf & "<dtt:protocollo>" & frm.propat.Text.Trim & "</dtt:protocollo>"
+        Dim risp As String = inviows("/services/ritentaPagamento", wsRichiesta("ritentaPagamentoRequest", corpo), sUser, sPass)
+        If Not wsOk(risp) Then Return "NO"
+        msgeca.avviso.Text = "Pagamento ritentato: " & wsValore(risp, "pren:descrizioneMessaggio")
+        msgeca.ShowDialog()
+        Return "OK"
+    End Function
+
+    ''' <summary>
+    ''' Checks a practice form's payment data before a send: the payment type must be chosen, and
+    ''' PAGOPA needs the payment id (idpagamento or codice IUV field of the form).
+    ''' </summary>
+    Public Function controllapagam(sTipo As String, sStato As String, frm As Object) As Boolean
+        Dim tipo As String = ""
+        Try
+            tipo = If(frm.TIPPAG.SelectedItem, "").ToString
+        Catch
+            Return True
+        End Try
+        If tipo = "" Then
+            MsgBox("Selezionare la 'Modalità di Pagamento' della richiesta.")
+            Return False
+        End If
+        If sTipo = "RE" AndAlso tipo = "RECUPERO CREDITO" AndAlso sStato <> "" Then
+            MsgBox("Non è possibile ritentare con 'Recupero Credito' una richiesta nello stato '" & sStato & "'.")
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>The retry-payment check of the medical-certificate form: only PAGOPA can be retried.</summary>
+    Public Function controllapagamRP(frm As Object) As Boolean
+        If If(frm.cmPagam.SelectedItem, "").ToString <> "PAGOPA" Then
+            MsgBox("E' possibile ritentare il pagamento solo con la modalità di pagamento 'PAGOPA'.")
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Searches the requests with a credit to recover (sTipo ESAME, PATENTE, RINNOVO, PATENTECQC,
+    ''' CQCCARD) between dDa and dA. Returns "OK" + number of result pages, or "NO" / "KO".
+    ''' </summary>
+    Public Function ricercacrediti(sTipo As String, sUser As String, sPass As String, dDa As String, dA As String, sCodaut As String, iIndice As Integer) As String
+        Return mostracrediti(sTipo, sUser, sPass, 0, dDa, dA, sCodaut, iIndice)
+    End Function
+
+    ''' <summary>
+    ''' Page iPagina of the credit search (0 = count only). Each request found becomes a row of
+    ''' dettcrediti.eleCrediti; returns "OK" + number of pages.
+    ''' </summary>
+    Public Function mostracrediti(sTipo As String, sUser As String, sPass As String, iPagina As Integer, dDa As String, dA As String, sCodaut As String, iIndice As Integer) As String
+        Dim corpo As String = "<dtt:codOperatore>" & sCodaut & "</dtt:codOperatore>" & vbLf &
+            "<dtt:uffOperativo>" & frmmenu.dAutoscuole("pref", iIndice - 1).Value.ToString & "</dtt:uffOperativo>" & vbLf &
+            "<dtt:tipoPratica>" & sTipo & "</dtt:tipoPratica>" & vbLf &
+            "<dtt:dataDa>" & dDa & "</dtt:dataDa>" & vbLf & "<dtt:dataA>" & dA & "</dtt:dataA>" & vbLf &
+            "<dtt:numeroPagina>" & Math.Max(iPagina, 1) & "</dtt:numeroPagina>"
+        Dim risp As String = inviows("/services/ricercaCrediti", wsRichiesta("ricercaCreditiRequest", corpo), sUser, sPass)
+        Dim errore As String = wsErrore(risp)
+        If errore <> "" Then Return "KO" & errore
+        Dim doc As New Xml.XmlDocument
+        doc.LoadXml(risp)
+        Dim crediti = doc.GetElementsByTagName("pren:credito")
+        If crediti.Count = 0 Then Return "NO"
+        Dim pagine As String = wsValore(risp, "pren:numeroPagine")
+        If iPagina > 0 Then
+            For Each n As Xml.XmlNode In crediti
+                Dim r As Integer = dettcrediti.eleCrediti.Rows.Add()
+                dettcrediti.eleCrediti("crtipo", r).Value = sTipo
+                dettcrediti.eleCrediti("crautos", r).Value = sCodaut
+                dettcrediti.eleCrediti("crprotocollo", r).Value = LeggiNodo(n, "pren:protocollo")
+                dettcrediti.eleCrediti("crcognome", r).Value = LeggiNodo(n, "pren:cognome")
+                dettcrediti.eleCrediti("crnome", r).Value = LeggiNodo(n, "pren:nome")
+                dettcrediti.eleCrediti("crdata", r).Value = LeggiNodo(n, "pren:dataInserimento")
+                dettcrediti.eleCrediti("crimporto", r).Value = LeggiNodo(n, "pren:importo")
+            Next
+        End If
+        Return "OK" & If(pagine = "", "1", pagine)
+    End Function
+
+    ''' <summary>The credit search of every practice type of menuonline (same answers as ricercacrediti).</summary>
+    Public Function ricercacredititutti(sTipo As String, sUser As String, sPass As String, dDa As String, dA As String, sCodaut As String, iIndice As Integer) As String
+        Return ricercacrediti(sTipo, sUser, sPass, dDa, dA, sCodaut, iIndice)
+    End Function
+
+    Public Function mostracredititutti(sTipo As String, sUser As String, sPass As String, iPagina As Integer, dDa As String, dA As String, sCodaut As String, iIndice As Integer) As String
+        Return mostracrediti(sTipo, sUser, sPass, iPagina, dDa, dA, sCodaut, iIndice)
+    End Function
+
+    ''' <summary>The issue date of a protocol from the date-time of its request: the calendar day.</summary>
+    Public Function calcemissprot(dRichiesta As Date) As Date
+        Return dRichiesta.Date
+    End Function
 #End Region
 
 #Region "archives, tools and app (issues 11, 12)"

@@ -13,11 +13,68 @@ Imports System.Drawing.Text
 Partial Public Class msgapp
     Inherits System.Windows.Forms.Form
 
+    Private messag As String = ""
+    Private commgeca As MySqlCommand
+    Private BsDom As BindingSource
+    Private subscription1 As IDisposable
+    Private subscription2 As IDisposable
+    Private mostrato As Boolean
+    Private stoppachat As Boolean
+    Private arresta As Boolean
+    ' Serial of the school: the quizmobile rows of its users carry it in dbautosc / db.
+    Private seriale As String = ""
+
+    ''' <summary>
+    ''' Loads the school's app users from quizmobile (columns of eleIscritti).
+    ''' </summary>
+    Private Sub msgapp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        seriale = frmmenu.codseri.Text.Trim
+        messag = ""
+        Dim dt As New DataTable
+        Dim connesduck As String = "allowuservariables=True;server=" & codserver & ";userid=" & usserver & ";password=" & paserver & ";database=quizmobile;old guids=True"
+        Try
+            Using connLb As New MySqlConnection(connesduck)
+                connLb.Open()
+                Using cmd As New MySqlCommand("Select cod_ana, nome, codaut, pat, idcell, status, nmsg from utenti where db = @db order by nome", connLb)
+                    cmd.Parameters.AddWithValue("@db", seriale)
+                    Using dr As MySqlDataReader = cmd.ExecuteReader()
+                        dt.Load(dr)
+                    End Using
+                End Using
+            End Using
+            eleIscritti.DataSource = dt
+        Catch ex As Exception
+            messag = "Errore Connessione Archivi :" & vbLf & ex.Message
+        End Try
+        If messag <> "" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub txtcerca_TextChanged(sender As Object, e As EventArgs) Handles txtcerca.TextChanged
+        If txtcerca.Text.Trim = "" Then
+            SetAllRowsVisible(eleIscritti, True)
+        Else
+            FilterGridviewByEmpId(txtcerca.Text.Trim)
+        End If
+    End Sub
+
+    Private Sub btnChiudi_Click(sender As Object, e As EventArgs) Handles btnChiudiNot.Click, btnChiudiQuiz.Click
+        gbNotifiche.Visible = False
+        groupQuiz.Visible = False
+        base.Enabled = True
+    End Sub
+
+    Private Sub btmback_Click(sender As Object, e As EventArgs) Handles btmback.Click
+        Me.Close()
+    End Sub
+
     ''' <summary>
     ''' The nmsg and eleonline branches both set the whole row's BackColor, so whichever column is
     ''' formatted last decides the colour.
     ''' </summary>
-    Private Sub eleIscritti_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub eleIscritti_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles eleIscritti.CellFormatting
         If eleIscritti.Columns(e.ColumnIndex).Name.Equals("nmsg") Then
             Select Case TryCast(e.Value, String)
                 Case "SI"
@@ -128,7 +185,7 @@ Partial Public Class msgapp
 
     End Sub
 
-    Private Sub btnBackAutom_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnBackAutom_Click(sender As System.Object, e As System.EventArgs) Handles btnBackAutom.Click
         mostrato = True
         stoppachat = True
         Application.DoEvents()
@@ -188,7 +245,7 @@ Partial Public Class msgapp
         Next
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         If eleIscritti.Rows.GetRowCount(DataGridViewElementStates.Visible) = 0 Then
             Exit Sub
 
@@ -264,7 +321,7 @@ Partial Public Class msgapp
 
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles btnSendNot.Click
         lbEsiti.Items.Clear()
 
         If txtnotifica.Text.Trim <> "" Then
@@ -283,7 +340,7 @@ Partial Public Class msgapp
 
 
                     Dim swebResponse As System.Net.WebResponse
-                    Dim swebRequest = System.Net.WebRequest.Create("https://www.notifiche.example/firebase/notifica.php?titolo=" + titolo + "&messaggio=" + Uri.EscapeDataString(testo) + "&regapp=" + lbtokens.Items(y).ToString)
+                    Dim swebRequest = System.Net.WebRequest.Create(My.Settings.urlnotifiche & "notifica.php?titolo=" + titolo + "&messaggio=" + Uri.EscapeDataString(testo) + "&regapp=" + lbtokens.Items(y).ToString)
 
 
                     swebResponse = swebRequest.GetResponse
@@ -324,7 +381,7 @@ Partial Public Class msgapp
 
 
 
-    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
         attesa.Visible = False
         base.Enabled = True
         arresta = True
@@ -335,7 +392,7 @@ Partial Public Class msgapp
 
     End Sub
 
-    Private Sub Button5_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub Button5_Click_1(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         If eleIscritti.RowCount = 0 Then
             Exit Sub
 

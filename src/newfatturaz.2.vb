@@ -70,7 +70,7 @@ Partial Public Class newfatturaz
             Dim token As String = gridAutos("autChiave", iAutoscuola).Value.ToString
             Dim jm As New JsonPost
             Dim stato As String = ""
-            Dim jp As New JsonPost("https://webapp.freeinvoice.it/api/v1/invoices/" & elefatture("eleprogr", e.RowIndex).Value.ToString.Trim)
+            Dim jp As New JsonPost(My.Settings.urlfreeinvoice & "api/v1/invoices/" & elefatture("eleprogr", e.RowIndex).Value.ToString.Trim)
             stato = jp.getDatanew("", token)
             jp.Dispose()
             ' An empty reply ends the check silently, and nothing is saved.
@@ -94,7 +94,7 @@ Partial Public Class newfatturaz
                 If nomina > 0 AndAlso elefatture("elestatoN", elefatture.CurrentRow.Index).Value.ToString = "D" Then
 
                     stato = ""
-                    jp = New JsonPost("https://webapp.freeinvoice.it/api/v1/notifications/" & sRis.Substring(2))
+                    jp = New JsonPost(My.Settings.urlfreeinvoice & "api/v1/notifications/" & sRis.Substring(2))
                     stato = jp.getDatanew("", token)
                     jp.Dispose()
 
@@ -170,7 +170,7 @@ Partial Public Class newfatturaz
             Dim token As String = gridAutos("autChiave", iAutoscuola).Value.ToString
             Dim jm As New JsonPost
             Dim stato As String = ""
-            Dim jp As New JsonPost("https://webapp.freeinvoice.it/api/v1/invoices/" & elefatture("eleprogr", e.RowIndex).Value.ToString.Trim)
+            Dim jp As New JsonPost(My.Settings.urlfreeinvoice & "api/v1/invoices/" & elefatture("eleprogr", e.RowIndex).Value.ToString.Trim)
             stato = jp.getDatanew("", token)
             jp.Dispose()
             If stato = "" Then
@@ -190,7 +190,7 @@ Partial Public Class newfatturaz
                 ' state.
                 If nomina > 0 Then
                     stato = ""
-                    jp = New JsonPost("https://webapp.freeinvoice.it/api/v1/notifications/" & sRis.Substring(2))
+                    jp = New JsonPost(My.Settings.urlfreeinvoice & "api/v1/notifications/" & sRis.Substring(2))
                     stato = jp.getDatanew("", token)
                     jp.Dispose()
                     If stato = "" Then
@@ -229,7 +229,7 @@ Partial Public Class newfatturaz
         elencofatture.Add("numero", elefatture("elenfb", elefatture.CurrentRow.Index).FormattedValue.ToString.Replace(" ", ""))
 
         ' The account code comes from the autFaptu column of the given gridAutos row.
-        Dim jp As New JsonPost("https://api.fatturapertutti.it/listadocumenti/" & gridAutos("autFaptu", nCodaut).Value.ToString & "/WelteVo1")
+        Dim jp As New JsonPost(My.Settings.urlfatturapertutti & "listadocumenti/" & gridAutos("autFaptu", nCodaut).Value.ToString & "/WelteVo1")
         stato = jp.postDatanew(elencofatture, "post", "")
         jp.Dispose()
         attesa.Visible = False

@@ -22,7 +22,7 @@ Partial Public Class sistArchivi
             Exit Sub
         End If
 
-        Dim docxml2 As New Xml.XmlDocument
+        Dim docxml2 As New XmlDocument
         ' This runs outside both Try blocks. Malformed XML in RT1 throws to the caller and never
         ' reaches the error dialog.
         docxml2.LoadXml(RT1.Text)

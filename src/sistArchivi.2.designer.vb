@@ -66,4 +66,5 @@ Partial Class sistArchivi
     Friend WithEvents PRESTEC1 As System.Windows.Forms.ComboBox
     Friend WithEvents presteccod1 As System.Windows.Forms.ComboBox
     Friend WithEvents DataGridViewTextBoxColumn20 As DataGridViewTextBoxColumn
+    Private components As System.ComponentModel.IContainer
 End Class

@@ -560,7 +560,7 @@ Partial Public Class sistArchivi
 
         arresta = False
 
-        For x = 0 To eleIscritti.RowCount - 1
+        For x As Integer = 0 To eleIscritti.RowCount - 1
 
 
             base.Enabled = False

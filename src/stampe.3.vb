@@ -7,7 +7,7 @@ Partial Public Class Stampe
     Private orizzontale As Boolean
     Private dimensioniprima As PaperSize
 
-    Private Sub Stampe_Load(sender As Object, e As EventArgs)
+    Private Sub Stampe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' formCallante is typed Object, so every member read from it below is resolved at run
         ' time. The form must be shown with an owner, and that owner must expose the members used

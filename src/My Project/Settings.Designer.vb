@@ -68,6 +68,182 @@ Namespace My
         End Property
 
         ' Service addresses (one property each, named after the service), added by each part.
+
+        ' Archives, tools and app (issues 11, 12): push notifications to the app users (msgapp)
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/notifiche/")>
+        Public Property urlnotifiche() As String
+            Get
+                Return CType(Me("urlnotifiche"), String)
+            End Get
+            Set(value As String)
+                Me("urlnotifiche") = value
+            End Set
+        End Property
+
+        ' Archives, tools and app (issues 11, 12): photographers' photo download (scansione)
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/fotonline/")>
+        Public Property urlfotonline() As String
+            Get
+                Return CType(Me("urlfotonline"), String)
+            End Get
+            Set(value As String)
+                Me("urlfotonline") = value
+            End Set
+        End Property
+
+        ' Archives, tools and app (issues 11, 12): files uploaded by the customers (scansione)
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/loaddati/")>
+        Public Property urlloaddati() As String
+            Get
+                Return CType(Me("urlloaddati"), String)
+            End Get
+            Set(value As String)
+                Me("urlloaddati") = value
+            End Set
+        End Property
+
+        ' Cash desk, e-invoicing, pagoPA and Satispay stand-ins, receipt mail (issues 8, 9)
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/ade/")>
+        Public Property urlade() As String
+            Get
+                Return CType(Me("urlade"), String)
+            End Get
+            Set(value As String)
+                Me("urlade") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/freeinvoice/")>
+        Public Property urlfreeinvoice() As String
+            Get
+                Return CType(Me("urlfreeinvoice"), String)
+            End Get
+            Set(value As String)
+                Me("urlfreeinvoice") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/fatturapertutti/")>
+        Public Property urlfatturapertutti() As String
+            Get
+                Return CType(Me("urlfatturapertutti"), String)
+            End Get
+            Set(value As String)
+                Me("urlfatturapertutti") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/pagopasso/")>
+        Public Property urlpagopasso() As String
+            Get
+                Return CType(Me("urlpagopasso"), String)
+            End Get
+            Set(value As String)
+                Me("urlpagopasso") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/pagopa/")>
+        Public Property urlpagopa() As String
+            Get
+                Return CType(Me("urlpagopa"), String)
+            End Get
+            Set(value As String)
+                Me("urlpagopa") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/satispay/")>
+        Public Property urlsatispay() As String
+            Get
+                Return CType(Me("urlsatispay"), String)
+            End Get
+            Set(value As String)
+                Me("urlsatispay") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public Property smtpcassa() As String
+            Get
+                Return CType(Me("smtpcassa"), String)
+            End Get
+            Set(value As String)
+                Me("smtpcassa") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("2525")>
+        Public Property smtpcassaporta() As String
+            Get
+                Return CType(Me("smtpcassaporta"), String)
+            End Get
+            Set(value As String)
+                Me("smtpcassaporta") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("documenticommerciali@garbeto.local")>
+        Public Property smtpcassautente() As String
+            Get
+                Return CType(Me("smtpcassautente"), String)
+            End Get
+            Set(value As String)
+                Me("smtpcassautente") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("garbeto")>
+        Public Property smtpcassapassword() As String
+            Get
+                Return CType(Me("smtpcassapassword"), String)
+            End Get
+            Set(value As String)
+                Me("smtpcassapassword") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("garbeto")>
+        Public Property pagopaclientid() As String
+            Get
+                Return CType(Me("pagopaclientid"), String)
+            End Get
+            Set(value As String)
+                Me("pagopaclientid") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("garbeto")>
+        Public Property pagopaclientsecret() As String
+            Get
+                Return CType(Me("pagopaclientsecret"), String)
+            End Get
+            Set(value As String)
+                Me("pagopaclientsecret") = value
+            End Set
+        End Property
+
+
+        ' Ministry web services (PrenotaPatenteWS) and portal pages (issue 10)
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/ministero/")>
+        Public Property urlministero() As String
+            Get
+                Return CType(Me("urlministero"), String)
+            End Get
+            Set(value As String)
+                Me("urlministero") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/licenze/")>
+        Public Property urllicenze() As String
+            Get
+                Return CType(Me("urllicenze"), String)
+            End Get
+            Set(value As String)
+                Me("urllicenze") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

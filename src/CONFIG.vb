@@ -1,0 +1,50 @@
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' Settings of the program kept in the archive: the school's data (autoscuole, with the portal
+''' credentials) and the operators with their level and P.I.N. A change to the operators asks for
+''' a new login (CoOper = 99999), so that the menu reads them again.
+''' </summary>
+Public Class CONFIG
+
+    Private adAutoscuole, adOperatori As MySqlDataAdapter
+    Private datiAutoscuole, datiOperatori As DataTable
+
+    Private Sub CONFIG_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Try
+            adAutoscuole = New MySqlDataAdapter("SELECT * FROM autoscuole ORDER BY idautoscuole", strMySqlConn)
+            adOperatori = New MySqlDataAdapter("SELECT idoperatori, nominativo, livello, codpin, scadenza, cancellato FROM operatori ORDER BY idoperatori", strMySqlConn)
+            Dim cbA As New MySqlCommandBuilder(adAutoscuole), cbO As New MySqlCommandBuilder(adOperatori)
+            datiAutoscuole = New DataTable
+            datiOperatori = New DataTable
+            adAutoscuole.Fill(datiAutoscuole)
+            adOperatori.Fill(datiOperatori)
+            gridAutoscuole.DataSource = datiAutoscuole
+            gridOperatori.DataSource = datiOperatori
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore durante il caricamento delle impostazioni :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+        End Try
+    End Sub
+
+    Private Sub btmconf_Click(sender As Object, e As EventArgs) Handles btmconf.Click
+        Me.Validate()
+        gridAutoscuole.EndEdit()
+        gridOperatori.EndEdit()
+        Try
+            Dim operatoriCambiati = datiOperatori.GetChanges() IsNot Nothing
+            adAutoscuole.Update(datiAutoscuole)
+            adOperatori.Update(datiOperatori)
+            If operatoriCambiati Then CoOper = 99999
+            caricaautoscuole(frmmenu)
+            Me.Close()
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore durante il salvataggio delle impostazioni :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+        End Try
+    End Sub
+
+    Private Sub btmback_Click(sender As Object, e As EventArgs) Handles btmback.Click
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,34 @@
+''' <summary>
+''' The requests whose credit can be recovered, as found by ricercacrediti/mostracrediti
+''' (modulo) for the school in codpoeratore. impProtRC copies the chosen protocol into the
+''' caller's "recupero credito" protocol (protrecucre).
+''' </summary>
+Public Class dettcrediti
+
+    Private Sub dettcrediti_Load(sender As Object, e As EventArgs) Handles Me.Load
+        If eleCrediti.Columns.Count = 0 Then
+            For Each c In {"crtipo|Tipo", "crautos|Autoscuola", "crprotocollo|Protocollo", "crcognome|Cognome", "crnome|Nome", "crdata|Data", "crimporto|Importo"}
+                eleCrediti.Columns.Add(c.Split("|"c)(0), c.Split("|"c)(1))
+            Next
+        End If
+    End Sub
+
+    Private Sub impProtRC_Click(sender As Object, e As EventArgs) Handles impProtRC.Click
+        If eleCrediti.CurrentRow Is Nothing Then
+            MsgBox("Selezionare la richiesta da cui recuperare il credito.")
+            Exit Sub
+        End If
+        Owner.protrecucre.Text = eleCrediti("crprotocollo", eleCrediti.CurrentRow.Index).Value.ToString
+        Me.Close()
+    End Sub
+
+    Private Sub btnChiudi_Click(sender As Object, e As EventArgs) Handles btnChiudi.Click
+        Me.Close()
+    End Sub
+
+    Private Sub dettcrediti_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' The next search starts from an empty list.
+        eleCrediti.Rows.Clear()
+        impProtRC.Visible = True
+    End Sub
+End Class
