@@ -10,7 +10,7 @@ Public Class MyTextBox
     Private m_gotfocuscolor As System.Drawing.Color = Color.Yellow
     Private m_lostfocuscolor As System.Drawing.Color = Color.White
 
-    Private Sub MyTextBox_Enter(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MyTextBox_Enter(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
         sender.BackColor = Color.Yellow
         If sender.ToString.Trim = "" Then
             sender.SelectionStart = 0

@@ -41,7 +41,7 @@ Partial Public Class NAVIGATOREnew
             Try
                 Using cn As New MySqlConnection(strMySqlConn)
                     cn.Open()
-                    commgeca = New MySqlClient.MySqlCommand(strsql, cn)
+                    commgeca = New MySqlCommand(strsql, cn)
                     commgeca.Parameters.AddWithValue("@cod", codric.Text)
                     Try
                         Using reader As MySqlDataReader = commgeca.ExecuteReader
@@ -322,7 +322,7 @@ Partial Public Class NAVIGATOREnew
         Try
             Using cn As New MySqlConnection(strMySqlConn)
                 cn.Open()
-                commgeca = New MySqlClient.MySqlCommand(strsql, cn)
+                commgeca = New MySqlCommand(strsql, cn)
                 commgeca.Parameters.AddWithValue("@autosc", Convert.ToString(codautos.SelectedItem))
                 commgeca.Parameters.AddWithValue("@tipo", TipoEsame.SelectedItem.ToString.Substring(0, 1))
                 Try

@@ -35,7 +35,7 @@ Partial Public Class NAVIGATOREnew
 
     Dim mostrato As Boolean
     Dim htmlElencoprenotati As HtmlNode
-    Private Bs As BindingSource
+    Private Bs As New BindingSource
     Private filtrobs As String
     Private totbs As Integer
 

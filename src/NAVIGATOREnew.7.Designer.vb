@@ -16,6 +16,7 @@ Partial Class NAVIGATOREnew
     End Sub
 
     Private components As System.ComponentModel.IContainer
+    Friend WithEvents veData As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents nessunaseduta As System.Windows.Forms.Label
     Friend WithEvents btmback As System.Windows.Forms.Button
     Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel

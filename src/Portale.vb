@@ -15,7 +15,7 @@ Public Class Portale
             MsgBox("Digitare il protocollo della richiesta da recuperare.")
             Exit Sub
         End If
-        Dim idx As Integer = Owner.codautos.SelectedIndex - 1
+        Dim idx As Integer = CObj(Owner).codautos.SelectedIndex - 1
         If idx < 0 Then
             MsgBox("E' necessario selezionare prima il 'CODICE AUTOSCUOLA'.")
             Exit Sub

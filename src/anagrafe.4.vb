@@ -195,8 +195,8 @@ Partial Public Class anagrafe
         txtEmail.Text = ""
         If eleIscritti.CurrentRow Is Nothing Then Exit Sub
         Dim r As Integer = eleIscritti.CurrentRow.Index
-        foto.Image = GetImageFromByteArray(eleIscritti("elefoto", r).Value)
-        firma.Image = GetImageFromByteArray(eleIscritti("elefirma", r).Value)
+        If Not IsDBNullOrEmpty(eleIscritti("elefoto", r).Value) Then foto.Image = GetImageFromByteArray(eleIscritti("elefoto", r).Value)
+        If Not IsDBNullOrEmpty(eleIscritti("elefirma", r).Value) Then firma.Image = GetImageFromByteArray(eleIscritti("elefirma", r).Value)
         If IsDBNull(eleIscritti("idiscritnew", r).Value) Then
             brnArchiviaRipristina.Text = "Ripristina in 'Archivio Corrente'"
         Else

@@ -272,6 +272,13 @@ Partial Public Class cassa
     End Sub
     Private Sub btnDatiFisc_Click(sender As Object, e As EventArgs)
         datifisc.ShowDialog()
+        caricadatifatt()
+    End Sub
+
+    ''' <summary>
+    ''' Loads the schools' fiscal data (datifatt) into gridAutos and rebuilds the school lists.
+    ''' </summary>
+    Private Sub caricadatifatt()
         ' While mostrato is False the autosDC selection handler does nothing, so clearing and
         ' refilling the lists below does not touch the credential fields or read gridAutos
         ' mid-rebuild.

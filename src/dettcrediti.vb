@@ -18,7 +18,7 @@ Public Class dettcrediti
             MsgBox("Selezionare la richiesta da cui recuperare il credito.")
             Exit Sub
         End If
-        Owner.protrecucre.Text = eleCrediti("crprotocollo", eleCrediti.CurrentRow.Index).Value.ToString
+        CObj(Owner).protrecucre.Text = eleCrediti("crprotocollo", eleCrediti.CurrentRow.Index).Value.ToString
         Me.Close()
     End Sub
 

@@ -218,7 +218,7 @@ Partial Public Class iscrCorso
 
     End Sub
 
-    Private Sub BTMRECU_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BTMRECU_Click(sender As System.Object, e As System.EventArgs) Handles BTMRECU.Click
         ' Tag is cleared first, so the load below runs only if Tag holds a positive code after the
         ' dialog closes.
         BTMRECU.Tag = 0
@@ -382,7 +382,7 @@ Partial Public Class iscrCorso
         Portale.ShowDialog(Me)
     End Sub
 
-    Private Sub Locn_KeyDown(sender As Object, e As KeyEventArgs) Handles Locn.KeyDown
+    Private Sub Locn_KeyDown(sender As Object, e As KeyEventArgs) Handles Locn.KeyDown, Locr.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             LOCN_Validaloca(sender)
@@ -398,7 +398,7 @@ Partial Public Class iscrCorso
         domanda = True
     End Sub
 
-    Private Sub iscrizione_Shown(sender As System.Object, e As System.EventArgs)
+    Private Sub iscrizione_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
         If messag <> "" Then
             msgeca.avviso.Text = messag
             msgeca.ShowDialog()
@@ -424,7 +424,7 @@ Partial Public Class iscrCorso
         End If
         VisRegistro.ShowDialog(Me)
     End Sub
-    Private Sub iscrCorso_Activated(sender As Object, e As EventArgs)
+    Private Sub iscrCorso_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' An error on any form is skipped and the loop goes on to the next one.
         On Error Resume Next
         For Each fm As Form In Application.OpenForms
@@ -433,7 +433,7 @@ Partial Public Class iscrCorso
         Next fm
     End Sub
 
-    Private Sub Button4_Click_2(sender As System.Object, e As System.EventArgs)
+    Private Sub Button4_Click_2(sender As System.Object, e As System.EventArgs) Handles btnAcc.Click
         ' A positive code opens the payments of a registered candidate. Otherwise firstAcco is
         ' prefilled from the old payment fields.
         If CInt(codicecandidato.Text) > 0 Then
@@ -480,7 +480,7 @@ Partial Public Class iscrCorso
         sender.SelectionLength = sender.text.length
     End Sub
 
-    Private Sub cmbCorsiEst_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbCorsiEst_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCorsi.SelectedIndexChanged
 
         If cmbCorsi.SelectedIndex = 0 Then
             tipocorsocqc = ""
@@ -513,7 +513,7 @@ Partial Public Class iscrCorso
 
 
     End Sub
-    Private Sub corsCQCposs_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub corsCQCposs_SelectedIndexChanged(sender As Object, e As EventArgs) Handles corsCQCposs.SelectedIndexChanged
         tipcqc.SelectedIndex = corsCQCposs.SelectedIndex
     End Sub
 

@@ -324,4 +324,8 @@ Partial Public Class iscrEsame
         Loldcodprot.Text = ""
     End Sub
 
+
+    Function controlli() As Boolean
+        Return controllipratica(Me, TIPOISCR)
+    End Function
 End Class

@@ -496,4 +496,8 @@ Partial Public Class iscrRinnovo
         End If
         Trasmiss.ShowDialog(Me)
     End Sub
+
+    Function controlli() As Boolean
+        Return controllipratica(Me, tipoiscr)
+    End Function
 End Class

@@ -1370,4 +1370,8 @@ Partial Public Class iscrdup
         Me.Dispose()
 
     End Sub
+
+    Function controlli() As Boolean
+        Return controllipratica(Me, tipoiscr)
+    End Function
 End Class

@@ -44,6 +44,17 @@ Public Module modulo
     Public dcscadtoken(5) As Date
 
 #Region "common functions (issue 2)"
+    ''' <summary>Opens the candidate register as a picker: its BtnSeleziona hands the chosen candidate to the screen named by the tag.</summary>
+    Public Sub ScegliCandidato(titolo As String, destinazione As String)
+        codicecandidatoricerca = 0
+        anagrafe.Text = titolo
+        anagrafe.BtnSeleziona.Tag = destinazione
+        anagrafe.BtnSeleziona.Visible = True
+        anagrafe.PanIscriz.Visible = False
+        anagrafe.ShowDialog()
+        codicecandidatoricerca = 0
+    End Sub
+
     ''' <summary>True when the value is Nothing, DBNull or an empty text.</summary>
     Public Function IsDBNullOrEmpty(valore As Object) As Boolean
         Return valore Is Nothing OrElse IsDBNull(valore) OrElse valore.ToString() = ""
@@ -594,9 +605,272 @@ Public Module modulo
         If dg.Columns(e.ColumnIndex).Name = "dgMulti" Then e.Value = testi(cod).Split("|"c)(0)
         If dg.Columns(e.ColumnIndex).Name = "dgCompr" AndAlso e.Value IsNot Nothing AndAlso cod <> "TL" Then e.Value = e.Value.ToString & " " & testi(cod).Split("|"c)(1)
     End Sub
+
+    ''' <summary>Licence categories of the enrolment forms, in the order of the CBp boxes' Tag.</summary>
+    Public ReadOnly categorieiscr As String() = {"AM", "A1", "A2", "A", "B1", "B", "C1", "C", "D1", "D", "BE", "C1E", "CE", "D1E", "DE"}
+
+    ''' <summary>
+    ''' Fills the category lists of an enrolment form in Tag order: the CBpX boxes (patp), the dataX
+    ''' dates (patdata) and the five annotation combos ann1X..ann5X (ann), set to no annotation.
+    ''' </summary>
+    Public Sub matriciiscr(frm As Form, patp As List(Of CheckBox), patdata As List(Of MiaData), ann As List(Of List(Of ComboBox)))
+        For Each s In categorieiscr
+            patp.Add(ctlis(frm, "CBp" & s))
+            patdata.Add(ctlis(frm, "data" & s))
+            ann.Add(Enumerable.Range(1, 5).Select(Function(n) CType(ctlis(frm, "ann" & n & s), ComboBox)).ToList)
+            For Each c In ann.Last
+                If c.Items.Count > 0 Then c.SelectedIndex = 0
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows the candidate's licence categories (abilitazioni): ticks CBpX, sets its annotations and
+    ''' date. Returns the CODABILI of each category in Tag order (0 = none), for tuttelepat.
+    ''' </summary>
+    Public Function abilitaiscr(frm As Form, coda As Long) As Integer()
+        Dim cod(categorieiscr.Length - 1) As Integer
+        Dim t As New DataTable
+        Using cn As New MySqlConnection(strMySqlConn)
+            cn.Open()
+            Using cmd As New MySqlCommand("select * from abilitazioni where iscritti_cod_ana = @coda", cn)
+                cmd.Parameters.AddWithValue("@coda", coda)
+                Using r = cmd.ExecuteReader : t.Load(r) : End Using
+            End Using
+        End Using
+        For Each r As DataRow In t.Rows
+            Dim i = Array.IndexOf(categorieiscr, r("tipo").ToString.Trim)
+            If i < 0 OrElse ctlis(frm, "CBp" & categorieiscr(i)) Is Nothing Then Continue For
+            cod(i) = CInt(r("CODABILI"))
+            CType(ctlis(frm, "CBp" & categorieiscr(i)), CheckBox).Checked = True
+            For n = 1 To 5
+                mostrais(frm, "ann" & n & categorieiscr(i), r("annotaz" & n))
+            Next
+            mostrais(frm, "data" & categorieiscr(i), r("dataabilita"))
+        Next
+        Return cod
+    End Function
+
+    ''' <summary>Opens scansione with copies of the form's photo and signature, to capture or edit them.</summary>
+    Public Sub scansioneiscr(frm As Form)
+        For Each f In {"foto", "firma"}
+            Dim img = CType(ctlis(frm, f), PictureBox).Image
+            If img Is Nothing Then Continue For
+            If f = "foto" Then
+                scansione.fotosi.Text = "si" : scansione.foto.Image = New Bitmap(img) : scansione.foto2.Image = New Bitmap(img) : scansione.fotoPrimaGomma.Image = New Bitmap(img)
+            Else
+                scansione.firmasi.Text = "si" : scansione.firma.Image = New Bitmap(img) : scansione.firma2.Image = New Bitmap(img) : scansione.firmaprimagomma.Image = New Bitmap(img)
+            End If
+        Next
+        scansione.ShowDialog(frm)
+    End Sub
+
+    ''' <summary>Deletes, after confirmation, the photo (f = "foto") or signature ("firma") of the form: the label shows again and del&lt;f&gt;.Tag = "E" has the save delete it.</summary>
+    Public Sub cancellaimg(frm As Form, f As String)
+        Dim pic As PictureBox = ctlis(frm, f)
+        If pic.Image Is Nothing Then Return
+        If MsgBox("Si conferma di voler cancellare questa " & f & " ?", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then Return
+        pic.Image = Nothing
+        ctlis(frm, If(f = "foto", "Label49", "Label50")).Visible = True
+        ctlis(frm, "del" & f).Tag = "E"
+    End Sub
+
+    ''' <summary>Shows the form's notes (txtNote) in VisNote; btmNote turns green while notes exist.</summary>
+    Public Sub noteiscr(frm As Form)
+        VisNote.txtNote.Text = ctlis(frm, "txtNote").Text
+        VisNote.ShowDialog(frm)
+        ctlis(frm, "btmNote").BackColor = If(ctlis(frm, "txtNote").Text.Trim <> "", Color.Chartreuse, Color.Silver)
+    End Sub
+
+    ''' <summary>True when the enrolment form may close: read-only operators and unchanged forms close at once, otherwise the user confirms dropping the changes.</summary>
+    Public Function chiudiiscr(frm As Form, modificato As Boolean) As Boolean
+        If livcooper = 1 Or Not modificato Then Return True
+        Dim domanda = If(ctlis(frm, "codicecandidato").Text <> "0", "Si conferma di voler annullare le modifiche apportate a questo iscritto ?",
+                         "Si conferma di voler annullare la procedura di registrazione 'Nuova Iscrizione' ?")
+        Return MsgBox(domanda, MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes
+    End Function
+
+    ''' <summary>Opens ConfPrezzi to add (btnAddPr) or change (btnModPr, the current row) a price of the form's list dgPrezzi; False when there is nothing to change.</summary>
+    Public Function prezzoiscr(frm As Form, nuovo As Boolean) As Boolean
+        Dim dg As DataGridView = ctlis(frm, "dgPrezzi")
+        ConfPrezzi.btnConf.Tag = If(nuovo, "NEW", "EDIT")
+        If Not nuovo Then
+            If dg.CurrentRow Is Nothing Then Return False
+            Dim r = dg.CurrentRow.Index
+            ConfPrezzi.cmbSigla.SelectedItem = dg.Item("dgMulti", r).Value.ToString
+            If dg.Item("dgMulti", r).Value.ToString = "TL" Then ConfPrezzi.txtFree.Text = dg.Item("dgDescr", r).Value.ToString
+            ConfPrezzi.impo.Text = CDbl(dg.Item("dgImp", r).Value.ToString).ToString("C")
+            If dg.Item("dgCompr", r).Value IsNot Nothing Then ConfPrezzi.txtnEscl.Text = dg.Item("dgCompr", r).Value.ToString
+        End If
+        ConfPrezzi.ShowDialog(frm)
+        Return True
+    End Function
+
+    ''' <summary>Removes, after confirmation, the current price of dgPrezzi; a stored one is queued in cmbcostrem for the save to delete. True when removed.</summary>
+    Public Function togliprezzoiscr(frm As Form) As Boolean
+        Dim dg As DataGridView = ctlis(frm, "dgPrezzi")
+        If dg.CurrentRow Is Nothing Then Return False
+        If MsgBox("Si desidera eliminare la voce selezionata da questo listino ?", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then Return False
+        If dg.Item("dgIdDett", dg.CurrentRow.Index).Value IsNot Nothing Then CType(ctlis(frm, "cmbcostrem"), ComboBox).Items.Add(dg.Item("dgIdDett", dg.CurrentRow.Index).Value.ToString)
+        dg.Rows.RemoveAt(dg.CurrentRow.Index)
+        Return True
+    End Function
+    ''' <summary>
+    ''' Looks for candidates already in the archive whose surname and name start with cog and nom.
+    ''' The matches are put in frmOmoni's list, ready for the caller to show; "blocca" means none.
+    ''' </summary>
+    Public Function ricercaOmoni(cog As String, nom As String) As String
+        Dim dt As New DataTable
+        Using conn As New MySqlConnection(strMySqlConn)
+            conn.Open()
+            Using cmd As New MySqlCommand("select iscritti.cod_ana, cogn, nom, datan, cittan, provn, codfis, interno.tipoiscrn, interno.datiscr " &
+                                          "from iscritti left join interno on interno.iscritti_cod_ana = iscritti.cod_ana " &
+                                          "where cogn like @cog and nom like @nom order by cogn, nom, interno.datiscr desc", conn)
+                cmd.Parameters.AddWithValue("@cog", cog & "%")
+                cmd.Parameters.AddWithValue("@nom", nom & "%")
+                Using rdr As MySqlDataReader = cmd.ExecuteReader
+                    dt.Load(rdr)
+                End Using
+            End Using
+        End Using
+        If dt.Rows.Count = 0 Then Return "blocca"
+        frmOmoni.eleIscritti.Visible = True
+        frmOmoni.eleRecapiti.Visible = False
+        frmOmoni.btmconf.Visible = True
+        frmOmoni.eleIscritti.DataSource = dt
+        Return dt.Rows.Count.ToString
+    End Function
+
+    ''' <summary>
+    ''' SQL condition on interno for the enrolments that share one registry numbering: ESAME (licence
+    ''' exams), INCARICHI (the other practices), PUNTIPATENTE/PUNTICQC (points recovery of licence
+    ''' or CQC), NEWCQC/RINNCQC (initial/extension and renewal CQC courses).
+    ''' </summary>
+    Friend Function condizioneregistro(tipo As String) As String
+        Select Case tipo.ToUpper
+            Case "ESAME" : Return "interno.tipoiscrn in ('IN','PR','RE','GA')"
+            Case "PUNTIPATENTE" : Return "interno.tipoiscrn = 'RP' and interno.rich in ('A','B')"
+            Case "PUNTICQC" : Return "interno.tipoiscrn = 'RP' and interno.rich in ('M','P','K')"
+            Case "NEWCQC" : Return "interno.tipoiscrn = 'CQ' and interno.rich in ('IA','IO','EA','EO')"
+            Case "RINNCQC" : Return "interno.tipoiscrn = 'CQ' and interno.rich = 'RR'"
+        End Select
+        Return "interno.tipoiscrn not in ('IN','PR','RE','GA','RP','CQ','CA','AD')"
+    End Function
+
+    ''' <summary>
+    ''' True when registry number n of year anno (registry tipo) is free or already the candidate's
+    ''' own (cod). Otherwise the holder is shown and the caller's nreg field gets the focus.
+    ''' </summary>
+    Public Function checkregistro(tipo As String, cod As Object, frm As Form, anno As Object, n As Object) As Boolean
+        Dim chi As String = ""
+        Using conn As New MySqlConnection(strMySqlConn)
+            conn.Open()
+            Using cmd As New MySqlCommand("select iscritti.cogn, iscritti.nom from interno inner join iscritti on iscritti.cod_ana = interno.iscritti_cod_ana " &
+                                          "where " & condizioneregistro(tipo) & " and interno.nreg = @n and year(interno.datareg) = @anno and interno.iscritti_cod_ana <> @cod", conn)
+                cmd.Parameters.AddWithValue("@n", CInt(Val(n)))
+                cmd.Parameters.AddWithValue("@anno", CInt(Val(anno)))
+                cmd.Parameters.AddWithValue("@cod", CInt(Val(cod)))
+                Using rdr As MySqlDataReader = cmd.ExecuteReader
+                    If rdr.Read Then chi = rdr("cogn").ToString & " " & rdr("nom").ToString
+                End Using
+            End Using
+        End Using
+        If chi = "" Then Return True
+        msgeca.avviso.Text = "Il numero di registro " & CStr(n) & " dell'anno " & CStr(anno) & " risulta già assegnato a " & chi & "."
+        msgeca.ShowDialog()
+        Dim campo As Control = frm.Controls.Find("nreg", True).FirstOrDefault
+        If campo IsNot Nothing Then campo.Focus()
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Issuing office of a driving licence from its number and issue date: licences issued from
+    ''' 19/01/2013 (EU format) by "MIT-UCO", older ones by the office of the province whose code
+    ''' starts the number (e.g. "MI1234567X" → "MCTC-MI"). Empty when it cannot be told.
+    ''' </summary>
+    Public Function calcololuogo2(npat As String, emiss As String) As String
+        npat = npat.Trim.ToUpper
+        If IsDate(emiss) AndAlso CDate(emiss) >= New Date(2013, 1, 19) Then Return "MIT-UCO"
+        If npat.StartsWith("U1") Then Return "MIT-UCO"
+        If npat.Length >= 2 AndAlso Char.IsLetter(npat(0)) AndAlso Char.IsLetter(npat(1)) Then
+            For i As Integer = 0 To frmmenu.Dprovince.RowCount - 1
+                If frmmenu.Dprovince("sigla", i).Value.ToString = npat.Substring(0, 2) Then Return "MCTC-" & npat.Substring(0, 2)
+            Next
+        End If
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Issuing office of an identity document: a driving licence takes it from calcololuogo2; for the
+    ''' other documents (or when it cannot be told) the place already typed is kept.
+    ''' </summary>
+    Public Function calcololuogo(tipdoc As Object, ndoc As String, dataril As String, luogo As String) As String
+        If CStr(tipdoc) = "PATENTE DI GUIDA" Then
+            Dim l As String = calcololuogo2(ndoc, dataril)
+            If l <> "" Then Return l
+        End If
+        Return luogo
+    End Function
+
+    ''' <summary>
+    ''' Price list of a school for an enrolment type and request reason (table listini): rows descr,
+    ''' importo, coddett, escl as the enrolment forms copy them into their price grid.
+    ''' </summary>
+    Public Function impostaprezzi(codautos As Object, tipo As String, motivo As String) As DataTable
+        Dim dt As New DataTable
+        Using conn As New MySqlConnection(strMySqlConn)
+            conn.Open()
+            Using cmd As New MySqlCommand("select descr, importo, coddett, escl from listini where codautos = @codautos and tipoiscr = @tipo and motivo = @motivo order by idlistino", conn)
+                cmd.Parameters.AddWithValue("@codautos", CStr(codautos))
+                cmd.Parameters.AddWithValue("@tipo", tipo)
+                cmd.Parameters.AddWithValue("@motivo", motivo)
+                Using rdr As MySqlDataReader = cmd.ExecuteReader
+                    dt.Load(rdr)
+                End Using
+            End Using
+        End Using
+        Return dt
+    End Function
+
 #End Region
 
 #Region "licence practices (issue 5)"
+
+    ''' <summary>
+    ''' Checks of the licence-practice forms (iscrEsame, iscrRinnovo, iscrdup) before saving, as
+    ''' iscrPATCQC.controlli does: school, type of practice and sex chosen, the required fields
+    ''' filled (marked red when empty), both GDPR consents answered. False at the first failure.
+    ''' </summary>
+    Public Function controllipratica(f As Object, tipo As ComboBox) As Boolean
+        Dim scelte() As ComboBox = {f.codautos, tipo, f.SESSO}
+        Dim nomi() As String = {"Codice Autoscuola", "Tipo Iscrizione", "Sesso"}
+        For i As Integer = 0 To 2
+            If scelte(i).SelectedIndex <= 0 Then
+                f.schede.SelectedTab = f.TabPage1
+                MsgBox("Selezionare il '" & nomi(i) & "'.")
+                scelte(i).Focus()
+                scelte(i).DroppedDown = True
+                Return False
+            End If
+        Next
+        Dim er As Boolean = False
+        For Each d As MiaData In {f.datiscr, f.datn}
+            If d.MyDate.Text = "  /  /    " Then d.MyDate.BackColor = Color.Red : er = True
+        Next
+        For Each t As Control In {f.cog, f.Nom}
+            If Trim(t.Text) = "" Then t.BackColor = Color.Red : er = True
+        Next
+        If er Then
+            MsgBox("I campi evidenziati In rosso non possono essere lasciati vuoti o non selezionati.")
+            Return False
+        End If
+        If (f.privCb1no.Checked = False And f.privCb1ok.Checked = False) Or (f.privCb2no.Checked = False And f.privCb2ok.Checked = False) Then
+            f.schede.SelectedTab = f.tabPrivacy
+            MsgBox("E' indispensabile registrare il consenso al trattamento dei dati, come previsto dal GDPR.")
+            Return False
+        End If
+        Return True
+    End Function
 #End Region
 
 #Region "lessons, exams and courses (issue 6)"
@@ -968,6 +1242,23 @@ Public Module modulo
 #End Region
 
 #Region "archives, tools and app (issues 11, 12)"
+    ' Set by scansione when the user stops the portal photo check.
+    Public stopConnect As Boolean
+
+    ''' <summary>
+    ''' POSTs the values as a JSON object to a portal address within the portal session (cookies of
+    ''' portaleCookie, cancelled by stoppaconnecthttp) and returns the reply body ("" when stopped).
+    ''' </summary>
+    Public Async Function InviatJsonPostRequest(uri As String, valori As Dictionary(Of String, String)) As Task(Of String)
+        If stopConnect Then Return ""
+        Using handler As New System.Net.Http.HttpClientHandler With {.CookieContainer = portaleCookie},
+              client As New System.Net.Http.HttpClient(handler)
+            Dim corpo As New System.Net.Http.StringContent(Newtonsoft.Json.JsonConvert.SerializeObject(valori), System.Text.Encoding.UTF8, "application/json")
+            Using risposta = Await client.PostAsync(uri, corpo, portaleStop.Token)
+                Return Await risposta.Content.ReadAsStringAsync()
+            End Using
+        End Using
+    End Function
 #End Region
 
 End Module

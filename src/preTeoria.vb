@@ -1,4 +1,4 @@
-Imports MySql.Data.MySqlClient
+﻿Imports MySql.Data.MySqlClient
 
 Partial Public Class preTeoria
     Inherits System.Windows.Forms.Form
@@ -48,7 +48,7 @@ Partial Public Class preTeoria
     Friend WithEvents eleesitoori As DataGridViewTextBoxColumn
     Friend WithEvents eledown As DataGridViewTextBoxColumn
 
-    Private Sub CercaCand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CercaCand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CercaCand.Click
 
         ' codric is reset before the registry opens, so a non-zero value afterwards means it was
         ' set while the dialog was open.
@@ -71,7 +71,7 @@ Partial Public Class preTeoria
 
     End Sub
 
-    Private Sub dataGridView1_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+    Private Sub dataGridView1_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs) Handles eleCandidati.CellPainting
         ' Any error while painting is skipped, so a failure here leaves the cell as painted so far
         ' and never interrupts the grid.
         On Error Resume Next
@@ -96,7 +96,7 @@ Partial Public Class preTeoria
     End Sub
 
 
-    Private Sub preTeoria_Load(sender As Object, e As EventArgs)
+    Private Sub preTeoria_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim rst As DataTable
         For i As Integer = 0 To frmmenu.dAutoscuole.RowCount - 1
             If frmmenu.dAutoscuole("codaut", i).Value IsNot Nothing Then
@@ -331,7 +331,7 @@ Partial Public Class preTeoria
         End If
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' Users at level 1 are stopped before anything is deleted.
         If livcooper = 1 Then
             MessageBox.Show("Non si dispone dell'autorizzazione per eliminare l'intera sessione esami.", "Ge.C.A. Future - Sicurezza Account", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -447,7 +447,7 @@ Partial Public Class preTeoria
         End If
     End Sub
 
-    Private Sub eleCandidati_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub eleCandidati_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles eleCandidati.EditingControlShowing
         If eleCandidati.CurrentCell.OwningColumn.Name = "eleesito" Then
             Dim cbEsito As ComboBox = CType(e.Control, ComboBox)
             If cbEsito IsNot Nothing Then

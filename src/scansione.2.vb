@@ -29,7 +29,7 @@ Partial Public Class scansione
     ''' With the left button held, it moves or resizes the frame at indexRect and re-crops its
     ''' preview from picDest.Image.
     ''' </summary>
-    Private Sub immagine_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub immagine_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles immagine.MouseMove
         ' Any exception here jumps to the next statement and the handler carries on. A crop that
         ' fails, for example because picDest.Image is Nothing, leaves the rest of the move or
         ' resize running.
@@ -395,7 +395,7 @@ Partial Public Class scansione
     ''' Ends any move or resize. An edit panel opens only when a crop was taken and its lock button
     ''' is hidden.
     ''' </summary>
-    Private Sub immagine_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub immagine_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles immagine.MouseUp
         On Error Resume Next
         If e.Button = Windows.Forms.MouseButtons.Left Then
             RectDragging = False
@@ -417,7 +417,7 @@ Partial Public Class scansione
     ''' Frames 0 to 3 are drawn. The frame at indexRect is drawn green while the pointer is inside
     ''' it; the others use their own Colore.
     ''' </summary>
-    Private Sub immagine_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub immagine_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles immagine.Paint
         On Error Resume Next
         Dim RedPen As New Pen(Color.Red, 3)
         Dim greenpen As New Pen(Color.Green, 3)

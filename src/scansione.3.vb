@@ -13,7 +13,7 @@ Partial Public Class scansione
     Private formcallante As Object
 
     Private imgload As Integer
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFoto.Click
         Dim qf As Integer = 100
         Try
 
@@ -128,13 +128,13 @@ Partial Public Class scansione
 
 
 
-    Private Sub BtmAnn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtmAnn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtmAnn.Click
         ' Errors raised while disposing are ignored, so cancel always closes the form.
         On Error Resume Next
         Dispose()
     End Sub
 
-    Private Sub BtmSelectScan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtmSelectScan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtmSelectScan.Click
         On Error GoTo errd
         ' base stays disabled while the source-selection dialog is open. Every exit path enables
         ' it again.
@@ -156,7 +156,7 @@ errd:
         MsgBox("Errore durante il caricamento dei dispositivi : " & vbLf & Err.Description.ToString)
 
     End Sub
-    Private Sub AcqFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AcqFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcqFile.Click
         Dim openFileDialog1 As New OpenFileDialog()
         With openFileDialog1
             .Title = "Seleziona il file immagine da caricare"
@@ -289,7 +289,7 @@ errd:
         getWidth = baseImage.Width
     End Function
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnconf.Click
         Dim myImageCodecInfo As ImageCodecInfo = GetEncoderInfo("image/jpeg")
         Dim myEncoderParameters As EncoderParameters = New EncoderParameters(1)
 
@@ -438,7 +438,7 @@ errd:
     End Sub
 
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RuotaDX.Click
         On Error GoTo ziozeta
         ' Rotation is ignored until an image has been loaded.
         If immagine.Image Is Nothing Then Exit Sub
@@ -498,7 +498,7 @@ ziozeta:
 
     End Sub
 
-    Private Sub lock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lock.Click
         unlock.Visible = True
         lock.Visible = False
         ' The photo editing panel opens only once a photo exists. The signature panel in lockf
@@ -508,26 +508,26 @@ ziozeta:
         End If
     End Sub
 
-    Private Sub unlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub unlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles unlock.Click
         lock.Visible = True
         unlock.Visible = False
         PanModFoto.Visible = False
     End Sub
 
-    Private Sub lockf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lockf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lockf.Click
         unlockf.Visible = True
         lockf.Visible = False
 
         PanModFirma.Visible = True
     End Sub
 
-    Private Sub unlockf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub unlockf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles unlockf.Click
         lockf.Visible = True
         unlockf.Visible = False
         PanModFirma.Visible = False
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RuotaSx.Click
         On Error GoTo ziorino
         If immagine.Image Is Nothing Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
@@ -579,12 +579,12 @@ ziorino:
         MsgBox("Errore durante l'operazione :" & vbLf & Err.Description.ToString)
     End Sub
 
-    Private Sub AnnFotonline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AnnFotonline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnnFotonline.Click
         Acqfotonline.Visible = False
         base.Enabled = True
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfotoonline.Click
         Acqfotonline.Enabled = True
         Acqfotonline.BringToFront()
         Acqfotonline.Visible = True

@@ -9,7 +9,7 @@ Partial Public Class scansione
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         If Trim(fotoseek.Text) = "" Then
             MsgBox("Digitare il nome utilizzato dal fotografo per la foto.")
@@ -30,7 +30,7 @@ Partial Public Class scansione
         Dim strReq, strRespos, risultatows As String
         xMLHttpfoto = CreateObject("WinHttp.WinHttpRequest.5.1")
 
-        xMLHttpfoto.open("POST", "http://www.weltevo.example/fotonline/ws-foto/downfoto.asmx", False)
+        xMLHttpfoto.open("POST", My.Settings.urlfotonline & "ws-foto/downfoto.asmx", False)
 
         strReq = "<?xml version=" & Chr(34) & "1.0" & Chr(34) & " encoding=" & Chr(34) & "utf-8" & Chr(34) & " ?>"
         strReq = strReq & vbLf & "<soap12:Envelope xmlns:xsi=" & Chr(34) & "http://www.w3.org/2001/XMLSchema-instance" & Chr(34) & " xmlns:xsd=" & Chr(34) & "http://www.w3.org/2001/XMLSchema" & Chr(34) & " xmlns:soap12=" & Chr(34) & "http://www.w3.org/2003/05/soap-envelope" & Chr(34) & ">"
@@ -45,7 +45,7 @@ Partial Public Class scansione
         strReq = strReq & vbLf & "</soap12:Body>"
         strReq = strReq & vbLf & "</soap12:Envelope>"
 
-        xMLHttpfoto.setRequestHeader("Host", "www.weltevo.example")
+        xMLHttpfoto.setRequestHeader("Host", New Uri(My.Settings.urlfotonline).Authority)
         xMLHttpfoto.setRequestHeader("Content-Type", "text/xml; charset=UTF-8")
         xMLHttpfoto.setRequestHeader("Content-Length", Len(strReq))
         xMLHttpfoto.setRequestHeader("Pragma", "no-cache")
@@ -117,7 +117,7 @@ Errore:
         fotoseek.Focus()
     End Sub
 
-    Private Sub btnRotate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRotate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRotate.Click
         Dim bmp As Bitmap = originale.Image
         inclinazione -= 1
 
@@ -132,7 +132,7 @@ Errore:
         picDest.Image = finalBM
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInclsx.Click
 
         If immagine.Image Is Nothing Then Exit Sub
         On Error GoTo Errore
@@ -240,7 +240,7 @@ Errore:
         MsgBox("Errore durante l'operazione :" & vbLf & Err.Description.ToString, MsgBoxStyle.OkOnly)
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncldx.Click
         On Error GoTo Errore
         If immagine.Image Is Nothing Then Exit Sub
 
@@ -352,7 +352,7 @@ Errore:
 
     End Sub
 
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFirma.Click
         Dim qualita As Integer = 100
         If firma2.Image Is Nothing = False Then
             Dim destImage As Bitmap = New Bitmap(360, 72)
@@ -399,7 +399,7 @@ Errore:
             destImage.Dispose()
         End If
     End Sub
-    Private Sub PictGomma_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictGomma_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictGomma.MouseDown
 
         If e.Button = Windows.Forms.MouseButtons.Left Then
             drawOn = True
@@ -425,7 +425,7 @@ Errore:
             fotogommata.Refresh()
         End If
     End Sub
-    Private Sub firmagomma_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub firmagomma_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FirmaGomma.MouseDown
 
         If e.Button = Windows.Forms.MouseButtons.Left Then
             drawOn = True
@@ -451,7 +451,7 @@ Errore:
         End If
     End Sub
 
-    Private Sub PictGomma_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictGomma_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictGomma.MouseMove
         If drawOn Then
             X = e.X - drawWidth / 2
             Y = e.Y - drawWidth / 2
@@ -476,7 +476,7 @@ Errore:
         End If
     End Sub
 
-    Private Sub firmagomma_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub firmagomma_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FirmaGomma.MouseMove
         If drawOn Then
 
 
@@ -506,7 +506,7 @@ Errore:
         End If
     End Sub
 
-    Private Sub GommaFo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GommaFo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GommaFo.CheckedChanged
 
         If GommaFo.Checked = True Then
             PictGomma.Cursor = New Cursor(My.Resources.gomma.Handle)
@@ -543,7 +543,7 @@ Errore:
 
     End Sub
 
-    Private Sub GommaFI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GommaFI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GommaFI.CheckedChanged
         If GommaFI.Checked = True Then
 
             FirmaGomma.Cursor = New Cursor(My.Resources.gomma.Handle)
@@ -581,7 +581,7 @@ Errore:
         End If
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         base.Enabled = True
         GommaFo.Checked = False
         PanGomma.Visible = False
@@ -590,19 +590,19 @@ Errore:
         fotogommata.Image = Nothing
     End Sub
 
-    Private Sub PictGomma_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictGomma_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictGomma.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Left Then
             drawOn = False
         End If
     End Sub
-    Private Sub FirmaGomma_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub FirmaGomma_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FirmaGomma.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Left Then
             drawOn = False
         End If
     End Sub
 
 
-    Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         base.Enabled = True
         GommaFo.Checked = False
         PanGomma.Visible = False
@@ -619,16 +619,16 @@ Errore:
     End Sub
 
 
-    Private Sub dimgomfo_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dimgomfo_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dimgomfo.ValueChanged
         drawWidth = dimgomfo.Value
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dimgomfi.ValueChanged
         drawWidth = dimgomfi.Value
     End Sub
 
 
-    Private Sub Button2_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnFirma.Click
         base.Enabled = True
         GommaFI.Checked = False
         PanFirma.Visible = False

@@ -26,7 +26,7 @@ Partial Public Class scansione
 
     Dim drawWidth As Single
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
 
         base.Enabled = True
         GommaFI.Checked = False
@@ -47,12 +47,12 @@ Partial Public Class scansione
     Private Sub dimgomfi_TextChanged(sender As Object, e As EventArgs)
         drawWidth = dimgomfi.Value
     End Sub
-    Private Sub immagine_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub immagine_MouseLeave(sender As Object, e As EventArgs) Handles immagine.MouseLeave
         Cursor = Cursors.Arrow
     End Sub
     Private Sub RISDPI_SelectedIndexChanged(sender As Object, e As EventArgs)
     End Sub
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         arresta = True
         stoppaconnecthttp()
         stopConnect = True
@@ -86,7 +86,7 @@ Partial Public Class scansione
         End If
         Return b
     End Function
-    Private Sub regolafoto_Scroll(sender As Object, e As EventArgs)
+    Private Sub regolafoto_Scroll(sender As Object, e As EventArgs) Handles lumFoto.Scroll, contrFoto.Scroll, GammaFoto.Scroll, saturafoto.Scroll, HueFoto.Scroll
         If fotosi.Text = "si" AndAlso lock.Visible = True Then Exit Sub
         If fotopresa.Text = "si" Or fotosi.Text = "si" Then
             fotopresa.Text = "si"
@@ -108,7 +108,7 @@ Partial Public Class scansione
         End If
     End Sub
 
-    Private Sub regolafirma_Scroll(sender As Object, e As EventArgs)
+    Private Sub regolafirma_Scroll(sender As Object, e As EventArgs) Handles LumFirma.Scroll, ContrFirma.Scroll, GammaFirma.Scroll, saturaFirma.Scroll, HueFirma.Scroll
         If firmasi.Text = "si" AndAlso lockf.Visible = True Then Exit Sub
         If firmapresa.Text = "si" Or firmasi.Text = "si" Then
             firmapresa.Text = "si"
@@ -122,19 +122,19 @@ Partial Public Class scansione
             firma2.Image = cm.Adjust(Source, GammaFirma.Value * 0.05F)
         End If
     End Sub
-    Private Sub scansione_Activated(sender As Object, e As EventArgs)
+    Private Sub scansione_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         For Each OpenForm As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
             OpenForm.Visible = True
         Next
     End Sub
-    Private Sub btnLoadDati_Click(sender As Object, e As EventArgs)
+    Private Sub btnLoadDati_Click(sender As Object, e As EventArgs) Handles btnLoadDati.Click
         gbLoaddati.Enabled = True
         gbLoaddati.BringToFront()
         If formcallante.codf.text.trim <> "" Then txtcodf.Text = formcallante.codf.text.trim
         gbLoaddati.Visible = True
         base.Enabled = False
     End Sub
-    Private Sub Button13_Click(sender As Object, e As EventArgs)
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         If (txtcodf.Text.Trim.Length > 0) And (txtcodf.Text.Trim.Length < 16) Then
             MsgBox("Il 'Codice Fiscale' deve essere di 16 caratteri. E' possibile lasciare il campo vuoto per visualizzare tutti i files on line.")
 
@@ -146,7 +146,7 @@ Partial Public Class scansione
         Application.DoEvents()
         Dim objXMLHTTP2 As Object
         objXMLHTTP2 = CreateObject("WinHttp.WinHttpRequest.5.1")
-        objXMLHTTP2.open("POST", "http://www.datanova.example/LoadDati/loadfile/loadfile.asmx", False)
+        objXMLHTTP2.open("POST", My.Settings.urlloaddati & "loadfile/loadfile.asmx", False)
 
         Dim strParm As String
         strParm = "<?xml version=""1.0"" encoding=""utf-8"" ?>"
@@ -163,7 +163,7 @@ Partial Public Class scansione
         strParm = strParm & vbLf & "</soap12:Body>"
         strParm = strParm & vbLf & "</soap12:Envelope>"
 
-        objXMLHTTP2.setRequestHeader("Host", "www.datanova.example")
+        objXMLHTTP2.setRequestHeader("Host", New Uri(My.Settings.urlloaddati).Authority)
         objXMLHTTP2.setRequestHeader("Content-Type", "text/xml; charset=UTF-8")
         objXMLHTTP2.setRequestHeader("Content-Length", Len(strParm))
         objXMLHTTP2.setRequestHeader("Pragma", "no-cache")
@@ -212,7 +212,7 @@ merror2:
         MsgBox("Errore durante l'invio della richiesta :" & vbNewLine & Err.Description)
         Exit Sub
     End Sub
-    Private Sub eleIscritti_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub eleIscritti_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles eleIscritti.CellFormatting
         If eleIscritti.Columns(e.ColumnIndex).Name.Equals("eleTipo") Then
             Dim tmp = TryCast(e.Value, String)
             If tmp IsNot Nothing Then
@@ -226,7 +226,7 @@ merror2:
         End If
     End Sub
 
-    Private Sub eleIscritti_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub eleIscritti_SelectionChanged(sender As Object, e As EventArgs) Handles eleIscritti.SelectionChanged
         lnkfoto.Image = Nothing
         b64str.Text = ""
         If eleIscritti.Rows.Count = 0 Or IsNothing(eleIscritti.Item("linkimage", eleIscritti.CurrentRow.Index).Value) = True Then Exit Sub
@@ -236,7 +236,7 @@ merror2:
         Application.DoEvents()
         Dim objXMLHTTP2 As Object
         objXMLHTTP2 = CreateObject("WinHttp.WinHttpRequest.5.1")
-        objXMLHTTP2.open("POST", "http://www.datanova.example/LoadDati/loadfile/loadfile.asmx", False)
+        objXMLHTTP2.open("POST", My.Settings.urlloaddati & "loadfile/loadfile.asmx", False)
 
         Dim strParm As String
         strParm = "<?xml version=""1.0"" encoding=""utf-8"" ?>"
@@ -253,7 +253,7 @@ merror2:
         strParm = strParm & vbLf & "</soap12:Body>"
         strParm = strParm & vbLf & "</soap12:Envelope>"
 
-        objXMLHTTP2.setRequestHeader("Host", "www.datanova.example")
+        objXMLHTTP2.setRequestHeader("Host", New Uri(My.Settings.urlloaddati).Authority)
         objXMLHTTP2.setRequestHeader("Content-Type", "text/xml; charset=UTF-8")
         objXMLHTTP2.setRequestHeader("Content-Length", Len(strParm))
         objXMLHTTP2.setRequestHeader("Pragma", "no-cache")
@@ -308,16 +308,16 @@ merror:
 
     End Sub
 
-    Private Sub Button11_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button11_Click_1(sender As Object, e As EventArgs) Handles Button11.Click
         gbLoaddati.Visible = False
         base.Enabled = True
     End Sub
 
-    Private Sub btnAnnLoad_Click(sender As Object, e As EventArgs)
+    Private Sub btnAnnLoad_Click(sender As Object, e As EventArgs) Handles btnAnnLoad.Click
         fraiscr.Visible = False
         gbLoaddati.Enabled = True
     End Sub
-    Private Sub Button10_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button10_Click_1(sender As Object, e As EventArgs) Handles btnUsaFile.Click
 
         If eleIscritti.RowCount = 0 Or b64str.Text.Trim = "" Then Exit Sub
         If originale.Image Is Nothing Then

@@ -102,7 +102,7 @@ Partial Public Class scansione
 
     End Sub
 
-    Private Sub eleIscritti_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub eleIscritti_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles eleIscritti.ColumnHeaderMouseClick
         Dim pippo As Integer = e.ColumnIndex
     End Sub
 
@@ -114,7 +114,7 @@ Partial Public Class scansione
     End Sub
 
 
-    Private Sub eleIscritti_SortCompare(sender As Object, e As DataGridViewSortCompareEventArgs)
+    Private Sub eleIscritti_SortCompare(sender As Object, e As DataGridViewSortCompareEventArgs) Handles eleIscritti.SortCompare
 
         'se è la colonna data
         If e.Column.Name = "eleData" Then
@@ -158,7 +158,7 @@ Partial Public Class scansione
         Dim rgbAlpha As Byte
     End Structure
 
-    Private Async Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Async Sub Button11_Click(sender As Object, e As EventArgs) Handles btnVerifFoto.Click
 
         If foto2.Image Is Nothing Then
             MsgBox("Non risulta nessuna Foto da poter verificare.")
@@ -208,7 +208,7 @@ Partial Public Class scansione
             Me.Enabled = False
             Dim document As New HtmlDocument
             rj = ""
-            Dim uriverificafoto = "https://www.ilportaledellautomobilista.it/verificafoto/api/v1/verificaFotoIcao"
+            Dim uriverificafoto = My.Settings.urlministero & "verificafoto/api/v1/verificaFotoIcao"
             messag = ""
             cosa = ""
             If arresta Then Exit Function

@@ -72,10 +72,18 @@ Partial Public Class scansione
     Dim proporw As Integer, proporh As Integer
     'Variabili per la selezione
     'Dichiaro lo Array che conterrà i mie rettangoli
-    Dim DragRect As myRect()
+    Dim DragRect(2) As myRect
     'Array che conterrà le coordinate x,y,w,h di quale parte va ridimensionato
     'di ogni rettangolo
-    Dim Adornments() As RectangleF
+    Dim Adornments(7) As RectangleF
+    ' Eraser state (PanGomma / PanFirma): pen down, last point, colour and the bitmaps being erased.
+    Dim drawOn As Boolean
+    Dim prevX As Single, prevY As Single
+    Dim drawColor As Color
+    Dim bmpCorrente As Bitmap, bmpCorrente2 As Bitmap, bmpCorrentef As Bitmap, bmpCorrentef2 As Bitmap
+    ' Outcome text and kind of the ICAO photo check (verificafoto2).
+    Dim messag As String = ""
+    Dim cosa As String = ""
     'Flag che specifica se il cursore del mouse si trova dentro uno dei rettangoli
     Dim MouseInRect As Boolean
     'Flag che specifica se stiamo draggando dentro uno dei rettangoli
@@ -124,7 +132,7 @@ Partial Public Class scansione
         MyBase.WndProc(m)
     End Sub
 
-    Private Sub ScansImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ScansImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScansImage.Click
         ' On any error the waiting panel is hidden and the message shows the error description.
         On Error GoTo Errori
         ScansImage.Enabled = False
@@ -209,7 +217,7 @@ Errori:
         MsgBox("Errore durante l'avvio della scansione : " & vbLf & Err.Description.ToString)
     End Sub
 
-    Private Sub scansione_Load(sender As Object, e As EventArgs)
+    Private Sub scansione_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Every failing statement in this handler is skipped without notice, so later setup still
         ' runs.
         On Error Resume Next
@@ -338,7 +346,7 @@ Errori:
     End Sub
 
 
-    Private Sub immagine_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub immagine_MouseDown(sender As Object, e As MouseEventArgs) Handles immagine.MouseDown
         On Error Resume Next
         'Check se il mouse è entrato in un rettangolo, in altro caso non facciamo niente'
         MousePremuto = True

@@ -1,0 +1,801 @@
+' InitializeComponentPart2/3 of cassa (issue 8): properties and parents of the controls that the other
+' designer parts create and never set up, written from the handlers that use them.
+Partial Class cassa
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart2()
+        '
+        'btnPanDc
+        '
+        Me.btnPanDc.Name = "btnPanDc"
+        Me.btnPanDc.Location = New System.Drawing.Point(8, 26)
+        Me.btnPanDc.Size = New System.Drawing.Size(110, 32)
+        Me.btnPanDc.Text = "OPZIONI AdE"
+        '
+        'dgDett
+        '
+        Me.panDett.Controls.Add(Me.dgDett)
+        '
+        'labTotale
+        '
+        Me.panDett.Controls.Add(Me.labTotale)
+        '
+        'btnModDett
+        '
+        Me.btnModDett.Name = "btnModDett"
+        Me.btnModDett.Location = New System.Drawing.Point(124, 26)
+        Me.btnModDett.Size = New System.Drawing.Size(110, 32)
+        Me.btnModDett.Text = "MODIFICA"
+        '
+        'btnDelDett
+        '
+        Me.btnDelDett.Name = "btnDelDett"
+        Me.btnDelDett.Location = New System.Drawing.Point(240, 26)
+        Me.btnDelDett.Size = New System.Drawing.Size(110, 32)
+        Me.btnDelDett.Text = "ELIMINA"
+        '
+        'btnPrint
+        '
+        Me.btnPrint.Name = "btnPrint"
+        Me.btnPrint.Location = New System.Drawing.Point(8, 26)
+        Me.btnPrint.Size = New System.Drawing.Size(110, 32)
+        Me.btnPrint.Text = "STAMPA"
+        Me.panDett.Controls.Add(Me.btnPrint)
+        '
+        'Button1
+        '
+        Me.Button1.Name = "Button1"
+        Me.Button1.Location = New System.Drawing.Point(124, 26)
+        Me.Button1.Size = New System.Drawing.Size(110, 32)
+        Me.Button1.Text = ""
+        Me.panDett.Controls.Add(Me.Button1)
+        '
+        'Label22
+        '
+        Me.Label22.Name = "Label22"
+        Me.Label22.Location = New System.Drawing.Point(240, 26)
+        Me.Label22.Size = New System.Drawing.Size(130, 20)
+        Me.Label22.Text = "TOTALE"
+        Me.panDett.Controls.Add(Me.Label22)
+        '
+        'btnEmail
+        '
+        Me.btnEmail.Name = "btnEmail"
+        Me.btnEmail.Location = New System.Drawing.Point(376, 26)
+        Me.btnEmail.Size = New System.Drawing.Size(110, 32)
+        Me.btnEmail.Text = "INVIA EMAIL"
+        Me.panDett.Controls.Add(Me.btnEmail)
+        '
+        'btnWA
+        '
+        Me.btnWA.Name = "btnWA"
+        Me.btnWA.Location = New System.Drawing.Point(8, 64)
+        Me.btnWA.Size = New System.Drawing.Size(110, 32)
+        Me.btnWA.Text = "WHATSAPP"
+        Me.panDett.Controls.Add(Me.btnWA)
+        '
+        'txttel
+        '
+        Me.panDett.Controls.Add(Me.txttel)
+        '
+        'Label21
+        '
+        Me.Label21.Name = "Label21"
+        Me.Label21.Location = New System.Drawing.Point(124, 64)
+        Me.Label21.Size = New System.Drawing.Size(130, 20)
+        Me.Label21.Text = "EMAIL"
+        Me.panDett.Controls.Add(Me.Label21)
+        '
+        'Label20
+        '
+        Me.Label20.Name = "Label20"
+        Me.Label20.Location = New System.Drawing.Point(260, 64)
+        Me.Label20.Size = New System.Drawing.Size(130, 20)
+        Me.Label20.Text = "TELEFONO"
+        Me.panDett.Controls.Add(Me.Label20)
+        '
+        'txtemail
+        '
+        Me.panDett.Controls.Add(Me.txtemail)
+        '
+        'cmbIvacod
+        '
+        Me.cmbIvacod.Name = "cmbIvacod"
+        Me.cmbIvacod.Location = New System.Drawing.Point(356, 26)
+        Me.cmbIvacod.Size = New System.Drawing.Size(150, 22)
+        Me.cmbIvacod.Visible = False
+        '
+        'msgattesa
+        '
+        Me.panDett.Controls.Add(Me.msgattesa)
+        '
+        'rtBody
+        '
+        Me.rtBody.Name = "rtBody"
+        Me.rtBody.Location = New System.Drawing.Point(8, 64)
+        Me.rtBody.Size = New System.Drawing.Size(300, 80)
+        Me.rtBody.Visible = False
+        '
+        'rtTesta
+        '
+        Me.rtTesta.Name = "rtTesta"
+        Me.rtTesta.Location = New System.Drawing.Point(314, 64)
+        Me.rtTesta.Size = New System.Drawing.Size(300, 80)
+        Me.rtTesta.Visible = False
+        '
+        'rtFinale
+        '
+        Me.rtFinale.Name = "rtFinale"
+        Me.rtFinale.Location = New System.Drawing.Point(8, 150)
+        Me.rtFinale.Size = New System.Drawing.Size(300, 80)
+        Me.rtFinale.Visible = False
+        '
+        'rtEsenzione
+        '
+        Me.rtEsenzione.Name = "rtEsenzione"
+        Me.rtEsenzione.Location = New System.Drawing.Point(314, 150)
+        Me.rtEsenzione.Size = New System.Drawing.Size(300, 80)
+        Me.rtEsenzione.Visible = False
+        '
+        'panRicerca
+        '
+        Me.panRicerca.Name = "panRicerca"
+        Me.panRicerca.Location = New System.Drawing.Point(8, 26)
+        Me.panRicerca.Size = New System.Drawing.Size(660, 300)
+        Me.panRicerca.Visible = False
+        Me.gbRicerca.Controls.Add(Me.panRicerca)
+        '
+        'Button2
+        '
+        Me.Button2.Name = "Button2"
+        Me.Button2.Location = New System.Drawing.Point(674, 26)
+        Me.Button2.Size = New System.Drawing.Size(110, 32)
+        Me.Button2.Text = "CHIUDI"
+        Me.gbRicerca.Controls.Add(Me.Button2)
+        '
+        'dgRic
+        '
+        Me.panRicerca.Controls.Add(Me.dgRic)
+        '
+        'calendario
+        '
+        Me.panParamRic.Controls.Add(Me.calendario)
+        '
+        'btnAnnullo
+        '
+        Me.btnAnnullo.Name = "btnAnnullo"
+        Me.btnAnnullo.Location = New System.Drawing.Point(8, 236)
+        Me.btnAnnullo.Size = New System.Drawing.Size(110, 32)
+        Me.btnAnnullo.Text = "ANNULLA DOC."
+        '
+        'Label16
+        '
+        Me.panParamRic.Controls.Add(Me.Label16)
+        '
+        'txtnscontrino
+        '
+        Me.panParamRic.Controls.Add(Me.txtnscontrino)
+        '
+        'Panel1
+        '
+        Me.gbElenchi.Controls.Add(Me.Panel1)
+        '
+        'eledettagli
+        '
+        Me.gbElenchi.Controls.Add(Me.eledettagli)
+        '
+        'btnBackelen
+        '
+        Me.gbElenchi.Controls.Add(Me.btnBackelen)
+        '
+        'Label23
+        '
+        Me.Label23.Name = "Label23"
+        Me.Label23.Location = New System.Drawing.Point(8, 26)
+        Me.Label23.Size = New System.Drawing.Size(130, 20)
+        Me.Label23.Text = "DESCRIZIONE"
+        Me.gbAddDett.Controls.Add(Me.Label23)
+        '
+        'elDescr
+        '
+        Me.gbAddDett.Controls.Add(Me.elDescr)
+        '
+        'Label24
+        '
+        Me.Label24.Name = "Label24"
+        Me.Label24.Location = New System.Drawing.Point(144, 26)
+        Me.Label24.Size = New System.Drawing.Size(130, 20)
+        Me.Label24.Text = "IMPORTO"
+        Me.gbAddDett.Controls.Add(Me.Label24)
+        '
+        'elImp
+        '
+        Me.gbAddDett.Controls.Add(Me.elImp)
+        '
+        'elQta
+        '
+        Me.gbAddDett.Controls.Add(Me.elQta)
+        '
+        'Label26
+        '
+        Me.gbAddDett.Controls.Add(Me.Label26)
+        '
+        'elIva
+        '
+        Me.gbAddDett.Controls.Add(Me.elIva)
+        '
+        'Label25
+        '
+        Me.Label25.Name = "Label25"
+        Me.Label25.Location = New System.Drawing.Point(280, 26)
+        Me.Label25.Size = New System.Drawing.Size(130, 20)
+        Me.Label25.Text = "IVA"
+        Me.gbAddDett.Controls.Add(Me.Label25)
+        '
+        'btmdel
+        '
+        Me.btmdel.Name = "btmdel"
+        Me.btmdel.Location = New System.Drawing.Point(8, 26)
+        Me.btmdel.Size = New System.Drawing.Size(110, 32)
+        Me.btmdel.Text = "ELIMINA"
+        Me.Panel2.Controls.Add(Me.btmdel)
+        '
+        'btnMod
+        '
+        Me.btnMod.Name = "btnMod"
+        Me.btnMod.Location = New System.Drawing.Point(124, 26)
+        Me.btnMod.Size = New System.Drawing.Size(110, 32)
+        Me.btnMod.Text = "MODIFICA"
+        Me.Panel2.Controls.Add(Me.btnMod)
+        '
+        'btmadd
+        '
+        Me.btmadd.Name = "btmadd"
+        Me.btmadd.Location = New System.Drawing.Point(240, 26)
+        Me.btmadd.Size = New System.Drawing.Size(110, 32)
+        Me.btmadd.Text = "AGGIUNGI"
+        Me.Panel2.Controls.Add(Me.btmadd)
+        '
+        'btnElconf
+        '
+        Me.btnElconf.Name = "btnElconf"
+        Me.btnElconf.Location = New System.Drawing.Point(416, 26)
+        Me.btnElconf.Size = New System.Drawing.Size(110, 32)
+        Me.btnElconf.Text = "CONFERMA"
+        Me.gbAddDett.Controls.Add(Me.btnElconf)
+        '
+        'Panel3
+        '
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Location = New System.Drawing.Point(8, 26)
+        Me.Panel3.Size = New System.Drawing.Size(660, 300)
+        Me.gbElenchi.Controls.Add(Me.Panel3)
+        '
+        'btnModModello
+        '
+        Me.btnModModello.Name = "btnModModello"
+        Me.btnModModello.Location = New System.Drawing.Point(8, 26)
+        Me.btnModModello.Size = New System.Drawing.Size(110, 32)
+        Me.btnModModello.Text = "RINOMINA"
+        Me.Panel3.Controls.Add(Me.btnModModello)
+        '
+        'btnAddModello
+        '
+        Me.btnAddModello.Name = "btnAddModello"
+        Me.btnAddModello.Location = New System.Drawing.Point(124, 26)
+        Me.btnAddModello.Size = New System.Drawing.Size(110, 32)
+        Me.btnAddModello.Text = "NUOVO"
+        Me.Panel3.Controls.Add(Me.btnAddModello)
+        '
+        'btnDelModello
+        '
+        Me.btnDelModello.Name = "btnDelModello"
+        Me.btnDelModello.Location = New System.Drawing.Point(240, 26)
+        Me.btnDelModello.Size = New System.Drawing.Size(110, 32)
+        Me.btnDelModello.Text = "ELIMINA"
+        Me.Panel3.Controls.Add(Me.btnDelModello)
+        '
+        'eleModelli
+        '
+        Me.gbElenchi.Controls.Add(Me.eleModelli)
+        '
+        'Label19
+        '
+        Me.Label19.Name = "Label19"
+        Me.Label19.Location = New System.Drawing.Point(8, 26)
+        Me.Label19.Size = New System.Drawing.Size(130, 20)
+        Me.Label19.Text = "NOME ELENCO"
+        Me.frmNomeModello.Controls.Add(Me.Label19)
+        '
+        'textNomeModello
+        '
+        Me.frmNomeModello.Controls.Add(Me.textNomeModello)
+        '
+        'btnBackNome
+        '
+        Me.btnBackNome.Name = "btnBackNome"
+        Me.btnBackNome.Location = New System.Drawing.Point(144, 26)
+        Me.btnBackNome.Size = New System.Drawing.Size(110, 32)
+        Me.btnBackNome.Text = "ANNULLA"
+        Me.frmNomeModello.Controls.Add(Me.btnBackNome)
+        '
+        'BtmConfNome
+        '
+        Me.BtmConfNome.Name = "BtmConfNome"
+        Me.BtmConfNome.Location = New System.Drawing.Point(260, 26)
+        Me.BtmConfNome.Size = New System.Drawing.Size(110, 32)
+        Me.BtmConfNome.Text = "CONFERMA"
+        Me.frmNomeModello.Controls.Add(Me.BtmConfNome)
+        '
+        'dgAllelenchi
+        '
+        Me.dgAllelenchi.Name = "dgAllelenchi"
+        Me.dgAllelenchi.Location = New System.Drawing.Point(8, 274)
+        Me.dgAllelenchi.Size = New System.Drawing.Size(640, 220)
+        Me.dgAllelenchi.Visible = False
+        Me.dgAllelenchi.AllowUserToAddRows = False
+        Me.dgAllelenchi.RowHeadersVisible = False
+        Me.dgAllelenchi.ReadOnly = True
+        '
+        'Panel2
+        '
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Location = New System.Drawing.Point(8, 332)
+        Me.Panel2.Size = New System.Drawing.Size(660, 300)
+        Me.gbElenchi.Controls.Add(Me.Panel2)
+        '
+        'btnElAnn
+        '
+        Me.btnElAnn.Name = "btnElAnn"
+        Me.btnElAnn.Location = New System.Drawing.Point(532, 26)
+        Me.btnElAnn.Size = New System.Drawing.Size(110, 32)
+        Me.btnElAnn.Text = "ANNULLA"
+        Me.btnElAnn.Visible = False
+        Me.gbAddDett.Controls.Add(Me.btnElAnn)
+        '
+        'elIvacod
+        '
+        Me.elIvacod.Name = "elIvacod"
+        Me.elIvacod.Location = New System.Drawing.Point(8, 64)
+        Me.elIvacod.Size = New System.Drawing.Size(150, 22)
+        Me.elIvacod.Visible = False
+        Me.gbAddDett.Controls.Add(Me.elIvacod)
+        '
+        'Panel4
+        '
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Location = New System.Drawing.Point(8, 26)
+        Me.Panel4.Size = New System.Drawing.Size(660, 300)
+        Me.gbdettfree.Controls.Add(Me.Panel4)
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart3()
+        '
+        'Button5
+        '
+        Me.Button5.Name = "Button5"
+        Me.Button5.Location = New System.Drawing.Point(8, 26)
+        Me.Button5.Size = New System.Drawing.Size(110, 32)
+        Me.Button5.Text = "MODIFICA"
+        Me.Panel4.Controls.Add(Me.Button5)
+        '
+        'eledettfree
+        '
+        Me.gbdettfree.Controls.Add(Me.eledettfree)
+        '
+        'Button6
+        '
+        Me.Button6.Name = "Button6"
+        Me.Button6.Location = New System.Drawing.Point(124, 26)
+        Me.Button6.Size = New System.Drawing.Size(110, 32)
+        Me.Button6.Text = "AGGIUNGI"
+        Me.Panel4.Controls.Add(Me.Button6)
+        '
+        'btndeletedettfree
+        '
+        Me.btndeletedettfree.Name = "btndeletedettfree"
+        Me.btndeletedettfree.Location = New System.Drawing.Point(240, 26)
+        Me.btndeletedettfree.Size = New System.Drawing.Size(110, 32)
+        Me.btndeletedettfree.Text = "ELIMINA"
+        Me.Panel4.Controls.Add(Me.btndeletedettfree)
+        '
+        'Panel5
+        '
+        Me.gbdettfree.Controls.Add(Me.Panel5)
+        '
+        'Button12
+        '
+        Me.Button12.Name = "Button12"
+        Me.Button12.Location = New System.Drawing.Point(674, 26)
+        Me.Button12.Size = New System.Drawing.Size(110, 32)
+        Me.Button12.Text = "CHIUDI"
+        Me.gbdettfree.Controls.Add(Me.Button12)
+        '
+        'Button9
+        '
+        Me.Button9.Name = "Button9"
+        Me.Button9.Location = New System.Drawing.Point(8, 500)
+        Me.Button9.Size = New System.Drawing.Size(110, 32)
+        Me.Button9.Text = "ARCHIVIO"
+        '
+        'RichTextBox1
+        '
+        Me.RichTextBox1.Name = "RichTextBox1"
+        Me.RichTextBox1.Location = New System.Drawing.Point(124, 500)
+        Me.RichTextBox1.Size = New System.Drawing.Size(300, 80)
+        Me.RichTextBox1.Visible = False
+        '
+        'panButton
+        '
+        Me.panButton.Name = "panButton"
+        Me.panButton.Location = New System.Drawing.Point(8, 26)
+        Me.panButton.Size = New System.Drawing.Size(660, 300)
+        Me.gbOpzioni.Controls.Add(Me.panButton)
+        '
+        'btnRicercadc
+        '
+        Me.panButton.Controls.Add(Me.btnRicercadc)
+        '
+        'btnCambPassDC
+        '
+        Me.panButton.Controls.Add(Me.btnCambPassDC)
+        '
+        'btnBackOpz
+        '
+        Me.btnBackOpz.Name = "btnBackOpz"
+        Me.btnBackOpz.Location = New System.Drawing.Point(8, 26)
+        Me.btnBackOpz.Size = New System.Drawing.Size(110, 32)
+        Me.btnBackOpz.Text = "INDIETRO"
+        Me.panButton.Controls.Add(Me.btnBackOpz)
+        '
+        'btnresocon
+        '
+        Me.panButton.Controls.Add(Me.btnresocon)
+        '
+        'panpass
+        '
+        Me.gbOpzioni.Controls.Add(Me.panpass)
+        '
+        'btnSendPass
+        '
+        Me.panpass.Controls.Add(Me.btnSendPass)
+        '
+        'btnDatiFisc
+        '
+        Me.panButton.Controls.Add(Me.btnDatiFisc)
+        '
+        'panParamRic
+        '
+        Me.gbOpzioni.Controls.Add(Me.panParamRic)
+        '
+        'Label37
+        '
+        Me.Label37.Name = "Label37"
+        Me.Label37.Location = New System.Drawing.Point(8, 26)
+        Me.Label37.Size = New System.Drawing.Size(130, 20)
+        Me.Label37.Text = "AUTOSCUOLA"
+        Me.panParamRic.Controls.Add(Me.Label37)
+        '
+        'BtnSendRic
+        '
+        Me.gbOpzioni.Controls.Add(Me.BtnSendRic)
+        '
+        'Label31
+        '
+        Me.Label31.Name = "Label31"
+        Me.Label31.Location = New System.Drawing.Point(144, 26)
+        Me.Label31.Size = New System.Drawing.Size(130, 20)
+        Me.Label31.Text = "DAL"
+        Me.panParamRic.Controls.Add(Me.Label31)
+        '
+        'Label32
+        '
+        Me.Label32.Name = "Label32"
+        Me.Label32.Location = New System.Drawing.Point(280, 26)
+        Me.Label32.Size = New System.Drawing.Size(130, 20)
+        Me.Label32.Text = "AL"
+        Me.panParamRic.Controls.Add(Me.Label32)
+        '
+        'Label34
+        '
+        Me.Label34.Name = "Label34"
+        Me.Label34.Location = New System.Drawing.Point(416, 26)
+        Me.Label34.Size = New System.Drawing.Size(130, 20)
+        Me.Label34.Text = "DATA SINGOLA"
+        Me.panParamRic.Controls.Add(Me.Label34)
+        '
+        'Label35
+        '
+        Me.Label35.Name = "Label35"
+        Me.Label35.Location = New System.Drawing.Point(552, 26)
+        Me.Label35.Size = New System.Drawing.Size(130, 20)
+        Me.Label35.Text = "N. DOCUMENTO"
+        Me.panParamRic.Controls.Add(Me.Label35)
+        '
+        'autosR
+        '
+        Me.autosR.Name = "autosR"
+        Me.autosR.Location = New System.Drawing.Point(688, 26)
+        Me.autosR.Size = New System.Drawing.Size(150, 22)
+        Me.panParamRic.Controls.Add(Me.autosR)
+        '
+        'Label36
+        '
+        Me.panParamRic.Controls.Add(Me.Label36)
+        '
+        'ricDal
+        '
+        Me.ricDal.Name = "ricDal"
+        Me.ricDal.Location = New System.Drawing.Point(8, 54)
+        Me.ricDal.Size = New System.Drawing.Size(130, 24)
+        Me.panParamRic.Controls.Add(Me.ricDal)
+        '
+        'ricAl
+        '
+        Me.ricAl.Name = "ricAl"
+        Me.ricAl.Location = New System.Drawing.Point(144, 54)
+        Me.ricAl.Size = New System.Drawing.Size(130, 24)
+        Me.panParamRic.Controls.Add(Me.ricAl)
+        '
+        'RichTextBox2
+        '
+        Me.RichTextBox2.Name = "RichTextBox2"
+        Me.RichTextBox2.Location = New System.Drawing.Point(8, 586)
+        Me.RichTextBox2.Size = New System.Drawing.Size(300, 80)
+        Me.RichTextBox2.Visible = False
+        '
+        'Label11
+        '
+        Me.Label11.Name = "Label11"
+        Me.Label11.Location = New System.Drawing.Point(280, 54)
+        Me.Label11.Size = New System.Drawing.Size(130, 20)
+        Me.Label11.Text = ""
+        Me.panParamRic.Controls.Add(Me.Label11)
+        '
+        'ricSing
+        '
+        Me.panParamRic.Controls.Add(Me.ricSing)
+        '
+        'panResocon
+        '
+        Me.gbOpzioni.Controls.Add(Me.panResocon)
+        '
+        'ricsing2
+        '
+        Me.panResocon.Controls.Add(Me.ricsing2)
+        '
+        'Label12
+        '
+        Me.Label12.Name = "Label12"
+        Me.Label12.Location = New System.Drawing.Point(8, 26)
+        Me.Label12.Size = New System.Drawing.Size(130, 20)
+        Me.Label12.Text = "DATA"
+        Me.panResocon.Controls.Add(Me.Label12)
+        '
+        'calendario2
+        '
+        Me.panResocon.Controls.Add(Me.calendario2)
+        '
+        'Label13
+        '
+        Me.Label13.Name = "Label13"
+        Me.Label13.Location = New System.Drawing.Point(144, 26)
+        Me.Label13.Size = New System.Drawing.Size(130, 20)
+        Me.Label13.Text = ""
+        Me.panResocon.Controls.Add(Me.Label13)
+        '
+        'Label40
+        '
+        Me.Label40.Name = "Label40"
+        Me.Label40.Location = New System.Drawing.Point(280, 26)
+        Me.Label40.Size = New System.Drawing.Size(130, 20)
+        Me.Label40.Text = "AUTOSCUOLA"
+        Me.panResocon.Controls.Add(Me.Label40)
+        '
+        'autresocon
+        '
+        Me.panResocon.Controls.Add(Me.autresocon)
+        '
+        'labRicerca
+        '
+        Me.gbOpzioni.Controls.Add(Me.labRicerca)
+        '
+        'dalArc
+        '
+        Me.dalArc.Name = "dalArc"
+        Me.dalArc.Location = New System.Drawing.Point(8, 26)
+        Me.dalArc.Size = New System.Drawing.Size(130, 24)
+        Me.panArch.Controls.Add(Me.dalArc)
+        '
+        'alArc
+        '
+        Me.alArc.Name = "alArc"
+        Me.alArc.Location = New System.Drawing.Point(144, 26)
+        Me.alArc.Size = New System.Drawing.Size(130, 24)
+        Me.panArch.Controls.Add(Me.alArc)
+        '
+        'Label33
+        '
+        Me.Label33.Name = "Label33"
+        Me.Label33.Location = New System.Drawing.Point(280, 26)
+        Me.Label33.Size = New System.Drawing.Size(130, 20)
+        Me.Label33.Text = "DAL"
+        Me.panArch.Controls.Add(Me.Label33)
+        '
+        'Label45
+        '
+        Me.Label45.Name = "Label45"
+        Me.Label45.Location = New System.Drawing.Point(416, 26)
+        Me.Label45.Size = New System.Drawing.Size(130, 20)
+        Me.Label45.Text = "AL"
+        Me.panArch.Controls.Add(Me.Label45)
+        '
+        'Label47
+        '
+        Me.Label47.Name = "Label47"
+        Me.Label47.Location = New System.Drawing.Point(552, 26)
+        Me.Label47.Size = New System.Drawing.Size(130, 20)
+        Me.Label47.Text = "AUTOSCUOLA"
+        Me.panArch.Controls.Add(Me.Label47)
+        '
+        'cbAutArc
+        '
+        Me.cbAutArc.Name = "cbAutArc"
+        Me.cbAutArc.Location = New System.Drawing.Point(688, 26)
+        Me.cbAutArc.Size = New System.Drawing.Size(150, 22)
+        Me.panArch.Controls.Add(Me.cbAutArc)
+        '
+        'txtndocArc
+        '
+        Me.txtndocArc.Name = "txtndocArc"
+        Me.txtndocArc.Location = New System.Drawing.Point(8, 56)
+        Me.txtndocArc.Size = New System.Drawing.Size(150, 22)
+        Me.panArch.Controls.Add(Me.txtndocArc)
+        '
+        'Label46
+        '
+        Me.Label46.Name = "Label46"
+        Me.Label46.Location = New System.Drawing.Point(164, 56)
+        Me.Label46.Size = New System.Drawing.Size(130, 20)
+        Me.Label46.Text = "N. DOCUMENTO"
+        Me.panArch.Controls.Add(Me.Label46)
+        '
+        'Button4
+        '
+        Me.Button4.Name = "Button4"
+        Me.Button4.Location = New System.Drawing.Point(300, 56)
+        Me.Button4.Size = New System.Drawing.Size(110, 32)
+        Me.Button4.Text = "CERCA"
+        Me.panArch.Controls.Add(Me.Button4)
+        '
+        'panArch
+        '
+        Me.gbRicerca.Controls.Add(Me.panArch)
+        '
+        'labRicCass
+        '
+        Me.gbRicerca.Controls.Add(Me.labRicCass)
+        '
+        'Button8
+        '
+        Me.Button8.Name = "Button8"
+        Me.Button8.Location = New System.Drawing.Point(8, 26)
+        Me.Button8.Size = New System.Drawing.Size(110, 32)
+        Me.Button8.Text = "STAMPA ELENCO"
+        Me.panRicerca.Controls.Add(Me.Button8)
+        '
+        'dgDett columns
+        '
+        Me.dgidDett.Name = "dgidDett"
+        Me.dgidDett.HeaderText = "ID"
+        Me.dgDescrDett.Name = "dgDescrDett"
+        Me.dgDescrDett.HeaderText = "DESCRIZIONE"
+        Me.dgqtaDett.Name = "dgqtaDett"
+        Me.dgqtaDett.HeaderText = "QTA"
+        Me.dgImpDett.Name = "dgImpDett"
+        Me.dgImpDett.HeaderText = "IMPORTO"
+        Me.dgIvaDett.Name = "dgIvaDett"
+        Me.dgIvaDett.HeaderText = "IVA"
+        Me.dgTotDett.Name = "dgTotDett"
+        Me.dgTotDett.HeaderText = "TOTALE"
+        Me.dgIvaScoDett.Name = "dgIvaScoDett"
+        Me.dgIvaScoDett.HeaderText = "COD. IVA"
+        Me.dgDett.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgidDett, Me.dgDescrDett, Me.dgqtaDett, Me.dgImpDett, Me.dgIvaDett, Me.dgTotDett, Me.dgIvaScoDett})
+        '
+        'eleModelli columns
+        '
+        Me.elenomemodello.Name = "elenomemodello"
+        Me.elenomemodello.HeaderText = "ELENCO"
+        Me.elenomemodello.DataPropertyName = "nome"
+        Me.elecodmodello.Name = "elecodmodello"
+        Me.elecodmodello.HeaderText = "ID"
+        Me.elecodmodello.DataPropertyName = "idprecomp"
+        Me.eleModelli.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.elenomemodello, Me.elecodmodello})
+        '
+        'eledettagli columns
+        '
+        Me.eledettiddett.Name = "eledettiddett"
+        Me.eledettiddett.HeaderText = "eledettiddett"
+        Me.eledettiddett.DataPropertyName = "iddettprecom"
+        Me.eleidmodello.Name = "eleidmodello"
+        Me.eleidmodello.HeaderText = "eleidmodello"
+        Me.eleidmodello.DataPropertyName = "precomp_idprecomp"
+        Me.eledettqta.Name = "eledettqta"
+        Me.eledettqta.HeaderText = "QTA"
+        Me.eledettqta.DataPropertyName = "qta"
+        Me.eledettdescr.Name = "eledettdescr"
+        Me.eledettdescr.HeaderText = "DESCRIZIONE"
+        Me.eledettdescr.DataPropertyName = "descr"
+        Me.eledettimpo.Name = "eledettimpo"
+        Me.eledettimpo.HeaderText = "IMPORTO"
+        Me.eledettimpo.DataPropertyName = "importo"
+        Me.eledettiva.Name = "eledettiva"
+        Me.eledettiva.HeaderText = "IVA"
+        Me.eledettiva.DataPropertyName = "iva"
+        Me.eledetttot.Name = "eledetttot"
+        Me.eledetttot.HeaderText = "TOTALE"
+        Me.eledetttot.DataPropertyName = "totale"
+        Me.eledettagli.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eledettiddett, Me.eleidmodello, Me.eledettqta, Me.eledettdescr, Me.eledettimpo, Me.eledettiva, Me.eledetttot})
+        '
+        'eledettfree columns
+        '
+        Me.eledettfreeid.Name = "eledettfreeid"
+        Me.eledettfreeid.HeaderText = "eledettfreeid"
+        Me.eledettfreeid.DataPropertyName = "iddettfree"
+        Me.eledettfreedescr.Name = "eledettfreedescr"
+        Me.eledettfreedescr.HeaderText = "DESCRIZIONE"
+        Me.eledettfreedescr.DataPropertyName = "descr"
+        Me.eledettfreeimpo.Name = "eledettfreeimpo"
+        Me.eledettfreeimpo.HeaderText = "IMPORTO"
+        Me.eledettfreeimpo.DataPropertyName = "importo"
+        Me.eledettfreeiva.Name = "eledettfreeiva"
+        Me.eledettfreeiva.HeaderText = "IVA"
+        Me.eledettfreeiva.DataPropertyName = "iva"
+        Me.eledettfree.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eledettfreeid, Me.eledettfreedescr, Me.eledettfreeimpo, Me.eledettfreeiva})
+        '
+        'dgRic columns
+        '
+        Me.ricScAut.Name = "ricScAut"
+        Me.ricScAut.HeaderText = "AUT."
+        Me.ricScAut.DataPropertyName = "codaut"
+        Me.ricScData.Name = "ricScData"
+        Me.ricScData.HeaderText = "DATA"
+        Me.ricScData.DataPropertyName = "dataoraade"
+        Me.ricScIdscontrino.Name = "ricScIdscontrino"
+        Me.ricScIdscontrino.HeaderText = "ID"
+        Me.ricScIdscontrino.DataPropertyName = "idscontrino"
+        Me.ricsconsco.Name = "ricsconsco"
+        Me.ricsconsco.HeaderText = "N. DOC."
+        Me.ricsconsco.DataPropertyName = "prograde"
+        Me.RicScoTipo.Name = "RicScoTipo"
+        Me.RicScoTipo.HeaderText = "TIPO"
+        Me.RicScoTipo.DataPropertyName = "tiposco"
+        Me.RicScoTotale.Name = "RicScoTotale"
+        Me.RicScoTotale.HeaderText = "TOTALE"
+        Me.RicScoTotale.DataPropertyName = "totscon"
+        Me.ricscostato.Name = "ricscostato"
+        Me.ricscostato.HeaderText = "STATO"
+        Me.ricscostato.DataPropertyName = "status"
+        Me.ricscotp.Name = "ricscotp"
+        Me.ricscotp.HeaderText = "PAG."
+        Me.ricscotp.DataPropertyName = "tippag"
+        Me.ricscoop.Name = "ricscoop"
+        Me.ricscoop.HeaderText = "OPERATORE"
+        Me.ricscoop.DataPropertyName = "nome"
+        Me.ricscoRifermento.Name = "ricscoRifermento"
+        Me.ricscoRifermento.HeaderText = "RIF."
+        Me.ricscoRifermento.DataPropertyName = "riferimento"
+        Me.ricScDatarif.Name = "ricScDatarif"
+        Me.ricScDatarif.HeaderText = "DATA RIF."
+        Me.ricScDatarif.DataPropertyName = "datariferim"
+        Me.dgRic.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ricScAut, Me.ricScData, Me.ricScIdscontrino, Me.ricsconsco, Me.RicScoTipo, Me.RicScoTotale, Me.ricscostato, Me.ricscotp, Me.ricscoop, Me.ricscoRifermento, Me.ricScDatarif})
+        '
+        'receipt e-mail/print templates (placeholders read by btnEmail_Click and btnPrint_Click)
+        '
+        Me.rtTesta.Text = "<html><body style=""font-family:Courier New;font-size:12px""><center><b>xxdenominazionexx</b><br>xxindirizzoxx<br>xxcapcittaprovxx<br>xxtelefonoxx-&nbsp;xxindirizzoemailxx<br>xxpartitaivaxx<br><br><b>DOCUMENTO&nbsp;COMMERCIALE<br>di&nbsp;vendita&nbsp;o&nbsp;prestazione</b><br>annullamentoscontrinoDocumento&nbsp;di&nbsp;riferimento:&nbsp;xxxnumeroedatariferimentoxxxfineannullamento</center><table width=""100%""><tr><td>DESCRIZIONE</td><td>IVA</td><td align=""right"">Prezzo(€)</td></tr>"
+        Me.rtBody.Text = "<tr><td>xxdettagliosingoloxx<br>xxqtaxx-xximportosingoloxx</td><td>xxivaxx</td><td align=""right"">xximportodettaglioxx</td></tr>"
+        Me.rtEsenzione.Text = "<tr><td colspan=""3"">xxesenzionexx</td></tr>"
+        Me.rtFinale.Text = "</table><hr><table width=""100%""><tr><td><b>TOTALE COMPLESSIVO</b></td><td align=""right""><b>xxtotalecomplessivoxx</b></td></tr><tr><td>di cui IVA</td><td align=""right"">xximportoivaxx</td></tr><tr><td>Pagamento xxpagamentoxx</td><td align=""right"">xximportopagamentoxx</td></tr><tr><td>Importo pagato</td><td align=""right"">xximportopagatoxx</td></tr></table><br><center>xxdataoraxx<br>DOCUMENTO N. xxnumerodocumentoxx<br>iniziolotteriaCodice&nbsp;lotteriafinelotteria</center></body></html>"
+    End Sub
+
+End Class

@@ -1,0 +1,23 @@
+''' <summary>Exams menu: theory and driving exam sessions, a candidate's exams and the ministry's exam navigator.</summary>
+Public Class gestesame
+
+    Private Sub btnTeoria_Click(sender As Object, e As EventArgs) Handles btnTeoria.Click
+        preTeoria.ShowDialog()
+    End Sub
+
+    Private Sub btnGuida_Click(sender As Object, e As EventArgs) Handles btnGuida.Click
+        preGuida.ShowDialog()
+    End Sub
+
+    Private Sub btnEsamican_Click(sender As Object, e As EventArgs) Handles btnEsamican.Click
+        ScegliCandidato("Esami del Candidato - Selezione Candidato", "esamicandidato")
+    End Sub
+
+    Private Sub btnNavigatore_Click(sender As Object, e As EventArgs) Handles btnNavigatore.Click
+        NAVIGATOREnew.ShowDialog()
+    End Sub
+
+    Private Sub btmback_Click(sender As Object, e As EventArgs) Handles btmback.Click
+        Me.Close()
+    End Sub
+End Class
