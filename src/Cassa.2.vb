@@ -6,7 +6,7 @@ Imports System.Drawing.Printing
 Partial Public Class cassa
     Inherits System.Windows.Forms.Form
 
-    Private Sub rbElettronico_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub rbElettronico_CheckedChanged(sender As Object, e As EventArgs) Handles rbElettronico.CheckedChanged
 
         If rbElettronico.Checked = True Then
             rbElettronico.BackColor = Color.LimeGreen
@@ -23,7 +23,7 @@ Partial Public Class cassa
     End Sub
 
 
-    Private Sub rbContanti_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub rbContanti_CheckedChanged(sender As Object, e As EventArgs) Handles rbContanti.CheckedChanged
         If rbContanti.Checked = True Then
             cmbPagam.SelectedItem = "CONTANTI"
             rbContanti.BackColor = Color.LimeGreen
@@ -37,27 +37,27 @@ Partial Public Class cassa
     End Sub
 
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         Me.Dispose()
     End Sub
 
 
-    Private Sub txtQta_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtQta_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtQta.KeyPress
         ' Only digits and backspace (character code 8) are accepted from the keyboard.
         If Not IsNumeric(e.KeyChar) And Asc(e.KeyChar) <> 8 Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtQta_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtQta_TextChanged(sender As Object, e As EventArgs) Handles txtQta.TextChanged
 
     End Sub
 
-    Private Sub cmbIva_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbIva_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbIva.SelectedIndexChanged
 
     End Sub
 
-    Private Sub timpo_TextChanged(sender As Object, e As EventArgs)
+    Private Sub timpo_TextChanged(sender As Object, e As EventArgs) Handles timpo.TextChanged
 
     End Sub
 
@@ -225,20 +225,20 @@ Partial Public Class cassa
     End Function
 
 
-    Private Sub txtIdade_GotFocus(sender As Object, e As EventArgs)
+    Private Sub txtIdade_GotFocus(sender As Object, e As EventArgs) Handles txtIdade.GotFocus
         PanAde.BackColor = Color.Moccasin
     End Sub
 
-    Private Sub txtIdade_LostFocus(sender As Object, e As EventArgs)
+    Private Sub txtIdade_LostFocus(sender As Object, e As EventArgs) Handles txtIdade.LostFocus
         PanAde.BackColor = Color.Silver
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         gbStaScon.Visible = False
         Me.base.Enabled = True
     End Sub
 
-    Private Sub btnNew_Click(sender As Object, e As EventArgs)
+    Private Sub btnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
         ' The form is reset without asking when the receipt already has a transmission id or has
         ' no lines. Otherwise only Yes discards it; No and Cancel keep it.
         If txtIdade.Text <> "" OrElse dgDett.Rows.Count <= 0 OrElse MsgBox("Attenzione, il 'Documento Commerciale' in corso di creazione non è stato inviato, si desidera annullare l'operazione e crearne uno nuovo ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
@@ -281,14 +281,14 @@ Partial Public Class cassa
         End If
     End Sub
 
-    Private Sub timpo_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub timpo_MouseClick(sender As Object, e As MouseEventArgs) Handles timpo.MouseClick
         If CDbl(timpo.Text) = 0 Then
             timpo_GotFocus(timpo, New EventArgs)
 
         End If
     End Sub
 
-    Private Sub elimp_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub elimp_MouseClick(sender As Object, e As MouseEventArgs) Handles elImp.MouseClick
         If CDbl(elImp.Text) = 0 Then
             elimp_GotFocus(timpo, New EventArgs)
         End If
@@ -300,7 +300,7 @@ Partial Public Class cassa
     ''' line, rtEsenzione per exemption and rtFinale for the totals. It replaces their xx…xx
     ''' placeholders, then sends the result by SMTP.
     ''' </summary>
-    Private Sub btnEmail_Click(sender As Object, e As EventArgs)
+    Private Sub btnEmail_Click(sender As Object, e As EventArgs) Handles btnEmail.Click
 
         If txtemail.Text.Trim <> "" Then
             If ValidaEmail(txtemail.Text.Trim) = False Then
@@ -580,7 +580,7 @@ Partial Public Class cassa
     End Function
 
 
-    Private Sub btnRicerca_Click(sender As Object, e As EventArgs)
+    Private Sub btnRicerca_Click(sender As Object, e As EventArgs) Handles btnPanDc.Click
 
         gbOpzioni.BringToFront()
         gbOpzioni.Visible = True

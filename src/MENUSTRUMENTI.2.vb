@@ -5,7 +5,7 @@ Partial Public Class MENUSTRUMENTI
     ''' Shows one print layout per item of listStampe, by position: 0 to 10. Moving or inserting
     ''' list items needs the matching branch renumbered here.
     ''' </summary>
-    Private Sub listStampe_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub listStampe_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles listStampe.SelectedIndexChanged
 
         ' The prompt appears only when the grid has visible rows and the selection really changed.
         ' Reselecting the same item keeps the list.
@@ -289,7 +289,7 @@ Partial Public Class MENUSTRUMENTI
     ''' <summary>
     ''' Typing filter for the numeric field. Text pasted in does not go through KeyPress.
     ''' </summary>
-    Private Sub nMod1561_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub nMod1561_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles nMod1561.KeyPress
 
         ' Backspace (code 8) must pass explicitly, or typed digits could not be deleted. Every
         ' other control character is swallowed along with any character IsNumeric rejects.

@@ -445,7 +445,7 @@ Partial Public Class MENUSTRUMENTI
     ''' run. This stops a preview followed by a print from continuing or doubling the previous run's
     ''' numbers.
     ''' </summary>
-    Private Sub documentodastampare_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub documentodastampare_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.BeginPrint
 
         elementi = 0
         numeropagina = 0
@@ -459,14 +459,14 @@ Partial Public Class MENUSTRUMENTI
     ''' Only the position and page counter are reset here. The module totals are reset in
     ''' BeginPrint.
     ''' </summary>
-    Private Sub documentodastampare_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub documentodastampare_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.EndPrint
 
         elementi = 0
         numeropagina = 0
 
     End Sub
 
-    Private Sub BtnAnteprima_Click(sender As Object, e As EventArgs)
+    Private Sub BtnAnteprima_Click(sender As Object, e As EventArgs) Handles BtnAnteprima.Click
 
         ' Index 0 is the "****" placeholder added on load, so a real school code must be chosen
         ' first.
@@ -511,30 +511,30 @@ Partial Public Class MENUSTRUMENTI
 
 #Region "PULSANTI DI NAVIGAZIONE STRUMENTI VARI"
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
         creaarchivio.ShowDialog()
 
     End Sub
 
-    Private Sub btnScadenze_Click(sender As Object, e As EventArgs)
+    Private Sub btnScadenze_Click(sender As Object, e As EventArgs) Handles btnScadenze.Click
 
         creascadenze.ShowDialog()
 
     End Sub
 
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
         vpnform.ShowDialog()
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
         ' Reverses what a successful search does: the results panel is hidden and the print group
         ' enabled again.
@@ -544,7 +544,7 @@ Partial Public Class MENUSTRUMENTI
     End Sub
 
     'GRUPPO CALENDARIO GUIDE
-    Private Sub btnguide_Click(sender As Object, e As EventArgs)
+    Private Sub btnguide_Click(sender As Object, e As EventArgs) Handles btnguide.Click
 
 
         ' This is the text of an empty date field with its mask, meaning no date was typed.
@@ -656,7 +656,7 @@ Partial Public Class MENUSTRUMENTI
 
     End Sub
 
-    Private Sub Button6_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button6_Click_1(sender As Object, e As EventArgs) Handles Button6.Click
 
         'SETTO IL N° DI PAGINE COME PER LA STAMPA DEL MODELLO 2
         numeropagine = Math.Ceiling(gridGuide.RowCount / 30)
@@ -669,7 +669,7 @@ Partial Public Class MENUSTRUMENTI
 
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
         'SETTO IL N° DI PAGINE COME PER LA STAMPA DEL MODELLO 2
         numeropagine = Math.Ceiling(gridGuide.RowCount / 30)
@@ -686,7 +686,7 @@ Partial Public Class MENUSTRUMENTI
 
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
 
         ' Hides the visit panel and re-enables the print group.
         GroupVisite.Visible = False
@@ -698,7 +698,7 @@ Partial Public Class MENUSTRUMENTI
 
 #End Region
 
-    Private Sub MENUSTRUMENTI_Load(sender As Object, e As EventArgs)
+    Private Sub MENUSTRUMENTI_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         cmbIscrizione.SelectedIndex = 0
 

@@ -52,7 +52,7 @@ Partial Public Class MENUSTRUMENTI
         End Try
         elencoProgrammati.Dispose()
     End Sub
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
 
         ' The field shows this text when no digit has been typed. CDate below cannot convert it.
         If visdatini.MyDate.Text = "  /  /    " Then
@@ -165,7 +165,7 @@ Partial Public Class MENUSTRUMENTI
         End If
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         ' 50 rows per page, so 120 rows give 3 pages. It is recalculated on every preview because
         ' the grid may have changed.
         numeropagine = CInt(Math.Ceiling(gridVisite.RowCount / 50))
@@ -176,7 +176,7 @@ Partial Public Class MENUSTRUMENTI
         Me.finestraanteprima.ShowDialog()
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         ' Same page count as the preview, since the grid may have been reloaded in between.
         numeropagine = CInt(Math.Ceiling(gridVisite.RowCount / 50))
         If Me.finestrastampa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -189,14 +189,14 @@ Partial Public Class MENUSTRUMENTI
         End If
     End Sub
 
-    Private Sub BtnEmail_Click(sender As Object, e As EventArgs)
+    Private Sub BtnEmail_Click(sender As Object, e As EventArgs) Handles BtnEmail.Click
 
     End Sub
     Private Sub eleCandidati_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
 
     End Sub
 
-    Private Sub eleCandidati_ColumnHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub eleCandidati_ColumnHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles eleCandidati.ColumnHeaderMouseClick
         If eleCandidati.Rows.Count > 0 Then
             Dim Riga As Integer
             For Riga = 0 To (eleCandidati.RowCount - 1)
@@ -207,7 +207,7 @@ Partial Public Class MENUSTRUMENTI
         End If
     End Sub
 
-    Private Sub eleCandidati_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs)
+    Private Sub eleCandidati_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles eleCandidati.SortCompare
 
         If ((e.Column.Name = "elescadenza") Or (e.Column.Name = "eledatino") Or (e.Column.Name = "elescadm") Or (e.Column.Name = "elescadp")) Then
             ' Date columns are compared as dates, because as text they would sort by their leading
@@ -222,7 +222,7 @@ Partial Public Class MENUSTRUMENTI
 
     End Sub
 
-    Private Sub btnEsamin_Click(sender As Object, e As EventArgs)
+    Private Sub btnEsamin_Click(sender As Object, e As EventArgs) Handles btnEsamin.Click
 
         If dalEsamin.MyDate.Text = "  /  /    " Then
             'senno andiamo in errore!
@@ -371,7 +371,7 @@ Partial Public Class MENUSTRUMENTI
 
     End Sub
 
-    Private Sub Button15_Click(sender As Object, e As EventArgs)
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         ' Closes the examiner panel and gives back the printing controls that the search disabled.
         gbEsaminat.Visible = False
         groupStampe.Enabled = True

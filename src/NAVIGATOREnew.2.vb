@@ -97,7 +97,7 @@ Partial Public Class NAVIGATOREnew
 
         Try
             Using cn As New MySqlConnection(strMySqlConn)
-                commgeca = New MySqlClient.MySqlCommand
+                commgeca = New MySqlCommand
                 cn.Open()
 
                 Try
@@ -107,9 +107,9 @@ Partial Public Class NAVIGATOREnew
 
                     strsql = " richesami Set modpagam =?, idpagamento=? WHERE iscritti_cod_ana = @iscritti_cod_ana"
 
-                    commgeca.Parameters.Add("@iscritti_cod_ana", MySqlClient.MySqlDbType.Int32)
-                    commgeca.Parameters.Add("@modpages", MySqlClient.MySqlDbType.VarString)
-                    commgeca.Parameters.Add("@idpagames", MySqlClient.MySqlDbType.VarString)
+                    commgeca.Parameters.Add("@iscritti_cod_ana", MySqlDbType.Int32)
+                    commgeca.Parameters.Add("@modpages", MySqlDbType.VarString)
+                    commgeca.Parameters.Add("@idpagames", MySqlDbType.VarString)
                     commgeca.CommandText = strsql
                     commgeca.Parameters("@iscritti_cod_ana").Value = CInt(EleCandidati("codicecandidatogeca", nposizi).Value.ToString)
                     If Not IsNothing(EleCandidati("modpagamento", nposizi).Value) Then
@@ -395,7 +395,7 @@ Partial Public Class NAVIGATOREnew
         MyBase.Enabled = True
     End Sub
 
-    Private Sub codautos_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub codautos_SelectedIndexChanged(sender As Object, e As EventArgs) Handles codautos.SelectedIndexChanged
         On Error Resume Next
         ' A hidden btnAutomatico means automatic mode is on. The lists are reloaded only then.
         If btnAutomatico.Visible = False Then

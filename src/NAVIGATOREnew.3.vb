@@ -196,13 +196,13 @@ Partial Public Class NAVIGATOREnew
         End If
     End Sub
 
-    Private Sub TipoEsame_Click(sender As Object, e As EventArgs)
+    Private Sub TipoEsame_Click(sender As Object, e As EventArgs) Handles TipoEsame.Click
 
 
     End Sub
 
 
-    Private Sub EleSedute_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub EleSedute_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles EleSedute.CellFormatting
         If EleSedute.Columns(e.ColumnIndex).Name.Equals("fasciaora") Then
             Dim value = TryCast(e.Value, String)
             If value IsNot Nothing Then
@@ -269,7 +269,7 @@ Partial Public Class NAVIGATOREnew
         End If
     End Sub
 
-    Private Sub EleSedute_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+    Private Sub EleSedute_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles EleSedute.CellPainting
         ' Header cells (row -1) keep default painting. Handled = True stops the grid from drawing
         ' over the custom border and crimson text.
         If (EleSedute.Columns("postiliberi").Index = e.ColumnIndex AndAlso e.RowIndex >= 0) Then
@@ -299,7 +299,7 @@ Partial Public Class NAVIGATOREnew
 
     End Sub
 
-    Private Sub EleSedute_MouseWheel(sender As Object, e As MouseEventArgs)
+    Private Sub EleSedute_MouseWheel(sender As Object, e As MouseEventArgs) Handles EleSedute.MouseWheel
         ' Each wheel notch sends one arrow keystroke to the focused control, moving the selection
         ' instead of scrolling.
         If e.Delta > 0 Then
@@ -309,11 +309,11 @@ Partial Public Class NAVIGATOREnew
         End If
     End Sub
 
-    Private Sub FASCIA_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub FASCIA_SelectedIndexChanged(sender As Object, e As EventArgs) Handles FASCIA.SelectedIndexChanged
         impostafiltri()
     End Sub
 
-    Private Sub filtroIni_Validated(sender As Object, e As EventArgs)
+    Private Sub filtroIni_Validated(sender As Object, e As EventArgs) Handles filtroIni.Validated, filtroFin.Validated
         If sender.name = "filtroIni" Then
             If Not filtroIni.MyDate.Text = "  /  /    " Then
                 ' Entering a start date always resets the end date to 30 days later, e.g. 1 March
@@ -371,12 +371,12 @@ Partial Public Class NAVIGATOREnew
         impostafiltri()
     End Sub
 
-    Private Sub SchemaTurni_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub SchemaTurni_SelectionChanged(sender As Object, e As EventArgs) Handles SchemaTurni.SelectionChanged
         ' Selection is cleared on every change, so the grid never shows a selected row.
         SchemaTurni.ClearSelection()
     End Sub
 
-    Private Sub NAVIGATORE_Activated(sender As Object, e As EventArgs)
+    Private Sub NAVIGATORE_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         On Error Resume Next
         ' Activating this form shows and restores every open form. Errors on individual forms are
         ' ignored.
@@ -393,7 +393,7 @@ Partial Public Class NAVIGATOREnew
         btmadd.Enabled = True
     End Sub
 
-    Private Sub SchemaTurni_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub SchemaTurni_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles SchemaTurni.CellContentClick
         If SchemaTurni.Columns(e.ColumnIndex).Name = "sStampa" Then
             ' A shift with zero bookings opens no preview.
             If Not SchemaTurni("sTotPr", e.RowIndex).Value.ToString = "0" Then
@@ -413,7 +413,7 @@ Partial Public Class NAVIGATOREnew
         End If
     End Sub
 
-    Private Sub SchemaTurni_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+    Private Sub SchemaTurni_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles SchemaTurni.CellPainting
         If SchemaTurni.Columns(e.ColumnIndex).Name = "sStampa" AndAlso e.RowIndex >= 0 Then
 
             ' Paints the normal button first, then overlays the icon: printB for zero bookings,

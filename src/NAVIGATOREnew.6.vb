@@ -3,7 +3,7 @@ Imports MySql.Data.MySqlClient
 Partial Public Class NAVIGATOREnew
     Inherits Form
 
-    Private Async Sub Button1_Click_4(sender As Object, e As EventArgs)
+    Private Async Sub Button1_Click_4(sender As Object, e As EventArgs) Handles Button1.Click
 
         'recuperi vecchi
         drecuperi.BringToFront()
@@ -305,7 +305,7 @@ Partial Public Class NAVIGATOREnew
 
     End Sub
 
-    Private Async Sub Button3_Click_3(sender As Object, e As EventArgs)
+    Private Async Sub Button3_Click_3(sender As Object, e As EventArgs) Handles Button3.Click
         drecuperi.BringToFront()
         drecuperi.Visible = True
         'carica i vecchi

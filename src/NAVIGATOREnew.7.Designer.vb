@@ -17,6 +17,7 @@ Partial Class NAVIGATOREnew
 
     Private components As System.ComponentModel.IContainer
     Friend WithEvents veData As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents docAllprenotati As System.Drawing.Printing.PrintDocument
     Friend WithEvents nessunaseduta As System.Windows.Forms.Label
     Friend WithEvents btmback As System.Windows.Forms.Button
     Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel

@@ -24,7 +24,7 @@ Partial Public Class NAVIGATOREnew
     Private Const WM_SETTEXT As Integer = &HC
     Private Const WM_SYSCOMMAND As Integer = &H112
 
-    Private Async Sub btnBackNew_Click(sender As Object, e As EventArgs)
+    Private Async Sub btnBackNew_Click(sender As Object, e As EventArgs) Handles btnBackNew.Click
         ' Disabled so a second click cannot start another return while the await is pending.
         gbNewAutom.Enabled = False
 
@@ -52,5 +52,352 @@ Partial Public Class NAVIGATOREnew
         base.Enabled = True
     End Sub
 
+
+
+    Private Function urlPrenotazione(azione As String) As String
+        Return My.Settings.urlministero & "prenotazione/disponibilitaSessioneEsameEP/" & azione
+    End Function
+
+    ''' <summary>Messages of a portal page (error, notice, login page): sets messag and returns the state, "ok" when none.</summary>
+    Private Function statopagina(doc As HtmlDocument) As String
+        For Each n As HtmlNode In doc.DocumentNode.Descendants
+            If n.HasClass("errore-desc") Or n.HasClass("errori") Then
+                messag = n.InnerText.Trim
+                Return "errore"
+            ElseIf n.HasClass("messaggio") Then
+                messag = n.InnerText.Trim
+                Return "messaggio"
+            ElseIf n.Id = "LoginFom_button_value_login" Then
+                messag = "E' necessario effettuare nuovamente la connessione"
+                Return "login"
+            End If
+        Next
+        Return "ok"
+    End Function
+
+    ''' <summary>POST of the form fields ("name=value" each) to a portal page in the session; "" on error (message in messag).</summary>
+    Private Async Function InviatPostRequest(url As String, campi As List(Of String)) As Task(Of String)
+        Try
+            Return Await portalePost(url, String.Join("&", campi))
+        Catch ex As Exception
+            messag = "Errore di comunicazione con il Portale :" & vbLf & ex.Message
+            Return ""
+        End Try
+    End Function
+
+    Private Async Function InviaGetRequest(url As String) As Task(Of String)
+        Try
+            Return Await portaleGet(url)
+        Catch ex As Exception
+            messag = "Errore di comunicazione con il Portale :" & vbLf & ex.Message
+            Return ""
+        End Try
+    End Function
+
+    ''' <summary>Connects the school chosen in codautos to the portal (login and PIN through connessioneportalenew).</summary>
+    Private Sub BtnConnect_Click(sender As Object, e As EventArgs) Handles BtnConnect.Click
+        If codautos.SelectedIndex < 0 Then Exit Sub
+        Dim conn As New connessioneportalenew
+        conn.userp.Text = frmmenu.dAutoscuole("usport", codautos.SelectedIndex).Value.ToString
+        conn.passp.Text = frmmenu.dAutoscuole("pasportdec", codautos.SelectedIndex).Value.ToString
+        conn.pinp.Text = frmmenu.dAutoscuole("pinportdec", codautos.SelectedIndex).Value.ToString
+        conn.linkdestinazione.Text = urlPrenotazione("Read_initAction.action")
+        conn.azione.Text = "CONNETTI"
+        conn.ShowDialog(Me)
+        If conn.DATO <> "" Then
+            LAutConn.Text = "Autoscuola connessa " & codautos.SelectedItem.ToString
+            BtnAggiorna.Enabled = True
+            BtnAggiorna_Click(BtnAggiorna, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+        stoppaconnecthttp()
+        portaleCookie = New Net.CookieContainer
+        resetta()
+    End Sub
+
+    ''' <summary>Back to the disconnected state: no school connected, empty session list.</summary>
+    Private Sub resetta()
+        LAutConn.Text = ""
+        If tablevuota IsNot Nothing Then tablevuota.Rows.Clear()
+        Bs.DataSource = tablevuota
+        EleSedute.DataSource = Bs
+        Dettaglio.Visible = False
+        GroupCandidato.Visible = False
+        gbNewAutom.Visible = False
+        attesa.Visible = False
+        [base].Enabled = True
+    End Sub
+
+    ''' <summary>Reads the exam sessions of the connected school from the portal (type, state and date filters).</summary>
+    Private Async Sub BtnAggiorna_Click(sender As Object, e As EventArgs) Handles BtnAggiorna.Click
+        If LAutConn.Text = "" Then
+            MsgBox("Effettuare prima la connessione al Portale.")
+            Exit Sub
+        End If
+        arresta = False
+        continuaprocedura = True
+        msgattesa.Text = "Aggiornamento Elenco Sedute in corso ......"
+        attesa.BringToFront()
+        attesa.Visible = True
+        Dim html As String = Await InviaGetRequest(urlPrenotazione("Read_paging.action") & "?tipoEsame=" & TipoEsame.SelectedItem.ToString.Substring(0, 1) &
+            "&stato=" & Uri.EscapeDataString(If(StatoEsame.SelectedItem, "").ToString) & "&dataDa=" & Uri.EscapeDataString(filtroIni.MyDate.Text) &
+            "&dataA=" & Uri.EscapeDataString(filtroFin.MyDate.Text) & "&codAutoscuola=" & codautos.SelectedItem.ToString)
+        attesa.Visible = False
+        If html = "" Then
+            cosa = "errorepagina"
+            sistemaperaggiornare()
+            Exit Sub
+        End If
+        documHttp.LoadHtml(html)
+        cosa = statopagina(documHttp)
+        If cosa = "login" Then resetta()
+        If cosa <> "ok" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+            Exit Sub
+        End If
+        If documHttp.GetElementbyId("listTable") Is Nothing Then
+            tablevuota.Rows.Clear()
+        Else
+            leggitable(documHttp.DocumentNode)
+        End If
+        tablevuotag = tablevuota.Copy()
+        Bs.DataSource = tablevuota
+        EleSedute.DataSource = Bs
+        nessunaseduta.Visible = tablevuota.Rows.Count = 0
+        esameprima = TipoEsame.SelectedItem.ToString
+        impostafiltri()
+    End Sub
+
+    Private Async Sub EleSedute_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles EleSedute.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        Await caricadettagliosessioneAsync()
+    End Sub
+
+    ''' <summary>Reads the selected session's detail (turns and booked candidates) into SchemaTurni and EleCandidati.</summary>
+    Private Async Function caricadettagliosessioneAsync() As Task
+        If EleSedute.CurrentRow Is Nothing Then Exit Function
+        Dim sel As String = EleSedute("codiceseduta", EleSedute.CurrentRow.Index).Value.ToString
+        msgattesa.Text = "Caricamento Dettaglio Seduta in corso ......"
+        attesa.BringToFront()
+        attesa.Visible = True
+        Dim html As String = Await InviaGetRequest(urlPrenotazione("Select_viewDettaglio.action") & "?sel=" & Uri.EscapeDataString(sel))
+        attesa.Visible = False
+        If arresta Or html = "" Then Exit Function
+        documHttp.LoadHtml(html)
+        If statopagina(documHttp) <> "ok" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+            Exit Function
+        End If
+        txtdettaglioseduta.Text = html
+        lDataEsame.Text = EleSedute("data", EleSedute.CurrentRow.Index).Value.ToString
+        lAula.Text = EleSedute("aula", EleSedute.CurrentRow.Index).Value.ToString
+        lOra.Text = EleSedute("fasciaora", EleSedute.CurrentRow.Index).Value.ToString
+        lSedeEsame.Text = EleSedute("loccod", EleSedute.CurrentRow.Index).Value.ToString
+        lCodseduta.Text = ""
+        SchemaTurni.Rows.Clear()
+        For Each tr In righe("listTurni")
+            SchemaTurni.Rows.Add(tr("TURNO"), tr("ORARIO"), tr("DURATA"), tr("TOT. TEMPO"), tr("LIBERI"), tr("PRENOTATI"), tr("RESIDUO"), tr("POSSIBILI"), tr("UFFICIO"), tr("TOT. PR."))
+        Next
+        EleCandidati.Rows.Clear()
+        For Each tr In righe("listPrenotazioneCandidatoEP")
+            Dim r As Integer = EleCandidati.Rows.Add()
+            EleCandidati("turno", r).Value = tr("TURNO")
+            EleCandidati("autosc", r).Value = tr("AUTOSCUOLA")
+            EleCandidati("cognome", r).Value = tr("COGNOME")
+            EleCandidati("nome", r).Value = tr("NOME")
+            EleCandidati("protocollo", r).Value = tr("PROTOCOLLO")
+            EleCandidati("Patente", r).Value = tr("PATENTE")
+            EleCandidati("audio", r).Value = tr("AUDIO")
+            EleCandidati("lingua", r).Value = tr("LINGUA")
+            EleCandidati("codicecandidatogeca", r).Value = candidatolocale(tr("PROTOCOLLO"))
+        Next
+        Dettaglio.BringToFront()
+        Dettaglio.Visible = True
+    End Function
+
+    ''' <summary>The rows of table id of documHttp, each as header (upper case) -> cell text ("" for a missing column).</summary>
+    Private Function righe(id As String) As List(Of Dictionary(Of String, String))
+        Dim l As New List(Of Dictionary(Of String, String))
+        Dim t = documHttp.GetElementbyId(id)
+        If t Is Nothing OrElse t.SelectSingleNode(".//tbody") Is Nothing Then Return l
+        Dim th = t.SelectNodes(".//th")
+        Dim trs = t.SelectSingleNode(".//tbody").SelectNodes("tr")
+        If trs Is Nothing Or th Is Nothing Then Return l
+        For Each tr In trs
+            Dim d As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+            For Each h In th
+                d(h.InnerText.Trim.ToUpper) = ""
+            Next
+            Dim celle = tr.SelectNodes("td")
+            If celle IsNot Nothing Then
+                For k = 0 To Math.Min(th.Count, celle.Count) - 1
+                    d(th(k).InnerText.Trim.ToUpper) = celle(k).InnerText.Trim
+                Next
+            End If
+            l.Add(d)
+        Next
+        Return l
+    End Function
+
+    ''' <summary>The local candidate whose statino (or CQC protocol) is the given one, 0 when none.</summary>
+    Private Function candidatolocale(prot As String) As Integer
+        Try
+            Using cn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand("SELECT iscritti_cod_ana FROM statini WHERE marchetta = @p UNION SELECT iscritti_cod_ana FROM patenticqc WHERE protocollo = @p LIMIT 1", cn)
+                cmd.Parameters.AddWithValue("@p", prot)
+                cn.Open()
+                Dim v = cmd.ExecuteScalar()
+                Return If(v Is Nothing OrElse IsDBNull(v), 0, CInt(v))
+            End Using
+        Catch
+            Return 0
+        End Try
+    End Function
+
+    ''' <summary>The session detail in automatic mode, with the chosen list's candidates in newDg.</summary>
+    Private Async Function caricadettagliosessioneAUTAsync() As Task
+        Await caricadettagliosessioneAsync()
+        If EleDateAut.CurrentRow IsNot Nothing Then caricanominativi(CInt(EleDateAut("iddateesame", EleDateAut.CurrentRow.Index).Value))
+        newDg.DataSource = EleNominativi.DataSource
+    End Function
+
+    ''' <summary>
+    ''' Sends the candidate of GroupCandidato (code, surname initials, turn, language, audio) to the
+    ''' session's booking page: NEW books, EDIT changes, SOSTITUISCI replaces the selected one.
+    ''' </summary>
+    Private Async Function prenotacandidato(url As String, modo As String) As Task(Of Boolean)
+        Dim campi As New List(Of String) From {
+            "sel=" & Uri.EscapeDataString(EleSedute("codiceseduta", EleSedute.CurrentRow.Index).Value.ToString),
+            "operazione=" & modo,
+            "codiceCandidato=" & Uri.EscapeDataString(CodCand.Text.Trim),
+            "cognome=" & Uri.EscapeDataString(inicog.Text.Trim),
+            "turno=" & Uri.EscapeDataString(If(cTurni.SelectedItem, "1").ToString),
+            "lingua=" & Uri.EscapeDataString(If(cLingua.SelectedItem, "ITALIANO").ToString),
+            "audio=" & Uri.EscapeDataString(If(cAudio.SelectedItem, "NO").ToString)}
+        If modo <> "NEW" AndAlso EleCandidati.CurrentRow IsNot Nothing Then campi.Add("protocolloPrecedente=" & Uri.EscapeDataString(EleCandidati("protocollo", EleCandidati.CurrentRow.Index).Value.ToString))
+        If TipoEsame.SelectedItem = "CQC" Then campi.Add("tipoEsameCqc=" & Uri.EscapeDataString(cbTipoEsameCQC.SelectedItem.ToString))
+        Dim html As String = Await InviatPostRequest(url, campi)
+        If html = "" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+            Return False
+        End If
+        documHttp.LoadHtml(html)
+        If statopagina(documHttp) = "ok" Then Return True
+        msgeca.avviso.Text = messag
+        msgeca.ShowDialog()
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Automatic booking of row i of newDg in the given turn. Returns "avanti" (booked),
+    ''' "nondisponibile" (turn full: the caller tries the next), "login", "errore2" (message in
+    ''' messag) or "errorepagina".
+    ''' </summary>
+    Private Async Function inseriscigeAsync(i As Integer, turno As Integer, tentativi As Integer) As Task(Of String)
+        Dim campi As New List(Of String) From {
+            "sel=" & Uri.EscapeDataString(EleSedute("codiceseduta", EleSedute.CurrentRow.Index).Value.ToString),
+            "operazione=NEW",
+            "codiceCandidato=" & Uri.EscapeDataString(newDg("newDgCodCand", i).Value.ToString),
+            "cognome=" & Uri.EscapeDataString(newDg("newDgNom", i).Value.ToString),
+            "turno=" & turno,
+            "lingua=" & Uri.EscapeDataString(newDg("newDGlingua", i).Value.ToString),
+            "audio=" & Uri.EscapeDataString(newDg("newDgaudio", i).Value.ToString)}
+        Dim html As String = Await InviatPostRequest(urlPrenotazione("Select_listCandidati.action"), campi)
+        If html = "" Then Return "errorepagina"
+        documHttp.LoadHtml(html)
+        Dim st As String = statopagina(documHttp)
+        If st = "login" Then Return "login"
+        If st = "ok" Then
+            newDg("newDgEsito", i).Value = "PRENOTATO NEL TURNO " & turno
+            newDg.Rows(i).DefaultCellStyle.BackColor = Color.LightGreen
+            Try
+                Using cn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand("UPDATE precandidati SET prenotato = 1 WHERE idprecandidati = @id", cn)
+                    cmd.Parameters.AddWithValue("@id", newDg("newDgidcand", i).Value)
+                    cn.Open()
+                    cmd.ExecuteNonQuery()
+                End Using
+            Catch ex As Exception
+                messagArch = ex.Message
+            End Try
+            If tempattesa > 0 Then salvaesame(TipoEsame.SelectedItem.ToString.Substring(0, 1), Format(Now, "yyyy-MM-dd HH:mm:ss"), codautos.SelectedItem)
+            Return "avanti"
+        End If
+        If InStr(messag.ToUpper, "TURNO") > 0 Then Return "nondisponibile"
+        newDg("newDgEsito", i).Value = messag
+        Return "errore2"
+    End Function
+
+    ''' <summary>Stores the time of a school's last booking of an exam type (lastpren), for the CED's wait between bookings.</summary>
+    Private Sub salvaesame(tipo As String, dataora As String, codaut As Object)
+        Try
+            Using cn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand("INSERT INTO lastpren (tipo, codautos, dataora) VALUES (@t, @c, @d) ON DUPLICATE KEY UPDATE dataora = VALUES(dataora)", cn)
+                cmd.Parameters.AddWithValue("@t", tipo)
+                cmd.Parameters.AddWithValue("@c", CStr(codaut))
+                cmd.Parameters.AddWithValue("@d", dataora)
+                cn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            messagArch = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The wait before the next booking: "OK" when the last booking (lastpren) is older than
+    ''' tempattesa seconds or there is none, otherwise the time of that booking; "" when it
+    ''' cannot be read (the wait then starts now).
+    ''' </summary>
+    Private Function caricaorario(tipo As String, codaut As Object) As String
+        Try
+            Using cn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand("SELECT dataora FROM lastpren WHERE tipo = @t AND codautos = @c", cn)
+                cmd.Parameters.AddWithValue("@t", tipo)
+                cmd.Parameters.AddWithValue("@c", CStr(codaut))
+                cn.Open()
+                Dim v = cmd.ExecuteScalar()
+                If v Is Nothing OrElse IsDBNull(v) Then Return "OK"
+                Dim ultima As Date = CDate(v)
+                If Now >= ultima.AddSeconds(tempattesa) Then Return "OK"
+                Return ultima.ToString
+            End Using
+        Catch
+            Return ""
+        End Try
+    End Function
+
+    Private fineattesa As Date
+
+    ''' <summary>Starts timeresami, which counts down to tempattesa seconds after inizio.</summary>
+    Private Sub StartTimer(inizio As Date)
+        fineattesa = inizio.AddSeconds(tempattesa)
+        timeresami.Interval = 1000
+        timeresami.Enabled = True
+        timeresami_Tick(timeresami, EventArgs.Empty)
+    End Sub
+
+    Private Sub timeresami_Tick(sender As Object, e As EventArgs) Handles timeresami.Tick
+        Dim resto As Integer = CInt(Math.Ceiling((fineattesa - Now).TotalSeconds))
+        If resto <= 0 Then
+            timeresami.Enabled = False
+            labTimer2.ForeColor = Color.Lime
+            labTimer2.Text = "SEI ABILITATO A PRENOTARE !!"
+            labSecondi2.Visible = False
+        Else
+            labTimer2.ForeColor = Color.White
+            labTimer2.Text = "ATTESA PRIMA DELLA PROSSIMA PRENOTAZIONE"
+            labSecondi2.Text = resto.ToString
+        End If
+    End Sub
+
+    Private Sub EleDateAut_SelectionChanged(sender As Object, e As EventArgs) Handles EleDateAut.SelectionChanged
+        If EleDateAut.CurrentRow Is Nothing Then
+            caricanominativi(0)
+        Else
+            caricanominativi(CInt(EleDateAut("iddateesame", EleDateAut.CurrentRow.Index).Value))
+        End If
+    End Sub
 
 End Class

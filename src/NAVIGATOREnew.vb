@@ -257,7 +257,7 @@ Partial Public Class NAVIGATOREnew
     ''' On Error Resume Next skips any failing line, such as a missing column name or an empty combo
     ''' set to index 0, and loading continues with the next statement.
     ''' </summary>
-    Private Sub NAVIGATORE_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub NAVIGATORE_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' These ServicePointManager settings apply to the whole process and affect every later web
         ' request made by the application.
@@ -364,7 +364,7 @@ Partial Public Class NAVIGATOREnew
     ''' <summary>
     ''' Leaves the detail view and reloads the session list behind a waiting message.
     ''' </summary>
-    Private Sub BtmBackDettaglio_Click(sender As Object, e As EventArgs)
+    Private Sub BtmBackDettaglio_Click(sender As Object, e As EventArgs) Handles BtmBackDettaglio.Click
         On Error Resume Next
         htmlElencoprenotati = Nothing
         Dettaglio.Visible = False

@@ -42,7 +42,7 @@ Partial Public Class PRESENZECORSI
         MyBase.WndProc(m)
     End Sub
 
-    Private Sub PRESENZECORSI_Activated(sender As Object, e As System.EventArgs)
+    Private Sub PRESENZECORSI_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
         ' An error on any single form is ignored, so the remaining forms are still restored.
         On Error Resume Next
         For Each frm As Form In Application.OpenForms
@@ -51,7 +51,7 @@ Partial Public Class PRESENZECORSI
         Next
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As Object, e As System.EventArgs) Handles btnAnnulla.Click, Button3.Click, btnBack.Click
         ' Same confirmation as the window close box. With YesNoCancel, both No and Cancel keep the
         ' form open.
         If domandanew = True Then
@@ -70,7 +70,7 @@ Partial Public Class PRESENZECORSI
         Me.Dispose()
     End Sub
 
-    Private Sub elePresenze_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub elePresenze_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles elePresenze.CurrentCellDirtyStateChanged
         If elePresenze.IsCurrentCellDirty() Then
             ' Only a user edit reaches this handler, so the flag marks changes that have not been
             ' saved.
@@ -80,7 +80,7 @@ Partial Public Class PRESENZECORSI
             elePresenze.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End If
     End Sub
-    Private Sub DataGridView1_CellValueChanged(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellValueChanged(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles elePresenze.CellValueChanged
         Try
             If Me.elePresenze.Columns(e.ColumnIndex).Name = "lezPresente" Then
                 ' An empty cell converts to False, so the row is painted white.
@@ -133,7 +133,7 @@ Partial Public Class PRESENZECORSI
 
     End Sub
 
-    Private Sub DataGridMostra_CellValueChanged(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridMostra_CellValueChanged(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PresenzeSingolo.CellValueChanged
         ' Aggiunta del controllo colorato del fk_recupero
         Try
             ' Rows flagged in preRec, the make-up lessons, use darker green or red when checked
@@ -303,7 +303,7 @@ Partial Public Class PRESENZECORSI
         commgeca.Dispose()
     End Sub
 
-    Private Sub PRESENZECORSI_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub PRESENZECORSI_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Which loaders run depends on which panels are visible when the form loads, and more than
         ' one may run.
         If Me.base.Visible = True Then caricapresenze()
@@ -311,7 +311,7 @@ Partial Public Class PRESENZECORSI
         If Me.PresenzeSingolo.Visible = True Then caricasingolo()
     End Sub
 
-    Private Sub PRESENZECORSI_Shown(sender As System.Object, e As System.EventArgs)
+    Private Sub PRESENZECORSI_Shown(sender As System.Object, e As System.EventArgs) Handles MyBase.Shown
         ' A load error is shown in the msgeca dialog and the form is disposed, so editing never
         ' begins on incomplete data.
         If messag <> "" Then

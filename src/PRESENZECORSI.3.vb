@@ -7,7 +7,7 @@ Partial Public Class PRESENZECORSI
     ''' Shows the full description instead of the short topic code. Only the displayed text changes;
     ''' the cell's value keeps the code.
     ''' </summary>
-    Private Sub PresenzeSingolo_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub PresenzeSingolo_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles PresenzeSingolo.CellFormatting
 
         ' The column is found by name, so renaming lezArgomento turns this mapping off.
         If Me.PresenzeSingolo.Columns(e.ColumnIndex).Name.Equals("lezArgomento") Then

@@ -21,7 +21,6 @@ Public Class Portale
             Exit Sub
         End If
         Dim conn As New connessioneportalenew
-        conn.formdariempirePORT = Owner
         conn.userp.Text = frmmenu.dAutoscuole("usport", idx).Value.ToString
         conn.passp.Text = frmmenu.dAutoscuole("pasportdec", idx).Value.ToString
         conn.pinp.Text = frmmenu.dAutoscuole("pinportdec", idx).Value.ToString

@@ -27,7 +27,7 @@ Partial Public Class resocon
     ''' Fills both school selectors, creates the empty result table and picks the working mode from
     ''' whichever panel is visible.
     ''' </summary>
-    Private Sub resocon_Load(sender As Object, e As EventArgs)
+    Private Sub resocon_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         codautos.Items.Add("****")
         codautos2.Items.Add("****")
 

@@ -34,7 +34,7 @@ Partial Public Class Trasmiss
     ''' disposed. When the user declines a question or a required field is missing, the handler only
     ''' exits and the form stays open.
     ''' </summary>
-    Private Sub invio_Click(sender As Object, e As EventArgs)
+    Private Sub invio_Click(sender As Object, e As EventArgs) Handles invio.Click
 
         ' An operator with livcooper = 1 is refused before anything on the form changes.
         If livcooper = 1 Then
@@ -662,7 +662,8 @@ Partial Public Class Trasmiss
                                         ' Catch below can only undo it when the failure happens
                                         ' before this point.
                                         OleDbTranx.Commit()
-
+                                        commgecax.Transaction = Nothing
+                                        commgecax.CommandText = "SELECT * FROM statini WHERE iscritti_cod_ana = " & CInt(iscrEsame.codicecandidato.Text) & " ORDER BY datains DESC"
 
                                         Using myReaderx As MySqlDataReader = commgecax.ExecuteReader()
 

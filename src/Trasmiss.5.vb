@@ -10,7 +10,7 @@ Partial Public Class Trasmiss
     Friend WithEvents stamrinn1 As System.Windows.Forms.CheckBox
     Friend WithEvents btnStampa As System.Windows.Forms.Button
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancCredMedico.Click
         ' Level 1 operators may not clear the doctor's credentials. Every other level may.
         If livcooper = 1 Then
             MessageBox.Show("Non si dispone dell'autorizzazione per cancellare i dati del medico.", "Ge.C.A. Future - Sicurezza Account", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -25,7 +25,7 @@ Partial Public Class Trasmiss
 
 
     Private Sub picoperaz1_Click(sender As Object, e As EventArgs) Handles _
-        picoperaz1.Click, Picoperaz2.Click, Picoperaz4.Click, Picoperaz5.Click
+        picoperaz1.Click, Picoperaz2.Click, Picoperaz3.Click, Picoperaz4.Click, Picoperaz5.Click, Picoperaz6.Click, Picoperaz7.Click, Picoperaz8.Click, Picoperaz9.Click
         For Each ctr As CheckBox In GroupInterno.Controls.OfType(Of CheckBox).OrderBy(Function(b As CheckBox) b.TabIndex)
             ' Each picture is named "pic" plus the name of its checkbox. Substring(3) drops that
             ' prefix, so "picoperaz1" selects "operaz1". Flipping Checked raises that box's
@@ -42,7 +42,7 @@ Partial Public Class Trasmiss
     End Sub
 
   
-    Private Sub operaz1_CheckedChanged(sender As Object, e As System.EventArgs)
+    Private Sub operaz1_CheckedChanged(sender As Object, e As System.EventArgs) Handles operaz1.CheckedChanged, operaz2.CheckedChanged, operaz3.CheckedChanged, operaz4.CheckedChanged, operaz5.CheckedChanged, operaz6.CheckedChanged, operaz7.CheckedChanged, operaz8.CheckedChanged, operaz9.CheckedChanged
 
         If sender.checked = True Then
             sender.forecolor = Color.Lime
@@ -69,7 +69,7 @@ Partial Public Class Trasmiss
             Next
         End If
     End Sub
-    Private Sub Oprinn1_CheckedChanged(sender As Object, e As EventArgs) Handles Oprinn1.CheckedChanged
+    Private Sub Oprinn1_CheckedChanged(sender As Object, e As EventArgs) Handles Oprinn1.CheckedChanged, Oprinn2.CheckedChanged, Oprinn3.CheckedChanged, Oprinn4.CheckedChanged, Oprinn5.CheckedChanged, Oprinn6.CheckedChanged, Oprinn7.CheckedChanged, Oprinn8.CheckedChanged, Oprinn9.CheckedChanged, Oprinn10.CheckedChanged, Oprinn11.CheckedChanged, Oprinn12.CheckedChanged
         If sender.checked = True Then
             sender.forecolor = Color.Lime
             For Each ctr As CheckBox In GroupRinnovo.Controls.OfType(Of CheckBox).OrderBy(Function(b As CheckBox) b.TabIndex)
@@ -93,13 +93,13 @@ Partial Public Class Trasmiss
         End If
     End Sub
 
-    Private Sub stam3_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub stam3_CheckedChanged(sender As Object, e As EventArgs) Handles stam3.CheckedChanged
         ' In this single-line If, both statements before Else form the Then branch and both after
         ' it form the Else branch.
         If stam3.Checked = True Then picstam3.Visible = True : stam3.ForeColor = Color.Lime Else picstam3.Visible = False : stam3.ForeColor = Color.White
     End Sub
    
-    Private Sub stam1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub stam1_CheckedChanged(sender As Object, e As EventArgs) Handles stam1.CheckedChanged
         If stam1.Checked = True Then
             picstam1.Visible = True
             stam1.ForeColor = Color.Lime
@@ -113,7 +113,7 @@ Partial Public Class Trasmiss
         End If
     End Sub
 
-    Private Sub stam4_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub stam4_CheckedChanged(sender As Object, e As EventArgs) Handles stam4.CheckedChanged
         If stam4.Checked = True Then
             picstam4.Visible = True
             picstam1.Visible = False
@@ -142,7 +142,7 @@ Partial Public Class Trasmiss
             stamcermed2.ForeColor = Color.White
         End If
     End Sub
-    Private Sub stamcermed3_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub stamcermed3_CheckedChanged(sender As Object, e As EventArgs) Handles stamcermed3.CheckedChanged
         If stamcermed3.Checked = True Then
             picstamcermed3.Visible = True
             stamcermed3.ForeColor = Color.Lime
@@ -154,7 +154,7 @@ Partial Public Class Trasmiss
             stamcermed3.ForeColor = Color.White
         End If
     End Sub
-    Private Sub stamcermed4_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub stamcermed4_CheckedChanged(sender As Object, e As EventArgs) Handles stamcermed4.CheckedChanged
         If stamcermed4.Checked = True Then
             picstamcermed4.Visible = True
             picstamcermed3.Visible = False
@@ -182,7 +182,7 @@ Partial Public Class Trasmiss
     End Sub
 
   
-    Private Sub Trasmiss_Activated(sender As Object, e As EventArgs)
+    Private Sub Trasmiss_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Every open application form is made visible again whenever this form is activated.
         For Each x As Form In Application.OpenForms
 
@@ -190,7 +190,7 @@ Partial Public Class Trasmiss
         Next
 
     End Sub
-    Private Sub Button1_Click_2(sender As Object, e As EventArgs)
+    Private Sub Button1_Click_2(sender As Object, e As EventArgs) Handles btnStampa.Click
         ' The button's caption picks the action: it either prints the shown page or requests the
         ' receipt.
         If btnStampa.Text = "STAMPA PAGINA" Then WEBVIS.Print()
@@ -211,7 +211,7 @@ Partial Public Class Trasmiss
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Errors are ignored so that every later step runs even if stopping the browser fails. As
         ' a result, base is always re-enabled and resetta always runs.
         On Error Resume Next
@@ -224,14 +224,14 @@ Partial Public Class Trasmiss
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles btnBackWebbrowser.Click
 
         base.Enabled = True
 
         groupWebbrowser.Visible = False
     End Sub
 
-    Private Sub stam2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub stam2_CheckedChanged(sender As Object, e As EventArgs) Handles stam2.CheckedChanged
         If stam2.Checked = True Then picstam2.Visible = True : stam2.ForeColor = Color.Lime Else picstam2.Visible = False : stam2.ForeColor = Color.White
     End Sub
     Private Sub picstam1_Click(sender As Object, e As EventArgs) Handles _
@@ -263,7 +263,7 @@ Partial Public Class Trasmiss
             End If
         Next
     End Sub
-    Private Sub stamrinn1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub stamrinn1_CheckedChanged(sender As Object, e As EventArgs) Handles stamrinn1.CheckedChanged
         If stamrinn1.Checked = True Then
             stamrinn1.ForeColor = Color.Lime
             picstamrinn1.Visible = True
@@ -272,7 +272,7 @@ Partial Public Class Trasmiss
             picstamrinn1.Visible = False
         End If
     End Sub
-    Private Sub stamrinn2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub stamrinn2_CheckedChanged(sender As Object, e As EventArgs) Handles stamrinn2.CheckedChanged
         If stamrinn2.Checked = True Then
             stamrinn2.ForeColor = Color.Lime
             picstamrinn2.Visible = True
@@ -281,7 +281,7 @@ Partial Public Class Trasmiss
             picstamrinn2.Visible = False
         End If
     End Sub
-    Private Sub stamrinn3_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub stamrinn3_CheckedChanged(sender As Object, e As EventArgs) Handles stamrinn3.CheckedChanged
         If stamrinn3.Checked = True Then
             stamrinn3.ForeColor = Color.Lime
             picstamrinn3.Visible = True

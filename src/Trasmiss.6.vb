@@ -57,7 +57,7 @@ Partial Public Class Trasmiss
 
     End Sub
 
-    Private Sub picopmed1_Click(sender As Object, e As EventArgs) Handles picopmed1.Click, picopmed10.Click, picopmed9.Click, picopmed6.Click, picopmed5.Click, picopmed3.Click, picopmed2.Click
+    Private Sub picopmed1_Click(sender As Object, e As EventArgs) Handles picopmed1.Click, picopmed10.Click, picopmed9.Click, picopmed6.Click, picopmed5.Click, picopmed3.Click, picopmed2.Click, picopmed7.Click, picopmed11.Click
 
         For Each c As CheckBox In GroupCertMed.Controls.OfType(Of CheckBox).OrderBy(Function(b) b.TabIndex)
             If c.Name = sender.name.ToString.Substring(3) Then

@@ -30,7 +30,7 @@ Partial Public Class acconti
     ''' This builds the receipt HTML from the four templates and opens the print dialog on it.
     ''' </summary>
     <Obsolete()>
-    Private Sub BtnPdf_Click(sender As Object, e As EventArgs)
+    Private Sub BtnPdf_Click(sender As Object, e As EventArgs) Handles BtnPdf.Click
 
         Me.wb1.Navigate("about:blank")
         System.Windows.Forms.Application.DoEvents()        'Se no viene visualizzato il doc precedente
@@ -97,7 +97,7 @@ Partial Public Class acconti
         Else
             Desc = cmbCausali.SelectedItem
         End If
-        Dim descLimited As String = WrapTextEmail(Desc, 20)
+        Dim descLimited As String = cassa.WrapTextEmail(Desc, 20)
 
         Dim tmpDettText As String
         tmpDettText = rtBody.Text
@@ -164,7 +164,7 @@ Partial Public Class acconti
 
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
         'riapri la form newschecont
         newschecont.lcognome.Text = lcognome.Text.Trim + " " + lnome.Text.Trim
         newschecont.lcodaut.Text = Me.lcodaut.Text
@@ -174,5 +174,74 @@ Partial Public Class acconti
         newschecont.foto.Image = foto.Image
         ' The form opens modally, so this handler resumes only after it closes.
         newschecont.ShowDialog()
+    End Sub
+    ''' <summary>
+    ''' Deposits of the candidate codicecandidatoricerca; the caller fills the header labels. The
+    ''' receipt of the chosen deposit is printed from the HTML templates rtTesta, rtBody,
+    ''' rtEsenzione and rtFinale with the school of codautos.
+    ''' </summary>
+    Private Sub acconti_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            wb1 = New WebBrowser With {.Visible = False}
+            Controls.Add(wb1)
+        Catch
+        End Try
+        cmbCausali.Items.AddRange(firstAcco.causali)
+        cmbIva.Items.AddRange({"22 - ALIQUOTA 22%", "N4 - ESENTE ART. 10"})
+        cmbIvacod.Items.AddRange({"22", "N4 ESENTE ART.10 DPR 633/72"})
+        cmbIva.SelectedIndex = 0
+        cmbPagam.Items.AddRange({"CONTANTI", "ELETTRONICO"})
+        cmbPagam.SelectedIndex = 0
+        codautos.Items.Add("** SELEZIONARE **")
+        For i As Integer = 0 To frmmenu.dAutoscuole.Rows.Count - 1
+            codautos.Items.Add(frmmenu.dAutoscuole("codaut", i).Value.ToString)
+        Next
+        codautos.SelectedItem = lcodaut.Text
+        If codautos.SelectedIndex < 0 Then codautos.SelectedIndex = If(codautos.Items.Count = 2, 1, 0)
+        rtTesta.Text = "<html><body style='font-family:monospace'><center><b>xxdenominazionexx</b><br>xxindirizzoxx<br>xxcapcittaprovxx<br>xxtelefonoxx-xxindirizzoemailxx<br>xxpartitaivaxx<br><br>" &
+            "DOCUMENTO&nbsp;COMMERCIALE<br>di&nbsp;vendita&nbsp;o&nbsp;prestazione<br>annullamentoscontrinoxxxnumeroedatariferimentoxxx<br>fineannullamento</center><table width='100%'>"
+        rtBody.Text = "<tr><td>xxdettagliosingoloxx</td><td>xxivaxx</td><td align=right>xximportodettaglioxx</td></tr><tr><td colspan=3>xxqtaxx-xximportosingoloxx</td></tr>" &
+            "<tr><td colspan=2><b>TOTALE COMPLESSIVO</b></td><td align=right><b>xxtotalecomplessivoxx</b></td></tr><tr><td colspan=2>di cui IVA</td><td align=right>xximportoivaxx</td></tr>" &
+            "<tr><td colspan=2>Pagamento xxpagamentoxx</td><td align=right>xximportopagamentoxx</td></tr><tr><td colspan=2>Importo pagato</td><td align=right>xximportopagatoxx</td></tr></table>"
+        rtEsenzione.Text = "<p>xxesenzionexx</p>"
+        rtFinale.Text = "<center>xxdataoraxx<br>DOCUMENTO N.&nbsp;xxnumerodocumentoxx<br>xxxcodicefiscalelotteriaxxx</center></body></html>"
+        caricaacconti()
+    End Sub
+
+    Friend Sub caricaacconti()
+        Try
+            eleAcconti.DataSource = tabellacandidato("select contab.idacconto as N, contab.data_acconto as DATA, contab.acconto as IMPORTO, contab.idcausale as CAUSALE, " &
+                "notecontab.txtnotaC as NOTA from contab left join notecontab on notecontab.acc_idacconto = contab.idacconto " &
+                "where contab.iscritti_cod_ana = @cod order by contab.data_acconto, contab.idacconto", codicecandidatoricerca)
+            eleAcconti.Columns("CAUSALE").Visible = False
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore caricamento acconti :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+        End Try
+    End Sub
+
+    ''' <summary>The chosen deposit fills the receipt fields (amount, cause, number and date).</summary>
+    Private Sub eleAcconti_SelectionChanged(sender As Object, e As EventArgs) Handles eleAcconti.SelectionChanged
+        If eleAcconti.CurrentRow Is Nothing Then Exit Sub
+        Dim r As Integer = eleAcconti.CurrentRow.Index
+        timpo.Text = eleAcconti("IMPORTO", r).Value.ToString
+        Dim causale As Integer = CInt(Val(eleAcconti("CAUSALE", r).Value.ToString))
+        If causale >= 0 AndAlso causale < cmbCausali.Items.Count Then cmbCausali.SelectedIndex = causale
+        txtFree.Text = eleAcconti("NOTA", r).Value.ToString
+        txtIdade.Text = eleAcconti("N", r).Value.ToString
+        txtDataade.Text = Format(eleAcconti("DATA", r).Value, "dd/MM/yyyy")
+    End Sub
+
+    Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
+        firstAcco.ShowDialog(Me)
+        caricaacconti()
+    End Sub
+
+    Private Sub btmback_Click(sender As Object, e As EventArgs) Handles btmback.Click
+        Close()
+    End Sub
+
+    Private Sub acconti_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dispose()
     End Sub
 End Class

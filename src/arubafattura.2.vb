@@ -6,7 +6,7 @@ Imports MySql.Data.MySqlClient
 Partial Public Class arubafattura
     Inherits System.Windows.Forms.Form
 
-    Private Sub fattura_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub fattura_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim sql As String
         Dim dt As DataTable
         caricaiva()

@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 Partial Public Class arubafattura
     Inherits System.Windows.Forms.Form
 
-    Private Sub gtnModdett_Click(sender As Object, e As EventArgs)
+    Private Sub gtnModdett_Click(sender As Object, e As EventArgs) Handles btnModdett.Click
 
         ' Does nothing when the grid is empty or every row is hidden, so CurrentRow below always
         ' points at a row that can be shown.
@@ -96,7 +96,7 @@ Partial Public Class arubafattura
     ''' Prints only after controllafattura accepts the invoice and the user confirms the print
     ''' dialog.
     ''' </summary>
-    Private Sub BtnStampanti_Click(sender As Object, e As EventArgs)
+    Private Sub BtnStampanti_Click(sender As Object, e As EventArgs) Handles BtnStampanti.Click
 
         If controllafattura() = True Then
             finestrastampa.Document = documentodastampare

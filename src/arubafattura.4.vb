@@ -9,7 +9,7 @@ Partial Public Class arubafattura
     ''' from the first row and a zero total. elementidastampare counts only the visible rows of
     ''' elefatture.
     ''' </summary>
-    Private Sub documentodastampare_BeginPrint(sender As Object, e As Printing.PrintEventArgs)
+    Private Sub documentodastampare_BeginPrint(sender As Object, e As Printing.PrintEventArgs) Handles documentodastampare.BeginPrint
         elempartenza = 0
         numeropagine = 1
         numeropagina = 1
@@ -30,7 +30,7 @@ Partial Public Class arubafattura
         Next
     End Sub
 
-    Private Sub BtnAnteprima_Click(sender As Object, e As EventArgs)
+    Private Sub BtnAnteprima_Click(sender As Object, e As EventArgs) Handles BtnAnteprima.Click
         If controllafattura() = True Then
             anteprima.Document = documentodastampare
             anteprima.WindowState = FormWindowState.Maximized
@@ -38,7 +38,7 @@ Partial Public Class arubafattura
         End If
     End Sub
 
-    Private Sub btnBack_Click(sender As Object, e As EventArgs)
+    Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
         GroupElenco.Visible = False
         base.Enabled = True
     End Sub
@@ -85,7 +85,7 @@ Partial Public Class arubafattura
         End If
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' Any row count other than zero counts as True here, so an empty template list does
         ' nothing.
         If Me.eleModelliFattura.RowCount Then
@@ -182,7 +182,7 @@ Partial Public Class arubafattura
         End If
     End Sub
 
-    Private Sub fattura_Activated(sender As Object, e As EventArgs)
+    Private Sub fattura_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' Errors are ignored so one form that cannot be restored does not stop the others from
         ' being set to Normal and made visible.
         On Error Resume Next
@@ -192,7 +192,7 @@ Partial Public Class arubafattura
         Next
     End Sub
 
-    Private Sub StaDocPdf_Click(sender As Object, e As EventArgs)
+    Private Sub StaDocPdf_Click(sender As Object, e As EventArgs) Handles expoXml.Click
         If controllafattura() = True Then
             If elefatture.RowCount = 0 Or elefatture.Rows.GetRowCount(DataGridViewElementStates.Visible) = 0 Then
                 MsgBox("La fattura non contiene nessun dettaglio.")
@@ -257,10 +257,10 @@ Partial Public Class arubafattura
         End If
     End Sub
 
-    Private Sub elefatture_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub elefatture_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles elefatture.CellContentClick
     End Sub
 
-    Private Sub elefatture_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub elefatture_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles elefatture.CellFormatting
         ' Only string cell values are decorated; rates and discounts get " %" and amounts are
         ' shown as currency in the current culture.
         If (elefatture.Columns(e.ColumnIndex).Name.Equals("eleiva") Or elefatture.Columns(e.ColumnIndex).Name.Equals("elesconto")) Then
@@ -325,7 +325,7 @@ Partial Public Class arubafattura
         e.KeyChar = Chr(key)
     End Sub
 
-    Private Sub gridIVA_SortCompare(sender As Object, e As DataGridViewSortCompareEventArgs)
+    Private Sub gridIVA_SortCompare(sender As Object, e As DataGridViewSortCompareEventArgs) Handles gridIVA.SortCompare
         e.SortResult = String.Compare(Mid(e.CellValue1.ToString, 1, 5), CStr(CDbl(e.CellValue2.ToString)))
         e.Handled = True
     End Sub

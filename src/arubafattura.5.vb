@@ -13,7 +13,7 @@ Partial Public Class arubafattura
     ''' Only the displayed text changes; the cell's stored code stays as it is. Values that are null
     ''' or not strings are shown untouched.
     ''' </summary>
-    Private Sub fattCollegate_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub fattCollegate_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles fattCollegate.CellFormatting
 
         If fattCollegate.Columns(e.ColumnIndex).Name.Equals("eleStato") Then
             Dim str As String = TryCast(e.Value, String)

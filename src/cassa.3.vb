@@ -3,7 +3,7 @@ Imports MySql.Data.MySqlClient
 Partial Public Class cassa
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnPrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         ' Any failing step, such as a missing template marker or an unparsable date, is skipped
         ' and the rest still runs. This means the wait panel is still hidden at the end.
         On Error Resume Next
@@ -190,7 +190,7 @@ Partial Public Class cassa
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         txtnscontrino.Text = ""
         dgRic.DataSource = Nothing
         gbRicerca.Visible = False
@@ -203,7 +203,7 @@ Partial Public Class cassa
 
     End Sub
 
-    Private Sub calendario_DateChanged(sender As Object, e As DateRangeEventArgs)
+    Private Sub calendario_DateChanged(sender As Object, e As DateRangeEventArgs) Handles calendario.DateChanged
 
         ricSing.MyDate.Text = calendario.SelectionStart.ToString
 
@@ -303,7 +303,7 @@ Partial Public Class cassa
         base.Enabled = False
     End Sub
 
-    Private Sub dgRic_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub dgRic_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgRic.CellFormatting
         ' Stored status codes are shown as labels. Unknown codes are displayed as stored.
         If Me.dgRic.Columns(e.ColumnIndex).Name.Equals("ricscostato") Then
             Dim sValue As String = TryCast(e.Value, String)
@@ -344,7 +344,7 @@ Partial Public Class cassa
         End If
     End Sub
 
-    Private Sub dgRic_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgRic_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgRic.CellDoubleClick
         ' Nothing is loaded when the grid is empty or while the options panel is open.
         If dgRic.Rows.Count = 0 Then
             Exit Sub
@@ -504,7 +504,7 @@ Partial Public Class cassa
         base.Enabled = True
     End Sub
 
-    Private Sub txtnscontrino_GotFocus(sender As Object, e As EventArgs)
+    Private Sub txtnscontrino_GotFocus(sender As Object, e As EventArgs) Handles txtnscontrino.GotFocus
 
         sender.backcolor = Color.Yellow
 
@@ -517,7 +517,7 @@ Partial Public Class cassa
     End Sub
 
 
-    Private Sub btnAddModello_Click(sender As Object, e As EventArgs)
+    Private Sub btnAddModello_Click(sender As Object, e As EventArgs) Handles btnAddModello.Click
         ' An idModello of 0 marks the template being named as a new one.
         idModello = 0
         textNomeModello.Text = ""
@@ -531,7 +531,7 @@ Partial Public Class cassa
     End Sub
 
 
-    Private Sub btnBackNome_Click(sender As Object, e As EventArgs)
+    Private Sub btnBackNome_Click(sender As Object, e As EventArgs) Handles btnBackNome.Click
         frmNomeModello.Visible = False
         Panel1.Enabled = True
     End Sub

@@ -39,20 +39,20 @@ Partial Class cassa
         Me.btnPrint.Location = New System.Drawing.Point(8, 26)
         Me.btnPrint.Size = New System.Drawing.Size(110, 32)
         Me.btnPrint.Text = "STAMPA"
-        Me.panDett.Controls.Add(Me.btnPrint)
+        Me.gbStaScon.Controls.Add(Me.btnPrint)
         '
         'Button1
         '
         Me.Button1.Name = "Button1"
         Me.Button1.Location = New System.Drawing.Point(124, 26)
         Me.Button1.Size = New System.Drawing.Size(110, 32)
-        Me.Button1.Text = ""
-        Me.panDett.Controls.Add(Me.Button1)
+        Me.Button1.Text = "CHIUDI"
+        Me.gbStaScon.Controls.Add(Me.Button1)
         '
         'Label22
         '
         Me.Label22.Name = "Label22"
-        Me.Label22.Location = New System.Drawing.Point(240, 26)
+        Me.Label22.Location = New System.Drawing.Point(8, 26)
         Me.Label22.Size = New System.Drawing.Size(130, 20)
         Me.Label22.Text = "TOTALE"
         Me.panDett.Controls.Add(Me.Label22)
@@ -60,42 +60,42 @@ Partial Class cassa
         'btnEmail
         '
         Me.btnEmail.Name = "btnEmail"
-        Me.btnEmail.Location = New System.Drawing.Point(376, 26)
+        Me.btnEmail.Location = New System.Drawing.Point(240, 26)
         Me.btnEmail.Size = New System.Drawing.Size(110, 32)
         Me.btnEmail.Text = "INVIA EMAIL"
-        Me.panDett.Controls.Add(Me.btnEmail)
+        Me.gbStaScon.Controls.Add(Me.btnEmail)
         '
         'btnWA
         '
         Me.btnWA.Name = "btnWA"
-        Me.btnWA.Location = New System.Drawing.Point(8, 64)
+        Me.btnWA.Location = New System.Drawing.Point(356, 26)
         Me.btnWA.Size = New System.Drawing.Size(110, 32)
         Me.btnWA.Text = "WHATSAPP"
-        Me.panDett.Controls.Add(Me.btnWA)
+        Me.gbStaScon.Controls.Add(Me.btnWA)
         '
         'txttel
         '
-        Me.panDett.Controls.Add(Me.txttel)
+        Me.gbStaScon.Controls.Add(Me.txttel)
         '
         'Label21
         '
         Me.Label21.Name = "Label21"
-        Me.Label21.Location = New System.Drawing.Point(124, 64)
+        Me.Label21.Location = New System.Drawing.Point(8, 64)
         Me.Label21.Size = New System.Drawing.Size(130, 20)
         Me.Label21.Text = "EMAIL"
-        Me.panDett.Controls.Add(Me.Label21)
+        Me.gbStaScon.Controls.Add(Me.Label21)
         '
         'Label20
         '
         Me.Label20.Name = "Label20"
-        Me.Label20.Location = New System.Drawing.Point(260, 64)
+        Me.Label20.Location = New System.Drawing.Point(144, 64)
         Me.Label20.Size = New System.Drawing.Size(130, 20)
         Me.Label20.Text = "TELEFONO"
-        Me.panDett.Controls.Add(Me.Label20)
+        Me.gbStaScon.Controls.Add(Me.Label20)
         '
         'txtemail
         '
-        Me.panDett.Controls.Add(Me.txtemail)
+        Me.gbStaScon.Controls.Add(Me.txtemail)
         '
         'cmbIvacod
         '
@@ -326,16 +326,6 @@ Partial Class cassa
         Me.BtmConfNome.Text = "CONFERMA"
         Me.frmNomeModello.Controls.Add(Me.BtmConfNome)
         '
-        'dgAllelenchi
-        '
-        Me.dgAllelenchi.Name = "dgAllelenchi"
-        Me.dgAllelenchi.Location = New System.Drawing.Point(8, 274)
-        Me.dgAllelenchi.Size = New System.Drawing.Size(640, 220)
-        Me.dgAllelenchi.Visible = False
-        Me.dgAllelenchi.AllowUserToAddRows = False
-        Me.dgAllelenchi.RowHeadersVisible = False
-        Me.dgAllelenchi.ReadOnly = True
-        '
         'Panel2
         '
         Me.Panel2.Name = "Panel2"
@@ -414,14 +404,14 @@ Partial Class cassa
         'Button9
         '
         Me.Button9.Name = "Button9"
-        Me.Button9.Location = New System.Drawing.Point(8, 500)
+        Me.Button9.Location = New System.Drawing.Point(124, 236)
         Me.Button9.Size = New System.Drawing.Size(110, 32)
         Me.Button9.Text = "ARCHIVIO"
         '
         'RichTextBox1
         '
         Me.RichTextBox1.Name = "RichTextBox1"
-        Me.RichTextBox1.Location = New System.Drawing.Point(124, 500)
+        Me.RichTextBox1.Location = New System.Drawing.Point(240, 236)
         Me.RichTextBox1.Size = New System.Drawing.Size(300, 80)
         Me.RichTextBox1.Visible = False
         '
@@ -540,7 +530,7 @@ Partial Class cassa
         'RichTextBox2
         '
         Me.RichTextBox2.Name = "RichTextBox2"
-        Me.RichTextBox2.Location = New System.Drawing.Point(8, 586)
+        Me.RichTextBox2.Location = New System.Drawing.Point(8, 322)
         Me.RichTextBox2.Size = New System.Drawing.Size(300, 80)
         Me.RichTextBox2.Visible = False
         '
@@ -640,22 +630,19 @@ Partial Class cassa
         '
         'cbAutArc
         '
-        Me.cbAutArc.Name = "cbAutArc"
-        Me.cbAutArc.Location = New System.Drawing.Point(688, 26)
-        Me.cbAutArc.Size = New System.Drawing.Size(150, 22)
         Me.panArch.Controls.Add(Me.cbAutArc)
         '
         'txtndocArc
         '
         Me.txtndocArc.Name = "txtndocArc"
-        Me.txtndocArc.Location = New System.Drawing.Point(8, 56)
+        Me.txtndocArc.Location = New System.Drawing.Point(688, 26)
         Me.txtndocArc.Size = New System.Drawing.Size(150, 22)
         Me.panArch.Controls.Add(Me.txtndocArc)
         '
         'Label46
         '
         Me.Label46.Name = "Label46"
-        Me.Label46.Location = New System.Drawing.Point(164, 56)
+        Me.Label46.Location = New System.Drawing.Point(8, 56)
         Me.Label46.Size = New System.Drawing.Size(130, 20)
         Me.Label46.Text = "N. DOCUMENTO"
         Me.panArch.Controls.Add(Me.Label46)
@@ -663,7 +650,7 @@ Partial Class cassa
         'Button4
         '
         Me.Button4.Name = "Button4"
-        Me.Button4.Location = New System.Drawing.Point(300, 56)
+        Me.Button4.Location = New System.Drawing.Point(144, 56)
         Me.Button4.Size = New System.Drawing.Size(110, 32)
         Me.Button4.Text = "CERCA"
         Me.panArch.Controls.Add(Me.Button4)
@@ -796,6 +783,12 @@ Partial Class cassa
         Me.rtBody.Text = "<tr><td>xxdettagliosingoloxx<br>xxqtaxx-xximportosingoloxx</td><td>xxivaxx</td><td align=""right"">xximportodettaglioxx</td></tr>"
         Me.rtEsenzione.Text = "<tr><td colspan=""3"">xxesenzionexx</td></tr>"
         Me.rtFinale.Text = "</table><hr><table width=""100%""><tr><td><b>TOTALE COMPLESSIVO</b></td><td align=""right""><b>xxtotalecomplessivoxx</b></td></tr><tr><td>di cui IVA</td><td align=""right"">xximportoivaxx</td></tr><tr><td>Pagamento xxpagamentoxx</td><td align=""right"">xximportopagamentoxx</td></tr><tr><td>Importo pagato</td><td align=""right"">xximportopagatoxx</td></tr></table><br><center>xxdataoraxx<br>DOCUMENTO N. xxnumerodocumentoxx<br>iniziolotteriaCodice&nbsp;lotteriafinelotteria</center></body></html>"
+        Me.dgidDett.Visible = False
+        Me.elecodmodello.Visible = False
+        Me.eledettiddett.Visible = False
+        Me.eleidmodello.Visible = False
+        Me.eledettfreeid.Visible = False
+        Me.ricScIdscontrino.Visible = False
     End Sub
 
 End Class

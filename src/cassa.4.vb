@@ -23,7 +23,7 @@ Imports Newtonsoft.Json.Linq
 Partial Public Class cassa
     Inherits Form
 
-    Private Sub BtmConfNome_Click(sender As Object, e As EventArgs)
+    Private Sub BtmConfNome_Click(sender As Object, e As EventArgs) Handles BtmConfNome.Click
         'controlli
         If textNomeModello.Text.Trim = "" Then
             MsgBox("Digitare il 'NOME' da assegnare all'elenco.")
@@ -191,7 +191,7 @@ Partial Public Class cassa
             msgeca.ShowDialog()
         End If
     End Sub
-    Private Sub btnOrEl_Click(sender As Object, e As EventArgs)
+    Private Sub btnOrEl_Click(sender As Object, e As EventArgs) Handles btnOrEl.Click
         mostrato = False
         CaricaDatiDettaglio()
         gbElenchi.BringToFront()
@@ -200,7 +200,7 @@ Partial Public Class cassa
         mostrato = True
     End Sub
 
-    Private Sub btmadd_Click(sender As Object, e As EventArgs)
+    Private Sub btmadd_Click(sender As Object, e As EventArgs) Handles btmadd.Click
         ' Without a template there is nothing to attach a line to.
         If eleModelli.RowCount = 0 Then
             Exit Sub
@@ -225,7 +225,7 @@ Partial Public Class cassa
     ''' Re-enables whichever list the editor was opened from: template lines (Panel1) or free items
     ''' (Panel5).
     ''' </summary>
-    Private Sub btnElAnn_Click(sender As Object, e As EventArgs)
+    Private Sub btnElAnn_Click(sender As Object, e As EventArgs) Handles btnElAnn.Click
         gbAddDett.Visible = False
         If gbdettfree.Visible = False Then
             Panel1.Enabled = True
@@ -235,14 +235,14 @@ Partial Public Class cassa
         End If
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles btnBackelen.Click
         caricaprecomp()
         gbElenchi.Visible = False
         ' Re-enables the form disabled in btnOrEl_Click.
         MyBase.Enabled = True
     End Sub
 
-    Private Sub btnModModello_Click(sender As Object, e As EventArgs)
+    Private Sub btnModModello_Click(sender As Object, e As EventArgs) Handles btnModModello.Click
         If eleModelli.RowCount = 0 Then
             Exit Sub
         End If
@@ -257,7 +257,7 @@ Partial Public Class cassa
         textNomeModello.Focus()
     End Sub
 
-    Private Sub btnDelModello_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelModello_Click(sender As Object, e As EventArgs) Handles btnDelModello.Click
         If eleModelli.RowCount = 0 Then
             Exit Sub
         End If
@@ -316,7 +316,7 @@ Partial Public Class cassa
         End If
     End Sub
 
-    Private Sub btnMod_Click(sender As Object, e As EventArgs)
+    Private Sub btnMod_Click(sender As Object, e As EventArgs) Handles btnMod.Click
         On Error Resume Next
         If eledettagli.RowCount = 0 Then
             Exit Sub
@@ -343,7 +343,7 @@ Partial Public Class cassa
         elQta.Focus()
     End Sub
 
-    Private Sub btnElconf_Click(sender As Object, e As EventArgs)
+    Private Sub btnElconf_Click(sender As Object, e As EventArgs) Handles btnElconf.Click
 
         If gbdettfree.Visible = False Then
             ' Template lines default to quantity 1 when left blank or zero. Free items have no
@@ -548,13 +548,13 @@ Partial Public Class cassa
         End If
     End Sub
 
-    Private Sub eleModelli_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub eleModelli_SelectionChanged(sender As Object, e As EventArgs) Handles eleModelli.SelectionChanged
         ' Skipped while a reload is rebinding the grid.
         If mostrato = False Then Exit Sub
         caricasingoloscontrino()
     End Sub
 
-    Private Sub dgSelEle_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgSelEle_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgSelEle.CellDoubleClick
         If dgSelEle.RowCount = 0 Then Exit Sub
         ' A non-empty txtIdade means the document has already been issued; a template may only
         ' fill a receipt not yet issued.
@@ -592,7 +592,7 @@ Partial Public Class cassa
         End If
     End Sub
 
-    Private Sub btnOrDe_Click(sender As Object, e As EventArgs)
+    Private Sub btnOrDe_Click(sender As Object, e As EventArgs) Handles btnOrDe.Click
         ' Free items carry no quantity, so its field and label are hidden until Button12_Click
         ' shows them again.
         elQta.Visible = False
@@ -602,14 +602,14 @@ Partial Public Class cassa
         MyBase.Enabled = False
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         gbdettfree.Visible = False
         MyBase.Enabled = True
         elQta.Visible = True
         Label26.Visible = True
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
         gbAddDett.Text = " Inserisci Dettaglio "
         elDescr.Text = ""

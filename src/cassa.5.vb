@@ -6,7 +6,7 @@ Imports HtmlAgilityPack
 Partial Public Class cassa
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button5_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button5_Click_1(sender As Object, e As EventArgs) Handles Button5.Click
         On Error Resume Next
         ' On Error Resume Next is active here, so a failing step (for example a non-numeric amount
         ' or a VAT item shorter than two characters) is skipped and the edit panel still opens
@@ -31,7 +31,7 @@ Partial Public Class cassa
         elDescr.Focus()
     End Sub
 
-    Private Sub btmdel_Click(sender As Object, e As EventArgs)
+    Private Sub btmdel_Click(sender As Object, e As EventArgs) Handles btmdel.Click
         Dim messaggio As String
         Dim caption As String
         Dim icona As MessageBoxIcon
@@ -95,7 +95,7 @@ Partial Public Class cassa
         End If
 
     End Sub
-    Private Sub Button8_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button8_Click_1(sender As Object, e As EventArgs) Handles btndeletedettfree.Click
         Dim messaggio As String
         Dim caption As String
         Dim icona As MessageBoxIcon
@@ -152,7 +152,7 @@ Partial Public Class cassa
         End If
     End Sub
 
-    Private Sub dgSelDett_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgSelDett_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgSelDett.CellDoubleClick
         If dgSelDett.RowCount = 0 Then Exit Sub
         txtDescr.Text = dgSelDett.Item("dgseldettdescr", dgSelDett.CurrentRow.Index).Value.ToString
         timpo.Text = CDbl(dgSelDett.Item("dgseldettimpo", dgSelDett.CurrentRow.Index).Value.ToString).ToString("C")
@@ -162,7 +162,7 @@ Partial Public Class cassa
             If cmbIva.Items.Item(k).ToString.Substring(0, 2) = dgSelDett.Item("dgseldettiva", dgSelDett.CurrentRow.Index).Value.ToString Then cmbIva.SelectedIndex = k : Exit For
         Next
     End Sub
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         dgRic.Columns("ricscotp").Visible = True
         dgRic.Columns("ricscoop").Visible = True
         dgRic.Columns("ricScAut").Visible = True
@@ -176,7 +176,7 @@ Partial Public Class cassa
         gbRicerca.Visible = True
     End Sub
 
-    Private Sub btnCambPassDC_Click_1(sender As Object, e As EventArgs)
+    Private Sub btnCambPassDC_Click_1(sender As Object, e As EventArgs) Handles btnCambPassDC.Click
         ' Whatever is chosen here is overridden below, where index 0 is selected.
         If autosDC.Items.Count > 2 Then autosDC.SelectedIndex = 0 Else autosDC.SelectedIndex = 1
         btnSendPass.Visible = True
@@ -202,7 +202,7 @@ Partial Public Class cassa
         txtPassCasNewConf.Text = ""
         autosDC.Focus()
     End Sub
-    Private Sub BtmHide_Click(sender As Object, e As EventArgs)
+    Private Sub BtmHide_Click(sender As Object, e As EventArgs) Handles BtmHide.Click
         txtPassCas.PasswordChar = "*"
         txtPassCasNew.PasswordChar = "*"
         txtPassCasNewConf.PasswordChar = "*"
@@ -214,7 +214,7 @@ Partial Public Class cassa
     ''' This button does not unmask anything by itself. It only opens the PIN panel, and unmasking
     ''' happens in btnConf_Click after the level check.
     ''' </summary>
-    Private Sub BtmVedi_Click(sender As Object, e As EventArgs)
+    Private Sub BtmVedi_Click(sender As Object, e As EventArgs) Handles BtmVedi.Click
         gbOpzioni.Enabled = False
         pinpin.Text = ""
         gbPIN.BringToFront()
@@ -222,12 +222,12 @@ Partial Public Class cassa
         AcceptButton = btnConf
         pinpin.Focus()
     End Sub
-    Private Sub btnback_Click(sender As Object, e As EventArgs)
+    Private Sub btnback_Click(sender As Object, e As EventArgs) Handles btnback.Click
         AcceptButton = Nothing
         gbPIN.Visible = False
         gbOpzioni.Enabled = True
     End Sub
-    Private Sub btnConf_Click(sender As Object, e As EventArgs)
+    Private Sub btnConf_Click(sender As Object, e As EventArgs) Handles btnConf.Click
         ' Blank input is rejected after trimming, but the match below compares the untrimmed text.
         If pinpin.Text.Trim = "" Then
             MsgBox("Digitare correttamente il P.I.N. di un operatore con 'livello 3'.")
@@ -266,11 +266,11 @@ Partial Public Class cassa
         BtmVedi.Visible = False
         BtmHide.Visible = True
     End Sub
-    Private Sub btnBackOpz_Click(sender As Object, e As EventArgs)
+    Private Sub btnBackOpz_Click(sender As Object, e As EventArgs) Handles btnBackOpz.Click
         gbOpzioni.Visible = False
         base.Enabled = True
     End Sub
-    Private Sub btnDatiFisc_Click(sender As Object, e As EventArgs)
+    Private Sub btnDatiFisc_Click(sender As Object, e As EventArgs) Handles btnDatiFisc.Click
         datifisc.ShowDialog()
         caricadatifatt()
     End Sub
@@ -326,7 +326,7 @@ Partial Public Class cassa
         mostrato = True
     End Sub
 
-    Private Sub cassa_Shown(sender As Object, e As EventArgs)
+    Private Sub cassa_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         If messag <> "" Then
             msgeca.avviso.Text = messag
             msgeca.ShowDialog()
@@ -338,7 +338,7 @@ Partial Public Class cassa
         End If
     End Sub
 
-    Private Sub autosDC_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub autosDC_SelectedIndexChanged(sender As Object, e As EventArgs) Handles autosDC.SelectedIndexChanged
         ' mostrato is False until the form is shown and while btnDatiFisc_Click rebuilds the
         ' lists.
         If mostrato Then
@@ -354,7 +354,7 @@ Partial Public Class cassa
             End If
         End If
     End Sub
-    Private Sub Button14_Clic(sender As Object, e As EventArgs)
+    Private Sub Button14_Clic(sender As Object, e As EventArgs) Handles btnRicercadc.Click
         btnCambPassDC.Enabled = True
         btnresocon.Enabled = True
         btnRicercadc.Enabled = False
@@ -368,7 +368,7 @@ Partial Public Class cassa
         btnSendPass.Visible = False
         BtnSendRic.Visible = True
     End Sub
-    Private Sub txtDescr_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtDescr_TextChanged(sender As Object, e As EventArgs) Handles txtDescr.TextChanged
     End Sub
     Private Sub txt_gotfocus(sender As Object, e As EventArgs)
         ' Shared focus handlers, late-bound on sender, so every control wired to them must expose
@@ -379,22 +379,22 @@ Partial Public Class cassa
         sender.backcolor = Color.White
     End Sub
 
-    Private Sub btnPanDc_MouseHover(sender As Object, e As EventArgs)
+    Private Sub btnPanDc_MouseHover(sender As Object, e As EventArgs) Handles btnPanDc.MouseHover
         sender.ForeColor = Color.Black
     End Sub
-    Private Sub btnPanDc_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btnPanDc_MouseLeave(sender As Object, e As EventArgs) Handles btnPanDc.MouseLeave
         sender.ForeColor = Color.White
     End Sub
-    Private Sub base_Paint(sender As Object, e As PaintEventArgs)
+    Private Sub base_Paint(sender As Object, e As PaintEventArgs) Handles base.Paint
     End Sub
-    Private Sub dgRic_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
-    End Sub
-
-    Private Sub txttiposco_TextChanged(sender As Object, e As EventArgs)
-
+    Private Sub dgRic_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgRic.CellContentClick
     End Sub
 
-    Private Sub btnresocon_Click(sender As Object, e As EventArgs)
+    Private Sub txttiposco_TextChanged(sender As Object, e As EventArgs) Handles txttiposco.TextChanged
+
+    End Sub
+
+    Private Sub btnresocon_Click(sender As Object, e As EventArgs) Handles btnresocon.Click
         btnCambPassDC.Enabled = True
         btnresocon.Enabled = False
         btnRicercadc.Enabled = True
@@ -407,16 +407,16 @@ Partial Public Class cassa
         btnSendPass.Visible = False
         BtnSendRic.Visible = True
     End Sub
-    Private Sub calendario2_DateSelected(sender As Object, e As DateRangeEventArgs)
+    Private Sub calendario2_DateSelected(sender As Object, e As DateRangeEventArgs) Handles calendario2.DateSelected
         ricsing2.MyDate.Text = calendario2.SelectionStart.ToString
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         gbResoconAdE.Visible = False
         gbOpzioni.Enabled = True
     End Sub
 
-    Private Sub dgResAde_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub dgResAde_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgResAde.CellFormatting
         If dgResAde.Columns(e.ColumnIndex).Name.Equals("dgResAdeDescr") Then
             ' TryCast leaves non-string cell values unchanged.
             Dim contentdgResAdeDescr As String = TryCast(e.Value, String)
@@ -438,7 +438,7 @@ Partial Public Class cassa
             End If
         End If
     End Sub
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim dapassaredata As DateTime
         Dim apassaredata As DateTime
         Dim daschontrino As String = ""
@@ -485,7 +485,7 @@ Partial Public Class cassa
         If alArc.MyDate.Text <> "  /  /    " Then apassaredata = CDate(alArc.MyDate.Text)
         caricascontrini(dapassaredata, apassaredata, daschontrino, cbAutArc.SelectedItem.ToString)
     End Sub
-    Private Sub Button8_Click_2(sender As Object, e As EventArgs)
+    Private Sub Button8_Click_2(sender As Object, e As EventArgs) Handles Button8.Click
         Dim rows As Integer = dgRic.Rows.Count
         If rows = 0 Then Exit Sub
         Dim stampa As DialogResult = finestrastampa.ShowDialog()
@@ -496,12 +496,12 @@ Partial Public Class cassa
             finestrastampa.Document.Print()
         End If
     End Sub
-    Private Sub documentodastampare_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
+    Private Sub documentodastampare_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles documentodastampare.PrintPage
         ' One PrintDocument serves both result grids. The ADE layout is used while the options
         ' panel is visible, the GARBETO layout otherwise.
         If gbOpzioni.Visible = True Then e = stampaade(e, "ADE") Else e = stampaade(e, "GARBETO")
     End Sub
-    Private Sub documentodastampare_BeginPrint(sender As Object, e As PrintEventArgs)
+    Private Sub documentodastampare_BeginPrint(sender As Object, e As PrintEventArgs) Handles documentodastampare.BeginPrint
         ' The page and row counters are reset both before and after a job, so every print starts
         ' from page zero even if the previous one was interrupted.
         progressivo = 0
@@ -509,7 +509,7 @@ Partial Public Class cassa
         numeropagina = 0
     End Sub
 
-    Private Sub documentodastampare_EndPrint(sender As Object, e As PrintEventArgs)
+    Private Sub documentodastampare_EndPrint(sender As Object, e As PrintEventArgs) Handles documentodastampare.EndPrint
         progressivo = 0
         elementi = 0
         numeropagina = 0

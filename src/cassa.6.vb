@@ -172,7 +172,7 @@ Partial Public Class cassa
 
     End Function
 
-    Private Sub txttel_TextChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub txttel_TextChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles txttel.TextChanged
 
     End Sub
 

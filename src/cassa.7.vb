@@ -12,7 +12,7 @@ Partial Public Class cassa
     ''' receipts by number or period, and panResocon shows one day's totals. Each run logs in to the
     ''' agency portal from scratch inside its own HttpClient.
     ''' </summary>
-    Private Async Sub BtnSendRic_Click(sender As Object, e As EventArgs)
+    Private Async Sub BtnSendRic_Click(sender As Object, e As EventArgs) Handles BtnSendRic.Click
         '*******************************************
         Dim logsuccess As String = ""
         Dim xToken As String = ""

@@ -51,7 +51,7 @@ Partial Public Class conteggi
         Me.Dispose()
     End Sub
 
-    Private Sub conteggi_Activated(sender As Object, e As EventArgs)
+    Private Sub conteggi_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Errors are ignored so that a failing form does not stop the rest from being restored.
         On Error Resume Next
         ' This undoes the minimise handling in WndProc: every open form is shown again and set
@@ -63,7 +63,7 @@ Partial Public Class conteggi
 
     End Sub
 
-    Private Sub conteggi_Load(sender As Object, e As EventArgs)
+    Private Sub conteggi_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' cmbCausali must already hold at least one item, or this assignment throws.
         cmbCausali.SelectedIndex = 0
         ' The grid indexer takes the column name first and then the row, so col is a row index

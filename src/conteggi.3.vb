@@ -54,8 +54,7 @@ Partial Public Class conteggi
 
     End Sub
 
-    Private Sub cqcRm_Click(sender As Object, e As EventArgs)
-
+    Private Sub cqcRm_Click(sender As Object, e As EventArgs) Handles cqcRm.DoubleClick
         bsCors.Filter = "rich = 'RR' and tipocqc = 'M' "
         eleIscritti.Visible = False
         eleiscrittiDup.Visible = True

@@ -318,8 +318,7 @@ Partial Public Class conteggi
     ''' <summary>
     ''' Shows the photo and signature of the candidate in the selected row of eleIscritti.
     ''' </summary>
-    Private Sub eleIscritti_SelectionChanged(sender As Object, e As EventArgs)
-
+    Private Sub eleIscritti_SelectionChanged(sender As Object, e As EventArgs) Handles eleIscritti.SelectionChanged
         ' Both images are cleared first. This way a candidate with no stored photo, or a failed
         ' load, never shows the previous candidate's pictures.
         foto.Image = Nothing

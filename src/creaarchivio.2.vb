@@ -14,12 +14,33 @@ Partial Public Class creaarchivio
         Dim codab As Integer
     End Structure
 
-    Dim BsAna As BindingSource
+    Dim BsAna As New BindingSource
+
+    ''' <summary>
+    ''' Fills the school list (item 0 "****", item n = row n-1 of dAutoscuole) and the years of issue
+    ''' ("TUTTO" and the last ten), then loads the licences issued in the current year.
+    ''' </summary>
+    Private Sub creaarchivio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        codautos.Items.Add("****")
+        For iny As Integer = 0 To frmmenu.dAutoscuole.RowCount - 1
+            If Not frmmenu.dAutoscuole.Item("codaut", iny).Value Is Nothing Then
+                codautos.Items.Add(frmmenu.dAutoscuole.Item("codaut", iny).Value.ToString)
+            End If
+        Next
+        codautos.SelectedIndex = If(codautos.Items.Count = 2, 1, 0)
+        cmbAnno.Items.Add("TUTTO")
+        For anno As Integer = Year(Now) To Year(Now) - 10 Step -1
+            cmbAnno.Items.Add(CStr(anno))
+        Next
+        cmbAnno.SelectedItem = CStr(Year(Now))
+        CaricaDatixxx(cmbAnno.SelectedItem)
+        IMPOSTAFILTRI()
+    End Sub
     Dim FATTO As Boolean
 
-    Dim dtprov As DataTable
+    Dim dtprov As New DataTable
 
-    Private Sub cmbAnno_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbAnno_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbAnno.SelectedIndexChanged
         ' Until FATTO is set, year changes are ignored.
         If Not FATTO Then
             Exit Sub
@@ -60,7 +81,7 @@ Partial Public Class creaarchivio
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim OPENfd As New OpenFileDialog
         With OPENfd
             .Title = "Seleziona il file contenente i dati"
@@ -137,11 +158,11 @@ Partial Public Class creaarchivio
     End Sub
 
 
-    Private Sub eleIscritti_RowHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub eleIscritti_RowHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles eleIscritti.RowHeaderMouseClick
 
     End Sub
 
-    Private Sub eleIscritti_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub eleIscritti_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles eleIscritti.ColumnHeaderMouseClick
         ' A header click re-sorts the grid, so the numbers are rewritten by display position to
         ' stay 1 to n.
         For i As Integer = 0 To eleIscritti.Rows.Count - 1

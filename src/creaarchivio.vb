@@ -72,7 +72,7 @@ Partial Public Class creaarchivio
     End Sub
 
 
-    Private Sub creaScadenze_Activated(sender As System.Object, e As System.EventArgs)
+    Private Sub creaScadenze_Activated(sender As System.Object, e As System.EventArgs) Handles MyBase.Activated
         Dim f As Form
 
         ' Errors are ignored so that one form that cannot be restored does not stop the others.
@@ -430,7 +430,7 @@ Partial Public Class creaarchivio
     ''' If a message is already set when the form is shown, it is displayed and the form closes
     ''' before the category lists are built.
     ''' </summary>
-    Private Sub creaScadenze_Shown(sender As Object, e As System.EventArgs)
+    Private Sub creaScadenze_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
         If messag <> "" Then
             msgeca.avviso.Text = messag
             msgeca.ShowDialog()

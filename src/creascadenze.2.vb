@@ -104,7 +104,7 @@ Partial Public Class creascadenze
         commgeca.Dispose()
     End Sub
 
-    Private Sub creascadenze_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub creascadenze_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' The dates are added in fixed order AM to DE. The CBp boxes below are ordered by
         ' TabIndex, so their tab order must follow the same sequence for the two lists to pair by
         ' index.
@@ -152,7 +152,7 @@ Partial Public Class creascadenze
         ' during Load does not trigger a second load.
         fatto = True
     End Sub
-    Private Sub creascadenze_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub creascadenze_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any failing step here is skipped silently. For example, selecting index 1 does nothing
         ' useful when no school code was added.
         On Error Resume Next
@@ -362,7 +362,7 @@ Partial Public Class creascadenze
     Private Sub cmbMesi_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbMesi.SelectedIndexChanged
         If cmbAnno.SelectedIndex > -1 Then Button1_Click(btnFiltra, New System.EventArgs())
     End Sub
-    Private Sub cmbAnno_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbAnno_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAnno.SelectedIndexChanged
         If fatto Then
             ' No reload happens when the chosen year equals txtanno. Otherwise the data is
             ' reloaded before filtering, because the filter needs the new table.
@@ -384,7 +384,7 @@ Partial Public Class creascadenze
         finestraanteprima.WindowState = FormWindowState.Maximized
         finestraanteprima.ShowDialog()
     End Sub
-    Private Sub documentodastampare_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub documentodastampare_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.BeginPrint
         ' The counters are reset so that each preview or print starts again from the first page
         ' and first row.
         progressivo = 0
@@ -406,7 +406,7 @@ Partial Public Class creascadenze
         documentodastampare.DefaultPageSettings.Margins.Top = 0
         documentodastampare.DefaultPageSettings.Margins.Bottom = 0
     End Sub
-    Private Sub btnstampaNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnstampaNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnstampaNO.Click
 
         If finestrastampa.ShowDialog() = Windows.Forms.DialogResult.OK Then
             documentodastampare2.PrinterSettings = finestrastampa.PrinterSettings
@@ -415,7 +415,7 @@ Partial Public Class creascadenze
         End If
 
     End Sub
-    Private Sub documentodastampare2_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub documentodastampare2_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare2.BeginPrint
         progressivo = 0
         elementi = 0
         numeropagina = 0
@@ -431,7 +431,7 @@ Partial Public Class creascadenze
         documentodastampare2.DefaultPageSettings.Margins.Right = 0
         documentodastampare2.DefaultPageSettings.Margins.Left = 0
     End Sub
-    Private Sub documentodastampare2_EndPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub documentodastampare2_EndPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare2.EndPrint
         numeropagina = 0
         elementi = 0
         progressivo = 0
@@ -439,7 +439,7 @@ Partial Public Class creascadenze
         documentodastampare2.DefaultPageSettings.Margins.Right = marginedx
         documentodastampare2.DefaultPageSettings.Margins.Left = marginesx
     End Sub
-    Private Sub documentodastampare_EndPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub documentodastampare_EndPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.EndPrint
         numeropagina = 0
         elementi = 0
         progressivo = 0

@@ -6,7 +6,7 @@ Imports System.Drawing
 Partial Public Class creascadenze
     Inherits System.Windows.Forms.Form
 
-    Private Sub documentodastampare2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub documentodastampare2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles documentodastampare2.PrintPage
         ' With On Error Resume Next, a statement that throws is skipped and printing continues
         ' with the next one. A cell whose value cannot be converted or cut is left blank instead
         ' of stopping the page.
@@ -279,7 +279,7 @@ Partial Public Class creascadenze
         End If
 
     End Sub
-    Private Sub documentodastampare_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub documentodastampare_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage
         On Error Resume Next
         Dim G4 As Graphics = e.Graphics
 
@@ -376,7 +376,7 @@ Partial Public Class creascadenze
         End If
     End Sub
 
-    Private Sub btnAnteprimaNO_Click(sender As Object, e As EventArgs)
+    Private Sub btnAnteprimaNO_Click(sender As Object, e As EventArgs) Handles btnAnteprimaNO.Click
 
         ' The preview runs the PrintPage handler of documentodastampare2, which advances elementi
         ' and numeropagina while the preview pages are rendered.

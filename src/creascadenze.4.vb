@@ -300,7 +300,7 @@ Partial Public Class creascadenze
     ''' Closes the detail panel and enables the form again, which was disabled when the panel
     ''' opened.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         panDettaglio.Visible = False
         Me.Enabled = True
         svuotatutto()
@@ -609,7 +609,7 @@ Partial Public Class creascadenze
     ''' Flips Checked on each click for these six boxes. The CheckedChanged handler below then
     ''' updates the colour and the date field.
     ''' </summary>
-    Private Sub CBpAM_click(sender As Object, e As EventArgs) Handles CBpDE.Click, CBpD1E.Click, CBpCE.Click, CBpBE.Click, CBpD.Click, CBpC1E.Click
+    Private Sub CBpAM_click(sender As Object, e As EventArgs) Handles CBpAM.Click, CBpA1.Click, CBpA2.Click, CBpA.Click, CBpB1.Click, CBpB.Click, CBpC1.Click, CBpC.Click, CBpD1.Click, CBpDE.Click, CBpD1E.Click, CBpCE.Click, CBpBE.Click, CBpD.Click, CBpC1E.Click
         If sender.checked = True Then
             sender.checked = False
         Else
@@ -620,7 +620,7 @@ Partial Public Class creascadenze
     End Sub
 
 
-    Private Sub CBpAM_CheckedChanged(sender As Object, e As EventArgs) Handles CBpDE.CheckedChanged, CBpD1E.CheckedChanged, CBpCE.CheckedChanged, CBpBE.CheckedChanged, CBpD.CheckedChanged, CBpC1E.CheckedChanged
+    Private Sub CBpAM_CheckedChanged(sender As Object, e As EventArgs) Handles CBpAM.CheckedChanged, CBpA1.CheckedChanged, CBpA2.CheckedChanged, CBpA.CheckedChanged, CBpB1.CheckedChanged, CBpB.CheckedChanged, CBpC1.CheckedChanged, CBpC.CheckedChanged, CBpD1.CheckedChanged, CBpDE.CheckedChanged, CBpD1E.CheckedChanged, CBpCE.CheckedChanged, CBpBE.CheckedChanged, CBpD.CheckedChanged, CBpC1E.CheckedChanged
         If sender.Checked Then
             sender.ForeColor = Color.Yellow
             ' Tag holds the box's index into matrPatPData, so it must equal the box's position in
@@ -635,13 +635,13 @@ Partial Public Class creascadenze
     Private Sub CBpC_CheckedChanged(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         finestraanteprima.Document = documentodastampare
         finestraanteprima.WindowState = System.Windows.Forms.FormWindowState.Maximized
         finestraanteprima.ShowDialog()
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If finestrastampa.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The chosen printer settings are copied to the document before it is assigned and
             ' printed.

@@ -158,7 +158,7 @@ Partial Public Class creascadenze
     ''' Variabile BindingSource per selezionare dalla Griglia i Codici Fiscali e fare la Ricerca
     ''' </summary>
     ''' <remarks></remarks>
-    Private BsPat As BindingSource
+    Private BsPat As New BindingSource
 
     ''' <summary>
     ''' Variabile per controllare la ricezione della mail dopo la richiesta
@@ -179,15 +179,14 @@ Partial Public Class creascadenze
     Dim radicex1 As String
 
     ''' <summary>
-    ''' Declared without New, so this is Nothing until code assigns a list. Reading Count or an
-    ''' index before then throws NullReferenceException.
+    ''' Date fields of the licence categories, paired by index with matrPatP (filled at Shown).
     ''' </summary>
-    Public matrPatPData As List(Of MiaData)
+    Public matrPatPData As New List(Of MiaData)
 
     ''' <summary>
-    ''' Also Nothing until assigned, with the same rule as the list above.
+    ''' Category check boxes of PanAbilit, in TabIndex order (filled at Shown).
     ''' </summary>
-    Public matrPatP As List(Of CheckBox)
+    Public matrPatP As New List(Of CheckBox)
 
     ''' <summary>
     ''' A Boolean field starts as False and keeps its value between calls and between operations on

@@ -48,7 +48,7 @@ Partial Public Class dettaglio
                     Dim img3 As New FileInfo(imageFilename)
                     If img3.Length >= 34900 Then
                         quality = quality - 2
-                        saveThumbnailJpeg(quality, outBmp, 400, 480, imageFilename)
+                        scansione.saveThumbnailJpeg(quality, outBmp, 400, 480, imageFilename)
                     Else
                         img3 = Nothing
                         Exit Do
@@ -56,7 +56,7 @@ Partial Public Class dettaglio
                 Loop
             Else
                 ' A file already under the limit is still re-saved once, at quality 100.
-                saveThumbnailJpeg(quality, outBmp, 400, 480, imageFilename)
+                scansione.saveThumbnailJpeg(quality, outBmp, 400, 480, imageFilename)
             End If
             img2 = Nothing
             formdaaprire.filefoto.Text = imageFilename
@@ -84,14 +84,14 @@ Partial Public Class dettaglio
                     Dim img3 As New FileInfo(imageFilename)
                     If img3.Length >= 19900 Then
                         quality = quality - 2
-                        saveThumbnailJpeg(quality, outBmp, 360, 72, imageFilename)
+                        scansione.saveThumbnailJpeg(quality, outBmp, 360, 72, imageFilename)
                     Else
                         img3 = Nothing
                         Exit Do
                     End If
                 Loop
             Else
-                saveThumbnailJpeg(quality, outBmp, 360, 72, imageFilename)
+                scansione.saveThumbnailJpeg(quality, outBmp, 360, 72, imageFilename)
             End If
             outBmp.Dispose()
             img2 = Nothing
@@ -478,4 +478,11 @@ Partial Public Class dettaglio
         End If
     End Sub
 
+    ' The JPEG encoder used by associa (scansione keeps its own GetEncoderInfo private).
+    Private Shared Function GetEncoderInfo(mimeType As String) As ImageCodecInfo
+        For Each codec As ImageCodecInfo In ImageCodecInfo.GetImageEncoders()
+            If codec.MimeType = mimeType Then Return codec
+        Next
+        Return Nothing
+    End Function
 End Class

@@ -21,7 +21,7 @@ Partial Public Class dettaglio
         End If
     End Sub
 
-    Private Sub dettaglio_Shown(sender As Object, e As EventArgs)
+    Private Sub dettaglio_Shown(sender As Object, e As EventArgs) Handles Me.Shown
     End Sub
 
     Private Sub diacritico_CheckedChanged(sender As Object, e As EventArgs) Handles diacritico.CheckedChanged

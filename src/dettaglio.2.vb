@@ -33,7 +33,7 @@ Partial Public Class dettaglio
     ''' expose Checked and ForeColor, or a MissingMemberException is thrown at run time. The removal
     ''' box stays red only while checked.
     ''' </summary>
-    Private Sub cbElimAM_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbElimAM_CheckedChanged(sender As Object, e As EventArgs) Handles cbElimAM.CheckedChanged, cbElimA.CheckedChanged
         If sender.Checked = True Then
             sender.ForeColor = Color.Red
         Else
@@ -45,7 +45,7 @@ Partial Public Class dettaglio
     ''' Flipping Checked here raises CheckedChanged whenever the value changes, which repaints the
     ''' colour. The lower-case member name still resolves because late binding ignores case.
     ''' </summary>
-    Private Sub cbElimAM_Click(sender As Object, e As EventArgs)
+    Private Sub cbElimAM_Click(sender As Object, e As EventArgs) Handles cbElimAM.Click, cbElimA.Click
         If sender.Checked = True Then
             sender.checked = False
         Else

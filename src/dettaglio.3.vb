@@ -1,7 +1,7 @@
 Partial Public Class dettaglio
     Inherits System.Windows.Forms.Form
 
-    Private Sub dettaglio_Load(sender As Object, e As EventArgs)
+    Private Sub dettaglio_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Boxes are taken in TabIndex order, so position within each category list follows the tab
         ' order on the panel. Only names starting with "ann" are collected.

@@ -450,7 +450,7 @@ Partial Public Class dettaglio
             If xdoc.GetElementsByTagName("pren:annotazione").Count > 0 Then
                 ' Annotations map to boxes by position. Any beyond the last box in vmatrANNCcert
                 ' raise an error that is skipped, so they are not shown.
-                For g = 0 To xdoc.GetElementsByTagName("pren:annotazione").Count - 1
+                For g As Integer = 0 To xdoc.GetElementsByTagName("pren:annotazione").Count - 1
                     CType(vmatrANNCcert(g), TextBox).Text = xdoc.GetElementsByTagName("pren:annotazione").Item(g).InnerText
                 Next
             End If
@@ -461,7 +461,7 @@ Partial Public Class dettaglio
 
         If xdoc.GetElementsByTagName("pren:anomalia").Count > 0 Then
 
-            For g = 0 To xdoc.GetElementsByTagName("pren:anomalia").Count - 1
+            For g As Integer = 0 To xdoc.GetElementsByTagName("pren:anomalia").Count - 1
                 anomalie.Items.Add(xdoc.GetElementsByTagName("pren:anomalia").Item(g).InnerText)
                 ' The colour is set only when at least one anomaly exists, and nothing here resets
                 ' it.

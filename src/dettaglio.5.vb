@@ -42,7 +42,7 @@ Partial Public Class dettaglio
             ' row of the search grid.
             dfn = visced.eleRicerca.Item("eledata", visced.eleRicerca.CurrentRow.Index).Value.ToString
         End If
-        dfn = modulo.calcemissprot(dfn)
+        dfn = Global.GarbeTo.modulo.calcemissprot(dfn)
         emissione.Text = dfn
         If vxml.GetElementsByTagName("pren:numeroKmhVelocitaMassimaPrescrizione").Count > 0 Then
             TXTVELOCITA.Text = vxml.GetElementsByTagName("pren:numeroKmhVelocitaMassimaPrescrizione").Item(0).InnerText
@@ -163,10 +163,10 @@ Partial Public Class dettaglio
             End If
         End If
         If vxml.GetElementsByTagName("pren:foto").Count > 0 Then
-            foto.Image = modulo.base64toimg(vxml.GetElementsByTagName("pren:foto").Item(0).InnerText)
+            foto.Image = Global.GarbeTo.modulo.base64toimg(vxml.GetElementsByTagName("pren:foto").Item(0).InnerText)
         End If
         If vxml.GetElementsByTagName("pren:firma").Count > 0 Then
-            firma.Image = modulo.base64toimg(vxml.GetElementsByTagName("pren:firma").Item(0).InnerText)
+            firma.Image = Global.GarbeTo.modulo.base64toimg(vxml.GetElementsByTagName("pren:firma").Item(0).InnerText)
         End If
 
         If vxml.GetElementsByTagName("pren:provinciaNascita").Count > 0 Then

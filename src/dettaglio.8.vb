@@ -90,12 +90,12 @@ Partial Public Class dettaglio
 
         'Foto
         If Xmla.GetElementsByTagName("pren:foto").Count > 0 Then
-            foto.Image = modulo.base64toimg(Xmla.GetElementsByTagName("pren:foto").Item(0).InnerText)
+            foto.Image = Global.GarbeTo.modulo.base64toimg(Xmla.GetElementsByTagName("pren:foto").Item(0).InnerText)
         End If
 
         'Firma
         If Xmla.GetElementsByTagName("pren:firma").Count > 0 Then
-            firma.Image = modulo.base64toimg(Xmla.GetElementsByTagName("pren:firma").Item(0).InnerText)
+            firma.Image = Global.GarbeTo.modulo.base64toimg(Xmla.GetElementsByTagName("pren:firma").Item(0).InnerText)
         End If
         'provncia Stato di Nascita
         If Xmla.GetElementsByTagName("pren:provinciaNascita").Count > 0 Then
@@ -462,7 +462,7 @@ Partial Public Class dettaglio
         GAbilitazioni.BringToFront()
         GAbilitazioni.Visible = True
     End Sub
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         GAbilitazioni.Visible = False
         Base.Enabled = True
     End Sub
@@ -504,5 +504,30 @@ Partial Public Class dettaglio
         ' CERTIFICATO nothing is copied first.
         Me.Dispose()
 
+    End Sub
+
+    ''' <summary>
+    ''' Expiry of an exam request: the theory exam must be taken within six months of the date the
+    ''' request was protocolled.
+    ''' </summary>
+    Private Function calcscadprot(dataprot As String) As Date
+        Return CDate(dataprot).AddMonths(6)
+    End Function
+
+    ''' <summary>
+    ''' Dates of the exam request in iscrEsame. "NUOVO" (request just acquired): issue date and
+    ''' request expiry set, no learner's permit (foglio rosa) yet. Any other stage: the permit is
+    ''' issued on that date and lasts twelve months.
+    ''' </summary>
+    Private Sub dateefogliorosa(fase As String, data As String)
+        If fase = "NUOVO" Then
+            iscrEsame.datemi.MyDate.Text = Format(CDate(data), "dd/MM/yyyy")
+            iscrEsame.scadins.MyDate.Text = Format(calcscadprot(data), "dd/MM/yyyy")
+            iscrEsame.emifr.MyDate.Text = "  /  /    "
+            iscrEsame.scadfr.MyDate.Text = "  /  /    "
+        Else
+            iscrEsame.emifr.MyDate.Text = Format(CDate(data), "dd/MM/yyyy")
+            iscrEsame.scadfr.MyDate.Text = Format(CDate(data).AddMonths(12), "dd/MM/yyyy")
+        End If
     End Sub
 End Class

@@ -130,40 +130,39 @@ Partial Public Class dettaglio
     ''' </summary>
     Dim formdaaprire As Object
     ''' <summary>
-    ''' These lists are Public, so other forms can read or replace them. None of the lists here is
-    ''' created with New, so each stays Nothing until some code builds it, and any access before
-    ''' that throws a NullReferenceException.
+    ''' These lists are Public, so other forms can read them. They are created empty with the form and
+    ''' filled by dettaglio_Load.
     ''' </summary>
-    Public vmatrPatPData As List(Of MyTextBox)
-    Public vmatrPatR As List(Of CheckBox)
-    Public vmatrPatP As List(Of CheckBox)
-    Public vmatrPatE As List(Of CheckBox)
-    Public vmatrIndT As List(Of CheckBox)
+    Public vmatrPatPData As New List(Of MyTextBox)
+    Public vmatrPatR As New List(Of CheckBox)
+    Public vmatrPatP As New List(Of CheckBox)
+    Public vmatrPatE As New List(Of CheckBox)
+    Public vmatrIndT As New List(Of CheckBox)
     ''' <summary>
     ''' Dim at class level makes these fields Private, so only this class and its other partial
     ''' files can reach them. The Public lists around them are visible to the rest of the program.
     ''' </summary>
-    Dim vmatrannAM As List(Of MyTextBox)
-    Dim vmatrannA1 As List(Of MyTextBox)
-    Dim vmatrannA2 As List(Of MyTextBox)
-    Dim vmatrannA As List(Of MyTextBox)
-    Dim vmatrannB1 As List(Of MyTextBox)
-    Dim vmatrannB As List(Of MyTextBox)
-    Dim vmatrannC1 As List(Of MyTextBox)
-    Dim vmatrannC As List(Of MyTextBox)
-    Dim vmatrannD1 As List(Of MyTextBox)
-    Dim vmatrannD As List(Of MyTextBox)
-    Dim vmatrannBE As List(Of MyTextBox)
-    Dim vmatrannC1E As List(Of MyTextBox)
-    Dim vmatrannCE As List(Of MyTextBox)
-    Dim vmatrannD1E As List(Of MyTextBox)
-    Dim vmatrannDE As List(Of MyTextBox)
+    Dim vmatrannAM As New List(Of MyTextBox)
+    Dim vmatrannA1 As New List(Of MyTextBox)
+    Dim vmatrannA2 As New List(Of MyTextBox)
+    Dim vmatrannA As New List(Of MyTextBox)
+    Dim vmatrannB1 As New List(Of MyTextBox)
+    Dim vmatrannB As New List(Of MyTextBox)
+    Dim vmatrannC1 As New List(Of MyTextBox)
+    Dim vmatrannC As New List(Of MyTextBox)
+    Dim vmatrannD1 As New List(Of MyTextBox)
+    Dim vmatrannD As New List(Of MyTextBox)
+    Dim vmatrannBE As New List(Of MyTextBox)
+    Dim vmatrannC1E As New List(Of MyTextBox)
+    Dim vmatrannCE As New List(Of MyTextBox)
+    Dim vmatrannD1E As New List(Of MyTextBox)
+    Dim vmatrannDE As New List(Of MyTextBox)
     ''' <summary>
     ''' This is a nested list. An index into the outer list only means something if every writer and
     ''' every reader agree on the order in which the inner lists were added.
     ''' </summary>
-    Public vmatrANN As List(Of List(Of MyTextBox))
-    Public vmatrANNCcert As List(Of MyTextBox)
+    Public vmatrANN As New List(Of List(Of MyTextBox))
+    Public vmatrANNCcert As New List(Of MyTextBox)
     ''' <summary>
     ''' These are form-level fields, so the command and the transaction outlive any single method
     ''' and every handler on this form shares them. A transaction left open keeps its server locks

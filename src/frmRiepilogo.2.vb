@@ -27,7 +27,7 @@ Partial Class frmRiepilogo
         MyBase.WndProc(m)
     End Sub
 
-    Private Sub btnBack_Click(sender As Object, e As EventArgs)
+    Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
 
         Me.Dispose()
     End Sub

@@ -10,7 +10,7 @@ Partial Public Class frmRiepilogo
     ''' cost and balance block at the end runs only when no error was recorded in messa while
     ''' loading.
     ''' </summary>
-    Private Sub frmRiepilogo_Load(sender As Object, e As EventArgs)
+    Private Sub frmRiepilogo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Every list starts on its first entry. The later lookups that read SelectedIndex into a
         ' paired list then point at an existing item even when no stored value gets selected.

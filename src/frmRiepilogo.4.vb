@@ -119,7 +119,7 @@ Partial Public Class frmRiepilogo
     End Sub
 
 
-    Private Sub btnStampa_Click(sender As Object, e As EventArgs)
+    Private Sub btnStampa_Click(sender As Object, e As EventArgs) Handles btnStampa.Click
 
 
         ' Printing happens only on OK. Cancelling the dialog leaves the document untouched and
@@ -136,7 +136,7 @@ Partial Public Class frmRiepilogo
 
     End Sub
 
-    Private Sub documentodastampare_BeginPrint(sender As Object, e As Printing.PrintEventArgs)
+    Private Sub documentodastampare_BeginPrint(sender As Object, e As Printing.PrintEventArgs) Handles documentodastampare.BeginPrint
 
 
     End Sub

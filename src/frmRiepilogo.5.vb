@@ -13,7 +13,7 @@ Partial Public Class frmRiepilogo
     ''' an error does not stop the page; execution carries on with the following statement and no
     ''' error reaches the caller.
     ''' </summary>
-    Private Sub documentodastampare_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub documentodastampare_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage
         ' -- Set up required objects for GDI drawing.
         ' Create font.
         ' Set all other required variables.

@@ -37,7 +37,7 @@ Partial Public Class frmRiepilogo
     Private Sub base_Paint(sender As Object, e As PaintEventArgs) Handles base.Paint
     End Sub
 
-    Private Sub frmRiepilogo_Activated(sender As Object, e As EventArgs)
+    Private Sub frmRiepilogo_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
         ' A failure on one form does not stop the loop over the others.
         On Error Resume Next
@@ -66,7 +66,7 @@ Partial Public Class frmRiepilogo
     ''' A Nothing message compares equal to "" in VB, so only a non-empty message is shown.
     ''' ShowDialog blocks until it closes, and then this window is disposed.
     ''' </summary>
-    Private Sub frmRiepilogo_Shown(sender As Object, e As EventArgs)
+    Private Sub frmRiepilogo_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If messa <> "" Then
             msgeca.avviso.Text = messa
             msgeca.ShowDialog()

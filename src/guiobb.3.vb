@@ -4,7 +4,7 @@ Imports System.Globalization
 Partial Public Class guiobb
     Inherits System.Windows.Forms.Form
 
-    Private Sub guiobb_Load(sender As Object, e As EventArgs)
+    Private Sub guiobb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Without a candidate code, nothing is loaded and the grids keep their current content.
         If (codicecandidatoricerca = Nothing) Then
             Exit Sub

@@ -269,7 +269,7 @@ aggiorna:
 
     End Sub
 
-    Private Sub guiobb_Activated(sender As Object, e As System.EventArgs)
+    Private Sub guiobb_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
         ' Errors from any single form are ignored, so the remaining forms are still restored.
         On Error Resume Next
         For Each frm As Form In Application.OpenForms
@@ -286,7 +286,7 @@ aggiorna:
         End If
     End Sub
 
-    Private Sub guiobb_Shown(sender As Object, e As System.EventArgs)
+    Private Sub guiobb_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         ' A candidate code of 0 means no candidate was selected, so the form is disposed.
         If codicecandidatoricerca = 0 Then
             msgeca.avviso.Text = "Si è verificato un errore durante la selezione di questo candidato."

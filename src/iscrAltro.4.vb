@@ -215,7 +215,7 @@ Partial Public Class iscrAltro
     ''' A pending message means the form cannot be used. It is shown and the form disposed.
     ''' Otherwise the state flags start clean.
     ''' </summary>
-    Private Sub iscrizione_Shown(sender As Object, e As EventArgs)
+    Private Sub iscrizione_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If messag <> "" Then
             msgeca.avviso.Text = messag
             msgeca.ShowDialog()
@@ -233,7 +233,7 @@ Partial Public Class iscrAltro
     ''' <summary>
     ''' The text is replaced by its numeric value and fully selected, so typing overwrites it.
     ''' </summary>
-    Private Sub costo1_GotFocus(sender As Object, e As EventArgs)
+    Private Sub costo1_GotFocus(sender As Object, e As EventArgs) Handles cost11.GotFocus
         If sender.text.trim <> "" Then
             sender.text = CDbl(sender.text)
         End If
@@ -248,7 +248,7 @@ Partial Public Class iscrAltro
     ''' The Tag carries the archive key picked in frmOmoni. It is reset to 0 so that a search with
     ''' no match or no pick loads nothing.
     ''' </summary>
-    Private Sub BTMRECU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BTMRECU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTMRECU.Click
         BTMRECU.Tag = 0
         If cog.Text.Trim = "" And Nom.Text.Trim = "" Then
             MsgBox("Per effettuare la ricerca in archivio è necessario indicare almeno una parte del cognome e/o del nome.")
@@ -415,7 +415,7 @@ Partial Public Class iscrAltro
     ''' <summary>
     ''' Each activation makes every open form visible again.
     ''' </summary>
-    Private Sub iscrAltro_Activated(sender As Object, e As EventArgs)
+    Private Sub iscrAltro_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         For Each frm As Form In Application.OpenForms
             frm.Visible = True
         Next
@@ -425,7 +425,7 @@ Partial Public Class iscrAltro
     ''' A code above 0 means the candidate already exists. The payments form then reads
     ''' codicecandidatoricerca, which is reset to 0 once the dialog closes.
     ''' </summary>
-    Private Sub Button4_Click_2(sender As Object, e As EventArgs)
+    Private Sub Button4_Click_2(sender As Object, e As EventArgs) Handles btnAcc.Click
         If CInt(codicecandidato.Text) > 0 Then
             codicecandidatoricerca = CInt(codicecandidato.Text)
             acconti.lcognome.Text = Me.cog.Text
@@ -460,7 +460,7 @@ Partial Public Class iscrAltro
     ''' Both consent pairs are re-evaluated whichever box fired. Ticking a yes unticks its no, which
     ''' fires the no handler and recolours it.
     ''' </summary>
-    Private Sub privCb1ok_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub privCb1ok_CheckedChanged(sender As Object, e As EventArgs) Handles privCb1ok.CheckedChanged, privCb2ok.CheckedChanged
 
         ' Set only from this handler, not from the refusal handler.
         domanda = True
@@ -481,7 +481,7 @@ Partial Public Class iscrAltro
 
     End Sub
 
-    Private Sub privCb1no_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub privCb1no_CheckedChanged(sender As Object, e As EventArgs) Handles privCb1no.CheckedChanged, privCb2no.CheckedChanged
 
         If privCb1no.Checked = True Then
             privCb1no.ForeColor = Color.Red
@@ -501,7 +501,7 @@ Partial Public Class iscrAltro
 
     End Sub
 
-    Private Sub BtnNotaInf_Click(sender As Object, e As EventArgs)
+    Private Sub BtnNotaInf_Click(sender As Object, e As EventArgs) Handles BtnNotaInf.Click
         If finestrastampa.ShowDialog = DialogResult.OK Then
             ' Imposto le proprieta della stampante scelta nel documento
             Me.documentodastampare.PrinterSettings = Me.finestrastampa.PrinterSettings
@@ -511,7 +511,7 @@ Partial Public Class iscrAltro
         End If
     End Sub
 
-    Private Sub documentodastampare_PrintPage(sender As Object, e As Printing.PrintPageEventArgs)
+    Private Sub documentodastampare_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage
         ' e is passed ByVal, so the assignment changes only the local variable. The page output
         ' comes from what informativa does with e.
         e = informativa(e, Me)

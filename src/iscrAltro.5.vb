@@ -11,7 +11,7 @@ Partial Public Class iscrAltro
     Public WithEvents ppStato As System.Windows.Forms.ComboBox
 
 
-    Private Sub cost1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub cost1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cost11.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         If e.KeyChar <> "-" And KeyAscii < 48 And KeyAscii <> 24 And KeyAscii <> 8 And e.KeyChar <> "." And e.KeyChar <> "," Then
             KeyAscii = 0
@@ -46,7 +46,7 @@ Partial Public Class iscrAltro
         e.KeyChar = Chr(KeyAscii)
     End Sub
 
-    Private Sub timpo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub timpo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cost11.LostFocus
         sender.backcolor = Color.White
         If sender.text.trim <> "" Then
             ' A value of zero empties the field. Any other value is shown in the current culture's
@@ -118,7 +118,7 @@ Partial Public Class iscrAltro
         End If
     End Sub
 
-    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles btnShowPa.Click
         If idRichPA.Text.Trim <> "" Then
             If codautos.SelectedIndex = 0 Then
                 MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
@@ -138,7 +138,7 @@ Partial Public Class iscrAltro
         End If
     End Sub
 
-    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         If idRichPA.Text.Trim <> "" Then
             If codautos.SelectedIndex = 0 Then
                 MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
@@ -175,20 +175,20 @@ Partial Public Class iscrAltro
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles btnTS.Click
         ScanReadervb.ShowDialog(Me)
     End Sub
 
-    Private Sub diaCri_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub diaCri_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles diacritico.CheckedChanged
         If diacritico.Checked Then picDiacri.Visible = True Else picDiacri.Visible = False
     End Sub
 
 
-    Private Sub picDiacri_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub picDiacri_Click(sender As System.Object, e As System.EventArgs) Handles picDiacri.Click
         If diacritico.Checked Then diacritico.Checked = False Else diacritico.Checked = True
     End Sub
 
-    Private Sub cDia_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cDia_Click(sender As System.Object, e As System.EventArgs) Handles cDia.Click, nDia.Click
         If diacritico.Checked Then
             BASE.Enabled = False
             ' The dialog gets the name of the clicked control through Tag.
@@ -201,7 +201,7 @@ Partial Public Class iscrAltro
 
     End Sub
 
-    Private Sub nreg_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub nreg_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles nreg.KeyPress, nregpp.KeyPress
 
         ' Only single digits and backspace get through.
         If Not IsNumeric(e.KeyChar) And Asc(e.KeyChar) <> 8 Then
@@ -210,7 +210,7 @@ Partial Public Class iscrAltro
 
     End Sub
 
-    Private Sub MostraRegistri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MostraRegistri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MostraRegistri.Click, Button8.Click
         VisRegistro.tipo.Text = "Incarichi"
         VisRegistro.ShowDialog(Me)
     End Sub
@@ -232,7 +232,7 @@ Partial Public Class iscrAltro
         If sender.text.trim = "" Then sender.Select(0, 0)
     End Sub
 
-    Private Sub ppStato_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ppStato_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ppStato.SelectedIndexChanged
         ' The caricato guard keeps changes made while loading from rebuilding the buttons and from
         ' setting domanda.
         If caricato Then checkpulsantiPP()

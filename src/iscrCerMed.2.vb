@@ -58,7 +58,7 @@ Public Function controlli()
         Return True
     End Function
 
-    Private Sub CBpAM_CheckedChanged(sender As Object, e As System.EventArgs)
+    Private Sub CBpAM_CheckedChanged(sender As Object, e As System.EventArgs) Handles CBpAM.CheckedChanged, CBpA1.CheckedChanged, CBpA2.CheckedChanged, CBpA.CheckedChanged, CBpB1.CheckedChanged, CBpB.CheckedChanged, CBpC1.CheckedChanged, CBpC.CheckedChanged, CBpD1.CheckedChanged, CBpD.CheckedChanged, CBpBE.CheckedChanged, CBpC1E.CheckedChanged, CBpCE.CheckedChanged, CBpD1E.CheckedChanged, CBpDE.CheckedChanged
         ' sender is late-bound here, so it must be a control exposing Checked and BackColor.
         If sender.checked = True Then
             sender.backcolor = Color.DarkOliveGreen
@@ -452,7 +452,7 @@ Public Function controlli()
         domanda = True
     End Sub
 
-    Private Sub iscrizione_Shown(sender As Object, e As System.EventArgs)
+    Private Sub iscrizione_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         ' A pending message is shown and the form is disposed before any other set-up runs.
         If messag <> "" Then
             msgeca.avviso.Text = messag

@@ -66,7 +66,7 @@ Partial Public Class iscrCerMed
 
 
 
-    Private Sub iscrRinnovo_Activated(sender As Object, e As EventArgs)
+    Private Sub iscrRinnovo_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
         ' sistema le finestre aperte nella giusta dimensione
         On Error Resume Next
@@ -80,7 +80,7 @@ Partial Public Class iscrCerMed
     ''' Both consent pairs are refreshed on every call, whichever box raised it. Checking an "ok"
     ''' box clears its matching "no" box.
     ''' </summary>
-    Private Sub privCb1ok_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub privCb1ok_CheckedChanged(sender As Object, e As EventArgs) Handles privCb1ok.CheckedChanged, privCb2ok.CheckedChanged
         If privCb1ok.Checked = True Then
             privCb1ok.ForeColor = Color.LawnGreen
             privCb1no.Checked = False
@@ -100,7 +100,7 @@ Partial Public Class iscrCerMed
     ''' This mirrors the "ok" handler: checking a "no" box clears its matching "ok" box, so each
     ''' pair holds at most one tick.
     ''' </summary>
-    Private Sub privCb1no_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub privCb1no_CheckedChanged(sender As Object, e As EventArgs) Handles privCb1no.CheckedChanged, privCb2no.CheckedChanged
         If privCb1no.Checked = True Then
             privCb1no.ForeColor = Color.Red
             privCb1ok.Checked = False
@@ -117,7 +117,7 @@ Partial Public Class iscrCerMed
     End Sub
 
 
-    Private Sub BtnNotaInf_Click(sender As Object, e As EventArgs)
+    Private Sub BtnNotaInf_Click(sender As Object, e As EventArgs) Handles BtnNotaInf.Click
         ' procedura di stampa
 
         If finestrastampa.ShowDialog() = DialogResult.OK Then
@@ -158,7 +158,7 @@ Partial Public Class iscrCerMed
     End Sub
 
 
-    Private Sub btnDettIUV_Click(sender As Object, e As EventArgs)
+    Private Sub btnDettIUV_Click(sender As Object, e As EventArgs) Handles btnDettIUV.Click
         If cmIdRich.Text.Trim <> "" Then
             If codautos.SelectedIndex = 0 Then
                 MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
@@ -183,7 +183,7 @@ Partial Public Class iscrCerMed
 
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         If cmIdRich.Text.Trim <> "" Then
             If codautos.SelectedIndex = 0 Then
                 MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
@@ -212,12 +212,12 @@ Partial Public Class iscrCerMed
 
     End Sub
 
-    Private Sub btnTS_Click(sender As Object, e As EventArgs)
+    Private Sub btnTS_Click(sender As Object, e As EventArgs) Handles btnTS.Click
         ScanReadervb.ShowDialog(Me)
     End Sub
 
 
-    Private Sub diaCri_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub diaCri_CheckedChanged(sender As Object, e As EventArgs) Handles diacritico.CheckedChanged
         If diacritico.Checked = True Then
             picDiacri.Visible = True
         Else
@@ -226,7 +226,7 @@ Partial Public Class iscrCerMed
         End If
     End Sub
 
-    Private Sub picDiacri_Click(sender As Object, e As EventArgs)
+    Private Sub picDiacri_Click(sender As Object, e As EventArgs) Handles picDiacri.Click
 
         If diacritico.Checked = True Then
             diacritico.Checked = False
@@ -237,7 +237,7 @@ Partial Public Class iscrCerMed
 
     End Sub
 
-    Private Sub cDia_Click(sender As Object, e As EventArgs)
+    Private Sub cDia_Click(sender As Object, e As EventArgs) Handles cDia.Click, nDia.Click
 
         If diacritico.Checked <> True Then
             MsgBox("Per inserire caratteri speciali selezionare l'apposita casella.")
@@ -254,7 +254,7 @@ Partial Public Class iscrCerMed
 
     End Sub
 
-    Private Sub aire_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub aire_CheckedChanged(sender As Object, e As EventArgs) Handles aire.CheckedChanged
         If aire.Checked = True Then
             picAire.Visible = True
             aire.ForeColor = Color.LightGreen
@@ -266,7 +266,7 @@ Partial Public Class iscrCerMed
 
     End Sub
 
-    Private Sub picAire_Click(sender As Object, e As EventArgs)
+    Private Sub picAire_Click(sender As Object, e As EventArgs) Handles picAire.Click
 
         If aire.Checked = True Then
             aire.Checked = False
@@ -391,7 +391,7 @@ Partial Public Class iscrCerMed
 
     End Sub
 
-    Private Async Sub btnGenIUVmedico_Click(sender As Object, e As EventArgs)
+    Private Async Sub btnGenIUVmedico_Click(sender As Object, e As EventArgs) Handles btnGenIUVmedico.Click
 
         If codautos.SelectedIndex = 0 Then
             MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")

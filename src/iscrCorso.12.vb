@@ -236,4 +236,50 @@ Partial Public Class iscrCorso
             userMobile.ShowDialog(Me)
         End If
     End Sub
+
+    Private Sub Codf_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Codf.Validating
+        If Not validacf(Me, SEX) Then e.Cancel = True
+    End Sub
+
+    ''' <summary>The place of issue of the licence held follows its number and issue date.</summary>
+    Private Sub emiss_Validated(sender As Object, e As EventArgs) Handles emiss.Validated, luogo.Validated
+        If npatposs.Text.Trim <> "" Then luogo.Text = calcololuogo2(npatposs.Text, emiss.MyDate.Text)
+    End Sub
+
+    Private Sub npatposs_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles npatposs.Validating
+        If npatposs.Text.Trim <> "" AndAlso npatposs.Text.Trim.Length < 9 Then
+            MsgBox("Attenzione. Il numero Patente digitato non è valido.")
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub PROVN_GotFocus(sender As Object, e As EventArgs) Handles PROVN.GotFocus, PROVR.GotFocus, SESSO.GotFocus, STAEST.GotFocus, codautos.GotFocus
+        sender.BackColor = Color.Yellow
+    End Sub
+
+    Private Sub PROVN_LostFocus(sender As Object, e As EventArgs) Handles PROVN.LostFocus, PROVR.LostFocus, SESSO.LostFocus, STAEST.LostFocus, codautos.LostFocus
+        sender.BackColor = Color.White
+    End Sub
+
+    ''' <summary>Details of the course's pagoPA request (dettPA) or of the exam's one (dettPAes).</summary>
+    Private Sub dettPA_Click(sender As Object, e As EventArgs) Handles dettPA.Click, dettPAes.Click
+        Dim id = If(sender Is dettPA, idRichPA, IdRichpaes).Text.Trim
+        If id = "" Then Exit Sub
+        If codautos.SelectedIndex = 0 Then
+            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
+            Exit Sub
+        End If
+        showdettIUV(id, codautos.SelectedIndex - 1)
+    End Sub
+
+    ''' <summary>Deletes, after confirmation, the course's (elipag) or the exam's (elipages) pagoPA request.</summary>
+    Private Sub elipag_Click(sender As Object, e As EventArgs) Handles elipag.Click, elipages.Click
+        Dim id = If(sender Is elipag, idRichPA, IdRichpaes).Text.Trim
+        If id = "" Then Exit Sub
+        If codautos.SelectedIndex = 0 Then
+            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
+        ElseIf MsgBox("Si conferma di voler eliminare la richiesta di pagamento abbinata a questo iscritto ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
+            eliminapagopaPRA(id, codautos.SelectedIndex - 1, Me, "0")
+        End If
+    End Sub
 End Class

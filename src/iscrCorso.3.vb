@@ -605,7 +605,7 @@ Partial Public Class iscrCorso
                             commgeca.Parameters("@indicatore").Value = "P" ' Indica che la patente è assegnata in questa schermata di iscrizione
                             commgeca.ExecuteNonQuery()
                         ElseIf matrPatP(za).Checked = False And tuttelepat(za).codab > 0 Then
-                            commgeca.CommandText = "DELETE FROM abilitazioni WHERE CODABILI = " & tuttelepat(za).codab
+                            commgeca.CommandText = "DELETE FROM abilitazioni WHERE idabili = " & tuttelepat(za).codab
                             commgeca.ExecuteNonQuery()
                         End If
                     Next

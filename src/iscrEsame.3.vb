@@ -1,7 +1,7 @@
 Partial Class iscrEsame
     Inherits System.Windows.Forms.Form
 
-    Private Sub iscrizione_Load(sender As Object, e As EventArgs)
+    Private Sub iscrizione_Load(sender As Object, e As EventArgs) Handles Me.Load
         dApproA.MyDate.ReadOnly = True
         matrprestecn.Add(PRESTEC1)
         matrprestecn.Add(PRESTEC2)

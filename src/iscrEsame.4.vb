@@ -219,7 +219,7 @@ Partial Public Class iscrEsame
             End If
         End If
     End Sub
-    Private Sub foto_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub foto_DoubleClick(sender As Object, e As EventArgs) Handles foto.DoubleClick, firma.DoubleClick, Label49.DoubleClick, Label50.DoubleClick
         ' Any failure while copying the images is skipped, and the dialog still opens.
         On Error Resume Next
 
@@ -281,7 +281,7 @@ Partial Public Class iscrEsame
 
     End Sub
 
-    Private Sub delfoto_Click(sender As Object, e As EventArgs)
+    Private Sub delfoto_Click(sender As Object, e As EventArgs) Handles delfoto.Click
         If foto.Image IsNot Nothing Then
             If MsgBox("Si conferma di voler cancellare questa foto ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
                 domanda = True
@@ -292,7 +292,7 @@ Partial Public Class iscrEsame
         End If
     End Sub
 
-    Private Sub delfirma_Click(sender As Object, e As EventArgs)
+    Private Sub delfirma_Click(sender As Object, e As EventArgs) Handles delfirma.Click
         If firma.Image IsNot Nothing Then
             If MsgBox("Si conferma di voler cancellare questa firma ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
                 domanda = True
@@ -359,7 +359,7 @@ Partial Public Class iscrEsame
 
     End Sub
 
-    Private Sub tipdoc_Validated(sender As Object, e As EventArgs)
+    Private Sub tipdoc_Validated(sender As Object, e As EventArgs) Handles tipdoc.Validated
         ' Itipdoc holds the previous selection, so the place is recalculated only when the
         ' document type really changes.
         If Itipdoc <> tipdoc.SelectedIndex Then
@@ -372,7 +372,7 @@ Partial Public Class iscrEsame
         Itipdoc = tipdoc.SelectedIndex
     End Sub
 
-    Private Sub rildoc_Validated(sender As Object, e As EventArgs)
+    Private Sub rildoc_Validated(sender As Object, e As EventArgs) Handles rildoc.Validated
         If Trim(Ndoc.Text) <> "" Then
             luogodoc.Text = calcololuogo(tipdoc.SelectedItem, Ndoc.Text, rildoc.MyDate.Text, luogodoc.Text)
         End If
@@ -380,7 +380,7 @@ Partial Public Class iscrEsame
 
     End Sub
 
-    Private Sub emiss_Validated(sender As Object, e As EventArgs)
+    Private Sub emiss_Validated(sender As Object, e As EventArgs) Handles emiss.Validated
         domanda = True
         If Trim(npatposs.Text) <> "" Then
             luogo.Text = calcololuogo2(npatposs.Text, emiss.MyDate.Text)
@@ -434,7 +434,7 @@ Partial Public Class iscrEsame
         Exit Sub
     End Sub
 
-    Private Sub Button6_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button6_Click_1(sender As Object, e As EventArgs) Handles btnAcc.Click
         acconti.lnome.Text = Nom.Text
         acconti.lcognome.Text = cog.Text
         ' Index 0 entries are not copied, so acconti keeps whatever those labels already hold.

@@ -190,7 +190,7 @@ Partial Public Class iscrEsame
         sender.backcolor = Color.White
     End Sub
 
-    Private Sub patrich_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub patrich_SelectedIndexChanged(sender As Object, e As EventArgs) Handles patrich.SelectedIndexChanged
         ' The exam-type combo and both buttons are enabled only for A2 requested over A1, A
         ' requested over A2, or the first item with any A category held; otherwise cbEsaA goes
         ' back to index 0.
@@ -207,7 +207,7 @@ Partial Public Class iscrEsame
             btnLezione.Enabled = False
         End If
     End Sub
-    Private Sub cambio_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cambio_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cambio.SelectedIndexChanged
         domanda = True
         Dim vielim As Boolean = False
         Dim idx As Integer = 99
@@ -328,4 +328,10 @@ Partial Public Class iscrEsame
     Function controlli() As Boolean
         Return controllipratica(Me, TIPOISCR)
     End Function
+
+    ' Searches the request on the C.E.D. to take its protocol and dates into this form (dettaglio's
+    ' "PRELEVA PROTOCOLLO E DATA").
+    Private Sub BtnRicProt_Click(sender As Object, e As EventArgs) Handles BtnRicProt.Click
+        visced.ShowDialog(Me)
+    End Sub
 End Class

@@ -201,35 +201,32 @@ Partial Public Class iscrEsame
     Dim mostrato As Boolean
 
     ''' <summary>
-    ''' These public lists are also Nothing until assigned. Code outside the form that reads them
-    ''' before the form has built them gets NullReferenceException, not an empty list.
+    ''' These public lists are created empty with the form and filled by iscrizione_Load.
     ''' </summary>
-    Public matrPatE As List(Of CheckBox)
-    Public matrPatPData As List(Of MiaData)
-    Public matrPatR As List(Of CheckBox)
-    Public matrPatP As List(Of CheckBox)
-    Public matrIndT As List(Of CheckBox)
+    Public matrPatE As New List(Of CheckBox)
+    Public matrPatPData As New List(Of MiaData)
+    Public matrPatR As New List(Of CheckBox)
+    Public matrPatP As New List(Of CheckBox)
+    Public matrIndT As New List(Of CheckBox)
 
     ''' <summary>
-    ''' These per-category ComboBox lists are declared without New, so each stays Nothing until it
-    ''' is assigned. Calling Add, Count or For Each on one before that raises
-    ''' NullReferenceException.
+    ''' These per-category ComboBox lists are created empty with the form and filled by iscrizione_Load.
     ''' </summary>
-    Private matrannAM As List(Of ComboBox)
-    Private matrannA1 As List(Of ComboBox)
-    Private matrannA2 As List(Of ComboBox)
-    Private matrannA As List(Of ComboBox)
-    Private matrannB1 As List(Of ComboBox)
-    Private matrannB As List(Of ComboBox)
-    Private matrannC1 As List(Of ComboBox)
-    Private matrannC As List(Of ComboBox)
-    Private matrannD1 As List(Of ComboBox)
-    Private matrannD As List(Of ComboBox)
-    Private matrannBE As List(Of ComboBox)
-    Private matrannC1E As List(Of ComboBox)
-    Private matrannCE As List(Of ComboBox)
-    Private matrannD1E As List(Of ComboBox)
-    Private matrannDE As List(Of ComboBox)
+    Private matrannAM As New List(Of ComboBox)
+    Private matrannA1 As New List(Of ComboBox)
+    Private matrannA2 As New List(Of ComboBox)
+    Private matrannA As New List(Of ComboBox)
+    Private matrannB1 As New List(Of ComboBox)
+    Private matrannB As New List(Of ComboBox)
+    Private matrannC1 As New List(Of ComboBox)
+    Private matrannC As New List(Of ComboBox)
+    Private matrannD1 As New List(Of ComboBox)
+    Private matrannD As New List(Of ComboBox)
+    Private matrannBE As New List(Of ComboBox)
+    Private matrannC1E As New List(Of ComboBox)
+    Private matrannCE As New List(Of ComboBox)
+    Private matrannD1E As New List(Of ComboBox)
+    Private matrannDE As New List(Of ComboBox)
 
 
     ''' <summary>
@@ -238,9 +235,9 @@ Partial Public Class iscrEsame
     ''' ComboBoxes per category suffix, from ann1 to ann5 (for example ann1AM to ann5AM). A
     ''' per-category list built from them would hold five entries.
     ''' </summary>
-    Public matrANN As List(Of List(Of ComboBox))
-    Public matrprestecn As List(Of ComboBox)
-    Private matridpt As List(Of Integer)
+    Public matrANN As New List(Of List(Of ComboBox))
+    Public matrprestecn As New List(Of ComboBox)
+    Private matridpt As New List(Of Integer)
 
     ''' <summary>
     ''' An Integer field starts at 0 until it is assigned, so 0 cannot be told apart from a value
@@ -284,11 +281,9 @@ Partial Public Class iscrEsame
     Dim savevariaz As Boolean
 
     ''' <summary>
-    ''' This array is declared without bounds, so it is Nothing until it is assigned or ReDim'd.
-    ''' Reading Length or looping over it before then throws. ReDim without Preserve discards any
-    ''' existing elements.
+    ''' One abilitazioni id per category (index 0 AM .. 14 DE); 0 means no stored row.
     ''' </summary>
-    Dim tuttelepat() As abilitPat
+    Dim tuttelepat(14) As abilitPat
 
     ''' <summary>
     ''' SC_RESTORE arrives both when a minimized window is restored and when a maximized one is

@@ -69,7 +69,7 @@ Partial Public Class iscrGUIACC
     Private Sub CodCan_LostFocus(sender As Object, e As EventArgs)
         sender.backcolor = Color.White
     End Sub
-    Private Sub propat_TextChanged(sender As Object, e As EventArgs)
+    Private Sub propat_TextChanged(sender As Object, e As EventArgs) Handles propat.TextChanged
         domanda = True
     End Sub
     Private Sub Nom_TextChanged(sender As Object, e As EventArgs) Handles luogodoc.TextChanged, Ndoc.TextChanged, Ntel2.TextChanged, Ntel1.TextChanged, Dtel2.TextChanged, Dtel1.TextChanged, NCIVR.TextChanged, Indr.TextChanged, Topr.TextChanged, Capr.TextChanged, Locr.TextChanged, Codf.TextChanged, Loce.TextChanged, SiglaEst.TextChanged, Locn.TextChanged, Nom.TextChanged, cog.TextChanged, tPatPoss.TextChanged, locna3.TextChanged, locna2.TextChanged, locna1.TextChanged, npatposs.TextChanged
@@ -86,7 +86,7 @@ Partial Public Class iscrGUIACC
     Private Sub PROVN_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PROVR.SelectedIndexChanged, PROVN.SelectedIndexChanged
         domanda = True
     End Sub
-    Private Sub iscrizione_Shown(sender As Object, e As EventArgs)
+    Private Sub iscrizione_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If messag <> "" Then
             msgeca.avviso.Text = messag
             msgeca.ShowDialog()
@@ -229,10 +229,10 @@ Partial Public Class iscrGUIACC
     Private Sub btnVediAnnot_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnVediAnnot.Click
         Annoteadatt.ShowDialog()
     End Sub
-    Private Sub propat_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub propat_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles propat.MouseClick
         If sender.text.trim = "" Then sender.Select(0, 0)
     End Sub
-    Private Sub iscrGUIACC_Activated(sender As Object, e As EventArgs)
+    Private Sub iscrGUIACC_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Errors while restoring the open forms are ignored, so the loop runs over every form.
         On Error Resume Next
 
@@ -244,7 +244,7 @@ Partial Public Class iscrGUIACC
             F.WindowState = System.Windows.Forms.FormWindowState.Normal
         Next
     End Sub
-    Private Sub Button4_Click_2(sender As Object, e As EventArgs)
+    Private Sub Button4_Click_2(sender As Object, e As EventArgs) Handles btnAcc.Click
         ' A positive candidate code opens the existing payments; otherwise the first-payment
         ' dialog is prefilled from the form.
         If CInt(codicecandidato.Text) > 0 Then

@@ -23,7 +23,7 @@ Partial Public Class iscrGUIACC
         Public codab As Integer
     End Structure
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs) 'visiona il dettaglio IUV
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click 'visiona il dettaglio IUV
         If idRichPA.Text.Trim <> "" Then
             ' Entry 0 of the combo is not a real code, so it is rejected and the index is shifted
             ' down by one for the payment calls, e.g. entry 3 becomes 2.
@@ -43,7 +43,7 @@ Partial Public Class iscrGUIACC
         End If
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As EventArgs) 'elimina IUV
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click 'elimina IUV
         If idRichPA.Text.Trim <> "" Then
             If codautos.SelectedIndex = 0 Then
                 MsgBox("Selezionare il 'CODICE AUTOSCUOLA'", MsgBoxStyle.OkOnly)
@@ -66,11 +66,11 @@ Partial Public Class iscrGUIACC
 
     End Sub
 
-    Private Sub btnTS_Click(sender As Object, e As EventArgs)
+    Private Sub btnTS_Click(sender As Object, e As EventArgs) Handles btnTS.Click
         ScanReadervb.ShowDialog(Me)
     End Sub
 
-    Private Sub diaCri_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub diaCri_CheckedChanged(sender As Object, e As EventArgs) Handles diacritico.CheckedChanged
         If diacritico.Checked = True Then
             picDiacri.Visible = True
         Else
@@ -79,7 +79,7 @@ Partial Public Class iscrGUIACC
 
     End Sub
 
-    Private Sub picDiacri_Click(sender As Object, e As EventArgs)
+    Private Sub picDiacri_Click(sender As Object, e As EventArgs) Handles picDiacri.Click
         If diacritico.Checked = True Then
             diacritico.Checked = False
         Else
@@ -87,7 +87,7 @@ Partial Public Class iscrGUIACC
         End If
     End Sub
 
-    Private Sub cDia_Click(sender As Object, e As EventArgs)
+    Private Sub cDia_Click(sender As Object, e As EventArgs) Handles cDia.Click, nDia.Click
         If diacritico.Checked = False Then
             MsgBox("Per inserire caratteri speciali selezionare l'apposita casella.", MsgBoxStyle.OkOnly)
             Exit Sub
@@ -99,7 +99,7 @@ Partial Public Class iscrGUIACC
         BASE.Enabled = True
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles btnAddPr.Click
         ' The form is marked as changed before the dialog opens, whatever the dialog's result.
         savevariaz = True
         ConfPrezzi.btnConf.Tag = "NEW"
@@ -110,7 +110,7 @@ Partial Public Class iscrGUIACC
     ''' Only the displayed text changes; the cell keeps the two-letter code, which other handlers
     ''' compare against. Unknown codes are shown as they are.
     ''' </summary>
-    Private Sub dgPrezzi_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub dgPrezzi_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgPrezzi.CellFormatting
         If dgPrezzi.Columns(e.ColumnIndex).Name.Equals("dgMulti") Then
             Select Case TryCast(e.Value, String)
                 Case "PA" : e.Value = "PER OGNI PROTOCOLLO OLTRE IL PRIMO"
@@ -136,7 +136,7 @@ Partial Public Class iscrGUIACC
         End If
     End Sub
 
-    Private Sub btnModPr_Click(sender As Object, e As EventArgs)
+    Private Sub btnModPr_Click(sender As Object, e As EventArgs) Handles btnModPr.Click
         If dgPrezzi.RowCount = 0 Then Exit Sub
         savevariaz = True
         ConfPrezzi.btnConf.Tag = "EDIT"
@@ -151,7 +151,7 @@ Partial Public Class iscrGUIACC
         ConfPrezzi.ShowDialog(Me)
     End Sub
 
-    Private Sub Butelim_Click(sender As Object, e As EventArgs)
+    Private Sub Butelim_Click(sender As Object, e As EventArgs) Handles btnEliPr.Click
         If dgPrezzi.RowCount = 0 Then Exit Sub
         If MsgBox("Si desidera eliminare la voce selezionata da questo listino ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
             ' Only lines that already have a stored detail id are queued in cmbcostrem for
@@ -177,7 +177,7 @@ Partial Public Class iscrGUIACC
             sender.CharacterCasing = CharacterCasing.Upper
         End If
     End Sub
-    Private Async Sub btnGenIUV_Click(sender As Object, e As EventArgs)
+    Private Async Sub btnGenIUV_Click(sender As Object, e As EventArgs) Handles btnGenIUV.Click
         If codautos.SelectedIndex = 0 Then
             MsgBox("Selezionare il 'CODICE AUTOSCUOLA'", MsgBoxStyle.OkOnly)
             Exit Sub
@@ -207,7 +207,7 @@ Partial Public Class iscrGUIACC
         satispay.ShowDialog(Me)
     End Sub
 
-    Private Async Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Async Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         If codautos.SelectedIndex = 0 Then
             MsgBox("Selezionare il 'Codice Autoscuola'.", MsgBoxStyle.OkOnly)
             Exit Sub

@@ -299,7 +299,7 @@ Partial Public Class iscrNaut
         domanda = True
     End Sub
 
-    Private Sub iscrizione_Shown(sender As Object, e As EventArgs)
+    Private Sub iscrizione_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' A pending message is shown and the form is disposed instead of opening. The change flags
         ' are reset only when the form opens normally.
         If messag <> "" Then
@@ -316,7 +316,7 @@ Partial Public Class iscrNaut
     ''' Every open form is made visible and restored from minimised. Errors on single forms are
     ''' skipped.
     ''' </summary>
-    Private Sub iscrCorso_Activated(sender As Object, e As EventArgs)
+    Private Sub iscrCorso_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         On Error Resume Next
         Dim forme As System.Windows.Forms.Form
         For Each forme In Application.OpenForms

@@ -85,7 +85,7 @@ Partial Public Class iscrNaut
     Dim PatPrima As String
     Dim eta As Integer, orarioprelievo As DateTime
     Dim savevariaz As Boolean
-    Dim commgeca As MySqlCommand
+    Dim commgeca As New MySqlCommand
     ''' <summary>
     ''' This holds a MySqlTransaction, whatever its name says. A MySqlCommand such as commgeca takes
     ''' part in it only when it uses the same connection and its Transaction property is set to it.
@@ -98,7 +98,7 @@ Partial Public Class iscrNaut
 
     'Variabile in cui conserveremo la lista delle abilitazioni del candidato.
     'Questa sarà letta dinamicamente al caricamento e poi aggiornata anche quando si inseriscono gli estremi nella tabella "patenti"
-    Dim tuttelepat() As abilitPat
+    Dim tuttelepat() As abilitPat = {}
 
     ''' <summary>
     ''' These match the Win32 values for WM_SYSCOMMAND, SC_CLOSE and SC_MINIMIZE. Windows uses the

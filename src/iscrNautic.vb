@@ -8,7 +8,7 @@ Partial Public Class iscrNaut
     ''' loads that candidate's stored record and price lines. Errors are caught and their text is
     ''' kept in messag. Fields already filled before a failure keep their values.
     ''' </summary>
-    Private Sub iscrizione_Load(sender As Object, e As EventArgs)
+    Private Sub iscrizione_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         iniziata = Now()
 

@@ -352,7 +352,7 @@ Partial Public Class iscrPATCQC
     End Sub
 
 
-    Private Sub spedpatD3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub spedpatD3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spedpat1.CheckedChanged, spedpat2.CheckedChanged, spedpat3.CheckedChanged
         domanda = True
 
 

@@ -423,7 +423,7 @@ Partial Public Class iscrPATCQC
     ''' If a message is pending, it is shown and the form is disposed. The change flags are cleared
     ''' here so that values set while the form was filled do not count as edits.
     ''' </summary>
-    Private Sub iscrizione_Shown(sender As Object, e As EventArgs)
+    Private Sub iscrizione_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If messag <> "" Then
             msgeca.avviso.Text = messag
             msgeca.ShowDialog()

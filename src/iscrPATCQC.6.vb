@@ -252,7 +252,7 @@ Partial Public Class iscrPATCQC
         End If
     End Sub
 
-    Private Sub motirich_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub motirich_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles motirich.SelectedIndexChanged
         motirichcod.SelectedIndex = motirich.SelectedIndex
         If motirich.SelectedIndex > 0 Then
             labTitolo.Text = tipoiscr.SelectedItem & " - " & motirich.SelectedItem

@@ -11,7 +11,7 @@ Partial Public Class iscrPATCQC
     Inherits System.Windows.Forms.Form
 
 #Region "Anagrafe"
-    Private Sub BTMRECU_Click(sender As Object, e As EventArgs)
+    Private Sub BTMRECU_Click(sender As Object, e As EventArgs) Handles BTMRECU.Click
         ' Reset first so a key left over from an earlier recovery cannot reload an old record;
         ' data is loaded only if the Tag is above zero after frmOmoni closes.
         BTMRECU.Tag = 0
@@ -103,7 +103,7 @@ Partial Public Class iscrPATCQC
             dtINSERT.Dispose()
         End If
     End Sub
-    Private Sub btnVediAnnot_Click(sender As Object, e As EventArgs)
+    Private Sub btnVediAnnot_Click(sender As Object, e As EventArgs) Handles btnVediAnnot.Click
         Annoteadatt.ShowDialog()
     End Sub
 #End Region
@@ -117,7 +117,7 @@ Partial Public Class iscrPATCQC
         ' On an empty box the caret is moved to the start so typing begins at the first position.
         If sender.text.trim = "" Then sender.Select(0, 0)
     End Sub
-    Private Sub iscrPATCQC_Activated(sender As Object, e As EventArgs)
+    Private Sub iscrPATCQC_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         'gestione finestre
         On Error Resume Next
         Dim frm As Form
@@ -126,7 +126,7 @@ Partial Public Class iscrPATCQC
             frm.WindowState = FormWindowState.Normal
         Next
     End Sub
-    Private Sub Button4_Click_2(sender As Object, e As EventArgs)
+    Private Sub Button4_Click_2(sender As Object, e As EventArgs) Handles Button4.Click
         ' CInt throws if codicecandidato is not numeric. A known candidate opens the deposit list;
         ' otherwise the first deposit dialog is prefilled from the old values.
         If CInt(codicecandidato.Text) > 0 Then
@@ -157,7 +157,7 @@ Partial Public Class iscrPATCQC
             firstAcco.ShowDialog(Me)
         End If
     End Sub
-    Private Sub btnImpPrezzi_Click(sender As Object, e As EventArgs)
+    Private Sub btnImpPrezzi_Click(sender As Object, e As EventArgs) Handles btnImpPrezzi.Click
         If codautos.SelectedIndex = 0 Then
             MsgBox("Selezione il 'Codice Autoscuola.'")
             schede.SelectedTab = TabPage1
@@ -214,7 +214,7 @@ Partial Public Class iscrPATCQC
 #End Region
 
 #Region "FIRME"
-    Private Sub privCb1ok_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub privCb1ok_CheckedChanged(sender As Object, e As EventArgs) Handles privCb1ok.CheckedChanged
         'firme
         If privCb1ok.Checked Then
             privCb1ok.ForeColor = Color.LawnGreen
@@ -231,7 +231,7 @@ Partial Public Class iscrPATCQC
             privCb2ok.ForeColor = Color.Yellow
         End If
     End Sub
-    Private Sub privCb1no_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub privCb1no_CheckedChanged(sender As Object, e As EventArgs) Handles privCb1no.CheckedChanged
         If privCb1no.Checked Then
             privCb1no.ForeColor = Color.Red
             privCb1ok.Checked = False
@@ -245,14 +245,14 @@ Partial Public Class iscrPATCQC
             privCb2no.ForeColor = Color.Yellow
         End If
     End Sub
-    Private Sub BtnNotaInf_Click(sender As Object, e As EventArgs)
+    Private Sub BtnNotaInf_Click(sender As Object, e As EventArgs) Handles BtnNotaInf.Click
         If finestrastampa.ShowDialog() = DialogResult.OK Then
             documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare
             finestrastampa.Document.Print()
         End If
     End Sub
-    Private Sub documentodastampare_PrintPage(sender As Object, e As PrintPageEventArgs)
+    Private Sub documentodastampare_PrintPage(sender As Object, e As PrintPageEventArgs) Handles documentodastampare.PrintPage
         ' e is passed ByVal, so assigning to it does not affect the caller; the page is drawn only
         ' by what Mostampe.informativa does to the arguments.
         e = Mostampe.informativa(e, Me)

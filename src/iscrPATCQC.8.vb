@@ -36,7 +36,7 @@ Partial Public Class iscrPATCQC
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         ' A code of "0" means the enrolment has not been saved yet, so there is no candidate to
         ' link the app account to.
         If codicecandidato.Text = "0" Then
@@ -85,8 +85,7 @@ Partial Public Class iscrPATCQC
 
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
-
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         If idRichPA.Text.Trim <> "" Then
             If codautos.SelectedIndex = 0 Then
                 MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
@@ -106,7 +105,7 @@ Partial Public Class iscrPATCQC
 
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         If idRichPA.Text.Trim <> "" Then
             If codautos.SelectedIndex = 0 Then
                 MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
@@ -137,11 +136,11 @@ Partial Public Class iscrPATCQC
         If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True : LOCN_Validaloca(sender)
     End Sub
 
-    Private Sub btnTS_Click(sender As Object, e As EventArgs)
+    Private Sub btnTS_Click(sender As Object, e As EventArgs) Handles btnTS.Click
         ScanReadervb.ShowDialog(Me)
     End Sub
 
-    Private Sub diaCri_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub diaCri_CheckedChanged(sender As Object, e As EventArgs) Handles diacritico.CheckedChanged
         If diacritico.Checked = True Then
             picDiacri.Visible = True
         Else
@@ -149,7 +148,7 @@ Partial Public Class iscrPATCQC
         End If
     End Sub
 
-    Private Sub picDiacri_Click(sender As Object, e As EventArgs)
+    Private Sub picDiacri_Click(sender As Object, e As EventArgs) Handles picDiacri.Click
         ' The picture is visible only while the box is checked. A click unchecks it, and
         ' CheckedChanged then hides the picture.
         If diacritico.Checked = True Then
@@ -159,7 +158,7 @@ Partial Public Class iscrPATCQC
         End If
     End Sub
 
-    Private Sub cDia_Click(sender As Object, e As EventArgs)
+    Private Sub cDia_Click(sender As Object, e As EventArgs) Handles cDia.Click
         If diacritico.Checked = False Then
             MsgBox("Per inserire caratteri speciali selezionare l'apposita casella.")
             Exit Sub
@@ -171,7 +170,7 @@ Partial Public Class iscrPATCQC
         BASE.Enabled = True
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles btnAddPr.Click
         savevariaz = True
 
         ' ConfPrezzi is shared by insert and edit. The Tag ("NEW" or "EDIT") is the only
@@ -181,7 +180,7 @@ Partial Public Class iscrPATCQC
         ConfPrezzi.ShowDialog(Me)
     End Sub
 
-    Private Sub dgPrezzi_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub dgPrezzi_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgPrezzi.CellFormatting
         ' Only the displayed text changes. Cell values keep the raw codes ("PA", "TL", ...), which
         ' btnModPr_Click reads back.
         If dgPrezzi.Columns(e.ColumnIndex).Name.Equals("dgMulti") Then
@@ -214,7 +213,7 @@ Partial Public Class iscrPATCQC
 
     End Sub
 
-    Private Sub btnModPr_Click(sender As Object, e As EventArgs)
+    Private Sub btnModPr_Click(sender As Object, e As EventArgs) Handles btnModPr.Click
         ' With no rows, CurrentRow is Nothing and the reads below would fail.
         If dgPrezzi.RowCount = 0 Then Exit Sub
 
@@ -232,7 +231,7 @@ Partial Public Class iscrPATCQC
 
     End Sub
 
-    Private Sub btnDelPr_Click(sender As Object, e As EventArgs)
+    Private Sub btnDelPr_Click(sender As Object, e As EventArgs) Handles btnDelPr.Click
         If dgPrezzi.RowCount = 0 Then Exit Sub
         If MsgBox("Si desidera eliminare la voce selezionata da questo listino ?", vbYesNoCancel) = vbYes Then
             ' Only rows with a dgIdDett value are queued in cmbcostrem and mark the list as
@@ -255,7 +254,7 @@ Partial Public Class iscrPATCQC
         End If
     End Sub
 
-    Private Sub dettPAes_Click(sender As Object, e As EventArgs)
+    Private Sub dettPAes_Click(sender As Object, e As EventArgs) Handles dettPAes.Click
         If IdRichpaes.Text.Trim <> "" Then
             If codautos.SelectedIndex = 0 Then
                 MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
@@ -271,7 +270,7 @@ Partial Public Class iscrPATCQC
         End If
     End Sub
 
-    Private Sub Button9_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button9_Click_1(sender As Object, e As EventArgs) Handles Button9.Click
         If IdRichpaes.Text.Trim <> "" Then
             If codautos.SelectedIndex = 0 Then
                 MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")

@@ -153,37 +153,35 @@ Partial Public Class iscrPATCQC
     Dim nidpagesa As Integer
     Dim domanda As Boolean
     ''' <summary>
-    ''' These lists are declared without New, so they stay Nothing until assigned and any earlier
-    ''' use throws NullReferenceException. The form declares fifteen CBp check boxes and fifteen
-    ''' data date controls, one for each suffix from AM to DE.
+    ''' These lists are created empty with the form. The form declares fifteen CBp check boxes and
+    ''' fifteen data date controls, one for each suffix from AM to DE.
     ''' </summary>
-    Public matrPatPData As List(Of MiaData)
-    Public matrPatP As List(Of CheckBox)
+    Public matrPatPData As New List(Of MiaData)
+    Public matrPatP As New List(Of CheckBox)
     ''' <summary>
-    ''' Each matrann list is Nothing until built. The form declares five combos, ann1 to ann5, for
-    ''' each of the fifteen suffixes these lists use: AM, A1, A2, A, B1, B, C1, C, D1, D, BE, C1E,
-    ''' CE, D1E, DE.
+    ''' The form declares five combos, ann1 to ann5, for each of the fifteen suffixes these lists use:
+    ''' AM, A1, A2, A, B1, B, C1, C, D1, D, BE, C1E, CE, D1E, DE.
     ''' </summary>
-    Dim matrannAM As List(Of ComboBox)
-    Dim matrannA1 As List(Of ComboBox)
-    Dim matrannA2 As List(Of ComboBox)
-    Dim matrannA As List(Of ComboBox)
-    Dim matrannB1 As List(Of ComboBox)
-    Dim matrannB As List(Of ComboBox)
-    Dim matrannC1 As List(Of ComboBox)
-    Dim matrannC As List(Of ComboBox)
-    Dim matrannD1 As List(Of ComboBox)
-    Dim matrannD As List(Of ComboBox)
-    Dim matrannBE As List(Of ComboBox)
-    Dim matrannC1E As List(Of ComboBox)
-    Dim matrannCE As List(Of ComboBox)
-    Dim matrannD1E As List(Of ComboBox)
-    Dim matrannDE As List(Of ComboBox)
+    Dim matrannAM As New List(Of ComboBox)
+    Dim matrannA1 As New List(Of ComboBox)
+    Dim matrannA2 As New List(Of ComboBox)
+    Dim matrannA As New List(Of ComboBox)
+    Dim matrannB1 As New List(Of ComboBox)
+    Dim matrannB As New List(Of ComboBox)
+    Dim matrannC1 As New List(Of ComboBox)
+    Dim matrannC As New List(Of ComboBox)
+    Dim matrannD1 As New List(Of ComboBox)
+    Dim matrannD As New List(Of ComboBox)
+    Dim matrannBE As New List(Of ComboBox)
+    Dim matrannC1E As New List(Of ComboBox)
+    Dim matrannCE As New List(Of ComboBox)
+    Dim matrannD1E As New List(Of ComboBox)
+    Dim matrannDE As New List(Of ComboBox)
     ''' <summary>
     ''' matrANN nests the matrann lists. The outer list and every inner list must be built before
     ''' indexing, because a Nothing inner list fails only when it is reached.
     ''' </summary>
-    Public matrANN As List(Of List(Of ComboBox))
+    Public matrANN As New List(Of List(Of ComboBox))
     ''' <summary>
     ''' Both fields hold DateTime.MinValue until set. An unset pair gives finita - iniziata = 0
     ''' rather than an error.
@@ -211,8 +209,7 @@ Partial Public Class iscrPATCQC
     Dim savevariaz As Boolean
 
     ''' <summary>
-    ''' An array declared with empty bounds is Nothing until ReDim or assignment. Reading Length or
-    ''' looping over it with For Each fails before then.
+    ''' One abilitazioni id per category (index 0 AM .. 14 DE); 0 means no stored row.
     ''' </summary>
-    Dim tuttelepat() As abilitPat
+    Dim tuttelepat(14) As abilitPat
 End Class

@@ -71,11 +71,11 @@ Partial Public Class iscrRinnovo
     Dim SEX As String
     Dim savevariaz As Boolean
 
-    Public matrPatPData As List(Of MiaData)
-    Public matrPatP As List(Of CheckBox)
-    Public matrprestecn As List(Of ComboBox)
-    Dim matridpt As List(Of Integer) ' matrice per salvare gli id dei presteccola del Discente
-    Dim tuttelepat() As abilitPat
+    Public matrPatPData As New List(Of MiaData)
+    Public matrPatP As New List(Of CheckBox)
+    Public matrprestecn As New List(Of ComboBox)
+    Dim matridpt As New List(Of Integer) ' matrice per salvare gli id dei presteccola del Discente
+    Dim tuttelepat(14) As abilitPat
 
     Dim commgeca As MySqlCommand
     Dim OleDbTran As MySqlTransaction

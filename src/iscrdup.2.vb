@@ -3,7 +3,7 @@ Imports MySql.Data.MySqlClient
 Partial Public Class iscrdup
     Inherits Form
 
-    Private Sub iscrizione_Load(sender As Object, e As EventArgs)
+    Private Sub iscrizione_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Records when the screen was opened.
         iniziata = Now
         matrprestecn.Add(PRESTEC1)
@@ -522,7 +522,7 @@ Partial Public Class iscrdup
                             mytable.Load(myreader)
                         End Using
                         If mytable.Rows.Count > 0 Then
-                            For x = 0 To mytable.Rows.Count - 1
+                            For x As Integer = 0 To mytable.Rows.Count - 1
                                 ' K is reset for every row. A TIPO that matches none of the tests
                                 ' below leaves K at 0, so that row fills the AM slot.
                                 K = 0
@@ -604,7 +604,7 @@ Partial Public Class iscrdup
                             mytable.Load(myreader)
                         End Using
                         If mytable.Rows.Count > 0 Then
-                            For x = 0 To mytable.Rows.Count - 1
+                            For x As Integer = 0 To mytable.Rows.Count - 1
                                 ' The single "EV" line goes to the variation fields, not the grid.
                                 ' If there are several, the last one read wins. All other lines
                                 ' become grid rows.

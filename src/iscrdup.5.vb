@@ -8,7 +8,7 @@ Imports Newtonsoft.Json
 Partial Public Class iscrdup
     Inherits Form
 
-    Private Async Sub Button14_Click(sender As Object, e As EventArgs)
+    Private Async Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
 
         ' Item 0 is the prompt entry, so item N maps to dAutoscuole row N-1.
         If codautos.SelectedIndex = 0 Then
@@ -75,5 +75,26 @@ Partial Public Class iscrdup
         BASE.Enabled = True
     End Sub
 
+
+    ''' <summary>
+    ''' Shows the points balance read from the portal on Button14 and lists the movements (one per
+    ''' date) in its tooltip.
+    ''' </summary>
+    Private Sub leggipunti2(doc As XDocument)
+        Dim dati As XElement = doc.Root.Element("datiPatente")
+        Button14.Text = dati.Element("saldoPunti").Value
+        Dim elenco As String = "Saldo Punti Patente: " & Button14.Text
+        For Each mov As XElement In dati.Elements("movPat")
+            elenco &= vbLf & mov.Element("dataAttribuzionePunteggio").Value & "  " & mov.Element("punteggio").Value & "  " & mov.Element("descrizione").Value
+        Next
+        ToolTip1.SetToolTip(Button14, elenco)
+    End Sub
+
+    Private Sub patrich_gotfocus(sender As Object, e As EventArgs) Handles tipdoc.GotFocus, tipoiscr.GotFocus, SESSO.GotFocus, PROVR.GotFocus, STAEST.GotFocus, PROVN.GotFocus, TIPPAG.GotFocus, statorichiesta.GotFocus, codautos.GotFocus, prefprot.GotFocus, PRESTEC1.GotFocus, PRESTEC2.GotFocus, PRESTEC3.GotFocus, PRESTEC4.GotFocus, PRESTEC5.GotFocus, PRESTEC6.GotFocus, PRESTEC7.GotFocus, PRESTEC8.GotFocus
+        sender.backcolor = Color.Yellow
+    End Sub
+    Private Sub patrich_LOSTFocus(sender As Object, e As EventArgs) Handles tipdoc.LostFocus, tipoiscr.LostFocus, SESSO.LostFocus, PROVR.LostFocus, STAEST.LostFocus, PROVN.LostFocus, TIPPAG.LostFocus, statorichiesta.LostFocus, codautos.LostFocus, prefprot.LostFocus, ProvSped.LostFocus, StaestC.LostFocus, cmbRiclass.LostFocus, cmCodautos.LostFocus, PRESTEC1.LostFocus, PRESTEC2.LostFocus, PRESTEC3.LostFocus, PRESTEC4.LostFocus, PRESTEC5.LostFocus, PRESTEC6.LostFocus, PRESTEC7.LostFocus, PRESTEC8.LostFocus
+        sender.backcolor = Color.White
+    End Sub
 
 End Class

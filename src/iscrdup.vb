@@ -123,45 +123,44 @@ Partial Public Class iscrdup
 
 
     ''' <summary>
-    ''' These lists are Public, so code outside the form can reach them. They are Nothing until
-    ''' created. An index names the same category in each list only if all of them, and matrANN, are
-    ''' filled in the same category order.
+    ''' These lists are Public, so code outside the form can reach them. They are created empty and
+    ''' filled by the Load; an index names the same category in each list only if all of them, and
+    ''' matrANN, are filled in the same category order.
     ''' </summary>
-    Public matrPatPData As List(Of MiaData)
-    Public matrPatR As List(Of CheckBox)
-    Public matrPatP As List(Of CheckBox)
-    Public matrPatE As List(Of CheckBox)
+    Public matrPatPData As New List(Of MiaData)
+    Public matrPatR As New List(Of CheckBox)
+    Public matrPatP As New List(Of CheckBox)
+    Public matrPatE As New List(Of CheckBox)
     ''' <summary>
-    ''' The form declares fifteen categories: AM, A1, A2, A, B1, B, C1, C, D1, D, BE, C1E, CE, D1E
-    ''' and DE. Each has five annotation combos, ann1 to ann5, one dataXX date control, and the CBp,
-    ''' CBr and CBe check boxes. These lists are Nothing until created and filled.
+    ''' The form declares fifteen categories: AM, A1, A2, A, B1, B, C1, C, D1, D, BE, C1E, CE, D1E and
+    ''' DE. Each has five annotation combos, ann1 to ann5, one dataXX date control, and the CBp, CBr and
+    ''' CBe check boxes. These lists are created empty and filled by the Load.
     ''' </summary>
-    Dim matrannAM As List(Of ComboBox)
-    Dim matrannA1 As List(Of ComboBox)
-    Dim matrannA2 As List(Of ComboBox)
-    Dim matrannA As List(Of ComboBox)
-    Dim matrannB1 As List(Of ComboBox)
-    Dim matrannB As List(Of ComboBox)
-    Dim matrannC1 As List(Of ComboBox)
-    Dim matrannC As List(Of ComboBox)
-    Dim matrannD1 As List(Of ComboBox)
-    Dim matrannD As List(Of ComboBox)
-    Dim matrannBE As List(Of ComboBox)
-    Dim matrannC1E As List(Of ComboBox)
-    Dim matrannCE As List(Of ComboBox)
-    Dim matrannD1E As List(Of ComboBox)
-    Dim matrannDE As List(Of ComboBox)
+    Dim matrannAM As New List(Of ComboBox)
+    Dim matrannA1 As New List(Of ComboBox)
+    Dim matrannA2 As New List(Of ComboBox)
+    Dim matrannA As New List(Of ComboBox)
+    Dim matrannB1 As New List(Of ComboBox)
+    Dim matrannB As New List(Of ComboBox)
+    Dim matrannC1 As New List(Of ComboBox)
+    Dim matrannC As New List(Of ComboBox)
+    Dim matrannD1 As New List(Of ComboBox)
+    Dim matrannD As New List(Of ComboBox)
+    Dim matrannBE As New List(Of ComboBox)
+    Dim matrannC1E As New List(Of ComboBox)
+    Dim matrannCE As New List(Of ComboBox)
+    Dim matrannD1E As New List(Of ComboBox)
+    Dim matrannDE As New List(Of ComboBox)
     ''' <summary>
     ''' This is a list of lists, so the outer list and each inner list must all be created before
     ''' any item is added.
     ''' </summary>
-    Public matrANN As List(Of List(Of ComboBox))
+    Public matrANN As New List(Of List(Of ComboBox))
     ''' <summary>
-    ''' The form declares eight combos, PRESTEC1 to PRESTEC8, besides presteccod1. This list is
-    ''' Nothing until created, and the order items are added in decides which combo an index points
-    ''' to.
+    ''' The form declares eight combos, PRESTEC1 to PRESTEC8, besides presteccod1. The order items are
+    ''' added in decides which combo an index points to.
     ''' </summary>
-    Public matrprestecn As List(Of ComboBox)
+    Public matrprestecn As New List(Of ComboBox)
 
     ''' <summary>
     ''' Both hold DateTime.MinValue until assigned. A difference taken before both are set gives a
@@ -185,7 +184,7 @@ Partial Public Class iscrdup
     Dim Itipdoc As Integer
     Dim SEX As String
     Dim savevariaz As Boolean
-    Dim matridpt As List(Of Integer) ' matrice per salvare gli id dei presteccola del Discente
+    Dim matridpt As New List(Of Integer) ' matrice per salvare gli id dei presteccola del Discente
     ''' <summary>
     ''' Declared without New, so it is Nothing until a MySqlCommand is created and assigned.
     ''' </summary>
@@ -209,10 +208,9 @@ Partial Public Class iscrdup
     Dim nIdcertmed As Integer
 
     ''' <summary>
-    ''' Declared without bounds, so the array is Nothing until ReDim or an assignment. Reading
-    ''' Length or an element before then throws NullReferenceException.
+    ''' One abilitazioni id per category (index 0 AM .. 14 DE); 0 means no stored row.
     ''' </summary>
-    Dim tuttelepat() As abilitPat
+    Dim tuttelepat(14) As abilitPat
 
     ' NASCONDE PULSANTE X e rende inattivo
     Private Const SC_MINIMIZE As Integer = &HF020&

@@ -14,7 +14,7 @@ Partial Public Class menuonline
     Private commgeca As MySqlCommand
     Private OleDbTran As MySqlTransaction
 
-    Private Sub btnOKcap_Click(sender As Object, e As EventArgs)
+    Private Sub btnOKcap_Click(sender As Object, e As EventArgs) Handles btnOKcap.Click
         msgattesa.Text = "Conferma Codice Captcha in corso ...."
         If TextCaptcha.Text.Trim = "" Then
             MsgBox("Digitare i quattro numeri visibile nell'immagine.")
@@ -25,7 +25,7 @@ Partial Public Class menuonline
         attesa.Visible = True
         groupCodice.Visible = False
         webvis.Document.All("captcha").SetAttribute("value", TextCaptcha.Text.Trim)
-        If ListaVeicoli.SelectedItem = "Cicolomotore" Then
+        If ListaVeicoli.SelectedItem = "Ciclomotore" Then
             webvis.Document.All("ricercaCoperturaCiclomotore").InvokeMember("click")
         Else
             webvis.Document.All("ricercaCoperturaVeicolo").InvokeMember("click")
@@ -137,7 +137,7 @@ fineattesa:
 fineattesa2:
     End Sub
 
-    Private Sub btnricalcola_Click(sender As Object, e As EventArgs)
+    Private Sub btnricalcola_Click(sender As Object, e As EventArgs) Handles btnricalcola.Click
         On Error Resume Next
         pictAttessa.BringToFront()
         groupCodice.Enabled = False
@@ -145,7 +145,7 @@ fineattesa2:
         msgattesa.Text = "Rigenerazione Nuovo Codice Capthca"
         attesa.Visible = True
         webvis.Document.All("captcha").SetAttribute("value", TextCaptcha.Text.Trim)
-        If ListaVeicoli.SelectedItem = "Cicolomotore" Then
+        If ListaVeicoli.SelectedItem = "Ciclomotore" Then
             webvis.Document.All("ricercaCoperturaCiclomotore").InvokeMember("click")
         Else
             webvis.Document.All("ricercaCoperturaVeicolo").InvokeMember("click")
@@ -177,18 +177,18 @@ fineattesa2:
         TextCaptcha.Focus()
     End Sub
 
-    Private Sub btnBackCap_Click(sender As Object, e As EventArgs)
+    Private Sub btnBackCap_Click(sender As Object, e As EventArgs) Handles btnBackCap.Click
         GroupAssicurazione.Enabled = True
         GroupAssicurazione.BringToFront()
         groupCodice.Visible = False
         Me.AcceptButton = Me.verificaAssi
     End Sub
 
-    Private Sub groupCodice_Enter(sender As Object, e As EventArgs)
+    Private Sub groupCodice_Enter(sender As Object, e As EventArgs) Handles groupCodice.Enter
 
     End Sub
 
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
         codautos2.Items.Clear()
         codautos2.Items.Add("****")
         lUsername.Text = ""
@@ -221,7 +221,7 @@ fineattesa2:
         Return bm
     End Function
 
-    Private Sub codautos2_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub codautos2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles codautos2.SelectedIndexChanged
         If codautos2.SelectedIndex > 0 Then
             lUsername.Text = frmmenu.dAutoscuole.Item("usport", codautos2.SelectedIndex - 1).Value.ToString
             oldpassw.Text = frmmenu.dAutoscuole.Item("pasportdec", codautos2.SelectedIndex - 1).Value.ToString
@@ -233,7 +233,7 @@ fineattesa2:
         End If
     End Sub
 
-    Private Sub invio_Click(sender As Object, e As EventArgs)
+    Private Sub invio_Click(sender As Object, e As EventArgs) Handles invio.Click
         If codautos2.SelectedIndex = 0 Then
             MsgBox("Selezionare il 'Codice Autoscuola'")
             codautos2.Focus()

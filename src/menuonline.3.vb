@@ -28,7 +28,7 @@ Partial Public Class menuonline
     Public WithEvents txtcodf As GarbeTo.MyTextBox
     Friend WithEvents codautosCamb As System.Windows.Forms.ComboBox
 
-    Private Sub annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles annulla.Click
         lUsername.Text = ""
         oldpassw.Text = ""
         newpassw.Text = ""
@@ -43,7 +43,7 @@ Partial Public Class menuonline
     ''' Only the first form in Application.OpenForms is made visible and restored, because the loop
     ''' exits after one pass.
     ''' </summary>
-    Private Sub menuonline_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menuonline_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' With On Error Resume Next, a form that cannot be shown or restored is skipped silently.
         On Error Resume Next
         Dim frmf As Form
@@ -54,7 +54,7 @@ Partial Public Class menuonline
         Next
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnricalcola2.Click
         ' On Error Resume Next lets every step run even if one fails, such as a missing "captcha"
         ' element or a non-numeric width.
         On Error Resume Next
@@ -99,14 +99,14 @@ Partial Public Class menuonline
         TextCaptcha2.Focus()
     End Sub
 
-    Private Sub btnbackTarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnbackTarga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbackTarga.Click
         GroupTarga.Enabled = True
         GroupTarga.BringToFront()
         GroupCodice2.Visible = False
         ' Pressing Enter now triggers BtmRecupera again.
         Me.AcceptButton = BtmRecupera
     End Sub
-    Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOKcap2.Click
         msgattesa.Text = "Conferma Codice Captcha in corso ...."
         If TextCaptcha2.Text.Trim = "" Then
             MsgBox("Digitare i quattro numeri visibile nell'immagine.")
@@ -238,15 +238,15 @@ Partial Public Class menuonline
 
     End Sub
 
-    Private Sub base_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub base_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles base.Paint
 
     End Sub
 
-    Private Sub GroupRIcercaPatente_Enter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub GroupRIcercaPatente_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles GroupRIcercaPatente.Enter
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         panAnomalia.Visible = False
         panPat.Visible = True
         Label4.Text = "VERIFICA PATENTE"
@@ -268,11 +268,11 @@ Partial Public Class menuonline
             codautos.Focus()
         End If
     End Sub
-    Private Sub btnbackricercapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnbackricercapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbackricercapat.Click
         base.Enabled = True
         GroupRIcercaPatente.Visible = False
     End Sub
-    Private Sub btnRicCrediti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRicCrediti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRicCrediti.Click
         labIni.Visible = False
         labFine.Visible = False
         CodautosStaRin.Items.Clear()
@@ -301,7 +301,7 @@ Partial Public Class menuonline
         CodautosStaRin.Focus()
 
     End Sub
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Label4.Text = "SALDO PUNTI"
         Label5.Visible = False
         GroupRIcercaPatente.BringToFront()
@@ -317,7 +317,7 @@ Partial Public Class menuonline
             codautos.Focus()
         End If
     End Sub
-    Private Sub btnAnomalia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAnomalia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnomalia.Click
         GroupRIcercaPatente.Text = " Ricerca Anomalia Richieste "
         txtProtocollo.Text = ""
         panAnomalia.Visible = True
@@ -329,13 +329,13 @@ Partial Public Class menuonline
         base.Enabled = False
         txtProtocollo.Focus()
     End Sub
-    Private Sub btnCambio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCambio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCambio.Click
         base.Enabled = False
         gbCambio.BringToFront()
         gbCambio.Visible = True
         txtmarca.Focus()
     End Sub
-    Private Sub annCamb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub annCamb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles annCamb.Click
         txtcodf.Text = ""
         txtProtocollo.Text = ""
         base.Enabled = True
@@ -343,7 +343,7 @@ Partial Public Class menuonline
 
     End Sub
 
-    Private Sub Button2_Click_3(sender As Object, e As EventArgs)
+    Private Sub Button2_Click_3(sender As Object, e As EventArgs) Handles btnConfCambio.Click
         ' The protocol must be at least 10 characters and the fiscal code at least 16, both after
         ' trimming.
         If txtmarca.Text.Trim.Length < 10 Then

@@ -42,7 +42,7 @@ Partial Public Class menuonline
     ''' </summary>
     Dim cosa As String
     Dim messag As String
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' The group caption selects the mode. A caption containing both "Prime" and "Crediti"
         ' would run both branches in turn.
         If InStr(GroupStaPrimaFase.Text, "Prime") Then
@@ -247,7 +247,7 @@ Partial Public Class menuonline
     ''' <summary>
     ''' Closes the print/credits group and gives control back to the main panel.
     ''' </summary>
-    Private Sub BtnBackStaRinn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnBackStaRinn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBackStaRinn.Click
         GroupStaPrimaFase.Visible = False
         base.Enabled = True
     End Sub
@@ -257,7 +257,7 @@ Partial Public Class menuonline
     ''' then fill the plate, then show the captcha to the user. Each step waits by polling the page
     ''' with DoEvents.
     ''' </summary>
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles verificaAssi.Click
         ' Item 0 and any item containing "-" cannot be chosen as a vehicle type.
         If ListaVeicoli.SelectedIndex = 0 OrElse InStr(ListaVeicoli.SelectedItem.ToString, "-") <> 0 Then
             MsgBox("Selezionare il 'Tipo Veicolo'.")
@@ -525,13 +525,13 @@ Partial Public Class menuonline
     ''' <summary>
     ''' Closes the insurance group, clears the Enter binding and re-enables the main panel.
     ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         GroupAssicurazione.Visible = False
         Me.AcceptButton = Nothing
         base.Enabled = True
     End Sub
 
-    Private Sub Button2_Click_2(sender As Object, e As EventArgs)
+    Private Sub Button2_Click_2(sender As Object, e As EventArgs) Handles Button2.Click
         GroupAssicurazione.BringToFront()
 
         ' Both lists return to index 0 together so that the code list stays aligned with the

@@ -363,8 +363,9 @@ Public Module modulo
 
     ''' <summary>
     ''' Fills the lists the enrolment forms share: schools (codautos, "****" first, the only school
-    ''' preselected), birth states (STAEST, prompt first, row i+1 = frmmenu.Desteri row i),
-    ''' provinces (PROVN, PROVR and the companions' provna1-3); no sex chosen, enrolment date today.
+    ''' preselected), birth states (STAEST and the supervised-driving staestT, staesta1-3; prompt first,
+    ''' row i+1 = frmmenu.Desteri row i), provinces (PROVN, PROVR, provnT, provna1-3); no sex chosen,
+    ''' enrolment date today.
     ''' </summary>
     Public Sub listeiscr(frm As Form)
         Dim cod As ComboBox = ctlis(frm, "codautos")
@@ -374,14 +375,17 @@ Public Module modulo
             If frmmenu.dAutoscuole.Item("codaut", riga).Value IsNot Nothing Then cod.Items.Add(frmmenu.dAutoscuole.Item("codaut", riga).Value.ToString)
         Next
         cod.SelectedIndex = If(cod.Items.Count > 2, 0, cod.Items.Count - 1)
-        Dim sta As ComboBox = ctlis(frm, "STAEST")
-        sta.Items.Clear()
-        sta.Items.Add("*** SELEZIONARE STATO DI NASCITA ***")
-        For riga As Integer = 0 To frmmenu.Desteri.RowCount - 1
-            If frmmenu.Desteri.Item("statoestero", riga).Value IsNot Nothing Then sta.Items.Add(frmmenu.Desteri.Item("statoestero", riga).Value.ToString)
+        For Each nome In {"STAEST", "staestT", "staesta1", "staesta2", "staesta3"}
+            Dim sta As ComboBox = ctlis(frm, nome)
+            If sta Is Nothing Then Continue For
+            sta.Items.Clear()
+            sta.Items.Add("*** SELEZIONARE STATO DI NASCITA ***")
+            For riga As Integer = 0 To frmmenu.Desteri.RowCount - 1
+                If frmmenu.Desteri.Item("statoestero", riga).Value IsNot Nothing Then sta.Items.Add(frmmenu.Desteri.Item("statoestero", riga).Value.ToString)
+            Next
+            sta.SelectedIndex = 0
         Next
-        sta.SelectedIndex = 0
-        For Each nome In {"PROVN", "PROVR", "provna1", "provna2", "provna3"}
+        For Each nome In {"PROVN", "PROVR", "provnT", "provna1", "provna2", "provna3"}
             Dim p As ComboBox = ctlis(frm, nome)
             If p Is Nothing Then Continue For
             p.Items.Clear()
@@ -619,14 +623,14 @@ Public Module modulo
             patdata.Add(ctlis(frm, "data" & s))
             ann.Add(Enumerable.Range(1, 5).Select(Function(n) CType(ctlis(frm, "ann" & n & s), ComboBox)).ToList)
             For Each c In ann.Last
-                If c.Items.Count > 0 Then c.SelectedIndex = 0
+                If c IsNot Nothing AndAlso c.Items.Count > 0 Then c.SelectedIndex = 0
             Next
         Next
     End Sub
 
     ''' <summary>
     ''' Shows the candidate's licence categories (abilitazioni): ticks CBpX, sets its annotations and
-    ''' date. Returns the CODABILI of each category in Tag order (0 = none), for tuttelepat.
+    ''' date. Returns the idabili of each category in Tag order (0 = none), for tuttelepat.
     ''' </summary>
     Public Function abilitaiscr(frm As Form, coda As Long) As Integer()
         Dim cod(categorieiscr.Length - 1) As Integer
@@ -641,7 +645,7 @@ Public Module modulo
         For Each r As DataRow In t.Rows
             Dim i = Array.IndexOf(categorieiscr, r("tipo").ToString.Trim)
             If i < 0 OrElse ctlis(frm, "CBp" & categorieiscr(i)) Is Nothing Then Continue For
-            cod(i) = CInt(r("CODABILI"))
+            cod(i) = CInt(r("idabili"))
             CType(ctlis(frm, "CBp" & categorieiscr(i)), CheckBox).Checked = True
             For n = 1 To 5
                 mostrais(frm, "ann" & n & categorieiscr(i), r("annotaz" & n))
@@ -832,6 +836,152 @@ Public Module modulo
         Return dt
     End Function
 
+    ''' <summary>Rows of a query on one candidate (parameter @cod), for the candidate's lists.</summary>
+    Public Function tabellacandidato(sql As String, cod As Integer) As DataTable
+        Dim dt As New DataTable
+        Using conn As New MySqlConnection(strMySqlConn)
+            conn.Open()
+            Using cmd As New MySqlCommand(sql, conn)
+                cmd.Parameters.AddWithValue("@cod", cod)
+                Using rdr As MySqlDataReader = cmd.ExecuteReader
+                    dt.Load(rdr)
+                End Using
+            End Using
+        End Using
+        Return dt
+    End Function
+
+
+    ''' <summary>
+    ''' Writes, under cmd's transaction, the price list of the form: deletes the prices queued in
+    ''' cmbcostrem, updates or inserts the dgPrezzi rows marked in dgModi, and keeps the single "EV"
+    ''' variation (cost11/moti11; emptied = deleted). Then the first deposit of a new enrolment
+    ''' (impoold &gt; 0 on dataaccold, cause cmbCausaliCod) into contab, with its note (txtCausale) in notecontab.
+    ''' </summary>
+    Public Sub salvaprezziiscr(cmd As MySqlCommand, frm As Form, idquell As Integer)
+        Dim dg As DataGridView = ctlis(frm, "dgPrezzi")
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("@id", idquell)
+        cmd.Parameters.AddWithValue("@idp", 0)
+        cmd.Parameters.AddWithValue("@descr", "")
+        cmd.Parameters.AddWithValue("@coddett", "")
+        cmd.Parameters.AddWithValue("@importo", 0D)
+        cmd.Parameters.AddWithValue("@escl", DBNull.Value)
+        For Each idp In CType(ctlis(frm, "cmbcostrem"), ComboBox).Items
+            cmd.Parameters("@idp").Value = CInt(idp.ToString)
+            cmd.CommandText = "DELETE FROM newprezzi WHERE idnewprezzi = @idp"
+            cmd.ExecuteNonQuery()
+        Next
+        For Each r As DataGridViewRow In dg.Rows
+            If r.IsNewRow OrElse r.Cells("dgModi").Value Is Nothing Then Continue For
+            cmd.Parameters("@idp").Value = If(r.Cells("dgIdDett").Value, 0)
+            cmd.Parameters("@descr").Value = r.Cells("dgDescr").Value.ToString
+            cmd.Parameters("@coddett").Value = r.Cells("dgMulti").Value.ToString
+            cmd.Parameters("@importo").Value = CDbl(r.Cells("dgImp").Value.ToString)
+            cmd.Parameters("@escl").Value = If(r.Cells("dgCompr").Value, DBNull.Value)
+            cmd.CommandText = If(r.Cells("dgIdDett").Value Is Nothing, "INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo, escl) VALUES (@id,@descr,@coddett,@importo,@escl)",
+                                 "UPDATE newprezzi SET descr=@descr, coddett=@coddett, importo=@importo, escl=@escl WHERE idnewprezzi=@idp")
+            cmd.ExecuteNonQuery()
+        Next
+        Dim costo = ctlis(frm, "cost11").Text.Trim, idvar = ctlis(frm, "txtidvariaz").Text.Trim
+        cmd.Parameters("@idp").Value = CInt(Val(idvar))
+        cmd.Parameters("@descr").Value = ctlis(frm, "moti11").Text.Trim
+        cmd.Parameters("@coddett").Value = "EV"
+        cmd.Parameters("@escl").Value = DBNull.Value
+        If costo <> "" Then cmd.Parameters("@importo").Value = CDbl(costo)
+        cmd.CommandText = If(costo = "", "DELETE FROM newprezzi WHERE idnewprezzi=@idp",
+                          If(idvar = "", "INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo, escl) VALUES (@id,@descr,@coddett,@importo,@escl)",
+                             "UPDATE newprezzi SET descr=@descr, importo=@importo WHERE idnewprezzi=@idp"))
+        If costo <> "" Or idvar <> "" Then cmd.ExecuteNonQuery()
+        Dim impo = ctlis(frm, "impoold").Text.Trim
+        If impo = "" OrElse CDbl(impo) <= 0 Then Return
+        cmd.Parameters.AddWithValue("@data", CDate(CType(ctlis(frm, "dataaccold"), MiaData).MyDate.Text))
+        cmd.Parameters.AddWithValue("@acconto", CDec(impo))
+        cmd.Parameters.AddWithValue("@oper", CoOper)
+        cmd.Parameters.AddWithValue("@causale", CType(ctlis(frm, "cmbCausaliCod"), ComboBox).SelectedIndex)
+        cmd.CommandText = "INSERT INTO contab (data_acconto, acconto, operatori_idoperatori, iscritti_cod_ana, idcausale) VALUES (@data,@acconto,@oper,@id,@causale)"
+        cmd.ExecuteNonQuery()
+        If ctlis(frm, "txtCausale").Text.Trim = "" Then Return
+        cmd.Parameters.AddWithValue("@nota", ctlis(frm, "txtCausale").Text.Trim)
+        cmd.CommandText = "INSERT INTO notecontab (txtnotaC, acc_idacconto) VALUES (@nota, LAST_INSERT_ID())"
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>
+    ''' Writes, under cmd's transaction, the licence categories of the form: each ticked CBpX with its
+    ''' annotations and date (indicatore "P"); an unticked one that was stored (codab &gt; 0) is deleted.
+    ''' </summary>
+    Public Sub salvaabilitaiscr(cmd As MySqlCommand, frm As Form, idquell As Integer, codab As Integer())
+        For i = 0 To categorieiscr.Length - 1
+            Dim cb As CheckBox = ctlis(frm, "CBp" & categorieiscr(i))
+            If cb Is Nothing Then Continue For
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@id", idquell)
+            cmd.Parameters.AddWithValue("@tipo", categorieiscr(i))
+            cmd.Parameters.AddWithValue("@idabili", codab(i))
+            For n = 1 To 5
+                cmd.Parameters.AddWithValue("@ann" & n, valis(frm, "ann" & n & categorieiscr(i)))
+            Next
+            cmd.Parameters.AddWithValue("@data", valis(frm, "data" & categorieiscr(i)))
+            If cb.Checked Then
+                cmd.CommandText = "INSERT INTO abilitazioni (iscritti_cod_ana, tipo, annotaz1, annotaz2, annotaz3, annotaz4, annotaz5, dataabilita, indicatore) VALUES (@id,@tipo,@ann1,@ann2,@ann3,@ann4,@ann5,@data,'P') " &
+                    "ON DUPLICATE KEY UPDATE annotaz1=VALUES(annotaz1), annotaz2=VALUES(annotaz2), annotaz3=VALUES(annotaz3), annotaz4=VALUES(annotaz4), annotaz5=VALUES(annotaz5), dataabilita=VALUES(dataabilita), indicatore='P'"
+                cmd.ExecuteNonQuery()
+            ElseIf codab(i) > 0 Then
+                cmd.CommandText = "DELETE FROM abilitazioni WHERE idabili = @idabili"
+                cmd.ExecuteNonQuery()
+            End If
+        Next
+    End Sub
+    ''' <summary>
+    ''' Refreshes the summary labels of the practice form of tipo (RE exam, CV renewal, DP duplicate,
+    ''' PC CQC licence): each boxed label "l"+X shows the current value of the form's field X
+    ''' (e.g. lprotoco ← PROTOCO, lnreg ← nreg), empty dates shown empty.
+    ''' </summary>
+    Public Sub etichette(tipo As String)
+        Dim frm As Form = anagrafe.formiscrizione(If(tipo = "DP", "D|", tipo))
+        If frm Is Nothing Then Exit Sub
+        Dim tutti As New Dictionary(Of String, Control)(StringComparer.OrdinalIgnoreCase)
+        Dim pila As New Stack(Of Control)
+        pila.Push(frm)
+        While pila.Count > 0
+            For Each c As Control In pila.Pop().Controls
+                tutti(c.Name) = c
+                pila.Push(c)
+            Next
+        End While
+        For Each c As Control In tutti.Values.ToList
+            Dim et = TryCast(c, Label)
+            If et Is Nothing OrElse et.BorderStyle <> BorderStyle.Fixed3D OrElse Not et.Name.StartsWith("l") OrElse Not tutti.ContainsKey(et.Name.Substring(1)) Then Continue For
+            Dim campo As Control = tutti(et.Name.Substring(1))
+            If TypeOf campo Is Label Then Continue For
+            Dim testo As String = If(TypeOf campo Is MiaData, CType(campo, MiaData).MyDate.Text, campo.Text)
+            et.Text = If(testo = "  /  /    ", "", testo)
+        Next
+    End Sub
+
+
+    ''' <summary>
+    ''' Checks the fiscal code typed in the form's Codf on leaving it: a code of 1-15 characters is
+    ''' refused; a 16-character one that fails ValidCF is kept only if the user confirms; a valid one
+    ''' that differs from the code computed from the personal data (sex sex, cadastral code CODCODF)
+    ''' can be corrected. False keeps the focus in the field.
+    ''' </summary>
+    Public Function validacf(frm As Form, sex As String) As Boolean
+        Dim cf = ctlis(frm, "Codf")
+        If cf.Text.Trim = "" Then Return True
+        If cf.Text.Trim.Length < 16 Then
+            MsgBox("Il Codice Fiscale digitato non è valido.")
+            Return False
+        End If
+        If Not ValidCF(cf.Text) Then Return MsgBox("Il codice fiscale risulta errato, mantenerlo comunque ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes
+        Dim datn = CType(ctlis(frm, "datn"), MiaData).MyDate.Text, codcat = ctlis(frm, "CODCODF").Text
+        If ctlis(frm, "cog").Text.Trim = "" Or ctlis(frm, "Nom").Text.Trim = "" Or datn = "  /  /    " Or sex = "" Or codcat = "" Then Return True
+        Dim calcolato As String = CalcCF(ctlis(frm, "cog").Text, ctlis(frm, "Nom").Text, CDate(datn), sex, codcat)
+        If Len(Trim(calcolato)) = 16 AndAlso calcolato <> cf.Text AndAlso
+            MsgBox("Il codice fiscale inserito risulta valido ma non coincide con quello risultante dai dati inseriti, lo correggo ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then cf.Text = calcolato
+        Return True
+    End Function
 #End Region
 
 #Region "licence practices (issue 5)"
@@ -845,7 +995,8 @@ Public Module modulo
         Dim scelte() As ComboBox = {f.codautos, tipo, f.SESSO}
         Dim nomi() As String = {"Codice Autoscuola", "Tipo Iscrizione", "Sesso"}
         For i As Integer = 0 To 2
-            If scelte(i).SelectedIndex <= 0 Then
+            ' Index 0 of these combos is a "***" prompt (iscrRinnovo's only type has no prompt).
+            If scelte(i).SelectedIndex < 0 OrElse scelte(i).SelectedItem.ToString.StartsWith("*") Then
                 f.schede.SelectedTab = f.TabPage1
                 MsgBox("Selezionare il '" & nomi(i) & "'.")
                 scelte(i).Focus()
@@ -870,6 +1021,82 @@ Public Module modulo
             Return False
         End If
         Return True
+    End Function
+
+    ''' <summary>Text of a column, "" for NULL.</summary>
+    Public Function campodb(r As DataRow, nome As String) As String
+        Return If(IsDBNull(r(nome)), "", r(nome).ToString.Trim)
+    End Function
+
+    ''' <summary>A date column as dd/MM/yyyy, the empty date mask for NULL.</summary>
+    Public Function datadb(r As DataRow, nome As String) As String
+        Return If(IsDBNull(r(nome)), "  /  /    ", Format(CDate(r(nome)), "dd/MM/yyyy"))
+    End Function
+
+    ''' <summary>
+    ''' Fills the personal data, enrolment, document, licence held, contacts, notes and photo of a
+    ''' licence-practice form (iscrRinnovo, iscrPATCQC) from a row of iscritti joined with interno,
+    ''' documenti, patentiposs, note, recapititel and fotodb, the tables their save writes.
+    ''' </summary>
+    Public Sub caricaanagrafepratica(f As Object, r As DataRow)
+        f.cog.Text = campodb(r, "cogn") : f.Nom.Text = campodb(r, "nom") : f.datn.MyDate.Text = datadb(r, "datan")
+        f.Locn.Text = campodb(r, "cittan") : f.PROVN.Text = campodb(r, "provn") : f.Loce.Text = campodb(r, "cittae") : f.SiglaEst.Text = campodb(r, "stat")
+        If campodb(r, "statoesteso") <> "" Then f.STAEST.Text = campodb(r, "statoesteso")
+        If campodb(r, "sess") = "M" Then f.SESSO.SelectedItem = "UOMO"
+        If campodb(r, "sess") = "F" Then f.SESSO.SelectedItem = "DONNA"
+        f.Codf.Text = campodb(r, "codfis") : f.Cittadi.Text = campodb(r, "cittadinanza") : f.diacritico.Checked = campodb(r, "diacri") <> ""
+        f.Topr.Text = campodb(r, "topo") : f.Indr.Text = campodb(r, "indi") : f.NCIVR.Text = campodb(r, "nciv") : f.Locr.Text = campodb(r, "cittar")
+        f.Capr.Text = campodb(r, "capr") : f.PROVR.Text = campodb(r, "provr")
+        If campodb(r, "codautos") <> "" Then f.codautos.SelectedItem = campodb(r, "codautos")
+        If Not IsDBNull(r("datiscr")) Then f.datiscr.MyDate.Text = datadb(r, "datiscr")
+        f.datreg.MyDate.Text = datadb(r, "datareg") : f.nreg.Text = campodb(r, "nreg")
+        f.privCb1ok.Checked = campodb(r, "priv1") = "SI" : f.privCb1no.Checked = campodb(r, "priv1") = "NO"
+        f.privCb2ok.Checked = campodb(r, "priv2") = "SI" : f.privCb2no.Checked = campodb(r, "priv2") = "NO"
+        If campodb(r, "tippag") <> "" Then f.TIPPAG.SelectedItem = campodb(r, "tippag")
+        f.idpagass.Text = campodb(r, "espagam") : f.idRichPA.Text = campodb(r, "datpagopa") : f.protrecucre.Text = campodb(r, "protrecu")
+        If campodb(r, "tipdoc") <> "" Then f.tipdoc.SelectedItem = campodb(r, "tipdoc")
+        f.Ndoc.Text = campodb(r, "ndocum") : f.rildoc.MyDate.Text = datadb(r, "emiss") : f.scaddoc.MyDate.Text = datadb(r, "scadenza") : f.luogodoc.Text = campodb(r, "luogo")
+        f.npatposs.Text = campodb(r, "npatposs") : f.emiss.MyDate.Text = datadb(r, "emisspat") : f.scad.MyDate.Text = datadb(r, "scadpat") : f.luogo.Text = campodb(r, "luogopat")
+        f.txtNote.Text = campodb(r, "txtnote")
+        If f.txtNote.Text <> "" Then f.btmNote.BackColor = Color.Chartreuse
+        f.Ntel1.Text = campodb(r, "tel1") : f.Ntel2.Text = campodb(r, "tel2") : f.Dtel1.Text = campodb(r, "ubi1") : f.Dtel2.Text = campodb(r, "ubi2") : f.INDIEMAIL.Text = campodb(r, "email")
+        If Not IsDBNull(r("foto")) Then f.foto.Image = GetImageFromByteArray(r("foto")) : f.Label49.Visible = False
+        If Not IsDBNull(r("firma")) Then f.firma.Image = GetImageFromByteArray(r("firma")) : f.Label50.Visible = False
+    End Sub
+
+    ''' <summary>The row caricaanagrafepratica reads, plus altricampi from the tables joined by altrejoin.</summary>
+    Public Function leggianagrafepratica(codana As Integer, altricampi As String, altrejoin As String) As DataRow
+        Using cn As New MySqlConnection(strMySqlConn)
+            cn.Open()
+            Using cmd As New MySqlCommand("select iscritti.*, interno.*, documenti.*, patentiposs.*, note.idnota, note.txtnote, recapititel.*, fotodb.foto, fotodb.firma" & altricampi &
+                " from iscritti LEFT JOIN interno on iscritti.cod_ana = interno.iscritti_cod_ana LEFT JOIN documenti on iscritti.cod_ana = documenti.iscritti_cod_ana" &
+                " LEFT JOIN patentiposs on iscritti.cod_ana = patentiposs.iscritti_cod_ana LEFT JOIN note on iscritti.cod_ana = note.iscritti_cod_ana" &
+                " LEFT JOIN recapititel on iscritti.cod_ana = recapititel.iscritti_cod_ana LEFT JOIN fotodb on iscritti.cod_ana = fotodb.iscritti_cod_ana " & altrejoin &
+                " where iscritti.cod_ana = @codana", cn)
+                cmd.Parameters.AddWithValue("@codana", codana)
+                Dim dt As New DataTable
+                Using rd As MySqlDataReader = cmd.ExecuteReader
+                    dt.Load(rd)
+                End Using
+                If dt.Rows.Count = 0 Then Return Nothing
+                Return dt.Rows(0)
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>Rows of one candidate in one of its tables (abilitazioni, presctecn, ...).</summary>
+    Public Function leggirighe(tabella As String, codana As Integer) As DataTable
+        Dim dt As New DataTable
+        Using cn As New MySqlConnection(strMySqlConn)
+            cn.Open()
+            Using cmd As New MySqlCommand("select * from " & tabella & " where iscritti_cod_ana = @codana", cn)
+                cmd.Parameters.AddWithValue("@codana", codana)
+                Using rd As MySqlDataReader = cmd.ExecuteReader
+                    dt.Load(rd)
+                End Using
+            End Using
+        End Using
+        Return dt
     End Function
 #End Region
 
@@ -1238,6 +1465,66 @@ Public Module modulo
     ''' <summary>The issue date of a protocol from the date-time of its request: the calendar day.</summary>
     Public Function calcemissprot(dRichiesta As Date) As Date
         Return dRichiesta.Date
+    End Function
+
+    ' One HTTP session for all the portal pages (connessioneportalenew logs in, the other forms reuse its cookies).
+    Private portaleClient As Net.Http.HttpClient
+
+    Private Function clientPortale() As Net.Http.HttpClient
+        If portaleClient Is Nothing Then
+            Dim h As New Net.Http.HttpClientHandler With {.CookieContainer = portaleCookie, .UseCookies = True, .AllowAutoRedirect = True}
+            portaleClient = New Net.Http.HttpClient(h) With {.Timeout = TimeSpan.FromSeconds(60)}
+        End If
+        Return portaleClient
+    End Function
+
+    ''' <summary>GET of a portal page in the shared session; throws on network errors.</summary>
+    Public Async Function portaleGet(url As String) As Task(Of String)
+        Using r = Await clientPortale().GetAsync(url, portaleStop.Token)
+            Return Await r.Content.ReadAsStringAsync()
+        End Using
+    End Function
+
+    ''' <summary>POST of a form (body "k=v&amp;k2=v2") to a portal page in the shared session.</summary>
+    Public Async Function portalePost(url As String, corpo As String) As Task(Of String)
+        Using c As New Net.Http.StringContent(corpo, Text.Encoding.UTF8, "application/x-www-form-urlencoded"),
+              r = Await clientPortale().PostAsync(url, c, portaleStop.Token)
+            Return Await r.Content.ReadAsStringAsync()
+        End Using
+    End Function
+
+
+    ' Seconds the CED asks between two exam bookings of the same school (0 = no wait).
+    Public tempattesa As Integer = 60
+
+    ''' <summary>Sets control nome of form frm (searched in all its containers): date controls, lists, text.</summary>
+    Public Sub impostacampo(frm As Object, nome As String, testo As String)
+        If frm Is Nothing OrElse testo = "" Then Exit Sub
+        Dim trovati = DirectCast(frm, Control).Controls.Find(nome, True)
+        If trovati.Length = 0 Then Exit Sub
+        Dim c As Control = trovati(0)
+        If TypeOf c Is MiaData Then
+            DirectCast(c, MiaData).MyDate.Text = testo
+        ElseIf TypeOf c Is ComboBox AndAlso DirectCast(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDownList Then
+            Dim i = DirectCast(c, ComboBox).FindStringExact(testo)
+            If i >= 0 Then DirectCast(c, ComboBox).SelectedIndex = i
+        Else
+            c.Text = testo
+        End If
+    End Sub
+
+    ''' <summary>The text of control nome of form frm ("" when missing); dates as yyyy-MM-dd.</summary>
+    Public Function leggicampo(frm As Object, nome As String) As String
+        Dim trovati = DirectCast(frm, Control).Controls.Find(nome, True)
+        If trovati.Length = 0 Then Return ""
+        Dim c As Control = trovati(0)
+        If TypeOf c Is MiaData Then
+            Dim t = DirectCast(c, MiaData).MyDate.Text
+            If IsDate(t) Then Return Format(CDate(t), "yyyy-MM-dd")
+            Return ""
+        End If
+        If TypeOf c Is ComboBox Then Return If(DirectCast(c, ComboBox).SelectedItem, c.Text).ToString.Trim
+        Return c.Text.Trim
     End Function
 #End Region
 

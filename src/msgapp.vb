@@ -42,7 +42,11 @@ Partial Public Class msgapp
                     End Using
                 End Using
             End Using
-            eleIscritti.DataSource = dt
+            ' Rows are added unbound, so the surname filter can hide any row, the current one too.
+            eleIscritti.Rows.Clear()
+            For Each r As DataRow In dt.Rows
+                eleIscritti.Rows.Add(r.ItemArray)
+            Next
         Catch ex As Exception
             messag = "Errore Connessione Archivi :" & vbLf & ex.Message
         End Try

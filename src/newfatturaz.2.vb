@@ -23,7 +23,7 @@ Partial Public Class newfatturaz
     ''' Handles the two button columns. Rows with newf = "S" are queried through aggiornaFxT. The
     ''' others are queried on freeinvoice by the eleprogr id, and rows without it are skipped.
     ''' </summary>
-    Private Sub elefatture_CellClickfreeinvoice(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub elefatture_CellClickfreeinvoice(sender As Object, e As DataGridViewCellEventArgs) Handles elefatture.CellClick
 
         ' A header click has RowIndex -1. It is ignored, as is a click on an empty grid.
         If elefatture.Rows.GetRowCount(DataGridViewElementStates.Visible) = 0 Or e.RowIndex < 0 Then Exit Sub
@@ -401,7 +401,7 @@ Partial Public Class newfatturaz
     End Function
 
 
-    Private Sub btnFattRicev_Click(sender As Object, e As EventArgs)
+    Private Sub btnFattRicev_Click(sender As Object, e As EventArgs) Handles btnFattRicev.Click
 
         ' Access stays blocked while blocca is set.
         If blocca = True Then
@@ -429,7 +429,7 @@ Partial Public Class newfatturaz
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
         groupFattRicev.Visible = False
         base.Enabled = True
@@ -437,7 +437,7 @@ Partial Public Class newfatturaz
     End Sub
 
 
-    Private Sub btnFattInv_Click(sender As Object, e As EventArgs)
+    Private Sub btnFattInv_Click(sender As Object, e As EventArgs) Handles btnFattInv.Click
 
         If blocca = True Then
             msgeca.avviso.Text = "Attenzione, non è possibile gestire la 'Fatturazione Elettronica' prima di aver verificato i dati necessari per ogni autoscuola presente in archivio."
@@ -459,18 +459,18 @@ Partial Public Class newfatturaz
 
     End Sub
 
-    Private Sub fatCap_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub fatCap_KeyPress(sender As Object, e As KeyPressEventArgs) Handles fatCap.KeyPress
 
         ' Lets through only digits and backspace (character code 8).
         If Not IsNumeric(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then e.Handled = True
 
     End Sub
 
-    Private Sub elefatture_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub elefatture_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles elefatture.CellContentClick
 
     End Sub
 
-    Private Sub btnExport_Click(sender As Object, e As EventArgs)
+    Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
 
         groupFattRicev.Text = " Saldi Fatture Inviate "
         codautosRic.SelectedIndex = 0
@@ -485,7 +485,7 @@ Partial Public Class newfatturaz
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         PanDett.Visible = False
         Application.DoEvents()
 
@@ -493,7 +493,7 @@ Partial Public Class newfatturaz
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         ' Nothing is printed when the summary grid has no rows.
         If dgProspetto.Rows.Count = 0 Then Exit Sub
@@ -507,7 +507,7 @@ Partial Public Class newfatturaz
 
     End Sub
 
-    Private Sub BtnAnteprima_Click(sender As Object, e As EventArgs)
+    Private Sub BtnAnteprima_Click(sender As Object, e As EventArgs) Handles BtnAnteprima.Click
         anteprima.Document = documentodastampare
         anteprima.WindowState = FormWindowState.Maximized
         anteprima.ShowDialog()

@@ -1,7 +1,7 @@
 Partial Class pagoPA
     Inherits System.Windows.Forms.Form
 
-    Private Sub cbCatal0_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbCatal0_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbCatal0.SelectedIndexChanged
         ' Rebuilds the dependent lists only when the catalogue index actually changes.
         If cbCatal0.SelectedIndex <> pcatag Then
             cbTrib.Items.Clear()
@@ -62,7 +62,7 @@ Partial Class pagoPA
     ''' The filter checkboxes are mutually exclusive. Unchecking the others runs their handlers'
     ''' Else branch, which restores white text and hides their icon.
     ''' </summary>
-    Private Sub cbDataRic_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbDataRic_CheckedChanged(sender As Object, e As EventArgs) Handles cbDataRic.CheckedChanged
         If cbDataRic.Checked = True Then
             cbDataIuv.Checked = False
             cbIdCarr.Checked = False
@@ -77,7 +77,7 @@ Partial Class pagoPA
 
     End Sub
 
-    Private Sub cbDataIuv_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbDataIuv_CheckedChanged(sender As Object, e As EventArgs) Handles cbDataIuv.CheckedChanged
         If cbDataIuv.Checked = True Then
             cbDataRic.Checked = False
             cbIdCarr.Checked = False
@@ -92,7 +92,7 @@ Partial Class pagoPA
 
     End Sub
 
-    Private Sub cbIdCarr_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbIdCarr_CheckedChanged(sender As Object, e As EventArgs) Handles cbIdCarr.CheckedChanged
         If cbIdCarr.Checked = True Then
             ' A request-id filter can't combine with a status filter. Resetting cbStatoRich to 0
             ' doesn't loop back, because its handler acts only above 0.
@@ -110,7 +110,7 @@ Partial Class pagoPA
 
     End Sub
 
-    Private Sub cbIdIUV_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbIdIUV_CheckedChanged(sender As Object, e As EventArgs) Handles cbIdIUV.CheckedChanged
         If cbIdIUV.Checked = True Then
             cbStatoRich.SelectedIndex = 0
             cbIdCarr.Checked = False
@@ -127,7 +127,7 @@ Partial Class pagoPA
 
     End Sub
 
-    Private Sub cbEsPag_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbEsPag_CheckedChanged(sender As Object, e As EventArgs) Handles cbEsPag.CheckedChanged
         If cbEsPag.Checked = True Then
             cbStatoRich.SelectedIndex = 0
             cbDataRic.Checked = False
@@ -144,7 +144,7 @@ Partial Class pagoPA
 
     End Sub
 
-    Private Sub cbStatoRich_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbStatoRich_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbStatoRich.SelectedIndexChanged
         ' Choosing a status clears the id and outcome filters; the two date filters may stay on.
         If cbStatoRich.SelectedIndex > 0 Then
 
@@ -155,7 +155,7 @@ Partial Class pagoPA
         End If
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         ' Returns to the balance panel if it is open, otherwise to the main panel. Either way the
         ' payer field is cleared.
         If gbsaldo.Visible = True Then
@@ -170,11 +170,11 @@ Partial Class pagoPA
 
     End Sub
 
-    Private Sub dgRisult_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgRisult_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgRisult.CellContentClick
 
     End Sub
 
-    Private Sub dgRisult_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub dgRisult_SelectionChanged(sender As Object, e As EventArgs) Handles dgRisult.SelectionChanged
         If dgRisult.RowCount > 0 Then
             ' Limits the IUV list to the selected request's idrich.
             bsrisiuv.Filter = "idrich='" & dgRisult("dgrIdrich", dgRisult.CurrentRow.Index).Value.ToString & "'"
@@ -216,7 +216,7 @@ Partial Class pagoPA
         End If
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         ' The form can't be closed while the wait indicator is showing.
         If attesa.Visible = True Then
             MsgBox("Attendere l'esecuzione dell'operazione.")
@@ -225,7 +225,7 @@ Partial Class pagoPA
         End If
     End Sub
 
-    Private Sub cbTariffari_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbTariffari_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbTariffari.SelectedIndexChanged
         ' ptarif holds the last handled index, so reselecting the same list keeps the current
         ' choices.
         If ptarif <> cbTariffari.SelectedIndex Then
@@ -261,11 +261,11 @@ Partial Class pagoPA
 
     End Sub
 
-    Private Sub imgAbb_Click(sender As Object, e As EventArgs)
+    Private Sub imgAbb_Click(sender As Object, e As EventArgs) Handles imgAbb.Click
         checkAbb.Checked = False
     End Sub
 
-    Private Sub dgCorrisp_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub dgCorrisp_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgCorrisp.CellFormatting
 
         If dgCorrisp.Columns(e.ColumnIndex).Name().Equals("dgCorrispTarif") Then
             ' Codes 0, 1, 4 and 6 are shown by name. Other values, and values that aren't strings,
@@ -284,15 +284,15 @@ Partial Class pagoPA
 
     End Sub
 
-    Private Sub dgCorrisp_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgCorrisp_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgCorrisp.CellContentClick
 
     End Sub
 
-    Private Sub dgListaPagamenti_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgListaPagamenti_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgListaPagamenti.CellContentClick
 
     End Sub
 
-    Private Sub dgListaPagamenti_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub dgListaPagamenti_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgListaPagamenti.CellFormatting
         If dgListaPagamenti.Columns(e.ColumnIndex).Name().Equals("dgListTariffario") Then
             Select Case TryCast(e.Value, String)
                 Case "0"
@@ -307,7 +307,7 @@ Partial Class pagoPA
         End If
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         gbCorrispondenze.Visible = False
         Panel1.Enabled = True
         ' Setting RowCount to 0 empties the grid before it is hidden.
@@ -316,13 +316,13 @@ Partial Class pagoPA
         txtCodTar.Text = ""
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         gbsaldo.Visible = False
         Panel1.Enabled = True
         dgsaldo.RowCount = 0
     End Sub
 
-    Private Sub dgsaldo_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub dgsaldo_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgsaldo.CellFormatting
         If dgsaldo.Columns(e.ColumnIndex).Name().Equals("dgSalTariffario") Then
             Select Case TryCast(e.Value, String)
                 Case "0"
@@ -352,7 +352,7 @@ Partial Class pagoPA
         End If
     End Sub
 
-    Private Sub btnConfMiss_Click(sender As Object, e As EventArgs)
+    Private Sub btnConfMiss_Click(sender As Object, e As EventArgs) Handles btnConfMiss.Click
 
         If txtEsamin.Text.Trim = "" Then
             MsgBox("Digitare la 'CAUSALE' da inserire nel pagamento.")
@@ -415,16 +415,16 @@ Partial Class pagoPA
         End If
     End Sub
 
-    Private Sub btnBackMiss_Click(sender As Object, e As EventArgs)
+    Private Sub btnBackMiss_Click(sender As Object, e As EventArgs) Handles btnBackMiss.Click
         GbMission.Visible = False
         Panel1.Enabled = True
     End Sub
 
-    Private Sub panTributi_Paint(sender As Object, e As PaintEventArgs)
+    Private Sub panTributi_Paint(sender As Object, e As PaintEventArgs) Handles panTributi.Paint
 
     End Sub
 
-    Private Sub dgRich_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+    Private Sub dgRich_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles dgRich.CellPainting
         ' Any error while painting this cell is skipped, so a bad row still draws the next cells.
         On Error Resume Next
         If Me.dgRich.Columns(e.ColumnIndex).Name = "dgRichSeek" AndAlso e.RowIndex >= 0 Then
@@ -451,12 +451,12 @@ Partial Class pagoPA
 
     End Sub
 
-    Private Sub Button18_Click(sender As Object, e As EventArgs)
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         gbEsitoEP.Visible = False
         Panel1.Enabled = True
     End Sub
 
-    Private Sub dgEsPa_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgEsPa_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgEsPa.CellContentClick
 
     End Sub
 

@@ -19,6 +19,7 @@ Partial Class preTeoria
 
     Friend WithEvents CercaCand As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents btnSalva As System.Windows.Forms.Button
     Friend WithEvents tprot As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -46,6 +47,7 @@ Partial Class preTeoria
         Me.BtnSiracusa = New System.Windows.Forms.Button()
         Me.CercaCand = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
+        Me.btnSalva = New System.Windows.Forms.Button()
         Me.tprot = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -101,6 +103,7 @@ Partial Class preTeoria
         Me.base.Controls.Add(Me.btnEsitiAutomatici)
         Me.base.Controls.Add(Me.BtnSiracusa)
         Me.base.Controls.Add(Me.Button5)
+        Me.base.Controls.Add(Me.btnSalva)
         Me.base.Controls.Add(Me.codric)
         Me.base.Controls.Add(Me.codidseduta)
         Me.base.Controls.Add(Me.lTipo)
@@ -292,6 +295,18 @@ Partial Class preTeoria
         Me.Button5.Text = "ELIMINA SEDUTA"
         Me.Button5.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.Button5.UseVisualStyleBackColor = False
+        '
+        'btnSalva
+        '
+        Me.btnSalva.BackColor = System.Drawing.SystemColors.ScrollBar
+        Me.btnSalva.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnSalva.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSalva.Location = New System.Drawing.Point(856, 76)
+        Me.btnSalva.Name = "btnSalva"
+        Me.btnSalva.Size = New System.Drawing.Size(70, 40)
+        Me.btnSalva.TabIndex = 12
+        Me.btnSalva.Text = "SALVA"
+        Me.btnSalva.UseVisualStyleBackColor = False
         '
         'codric
         '

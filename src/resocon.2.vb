@@ -45,7 +45,7 @@ Partial Public Class resocon
     ''' and the salta flags stay in fields, so the next call resumes at the same operator, school
     ''' row and detail row instead of starting over.
     ''' </summary>
-    Private Sub documentodastampare_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub documentodastampare_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage
 
         If cosastampo = "PROSPETTO" Then
             ' The PROSPETTO mode is drawn entirely by stampaprospetto, and nothing below runs for
@@ -486,7 +486,7 @@ Partial Public Class resocon
     ''' The same form can print more than once, so every resume index and skip flag restarts at
     ''' zero. Otherwise a second print would begin where the previous one ended.
     ''' </summary>
-    Private Sub documentodastampare_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub documentodastampare_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.BeginPrint
 
         totOp = 0
         totAut = 0
@@ -503,7 +503,7 @@ Partial Public Class resocon
     ''' <summary>
     ''' Cleared again after the job so that a later print starts from the first operator.
     ''' </summary>
-    Private Sub documentodastampare_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub documentodastampare_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.EndPrint
 
         totOp = 0
         totAut = 0
@@ -517,7 +517,7 @@ Partial Public Class resocon
 
     End Sub
 
-    Private Sub dettaglitotali_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dettaglitotali_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dettaglitotali.CellContentClick
 
     End Sub
 
@@ -526,7 +526,7 @@ Partial Public Class resocon
     ''' and values that are not strings are left as they are. The printout reads the enrolment label
     ''' through FormattedValue.
     ''' </summary>
-    Private Sub dettaglitotali_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
+    Private Sub dettaglitotali_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dettaglitotali.CellFormatting
 
         If (Me.dettaglitotali.Columns(e.ColumnIndex).Name.Equals("elepag")) Then
             Select Case TryCast(e.Value, String)
@@ -595,7 +595,7 @@ Partial Public Class resocon
     ''' or maximized. On Error Resume Next lets a failure on one form pass without stopping the
     ''' loop.
     ''' </summary>
-    Private Sub resocon_Activated(sender As Object, e As EventArgs)
+    Private Sub resocon_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         On Error Resume Next
         For Each form As Form In Application.OpenForms
             form.Visible = True

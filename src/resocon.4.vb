@@ -20,7 +20,7 @@ Partial Public Class resocon
     Friend WithEvents dgPtot As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents panScontrini As System.Windows.Forms.Panel
 
-    Private Sub PanSingolo_Paint(sender As Object, e As PaintEventArgs)
+    Private Sub PanSingolo_Paint(sender As Object, e As PaintEventArgs) Handles PanSingolo.Paint
 
     End Sub
 
@@ -133,12 +133,12 @@ Partial Public Class resocon
 
     End Sub
 
-    Private Sub dgProspetto_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgProspetto_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgProspetto.CellContentClick
 
     End Sub
 
 
-    Private Sub dgProspetto_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub dgProspetto_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgProspetto.CellFormatting
         ' This only changes the displayed text, not the cell value. That is why the lookup in the
         ' summary loop can still match the raw rate or code.
         If dgProspetto.Columns(e.ColumnIndex).Name.Equals("dgPdescr") _
@@ -174,7 +174,7 @@ Partial Public Class resocon
 
     End Sub
 
-    Private Sub dgProspetto_SelectionChanged(sender As Object, e As EventArgs)
+    Private Sub dgProspetto_SelectionChanged(sender As Object, e As EventArgs) Handles dgProspetto.SelectionChanged
         ' Only rows whose description is a number (a VAT rate) have VAT to show. Exemption codes
         ' and the unspecified row hide both labels.
         If IsNumeric(dgProspetto.Item("dgPdescr", dgProspetto.CurrentRow.Index).Value) Then

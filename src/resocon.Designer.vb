@@ -60,4 +60,5 @@ Partial Class resocon
     Friend WithEvents DataGridViewTextBoxColumn43 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn44 As DataGridViewTextBoxColumn
     Friend WithEvents dettaglio As DataGridView
+    Friend WithEvents eletotguidees0 As DataGridViewTextBoxColumn
 End Class

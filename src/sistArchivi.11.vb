@@ -1223,8 +1223,8 @@ Partial Public Class sistArchivi
         commgecax.Dispose()
 
         If messag <> "" Then
-            frmmenu.msgeca.avviso.Text = messag
-            frmmenu.msgeca.ShowDialog()
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
         End If
 
         ' messag is shared, so it is cleared to keep the next request from showing this one's

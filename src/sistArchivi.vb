@@ -108,7 +108,7 @@ Partial Public Class sistArchivi
         MyBase.WndProc(m)
     End Sub
 
-    Private Sub Stampe_Activated(sender As Object, e As EventArgs)
+    Private Sub Stampe_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' This lets one window that fails to show or restore not stop the rest of the loop.
         On Error Resume Next
         Dim form As Form
@@ -128,7 +128,7 @@ Partial Public Class sistArchivi
 
     End Sub
 
-    Private Sub sistArchivi_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub sistArchivi_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         For i = 0 To frmmenu.dAutoscuole.RowCount - 1
             ' Rows with no codaut value are skipped, and both lists are filled from the same rows,
             ' so they hold the same codes in the same order.

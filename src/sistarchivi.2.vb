@@ -18,7 +18,7 @@ Imports System.Windows.Forms.VisualStyles.VisualStyleElement.ProgressBar
 Partial Public Class sistArchivi
     Inherits System.Windows.Forms.Form
 
-    Dim Bs As BindingSource
+    Dim Bs As New BindingSource
 
     Private Sub caricarinnovi(ByVal sTipoRich As String)
 

@@ -38,7 +38,7 @@ Partial Public Class visced
     End Sub
 
 
-    Private Sub visced_Load(sender As Object, e As EventArgs)
+    Private Sub visced_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Pressing Enter anywhere on the screen triggers the search button.
         Me.AcceptButton = Me.btmTrasm
 

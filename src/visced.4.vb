@@ -11,7 +11,7 @@ Partial Public Class visced
     ''' Prints one page of up to 36 grid rows. The header and column layout come from the request
     ''' type in row 0, so all rows are printed with the layout of the first row's type.
     ''' </summary>
-    Private Sub documentodastampare_PrintPage(sender As Object, e As PrintPageEventArgs)
+    Private Sub documentodastampare_PrintPage(sender As Object, e As PrintPageEventArgs) Handles documentodastampare.PrintPage
         ' Any failing draw call, such as an empty cell value, skips to the next statement instead
         ' of stopping the page.
         On Error Resume Next
@@ -147,7 +147,7 @@ Partial Public Class visced
         End If
     End Sub
 
-    Private Sub documentodastampare_EndPrint(sender As Object, e As PrintEventArgs)
+    Private Sub documentodastampare_EndPrint(sender As Object, e As PrintEventArgs) Handles documentodastampare.EndPrint
         elementi = 0
         numeropagina = 0
     End Sub
@@ -157,7 +157,7 @@ Partial Public Class visced
     ''' For every protocol listed in recuperi for this database and driving school, this checks the
     ''' local statini table. Protocols with no local row are fetched again from the service.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         modulo.chiamante = Me
         Dim sqlservercomm As New MySql.Data.MySqlClient.MySqlCommand
         Dim dt As New DataTable
@@ -280,7 +280,7 @@ Partial Public Class visced
         Return ""
     End Function
 
-    Private Sub diaCri_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub diaCri_CheckedChanged(sender As Object, e As EventArgs) Handles diacritico.CheckedChanged
         If diacritico.Checked = True Then
             picDiacri.Visible = True
         Else
@@ -288,7 +288,7 @@ Partial Public Class visced
         End If
     End Sub
 
-    Private Sub diaPat_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub diaPat_CheckedChanged(sender As Object, e As EventArgs) Handles diaPat.CheckedChanged
         If diaPat.Checked Then
             picPat.Visible = True
         Else
@@ -296,7 +296,7 @@ Partial Public Class visced
         End If
     End Sub
 
-    Private Sub diaCard_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub diaCard_CheckedChanged(sender As Object, e As EventArgs) Handles diaCard.CheckedChanged
         If diaCard.Checked Then
             picCard.Visible = True
         Else

@@ -5,7 +5,12 @@
 ' 0 = no device; AcquireToFilename 0 = done, -1 = cancelled (no page), -2 = file not written.
 Public Class EZTwain
 
-    Private Shared sorgente As String = Environment.GetEnvironmentVariable("EZTWAIN_SOURCE")
+    ' File picked in SelectImageSource; until then the one named by EZTWAIN_SOURCE.
+    Private Shared scelta As String
+
+    Private Shared Function sorgente() As String
+        Return If(scelta, Environment.GetEnvironmentVariable("EZTWAIN_SOURCE"))
+    End Function
 
     Public Shared Function IsAvailable() As Integer
         Return 1
@@ -14,19 +19,19 @@ Public Class EZTwain
     Public Shared Function SelectImageSource(hwnd As IntPtr) As Integer
         Using dlg As New OpenFileDialog With {.Title = "Seleziona origine (immagine dello scanner)", .Filter = "Immagini|*.bmp;*.jpg;*.jpeg;*.png;*.gif;*.tif|Tutti i file|*.*"}
             If dlg.ShowDialog() <> DialogResult.OK Then Return 0
-            sorgente = dlg.FileName
+            scelta = dlg.FileName
         End Using
         Return 1
     End Function
 
     Public Shared Function OpenDefaultSource() As Integer
-        Return If(Not String.IsNullOrEmpty(sorgente) AndAlso IO.File.Exists(sorgente), 1, 0)
+        Return If(Not String.IsNullOrEmpty(sorgente()) AndAlso IO.File.Exists(sorgente()), 1, 0)
     End Function
 
     Public Shared Function AcquireToFilename(hwnd As IntPtr, nomefile As String) As Integer
         If OpenDefaultSource() = 0 Then Return -1
         Try
-            Using pagina As New Bitmap(sorgente)
+            Using pagina As New Bitmap(sorgente())
                 pagina.Save(nomefile, Imaging.ImageFormat.Bmp)
             End Using
         Catch ex As Exception

@@ -69,6 +69,17 @@ Namespace My
 
         ' Service addresses (one property each, named after the service), added by each part.
 
+        ' Licence practices (issue 5): licence points balance of the drivers' portal (iscrdup, modConnPort)
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/portaleautomobilista/")>
+        Public Property urlportaleautomobilista() As String
+            Get
+                Return CType(Me("urlportaleautomobilista"), String)
+            End Get
+            Set(value As String)
+                Me("urlportaleautomobilista") = value
+            End Set
+        End Property
+
         ' Archives, tools and app (issues 11, 12): push notifications to the app users (msgapp)
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/notifiche/")>
         Public Property urlnotifiche() As String

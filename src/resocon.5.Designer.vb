@@ -1,0 +1,457 @@
+' Designer of resocon (issue 8): the first commit has only the control declarations; this creates them,
+' lays them out and binds the grid columns read by the code (eletotguidees0 is read and was never declared).
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class resocon
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.dettaglitotali = New System.Windows.Forms.DataGridView()
+        Me.PanSingolo = New System.Windows.Forms.Panel()
+        Me.panPeriodico = New System.Windows.Forms.Panel()
+        Me.labTotali = New System.Windows.Forms.Label()
+        Me.labTotGui = New System.Windows.Forms.Label()
+        Me.labTotAcc = New System.Windows.Forms.Label()
+        Me.elecognome = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elenome = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eletipoiscrizione = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eleiscrizione = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eleimporto = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eledatapag = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elemotivo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elepag = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.labTotCassa = New System.Windows.Forms.Label()
+        Me.elenomeoperatore = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elecodiceoperatore = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eleElettronico = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eletotacconti0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eletotacconties0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eletotguide0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elesco0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.base = New System.Windows.Forms.Panel()
+        Me.dataelabora = New MiaData()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.eleOperatori = New System.Windows.Forms.DataGridView()
+        Me.btmElabora = New System.Windows.Forms.Button()
+        Me.Ltotincasso = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.BtnEsci = New System.Windows.Forms.Button()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn21 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn22 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn23 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.operat0 = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn24 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn25 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn26 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn27 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn28 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn29 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn30 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn31 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn32 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn33 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.DataGridViewTextBoxColumn34 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn35 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn36 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn37 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn38 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.btnStampa = New System.Windows.Forms.Button()
+        Me.DataGridViewTextBoxColumn39 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn40 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn41 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn42 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn43 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn44 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dettaglio = New System.Windows.Forms.DataGridView()
+        Me.eletotguidees0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.documentodastampare = New System.Drawing.Printing.PrintDocument()
+        Me.finestraanteprima = New System.Windows.Forms.PrintPreviewDialog()
+        Me.GroupTuttoOp = New System.Windows.Forms.GroupBox()
+        Me.eletipoiscr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.labDettaglio = New Windows.Forms.Label()
+        Me.elescoes0 = New Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elescoAN0 = New Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eletotaleC0 = New Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eletotaleE0 = New Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elecancellato0 = New Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eletotale0 = New Windows.Forms.DataGridViewTextBoxColumn()
+        Me.finestrastampa = New System.Windows.Forms.PrintDialog()
+        Me.PanDett = New System.Windows.Forms.Panel()
+        Me.dgProspetto = New System.Windows.Forms.DataGridView()
+        Me.labTotIva = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.labTot = New System.Windows.Forms.Label()
+        Me.labCassa = New System.Windows.Forms.Label()
+        Me.labGuide = New System.Windows.Forms.Label()
+        Me.labAcc = New System.Windows.Forms.Label()
+        Me.dgPdescr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgPacc = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgPgui = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgPCassa = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgPtot = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.panScontrini = New System.Windows.Forms.Panel()
+        Me.labCancellato = New System.Windows.Forms.Label()
+        Me.btnPeriodico = New System.Windows.Forms.Button()
+        Me.codautos = New System.Windows.Forms.ComboBox()
+        Me.codautos2 = New System.Windows.Forms.ComboBox()
+        Me.eleiscritto4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eleimporto4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elemotivo4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eleOpCancellato = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eleContanti = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eleTotali = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elecodiceoperatore0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.elenomeoperatore0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eletotaccontiAN0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.eletotguideAN0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        '
+        'dettaglitotali
+        '
+        Me.dettaglitotali.Name = "dettaglitotali"
+        Me.dettaglitotali.Location = New System.Drawing.Point(8, 26)
+        Me.dettaglitotali.Size = New System.Drawing.Size(640, 220)
+        Me.dettaglitotali.AllowUserToAddRows = False
+        Me.dettaglitotali.RowHeadersVisible = False
+        Me.dettaglitotali.ReadOnly = True
+        Me.GroupTuttoOp.Controls.Add(Me.dettaglitotali)
+        '
+        'PanSingolo
+        '
+        Me.PanSingolo.Name = "PanSingolo"
+        Me.PanSingolo.Location = New System.Drawing.Point(8, 26)
+        Me.PanSingolo.Size = New System.Drawing.Size(660, 300)
+        Me.base.Controls.Add(Me.PanSingolo)
+        '
+        'panPeriodico
+        '
+        Me.panPeriodico.Name = "panPeriodico"
+        Me.panPeriodico.Location = New System.Drawing.Point(8, 332)
+        Me.panPeriodico.Size = New System.Drawing.Size(660, 300)
+        Me.panPeriodico.Visible = False
+        Me.base.Controls.Add(Me.panPeriodico)
+        '
+        'labTotali
+        '
+        Me.GroupTuttoOp.Controls.Add(Me.labTotali)
+        '
+        'labTotGui
+        '
+        Me.GroupTuttoOp.Controls.Add(Me.labTotGui)
+        '
+        'labTotAcc
+        '
+        Me.GroupTuttoOp.Controls.Add(Me.labTotAcc)
+        '
+        'labTotCassa
+        '
+        Me.GroupTuttoOp.Controls.Add(Me.labTotCassa)
+        '
+        'base
+        '
+        '
+        'dataelabora
+        '
+        Me.dataelabora.Name = "dataelabora"
+        Me.dataelabora.Location = New System.Drawing.Point(8, 26)
+        Me.dataelabora.Size = New System.Drawing.Size(130, 24)
+        Me.PanSingolo.Controls.Add(Me.dataelabora)
+        '
+        'Label51
+        '
+        Me.Label51.Name = "Label51"
+        Me.Label51.Location = New System.Drawing.Point(144, 26)
+        Me.Label51.Size = New System.Drawing.Size(130, 20)
+        Me.Label51.Text = "DATA ELABORAZIONE"
+        Me.PanSingolo.Controls.Add(Me.Label51)
+        '
+        'Panel1
+        '
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Location = New System.Drawing.Point(8, 638)
+        Me.Panel1.Size = New System.Drawing.Size(660, 300)
+        Me.base.Controls.Add(Me.Panel1)
+        '
+        'eleOperatori
+        '
+        Me.Panel1.Controls.Add(Me.eleOperatori)
+        '
+        'btmElabora
+        '
+        Me.btmElabora.Name = "btmElabora"
+        Me.btmElabora.Location = New System.Drawing.Point(280, 26)
+        Me.btmElabora.Size = New System.Drawing.Size(110, 32)
+        Me.btmElabora.Text = "ELABORA"
+        Me.PanSingolo.Controls.Add(Me.btmElabora)
+        '
+        'Ltotincasso
+        '
+        Me.Panel1.Controls.Add(Me.Ltotincasso)
+        '
+        'Label1
+        '
+        Me.Panel1.Controls.Add(Me.Label1)
+        '
+        'BtnEsci
+        '
+        Me.BtnEsci.Name = "BtnEsci"
+        Me.BtnEsci.Location = New System.Drawing.Point(674, 638)
+        Me.BtnEsci.Size = New System.Drawing.Size(110, 32)
+        Me.BtnEsci.Text = "ESCI"
+        Me.base.Controls.Add(Me.BtnEsci)
+        '
+        'Panel2
+        '
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Location = New System.Drawing.Point(8, 944)
+        Me.Panel2.Size = New System.Drawing.Size(660, 300)
+        Me.base.Controls.Add(Me.Panel2)
+        '
+        'operat0
+        '
+        Me.Panel2.Controls.Add(Me.operat0)
+        '
+        'Panel8
+        '
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Location = New System.Drawing.Point(8, 1250)
+        Me.Panel8.Size = New System.Drawing.Size(660, 300)
+        Me.base.Controls.Add(Me.Panel8)
+        '
+        'btnStampa
+        '
+        Me.btnStampa.Name = "btnStampa"
+        Me.btnStampa.Location = New System.Drawing.Point(674, 1250)
+        Me.btnStampa.Size = New System.Drawing.Size(110, 32)
+        Me.btnStampa.Text = "STAMPA"
+        Me.base.Controls.Add(Me.btnStampa)
+        '
+        'dettaglio
+        '
+        Me.dettaglio.Name = "dettaglio"
+        Me.dettaglio.Location = New System.Drawing.Point(8, 26)
+        Me.dettaglio.Size = New System.Drawing.Size(640, 220)
+        Me.dettaglio.AllowUserToAddRows = False
+        Me.dettaglio.RowHeadersVisible = False
+        Me.dettaglio.ReadOnly = True
+        Me.Panel8.Controls.Add(Me.dettaglio)
+        '
+        'GroupTuttoOp
+        '
+        Me.Controls.Add(Me.GroupTuttoOp)
+        '
+        'labDettaglio
+        '
+        Me.Panel8.Controls.Add(Me.labDettaglio)
+        '
+        'PanDett
+        '
+        Me.Controls.Add(Me.PanDett)
+        '
+        'dgProspetto
+        '
+        Me.PanDett.Controls.Add(Me.dgProspetto)
+        '
+        'labTotIva
+        '
+        Me.PanDett.Controls.Add(Me.labTotIva)
+        '
+        'Label11
+        '
+        Me.PanDett.Controls.Add(Me.Label11)
+        '
+        'labTot
+        '
+        Me.PanDett.Controls.Add(Me.labTot)
+        '
+        'labCassa
+        '
+        Me.PanDett.Controls.Add(Me.labCassa)
+        '
+        'labGuide
+        '
+        Me.PanDett.Controls.Add(Me.labGuide)
+        '
+        'labAcc
+        '
+        Me.PanDett.Controls.Add(Me.labAcc)
+        '
+        'panScontrini
+        '
+        Me.base.Controls.Add(Me.panScontrini)
+        '
+        'labCancellato
+        '
+        Me.Panel1.Controls.Add(Me.labCancellato)
+        '
+        'btnPeriodico
+        '
+        Me.btnPeriodico.Name = "btnPeriodico"
+        Me.btnPeriodico.Location = New System.Drawing.Point(8, 26)
+        Me.btnPeriodico.Size = New System.Drawing.Size(110, 32)
+        Me.btnPeriodico.Text = "ELABORA"
+        Me.panPeriodico.Controls.Add(Me.btnPeriodico)
+        '
+        'codautos
+        '
+        Me.PanSingolo.Controls.Add(Me.codautos)
+        '
+        'codautos2
+        '
+        Me.panPeriodico.Controls.Add(Me.codautos2)
+        '
+        'eleOperatori columns
+        '
+        Me.elecodiceoperatore.Name = "elecodiceoperatore"
+        Me.elecodiceoperatore.HeaderText = "COD."
+        Me.elenomeoperatore.Name = "elenomeoperatore"
+        Me.elenomeoperatore.HeaderText = "OPERATORE"
+        Me.eleOpCancellato.Name = "eleOpCancellato"
+        Me.eleOpCancellato.HeaderText = "CANC."
+        Me.eleContanti.Name = "eleContanti"
+        Me.eleContanti.HeaderText = "CONTANTI"
+        Me.eleElettronico.Name = "eleElettronico"
+        Me.eleElettronico.HeaderText = "ELETTRONICO"
+        Me.eleTotali.Name = "eleTotali"
+        Me.eleTotali.HeaderText = "TOTALE"
+        Me.eleOperatori.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.elecodiceoperatore, Me.elenomeoperatore, Me.eleOpCancellato, Me.eleContanti, Me.eleElettronico, Me.eleTotali})
+        '
+        'operat0 columns
+        '
+        Me.elecodiceoperatore0.Name = "elecodiceoperatore0"
+        Me.elecodiceoperatore0.HeaderText = "COD."
+        Me.elenomeoperatore0.Name = "elenomeoperatore0"
+        Me.elenomeoperatore0.HeaderText = "OPERATORE"
+        Me.elecancellato0.Name = "elecancellato0"
+        Me.elecancellato0.HeaderText = "CANC."
+        Me.eletotacconti0.Name = "eletotacconti0"
+        Me.eletotacconti0.HeaderText = "ACCONTI"
+        Me.eletotacconties0.Name = "eletotacconties0"
+        Me.eletotacconties0.HeaderText = "ACC. ES."
+        Me.eletotaccontiAN0.Name = "eletotaccontiAN0"
+        Me.eletotaccontiAN0.HeaderText = "ACC. AN."
+        Me.eletotguide0.Name = "eletotguide0"
+        Me.eletotguide0.HeaderText = "GUIDE"
+        Me.eletotguidees0.Name = "eletotguidees0"
+        Me.eletotguidees0.HeaderText = "GUIDE ES."
+        Me.eletotguideAN0.Name = "eletotguideAN0"
+        Me.eletotguideAN0.HeaderText = "GUIDE AN."
+        Me.elesco0.Name = "elesco0"
+        Me.elesco0.HeaderText = "CASSA"
+        Me.elescoes0.Name = "elescoes0"
+        Me.elescoes0.HeaderText = "CASSA ES."
+        Me.elescoAN0.Name = "elescoAN0"
+        Me.elescoAN0.HeaderText = "CASSA AN."
+        Me.eletotaleC0.Name = "eletotaleC0"
+        Me.eletotaleC0.HeaderText = "TOT. CONTANTI"
+        Me.eletotaleE0.Name = "eletotaleE0"
+        Me.eletotaleE0.HeaderText = "TOT. ELETTR."
+        Me.eletotale0.Name = "eletotale0"
+        Me.eletotale0.HeaderText = "TOTALE"
+        Me.operat0.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.elecodiceoperatore0, Me.elenomeoperatore0, Me.elecancellato0, Me.eletotacconti0, Me.eletotacconties0, Me.eletotaccontiAN0, Me.eletotguide0, Me.eletotguidees0, Me.eletotguideAN0, Me.elesco0, Me.elescoes0, Me.elescoAN0, Me.eletotaleC0, Me.eletotaleE0, Me.eletotale0})
+        '
+        'dettaglitotali columns
+        '
+        Me.elecognome.Name = "elecognome"
+        Me.elecognome.HeaderText = "COGNOME"
+        Me.elecognome.DataPropertyName = "cognome"
+        Me.elenome.Name = "elenome"
+        Me.elenome.HeaderText = "NOME"
+        Me.elenome.DataPropertyName = "nome"
+        Me.eletipoiscrizione.Name = "eletipoiscrizione"
+        Me.eletipoiscrizione.HeaderText = "ISCRIZIONE"
+        Me.eletipoiscrizione.DataPropertyName = "tipoiscrizione"
+        Me.eleiscrizione.Name = "eleiscrizione"
+        Me.eleiscrizione.HeaderText = "DATA ISCR."
+        Me.eleiscrizione.DataPropertyName = "dataiscrizione"
+        Me.eleimporto.Name = "eleimporto"
+        Me.eleimporto.HeaderText = "IMPORTO"
+        Me.eleimporto.DataPropertyName = "importo"
+        Me.eledatapag.Name = "eledatapag"
+        Me.eledatapag.HeaderText = "DATA PAG."
+        Me.eledatapag.DataPropertyName = "datapagamento"
+        Me.elemotivo.Name = "elemotivo"
+        Me.elemotivo.HeaderText = "TIPOLOGIA"
+        Me.elemotivo.DataPropertyName = "tipologia"
+        Me.elepag.Name = "elepag"
+        Me.elepag.HeaderText = "PAG."
+        Me.elepag.DataPropertyName = "tippag"
+        Me.dettaglitotali.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.elecognome, Me.elenome, Me.eletipoiscrizione, Me.eleiscrizione, Me.eleimporto, Me.eledatapag, Me.elemotivo, Me.elepag})
+        '
+        'dettaglio columns
+        '
+        Me.eleiscritto4.Name = "eleiscritto4"
+        Me.eleiscritto4.HeaderText = "ISCRITTO"
+        Me.eletipoiscr.Name = "eletipoiscr"
+        Me.eletipoiscr.HeaderText = "ISCRIZIONE"
+        Me.eleimporto4.Name = "eleimporto4"
+        Me.eleimporto4.HeaderText = "IMPORTO"
+        Me.elemotivo4.Name = "elemotivo4"
+        Me.elemotivo4.HeaderText = "TIPOLOGIA"
+        Me.dettaglio.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.eleiscritto4, Me.eletipoiscr, Me.eleimporto4, Me.elemotivo4})
+        '
+        'dgProspetto columns
+        '
+        Me.dgPdescr.Name = "dgPdescr"
+        Me.dgPdescr.HeaderText = "IVA"
+        Me.dgPacc.Name = "dgPacc"
+        Me.dgPacc.HeaderText = "ACCONTI"
+        Me.dgPgui.Name = "dgPgui"
+        Me.dgPgui.HeaderText = "GUIDE"
+        Me.dgPCassa.Name = "dgPCassa"
+        Me.dgPCassa.HeaderText = "CASSA"
+        Me.dgPtot.Name = "dgPtot"
+        Me.dgPtot.HeaderText = "TOTALE"
+        Me.dgProspetto.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgPdescr, Me.dgPacc, Me.dgPgui, Me.dgPCassa, Me.dgPtot})
+        Me.dettaglitotali.AutoGenerateColumns = False
+        Me.eleOpCancellato.Visible = False
+        Me.elecancellato0.Visible = False
+        Me.elecodiceoperatore.Visible = False
+        Me.elecodiceoperatore0.Visible = False
+        '
+        'resocon
+        '
+        Me.base.Location = New System.Drawing.Point(0, 0)
+        Me.base.Size = New System.Drawing.Size(1180, 700)
+        Me.base.Name = "base"
+        Me.ClientSize = New System.Drawing.Size(1180, 700)
+        Me.Controls.Add(Me.base)
+        Me.Name = "resocon"
+        Me.Text = "Resoconto Contabile"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+    End Sub
+
+End Class

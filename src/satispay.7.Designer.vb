@@ -1,0 +1,1456 @@
+' InitializeComponent (creation of the controls) and InitializeComponentPart3 of satispay (issue 9): parents
+' and layout of the controls that Part2/4/5 set up, and those nothing sets up, from the captions and the code.
+Partial Class satispay
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        InitializeComponentPart1()
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+    End Sub
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart1()
+        Me.DataGridViewTextBoxColumn22 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn23 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn24 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn25 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn26 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn27 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn28 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn29 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.DataGridViewTextBoxColumn30 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn31 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.costo = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.utilefee = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.costofee = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.DataGridViewTextBoxColumn32 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn33 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn34 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.residuo = New System.Windows.Forms.Label()
+        Me.idcarrello = New System.Windows.Forms.Label()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.cbEleTrib = New GarbeTo.HortLaptopApp.ComboBoxWrap()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.btnFree = New System.Windows.Forms.Button()
+        Me.gbPagofree = New System.Windows.Forms.GroupBox()
+        Me.txtstato = New MyTextBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.txtcausale = New MyTextBox()
+        Me.txtimptot = New MyTextBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.txtfee = New MyTextBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.txtIdoperazione = New MyTextBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.txtcreest = New MyTextBox()
+        Me.btnRecupera = New System.Windows.Forms.Button()
+        Me.btnPagfree = New System.Windows.Forms.Button()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.txtcodEC = New MyTextBox()
+        Me.txtniuv = New MyTextBox()
+        Me.txtdataop = New MyTextBox()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.txtesitopagam = New MyTextBox()
+        Me.btnbackfree = New System.Windows.Forms.Button()
+        Me.btnSRfree = New System.Windows.Forms.Button()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.codautos2 = New System.Windows.Forms.ComboBox()
+        Me.basefree = New System.Windows.Forms.Panel()
+        Me.txtimpo = New System.Windows.Forms.TextBox()
+        Me.btnnew = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.gbcode = New System.Windows.Forms.GroupBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.btmconfQR = New System.Windows.Forms.Button()
+        Me.btnBackQR = New System.Windows.Forms.Button()
+        Me.worker = New System.ComponentModel.BackgroundWorker()
+        Me.t = New System.Windows.Forms.Timer()
+        Me.btnCercaPag = New System.Windows.Forms.Button()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.dgRisul = New System.Windows.Forms.DataGridView()
+        Me.risUtile = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.risFee = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.risImpo = New System.Windows.Forms.Label()
+        Me.risCount = New System.Windows.Forms.Label()
+        Me.Button12 = New System.Windows.Forms.Button()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.imgCaus = New System.Windows.Forms.PictureBox()
+        Me.cbCausale = New System.Windows.Forms.CheckBox()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.imgIdpag = New System.Windows.Forms.PictureBox()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.cbIdPagam = New System.Windows.Forms.CheckBox()
+        Me.codautos3 = New System.Windows.Forms.ComboBox()
+        Me.imgDataRic = New System.Windows.Forms.PictureBox()
+        Me.cbDataPag = New System.Windows.Forms.CheckBox()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.iuvAl = New MiaData()
+        Me.txtCampoRic = New MyTextBox()
+        Me.iuvDal = New MiaData()
+        Me.imgNiuv = New System.Windows.Forms.PictureBox()
+        Me.cbNiuv = New System.Windows.Forms.CheckBox()
+        Me.gbRicerca = New System.Windows.Forms.GroupBox()
+        Me.DataGridViewTextBoxColumn35 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn36 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn39 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn40 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn41 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn42 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.DataGridViewTextBoxColumn37 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn38 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.btnTerzi = New System.Windows.Forms.Button()
+        Me.gbTerzi = New System.Windows.Forms.GroupBox()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.SESSO = New System.Windows.Forms.ComboBox()
+        Me.datn = New GarbeTo.MiaData()
+        Me.Codf = New GarbeTo.MyTextBox()
+        Me.Locn = New GarbeTo.MyTextBox()
+        Me.Nom = New GarbeTo.MyTextBox()
+        Me.cog = New GarbeTo.MyTextBox()
+        Me.STAEST = New System.Windows.Forms.ComboBox()
+        Me.PROVN = New System.Windows.Forms.ComboBox()
+        Me.cbCategoria = New System.Windows.Forms.ComboBox()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.dgtertotpag = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgterdatap = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgteridpagam = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgterSR = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.dgTerCF = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.dgCTImpIUV = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTfee = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTimptot = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTdatap = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTidoperaz = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTSR = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.dgCTesitopag = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTcausale = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvniuv = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvEC = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvDest = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvStPA = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvimp = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvfee = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvimptot = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvidIuv = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvData = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvOpID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgDiuvStampa = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.dgDiuvEsito = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.cbTariffari = New System.Windows.Forms.ComboBox()
+        Me.cbTotale = New System.Windows.Forms.ComboBox()
+        Me.cbCodTrib = New System.Windows.Forms.ComboBox()
+        Me.cbCodTribSING = New GarbeTo.HortLaptopApp.ComboBoxWrap()
+        Me.siglaTributo = New GarbeTo.MyTextBox()
+        Me.txtAutoscuola = New GarbeTo.MyTextBox()
+        Me.DataGridViewTextBoxColumn62 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichN = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichTar = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichIdR = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrichidiuv = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichTrib = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichAbb = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichcodint = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichese = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichUrg = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichcum = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrichstarich = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichniuv = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrichstaiuv = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichImp = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrichfee = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrichidoper = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrichEC = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrichDest = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrichtot = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichdatap = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgRichEP = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrichSR = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.dgrichesito = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn63 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.btnAvviso = New System.Windows.Forms.Button()
+        Me.printterzi = New System.Windows.Forms.Button()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.ricDal = New GarbeTo.MiaData()
+        Me.ricAl = New GarbeTo.MiaData()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.documentodastampare = New System.Drawing.Printing.PrintDocument()
+        Me.anteprima = New System.Windows.Forms.PrintPreviewDialog()
+        Me.dgtercausale = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgTerIUV = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgTerdominio = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgTerstatus = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgterEnte = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgterimpo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgterfee = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.cbCatal0 = New System.Windows.Forms.ComboBox()
+        Me.cbTribTerzi = New HortLaptopApp.ComboBoxWrap()
+        Me.btnConCarr = New System.Windows.Forms.Button()
+        Me.dgrisEnteEst = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrisNiuv = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrisCausale = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrisImpo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrisFee = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrisIdpagam = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrisEC = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrisImpTot = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrisdatap = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgrisSR = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.dgTariffe = New System.Windows.Forms.DataGridView()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.txtbarcode = New GarbeTo.MyTextBox()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.btnCF = New System.Windows.Forms.Button()
+        Me.CODCODF = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.codautos4 = New System.Windows.Forms.ComboBox()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.dgCT = New System.Windows.Forms.DataGridView()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.btnCercaTerzi = New System.Windows.Forms.Button()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.Loce = New GarbeTo.MyTextBox()
+        Me.DataGridViewTextBoxColumn43 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn44 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn45 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn46 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn47 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn48 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn49 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.gbCercaTerzi = New System.Windows.Forms.GroupBox()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.btnCerca = New System.Windows.Forms.Button()
+        Me.codfiscerca = New GarbeTo.MyTextBox()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.dgTer = New System.Windows.Forms.DataGridView()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.codautos5 = New System.Windows.Forms.ComboBox()
+        Me.DataGridViewTextBoxColumn50 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn51 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn52 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn53 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn54 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn55 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn56 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn57 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn58 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn59 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn60 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn61 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTniuv = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTCE = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTstato = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgCTentecre = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.base = New System.Windows.Forms.Panel()
+        Me.BtmBackDettaglio = New System.Windows.Forms.Button()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.codautos = New System.Windows.Forms.ComboBox()
+        Me.attesa = New System.Windows.Forms.GroupBox()
+        Me.testo = New System.Windows.Forms.Label()
+        Me.dgRich = New System.Windows.Forms.DataGridView()
+        Me.gbCarrello = New System.Windows.Forms.GroupBox()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.rbIUVfree = New System.Windows.Forms.RadioButton()
+        Me.rbIUVabb = New System.Windows.Forms.RadioButton()
+        Me.btnGenIUV = New System.Windows.Forms.Button()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip()
+        Me.btnPaga = New System.Windows.Forms.Button()
+        Me.gbSing = New System.Windows.Forms.GroupBox()
+        Me.btnAggRich = New System.Windows.Forms.Button()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.dgDettIUV = New System.Windows.Forms.DataGridView()
+        Me.btnStaAvv = New System.Windows.Forms.Button()
+        Me.limpo = New MyTextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lestrpagam = New MyTextBox()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.lIdRich = New MyTextBox()
+        Me.lStatoRich = New MyTextBox()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.txtTrib = New MyTextBox()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.iuvAbb = New System.Windows.Forms.PictureBox()
+        Me.uncAbb = New System.Windows.Forms.PictureBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.cbTrib = New HortLaptopApp.ComboBoxWrap()
+        Me.listPagati = New System.Windows.Forms.ListBox()
+        Me.btnAbb = New System.Windows.Forms.Button()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.lidcarrello = New MyTextBox()
+        Me.DataGridViewTextBoxColumn21 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        '
+        'Button1
+        '
+        Me.Button1.Name = "Button1"
+        Me.Button1.Location = New System.Drawing.Point(8, 26)
+        Me.Button1.Size = New System.Drawing.Size(110, 32)
+        Me.Button1.Text = "CHIUDI"
+        Me.base.Controls.Add(Me.Button1)
+        '
+        'costo
+        '
+        '
+        'Label3
+        '
+        '
+        'utilefee
+        '
+        '
+        'Label8
+        '
+        '
+        'costofee
+        '
+        '
+        'Label5
+        '
+        '
+        'Label4
+        '
+        '
+        'residuo
+        '
+        '
+        'idcarrello
+        '
+        Me.idcarrello.Name = "idcarrello"
+        Me.idcarrello.Location = New System.Drawing.Point(124, 26)
+        Me.idcarrello.Size = New System.Drawing.Size(130, 20)
+        Me.idcarrello.Text = "IDCARRELLO"
+        Me.idcarrello.Visible = False
+        Me.base.Controls.Add(Me.idcarrello)
+        '
+        'Button2
+        '
+        '
+        'cbEleTrib
+        '
+        Me.cbEleTrib.Name = "cbEleTrib"
+        Me.cbEleTrib.Location = New System.Drawing.Point(260, 26)
+        Me.cbEleTrib.Size = New System.Drawing.Size(250, 22)
+        Me.base.Controls.Add(Me.cbEleTrib)
+        '
+        'Label6
+        '
+        Me.Label6.Name = "Label6"
+        Me.Label6.Location = New System.Drawing.Point(516, 26)
+        Me.Label6.Size = New System.Drawing.Size(130, 20)
+        Me.Label6.Text = "RICHIESTE"
+        Me.base.Controls.Add(Me.Label6)
+        '
+        'btnFree
+        '
+        Me.btnFree.Name = "btnFree"
+        Me.btnFree.Location = New System.Drawing.Point(652, 26)
+        Me.btnFree.Size = New System.Drawing.Size(110, 32)
+        Me.btnFree.Text = "PAGAMENTO LIBERO"
+        Me.base.Controls.Add(Me.btnFree)
+        '
+        'gbPagofree
+        '
+        Me.basefree.Controls.Add(Me.gbPagofree)
+        '
+        'txtstato
+        '
+        '
+        'Label16
+        '
+        '
+        'Label15
+        '
+        '
+        'txtcausale
+        '
+        '
+        'txtimptot
+        '
+        '
+        'Label14
+        '
+        '
+        'txtfee
+        '
+        '
+        'Label13
+        '
+        '
+        'txtIdoperazione
+        '
+        '
+        'Label12
+        '
+        '
+        'txtcreest
+        '
+        '
+        'btnRecupera
+        '
+        '
+        'btnPagfree
+        '
+        '
+        'Label11
+        '
+        '
+        'Label10
+        '
+        '
+        'Label9
+        '
+        Me.Label9.Name = "Label9"
+        Me.Label9.Location = New System.Drawing.Point(768, 26)
+        Me.Label9.Size = New System.Drawing.Size(130, 20)
+        Me.Label9.Text = "LABEL9"
+        '
+        'txtcodEC
+        '
+        Me.txtcodEC.Name = "txtcodEC"
+        Me.txtcodEC.Location = New System.Drawing.Point(904, 26)
+        Me.txtcodEC.Size = New System.Drawing.Size(150, 22)
+        '
+        'txtniuv
+        '
+        Me.txtniuv.Name = "txtniuv"
+        Me.txtniuv.Location = New System.Drawing.Point(8, 64)
+        Me.txtniuv.Size = New System.Drawing.Size(150, 22)
+        '
+        'txtdataop
+        '
+        '
+        'Label17
+        '
+        '
+        'txtesitopagam
+        '
+        '
+        'btnbackfree
+        '
+        '
+        'btnSRfree
+        '
+        '
+        'Label18
+        '
+        '
+        'codautos2
+        '
+        '
+        'basefree
+        '
+        Me.basefree.Name = "basefree"
+        Me.basefree.Location = New System.Drawing.Point(164, 64)
+        Me.basefree.Size = New System.Drawing.Size(660, 300)
+        '
+        'txtimpo
+        '
+        '
+        'btnnew
+        '
+        '
+        'Button4
+        '
+        '
+        'gbcode
+        '
+        Me.gbcode.Name = "gbcode"
+        Me.gbcode.Location = New System.Drawing.Point(8, 26)
+        Me.gbcode.Size = New System.Drawing.Size(700, 420)
+        Me.gbcode.Text = ""
+        Me.gbcode.Visible = False
+        Me.basefree.Controls.Add(Me.gbcode)
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Location = New System.Drawing.Point(8, 26)
+        Me.PictureBox1.Size = New System.Drawing.Size(200, 200)
+        Me.gbcode.Controls.Add(Me.PictureBox1)
+        '
+        'btmconfQR
+        '
+        Me.gbcode.Controls.Add(Me.btmconfQR)
+        '
+        'btnBackQR
+        '
+        Me.btnBackQR.Name = "btnBackQR"
+        Me.btnBackQR.Location = New System.Drawing.Point(214, 26)
+        Me.btnBackQR.Size = New System.Drawing.Size(110, 32)
+        Me.btnBackQR.Text = "ANNULLA"
+        Me.gbcode.Controls.Add(Me.btnBackQR)
+        '
+        'btnCercaPag
+        '
+        '
+        'Panel4
+        '
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Location = New System.Drawing.Point(8, 26)
+        Me.Panel4.Size = New System.Drawing.Size(660, 300)
+        Me.gbRicerca.Controls.Add(Me.Panel4)
+        '
+        'dgRisul
+        '
+        Me.dgRisul.Name = "dgRisul"
+        Me.dgRisul.Location = New System.Drawing.Point(8, 26)
+        Me.dgRisul.Size = New System.Drawing.Size(640, 220)
+        Me.dgRisul.AllowUserToAddRows = False
+        Me.dgRisul.RowHeadersVisible = False
+        Me.dgRisul.ReadOnly = True
+        Me.Panel4.Controls.Add(Me.dgRisul)
+        '
+        'risUtile
+        '
+        Me.risUtile.Name = "risUtile"
+        Me.risUtile.Location = New System.Drawing.Point(674, 26)
+        Me.risUtile.Size = New System.Drawing.Size(130, 20)
+        Me.risUtile.Text = "RISUTILE"
+        Me.gbRicerca.Controls.Add(Me.risUtile)
+        '
+        'Label22
+        '
+        Me.Label22.Name = "Label22"
+        Me.Label22.Location = New System.Drawing.Point(810, 26)
+        Me.Label22.Size = New System.Drawing.Size(130, 20)
+        Me.Label22.Text = "UTILE"
+        Me.gbRicerca.Controls.Add(Me.Label22)
+        '
+        'risFee
+        '
+        Me.risFee.Name = "risFee"
+        Me.risFee.Location = New System.Drawing.Point(8, 332)
+        Me.risFee.Size = New System.Drawing.Size(130, 20)
+        Me.risFee.Text = "RISFEE"
+        Me.gbRicerca.Controls.Add(Me.risFee)
+        '
+        'Label28
+        '
+        Me.Label28.Name = "Label28"
+        Me.Label28.Location = New System.Drawing.Point(144, 332)
+        Me.Label28.Size = New System.Drawing.Size(130, 20)
+        Me.Label28.Text = "COMMISSIONI"
+        Me.gbRicerca.Controls.Add(Me.Label28)
+        '
+        'Label34
+        '
+        Me.Label34.Name = "Label34"
+        Me.Label34.Location = New System.Drawing.Point(280, 332)
+        Me.Label34.Size = New System.Drawing.Size(130, 20)
+        Me.Label34.Text = "IMPORTO"
+        Me.gbRicerca.Controls.Add(Me.Label34)
+        '
+        'Label35
+        '
+        Me.Label35.Name = "Label35"
+        Me.Label35.Location = New System.Drawing.Point(416, 332)
+        Me.Label35.Size = New System.Drawing.Size(130, 20)
+        Me.Label35.Text = "N. PAGAMENTI"
+        Me.gbRicerca.Controls.Add(Me.Label35)
+        '
+        'risImpo
+        '
+        Me.risImpo.Name = "risImpo"
+        Me.risImpo.Location = New System.Drawing.Point(552, 332)
+        Me.risImpo.Size = New System.Drawing.Size(130, 20)
+        Me.risImpo.Text = "RISIMPO"
+        Me.gbRicerca.Controls.Add(Me.risImpo)
+        '
+        'risCount
+        '
+        Me.risCount.Name = "risCount"
+        Me.risCount.Location = New System.Drawing.Point(688, 332)
+        Me.risCount.Size = New System.Drawing.Size(130, 20)
+        Me.risCount.Text = "RISCOUNT"
+        Me.gbRicerca.Controls.Add(Me.risCount)
+        '
+        'Button12
+        '
+        Me.gbRicerca.Controls.Add(Me.Button12)
+        '
+        'Panel6
+        '
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Location = New System.Drawing.Point(8, 358)
+        Me.Panel6.Size = New System.Drawing.Size(660, 300)
+        Me.gbRicerca.Controls.Add(Me.Panel6)
+        '
+        'imgCaus
+        '
+        Me.imgCaus.Name = "imgCaus"
+        Me.imgCaus.Location = New System.Drawing.Point(8, 26)
+        Me.imgCaus.Size = New System.Drawing.Size(200, 200)
+        Me.Panel6.Controls.Add(Me.imgCaus)
+        '
+        'cbCausale
+        '
+        Me.cbCausale.Name = "cbCausale"
+        Me.cbCausale.Location = New System.Drawing.Point(214, 26)
+        Me.cbCausale.Size = New System.Drawing.Size(150, 22)
+        Me.cbCausale.Text = "CAUSALE"
+        Me.Panel6.Controls.Add(Me.cbCausale)
+        '
+        'Button5
+        '
+        Me.Panel6.Controls.Add(Me.Button5)
+        '
+        'imgIdpag
+        '
+        Me.imgIdpag.Name = "imgIdpag"
+        Me.imgIdpag.Location = New System.Drawing.Point(370, 26)
+        Me.imgIdpag.Size = New System.Drawing.Size(200, 200)
+        Me.Panel6.Controls.Add(Me.imgIdpag)
+        '
+        'Label20
+        '
+        Me.Label20.Name = "Label20"
+        Me.Label20.Location = New System.Drawing.Point(576, 26)
+        Me.Label20.Size = New System.Drawing.Size(130, 20)
+        Me.Label20.Text = "ID PAGAMENTO"
+        Me.Panel6.Controls.Add(Me.Label20)
+        '
+        'cbIdPagam
+        '
+        Me.cbIdPagam.Name = "cbIdPagam"
+        Me.cbIdPagam.Location = New System.Drawing.Point(712, 26)
+        Me.cbIdPagam.Size = New System.Drawing.Size(150, 22)
+        Me.cbIdPagam.Text = "IDPAGAM"
+        Me.Panel6.Controls.Add(Me.cbIdPagam)
+        '
+        'codautos3
+        '
+        Me.codautos3.Name = "codautos3"
+        Me.codautos3.Location = New System.Drawing.Point(8, 232)
+        Me.codautos3.Size = New System.Drawing.Size(150, 22)
+        Me.Panel6.Controls.Add(Me.codautos3)
+        '
+        'imgDataRic
+        '
+        Me.imgDataRic.Name = "imgDataRic"
+        Me.imgDataRic.Location = New System.Drawing.Point(164, 232)
+        Me.imgDataRic.Size = New System.Drawing.Size(200, 200)
+        Me.Panel6.Controls.Add(Me.imgDataRic)
+        '
+        'cbDataPag
+        '
+        Me.cbDataPag.Name = "cbDataPag"
+        Me.cbDataPag.Location = New System.Drawing.Point(370, 232)
+        Me.cbDataPag.Size = New System.Drawing.Size(150, 22)
+        Me.cbDataPag.Text = "DATAPAG"
+        Me.Panel6.Controls.Add(Me.cbDataPag)
+        '
+        'Label33
+        '
+        Me.Label33.Name = "Label33"
+        Me.Label33.Location = New System.Drawing.Point(526, 232)
+        Me.Label33.Size = New System.Drawing.Size(130, 20)
+        Me.Label33.Text = "DATA PAGAMENTO"
+        Me.Panel6.Controls.Add(Me.Label33)
+        '
+        'Label24
+        '
+        Me.Label24.Name = "Label24"
+        Me.Label24.Location = New System.Drawing.Point(662, 232)
+        Me.Label24.Size = New System.Drawing.Size(130, 20)
+        Me.Label24.Text = "CAUSALE"
+        Me.Panel6.Controls.Add(Me.Label24)
+        '
+        'Label29
+        '
+        Me.Label29.Name = "Label29"
+        Me.Label29.Location = New System.Drawing.Point(798, 232)
+        Me.Label29.Size = New System.Drawing.Size(130, 20)
+        Me.Label29.Text = "DAL"
+        Me.Panel6.Controls.Add(Me.Label29)
+        '
+        'Label32
+        '
+        Me.Label32.Name = "Label32"
+        Me.Label32.Location = New System.Drawing.Point(8, 438)
+        Me.Label32.Size = New System.Drawing.Size(130, 20)
+        Me.Label32.Text = "AL"
+        Me.Panel6.Controls.Add(Me.Label32)
+        '
+        'iuvAl
+        '
+        Me.iuvAl.Name = "iuvAl"
+        Me.iuvAl.Location = New System.Drawing.Point(144, 438)
+        Me.iuvAl.Size = New System.Drawing.Size(130, 24)
+        Me.Panel6.Controls.Add(Me.iuvAl)
+        '
+        'txtCampoRic
+        '
+        Me.txtCampoRic.Name = "txtCampoRic"
+        Me.txtCampoRic.Location = New System.Drawing.Point(280, 438)
+        Me.txtCampoRic.Size = New System.Drawing.Size(150, 22)
+        Me.Panel6.Controls.Add(Me.txtCampoRic)
+        '
+        'iuvDal
+        '
+        Me.iuvDal.Name = "iuvDal"
+        Me.iuvDal.Location = New System.Drawing.Point(436, 438)
+        Me.iuvDal.Size = New System.Drawing.Size(130, 24)
+        Me.Panel6.Controls.Add(Me.iuvDal)
+        '
+        'imgNiuv
+        '
+        Me.imgNiuv.Name = "imgNiuv"
+        Me.imgNiuv.Location = New System.Drawing.Point(572, 438)
+        Me.imgNiuv.Size = New System.Drawing.Size(200, 200)
+        Me.Panel6.Controls.Add(Me.imgNiuv)
+        '
+        'cbNiuv
+        '
+        Me.cbNiuv.Name = "cbNiuv"
+        Me.cbNiuv.Location = New System.Drawing.Point(778, 438)
+        Me.cbNiuv.Size = New System.Drawing.Size(150, 22)
+        Me.cbNiuv.Text = "NIUV"
+        Me.Panel6.Controls.Add(Me.cbNiuv)
+        '
+        'gbRicerca
+        '
+        Me.gbRicerca.Name = "gbRicerca"
+        Me.gbRicerca.Location = New System.Drawing.Point(8, 370)
+        Me.gbRicerca.Size = New System.Drawing.Size(700, 420)
+        Me.gbRicerca.Text = ""
+        '
+        'Button6
+        '
+        Me.Panel6.Controls.Add(Me.Button6)
+        '
+        'btnTerzi
+        '
+        '
+        'gbTerzi
+        '
+        Me.gbTerzi.Name = "gbTerzi"
+        Me.gbTerzi.Location = New System.Drawing.Point(8, 796)
+        Me.gbTerzi.Size = New System.Drawing.Size(700, 420)
+        Me.gbTerzi.Text = ""
+        '
+        'Label37
+        '
+        Me.gbTerzi.Controls.Add(Me.Label37)
+        '
+        'Label36
+        '
+        Me.gbTerzi.Controls.Add(Me.Label36)
+        '
+        'Label23
+        '
+        Me.gbTerzi.Controls.Add(Me.Label23)
+        '
+        'Label19
+        '
+        Me.gbTerzi.Controls.Add(Me.Label19)
+        '
+        'Label41
+        '
+        Me.gbTerzi.Controls.Add(Me.Label41)
+        '
+        'Label40
+        '
+        Me.gbTerzi.Controls.Add(Me.Label40)
+        '
+        'Label39
+        '
+        Me.gbTerzi.Controls.Add(Me.Label39)
+        '
+        'Label38
+        '
+        Me.gbTerzi.Controls.Add(Me.Label38)
+        '
+        'SESSO
+        '
+        Me.gbTerzi.Controls.Add(Me.SESSO)
+        '
+        'datn
+        '
+        Me.gbTerzi.Controls.Add(Me.datn)
+        '
+        'Codf
+        '
+        Me.gbTerzi.Controls.Add(Me.Codf)
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart3()
+        '
+        'Locn
+        '
+        Me.gbTerzi.Controls.Add(Me.Locn)
+        '
+        'Nom
+        '
+        Me.gbTerzi.Controls.Add(Me.Nom)
+        '
+        'cog
+        '
+        Me.gbTerzi.Controls.Add(Me.cog)
+        '
+        'STAEST
+        '
+        Me.gbTerzi.Controls.Add(Me.STAEST)
+        '
+        'PROVN
+        '
+        Me.gbTerzi.Controls.Add(Me.PROVN)
+        '
+        'cbCategoria
+        '
+        Me.gbTerzi.Controls.Add(Me.cbCategoria)
+        '
+        'Label44
+        '
+        Me.Label44.Name = "Label44"
+        Me.Label44.Location = New System.Drawing.Point(8, 26)
+        Me.Label44.Size = New System.Drawing.Size(130, 20)
+        Me.Label44.Text = ""
+        Me.gbTerzi.Controls.Add(Me.Label44)
+        '
+        'Label45
+        '
+        Me.gbTerzi.Controls.Add(Me.Label45)
+        '
+        'Label46
+        '
+        Me.gbTerzi.Controls.Add(Me.Label46)
+        '
+        'Label47
+        '
+        Me.gbTerzi.Controls.Add(Me.Label47)
+        '
+        'Button10
+        '
+        Me.Button10.Name = "Button10"
+        Me.Button10.Location = New System.Drawing.Point(144, 26)
+        Me.Button10.Size = New System.Drawing.Size(110, 32)
+        Me.Button10.Text = "CHIUDI"
+        Me.gbTerzi.Controls.Add(Me.Button10)
+        '
+        'Label53
+        '
+        Me.Label53.Name = "Label53"
+        Me.Label53.Location = New System.Drawing.Point(260, 26)
+        Me.Label53.Size = New System.Drawing.Size(130, 20)
+        Me.Label53.Text = ""
+        Me.gbTerzi.Controls.Add(Me.Label53)
+        '
+        'cbTariffari
+        '
+        Me.cbTariffari.Name = "cbTariffari"
+        Me.cbTariffari.Location = New System.Drawing.Point(396, 26)
+        Me.cbTariffari.Size = New System.Drawing.Size(150, 22)
+        Me.gbTerzi.Controls.Add(Me.cbTariffari)
+        '
+        'cbTotale
+        '
+        Me.cbTotale.Name = "cbTotale"
+        Me.cbTotale.Location = New System.Drawing.Point(714, 796)
+        Me.cbTotale.Size = New System.Drawing.Size(150, 22)
+        Me.cbTotale.Visible = False
+        Me.base.Controls.Add(Me.cbTotale)
+        '
+        'cbCodTrib
+        '
+        Me.cbCodTrib.Name = "cbCodTrib"
+        Me.cbCodTrib.Location = New System.Drawing.Point(870, 796)
+        Me.cbCodTrib.Size = New System.Drawing.Size(150, 22)
+        Me.cbCodTrib.Visible = False
+        Me.base.Controls.Add(Me.cbCodTrib)
+        '
+        'cbCodTribSING
+        '
+        Me.cbCodTribSING.Name = "cbCodTribSING"
+        Me.cbCodTribSING.Location = New System.Drawing.Point(8, 1222)
+        Me.cbCodTribSING.Size = New System.Drawing.Size(250, 22)
+        Me.cbCodTribSING.Visible = False
+        Me.base.Controls.Add(Me.cbCodTribSING)
+        '
+        'siglaTributo
+        '
+        Me.siglaTributo.Name = "siglaTributo"
+        Me.siglaTributo.Location = New System.Drawing.Point(264, 1222)
+        Me.siglaTributo.Size = New System.Drawing.Size(150, 22)
+        Me.siglaTributo.Visible = False
+        Me.base.Controls.Add(Me.siglaTributo)
+        '
+        'txtAutoscuola
+        '
+        Me.txtAutoscuola.Name = "txtAutoscuola"
+        Me.txtAutoscuola.Location = New System.Drawing.Point(420, 1222)
+        Me.txtAutoscuola.Size = New System.Drawing.Size(150, 22)
+        Me.txtAutoscuola.Visible = False
+        Me.base.Controls.Add(Me.txtAutoscuola)
+        '
+        'btnAvviso
+        '
+        Me.btnAvviso.Name = "btnAvviso"
+        Me.btnAvviso.Location = New System.Drawing.Point(576, 1222)
+        Me.btnAvviso.Size = New System.Drawing.Size(110, 32)
+        Me.btnAvviso.Text = "AVVISO"
+        Me.base.Controls.Add(Me.btnAvviso)
+        '
+        'printterzi
+        '
+        '
+        'Label54
+        '
+        '
+        'ricDal
+        '
+        '
+        'ricAl
+        '
+        '
+        'Label55
+        '
+        '
+        'Label56
+        '
+        '
+        'cbCatal0
+        '
+        Me.gbTerzi.Controls.Add(Me.cbCatal0)
+        '
+        'cbTribTerzi
+        '
+        Me.gbTerzi.Controls.Add(Me.cbTribTerzi)
+        '
+        'btnConCarr
+        '
+        Me.gbTerzi.Controls.Add(Me.btnConCarr)
+        '
+        'dgTariffe
+        '
+        Me.dgTariffe.Name = "dgTariffe"
+        Me.dgTariffe.Location = New System.Drawing.Point(8, 64)
+        Me.dgTariffe.Size = New System.Drawing.Size(640, 220)
+        Me.dgTariffe.AllowUserToAddRows = False
+        Me.dgTariffe.RowHeadersVisible = False
+        Me.dgTariffe.ReadOnly = True
+        Me.gbTerzi.Controls.Add(Me.dgTariffe)
+        '
+        'Label43
+        '
+        Me.Label43.Name = "Label43"
+        Me.Label43.Location = New System.Drawing.Point(654, 64)
+        Me.Label43.Size = New System.Drawing.Size(130, 20)
+        Me.Label43.Text = ""
+        Me.gbTerzi.Controls.Add(Me.Label43)
+        '
+        'txtbarcode
+        '
+        Me.txtbarcode.Name = "txtbarcode"
+        Me.txtbarcode.Location = New System.Drawing.Point(714, 26)
+        Me.txtbarcode.Size = New System.Drawing.Size(150, 22)
+        Me.basefree.Controls.Add(Me.txtbarcode)
+        '
+        'Button7
+        '
+        Me.Button7.Name = "Button7"
+        Me.Button7.Location = New System.Drawing.Point(790, 64)
+        Me.Button7.Size = New System.Drawing.Size(110, 32)
+        Me.Button7.Text = "CHIUDI"
+        Me.gbTerzi.Controls.Add(Me.Button7)
+        '
+        'btnCF
+        '
+        Me.btnCF.Name = "btnCF"
+        Me.btnCF.Location = New System.Drawing.Point(8, 290)
+        Me.btnCF.Size = New System.Drawing.Size(110, 32)
+        Me.btnCF.Text = "CALCOLA C.F."
+        Me.gbTerzi.Controls.Add(Me.btnCF)
+        '
+        'CODCODF
+        '
+        Me.CODCODF.Name = "CODCODF"
+        Me.CODCODF.Location = New System.Drawing.Point(124, 290)
+        Me.CODCODF.Size = New System.Drawing.Size(130, 20)
+        Me.CODCODF.Text = ""
+        Me.gbTerzi.Controls.Add(Me.CODCODF)
+        '
+        'Label42
+        '
+        Me.Label42.Name = "Label42"
+        Me.Label42.Location = New System.Drawing.Point(260, 290)
+        Me.Label42.Size = New System.Drawing.Size(130, 20)
+        Me.Label42.Text = ""
+        Me.gbTerzi.Controls.Add(Me.Label42)
+        '
+        'Label48
+        '
+        Me.Label48.Name = "Label48"
+        Me.Label48.Location = New System.Drawing.Point(396, 290)
+        Me.Label48.Size = New System.Drawing.Size(130, 20)
+        Me.Label48.Text = "AUTOSCUOLA"
+        Me.gbTerzi.Controls.Add(Me.Label48)
+        '
+        'codautos4
+        '
+        Me.codautos4.Name = "codautos4"
+        Me.codautos4.Location = New System.Drawing.Point(532, 290)
+        Me.codautos4.Size = New System.Drawing.Size(150, 22)
+        Me.gbTerzi.Controls.Add(Me.codautos4)
+        '
+        'Panel3
+        '
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Location = New System.Drawing.Point(8, 328)
+        Me.Panel3.Size = New System.Drawing.Size(660, 300)
+        Me.gbTerzi.Controls.Add(Me.Panel3)
+        '
+        'dgCT
+        '
+        Me.dgCT.Name = "dgCT"
+        Me.dgCT.Location = New System.Drawing.Point(8, 26)
+        Me.dgCT.Size = New System.Drawing.Size(640, 220)
+        Me.dgCT.AllowUserToAddRows = False
+        Me.dgCT.RowHeadersVisible = False
+        Me.dgCT.ReadOnly = True
+        Me.Panel3.Controls.Add(Me.dgCT)
+        '
+        'Label49
+        '
+        Me.Label49.Name = "Label49"
+        Me.Label49.Location = New System.Drawing.Point(674, 328)
+        Me.Label49.Size = New System.Drawing.Size(130, 20)
+        Me.Label49.Text = ""
+        Me.gbTerzi.Controls.Add(Me.Label49)
+        '
+        'btnCercaTerzi
+        '
+        Me.gbCercaTerzi.Controls.Add(Me.btnCercaTerzi)
+        '
+        'Label50
+        '
+        Me.Label50.Name = "Label50"
+        Me.Label50.Location = New System.Drawing.Point(810, 328)
+        Me.Label50.Size = New System.Drawing.Size(130, 20)
+        Me.Label50.Text = ""
+        Me.gbTerzi.Controls.Add(Me.Label50)
+        '
+        'Loce
+        '
+        Me.Loce.Name = "Loce"
+        Me.Loce.Location = New System.Drawing.Point(8, 634)
+        Me.Loce.Size = New System.Drawing.Size(150, 22)
+        Me.gbTerzi.Controls.Add(Me.Loce)
+        '
+        'Button3
+        '
+        Me.gbTerzi.Controls.Add(Me.Button3)
+        '
+        'gbCercaTerzi
+        '
+        '
+        'Button9
+        '
+        '
+        'btnCerca
+        '
+        '
+        'codfiscerca
+        '
+        '
+        'Label51
+        '
+        '
+        'Panel5
+        '
+        '
+        'dgTer
+        '
+        '
+        'Label52
+        '
+        '
+        'codautos5
+        '
+        '
+        'base
+        '
+        Me.base.Name = "base"
+        Me.base.Location = New System.Drawing.Point(8, 1260)
+        Me.base.Size = New System.Drawing.Size(660, 300)
+        '
+        'BtmBackDettaglio
+        '
+        Me.BtmBackDettaglio.Name = "BtmBackDettaglio"
+        Me.BtmBackDettaglio.Location = New System.Drawing.Point(8, 26)
+        Me.BtmBackDettaglio.Size = New System.Drawing.Size(110, 32)
+        Me.BtmBackDettaglio.Text = "CHIUDI"
+        Me.gbSing.Controls.Add(Me.BtmBackDettaglio)
+        '
+        'Label7
+        '
+        Me.Label7.Name = "Label7"
+        Me.Label7.Location = New System.Drawing.Point(674, 1260)
+        Me.Label7.Size = New System.Drawing.Size(130, 20)
+        Me.Label7.Text = "AUTOSCUOLA"
+        Me.base.Controls.Add(Me.Label7)
+        '
+        'codautos
+        '
+        Me.codautos.Name = "codautos"
+        Me.codautos.Location = New System.Drawing.Point(810, 1260)
+        Me.codautos.Size = New System.Drawing.Size(150, 22)
+        Me.base.Controls.Add(Me.codautos)
+        '
+        'attesa
+        '
+        '
+        'testo
+        '
+        '
+        'dgRich
+        '
+        '
+        'gbCarrello
+        '
+        '
+        'rbIUVfree
+        '
+        Me.rbIUVfree.Name = "rbIUVfree"
+        Me.rbIUVfree.Location = New System.Drawing.Point(8, 1566)
+        Me.rbIUVfree.Size = New System.Drawing.Size(130, 22)
+        Me.rbIUVfree.Text = "IUV LIBERO"
+        Me.base.Controls.Add(Me.rbIUVfree)
+        '
+        'rbIUVabb
+        '
+        Me.rbIUVabb.Name = "rbIUVabb"
+        Me.rbIUVabb.Location = New System.Drawing.Point(144, 1566)
+        Me.rbIUVabb.Size = New System.Drawing.Size(130, 22)
+        Me.rbIUVabb.Text = "IUV ABBINATO"
+        Me.base.Controls.Add(Me.rbIUVabb)
+        '
+        'btnGenIUV
+        '
+        Me.btnGenIUV.Name = "btnGenIUV"
+        Me.btnGenIUV.Location = New System.Drawing.Point(280, 1566)
+        Me.btnGenIUV.Size = New System.Drawing.Size(110, 32)
+        Me.btnGenIUV.Text = "GENERA IUV"
+        Me.base.Controls.Add(Me.btnGenIUV)
+        '
+        'btnPaga
+        '
+        Me.btnPaga.Name = "btnPaga"
+        Me.btnPaga.Location = New System.Drawing.Point(396, 1566)
+        Me.btnPaga.Size = New System.Drawing.Size(110, 32)
+        Me.btnPaga.Text = "PAGA CON SATISPAY"
+        Me.base.Controls.Add(Me.btnPaga)
+        '
+        'gbSing
+        '
+        Me.gbSing.Name = "gbSing"
+        Me.gbSing.Location = New System.Drawing.Point(8, 1604)
+        Me.gbSing.Size = New System.Drawing.Size(700, 420)
+        Me.gbSing.Text = ""
+        Me.gbSing.Visible = False
+        Me.base.Controls.Add(Me.gbSing)
+        '
+        'btnAggRich
+        '
+        Me.btnAggRich.Name = "btnAggRich"
+        Me.btnAggRich.Location = New System.Drawing.Point(714, 1604)
+        Me.btnAggRich.Size = New System.Drawing.Size(110, 32)
+        Me.btnAggRich.Text = "AGGIORNA"
+        Me.base.Controls.Add(Me.btnAggRich)
+        '
+        'Panel1
+        '
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Location = New System.Drawing.Point(8, 64)
+        Me.Panel1.Size = New System.Drawing.Size(660, 300)
+        Me.gbSing.Controls.Add(Me.Panel1)
+        '
+        'dgDettIUV
+        '
+        Me.dgDettIUV.Name = "dgDettIUV"
+        Me.dgDettIUV.Location = New System.Drawing.Point(8, 26)
+        Me.dgDettIUV.Size = New System.Drawing.Size(640, 220)
+        Me.dgDettIUV.AllowUserToAddRows = False
+        Me.dgDettIUV.RowHeadersVisible = False
+        Me.dgDettIUV.ReadOnly = True
+        Me.Panel1.Controls.Add(Me.dgDettIUV)
+        '
+        'btnStaAvv
+        '
+        Me.base.Controls.Add(Me.btnStaAvv)
+        '
+        'limpo
+        '
+        Me.limpo.Name = "limpo"
+        Me.limpo.Location = New System.Drawing.Point(8, 370)
+        Me.limpo.Size = New System.Drawing.Size(150, 22)
+        Me.gbSing.Controls.Add(Me.limpo)
+        '
+        'Label1
+        '
+        Me.Label1.Name = "Label1"
+        Me.Label1.Location = New System.Drawing.Point(164, 370)
+        Me.Label1.Size = New System.Drawing.Size(130, 20)
+        Me.Label1.Text = "IMPORTO"
+        Me.gbSing.Controls.Add(Me.Label1)
+        '
+        'lestrpagam
+        '
+        Me.lestrpagam.Name = "lestrpagam"
+        Me.lestrpagam.Location = New System.Drawing.Point(300, 370)
+        Me.lestrpagam.Size = New System.Drawing.Size(150, 22)
+        Me.gbSing.Controls.Add(Me.lestrpagam)
+        '
+        'Label30
+        '
+        Me.Label30.Name = "Label30"
+        Me.Label30.Location = New System.Drawing.Point(456, 370)
+        Me.Label30.Size = New System.Drawing.Size(130, 20)
+        Me.Label30.Text = "ESTREMI PAGAMENTO"
+        Me.gbSing.Controls.Add(Me.Label30)
+        '
+        'Label31
+        '
+        Me.Label31.Name = "Label31"
+        Me.Label31.Location = New System.Drawing.Point(8, 398)
+        Me.Label31.Size = New System.Drawing.Size(130, 20)
+        Me.Label31.Text = ""
+        Me.gbSing.Controls.Add(Me.Label31)
+        '
+        'Label26
+        '
+        Me.Label26.Name = "Label26"
+        Me.Label26.Location = New System.Drawing.Point(144, 398)
+        Me.Label26.Size = New System.Drawing.Size(130, 20)
+        Me.Label26.Text = ""
+        Me.gbSing.Controls.Add(Me.Label26)
+        '
+        'Label21
+        '
+        Me.Label21.Name = "Label21"
+        Me.Label21.Location = New System.Drawing.Point(280, 398)
+        Me.Label21.Size = New System.Drawing.Size(130, 20)
+        Me.Label21.Text = "ID RICHIESTA"
+        Me.gbSing.Controls.Add(Me.Label21)
+        '
+        'lIdRich
+        '
+        Me.lIdRich.Name = "lIdRich"
+        Me.lIdRich.Location = New System.Drawing.Point(416, 398)
+        Me.lIdRich.Size = New System.Drawing.Size(150, 22)
+        Me.gbSing.Controls.Add(Me.lIdRich)
+        '
+        'lStatoRich
+        '
+        Me.lStatoRich.Name = "lStatoRich"
+        Me.lStatoRich.Location = New System.Drawing.Point(8, 426)
+        Me.lStatoRich.Size = New System.Drawing.Size(150, 22)
+        Me.gbSing.Controls.Add(Me.lStatoRich)
+        '
+        'Label25
+        '
+        Me.Label25.Name = "Label25"
+        Me.Label25.Location = New System.Drawing.Point(164, 426)
+        Me.Label25.Size = New System.Drawing.Size(130, 20)
+        Me.Label25.Text = "STATO RICHIESTA"
+        Me.gbSing.Controls.Add(Me.Label25)
+        '
+        'txtTrib
+        '
+        Me.txtTrib.Name = "txtTrib"
+        Me.txtTrib.Location = New System.Drawing.Point(300, 426)
+        Me.txtTrib.Size = New System.Drawing.Size(150, 22)
+        Me.gbSing.Controls.Add(Me.txtTrib)
+        '
+        'Label27
+        '
+        Me.Label27.Name = "Label27"
+        Me.Label27.Location = New System.Drawing.Point(456, 426)
+        Me.Label27.Size = New System.Drawing.Size(130, 20)
+        Me.Label27.Text = "TRIBUTO"
+        Me.gbSing.Controls.Add(Me.Label27)
+        '
+        'iuvAbb
+        '
+        Me.base.Controls.Add(Me.iuvAbb)
+        '
+        'uncAbb
+        '
+        Me.base.Controls.Add(Me.uncAbb)
+        '
+        'Label2
+        '
+        Me.Label2.Name = "Label2"
+        Me.Label2.Location = New System.Drawing.Point(830, 1604)
+        Me.Label2.Size = New System.Drawing.Size(130, 20)
+        Me.Label2.Text = "TRIBUTI"
+        Me.base.Controls.Add(Me.Label2)
+        '
+        'cbTrib
+        '
+        Me.cbTrib.Name = "cbTrib"
+        Me.cbTrib.Location = New System.Drawing.Point(8, 2030)
+        Me.cbTrib.Size = New System.Drawing.Size(250, 22)
+        Me.base.Controls.Add(Me.cbTrib)
+        '
+        'listPagati
+        '
+        Me.listPagati.Name = "listPagati"
+        Me.listPagati.Location = New System.Drawing.Point(264, 2030)
+        Me.listPagati.Size = New System.Drawing.Size(200, 120)
+        Me.base.Controls.Add(Me.listPagati)
+        '
+        'btnAbb
+        '
+        Me.btnAbb.Name = "btnAbb"
+        Me.btnAbb.Location = New System.Drawing.Point(470, 2030)
+        Me.btnAbb.Size = New System.Drawing.Size(110, 32)
+        Me.btnAbb.Text = "ABBINA"
+        Me.base.Controls.Add(Me.btnAbb)
+        '
+        'Panel2
+        '
+        '
+        'lidcarrello
+        '
+        Me.lidcarrello.Name = "lidcarrello"
+        Me.lidcarrello.Location = New System.Drawing.Point(586, 2030)
+        Me.lidcarrello.Size = New System.Drawing.Size(150, 22)
+        Me.base.Controls.Add(Me.lidcarrello)
+        '
+        'dgDettIUV columns
+        '
+        Me.dgDiuvniuv.Name = "dgDiuvniuv"
+        Me.dgDiuvniuv.HeaderText = "dgDiuvniuv"
+        Me.dgDiuvEC.Name = "dgDiuvEC"
+        Me.dgDiuvEC.HeaderText = "dgDiuvEC"
+        Me.dgDiuvDest.Name = "dgDiuvDest"
+        Me.dgDiuvDest.HeaderText = "dgDiuvDest"
+        Me.dgDiuvStPA.Name = "dgDiuvStPA"
+        Me.dgDiuvStPA.HeaderText = "dgDiuvStPA"
+        Me.dgDiuvimp.Name = "dgDiuvimp"
+        Me.dgDiuvimp.HeaderText = "dgDiuvimp"
+        Me.dgDiuvfee.Name = "dgDiuvfee"
+        Me.dgDiuvfee.HeaderText = "dgDiuvfee"
+        Me.dgDiuvimptot.Name = "dgDiuvimptot"
+        Me.dgDiuvimptot.HeaderText = "dgDiuvimptot"
+        Me.dgDiuvidIuv.Name = "dgDiuvidIuv"
+        Me.dgDiuvidIuv.HeaderText = "dgDiuvidIuv"
+        Me.dgDiuvData.Name = "dgDiuvData"
+        Me.dgDiuvData.HeaderText = "dgDiuvData"
+        Me.dgDiuvOpID.Name = "dgDiuvOpID"
+        Me.dgDiuvOpID.HeaderText = "dgDiuvOpID"
+        Me.dgDiuvStampa.Name = "dgDiuvStampa"
+        Me.dgDiuvStampa.HeaderText = "dgDiuvStampa"
+        Me.dgDiuvEsito.Name = "dgDiuvEsito"
+        Me.dgDiuvEsito.HeaderText = "dgDiuvEsito"
+        Me.dgDettIUV.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgDiuvniuv, Me.dgDiuvEC, Me.dgDiuvDest, Me.dgDiuvStPA, Me.dgDiuvimp, Me.dgDiuvfee, Me.dgDiuvimptot, Me.dgDiuvidIuv, Me.dgDiuvData, Me.dgDiuvOpID, Me.dgDiuvStampa, Me.dgDiuvEsito})
+        '
+        'dgCT columns
+        '
+        Me.dgCTniuv.Name = "dgCTniuv"
+        Me.dgCTniuv.HeaderText = "dgCTniuv"
+        Me.dgCTCE.Name = "dgCTCE"
+        Me.dgCTCE.HeaderText = "dgCTCE"
+        Me.dgCTstato.Name = "dgCTstato"
+        Me.dgCTstato.HeaderText = "dgCTstato"
+        Me.dgCTentecre.Name = "dgCTentecre"
+        Me.dgCTentecre.HeaderText = "dgCTentecre"
+        Me.dgCTImpIUV.Name = "dgCTImpIUV"
+        Me.dgCTImpIUV.HeaderText = "dgCTImpIUV"
+        Me.dgCTfee.Name = "dgCTfee"
+        Me.dgCTfee.HeaderText = "dgCTfee"
+        Me.dgCTimptot.Name = "dgCTimptot"
+        Me.dgCTimptot.HeaderText = "dgCTimptot"
+        Me.dgCTdatap.Name = "dgCTdatap"
+        Me.dgCTdatap.HeaderText = "dgCTdatap"
+        Me.dgCTidoperaz.Name = "dgCTidoperaz"
+        Me.dgCTidoperaz.HeaderText = "dgCTidoperaz"
+        Me.dgCTSR.Name = "dgCTSR"
+        Me.dgCTSR.HeaderText = "dgCTSR"
+        Me.dgCTesitopag.Name = "dgCTesitopag"
+        Me.dgCTesitopag.HeaderText = "dgCTesitopag"
+        Me.dgCTcausale.Name = "dgCTcausale"
+        Me.dgCTcausale.HeaderText = "dgCTcausale"
+        Me.dgCT.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgCTniuv, Me.dgCTCE, Me.dgCTstato, Me.dgCTentecre, Me.dgCTImpIUV, Me.dgCTfee, Me.dgCTimptot, Me.dgCTdatap, Me.dgCTidoperaz, Me.dgCTSR, Me.dgCTesitopag, Me.dgCTcausale})
+        '
+        'dgRisul columns
+        '
+        Me.dgrisEnteEst.Name = "dgrisEnteEst"
+        Me.dgrisEnteEst.HeaderText = "dgrisEnteEst"
+        Me.dgrisNiuv.Name = "dgrisNiuv"
+        Me.dgrisNiuv.HeaderText = "dgrisNiuv"
+        Me.dgrisCausale.Name = "dgrisCausale"
+        Me.dgrisCausale.HeaderText = "dgrisCausale"
+        Me.dgrisImpo.Name = "dgrisImpo"
+        Me.dgrisImpo.HeaderText = "dgrisImpo"
+        Me.dgrisFee.Name = "dgrisFee"
+        Me.dgrisFee.HeaderText = "dgrisFee"
+        Me.dgrisIdpagam.Name = "dgrisIdpagam"
+        Me.dgrisIdpagam.HeaderText = "dgrisIdpagam"
+        Me.dgrisEC.Name = "dgrisEC"
+        Me.dgrisEC.HeaderText = "dgrisEC"
+        Me.dgrisImpTot.Name = "dgrisImpTot"
+        Me.dgrisImpTot.HeaderText = "dgrisImpTot"
+        Me.dgrisdatap.Name = "dgrisdatap"
+        Me.dgrisdatap.HeaderText = "dgrisdatap"
+        Me.dgrisSR.Name = "dgrisSR"
+        Me.dgrisSR.HeaderText = "dgrisSR"
+        Me.dgRisul.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgrisEnteEst, Me.dgrisNiuv, Me.dgrisCausale, Me.dgrisImpo, Me.dgrisFee, Me.dgrisIdpagam, Me.dgrisEC, Me.dgrisImpTot, Me.dgrisdatap, Me.dgrisSR})
+    End Sub
+
+End Class

@@ -1,0 +1,263 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' Enrolment forms (issue 4): iscrCorso, iscrAltro, iscrCerMed, iscrNaut, iscrGUIACC opened as the
+''' candidate register opens them (codicecandidato "0" = new), driven through their buttons,
+''' against db1001 and the cities database.
+''' </summary>
+Public Class IscrizioniTests
+
+    ''' <summary>The menu's state after start and login: schools, provinces and foreign states loaded.</summary>
+    Public Sub New()
+        LoginAsOperator(3)
+        Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
+        GarbeTo.modulo.caricaautoscuole(menu)
+        GetType(GarbeTo.frmmenu).GetMethod("caricadati", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, Nothing)
+        menu.Lutente.Text = "OPERATORE TEST"
+    End Sub
+
+    ''' <summary>A candidate stored as the enrolment forms store it; returns cod_ana.</summary>
+    Private Shared Function Candidato(cognome As String, tipo As String, Optional rich As String = Nothing) As Integer
+        Sql("INSERT INTO iscritti (cogn, nom, datan, sess, cittan, provn, codfis) VALUES (@p0,'LUCA','1990-05-12','M','TORINO','TO','XXXLCU90E12L219X')", cognome)
+        Dim id = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, rich, datiscr, priv1, priv2) VALUES (@p0,'TO0001',@p1,@p2,CURDATE(),'SI','NO')", id, tipo, If(rich, CObj(DBNull.Value)))
+        Sql("INSERT INTO recapititel (iscritti_cod_ana, tel1, email) VALUES (@p0,'3331234567','luca@prova.it')", id)
+        Sql("INSERT INTO iscritnew (iscritti_cod_ana, cogn, nom) VALUES (@p0,@p1,'LUCA')", id, cognome)
+        Return id
+    End Function
+
+    ''' <summary>Fills what controlli asks of every enrolment: school, sex, names, dates, consent.</summary>
+    Private Shared Sub DatiMinimi(f As Form, cognome As String)
+        Dim c = Function(n As String) GarbeTo.modulo.ctlis(f, n)
+        CType(c("codautos"), ComboBox).SelectedItem = "TO0001"
+        CType(c("SESSO"), ComboBox).SelectedIndex = 2
+        c("cog").Text = cognome
+        c("Nom").Text = "ANNA"
+        CType(c("datn"), GarbeTo.MiaData).MyDate.Text = "03/02/1985"
+        CType(c("privCb1ok"), CheckBox).Checked = True
+        CType(c("privCb2no"), CheckBox).Checked = True
+    End Sub
+
+    Private Shared Function Ultimo(cognome As String) As DataRow
+        Dim t = Sql("SELECT * FROM iscritti JOIN interno ON cod_ana = iscritti_cod_ana WHERE cogn = @p0 ORDER BY cod_ana DESC", cognome)
+        Return If(t.Rows.Count > 0, t.Rows(0), Nothing)
+    End Function
+
+    <Fact>
+    Public Sub CorsoCaricaIscrizioneEsistente()
+        Dim id = Candidato("CARICACORSO", "RP", "B")
+        Sql("INSERT INTO abilitazioni (iscritti_cod_ana, tipo, indicatore) VALUES (@p0,'B','P')", id)
+        Sql("INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo) VALUES (@p0,'CORSO',  'TL', 150), (@p0,'SCONTO','EV', 10)", id)
+        Dim f As New GarbeTo.iscrCorso()
+        f.codicecandidato.Text = id.ToString
+        f.Show()
+        Assert.Equal("CARICACORSO", f.cog.Text)
+        Assert.Equal("RECUPERO PUNTI", f.TIPOISCR.SelectedItem)
+        Assert.Equal("PATENTE SUPERIORE", f.TIPCORSO.SelectedItem)
+        Assert.True(f.CBpB.Checked)
+        Assert.Equal("B", f.tPatPoss.Text)
+        Assert.Equal("luca@prova.it", f.INDIEMAIL.Text)
+        Assert.Equal(1, f.dgPrezzi.RowCount - If(f.dgPrezzi.AllowUserToAddRows, 1, 0))
+        Assert.Equal("SCONTO", f.moti11.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CorsoSalvaNuovaIscrizione()
+        Dim f As New GarbeTo.iscrCorso()
+        f.Show()
+        DatiMinimi(f, "NUOVOCORSO")
+        f.TIPOISCR.SelectedIndex = 1
+        f.cmbCorsi.SelectedIndex = 5
+        f.tipcqc.SelectedIndex = 1
+        f.CBpC.Checked = True
+        f.INDIEMAIL.Text = "anna@prova.it"
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim r = Ultimo("NUOVOCORSO")
+        Assert.NotNull(r)
+        Assert.Equal("CQ", r("tipoiscrn"))
+        Assert.Equal("RR", r("rich"))
+        Assert.Equal("F", r("sess"))
+        Assert.Equal("C", r("categpat"))
+        Assert.Equal(CInt(r("cod_ana")), GarbeTo.modulo.codicecandidatoricerca)
+        Assert.Equal(1, Sql("SELECT * FROM abilitazioni WHERE iscritti_cod_ana=@p0 AND tipo='C'", r("cod_ana")).Rows.Count)
+        Assert.Equal(1, Sql("SELECT * FROM logope WHERE idsoggetto=@p0 AND operazione='GA'", r("cod_ana")).Rows.Count)
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    ''' <summary>Saves that the code refuses: a read-only operator, a bad e-mail, a missing consent.</summary>
+    <Fact>
+    Public Sub SalvataggiRifiutati()
+        Dim f As New GarbeTo.iscrCorso()
+        f.Show()
+        DatiMinimi(f, "RIFIUTATO")
+        f.INDIEMAIL.Text = "non-una-mail"
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("email digitato non è valido"))
+        End Using
+        f.INDIEMAIL.Text = ""
+        f.privCb1ok.Checked = False
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("GDPR"))
+        End Using
+        LoginAsOperator(1)
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("autorizzazione"))
+        End Using
+        Assert.Null(Ultimo("RIFIUTATO"))
+        f.Dispose()
+    End Sub
+
+    ''' <summary>Birth and residence places from the cities database, then the fiscal code from the data.</summary>
+    <Fact>
+    Public Sub LuoghiECodiceFiscale()
+        Dim f As New GarbeTo.iscrCorso()
+        f.Show()
+        DatiMinimi(f, "ROSSI")
+        f.SESSO.SelectedIndex = 1
+        f.Locn.Text = "TORINO"
+        f.Locr.Text = "TORINO"
+        Assert.True(GarbeTo.modulo.validaloca(f, f.Locn))
+        Assert.True(GarbeTo.modulo.validaloca(f, f.Locr))
+        Assert.Equal("TO", f.PROVN.Text)
+        Assert.Equal("10100", f.Capr.Text)
+        f.btnCF.PerformClick()
+        Assert.Equal("RSSNNA85B03L219", f.Codf.Text.Substring(0, 15))
+        f.Locr.Text = "XYZNONESISTE"
+        Using w As New DialogWatcher
+            Assert.False(GarbeTo.modulo.validaloca(f, f.Locr))
+            Assert.Contains(w.Seen, Function(s) s.Contains("Nessuna corrispondenza"))
+        End Using
+        f.Dispose()
+    End Sub
+
+    ''' <summary>A stored price removed from the list (answering Yes) is deleted by the save.</summary>
+    <Fact>
+    Public Sub ListinoTogliVoce()
+        Dim id = Candidato("LISTINO", "EG")
+        Sql("INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo) VALUES (@p0,'GUIDA','SG', 40)", id)
+        Dim f As New GarbeTo.iscrAltro()
+        f.codicecandidato.Text = id.ToString
+        f.Show()
+        f.dgPrezzi.CurrentCell = f.dgPrezzi(0, 0)
+        Dim si = Function(d As Form)
+                     If Not DialogWatcher.MessageOf(d).Contains("eliminare") Then Return False
+                     d.DialogResult = DialogResult.Yes
+                     Return True
+                 End Function
+        Using w As New DialogWatcher(si)
+            f.btnEliPr.PerformClick()
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Assert.Equal(0, Sql("SELECT * FROM newprezzi WHERE iscritti_cod_ana=@p0", id).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AltroSalvaPermessoProvvisorio()
+        Dim f As New GarbeTo.iscrAltro()
+        f.Show()
+        DatiMinimi(f, "PERMESSO")
+        f.TIPOISCR.SelectedIndex = 3
+        f.npatposs.Text = "TO1234567A"
+        f.CBpB.Checked = True
+        f.impoold.Text = "50"
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim r = Ultimo("PERMESSO")
+        Assert.Equal("PP", r("tipoiscrn"))
+        Assert.Equal("TO1234567A", Sql("SELECT npatposs FROM patentiposs WHERE iscritti_cod_ana=@p0", r("cod_ana")).Rows(0)(0))
+        Assert.Equal(50D, CDec(Sql("SELECT acconto FROM contab WHERE iscritti_cod_ana=@p0", r("cod_ana")).Rows(0)(0)))
+        Dim g As New GarbeTo.iscrAltro()
+        g.codicecandidato.Text = r("cod_ana").ToString
+        g.Show()
+        Assert.Equal("PERMESSO PROVV. DI GUIDA", g.TIPOISCR.SelectedItem)
+        Assert.True(g.CBpB.Checked)
+        g.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CertificatoMedicoSalvaERicarica()
+        Dim f As New GarbeTo.iscrCerMed()
+        f.Show()
+        DatiMinimi(f, "CERTIFICATO")
+        f.idRichiesta.Text = "12345"
+        f.statorichiesta.SelectedItem = "PRIMA FASE"
+        f.PRESTEC1.SelectedIndex = 4
+        f.CBpB.Checked = True
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim r = Ultimo("CERTIFICATO")
+        Assert.Equal("CM", r("tipoiscrn"))
+        Dim g As New GarbeTo.iscrCerMed()
+        g.codicecandidato.Text = r("cod_ana").ToString
+        g.Show()
+        Assert.Equal("12345", g.idRichiesta.Text)
+        Assert.Equal("PRIMA FASE", g.statorichiesta.SelectedItem)
+        Assert.Equal(4, g.PRESTEC1.SelectedIndex)
+        Assert.True(g.CBpB.Checked)
+        g.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub NauticaCaricaIscrizione()
+        Dim id = Candidato("NAUTICA", "PN", "C")
+        Dim f As New GarbeTo.iscrNaut()
+        f.codicecandidato.Text = id.ToString
+        Using w As New DialogWatcher
+            f.Show()
+            Application.DoEvents()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Assert.Equal("NAUTICA", f.cog.Text)
+        Assert.Equal("CONSEGUIMENTO", f.motRich.SelectedItem)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub GuidaAccompagnataCaricaAccompagnatori()
+        Dim id = Candidato("ACCOMPAGNATA", "GA")
+        Sql("INSERT INTO statini (statino, iscritti_cod_ana, datains, nreg) VALUES ('TOGA123456',@p0,CURDATE(),'0')", id)
+        Sql("INSERT INTO guiaccomp (iscritti_cod_ana, nominativo, nominativoa1, cittana1, genitore) VALUES (@p0,'PADRE','ZIO','TORINO',1)", id)
+        Dim f As New GarbeTo.iscrGUIACC()
+        f.codicecandidato.Text = id.ToString
+        f.Show()
+        Assert.Equal("ACCOMPAGNATA", f.cog.Text)
+        Assert.Equal("PADRE", f.nomgen.Text)
+        Assert.Equal("ZIO", f.noma1.Text)
+        Assert.True(f.gentut1.Checked)
+        f.Dispose()
+    End Sub
+
+    ''' <summary>The card reader fills the personal data from the card; with no card it says so.</summary>
+    <Fact>
+    Public Sub LetturaCartaSanitaria()
+        Dim carta = Path.GetTempFileName()
+        File.WriteAllLines(carta, {"COGNOME=Verdi", "NOME=Paolo", "CODICEFISCALE=vrdpla70a01l219x", "DATANASCITA=01/01/1970", "SESSO=M", "LUOGONASCITA=Torino", "PROVINCIA=TO"})
+        Environment.SetEnvironmentVariable("GARBETO_CARDFILE", carta)
+        Dim f As New GarbeTo.iscrCorso()
+        f.Show()
+        Using w As New DialogWatcher(Function(d) TypeOf d Is GarbeTo.ScanReadervb)
+            f.btnTS.PerformClick()
+        End Using
+        Assert.Equal("VERDI", f.cog.Text)
+        Assert.Equal("VRDPLA70A01L219X", f.Codf.Text)
+        Assert.Equal("01/01/1970", f.datn.MyDate.Text)
+        Assert.Equal("UOMO", f.SESSO.SelectedItem)
+        File.Delete(carta)
+        Assert.Equal("Nessuna carta inserita nel lettore.", GarbeTo.ScanReadervb.Leggi(f))
+        Environment.SetEnvironmentVariable("GARBETO_CARDFILE", Nothing)
+        f.Dispose()
+    End Sub
+End Class
