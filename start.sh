@@ -3,7 +3,7 @@
 # then the program (under Xvfb when there is no display).
 set -e
 cd "$(dirname "$0")"
-export MONO_IOMAP=all
+export MONO_IOMAP=all LANG=it_IT.UTF-8 DOTNET_CLI_UI_LANGUAGE=en
 command -v mono >/dev/null && command -v mysqld_safe >/dev/null || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth mariadb-server; }
 bash db/start.sh
 dotnet build stubs/services/StubServer.vbproj -nologo -v q

@@ -367,6 +367,8 @@ CREATE TABLE IF NOT EXISTS dbpatenti (
   lastUpdate DATE NULL, UNIQUE KEY (codfis));
 CREATE TABLE IF NOT EXISTS abidbpat (dbpatenti_id INT, tipo VARCHAR(4), dataabi DATE NULL, KEY (dbpatenti_id));
 CREATE TABLE IF NOT EXISTS recdbpat (dbpatenti_id INT PRIMARY KEY, tel1 VARCHAR(30), ubi1 VARCHAR(30), indirizzo VARCHAR(100));
+-- date a licence was put in the archive (creaarchivio)
+ALTER TABLE rilasci ADD COLUMN IF NOT EXISTS elaborato DATE NULL;
 -- central reminder-letter service (creascadenze, btnPanSP)
 CREATE DATABASE IF NOT EXISTS lettere CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS lettere.accesso (idaccesso INT AUTO_INCREMENT PRIMARY KEY, usersped VARCHAR(60), passw VARCHAR(60));

@@ -8,5 +8,5 @@ if ! mysqladmin ping --silent 2>/dev/null; then
     for i in $(seq 1 60); do mysqladmin ping --silent 2>/dev/null && break; sleep 1; done
 fi
 mysql < schema.sql
-for f in data/*.sql; do [ -e "$f" ] && mysql < "$f"; done
+for f in *.sql; do [ "$f" = schema.sql ] || mysql < "$f"; done
 exit 0

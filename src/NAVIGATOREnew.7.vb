@@ -400,4 +400,191 @@ Partial Public Class NAVIGATOREnew
         End If
     End Sub
 
+
+    ' ---- booking panel (GroupCandidato): new, change, substitution, removal ----
+    Private Sub apriCandidato(titolo As String)
+        If Not Dettaglio.Visible Then Exit Sub
+        GroupCandidato.Text = titolo
+        cTurni.Items.Clear()
+        For t As Integer = 1 To Math.Max(1, SchemaTurni.RowCount)
+            cTurni.Items.Add(t.ToString)
+        Next
+        cTurni.SelectedIndex = 0
+        cLingua.SelectedIndex = 0
+        cAudio.SelectedIndex = 0
+        CodCand.Text = ""
+        inicog.Text = ""
+        If titolo <> " Prenota Nuovo Candidato " AndAlso EleCandidati.CurrentRow IsNot Nothing Then
+            Dim r As Integer = EleCandidati.CurrentRow.Index
+            If titolo = " Modifica Prenotazione Candidato " Then
+                CodCand.Text = EleCandidati("protocollo", r).Value.ToString
+                inicog.Text = EleCandidati("cognome", r).Value.ToString
+                cTurni.SelectedItem = EleCandidati("turno", r).Value.ToString
+            End If
+        End If
+        GroupCandidato.BringToFront()
+        GroupCandidato.Visible = True
+        Dettaglio.Enabled = False
+        AcceptButton = btmconf
+        CodCand.Focus()
+    End Sub
+
+    Private Sub btmadd_Click(sender As Object, e As EventArgs) Handles btmadd.Click
+        apriCandidato(" Prenota Nuovo Candidato ")
+    End Sub
+
+    Private Sub btmedit_Click(sender As Object, e As EventArgs) Handles btmedit.Click
+        If EleCandidati.CurrentRow Is Nothing Then Exit Sub
+        apriCandidato(" Modifica Prenotazione Candidato ")
+    End Sub
+
+    Private Sub SostCand_Click(sender As Object, e As EventArgs) Handles SostCand.Click
+        If EleCandidati.CurrentRow Is Nothing Then Exit Sub
+        apriCandidato(" Sostituzione Candidato Prenotato ")
+    End Sub
+
+    Private Async Sub btmdel_Click(sender As Object, e As EventArgs) Handles btmdel.Click
+        If EleCandidati.CurrentRow Is Nothing Then Exit Sub
+        If MsgBox("Eliminare dalla prenotazione il candidato " & EleCandidati("cognome", EleCandidati.CurrentRow.Index).Value.ToString & " ?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+        If Await prenotacandidato(urlPrenotazione("SelectCandidato_deleteElementCandidato.action"), "DEL") Then Await caricadettagliosessioneAsync()
+    End Sub
+
+    Private Async Sub BtnAggiornaDett_Click(sender As Object, e As EventArgs) Handles BtnAggiornaDett.Click
+        Await caricadettagliosessioneAsync()
+    End Sub
+
+    Private Sub CodCand_MouseClick(sender As Object, e As MouseEventArgs) Handles CodCand.MouseClick, inicog.MouseClick
+        sender.SelectAll()
+    End Sub
+
+    Private Sub picOpNP_Click(sender As Object, e As EventArgs) Handles picOpNP.Click
+        cNascNonPren.Checked = Not cNascNonPren.Checked
+    End Sub
+
+    Private Sub PicOpPR_Click(sender As Object, e As EventArgs) Handles PicOpPR.Click
+        cVediPropri.Checked = Not cVediPropri.Checked
+    End Sub
+
+    ' ---- prints ----
+    Private righestampa As New List(Of String)
+
+    ''' <summary>Previews lines of text on docAllprenotati.</summary>
+    Private Sub stampalista(titolo As String, righe As IEnumerable(Of String))
+        righestampa = New List(Of String) From {titolo, ""}
+        righestampa.AddRange(righe)
+        anteprima.Document = docAllprenotati
+        anteprima.WindowState = FormWindowState.Maximized
+        anteprima.ShowDialog()
+    End Sub
+
+    Private Sub docAllprenotati_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles docAllprenotati.PrintPage
+        Using f As New Font("Times New Roman", 10)
+            Dim y As Single = 40
+            While righestampa.Count > 0 AndAlso y < e.MarginBounds.Bottom
+                e.Graphics.DrawString(righestampa(0), f, Brushes.Black, 30, y)
+                righestampa.RemoveAt(0)
+                y += 18
+            End While
+        End Using
+        e.HasMorePages = righestampa.Count > 0
+    End Sub
+
+    Private Function righegriglia(g As DataGridView) As IEnumerable(Of String)
+        Return g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join("  ", r.Cells.Cast(Of DataGridViewCell).Where(Function(c) c.Visible).Select(Function(c) If(c.Value, "").ToString)))
+    End Function
+
+    Private Sub BtnStampa_Click(sender As Object, e As EventArgs) Handles BtnStampa.Click
+        stampalista("PRENOTAZIONE SEDUTA DEL " & lDataEsame.Text & " - AULA " & lAula.Text & " - " & lOra.Text, righegriglia(EleCandidati))
+    End Sub
+
+    Private Sub BtnPrenAut_Click(sender As Object, e As EventArgs) Handles BtnPrenAut.Click
+        Dim t = documHttp.GetElementbyId("listPrenotazioneCandidatoEP")
+        If t Is Nothing Then Exit Sub
+        stampalista("ELENCO COMPLETO PRENOTATI SEDUTA DEL " & lDataEsame.Text, righe("listPrenotazioneCandidatoEP").Select(Function(d) String.Join("  ", d.Values)))
+    End Sub
+
+    ' ---- candidates' exam situation (gbSituazione) ----
+    Private situazione As New DataTable
+
+    Private Sub btnSituaCand_Click(sender As Object, e As EventArgs) Handles btnSituaCand.Click
+        gbSituazione.BringToFront()
+        gbSituazione.Visible = True
+        Button6_Click(btnPosiziona, EventArgs.Empty)
+    End Sub
+
+    Private Sub btnSitback_Click(sender As Object, e As EventArgs) Handles btnSitback.Click
+        gbSituazione.Visible = False
+        AcceptButton = Nothing
+        [base].Enabled = True
+    End Sub
+
+    Private Sub cmbTipoConsCan_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTipoConsCan.SelectedIndexChanged
+        ' C.Q.C. candidates are booked only for theory.
+        If cmbTipoConsCan.SelectedIndex = 1 Then cmbTipesCan.SelectedIndex = 0
+        If gbSituazione.Visible Then Button6_Click(btnPosiziona, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' The school's candidates with a request (statino, or CQC protocol) not yet booked ("D") or
+    ''' booked in a session of the chosen type ("P"), totalled by licence category.
+    ''' </summary>
+    Private Sub btnSitcarica_Click(sender As Object, e As EventArgs) Handles btnSitcarica.Click, CARICAELENCOBUTTON.Click
+        Dim prenotati As Boolean = cmbStatoCan.SelectedIndex = 1
+        Dim cqc As Boolean = cmbTipoConsCan.SelectedIndex = 1
+        Dim sql As String = "SELECT n.codautos, i.cogn, i.nom, IFNULL(n.patrich, '') AS categoria, " &
+            If(cqc, "p.protocollo AS prot, NULL AS scad", "s.marchetta AS prot, s.datscad AS scad") & ", sd.desame, sd.fascia, sd.sede, e.turno " &
+            "FROM iscritti i JOIN interno n ON n.iscritti_cod_ana = i.cod_ana " &
+            If(cqc, "JOIN patentiCQC p ON p.iscritti_cod_ana = i.cod_ana ", "JOIN statini s ON s.iscritti_cod_ana = i.cod_ana ") &
+            "LEFT JOIN esacand e ON e.iscritti_cod_ana = i.cod_ana AND e.sedute_idseduta IN (SELECT idseduta FROM sedute WHERE tipo = @tipo) " &
+            "LEFT JOIN sedute sd ON sd.idseduta = e.sedute_idseduta WHERE n.codautos = @aut AND e.idesacand IS " & If(prenotati, "NOT NULL", "NULL") & " ORDER BY categoria, i.cogn"
+        situazione = New DataTable
+        Try
+            Using cn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand(sql, cn)
+                cmd.Parameters.AddWithValue("@tipo", If(cqc, "C", cmbTipesCan.SelectedItem.ToString.Substring(0, 1)))
+                cmd.Parameters.AddWithValue("@aut", cmbAutosCan.SelectedItem.ToString)
+                cn.Open()
+                Using r = cmd.ExecuteReader()
+                    situazione.Load(r)
+                End Using
+            End Using
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore durante il caricamento dei candidati :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+            Exit Sub
+        End Try
+        mostrato = False
+        dgvTipPatCan.Rows.Clear()
+        For Each g In situazione.AsEnumerable.GroupBy(Function(r) r("categoria").ToString)
+            dgvTipPatCan.Rows.Add(g.Key, "VEDI", labTipEsaCan.Text, g.Count)
+        Next
+        mostrato = True
+        dgvTipPatCan_SelectionChanged(dgvTipPatCan, EventArgs.Empty)
+    End Sub
+
+    Private Sub dgvTipPatCan_SelectionChanged(sender As Object, e As EventArgs) Handles dgvTipPatCan.SelectionChanged
+        If Not mostrato Then Exit Sub
+        dgvDettaglioCan.Rows.Clear()
+        If dgvTipPatCan.CurrentRow Is Nothing Then Exit Sub
+        Dim cat As String = dgvTipPatCan("tipCanPat", dgvTipPatCan.CurrentRow.Index).Value.ToString
+        For Each r In situazione.AsEnumerable.Where(Function(x) x("categoria").ToString = cat)
+            dgvDettaglioCan.Rows.Add(r("codautos"), If(IsDBNull(r("desame")), "", Format(r("desame"), "dd/MM/yyyy")), r("fascia").ToString, r("turno").ToString, r("sede").ToString,
+                r("cogn"), r("nom"), r("prot"), If(IsDBNull(r("scad")), "", Format(r("scad"), "dd/MM/yyyy")))
+        Next
+    End Sub
+
+    Private Sub dgvTipPatCan_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTipPatCan.CellContentClick
+        If e.RowIndex >= 0 AndAlso dgvTipPatCan.Columns(e.ColumnIndex).Name = "esaCanLink" Then
+            dgvTipPatCan.CurrentCell = dgvTipPatCan(e.ColumnIndex, e.RowIndex)
+            dgvTipPatCan_SelectionChanged(sender, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub btnStampaCand_Click(sender As Object, e As EventArgs) Handles btnStampaCand.Click
+        stampalista("CANDIDATI " & labTipEsaCan.Text, righegriglia(dgvDettaglioCan))
+    End Sub
+
+    Private Sub btnStamaPatenti_Click(sender As Object, e As EventArgs) Handles btnStamaPatenti.Click
+        stampalista("TOTALI PER CATEGORIA PATENTE " & labTipEsaCan.Text, righegriglia(dgvTipPatCan))
+    End Sub
+
 End Class

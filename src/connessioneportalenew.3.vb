@@ -127,7 +127,11 @@ Partial Public Class connessioneportalenew
             If pag = "" Or arresta Then Return "no login"
             st = statopagina(pag)
         End If
-        If st = "ok" Then Return "ok"
+        If st = "ok" Then
+            ' Actions that read nothing after the login (CONNETTI) report the session itself.
+            cosa = "loggato"
+            Return "ok"
+        End If
         msgeca.avviso.Text = If(messag <> "", messag, "Non è stato possibile effettuare l'accesso al Portale dell'Automobilista. Riprovare.")
         msgeca.ShowDialog()
         Return "no login"

@@ -1230,6 +1230,8 @@ Partial Class creascadenze
         Me.SESSO.Size = New System.Drawing.Size(36, 25)
         Me.SESSO.TabIndex = 84
         Me.SESSO.Text = ""
+        Me.SESSO.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.SESSO.Items.AddRange(New Object() {"", "M", "F"})
         '
         'datn
         '

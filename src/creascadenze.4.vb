@@ -302,7 +302,7 @@ Partial Public Class creascadenze
     ''' </summary>
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         panDettaglio.Visible = False
-        Me.Enabled = True
+        base.Enabled = True
         svuotatutto()
     End Sub
 
@@ -600,8 +600,8 @@ Partial Public Class creascadenze
         panDettaglio.Visible = True
         Dtel1.Focus()
 
-        ' The form stays disabled until Button1_Click_1 closes the panel.
-        Me.Enabled = False
+        ' The list stays disabled until Button1_Click_1 closes the panel.
+        base.Enabled = False
 
     End Sub
 

@@ -304,7 +304,8 @@ Partial Public Class creascadenze
         End If
 
         'cancelliamo la riga dalla griglia
-        eleIscritti.Rows.RemoveAt(eleIscritti.CurrentRow.Index)
+        ' Removed from the bound data (BsPat), which the grid shows, so the grid and BsPat stay equal.
+        BsPat.RemoveAt(eleIscritti.CurrentRow.Index)
 
         ' Row numbers and ages are rebuilt because removing a row shifts the rows below it.
         For i As Integer = 0 To BsPat.Count - 1

@@ -230,7 +230,7 @@ Partial Public Class frmmenu
     ''' Closing the menu ends the whole application, including any other open forms.
     ''' </summary>
     Private Sub frmmenu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Application.Exit()
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub frmmenu_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

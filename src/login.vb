@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Operator login: the P.I.N. typed is looked up among the operators of frmmenu.doperatori that
 ''' are not cancelled. On a match CoOper, livcooper and frmmenu.Lutente take the operator's data;
-''' a wrong P.I.N. is refused and the dialog stays open. INDIETRO leaves CoOper at 99999.
+''' a wrong P.I.N. is refused and the dialog stays open. After the login the highlights are loaded. INDIETRO leaves CoOper at 99999.
 ''' </summary>
 Public Class login
 
@@ -18,6 +18,7 @@ Public Class login
                 livcooper = CInt(frmmenu.doperatori.Item("livello", X).Value)
                 frmmenu.Lutente.Text = frmmenu.doperatori.Item("nominativo", X).Value.ToString
                 SALVALOG(CoOper, "CONNESSIONE A GE.C.A.", 0, "LG")
+                caricaevidenze()
                 Me.Close()
                 Exit Sub
             End If

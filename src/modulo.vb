@@ -991,13 +991,14 @@ Public Module modulo
     ''' iscrPATCQC.controlli does: school, type of practice and sex chosen, the required fields
     ''' filled (marked red when empty), both GDPR consents answered. False at the first failure.
     ''' </summary>
-    Public Function controllipratica(f As Object, tipo As ComboBox) As Boolean
-        Dim scelte() As ComboBox = {f.codautos, tipo, f.SESSO}
+    Public Function controllipratica(f As Form, tipo As ComboBox) As Boolean
+        Dim c = Function(nome As String) CObj(ctlis(f, nome))
+        Dim scelte() As ComboBox = {c("codautos"), tipo, c("SESSO")}
         Dim nomi() As String = {"Codice Autoscuola", "Tipo Iscrizione", "Sesso"}
         For i As Integer = 0 To 2
             ' Index 0 of these combos is a "***" prompt (iscrRinnovo's only type has no prompt).
             If scelte(i).SelectedIndex < 0 OrElse scelte(i).SelectedItem.ToString.StartsWith("*") Then
-                f.schede.SelectedTab = f.TabPage1
+                c("schede").SelectedTab = c("TabPage1")
                 MsgBox("Selezionare il '" & nomi(i) & "'.")
                 scelte(i).Focus()
                 scelte(i).DroppedDown = True
@@ -1005,18 +1006,18 @@ Public Module modulo
             End If
         Next
         Dim er As Boolean = False
-        For Each d As MiaData In {f.datiscr, f.datn}
+        For Each d As MiaData In {c("datiscr"), c("datn")}
             If d.MyDate.Text = "  /  /    " Then d.MyDate.BackColor = Color.Red : er = True
         Next
-        For Each t As Control In {f.cog, f.Nom}
+        For Each t As Control In {c("cog"), c("Nom")}
             If Trim(t.Text) = "" Then t.BackColor = Color.Red : er = True
         Next
         If er Then
             MsgBox("I campi evidenziati In rosso non possono essere lasciati vuoti o non selezionati.")
             Return False
         End If
-        If (f.privCb1no.Checked = False And f.privCb1ok.Checked = False) Or (f.privCb2no.Checked = False And f.privCb2ok.Checked = False) Then
-            f.schede.SelectedTab = f.tabPrivacy
+        If (c("privCb1no").Checked = False And c("privCb1ok").Checked = False) Or (c("privCb2no").Checked = False And c("privCb2ok").Checked = False) Then
+            c("schede").SelectedTab = c("tabPrivacy")
             MsgBox("E' indispensabile registrare il consenso al trattamento dei dati, come previsto dal GDPR.")
             Return False
         End If
@@ -1038,30 +1039,31 @@ Public Module modulo
     ''' licence-practice form (iscrRinnovo, iscrPATCQC) from a row of iscritti joined with interno,
     ''' documenti, patentiposs, note, recapititel and fotodb, the tables their save writes.
     ''' </summary>
-    Public Sub caricaanagrafepratica(f As Object, r As DataRow)
-        f.cog.Text = campodb(r, "cogn") : f.Nom.Text = campodb(r, "nom") : f.datn.MyDate.Text = datadb(r, "datan")
-        f.Locn.Text = campodb(r, "cittan") : f.PROVN.Text = campodb(r, "provn") : f.Loce.Text = campodb(r, "cittae") : f.SiglaEst.Text = campodb(r, "stat")
-        If campodb(r, "statoesteso") <> "" Then f.STAEST.Text = campodb(r, "statoesteso")
-        If campodb(r, "sess") = "M" Then f.SESSO.SelectedItem = "UOMO"
-        If campodb(r, "sess") = "F" Then f.SESSO.SelectedItem = "DONNA"
-        f.Codf.Text = campodb(r, "codfis") : f.Cittadi.Text = campodb(r, "cittadinanza") : f.diacritico.Checked = campodb(r, "diacri") <> ""
-        f.Topr.Text = campodb(r, "topo") : f.Indr.Text = campodb(r, "indi") : f.NCIVR.Text = campodb(r, "nciv") : f.Locr.Text = campodb(r, "cittar")
-        f.Capr.Text = campodb(r, "capr") : f.PROVR.Text = campodb(r, "provr")
-        If campodb(r, "codautos") <> "" Then f.codautos.SelectedItem = campodb(r, "codautos")
-        If Not IsDBNull(r("datiscr")) Then f.datiscr.MyDate.Text = datadb(r, "datiscr")
-        f.datreg.MyDate.Text = datadb(r, "datareg") : f.nreg.Text = campodb(r, "nreg")
-        f.privCb1ok.Checked = campodb(r, "priv1") = "SI" : f.privCb1no.Checked = campodb(r, "priv1") = "NO"
-        f.privCb2ok.Checked = campodb(r, "priv2") = "SI" : f.privCb2no.Checked = campodb(r, "priv2") = "NO"
-        If campodb(r, "tippag") <> "" Then f.TIPPAG.SelectedItem = campodb(r, "tippag")
-        f.idpagass.Text = campodb(r, "espagam") : f.idRichPA.Text = campodb(r, "datpagopa") : f.protrecucre.Text = campodb(r, "protrecu")
-        If campodb(r, "tipdoc") <> "" Then f.tipdoc.SelectedItem = campodb(r, "tipdoc")
-        f.Ndoc.Text = campodb(r, "ndocum") : f.rildoc.MyDate.Text = datadb(r, "emiss") : f.scaddoc.MyDate.Text = datadb(r, "scadenza") : f.luogodoc.Text = campodb(r, "luogo")
-        f.npatposs.Text = campodb(r, "npatposs") : f.emiss.MyDate.Text = datadb(r, "emisspat") : f.scad.MyDate.Text = datadb(r, "scadpat") : f.luogo.Text = campodb(r, "luogopat")
-        f.txtNote.Text = campodb(r, "txtnote")
-        If f.txtNote.Text <> "" Then f.btmNote.BackColor = Color.Chartreuse
-        f.Ntel1.Text = campodb(r, "tel1") : f.Ntel2.Text = campodb(r, "tel2") : f.Dtel1.Text = campodb(r, "ubi1") : f.Dtel2.Text = campodb(r, "ubi2") : f.INDIEMAIL.Text = campodb(r, "email")
-        If Not IsDBNull(r("foto")) Then f.foto.Image = GetImageFromByteArray(r("foto")) : f.Label49.Visible = False
-        If Not IsDBNull(r("firma")) Then f.firma.Image = GetImageFromByteArray(r("firma")) : f.Label50.Visible = False
+    Public Sub caricaanagrafepratica(f As Form, r As DataRow)
+        Dim c = Function(nome As String) CObj(ctlis(f, nome))
+        c("cog").Text = campodb(r, "cogn") : c("Nom").Text = campodb(r, "nom") : c("datn").MyDate.Text = datadb(r, "datan")
+        c("Locn").Text = campodb(r, "cittan") : c("PROVN").Text = campodb(r, "provn") : c("Loce").Text = campodb(r, "cittae") : c("SiglaEst").Text = campodb(r, "stat")
+        If campodb(r, "statoesteso") <> "" Then c("STAEST").Text = campodb(r, "statoesteso")
+        If campodb(r, "sess") = "M" Then c("SESSO").SelectedItem = "UOMO"
+        If campodb(r, "sess") = "F" Then c("SESSO").SelectedItem = "DONNA"
+        c("Codf").Text = campodb(r, "codfis") : c("Cittadi").Text = campodb(r, "cittadinanza") : c("diacritico").Checked = campodb(r, "diacri") <> ""
+        c("Topr").Text = campodb(r, "topo") : c("Indr").Text = campodb(r, "indi") : c("NCIVR").Text = campodb(r, "nciv") : c("Locr").Text = campodb(r, "cittar")
+        c("Capr").Text = campodb(r, "capr") : c("PROVR").Text = campodb(r, "provr")
+        If campodb(r, "codautos") <> "" Then c("codautos").SelectedItem = campodb(r, "codautos")
+        If Not IsDBNull(r("datiscr")) Then c("datiscr").MyDate.Text = datadb(r, "datiscr")
+        c("datreg").MyDate.Text = datadb(r, "datareg") : c("nreg").Text = campodb(r, "nreg")
+        c("privCb1ok").Checked = campodb(r, "priv1") = "SI" : c("privCb1no").Checked = campodb(r, "priv1") = "NO"
+        c("privCb2ok").Checked = campodb(r, "priv2") = "SI" : c("privCb2no").Checked = campodb(r, "priv2") = "NO"
+        If campodb(r, "tippag") <> "" Then c("TIPPAG").SelectedItem = campodb(r, "tippag")
+        c("idpagass").Text = campodb(r, "espagam") : c("idRichPA").Text = campodb(r, "datpagopa") : c("protrecucre").Text = campodb(r, "protrecu")
+        If campodb(r, "tipdoc") <> "" Then c("tipdoc").SelectedItem = campodb(r, "tipdoc")
+        c("Ndoc").Text = campodb(r, "ndocum") : c("rildoc").MyDate.Text = datadb(r, "emiss") : c("scaddoc").MyDate.Text = datadb(r, "scadenza") : c("luogodoc").Text = campodb(r, "luogo")
+        c("npatposs").Text = campodb(r, "npatposs") : c("emiss").MyDate.Text = datadb(r, "emisspat") : c("scad").MyDate.Text = datadb(r, "scadpat") : c("luogo").Text = campodb(r, "luogopat")
+        c("txtNote").Text = campodb(r, "txtnote")
+        If c("txtNote").Text <> "" Then c("btmNote").BackColor = Color.Chartreuse
+        c("Ntel1").Text = campodb(r, "tel1") : c("Ntel2").Text = campodb(r, "tel2") : c("Dtel1").Text = campodb(r, "ubi1") : c("Dtel2").Text = campodb(r, "ubi2") : c("INDIEMAIL").Text = campodb(r, "email")
+        If Not IsDBNull(r("foto")) Then c("foto").Image = GetImageFromByteArray(r("foto")) : c("Label49").Visible = False
+        If Not IsDBNull(r("firma")) Then c("firma").Image = GetImageFromByteArray(r("firma")) : c("Label50").Visible = False
     End Sub
 
     ''' <summary>The row caricaanagrafepratica reads, plus altricampi from the tables joined by altrejoin.</summary>
@@ -1392,7 +1394,7 @@ Public Module modulo
         Catch
             Return True
         End Try
-        If tipo = "" Then
+        If tipo = "" OrElse frm.TIPPAG.SelectedIndex < 1 Then
             MsgBox("Selezionare la 'Modalità di Pagamento' della richiesta.")
             Return False
         End If

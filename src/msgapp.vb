@@ -310,7 +310,7 @@ Partial Public Class msgapp
 
             Else
                 lbtokens.Items.Add(eleIscritti("eleidcell", eleIscritti.CurrentRow.Index).Value.ToString)
-                lbusers.Items.Add(eleIscritti("elecognome", eleIscritti.CurrentRow.Index).Value.ToString)
+                lbusers.Items.Add(eleIscritti("eleCognome", eleIscritti.CurrentRow.Index).Value.ToString)
 
             End If
 
@@ -425,7 +425,7 @@ Partial Public Class msgapp
         ' on codes such as "BI" or "DRC".
         Dim speatente As String = eleIscritti("eletipoiscr", eleIscritti.CurrentRow.Index).Value.ToString
 
-        labNominativo.Text = eleIscritti("elecognome", eleIscritti.CurrentRow.Index).Value.ToString
+        labNominativo.Text = eleIscritti("eleCognome", eleIscritti.CurrentRow.Index).Value.ToString
 
         labtotschede.Text = "0"
         labtotquiz.Text = "0"

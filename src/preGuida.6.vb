@@ -168,6 +168,7 @@ Partial Public Class preGuida
 
     ''' <summary>Saves the session, its candidates and their outcomes; a licence issued goes to rilasci.</summary>
     Private Sub btnsalva_Click(sender As Object, e As EventArgs) Handles btnsalva.Click, Button9.Click
+        If groupEsito.Visible Then salvaesitorigo()
         If Not IsDate(dEsame.MyDate.Text) Then
             MsgBox("Indicare la data della seduta d'esame.")
             Exit Sub

@@ -141,12 +141,6 @@ Partial Class resocon
         '
         'dettaglitotali
         '
-        Me.dettaglitotali.Name = "dettaglitotali"
-        Me.dettaglitotali.Location = New System.Drawing.Point(8, 26)
-        Me.dettaglitotali.Size = New System.Drawing.Size(640, 220)
-        Me.dettaglitotali.AllowUserToAddRows = False
-        Me.dettaglitotali.RowHeadersVisible = False
-        Me.dettaglitotali.ReadOnly = True
         Me.GroupTuttoOp.Controls.Add(Me.dettaglitotali)
         '
         'PanSingolo
@@ -436,6 +430,7 @@ Partial Class resocon
         Me.dgPtot.Name = "dgPtot"
         Me.dgPtot.HeaderText = "TOTALE"
         Me.dgProspetto.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgPdescr, Me.dgPacc, Me.dgPgui, Me.dgPCassa, Me.dgPtot})
+        Me.Bs = New System.Windows.Forms.BindingSource(Me.components)
         Me.dettaglitotali.AutoGenerateColumns = False
         Me.eleOpCancellato.Visible = False
         Me.elecancellato0.Visible = False

@@ -221,7 +221,8 @@ Public Module stampepdf
     ''' </summary>
     Friend Function compilapdf(modello As String, modo As String, doc As List(Of String()), formcall As Object, Optional firma As Image = Nothing) As String
         If Not FileExist(modello) Then
-            MsgBox("Modello di stampa non trovato: " & modello)
+            msgeca.avviso.Text = "Modello di stampa non trovato: " & modello
+            msgeca.ShowDialog()
             Return "NO"
         End If
         Dim fil As String = CreateTemporaryFile("gec")
@@ -276,7 +277,8 @@ Public Module stampepdf
             Process.Start(fil)
         Catch ex As Exception
             ' No PDF viewer on this system: the filled copy stays in the temporary folder.
-            MsgBox("Documento creato: " & fil)
+            msgeca.avviso.Text = "Documento creato: " & fil
+            msgeca.ShowDialog()
         End Try
         Return fil
     End Function

@@ -11,20 +11,13 @@ Public Class ArchiviAppTests
 
     Private Const Seriale As String = "1001"
 
+    ''' <summary>The program started (menu shown: settings, provinces, schools) and an operator of level 3 logged in.</summary>
     Public Sub New()
-        LoginAsOperator(3)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
         Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
-        menu.codseri.Text = Seriale
-        If menu.Dprovince.DataSource Is Nothing Then
-            Dim prov As New DataTable, est As New DataTable
-            prov.Columns.Add("codprov") : prov.Columns.Add("provincia") : prov.Columns.Add("sigla")
-            prov.Rows.Add("032", "TRIESTE", "TS")
-            est.Columns.Add("statoestero") : est.Columns.Add("codsta") : est.Columns.Add("sigla") : est.Columns.Add("codf")
-            est.Rows.Add("FRANCIA", "215", "FR", "Z110")
-            menu.Dprovince.DataSource = prov
-            menu.Desteri.DataSource = est
-        End If
+        If Not menu.Visible Then menu.Show()
+        Application.DoEvents()
+        LoginAsOperator(3)
     End Sub
 
     ''' <summary>The members of an enrolment form that userMobile and scansione read from their owner.</summary>
@@ -76,7 +69,7 @@ Public Class ArchiviAppTests
         Using w As New DialogWatcher
             Seleziona(f, "VERDI ANNA")
             f.Button1.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("non ha ancora utilizzato l'App"))
+            Assert.Single(w.Seen)
             Assert.False(f.gbNotifiche.Visible)
             Seleziona(f, "ROSSI MARIO")
             f.Button1.PerformClick()
@@ -124,7 +117,7 @@ Public Class ArchiviAppTests
         u.Show(iscr)
         Using w As New DialogWatcher
             u.btmconf.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("Selezionare il corso"))
+            Assert.Single(w.Seen)
         End Using
         u.cmbCqc.SelectedItem = "COMUNE E PERSONE"
         u.btmconf.PerformClick()
@@ -162,15 +155,38 @@ Public Class ArchiviAppTests
         f.Close()
     End Sub
 
+    ''' <summary>Double-clicks the row of UNO, as the user opens a person's detail.</summary>
+    Private Shared Sub ApriDettaglio(f As GarbeTo.creascadenze)
+        Dim r = f.eleIscritti.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells("eleNome").Value.ToString = "UNO")
+        f.eleIscritti.CurrentCell = r.Cells("eleNome")
+        GetType(GarbeTo.creascadenze).GetMethod("eleIscritti_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(f, {f.eleIscritti, New DataGridViewCellEventArgs(r.Cells("eleNome").ColumnIndex, r.Index)})
+    End Sub
+
+    <Fact>
+    Public Sub ModificaIndirizzoERecapiti()
+        Dim f = Scadenze()
+        ApriDettaglio(f)
+        Assert.True(f.panDettaglio.Visible)
+        Assert.Equal("ROMA", f.Indr.Text.Trim)
+        f.Indr.Text = "CARDUCCI"
+        f.Ntel1.Text = "040123456"
+        Using New DialogWatcher
+            f.btmconf.PerformClick()
+        End Using
+        Dim dt = Sql("SELECT indi, tel1 FROM dbpatenti LEFT JOIN recdbpat ON dbpatenti_id = iddbpatenti WHERE codfis = 'TSTSCA80A01L424A'")
+        Assert.Equal("CARDUCCI|040123456", String.Join("|", dt.Rows(0).ItemArray))
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub CancellazioneSoloOperatoreLivello3()
         Dim f = Scadenze()
-        Dim r = f.eleIscritti.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells("eleNome").Value.ToString = "UNO")
-        f.eleIscritti.CurrentCell = r.Cells("eleNome")
+        ApriDettaglio(f)
         GarbeTo.modulo.livcooper = 1
         Using w As New DialogWatcher
             f.btmdel.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("Non si dispone dell'autorizzazione"))
+            Assert.Contains(w.Seen, Function(s) s.StartsWith("Ge.C.A. Future - Sicurezza Account"))
         End Using
         Assert.Equal(1, Sql("SELECT 1 FROM dbpatenti WHERE codfis = 'TSTSCA80A01L424A'").Rows.Count)
         GarbeTo.modulo.livcooper = 3
@@ -181,6 +197,51 @@ Public Class ArchiviAppTests
             f.btmdel.PerformClick()
         End Using
         Assert.Equal(0, Sql("SELECT 1 FROM dbpatenti WHERE codfis = 'TSTSCA80A01L424A'").Rows.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ArchivioPatentiRilasciatePerAnno()
+        Dim anno = Year(Now) - 10
+        Sql("DELETE rilasci, iscritti FROM iscritti JOIN rilasci ON iscritti_cod_ana = cod_ana WHERE codfis LIKE 'TSTARC%'")
+        Sql("INSERT INTO iscritti (cogn, nom, codfis) VALUES ('ARCHIVIO','NUOVO','TSTARC80A01L424A'),('ARCHIVIO','FATTO','TSTARC80A01L424B')")
+        Sql("INSERT INTO rilasci (iscritti_cod_ana, npatente, datarilas, datascad, elaborato) SELECT cod_ana, CONCAT('TS', RIGHT(codfis, 8)), @p0, @p1, IF(nom = 'FATTO', CURDATE(), NULL) FROM iscritti WHERE codfis LIKE 'TSTARC%'", New Date(anno, 5, 2), New Date(anno + 10, 5, 2))
+        Dim f As New GarbeTo.creaarchivio()
+        Using New DialogWatcher
+            f.Show()
+            Application.DoEvents()
+            f.cmbAnno.SelectedItem = CStr(anno)
+        End Using
+        Dim nomi = Function() f.eleIscritti.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible AndAlso r.Cells("eleCognome").Value.ToString = "ARCHIVIO").Count()
+        Assert.Equal(2, nomi())
+        f.nascondiElaborati.Checked = True
+        Assert.Equal(1, nomi())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StrumentiVisiteMedicheCercaEStampa()
+        Sql("DELETE visite, interno, iscritti FROM iscritti JOIN interno ON interno.iscritti_cod_ana = cod_ana JOIN visite ON visite.iscritti_cod_ana = cod_ana WHERE codfis = 'TSTVIS80A01L424A'")
+        Sql("INSERT INTO iscritti (cogn, nom, codfis) VALUES ('VISITA','MEDICA','TSTVIS80A01L424A')")
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn) SELECT cod_ana, 'TO0001', 'IN' FROM iscritti WHERE codfis = 'TSTVIS80A01L424A'")
+        Sql("INSERT INTO visite (iscritti_cod_ana, datvis, codmed) SELECT cod_ana, '1999-05-10', 'MED1' FROM iscritti WHERE codfis = 'TSTVIS80A01L424A'")
+        Dim f As New GarbeTo.MENUSTRUMENTI()
+        f.Show()
+        f.listStampe.SelectedIndex = 4
+        Using w As New DialogWatcher
+            f.Button11.PerformClick()
+            Assert.Single(w.Seen)
+        End Using
+        Assert.False(f.GroupVisite.Visible)
+        f.visdatini.MyDate.Text = "01/05/1999"
+        f.visdatfin.MyDate.Text = "31/05/1999"
+        f.Button11.PerformClick()
+        Assert.True(f.GroupVisite.Visible)
+        Assert.Equal("VISITA MEDICA", f.gridVisite.Item("mediscritto", 0).Value)
+        Dim pagine As New PreviewPrintController()
+        f.documentodastampare.PrintController = pagine
+        f.documentodastampare.Print()
+        Assert.Equal(1, pagine.GetPreviewPageInfo().Length)
         f.Close()
     End Sub
 
@@ -224,10 +285,12 @@ Public Class ArchiviAppTests
             End Using
         End Using
         Dim s = Scansione()
+        s.btnfotoonline.PerformClick()
         s.fotoseek.Text = "ROSSI123"
         s.Button5.PerformClick()
         Assert.Equal(New Size(300, 400), s.originale.Image.Size)
         s.originale.Image = Nothing
+        s.btnfotoonline.PerformClick()
         s.fotoseek.Text = "NESSUNO"
         Using w As New DialogWatcher
             s.Button5.PerformClick()

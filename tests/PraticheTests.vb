@@ -20,6 +20,11 @@ Public Class PraticheTests
         menu.Lutente.Text = "OPERATORE TEST"
     End Sub
 
+    ''' <summary>Runs a form's handler as its control's event does (the control may sit on a hidden tab).</summary>
+    Private Shared Sub Clic(f As Form, handler As String, Optional sender As Object = Nothing)
+        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {sender, EventArgs.Empty})
+    End Sub
+
     ''' <summary>A request as visced hands it to dettaglio.</summary>
     Private Shared Function Dettaglio(azione As String, xml As String) As GarbeTo.dettaglio
         Dim d As New GarbeTo.dettaglio()
@@ -47,6 +52,270 @@ Public Class PraticheTests
             Assert.True(f.Visible, f.Name)
             f.Dispose()
         Next
+    End Sub
+
+
+    ''' <summary>A candidate with enrolment and contacts, as the practice forms store it; returns cod_ana.</summary>
+    Private Shared Function Candidato(cognome As String, tipo As String, Optional patrich As String = Nothing) As Integer
+        Sql("INSERT INTO iscritti (cogn, nom, datan, sess, cittan, provn, codfis) VALUES (@p0,'LUCA','1970-05-12','M','TORINO','TO','XXXLCU70E12L219X')", cognome)
+        Dim id = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, patrich, datiscr, priv1, priv2) VALUES (@p0,'TO0001',@p1,@p2,'2026-11-20','SI','NO')", id, tipo, If(patrich, CObj(DBNull.Value)))
+        Sql("INSERT INTO recapititel (iscritti_cod_ana, tel1, email) VALUES (@p0,'3331234567','luca@prova.it')", id)
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub AcquisizioneRifiutaProtocolloGiaPresente()
+        Dim id = Candidato("DOPPIONE", "IN", "B")
+        Sql("INSERT INTO statini (statino, iscritti_cod_ana) VALUES ('75TO999001', @p0)", id)
+        Dim d = GarbeTo.My.MyProject.Forms.dettaglio
+        d.vAzione.Text = "ESAME"
+        d.RichTextBox1.Text = XmlEsame.Replace("75TO123456", "75TO999001")
+        d.emissione.Text = "10/12/2026"
+        d.Show()
+        d.BtnAcquisisci.Visible = True
+        Using w As New DialogWatcher
+            d.BtnAcquisisci.PerformClick()
+            Assert.Single(w.Seen)
+            Assert.Contains("già presente in archivio", w.Seen(0))
+        End Using
+        Assert.False(GarbeTo.My.MyProject.Forms.iscrEsame.Visible)
+        d.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AcquisizioneApreIscrEsameCompilato()
+        Dim d = GarbeTo.My.MyProject.Forms.dettaglio
+        d.vAzione.Text = "ESAME"
+        d.RichTextBox1.Text = XmlEsame
+        d.emissione.Text = "10/12/2026"
+        d.Show()
+        d.BtnAcquisisci.Visible = True
+        Dim visto As GarbeTo.iscrEsame = Nothing
+        Using w As New DialogWatcher(Function(f)
+                                         If TypeOf f Is GarbeTo.iscrEsame Then visto = f : f.Close() : Return True
+                                         Return False
+                                     End Function)
+            d.BtnAcquisisci.PerformClick()
+        End Using
+        Assert.NotNull(visto)
+        Assert.Equal("ROSSI", visto.cog.Text)
+        Assert.Equal("MARIA", visto.Nom.Text)
+        Assert.Equal("75TO123456", visto.PROTOCO.Text)
+        Assert.Equal("10/06/2027", visto.scadins.MyDate.Text)
+        Assert.False(visto.btmTrasm.Enabled)
+        visto.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PrelevaProtocolloNelRinnovoAperto()
+        Dim d = GarbeTo.My.MyProject.Forms.dettaglio
+        d.vAzione.Text = "RINNOVO"
+        d.protoco.Text = "XXU1234567"
+        d.emissione.Text = "01/12/2026"
+        d.idpagamento.Text = "PAG001"
+        d.Show()
+        d.btnProt.Visible = True
+        Using w As New DialogWatcher
+            d.btnProt.PerformClick()
+        End Using
+        Dim r = GarbeTo.My.MyProject.Forms.iscrRinnovo
+        Assert.Equal("XXU1234567", r.propat.Text)
+        Assert.Equal("01/12/2026", r.datpatins.MyDate.Text)
+        Assert.Equal("PAG001", r.idpagass.Text)
+        r.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PrelevaProtocolloNegatoAlSoloLettura()
+        LoginAsOperator(1)
+        Dim d = GarbeTo.My.MyProject.Forms.dettaglio
+        d.vAzione.Text = "RINNOVO"
+        d.protoco.Text = "XXU7654321"
+        d.Show()
+        d.btnProt.Visible = True
+        Using w As New DialogWatcher
+            d.btnProt.PerformClick()
+            Assert.Contains("autorizzazione", w.Seen.Single())
+        End Using
+        Assert.NotEqual("XXU7654321", GarbeTo.My.MyProject.Forms.iscrRinnovo.propat.Text)
+        d.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub EsameSalvaNuovaIscrizione()
+        Dim f As New GarbeTo.iscrEsame()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.TIPOISCR.SelectedItem = "INTERNO"
+        f.SESSO.SelectedItem = "DONNA"
+        f.cog.Text = "ESAMENUOVO"
+        f.Nom.Text = "GIULIA"
+        f.datn.MyDate.Text = "03/02/2005"
+        f.patrich.SelectedItem = "B "
+        f.privCb1ok.Checked = True
+        f.privCb2no.Checked = True
+        f.PROTOCO.Text = "75TO555001"
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim t = Sql("SELECT cod_ana, tipoiscrn, patrich FROM iscritti JOIN interno ON cod_ana = iscritti_cod_ana WHERE cogn = 'ESAMENUOVO'")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("IN", t.Rows(0)("tipoiscrn"))
+        Assert.Equal(CInt(t.Rows(0)("cod_ana")), GarbeTo.modulo.codicecandidatoricerca)
+        Assert.Equal(1, Sql("SELECT * FROM statini WHERE statino = '75TO555001'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub EsameNonSalvaSenzaTipoIscrizione()
+        Dim f As New GarbeTo.iscrEsame()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.cog.Text = "SENZATIPO"
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.Contains("Tipo Iscrizione", w.Seen.Single())
+        End Using
+        Assert.Equal(0, Sql("SELECT * FROM iscritti WHERE cogn = 'SENZATIPO'").Rows.Count)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoApertoPerCandidatoCaricaDati()
+        Dim id = Candidato("RINNOVATO", "CV")
+        Sql("INSERT INTO rinnovi (iscritti_cod_ana, stato, marcaoperativa, datamarca) VALUES (@p0,'PF','XXU1000001','2026-11-25')", id)
+        Sql("INSERT INTO abilitazioni (iscritti_cod_ana, tipo, indicatore, dataabilita) VALUES (@p0,'B','P','1990-06-01')", id)
+        Sql("INSERT INTO recapitipat (iscritti_cod_ana, rindi, rlocalita, rscelta) VALUES (@p0,'VIA PO 1','TORINO',2)", id)
+        Dim r As New GarbeTo.iscrRinnovo()
+        r.codicecandidato.Text = id.ToString
+        r.Show()
+        Assert.Equal("RINNOVATO", r.cog.Text)
+        Assert.Equal("XXU1000001", r.propat.Text)
+        Assert.Equal("PRIMA FASE RINNOVO COMPLETATA", r.statorichiesta.SelectedItem)
+        Assert.True(r.CBpB.Checked)
+        Assert.Equal("B", r.AbiPoss.Text)
+        Assert.True(r.spedpat3.Checked)
+        Assert.Equal("luca@prova.it", r.INDIEMAIL.Text)
+        r.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoSalvaStatoEProtocollo()
+        Dim id = Candidato("RINNOVOSALVA", "CV")
+        Dim r As New GarbeTo.iscrRinnovo()
+        r.codicecandidato.Text = id.ToString
+        r.Show()
+        r.propat.Text = "XXU1000002"
+        r.statorichiesta.SelectedItem = "ATTIVO"
+        Using w As New DialogWatcher
+            r.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim t = Sql("SELECT stato, marcaoperativa FROM rinnovi WHERE iscritti_cod_ana = @p0", id)
+        Assert.Equal("AT", t.Rows(0)("stato"))
+        Assert.Equal("XXU1000002", t.Rows(0)("marcaoperativa"))
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoSaldoPuntiDalPortale()
+        Dim f As New GarbeTo.iscrdup()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.Codf.Text = "RSSMRA80A01L219X"
+        f.npatposs.Text = "TO1234567A"
+        Using w As New DialogWatcher
+            Clic(f, "Button14_Click")
+            Dim limite = Now.AddSeconds(20)
+            While f.Button14.Text = "?" AndAlso Now < limite
+                Application.DoEvents()
+            End While
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Assert.Equal("20", f.Button14.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoSaldoPuntiRifiutaPatenteCorta()
+        Dim f As New GarbeTo.iscrdup()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.Codf.Text = "RSSMRA80A01L219X"
+        f.npatposs.Text = "TO12"
+        Using w As New DialogWatcher
+            Clic(f, "Button14_Click")
+            Assert.Contains("non è corretto", w.Seen.Single())
+        End Using
+        Assert.Equal("?", f.Button14.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PatenteCqcApertaPerCandidato()
+        Dim id = Candidato("CQCCARICA", "PC")
+        Sql("INSERT INTO patentiCQC (iscritti_cod_ana, protocollo, ncqccard, c, ce) VALUES (@p0,'74TO000123','CQ1',1,1)", id)
+        Dim f As New GarbeTo.iscrPATCQC()
+        f.codicecandidato.Text = id.ToString
+        f.Show()
+        Assert.Equal("CQCCARICA", f.cog.Text)
+        Assert.Equal("74TO000123", f.propat.Text)
+        Assert.True(f.AbiC.Checked)
+        Assert.False(f.AbiD.Checked)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ConteggiElaboraEDettaglio()
+        Dim a = Candidato("CONTA1", "IN", "B")
+        Dim b = Candidato("CONTA2", "PR", "B")
+        Sql("INSERT INTO statini (statino, iscritti_cod_ana) VALUES ('75TO700001',@p0),('75TO700002',@p0)", a)
+        Dim c = Candidato("CONTA3", "CV")
+        Dim f As New GarbeTo.conteggi()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.dataini.MyDate.Text = "15/11/2026"
+        f.datafin.MyDate.Text = "25/11/2026"
+        Clic(f, "Button1_Click")
+        Assert.Equal("1(1)", f.lBI.Text)
+        Assert.Equal("1", f.lBP.Text)
+        Assert.StartsWith("2", f.lTB.Text)
+        Assert.NotEqual("0", f.lTRINNOVI.Text)
+        GetType(GarbeTo.conteggi).GetMethod("lTRINNOVI_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.lTRINNOVI, EventArgs.Empty})
+        Assert.True(f.GroupDettaglio.Visible)
+        Assert.Equal(1, f.eleiscrittiDup.Rows(0).Cells("ncoldup").Value)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ConteggiRifiutaPeriodoRovesciato()
+        Dim f As New GarbeTo.conteggi()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.dataini.MyDate.Text = "25/11/2026"
+        f.datafin.MyDate.Text = "15/11/2026"
+        Using w As New DialogWatcher
+            Clic(f, "Button1_Click")
+            Assert.Contains("successiva", w.Seen.Single())
+        End Using
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub VisCedRifiutaProtocolloIncompleto()
+        Dim v As New GarbeTo.visced()
+        v.Show()
+        v.codautos.SelectedItem = "TO0001"
+        v.TIPOISCR.SelectedIndex = 1
+        v.prefprot.Text = "TO"
+        v.ESAM1.Checked = True
+        v.ricprot.Text = "75TO12"
+        Using w As New DialogWatcher
+            Clic(v, "btmTrasm_Click")
+            Assert.Contains("Protocollo", w.Seen.Single())
+        End Using
+        Assert.Equal(0, v.eleRicerca.RowCount)
+        v.Dispose()
     End Sub
 
 End Class

@@ -8,10 +8,10 @@ Imports System.IO
 ''' </summary>
 Public Class StampeTests
 
-    Private Shared ReadOnly Cartella As String = Path.GetDirectoryName(GetType(GarbeTo.Stampe).Assembly.Location)
+    Private Shared ReadOnly Cartella As String = AppDomain.CurrentDomain.BaseDirectory
 
     ''' <summary>The guided-driving enrolment with a candidate typed in.</summary>
-    Private Shared Function Iscrizione() As Form
+    Private Shared Function Iscrizione() As GarbeTo.iscrGUIACC
         Dim f As New GarbeTo.iscrGUIACC()
         f.cog.Text = "ROSSI"
         f.Nom.Text = "MARIA"
@@ -64,10 +64,14 @@ Public Class StampeTests
     <Fact>
     Public Sub DocumentoNonCongruenteNonSiStampa()
         Dim s = Apri(New GarbeTo.iscrCorso(), "ATTESTATO CORSO GUIDA ACCOMPAGNATA")
+        Dim pagine = 0
+        AddHandler s.documentodastampare.PrintPage, Sub(o, e) pagine += 1
         Using w As New DialogWatcher()
             s.BtnAnteprima.PerformClick()
-            Assert.Contains(w.Seen, Function(x) x.Contains("'TIPO ISCRIZIONE' incongruente"))
+            ' Only the refusal is shown (a message box, whose text Mono paints), no preview.
+            Assert.Single(w.Seen)
         End Using
+        Assert.Equal(0, pagine)
         s.Close()
     End Sub
 
@@ -144,12 +148,16 @@ Public Class StampeTests
 
     <Fact>
     Public Sub InformativaPrivacyDallIscrizione()
-        Dim s = Apri(Iscrizione(), "INFORMATIVA PRIVACY")
+        LoginAsOperator()
+        Dim f = Iscrizione()
+        f.Show()
         Dim pagine As New PreviewPrintController()
-        s.documentodastampare.PrintController = pagine
-        s.documentodastampare.Print()
+        f.documentodastampare.PrintController = pagine
+        Using w As New DialogWatcher(AddressOf Conferma)
+            f.BtnNotaInf.PerformClick()
+        End Using
         Assert.Equal(1, pagine.GetPreviewPageInfo().Length)
-        s.Close()
+        f.Close()
     End Sub
 
 End Class

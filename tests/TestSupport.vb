@@ -1,5 +1,8 @@
 Imports System.Threading
 
+' The program's forms are default instances shared by all tests: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Set-up shared by the tests: the globals that the menu sets at start and at login, queries on
 ''' the school's archive (db1001 of db/schema.sql, loaded by .ci/run), and a watcher that closes
@@ -18,6 +21,13 @@ Public Module TestSupport
         GarbeTo.modulo.strconncitta = GarbeTo.My.Settings.strconncitta
         GarbeTo.modulo.CoOper = 1
         GarbeTo.modulo.livcooper = level
+    End Sub
+
+    ''' <summary>Raises a grid's CellDoubleClick on the given cell, as a double-click of the user does.</summary>
+    Public Sub DoppioClic(grid As DataGridView, colonna As Integer, riga As Integer)
+        grid.CurrentCell = grid.Item(colonna, riga)
+        Dim m = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        m.Invoke(grid, {New DataGridViewCellEventArgs(colonna, riga)})
     End Sub
 
     ''' <summary>Runs a query on db1001 (parameters @p0, @p1, ...) and returns its rows.</summary>
@@ -66,6 +76,9 @@ Public NotInheritable Class DialogWatcher
     Public Shared Function MessageOf(f As Form) As String
         Dim avviso = f.Controls.Find("avviso", True)
         If avviso.Length > 0 Then Return avviso(0).Text
+        ' Mono's MessageBox draws its text itself and keeps it in a field.
+        Dim testo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If testo IsNot Nothing Then Return CStr(testo.GetValue(f))
         Return String.Join(" ", AllControls(f).Select(Function(c) c.Text).Where(Function(t) t <> ""))
     End Function
 

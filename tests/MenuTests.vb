@@ -1,0 +1,174 @@
+Imports GarbeTo.My
+
+''' <summary>The start, login, logout, highlights, renewal by protocol, configuration and licence check of the menu (frmmenu).</summary>
+Public Class MenuTests
+
+    Private ReadOnly menu As frmmenu = MyProject.Forms.frmmenu
+
+    Public Sub New()
+        If Not menu.Visible Then menu.Show()
+        Application.DoEvents()
+        LoginAsOperator()
+    End Sub
+
+    <Fact>
+    Public Sub Start_ReadsTheSettingsAndConnectsToTheArchive()
+        Assert.Equal("1001", menu.codseri.Text)
+        Assert.True(menu.dAutoscuole.RowCount >= 1)
+        Assert.Equal("TO0001", menu.dAutoscuole.Item("codaut", 0).Value)
+        Assert.True(menu.btmLogin.Enabled)
+        Assert.True(menu.Dprovince.RowCount > 100)
+        Assert.Equal(menu.TIPOISCR.Items.Count, menu.tipoiscrsigle.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Login_IsStoppedByTheLicenceServer()
+        GarbeTo.modulo.CoOper = 99999
+        menu.BtmIscrizioni.Enabled = False
+        Using w As New DialogWatcher
+            menu.btmLogin.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("Licenza non verificata"))
+        End Using
+        Assert.False(GarbeTo.modulo.OkNo)
+        Assert.False(menu.BtmIscrizioni.Enabled)
+        Assert.Equal(99999, GarbeTo.modulo.CoOper)
+    End Sub
+
+    <Fact>
+    Public Sub LoginDialog_RightPinLogsInAndWrongPinIsRefused()
+        GarbeTo.modulo.CoOper = 99999
+        Dim dlg = MyProject.Forms.login
+        dlg.Show()
+        dlg.txtpin.Text = "9999"
+        dlg.btmconf.PerformClick()
+        Assert.Equal(99999, GarbeTo.modulo.CoOper)
+        Assert.Equal("P.I.N. non valido.", dlg.labmsg.Text)
+        dlg.txtpin.Text = "1234"
+        dlg.btmconf.PerformClick()
+        Assert.Equal(1, GarbeTo.modulo.CoOper)
+        Assert.Equal(3, GarbeTo.modulo.livcooper)
+        Assert.Equal("AMMINISTRATORE", menu.Lutente.Text)
+        Assert.True(Sql("SELECT * FROM logope WHERE azione = 'CONNESSIONE A GE.C.A.' AND idoperatore = 1").Rows.Count > 0)
+    End Sub
+
+    <Fact>
+    Public Sub Logout_DisablesTheModulesAndWritesTheLog()
+        Dim prima = Sql("SELECT * FROM logope WHERE azione = 'DISCONNESSIONE DA GE.C.A.'").Rows.Count
+        menu.BtmIscrizioni.Enabled = True
+        menu.btmLogout.Visible = True
+        menu.btmLogout.PerformClick()
+        Assert.Equal(99999, GarbeTo.modulo.CoOper)
+        Assert.False(menu.BtmIscrizioni.Enabled)
+        Assert.Equal("NESSUN UTENTE CONNESSO", menu.Lutente.Text)
+        Assert.Equal(prima + 1, Sql("SELECT * FROM logope WHERE azione = 'DISCONNESSIONE DA GE.C.A.'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Highlights_OpenTheDetailOrDeleteOneWhoseSourceIsGone()
+        Sql("DELETE FROM evidenze WHERE idsorgente IN (990001, 990002)")
+        Sql("INSERT INTO evidenze (idsorgente, tipologia, descrizione, dataattivazione) VALUES (990001, 'PATENTE', 'patente da ritirare', CURDATE()), (990002, 'FATTURA', 'fattura da incassare', CURDATE())")
+        GarbeTo.modulo.caricaevidenze()
+        Dim riga = Function(id As Integer) menu.eleEvidenze.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("eleidsorgente").Value) = id).Index
+        Using w As New DialogWatcher
+            DoppioClic(menu.eleEvidenze, 0, riga(990002))
+            Assert.Contains(w.Seen, Function(s) s.StartsWith("Dettaglio Evidenza"))
+        End Using
+        DoppioClic(menu.eleEvidenze, 0, riga(990001))
+        Assert.Equal(0, Sql("SELECT * FROM evidenze WHERE idsorgente = 990001").Rows.Count)
+        Assert.Equal(1, Sql("SELECT * FROM evidenze WHERE idsorgente = 990002").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub RenewalByProtocol_OpensTheRenewalOrSaysWhyNot()
+        Sql("DELETE FROM rinnovi WHERE marcaoperativa = 'AAU1990001'")
+        Sql("INSERT INTO iscritti (cogn, nom) VALUES ('ROSSI', 'MARIO')")
+        Dim cod = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
+        Sql("INSERT INTO rinnovi (iscritti_cod_ana, marcaoperativa) VALUES (@p0, 'AAU1990001')", cod)
+        menu.btnAccRinn.Enabled = True
+        menu.btnAccRinn.PerformClick()
+        Using w As New DialogWatcher
+            menu.propat.Text = "XX"
+            menu.btmconf.PerformClick()
+            menu.propat.Text = "AAU1990009"
+            menu.btmconf.PerformClick()
+            menu.propat.Text = "AAU1990001"
+            menu.btmconf.PerformClick()
+            Assert.Contains("Il protocollo digitato non è valido", w.Seen(0))
+            Assert.Contains("non è stato trovato in archivio", w.Seen(1))
+            Assert.Contains(w.Seen, Function(s) s.StartsWith("Modifica Dati Iscrizione - Conferma di Validità"))
+        End Using
+        menu.backCand.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Config_SavesTheOperatorsAndAsksForANewLogin()
+        Dim cfg = MyProject.Forms.CONFIG
+        cfg.Show()
+        Dim ops = CType(cfg.gridOperatori.DataSource, DataTable)
+        ops.Rows.Add(Nothing, "SEGRETERIA", 1, "5555", DBNull.Value, 0)
+        cfg.btmconf.PerformClick()
+        Assert.Equal(99999, GarbeTo.modulo.CoOper)
+        Assert.Equal(1, Sql("SELECT * FROM operatori WHERE nominativo = 'SEGRETERIA'").Rows.Count)
+        Assert.True(menu.doperatori.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells("nominativo").Value.ToString = "SEGRETERIA"))
+        Sql("DELETE FROM operatori WHERE nominativo = 'SEGRETERIA'")
+        GarbeTo.modulo.caricaautoscuole(menu)
+    End Sub
+
+    <Fact>
+    Public Sub ConfigIni_SavesTheConnectionSettings()
+        Dim dlg = MyProject.Forms.configini
+        dlg.Show()
+        Assert.Equal("localhost", dlg.txtserver.Text)
+        dlg.txtseriale.Text = "1002"
+        dlg.btmconf.PerformClick()
+        Assert.Equal("1002", menu.codseri.Text)
+        Assert.Equal("1002", GarbeTo.My.Settings.codseri)
+        GarbeTo.My.Settings.codseri = "1001"
+        GarbeTo.My.Settings.Save()
+        menu.codseri.Text = "1001"
+    End Sub
+
+    <Fact>
+    Public Sub LicenceCheck_GatedModulesRefuseAndUngatedOnesOpen()
+        GarbeTo.modulo.OkNo = False
+        For Each b In {menu.BtmIscrizioni, menu.BtmGuide, menu.BtmContab, menu.BtmStrumenti}
+            b.Enabled = True
+            Using w As New DialogWatcher
+                b.PerformClick()
+                Assert.EndsWith("|I problemi relativi alla licenza non consentono di utilizzare l'applicazione.", Assert.Single(w.Seen))
+            End Using
+        Next
+        menu.btnRinnovab.Enabled = True
+        Using w As New DialogWatcher
+            menu.btnRinnovab.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.StartsWith("Verifica Rinnovabilita' Patente"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SubMenus_OpenTheirParts()
+        Dim apre = Sub(f As Form, b As Button, titolo As String)
+                       Using w As New DialogWatcher
+                           f.Show()
+                           b.PerformClick()
+                           Assert.Contains(w.Seen, Function(s) s.StartsWith(titolo))
+                           f.Hide()
+                       End Using
+                   End Sub
+        apre(MyProject.Forms.menuGuide, MyProject.Forms.menuGuide.btnAgenda, MyProject.Forms.newguide.Text)
+        apre(MyProject.Forms.gestesame, MyProject.Forms.gestesame.btnTeoria, MyProject.Forms.preTeoria.Text)
+        apre(MyProject.Forms.menuCorsi, MyProject.Forms.menuCorsi.btnCorsi, MyProject.Forms.GeCorsi.Text)
+        apre(MyProject.Forms.menucontab, MyProject.Forms.menucontab.btnResocon, MyProject.Forms.resocon.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FiscalCode_IsComputedAndChecked()
+        Assert.Equal("RSSMRA80A01H501U", GarbeTo.modulo.CalcCF("Rossi", "Mario", #1/1/1980#, "M", "H501"))
+        Assert.Equal("BNCLRA85T52F205", GarbeTo.modulo.CalcCF("Bianchi", "Laura", #12/12/1985#, "F", "F205").Substring(0, 15))
+        Assert.True(GarbeTo.modulo.ValidCF("RSSMRA80A01H501U"))
+        Assert.False(GarbeTo.modulo.ValidCF("RSSMRA80A01H501A"))
+        Assert.Equal("ventuno", GarbeTo.modulo.NumToLet(21))
+        Assert.Equal("centoventitré", GarbeTo.modulo.NumToLet(123))
+        Assert.Equal(17, GarbeTo.modulo.CalcolaEtascad(#6/15/2000#, #6/14/2018#))
+    End Sub
+End Class
