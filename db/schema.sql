@@ -369,6 +369,8 @@ CREATE TABLE IF NOT EXISTS abidbpat (dbpatenti_id INT, tipo VARCHAR(4), dataabi 
 CREATE TABLE IF NOT EXISTS recdbpat (dbpatenti_id INT PRIMARY KEY, tel1 VARCHAR(30), ubi1 VARCHAR(30), indirizzo VARCHAR(100));
 -- date a licence was put in the archive (creaarchivio)
 ALTER TABLE rilasci ADD COLUMN IF NOT EXISTS elaborato DATE NULL;
+-- examiner of a driving-exam session (MENUSTRUMENTI: examiner attendance and results)
+ALTER TABLE sedute ADD COLUMN IF NOT EXISTS esaminat VARCHAR(100);
 -- central reminder-letter service (creascadenze, btnPanSP)
 CREATE DATABASE IF NOT EXISTS lettere CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS lettere.accesso (idaccesso INT AUTO_INCREMENT PRIMARY KEY, usersped VARCHAR(60), passw VARCHAR(60));

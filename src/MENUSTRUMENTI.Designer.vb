@@ -715,7 +715,7 @@ Partial Class MENUSTRUMENTI
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(300, 20)
         Me.Label5.TabIndex = 55
-        Me.Label5.Text = "Label5"
+        Me.Label5.Text = ""
         '
         'GroupVisite
         '
@@ -859,7 +859,7 @@ Partial Class MENUSTRUMENTI
         Me.TOTVISITE.Name = "TOTVISITE"
         Me.TOTVISITE.Size = New System.Drawing.Size(100, 20)
         Me.TOTVISITE.TabIndex = 70
-        Me.TOTVISITE.Text = "TOTVISITE"
+        Me.TOTVISITE.Text = ""
         '
         'Label11
         '
@@ -1104,7 +1104,7 @@ Partial Class MENUSTRUMENTI
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(300, 20)
         Me.Label16.TabIndex = 97
-        Me.Label16.Text = "Label16"
+        Me.Label16.Text = ""
         '
         'cbNominativi
         '

@@ -272,7 +272,7 @@ Partial Public Class NAVIGATOREnew
     Private Sub EleSedute_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles EleSedute.CellPainting
         ' Header cells (row -1) keep default painting. Handled = True stops the grid from drawing
         ' over the custom border and crimson text.
-        If (EleSedute.Columns("postiliberi").Index = e.ColumnIndex AndAlso e.RowIndex >= 0) Then
+        If (EleSedute.Columns("disponibili").Index = e.ColumnIndex AndAlso e.RowIndex >= 0) Then
             Dim iBounds As Rectangle = New Rectangle(e.CellBounds.X + 1, e.CellBounds.Y + 1, e.CellBounds.Width - 4, e.CellBounds.Height - 4)
             Dim iBackBrush As SolidBrush = New SolidBrush(e.CellStyle.BackColor)
             Dim iForeBrush As SolidBrush = New SolidBrush(EleSedute.GridColor)

@@ -217,6 +217,7 @@ Partial Public Class NAVIGATOREnew
         Next
         Dettaglio.BringToFront()
         Dettaglio.Visible = True
+        Dettaglio.Enabled = True
     End Function
 
     ''' <summary>The rows of table id of documHttp, each as header (upper case) -> cell text ("" for a missing column).</summary>

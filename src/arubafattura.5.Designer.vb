@@ -23,12 +23,15 @@ Partial Class arubafattura
         '
         'tipdocrif
         '
+        Me.tipdocrif.Name = "tipdocrif"
+        Me.tipdocrif.Location = New System.Drawing.Point(300, 26)
+        Me.tipdocrif.Size = New System.Drawing.Size(150, 22)
         Me.GroupAddFatt.Controls.Add(Me.tipdocrif)
         '
         'Label43
         '
         Me.Label43.Name = "Label43"
-        Me.Label43.Location = New System.Drawing.Point(300, 26)
+        Me.Label43.Location = New System.Drawing.Point(456, 26)
         Me.Label43.Size = New System.Drawing.Size(130, 20)
         Me.Label43.Text = "CUP"
         Me.GroupAddFatt.Controls.Add(Me.Label43)
@@ -36,7 +39,7 @@ Partial Class arubafattura
         'Label52
         '
         Me.Label52.Name = "Label52"
-        Me.Label52.Location = New System.Drawing.Point(436, 26)
+        Me.Label52.Location = New System.Drawing.Point(8, 54)
         Me.Label52.Size = New System.Drawing.Size(130, 20)
         Me.Label52.Text = "COMMESSA"
         Me.GroupAddFatt.Controls.Add(Me.Label52)
@@ -44,14 +47,14 @@ Partial Class arubafattura
         'cuprif
         '
         Me.cuprif.Name = "cuprif"
-        Me.cuprif.Location = New System.Drawing.Point(8, 54)
+        Me.cuprif.Location = New System.Drawing.Point(144, 54)
         Me.cuprif.Size = New System.Drawing.Size(150, 22)
         Me.GroupAddFatt.Controls.Add(Me.cuprif)
         '
         'tipdocrifsigle
         '
         Me.tipdocrifsigle.Name = "tipdocrifsigle"
-        Me.tipdocrifsigle.Location = New System.Drawing.Point(164, 54)
+        Me.tipdocrifsigle.Location = New System.Drawing.Point(300, 54)
         Me.tipdocrifsigle.Size = New System.Drawing.Size(150, 22)
         Me.tipdocrifsigle.Visible = False
         Me.GroupAddFatt.Controls.Add(Me.tipdocrifsigle)
@@ -59,10 +62,16 @@ Partial Class arubafattura
         'fattcercata
         '
         Me.fattcercata.Name = "fattcercata"
-        Me.fattcercata.Location = New System.Drawing.Point(320, 54)
+        Me.fattcercata.Location = New System.Drawing.Point(456, 54)
         Me.fattcercata.Size = New System.Drawing.Size(130, 20)
         Me.fattcercata.Text = ""
         Me.GroupAddFatt.Controls.Add(Me.fattcercata)
+        '
+        'cmbCausaleRitenuta
+        '
+        Me.cmbCausaleRitenuta.Name = "cmbCausaleRitenuta"
+        Me.cmbCausaleRitenuta.Location = New System.Drawing.Point(8, 26)
+        Me.cmbCausaleRitenuta.Size = New System.Drawing.Size(150, 22)
         '
         'Label4
         '
@@ -75,9 +84,17 @@ Partial Class arubafattura
         'numerifatture
         '
         Me.numerifatture.Name = "numerifatture"
-        Me.numerifatture.Location = New System.Drawing.Point(8, 26)
+        Me.numerifatture.Location = New System.Drawing.Point(164, 26)
         Me.numerifatture.Size = New System.Drawing.Size(150, 22)
         Me.numerifatture.Visible = False
+        '
+        'GroupElenco
+        '
+        Me.GroupElenco.Name = "GroupElenco"
+        Me.GroupElenco.Location = New System.Drawing.Point(40, 40)
+        Me.GroupElenco.Size = New System.Drawing.Size(700, 420)
+        Me.GroupElenco.Text = ""
+        Me.GroupElenco.Visible = False
         '
         'Panel3
         '
@@ -88,16 +105,26 @@ Partial Class arubafattura
         '
         'btnAddMod
         '
+        Me.btnAddMod.Name = "btnAddMod"
+        Me.btnAddMod.Location = New System.Drawing.Point(144, 26)
+        Me.btnAddMod.Size = New System.Drawing.Size(110, 32)
+        Me.btnAddMod.Text = "AGGIUNGI"
         Me.Panel3.Controls.Add(Me.btnAddMod)
         '
         'eleModelliFattura
         '
+        Me.eleModelliFattura.Name = "eleModelliFattura"
+        Me.eleModelliFattura.Location = New System.Drawing.Point(8, 332)
+        Me.eleModelliFattura.Size = New System.Drawing.Size(640, 220)
+        Me.eleModelliFattura.AllowUserToAddRows = False
+        Me.eleModelliFattura.RowHeadersVisible = False
+        Me.eleModelliFattura.ReadOnly = True
         Me.GroupElenco.Controls.Add(Me.eleModelliFattura)
         '
         'btnBack
         '
         Me.btnBack.Name = "btnBack"
-        Me.btnBack.Location = New System.Drawing.Point(144, 26)
+        Me.btnBack.Location = New System.Drawing.Point(260, 26)
         Me.btnBack.Size = New System.Drawing.Size(110, 32)
         Me.btnBack.Text = "CHIUDI"
         Me.Panel3.Controls.Add(Me.btnBack)
@@ -105,7 +132,7 @@ Partial Class arubafattura
         'MyTextBox1
         '
         Me.MyTextBox1.Name = "MyTextBox1"
-        Me.MyTextBox1.Location = New System.Drawing.Point(164, 26)
+        Me.MyTextBox1.Location = New System.Drawing.Point(320, 26)
         Me.MyTextBox1.Size = New System.Drawing.Size(150, 22)
         Me.MyTextBox1.Visible = False
         Me.Controls.Add(Me.MyTextBox1)
@@ -113,16 +140,22 @@ Partial Class arubafattura
         'Label24
         '
         Me.Label24.Name = "Label24"
-        Me.Label24.Location = New System.Drawing.Point(320, 26)
+        Me.Label24.Location = New System.Drawing.Point(476, 26)
         Me.Label24.Size = New System.Drawing.Size(130, 20)
         Me.Label24.Text = ""
         Me.Label24.Visible = False
         Me.Controls.Add(Me.Label24)
         '
+        'modPagamSigle
+        '
+        Me.modPagamSigle.Name = "modPagamSigle"
+        Me.modPagamSigle.Location = New System.Drawing.Point(8, 54)
+        Me.modPagamSigle.Size = New System.Drawing.Size(150, 22)
+        '
         'cmbstato
         '
         Me.cmbstato.Name = "cmbstato"
-        Me.cmbstato.Location = New System.Drawing.Point(456, 26)
+        Me.cmbstato.Location = New System.Drawing.Point(164, 54)
         Me.cmbstato.Size = New System.Drawing.Size(150, 22)
         Me.cmbstato.Visible = False
         '
@@ -145,7 +178,7 @@ Partial Class arubafattura
         'datefatture
         '
         Me.datefatture.Name = "datefatture"
-        Me.datefatture.Location = New System.Drawing.Point(8, 54)
+        Me.datefatture.Location = New System.Drawing.Point(320, 54)
         Me.datefatture.Size = New System.Drawing.Size(150, 22)
         Me.datefatture.Visible = False
         '
@@ -159,7 +192,16 @@ Partial Class arubafattura
         '
         'cmbTipoRitenuta
         '
+        Me.cmbTipoRitenuta.Name = "cmbTipoRitenuta"
+        Me.cmbTipoRitenuta.Location = New System.Drawing.Point(144, 26)
+        Me.cmbTipoRitenuta.Size = New System.Drawing.Size(150, 22)
         Me.GroupRitenuta.Controls.Add(Me.cmbTipoRitenuta)
+        '
+        'tipodocSigle
+        '
+        Me.tipodocSigle.Name = "tipodocSigle"
+        Me.tipodocSigle.Location = New System.Drawing.Point(476, 54)
+        Me.tipodocSigle.Size = New System.Drawing.Size(150, 22)
         '
         'GroupRitenuta
         '
@@ -172,7 +214,7 @@ Partial Class arubafattura
         'btmModProt
         '
         Me.btmModProt.Name = "btmModProt"
-        Me.btmModProt.Location = New System.Drawing.Point(456, 54)
+        Me.btmModProt.Location = New System.Drawing.Point(8, 82)
         Me.btmModProt.Size = New System.Drawing.Size(110, 32)
         Me.btmModProt.Text = "MODIFICA"
         Me.GroupAddFatt.Controls.Add(Me.btmModProt)
@@ -188,7 +230,7 @@ Partial Class arubafattura
         'btncerca
         '
         Me.btncerca.Name = "btncerca"
-        Me.btncerca.Location = New System.Drawing.Point(572, 54)
+        Me.btncerca.Location = New System.Drawing.Point(124, 82)
         Me.btncerca.Size = New System.Drawing.Size(110, 32)
         Me.btncerca.Text = "CERCA"
         Me.GroupAddFatt.Controls.Add(Me.btncerca)
@@ -196,21 +238,21 @@ Partial Class arubafattura
         'emissrif
         '
         Me.emissrif.Name = "emissrif"
-        Me.emissrif.Location = New System.Drawing.Point(8, 92)
+        Me.emissrif.Location = New System.Drawing.Point(240, 82)
         Me.emissrif.Size = New System.Drawing.Size(130, 24)
         Me.GroupAddFatt.Controls.Add(Me.emissrif)
         '
         'ndocrif
         '
         Me.ndocrif.Name = "ndocrif"
-        Me.ndocrif.Location = New System.Drawing.Point(144, 92)
+        Me.ndocrif.Location = New System.Drawing.Point(376, 82)
         Me.ndocrif.Size = New System.Drawing.Size(150, 22)
         Me.GroupAddFatt.Controls.Add(Me.ndocrif)
         '
         'Button3
         '
         Me.Button3.Name = "Button3"
-        Me.Button3.Location = New System.Drawing.Point(300, 92)
+        Me.Button3.Location = New System.Drawing.Point(532, 82)
         Me.Button3.Size = New System.Drawing.Size(110, 32)
         Me.Button3.Text = "ANNULLA"
         Me.GroupAddFatt.Controls.Add(Me.Button3)
@@ -218,7 +260,7 @@ Partial Class arubafattura
         'Label33
         '
         Me.Label33.Name = "Label33"
-        Me.Label33.Location = New System.Drawing.Point(416, 92)
+        Me.Label33.Location = New System.Drawing.Point(8, 120)
         Me.Label33.Size = New System.Drawing.Size(130, 20)
         Me.Label33.Text = "TIPO DOC."
         Me.GroupAddFatt.Controls.Add(Me.Label33)
@@ -226,7 +268,7 @@ Partial Class arubafattura
         'Label37
         '
         Me.Label37.Name = "Label37"
-        Me.Label37.Location = New System.Drawing.Point(552, 92)
+        Me.Label37.Location = New System.Drawing.Point(144, 120)
         Me.Label37.Size = New System.Drawing.Size(130, 20)
         Me.Label37.Text = "NUMERO"
         Me.GroupAddFatt.Controls.Add(Me.Label37)
@@ -250,7 +292,7 @@ Partial Class arubafattura
         'Label39
         '
         Me.Label39.Name = "Label39"
-        Me.Label39.Location = New System.Drawing.Point(8, 130)
+        Me.Label39.Location = New System.Drawing.Point(280, 120)
         Me.Label39.Size = New System.Drawing.Size(130, 20)
         Me.Label39.Text = "DATA"
         Me.GroupAddFatt.Controls.Add(Me.Label39)
@@ -274,12 +316,16 @@ Partial Class arubafattura
         '
         'causRitenuta
         '
+        Me.causRitenuta.Name = "causRitenuta"
+        Me.causRitenuta.Location = New System.Drawing.Point(300, 26)
+        Me.causRitenuta.Size = New System.Drawing.Size(150, 22)
+        Me.causRitenuta.Visible = False
         Me.GroupRitenuta.Controls.Add(Me.causRitenuta)
         '
         'BtmConfRif
         '
         Me.BtmConfRif.Name = "BtmConfRif"
-        Me.BtmConfRif.Location = New System.Drawing.Point(144, 130)
+        Me.BtmConfRif.Location = New System.Drawing.Point(416, 120)
         Me.BtmConfRif.Size = New System.Drawing.Size(110, 32)
         Me.BtmConfRif.Text = "CONFERMA"
         Me.GroupAddFatt.Controls.Add(Me.BtmConfRif)
@@ -287,28 +333,38 @@ Partial Class arubafattura
         'numerinote
         '
         Me.numerinote.Name = "numerinote"
-        Me.numerinote.Location = New System.Drawing.Point(164, 54)
+        Me.numerinote.Location = New System.Drawing.Point(8, 82)
         Me.numerinote.Size = New System.Drawing.Size(150, 22)
         Me.numerinote.Visible = False
         '
         'datenote
         '
         Me.datenote.Name = "datenote"
-        Me.datenote.Location = New System.Drawing.Point(320, 54)
+        Me.datenote.Location = New System.Drawing.Point(164, 82)
         Me.datenote.Size = New System.Drawing.Size(150, 22)
         Me.datenote.Visible = False
+        '
+        'gridAutos
+        '
+        Me.gridAutos.Name = "gridAutos"
+        Me.gridAutos.Location = New System.Drawing.Point(8, 110)
+        Me.gridAutos.Size = New System.Drawing.Size(640, 220)
+        Me.gridAutos.Visible = False
+        Me.gridAutos.AllowUserToAddRows = False
+        Me.gridAutos.RowHeadersVisible = False
+        Me.gridAutos.ReadOnly = True
         '
         'txtcodcomm
         '
         Me.txtcodcomm.Name = "txtcodcomm"
-        Me.txtcodcomm.Location = New System.Drawing.Point(260, 130)
+        Me.txtcodcomm.Location = New System.Drawing.Point(532, 120)
         Me.txtcodcomm.Size = New System.Drawing.Size(150, 22)
         Me.GroupAddFatt.Controls.Add(Me.txtcodcomm)
         '
         'Label13
         '
         Me.Label13.Name = "Label13"
-        Me.Label13.Location = New System.Drawing.Point(416, 130)
+        Me.Label13.Location = New System.Drawing.Point(8, 158)
         Me.Label13.Size = New System.Drawing.Size(130, 20)
         Me.Label13.Text = ""
         Me.GroupAddFatt.Controls.Add(Me.Label13)
@@ -316,7 +372,7 @@ Partial Class arubafattura
         'cmbstatoN
         '
         Me.cmbstatoN.Name = "cmbstatoN"
-        Me.cmbstatoN.Location = New System.Drawing.Point(476, 54)
+        Me.cmbstatoN.Location = New System.Drawing.Point(8, 336)
         Me.cmbstatoN.Size = New System.Drawing.Size(150, 22)
         '
         'fattCollegate columns

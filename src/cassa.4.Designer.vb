@@ -13,10 +13,20 @@ Partial Class cassa
         '
         'dgDett
         '
+        Me.dgDett.Name = "dgDett"
+        Me.dgDett.Location = New System.Drawing.Point(8, 26)
+        Me.dgDett.Size = New System.Drawing.Size(640, 220)
+        Me.dgDett.AllowUserToAddRows = False
+        Me.dgDett.RowHeadersVisible = False
+        Me.dgDett.ReadOnly = True
         Me.panDett.Controls.Add(Me.dgDett)
         '
         'labTotale
         '
+        Me.labTotale.Name = "labTotale"
+        Me.labTotale.Location = New System.Drawing.Point(8, 252)
+        Me.labTotale.Size = New System.Drawing.Size(130, 20)
+        Me.labTotale.Text = "€ 0,00"
         Me.panDett.Controls.Add(Me.labTotale)
         '
         'btnModDett
@@ -32,6 +42,14 @@ Partial Class cassa
         Me.btnDelDett.Location = New System.Drawing.Point(240, 26)
         Me.btnDelDett.Size = New System.Drawing.Size(110, 32)
         Me.btnDelDett.Text = "ELIMINA"
+        '
+        'gbStaScon
+        '
+        Me.gbStaScon.Name = "gbStaScon"
+        Me.gbStaScon.Location = New System.Drawing.Point(40, 40)
+        Me.gbStaScon.Size = New System.Drawing.Size(700, 420)
+        Me.gbStaScon.Text = ""
+        Me.gbStaScon.Visible = False
         '
         'btnPrint
         '
@@ -52,7 +70,7 @@ Partial Class cassa
         'Label22
         '
         Me.Label22.Name = "Label22"
-        Me.Label22.Location = New System.Drawing.Point(8, 26)
+        Me.Label22.Location = New System.Drawing.Point(144, 252)
         Me.Label22.Size = New System.Drawing.Size(130, 20)
         Me.Label22.Text = "TOTALE"
         Me.panDett.Controls.Add(Me.Label22)
@@ -75,12 +93,15 @@ Partial Class cassa
         '
         'txttel
         '
+        Me.txttel.Name = "txttel"
+        Me.txttel.Location = New System.Drawing.Point(8, 64)
+        Me.txttel.Size = New System.Drawing.Size(150, 22)
         Me.gbStaScon.Controls.Add(Me.txttel)
         '
         'Label21
         '
         Me.Label21.Name = "Label21"
-        Me.Label21.Location = New System.Drawing.Point(8, 64)
+        Me.Label21.Location = New System.Drawing.Point(164, 64)
         Me.Label21.Size = New System.Drawing.Size(130, 20)
         Me.Label21.Text = "EMAIL"
         Me.gbStaScon.Controls.Add(Me.Label21)
@@ -88,24 +109,46 @@ Partial Class cassa
         'Label20
         '
         Me.Label20.Name = "Label20"
-        Me.Label20.Location = New System.Drawing.Point(144, 64)
+        Me.Label20.Location = New System.Drawing.Point(300, 64)
         Me.Label20.Size = New System.Drawing.Size(130, 20)
         Me.Label20.Text = "TELEFONO"
         Me.gbStaScon.Controls.Add(Me.Label20)
         '
         'txtemail
         '
+        Me.txtemail.Name = "txtemail"
+        Me.txtemail.Location = New System.Drawing.Point(8, 92)
+        Me.txtemail.Size = New System.Drawing.Size(150, 22)
         Me.gbStaScon.Controls.Add(Me.txtemail)
+        '
+        'cmbPagam
+        '
+        Me.cmbPagam.Name = "cmbPagam"
+        Me.cmbPagam.Location = New System.Drawing.Point(356, 26)
+        Me.cmbPagam.Size = New System.Drawing.Size(150, 22)
         '
         'cmbIvacod
         '
         Me.cmbIvacod.Name = "cmbIvacod"
-        Me.cmbIvacod.Location = New System.Drawing.Point(356, 26)
+        Me.cmbIvacod.Location = New System.Drawing.Point(512, 26)
         Me.cmbIvacod.Size = New System.Drawing.Size(150, 22)
         Me.cmbIvacod.Visible = False
         '
+        'attesa
+        '
+        Me.attesa.Name = "attesa"
+        Me.attesa.Location = New System.Drawing.Point(40, 40)
+        Me.attesa.Size = New System.Drawing.Size(700, 420)
+        Me.attesa.Text = ""
+        Me.attesa.Visible = False
+        '
         'msgattesa
         '
+        Me.msgattesa.Name = "msgattesa"
+        Me.msgattesa.Location = New System.Drawing.Point(280, 252)
+        Me.msgattesa.Size = New System.Drawing.Size(130, 20)
+        Me.msgattesa.Text = "Attendere..."
+        Me.msgattesa.Visible = False
         Me.panDett.Controls.Add(Me.msgattesa)
         '
         'rtBody
@@ -115,26 +158,40 @@ Partial Class cassa
         Me.rtBody.Size = New System.Drawing.Size(300, 80)
         Me.rtBody.Visible = False
         '
+        'wb1
+        '
+        Me.wb1.Name = "wb1"
+        Me.wb1.Location = New System.Drawing.Point(314, 64)
+        Me.wb1.Size = New System.Drawing.Size(300, 200)
+        '
         'rtTesta
         '
         Me.rtTesta.Name = "rtTesta"
-        Me.rtTesta.Location = New System.Drawing.Point(314, 64)
+        Me.rtTesta.Location = New System.Drawing.Point(8, 270)
         Me.rtTesta.Size = New System.Drawing.Size(300, 80)
         Me.rtTesta.Visible = False
         '
         'rtFinale
         '
         Me.rtFinale.Name = "rtFinale"
-        Me.rtFinale.Location = New System.Drawing.Point(8, 150)
+        Me.rtFinale.Location = New System.Drawing.Point(314, 270)
         Me.rtFinale.Size = New System.Drawing.Size(300, 80)
         Me.rtFinale.Visible = False
         '
         'rtEsenzione
         '
         Me.rtEsenzione.Name = "rtEsenzione"
-        Me.rtEsenzione.Location = New System.Drawing.Point(314, 150)
+        Me.rtEsenzione.Location = New System.Drawing.Point(8, 356)
         Me.rtEsenzione.Size = New System.Drawing.Size(300, 80)
         Me.rtEsenzione.Visible = False
+        '
+        'gbRicerca
+        '
+        Me.gbRicerca.Name = "gbRicerca"
+        Me.gbRicerca.Location = New System.Drawing.Point(40, 40)
+        Me.gbRicerca.Size = New System.Drawing.Size(700, 420)
+        Me.gbRicerca.Text = ""
+        Me.gbRicerca.Visible = False
         '
         'panRicerca
         '
@@ -154,37 +211,74 @@ Partial Class cassa
         '
         'dgRic
         '
+        Me.dgRic.Name = "dgRic"
+        Me.dgRic.Location = New System.Drawing.Point(8, 26)
+        Me.dgRic.Size = New System.Drawing.Size(640, 220)
+        Me.dgRic.AllowUserToAddRows = False
+        Me.dgRic.RowHeadersVisible = False
+        Me.dgRic.ReadOnly = True
         Me.panRicerca.Controls.Add(Me.dgRic)
         '
         'calendario
         '
+        Me.calendario.Name = "calendario"
+        Me.calendario.Location = New System.Drawing.Point(8, 26)
+        Me.calendario.Size = New System.Drawing.Size(230, 165)
         Me.panParamRic.Controls.Add(Me.calendario)
         '
         'btnAnnullo
         '
         Me.btnAnnullo.Name = "btnAnnullo"
-        Me.btnAnnullo.Location = New System.Drawing.Point(8, 236)
+        Me.btnAnnullo.Location = New System.Drawing.Point(314, 356)
         Me.btnAnnullo.Size = New System.Drawing.Size(110, 32)
         Me.btnAnnullo.Text = "ANNULLA DOC."
         '
         'Label16
         '
+        Me.Label16.Name = "Label16"
+        Me.Label16.Location = New System.Drawing.Point(244, 26)
+        Me.Label16.Size = New System.Drawing.Size(130, 20)
+        Me.Label16.Text = ""
         Me.panParamRic.Controls.Add(Me.Label16)
         '
         'txtnscontrino
         '
+        Me.txtnscontrino.Name = "txtnscontrino"
+        Me.txtnscontrino.Location = New System.Drawing.Point(380, 26)
+        Me.txtnscontrino.Size = New System.Drawing.Size(150, 22)
         Me.panParamRic.Controls.Add(Me.txtnscontrino)
+        '
+        'gbElenchi
+        '
+        Me.gbElenchi.Name = "gbElenchi"
+        Me.gbElenchi.Location = New System.Drawing.Point(40, 40)
+        Me.gbElenchi.Size = New System.Drawing.Size(700, 420)
+        Me.gbElenchi.Text = ""
+        Me.gbElenchi.Visible = False
         '
         'Panel1
         '
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Location = New System.Drawing.Point(8, 26)
+        Me.Panel1.Size = New System.Drawing.Size(660, 300)
         Me.gbElenchi.Controls.Add(Me.Panel1)
         '
         'eledettagli
         '
+        Me.eledettagli.Name = "eledettagli"
+        Me.eledettagli.Location = New System.Drawing.Point(8, 332)
+        Me.eledettagli.Size = New System.Drawing.Size(640, 220)
+        Me.eledettagli.AllowUserToAddRows = False
+        Me.eledettagli.RowHeadersVisible = False
+        Me.eledettagli.ReadOnly = True
         Me.gbElenchi.Controls.Add(Me.eledettagli)
         '
         'btnBackelen
         '
+        Me.btnBackelen.Name = "btnBackelen"
+        Me.btnBackelen.Location = New System.Drawing.Point(654, 332)
+        Me.btnBackelen.Size = New System.Drawing.Size(110, 32)
+        Me.btnBackelen.Text = "CHIUDI"
         Me.gbElenchi.Controls.Add(Me.btnBackelen)
         '
         'Label23
@@ -197,36 +291,52 @@ Partial Class cassa
         '
         'elDescr
         '
+        Me.elDescr.Name = "elDescr"
+        Me.elDescr.Location = New System.Drawing.Point(144, 26)
+        Me.elDescr.Size = New System.Drawing.Size(150, 22)
         Me.gbAddDett.Controls.Add(Me.elDescr)
         '
         'Label24
         '
         Me.Label24.Name = "Label24"
-        Me.Label24.Location = New System.Drawing.Point(144, 26)
+        Me.Label24.Location = New System.Drawing.Point(300, 26)
         Me.Label24.Size = New System.Drawing.Size(130, 20)
         Me.Label24.Text = "IMPORTO"
         Me.gbAddDett.Controls.Add(Me.Label24)
         '
         'elImp
         '
+        Me.elImp.Name = "elImp"
+        Me.elImp.Location = New System.Drawing.Point(436, 26)
+        Me.elImp.Size = New System.Drawing.Size(150, 22)
         Me.gbAddDett.Controls.Add(Me.elImp)
         '
         'elQta
         '
+        Me.elQta.Name = "elQta"
+        Me.elQta.Location = New System.Drawing.Point(8, 54)
+        Me.elQta.Size = New System.Drawing.Size(150, 22)
         Me.gbAddDett.Controls.Add(Me.elQta)
         '
         'Label26
         '
+        Me.Label26.Name = "Label26"
+        Me.Label26.Location = New System.Drawing.Point(164, 54)
+        Me.Label26.Size = New System.Drawing.Size(130, 20)
+        Me.Label26.Text = "QTA"
         Me.gbAddDett.Controls.Add(Me.Label26)
         '
         'elIva
         '
+        Me.elIva.Name = "elIva"
+        Me.elIva.Location = New System.Drawing.Point(300, 54)
+        Me.elIva.Size = New System.Drawing.Size(150, 22)
         Me.gbAddDett.Controls.Add(Me.elIva)
         '
         'Label25
         '
         Me.Label25.Name = "Label25"
-        Me.Label25.Location = New System.Drawing.Point(280, 26)
+        Me.Label25.Location = New System.Drawing.Point(456, 54)
         Me.Label25.Size = New System.Drawing.Size(130, 20)
         Me.Label25.Text = "IVA"
         Me.gbAddDett.Controls.Add(Me.Label25)
@@ -258,7 +368,7 @@ Partial Class cassa
         'btnElconf
         '
         Me.btnElconf.Name = "btnElconf"
-        Me.btnElconf.Location = New System.Drawing.Point(416, 26)
+        Me.btnElconf.Location = New System.Drawing.Point(8, 82)
         Me.btnElconf.Size = New System.Drawing.Size(110, 32)
         Me.btnElconf.Text = "CONFERMA"
         Me.gbAddDett.Controls.Add(Me.btnElconf)
@@ -266,7 +376,7 @@ Partial Class cassa
         'Panel3
         '
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Location = New System.Drawing.Point(8, 26)
+        Me.Panel3.Location = New System.Drawing.Point(8, 558)
         Me.Panel3.Size = New System.Drawing.Size(660, 300)
         Me.gbElenchi.Controls.Add(Me.Panel3)
         '
@@ -296,7 +406,21 @@ Partial Class cassa
         '
         'eleModelli
         '
+        Me.eleModelli.Name = "eleModelli"
+        Me.eleModelli.Location = New System.Drawing.Point(8, 864)
+        Me.eleModelli.Size = New System.Drawing.Size(640, 220)
+        Me.eleModelli.AllowUserToAddRows = False
+        Me.eleModelli.RowHeadersVisible = False
+        Me.eleModelli.ReadOnly = True
         Me.gbElenchi.Controls.Add(Me.eleModelli)
+        '
+        'frmNomeModello
+        '
+        Me.frmNomeModello.Name = "frmNomeModello"
+        Me.frmNomeModello.Location = New System.Drawing.Point(40, 40)
+        Me.frmNomeModello.Size = New System.Drawing.Size(700, 420)
+        Me.frmNomeModello.Text = ""
+        Me.frmNomeModello.Visible = False
         '
         'Label19
         '
@@ -308,12 +432,15 @@ Partial Class cassa
         '
         'textNomeModello
         '
+        Me.textNomeModello.Name = "textNomeModello"
+        Me.textNomeModello.Location = New System.Drawing.Point(144, 26)
+        Me.textNomeModello.Size = New System.Drawing.Size(150, 22)
         Me.frmNomeModello.Controls.Add(Me.textNomeModello)
         '
         'btnBackNome
         '
         Me.btnBackNome.Name = "btnBackNome"
-        Me.btnBackNome.Location = New System.Drawing.Point(144, 26)
+        Me.btnBackNome.Location = New System.Drawing.Point(300, 26)
         Me.btnBackNome.Size = New System.Drawing.Size(110, 32)
         Me.btnBackNome.Text = "ANNULLA"
         Me.frmNomeModello.Controls.Add(Me.btnBackNome)
@@ -321,31 +448,53 @@ Partial Class cassa
         'BtmConfNome
         '
         Me.BtmConfNome.Name = "BtmConfNome"
-        Me.BtmConfNome.Location = New System.Drawing.Point(260, 26)
+        Me.BtmConfNome.Location = New System.Drawing.Point(8, 64)
         Me.BtmConfNome.Size = New System.Drawing.Size(110, 32)
         Me.BtmConfNome.Text = "CONFERMA"
         Me.frmNomeModello.Controls.Add(Me.BtmConfNome)
         '
+        'dgAllelenchi
+        '
+        Me.dgAllelenchi.Name = "dgAllelenchi"
+        Me.dgAllelenchi.Location = New System.Drawing.Point(8, 442)
+        Me.dgAllelenchi.Size = New System.Drawing.Size(640, 220)
+        Me.dgAllelenchi.Visible = False
+        Me.dgAllelenchi.AllowUserToAddRows = False
+        Me.dgAllelenchi.RowHeadersVisible = False
+        Me.dgAllelenchi.ReadOnly = True
+        '
         'Panel2
         '
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Location = New System.Drawing.Point(8, 332)
+        Me.Panel2.Location = New System.Drawing.Point(8, 1090)
         Me.Panel2.Size = New System.Drawing.Size(660, 300)
         Me.gbElenchi.Controls.Add(Me.Panel2)
+        '
+        'gbAddDett
+        '
+        Me.gbAddDett.Name = "gbAddDett"
+        Me.gbAddDett.Location = New System.Drawing.Point(40, 40)
+        Me.gbAddDett.Size = New System.Drawing.Size(700, 420)
+        Me.gbAddDett.Text = ""
+        Me.gbAddDett.Visible = False
         '
         'btnElAnn
         '
         Me.btnElAnn.Name = "btnElAnn"
-        Me.btnElAnn.Location = New System.Drawing.Point(532, 26)
+        Me.btnElAnn.Location = New System.Drawing.Point(124, 82)
         Me.btnElAnn.Size = New System.Drawing.Size(110, 32)
         Me.btnElAnn.Text = "ANNULLA"
         Me.btnElAnn.Visible = False
         Me.gbAddDett.Controls.Add(Me.btnElAnn)
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart3()
         '
         'elIvacod
         '
         Me.elIvacod.Name = "elIvacod"
-        Me.elIvacod.Location = New System.Drawing.Point(8, 64)
+        Me.elIvacod.Location = New System.Drawing.Point(240, 82)
         Me.elIvacod.Size = New System.Drawing.Size(150, 22)
         Me.elIvacod.Visible = False
         Me.gbAddDett.Controls.Add(Me.elIvacod)
@@ -356,10 +505,6 @@ Partial Class cassa
         Me.Panel4.Location = New System.Drawing.Point(8, 26)
         Me.Panel4.Size = New System.Drawing.Size(660, 300)
         Me.gbdettfree.Controls.Add(Me.Panel4)
-    End Sub
-
-    <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
         '
         'Button5
         '
@@ -371,6 +516,12 @@ Partial Class cassa
         '
         'eledettfree
         '
+        Me.eledettfree.Name = "eledettfree"
+        Me.eledettfree.Location = New System.Drawing.Point(8, 332)
+        Me.eledettfree.Size = New System.Drawing.Size(640, 220)
+        Me.eledettfree.AllowUserToAddRows = False
+        Me.eledettfree.RowHeadersVisible = False
+        Me.eledettfree.ReadOnly = True
         Me.gbdettfree.Controls.Add(Me.eledettfree)
         '
         'Button6
@@ -389,14 +540,25 @@ Partial Class cassa
         Me.btndeletedettfree.Text = "ELIMINA"
         Me.Panel4.Controls.Add(Me.btndeletedettfree)
         '
+        'gbdettfree
+        '
+        Me.gbdettfree.Name = "gbdettfree"
+        Me.gbdettfree.Location = New System.Drawing.Point(40, 40)
+        Me.gbdettfree.Size = New System.Drawing.Size(700, 420)
+        Me.gbdettfree.Text = ""
+        Me.gbdettfree.Visible = False
+        '
         'Panel5
         '
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Location = New System.Drawing.Point(8, 558)
+        Me.Panel5.Size = New System.Drawing.Size(660, 300)
         Me.gbdettfree.Controls.Add(Me.Panel5)
         '
         'Button12
         '
         Me.Button12.Name = "Button12"
-        Me.Button12.Location = New System.Drawing.Point(674, 26)
+        Me.Button12.Location = New System.Drawing.Point(674, 558)
         Me.Button12.Size = New System.Drawing.Size(110, 32)
         Me.Button12.Text = "CHIUDI"
         Me.gbdettfree.Controls.Add(Me.Button12)
@@ -404,16 +566,24 @@ Partial Class cassa
         'Button9
         '
         Me.Button9.Name = "Button9"
-        Me.Button9.Location = New System.Drawing.Point(124, 236)
+        Me.Button9.Location = New System.Drawing.Point(8, 668)
         Me.Button9.Size = New System.Drawing.Size(110, 32)
         Me.Button9.Text = "ARCHIVIO"
         '
         'RichTextBox1
         '
         Me.RichTextBox1.Name = "RichTextBox1"
-        Me.RichTextBox1.Location = New System.Drawing.Point(240, 236)
+        Me.RichTextBox1.Location = New System.Drawing.Point(124, 668)
         Me.RichTextBox1.Size = New System.Drawing.Size(300, 80)
         Me.RichTextBox1.Visible = False
+        '
+        'gbOpzioni
+        '
+        Me.gbOpzioni.Name = "gbOpzioni"
+        Me.gbOpzioni.Location = New System.Drawing.Point(40, 40)
+        Me.gbOpzioni.Size = New System.Drawing.Size(700, 420)
+        Me.gbOpzioni.Text = ""
+        Me.gbOpzioni.Visible = False
         '
         'panButton
         '
@@ -424,56 +594,108 @@ Partial Class cassa
         '
         'btnRicercadc
         '
+        Me.btnRicercadc.Name = "btnRicercadc"
+        Me.btnRicercadc.Location = New System.Drawing.Point(8, 26)
+        Me.btnRicercadc.Size = New System.Drawing.Size(110, 32)
+        Me.btnRicercadc.Text = "RICERCA DOCUMENTI"
         Me.panButton.Controls.Add(Me.btnRicercadc)
         '
         'btnCambPassDC
         '
+        Me.btnCambPassDC.Name = "btnCambPassDC"
+        Me.btnCambPassDC.Location = New System.Drawing.Point(124, 26)
+        Me.btnCambPassDC.Size = New System.Drawing.Size(110, 32)
+        Me.btnCambPassDC.Text = "CREDENZIALI"
         Me.panButton.Controls.Add(Me.btnCambPassDC)
         '
         'btnBackOpz
         '
         Me.btnBackOpz.Name = "btnBackOpz"
-        Me.btnBackOpz.Location = New System.Drawing.Point(8, 26)
+        Me.btnBackOpz.Location = New System.Drawing.Point(240, 26)
         Me.btnBackOpz.Size = New System.Drawing.Size(110, 32)
         Me.btnBackOpz.Text = "INDIETRO"
         Me.panButton.Controls.Add(Me.btnBackOpz)
         '
         'btnresocon
         '
+        Me.btnresocon.Name = "btnresocon"
+        Me.btnresocon.Location = New System.Drawing.Point(356, 26)
+        Me.btnresocon.Size = New System.Drawing.Size(110, 32)
+        Me.btnresocon.Text = "RESOCONTO GIORNALIERO"
         Me.panButton.Controls.Add(Me.btnresocon)
         '
         'panpass
         '
         Me.gbOpzioni.Controls.Add(Me.panpass)
         '
+        'BtmVedi
+        '
+        Me.BtmVedi.Name = "BtmVedi"
+        Me.BtmVedi.Location = New System.Drawing.Point(430, 668)
+        Me.BtmVedi.Size = New System.Drawing.Size(110, 32)
+        Me.BtmVedi.Text = "VEDI"
+        '
+        'BtmHide
+        '
+        Me.BtmHide.Name = "BtmHide"
+        Me.BtmHide.Location = New System.Drawing.Point(546, 668)
+        Me.BtmHide.Size = New System.Drawing.Size(110, 32)
+        Me.BtmHide.Text = "HIDE"
+        '
         'btnSendPass
         '
+        Me.btnSendPass.Name = "btnSendPass"
+        Me.btnSendPass.Location = New System.Drawing.Point(8, 26)
+        Me.btnSendPass.Size = New System.Drawing.Size(110, 32)
+        Me.btnSendPass.Text = "CAMBIA PASSWORD"
         Me.panpass.Controls.Add(Me.btnSendPass)
         '
         'btnDatiFisc
         '
+        Me.btnDatiFisc.Name = "btnDatiFisc"
+        Me.btnDatiFisc.Location = New System.Drawing.Point(472, 26)
+        Me.btnDatiFisc.Size = New System.Drawing.Size(110, 32)
+        Me.btnDatiFisc.Text = "DATI FISCALI"
         Me.panButton.Controls.Add(Me.btnDatiFisc)
+        '
+        'gridAutos
+        '
+        Me.gridAutos.Name = "gridAutos"
+        Me.gridAutos.Location = New System.Drawing.Point(8, 754)
+        Me.gridAutos.Size = New System.Drawing.Size(640, 220)
+        Me.gridAutos.Visible = False
+        Me.gridAutos.AllowUserToAddRows = False
+        Me.gridAutos.RowHeadersVisible = False
+        Me.gridAutos.ReadOnly = True
         '
         'panParamRic
         '
+        Me.panParamRic.Name = "panParamRic"
+        Me.panParamRic.Location = New System.Drawing.Point(8, 332)
+        Me.panParamRic.Size = New System.Drawing.Size(660, 300)
+        Me.panParamRic.Visible = False
         Me.gbOpzioni.Controls.Add(Me.panParamRic)
         '
         'Label37
         '
         Me.Label37.Name = "Label37"
-        Me.Label37.Location = New System.Drawing.Point(8, 26)
+        Me.Label37.Location = New System.Drawing.Point(536, 26)
         Me.Label37.Size = New System.Drawing.Size(130, 20)
         Me.Label37.Text = "AUTOSCUOLA"
         Me.panParamRic.Controls.Add(Me.Label37)
         '
         'BtnSendRic
         '
+        Me.BtnSendRic.Name = "BtnSendRic"
+        Me.BtnSendRic.Location = New System.Drawing.Point(674, 332)
+        Me.BtnSendRic.Size = New System.Drawing.Size(110, 32)
+        Me.BtnSendRic.Text = "INVIA RICHIESTA"
         Me.gbOpzioni.Controls.Add(Me.BtnSendRic)
         '
         'Label31
         '
         Me.Label31.Name = "Label31"
-        Me.Label31.Location = New System.Drawing.Point(144, 26)
+        Me.Label31.Location = New System.Drawing.Point(672, 26)
         Me.Label31.Size = New System.Drawing.Size(130, 20)
         Me.Label31.Text = "DAL"
         Me.panParamRic.Controls.Add(Me.Label31)
@@ -481,7 +703,7 @@ Partial Class cassa
         'Label32
         '
         Me.Label32.Name = "Label32"
-        Me.Label32.Location = New System.Drawing.Point(280, 26)
+        Me.Label32.Location = New System.Drawing.Point(8, 197)
         Me.Label32.Size = New System.Drawing.Size(130, 20)
         Me.Label32.Text = "AL"
         Me.panParamRic.Controls.Add(Me.Label32)
@@ -489,7 +711,7 @@ Partial Class cassa
         'Label34
         '
         Me.Label34.Name = "Label34"
-        Me.Label34.Location = New System.Drawing.Point(416, 26)
+        Me.Label34.Location = New System.Drawing.Point(144, 197)
         Me.Label34.Size = New System.Drawing.Size(130, 20)
         Me.Label34.Text = "DATA SINGOLA"
         Me.panParamRic.Controls.Add(Me.Label34)
@@ -497,7 +719,7 @@ Partial Class cassa
         'Label35
         '
         Me.Label35.Name = "Label35"
-        Me.Label35.Location = New System.Drawing.Point(552, 26)
+        Me.Label35.Location = New System.Drawing.Point(280, 197)
         Me.Label35.Size = New System.Drawing.Size(130, 20)
         Me.Label35.Text = "N. DOCUMENTO"
         Me.panParamRic.Controls.Add(Me.Label35)
@@ -505,7 +727,7 @@ Partial Class cassa
         'autosR
         '
         Me.autosR.Name = "autosR"
-        Me.autosR.Location = New System.Drawing.Point(688, 26)
+        Me.autosR.Location = New System.Drawing.Point(416, 197)
         Me.autosR.Size = New System.Drawing.Size(150, 22)
         Me.panParamRic.Controls.Add(Me.autosR)
         '
@@ -516,60 +738,73 @@ Partial Class cassa
         'ricDal
         '
         Me.ricDal.Name = "ricDal"
-        Me.ricDal.Location = New System.Drawing.Point(8, 54)
+        Me.ricDal.Location = New System.Drawing.Point(572, 197)
         Me.ricDal.Size = New System.Drawing.Size(130, 24)
         Me.panParamRic.Controls.Add(Me.ricDal)
         '
         'ricAl
         '
         Me.ricAl.Name = "ricAl"
-        Me.ricAl.Location = New System.Drawing.Point(144, 54)
+        Me.ricAl.Location = New System.Drawing.Point(708, 197)
         Me.ricAl.Size = New System.Drawing.Size(130, 24)
         Me.panParamRic.Controls.Add(Me.ricAl)
         '
         'RichTextBox2
         '
         Me.RichTextBox2.Name = "RichTextBox2"
-        Me.RichTextBox2.Location = New System.Drawing.Point(8, 322)
+        Me.RichTextBox2.Location = New System.Drawing.Point(8, 980)
         Me.RichTextBox2.Size = New System.Drawing.Size(300, 80)
         Me.RichTextBox2.Visible = False
         '
         'Label11
         '
         Me.Label11.Name = "Label11"
-        Me.Label11.Location = New System.Drawing.Point(280, 54)
+        Me.Label11.Location = New System.Drawing.Point(8, 227)
         Me.Label11.Size = New System.Drawing.Size(130, 20)
         Me.Label11.Text = ""
         Me.panParamRic.Controls.Add(Me.Label11)
         '
         'ricSing
         '
+        Me.ricSing.Name = "ricSing"
+        Me.ricSing.Location = New System.Drawing.Point(144, 227)
+        Me.ricSing.Size = New System.Drawing.Size(130, 24)
         Me.panParamRic.Controls.Add(Me.ricSing)
         '
         'panResocon
         '
+        Me.panResocon.Name = "panResocon"
+        Me.panResocon.Location = New System.Drawing.Point(8, 638)
+        Me.panResocon.Size = New System.Drawing.Size(660, 300)
+        Me.panResocon.Visible = False
         Me.gbOpzioni.Controls.Add(Me.panResocon)
         '
         'ricsing2
         '
+        Me.ricsing2.Name = "ricsing2"
+        Me.ricsing2.Location = New System.Drawing.Point(8, 26)
+        Me.ricsing2.Size = New System.Drawing.Size(130, 24)
         Me.panResocon.Controls.Add(Me.ricsing2)
         '
         'Label12
         '
         Me.Label12.Name = "Label12"
-        Me.Label12.Location = New System.Drawing.Point(8, 26)
+        Me.Label12.Location = New System.Drawing.Point(144, 26)
         Me.Label12.Size = New System.Drawing.Size(130, 20)
         Me.Label12.Text = "DATA"
         Me.panResocon.Controls.Add(Me.Label12)
         '
         'calendario2
         '
+        Me.calendario2.Name = "calendario2"
+        Me.calendario2.Location = New System.Drawing.Point(280, 26)
+        Me.calendario2.Size = New System.Drawing.Size(230, 165)
         Me.panResocon.Controls.Add(Me.calendario2)
         '
         'Label13
         '
         Me.Label13.Name = "Label13"
-        Me.Label13.Location = New System.Drawing.Point(144, 26)
+        Me.Label13.Location = New System.Drawing.Point(516, 26)
         Me.Label13.Size = New System.Drawing.Size(130, 20)
         Me.Label13.Text = ""
         Me.panResocon.Controls.Add(Me.Label13)
@@ -577,17 +812,24 @@ Partial Class cassa
         'Label40
         '
         Me.Label40.Name = "Label40"
-        Me.Label40.Location = New System.Drawing.Point(280, 26)
+        Me.Label40.Location = New System.Drawing.Point(652, 26)
         Me.Label40.Size = New System.Drawing.Size(130, 20)
         Me.Label40.Text = "AUTOSCUOLA"
         Me.panResocon.Controls.Add(Me.Label40)
         '
         'autresocon
         '
+        Me.autresocon.Name = "autresocon"
+        Me.autresocon.Location = New System.Drawing.Point(8, 197)
+        Me.autresocon.Size = New System.Drawing.Size(150, 22)
         Me.panResocon.Controls.Add(Me.autresocon)
         '
         'labRicerca
         '
+        Me.labRicerca.Name = "labRicerca"
+        Me.labRicerca.Location = New System.Drawing.Point(674, 638)
+        Me.labRicerca.Size = New System.Drawing.Size(130, 20)
+        Me.labRicerca.Text = "RICERCA AdE"
         Me.gbOpzioni.Controls.Add(Me.labRicerca)
         '
         'dalArc
@@ -630,19 +872,22 @@ Partial Class cassa
         '
         'cbAutArc
         '
+        Me.cbAutArc.Name = "cbAutArc"
+        Me.cbAutArc.Location = New System.Drawing.Point(688, 26)
+        Me.cbAutArc.Size = New System.Drawing.Size(150, 22)
         Me.panArch.Controls.Add(Me.cbAutArc)
         '
         'txtndocArc
         '
         Me.txtndocArc.Name = "txtndocArc"
-        Me.txtndocArc.Location = New System.Drawing.Point(688, 26)
+        Me.txtndocArc.Location = New System.Drawing.Point(8, 56)
         Me.txtndocArc.Size = New System.Drawing.Size(150, 22)
         Me.panArch.Controls.Add(Me.txtndocArc)
         '
         'Label46
         '
         Me.Label46.Name = "Label46"
-        Me.Label46.Location = New System.Drawing.Point(8, 56)
+        Me.Label46.Location = New System.Drawing.Point(164, 56)
         Me.Label46.Size = New System.Drawing.Size(130, 20)
         Me.Label46.Text = "N. DOCUMENTO"
         Me.panArch.Controls.Add(Me.Label46)
@@ -650,23 +895,31 @@ Partial Class cassa
         'Button4
         '
         Me.Button4.Name = "Button4"
-        Me.Button4.Location = New System.Drawing.Point(144, 56)
+        Me.Button4.Location = New System.Drawing.Point(300, 56)
         Me.Button4.Size = New System.Drawing.Size(110, 32)
         Me.Button4.Text = "CERCA"
         Me.panArch.Controls.Add(Me.Button4)
         '
         'panArch
         '
+        Me.panArch.Name = "panArch"
+        Me.panArch.Location = New System.Drawing.Point(8, 332)
+        Me.panArch.Size = New System.Drawing.Size(660, 300)
+        Me.panArch.Visible = False
         Me.gbRicerca.Controls.Add(Me.panArch)
         '
         'labRicCass
         '
+        Me.labRicCass.Name = "labRicCass"
+        Me.labRicCass.Location = New System.Drawing.Point(674, 332)
+        Me.labRicCass.Size = New System.Drawing.Size(130, 20)
+        Me.labRicCass.Text = "ARCHIVIO DOCUMENTI"
         Me.gbRicerca.Controls.Add(Me.labRicCass)
         '
         'Button8
         '
         Me.Button8.Name = "Button8"
-        Me.Button8.Location = New System.Drawing.Point(8, 26)
+        Me.Button8.Location = New System.Drawing.Point(654, 26)
         Me.Button8.Size = New System.Drawing.Size(110, 32)
         Me.Button8.Text = "STAMPA ELENCO"
         Me.panRicerca.Controls.Add(Me.Button8)

@@ -246,7 +246,6 @@ Partial Class creascadenze
         Me.txtanno.TabIndex = 47
         Me.txtanno.Text = ""
         Me.txtanno.Visible = False
-        Me.txtanno.Visible = False
         '
         'base
         '
@@ -321,7 +320,7 @@ Partial Class creascadenze
         Me.lPatentiFiltrate.Name = "lPatentiFiltrate"
         Me.lPatentiFiltrate.Size = New System.Drawing.Size(250, 20)
         Me.lPatentiFiltrate.TabIndex = 8
-        Me.lPatentiFiltrate.Text = "lPatentiFiltrate"
+        Me.lPatentiFiltrate.Text = ""
         '
         'Label2
         '
@@ -390,7 +389,6 @@ Partial Class creascadenze
         Me.AnaRes.Controls.Add(Me.PROVR)
         Me.AnaRes.Controls.Add(Me.STAEST)
         Me.AnaRes.Controls.Add(Me.PROVN)
-        Me.AnaRes.Visible = False
         '
         'GroupArchivio
         '
@@ -471,8 +469,6 @@ Partial Class creascadenze
         Me.dataAM.Size = New System.Drawing.Size(92, 21)
         Me.dataAM.TabIndex = 1
         Me.dataAM.Text = ""
-        Me.dataAM.Tag = "0"
-        Me.dataAM.Visible = False
         '
         'dataDE
         '
@@ -481,8 +477,6 @@ Partial Class creascadenze
         Me.dataDE.Size = New System.Drawing.Size(92, 21)
         Me.dataDE.TabIndex = 99
         Me.dataDE.Text = ""
-        Me.dataDE.Tag = "14"
-        Me.dataDE.Visible = False
         '
         'CBpDE
         '
@@ -491,7 +485,6 @@ Partial Class creascadenze
         Me.CBpDE.Size = New System.Drawing.Size(548, 20)
         Me.CBpDE.TabIndex = 98
         Me.CBpDE.Text = "Patente DE"
-        Me.CBpDE.Tag = "14"
         Me.CBpDE.AutoCheck = False
         '
         'dataD1E
@@ -501,8 +494,6 @@ Partial Class creascadenze
         Me.dataD1E.Size = New System.Drawing.Size(92, 21)
         Me.dataD1E.TabIndex = 92
         Me.dataD1E.Text = ""
-        Me.dataD1E.Tag = "13"
-        Me.dataD1E.Visible = False
         '
         'CBpD1E
         '
@@ -511,7 +502,6 @@ Partial Class creascadenze
         Me.CBpD1E.Size = New System.Drawing.Size(548, 20)
         Me.CBpD1E.TabIndex = 91
         Me.CBpD1E.Text = "Patente D1E"
-        Me.CBpD1E.Tag = "13"
         Me.CBpD1E.AutoCheck = False
         '
         'dataCE
@@ -521,8 +511,6 @@ Partial Class creascadenze
         Me.dataCE.Size = New System.Drawing.Size(92, 21)
         Me.dataCE.TabIndex = 85
         Me.dataCE.Text = ""
-        Me.dataCE.Tag = "12"
-        Me.dataCE.Visible = False
         '
         'CBpCE
         '
@@ -531,7 +519,6 @@ Partial Class creascadenze
         Me.CBpCE.Size = New System.Drawing.Size(548, 20)
         Me.CBpCE.TabIndex = 84
         Me.CBpCE.Text = "Patente CE"
-        Me.CBpCE.Tag = "12"
         Me.CBpCE.AutoCheck = False
         '
         'CBpBE
@@ -541,7 +528,6 @@ Partial Class creascadenze
         Me.CBpBE.Size = New System.Drawing.Size(548, 20)
         Me.CBpBE.TabIndex = 70
         Me.CBpBE.Text = "Patente BE"
-        Me.CBpBE.Tag = "10"
         Me.CBpBE.AutoCheck = False
         '
         'CBpD
@@ -551,7 +537,6 @@ Partial Class creascadenze
         Me.CBpD.Size = New System.Drawing.Size(548, 20)
         Me.CBpD.TabIndex = 63
         Me.CBpD.Text = "Patente D"
-        Me.CBpD.Tag = "9"
         Me.CBpD.AutoCheck = False
         '
         'CBpC1E
@@ -561,7 +546,6 @@ Partial Class creascadenze
         Me.CBpC1E.Size = New System.Drawing.Size(548, 20)
         Me.CBpC1E.TabIndex = 77
         Me.CBpC1E.Text = "Patente C1E"
-        Me.CBpC1E.Tag = "11"
         Me.CBpC1E.AutoCheck = False
         '
         'dataC1E
@@ -571,8 +555,6 @@ Partial Class creascadenze
         Me.dataC1E.Size = New System.Drawing.Size(92, 21)
         Me.dataC1E.TabIndex = 78
         Me.dataC1E.Text = ""
-        Me.dataC1E.Tag = "11"
-        Me.dataC1E.Visible = False
         '
         'dataBE
         '
@@ -581,8 +563,6 @@ Partial Class creascadenze
         Me.dataBE.Size = New System.Drawing.Size(92, 21)
         Me.dataBE.TabIndex = 71
         Me.dataBE.Text = ""
-        Me.dataBE.Tag = "10"
-        Me.dataBE.Visible = False
         '
         'CBpD1
         '
@@ -591,7 +571,6 @@ Partial Class creascadenze
         Me.CBpD1.Size = New System.Drawing.Size(548, 20)
         Me.CBpD1.TabIndex = 56
         Me.CBpD1.Text = "Patente D1"
-        Me.CBpD1.Tag = "8"
         Me.CBpD1.AutoCheck = False
         '
         'dataD
@@ -601,8 +580,6 @@ Partial Class creascadenze
         Me.dataD.Size = New System.Drawing.Size(92, 21)
         Me.dataD.TabIndex = 64
         Me.dataD.Text = ""
-        Me.dataD.Tag = "9"
-        Me.dataD.Visible = False
         '
         'CBpC
         '
@@ -611,7 +588,6 @@ Partial Class creascadenze
         Me.CBpC.Size = New System.Drawing.Size(548, 20)
         Me.CBpC.TabIndex = 49
         Me.CBpC.Text = "Patente C"
-        Me.CBpC.Tag = "7"
         Me.CBpC.AutoCheck = False
         '
         'dataD1
@@ -621,8 +597,6 @@ Partial Class creascadenze
         Me.dataD1.Size = New System.Drawing.Size(92, 21)
         Me.dataD1.TabIndex = 57
         Me.dataD1.Text = ""
-        Me.dataD1.Tag = "8"
-        Me.dataD1.Visible = False
         '
         'dataC
         '
@@ -631,8 +605,6 @@ Partial Class creascadenze
         Me.dataC.Size = New System.Drawing.Size(92, 21)
         Me.dataC.TabIndex = 50
         Me.dataC.Text = ""
-        Me.dataC.Tag = "7"
-        Me.dataC.Visible = False
         '
         'dataC1
         '
@@ -641,8 +613,6 @@ Partial Class creascadenze
         Me.dataC1.Size = New System.Drawing.Size(92, 21)
         Me.dataC1.TabIndex = 43
         Me.dataC1.Text = ""
-        Me.dataC1.Tag = "6"
-        Me.dataC1.Visible = False
         '
         'CBpC1
         '
@@ -651,7 +621,6 @@ Partial Class creascadenze
         Me.CBpC1.Size = New System.Drawing.Size(548, 20)
         Me.CBpC1.TabIndex = 42
         Me.CBpC1.Text = "Patente C1"
-        Me.CBpC1.Tag = "6"
         Me.CBpC1.AutoCheck = False
         '
         'CBpA
@@ -661,7 +630,6 @@ Partial Class creascadenze
         Me.CBpA.Size = New System.Drawing.Size(548, 20)
         Me.CBpA.TabIndex = 21
         Me.CBpA.Text = "Patente A"
-        Me.CBpA.Tag = "3"
         Me.CBpA.AutoCheck = False
         '
         'dataB
@@ -671,8 +639,6 @@ Partial Class creascadenze
         Me.dataB.Size = New System.Drawing.Size(92, 21)
         Me.dataB.TabIndex = 36
         Me.dataB.Text = ""
-        Me.dataB.Tag = "5"
-        Me.dataB.Visible = False
         '
         'CBpB
         '
@@ -681,7 +647,6 @@ Partial Class creascadenze
         Me.CBpB.Size = New System.Drawing.Size(548, 20)
         Me.CBpB.TabIndex = 35
         Me.CBpB.Text = "Patente B"
-        Me.CBpB.Tag = "5"
         Me.CBpB.AutoCheck = False
         '
         'dataB1
@@ -691,8 +656,6 @@ Partial Class creascadenze
         Me.dataB1.Size = New System.Drawing.Size(92, 21)
         Me.dataB1.TabIndex = 29
         Me.dataB1.Text = ""
-        Me.dataB1.Tag = "4"
-        Me.dataB1.Visible = False
         '
         'CBpA2
         '
@@ -701,7 +664,6 @@ Partial Class creascadenze
         Me.CBpA2.Size = New System.Drawing.Size(548, 20)
         Me.CBpA2.TabIndex = 14
         Me.CBpA2.Text = "Patente A2"
-        Me.CBpA2.Tag = "2"
         Me.CBpA2.AutoCheck = False
         '
         'CBpB1
@@ -711,7 +673,6 @@ Partial Class creascadenze
         Me.CBpB1.Size = New System.Drawing.Size(548, 20)
         Me.CBpB1.TabIndex = 28
         Me.CBpB1.Text = "Patente B1"
-        Me.CBpB1.Tag = "4"
         Me.CBpB1.AutoCheck = False
         '
         'dataA
@@ -721,8 +682,6 @@ Partial Class creascadenze
         Me.dataA.Size = New System.Drawing.Size(92, 21)
         Me.dataA.TabIndex = 22
         Me.dataA.Text = ""
-        Me.dataA.Tag = "3"
-        Me.dataA.Visible = False
         '
         'dataA2
         '
@@ -731,8 +690,6 @@ Partial Class creascadenze
         Me.dataA2.Size = New System.Drawing.Size(92, 21)
         Me.dataA2.TabIndex = 15
         Me.dataA2.Text = ""
-        Me.dataA2.Tag = "2"
-        Me.dataA2.Visible = False
         '
         'dataA1
         '
@@ -741,8 +698,6 @@ Partial Class creascadenze
         Me.dataA1.Size = New System.Drawing.Size(92, 21)
         Me.dataA1.TabIndex = 8
         Me.dataA1.Text = ""
-        Me.dataA1.Tag = "1"
-        Me.dataA1.Visible = False
         '
         'CBpA1
         '
@@ -751,7 +706,6 @@ Partial Class creascadenze
         Me.CBpA1.Size = New System.Drawing.Size(548, 20)
         Me.CBpA1.TabIndex = 7
         Me.CBpA1.Text = "Patente A1"
-        Me.CBpA1.Tag = "1"
         Me.CBpA1.AutoCheck = False
         '
         'CBpAM
@@ -761,7 +715,6 @@ Partial Class creascadenze
         Me.CBpAM.Size = New System.Drawing.Size(548, 20)
         Me.CBpAM.TabIndex = 1
         Me.CBpAM.Text = "Patente AM"
-        Me.CBpAM.Tag = "0"
         Me.CBpAM.AutoCheck = False
         '
         'nessunaseduta
@@ -827,7 +780,6 @@ Partial Class creascadenze
         Me.codicifiscali.Size = New System.Drawing.Size(100, 30)
         Me.codicifiscali.TabIndex = 14
         Me.codicifiscali.Text = ""
-        Me.codicifiscali.Visible = False
         Me.codicifiscali.Visible = False
         '
         'Label3
@@ -985,7 +937,7 @@ Partial Class creascadenze
         Me.labstatoflusso.Name = "labstatoflusso"
         Me.labstatoflusso.Size = New System.Drawing.Size(300, 20)
         Me.labstatoflusso.TabIndex = 70
-        Me.labstatoflusso.Text = "labstatoflusso"
+        Me.labstatoflusso.Text = ""
         '
         'Label34
         '
@@ -1001,7 +953,7 @@ Partial Class creascadenze
         Me.labdataflusso.Name = "labdataflusso"
         Me.labdataflusso.Size = New System.Drawing.Size(150, 20)
         Me.labdataflusso.TabIndex = 72
-        Me.labdataflusso.Text = "labdataflusso"
+        Me.labdataflusso.Text = ""
         '
         'Label32
         '
@@ -1017,7 +969,7 @@ Partial Class creascadenze
         Me.labnflusso.Name = "labnflusso"
         Me.labnflusso.Size = New System.Drawing.Size(150, 20)
         Me.labnflusso.TabIndex = 74
-        Me.labnflusso.Text = "labnflusso"
+        Me.labnflusso.Text = ""
         '
         'Label30
         '
@@ -1090,7 +1042,7 @@ Partial Class creascadenze
         Me.stNominativo.Name = "stNominativo"
         Me.stNominativo.Size = New System.Drawing.Size(600, 20)
         Me.stNominativo.TabIndex = 82
-        Me.stNominativo.Text = "stNominativo"
+        Me.stNominativo.Text = ""
         '
         'btnCrediti
         '
@@ -1352,7 +1304,6 @@ Partial Class creascadenze
         Me.cmbTipodoc.Size = New System.Drawing.Size(200, 24)
         Me.cmbTipodoc.TabIndex = 46
         Me.cmbTipodoc.Text = ""
-        Me.cmbTipodoc.Visible = False
         Me.cmbTipodoc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTipodoc.Items.AddRange(New Object() {"PATENTE", "PATENTE C.Q.C.", "COMPIMENTO 16 ANNI", "COMPIMENTO 18 ANNI"})
         '
@@ -1480,7 +1431,7 @@ Partial Class creascadenze
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(100, 20)
         Me.Label28.TabIndex = 125
-        Me.Label28.Text = "Label28"
+        Me.Label28.Text = ""
         '
         'corpo2
         '

@@ -276,7 +276,7 @@ Partial Class msgapp
         Me.labNominativo.Name = "labNominativo"
         Me.labNominativo.Size = New System.Drawing.Size(500, 20)
         Me.labNominativo.TabIndex = 17
-        Me.labNominativo.Text = "labNominativo"
+        Me.labNominativo.Text = ""
         '
         'elequiz
         '

@@ -24,6 +24,14 @@ Partial Class pagoPA
         '
         Me.GbMission.Controls.Add(Me.btnConfMiss)
         '
+        'gbCorrispondenze
+        '
+        Me.gbCorrispondenze.Name = "gbCorrispondenze"
+        Me.gbCorrispondenze.Location = New System.Drawing.Point(40, 40)
+        Me.gbCorrispondenze.Size = New System.Drawing.Size(700, 420)
+        Me.gbCorrispondenze.Text = ""
+        Me.gbCorrispondenze.Visible = False
+        '
         'Panel9
         '
         Me.Panel9.Name = "Panel9"
@@ -33,28 +41,40 @@ Partial Class pagoPA
         '
         'dgCorrisp
         '
+        Me.dgCorrisp.Name = "dgCorrisp"
+        Me.dgCorrisp.Location = New System.Drawing.Point(8, 26)
+        Me.dgCorrisp.Size = New System.Drawing.Size(640, 220)
+        Me.dgCorrisp.AllowUserToAddRows = False
+        Me.dgCorrisp.RowHeadersVisible = False
+        Me.dgCorrisp.ReadOnly = True
         Me.Panel9.Controls.Add(Me.dgCorrisp)
         '
         'txtImporti
         '
+        Me.txtImporti.Name = "txtImporti"
+        Me.txtImporti.Location = New System.Drawing.Point(8, 252)
+        Me.txtImporti.Size = New System.Drawing.Size(150, 22)
         Me.Panel9.Controls.Add(Me.txtImporti)
         '
         'Label17
         '
         Me.Label17.Name = "Label17"
-        Me.Label17.Location = New System.Drawing.Point(8, 26)
+        Me.Label17.Location = New System.Drawing.Point(164, 252)
         Me.Label17.Size = New System.Drawing.Size(130, 20)
         Me.Label17.Text = "IMPORTI"
         Me.Panel9.Controls.Add(Me.Label17)
         '
         'txtCodTar
         '
+        Me.txtCodTar.Name = "txtCodTar"
+        Me.txtCodTar.Location = New System.Drawing.Point(300, 252)
+        Me.txtCodTar.Size = New System.Drawing.Size(150, 22)
         Me.Panel9.Controls.Add(Me.txtCodTar)
         '
         'Label10
         '
         Me.Label10.Name = "Label10"
-        Me.Label10.Location = New System.Drawing.Point(144, 26)
+        Me.Label10.Location = New System.Drawing.Point(456, 252)
         Me.Label10.Size = New System.Drawing.Size(130, 20)
         Me.Label10.Text = "CODICE TARIFFA"
         Me.Panel9.Controls.Add(Me.Label10)
@@ -68,15 +88,37 @@ Partial Class pagoPA
         '
         'dgsaldo
         '
+        Me.dgsaldo.Name = "dgsaldo"
+        Me.dgsaldo.Location = New System.Drawing.Point(8, 26)
+        Me.dgsaldo.Size = New System.Drawing.Size(640, 220)
+        Me.dgsaldo.AllowUserToAddRows = False
+        Me.dgsaldo.RowHeadersVisible = False
+        Me.dgsaldo.ReadOnly = True
         Me.Panel10.Controls.Add(Me.dgsaldo)
         '
         'Label40
         '
         Me.Label40.Name = "Label40"
-        Me.Label40.Location = New System.Drawing.Point(8, 26)
+        Me.Label40.Location = New System.Drawing.Point(8, 252)
         Me.Label40.Size = New System.Drawing.Size(130, 20)
         Me.Label40.Text = "SALDO COMPLETO"
         Me.Panel10.Controls.Add(Me.Label40)
+        '
+        'gbsaldo
+        '
+        Me.gbsaldo.Name = "gbsaldo"
+        Me.gbsaldo.Location = New System.Drawing.Point(40, 40)
+        Me.gbsaldo.Size = New System.Drawing.Size(700, 420)
+        Me.gbsaldo.Text = ""
+        Me.gbsaldo.Visible = False
+        '
+        'GbMission
+        '
+        Me.GbMission.Name = "GbMission"
+        Me.GbMission.Location = New System.Drawing.Point(40, 40)
+        Me.GbMission.Size = New System.Drawing.Size(700, 420)
+        Me.GbMission.Text = ""
+        Me.GbMission.Visible = False
         '
         'Label33
         '
@@ -92,6 +134,14 @@ Partial Class pagoPA
         Me.txtEsamin.Location = New System.Drawing.Point(144, 26)
         Me.txtEsamin.Size = New System.Drawing.Size(150, 22)
         Me.GbMission.Controls.Add(Me.txtEsamin)
+        '
+        'gbEsitoEP
+        '
+        Me.gbEsitoEP.Name = "gbEsitoEP"
+        Me.gbEsitoEP.Location = New System.Drawing.Point(40, 40)
+        Me.gbEsitoEP.Size = New System.Drawing.Size(700, 420)
+        Me.gbEsitoEP.Text = ""
+        Me.gbEsitoEP.Visible = False
         '
         'Panel11
         '

@@ -141,6 +141,12 @@ Partial Class resocon
         '
         'dettaglitotali
         '
+        Me.dettaglitotali.Name = "dettaglitotali"
+        Me.dettaglitotali.Location = New System.Drawing.Point(8, 26)
+        Me.dettaglitotali.Size = New System.Drawing.Size(640, 220)
+        Me.dettaglitotali.AllowUserToAddRows = False
+        Me.dettaglitotali.RowHeadersVisible = False
+        Me.dettaglitotali.ReadOnly = True
         Me.GroupTuttoOp.Controls.Add(Me.dettaglitotali)
         '
         'PanSingolo
@@ -160,22 +166,41 @@ Partial Class resocon
         '
         'labTotali
         '
+        Me.labTotali.Name = "labTotali"
+        Me.labTotali.Location = New System.Drawing.Point(654, 26)
+        Me.labTotali.Size = New System.Drawing.Size(130, 20)
+        Me.labTotali.Text = ""
         Me.GroupTuttoOp.Controls.Add(Me.labTotali)
         '
         'labTotGui
         '
+        Me.labTotGui.Name = "labTotGui"
+        Me.labTotGui.Location = New System.Drawing.Point(790, 26)
+        Me.labTotGui.Size = New System.Drawing.Size(130, 20)
+        Me.labTotGui.Text = ""
         Me.GroupTuttoOp.Controls.Add(Me.labTotGui)
         '
         'labTotAcc
         '
+        Me.labTotAcc.Name = "labTotAcc"
+        Me.labTotAcc.Location = New System.Drawing.Point(8, 252)
+        Me.labTotAcc.Size = New System.Drawing.Size(130, 20)
+        Me.labTotAcc.Text = ""
         Me.GroupTuttoOp.Controls.Add(Me.labTotAcc)
         '
         'labTotCassa
         '
+        Me.labTotCassa.Name = "labTotCassa"
+        Me.labTotCassa.Location = New System.Drawing.Point(144, 252)
+        Me.labTotCassa.Size = New System.Drawing.Size(130, 20)
+        Me.labTotCassa.Text = ""
         Me.GroupTuttoOp.Controls.Add(Me.labTotCassa)
         '
         'base
         '
+        Me.base.Name = "base"
+        Me.base.Location = New System.Drawing.Point(8, 638)
+        Me.base.Size = New System.Drawing.Size(660, 300)
         '
         'dataelabora
         '
@@ -195,12 +220,18 @@ Partial Class resocon
         'Panel1
         '
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Location = New System.Drawing.Point(8, 638)
+        Me.Panel1.Location = New System.Drawing.Point(8, 944)
         Me.Panel1.Size = New System.Drawing.Size(660, 300)
         Me.base.Controls.Add(Me.Panel1)
         '
         'eleOperatori
         '
+        Me.eleOperatori.Name = "eleOperatori"
+        Me.eleOperatori.Location = New System.Drawing.Point(8, 26)
+        Me.eleOperatori.Size = New System.Drawing.Size(640, 220)
+        Me.eleOperatori.AllowUserToAddRows = False
+        Me.eleOperatori.RowHeadersVisible = False
+        Me.eleOperatori.ReadOnly = True
         Me.Panel1.Controls.Add(Me.eleOperatori)
         '
         'btmElabora
@@ -213,16 +244,24 @@ Partial Class resocon
         '
         'Ltotincasso
         '
+        Me.Ltotincasso.Name = "Ltotincasso"
+        Me.Ltotincasso.Location = New System.Drawing.Point(8, 252)
+        Me.Ltotincasso.Size = New System.Drawing.Size(130, 20)
+        Me.Ltotincasso.Text = ""
         Me.Panel1.Controls.Add(Me.Ltotincasso)
         '
         'Label1
         '
+        Me.Label1.Name = "Label1"
+        Me.Label1.Location = New System.Drawing.Point(144, 252)
+        Me.Label1.Size = New System.Drawing.Size(130, 20)
+        Me.Label1.Text = "Totale Incasso Giornaliero"
         Me.Panel1.Controls.Add(Me.Label1)
         '
         'BtnEsci
         '
         Me.BtnEsci.Name = "BtnEsci"
-        Me.BtnEsci.Location = New System.Drawing.Point(674, 638)
+        Me.BtnEsci.Location = New System.Drawing.Point(674, 944)
         Me.BtnEsci.Size = New System.Drawing.Size(110, 32)
         Me.BtnEsci.Text = "ESCI"
         Me.base.Controls.Add(Me.BtnEsci)
@@ -230,25 +269,31 @@ Partial Class resocon
         'Panel2
         '
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Location = New System.Drawing.Point(8, 944)
+        Me.Panel2.Location = New System.Drawing.Point(8, 1250)
         Me.Panel2.Size = New System.Drawing.Size(660, 300)
         Me.base.Controls.Add(Me.Panel2)
         '
         'operat0
         '
+        Me.operat0.Name = "operat0"
+        Me.operat0.Location = New System.Drawing.Point(8, 26)
+        Me.operat0.Size = New System.Drawing.Size(640, 220)
+        Me.operat0.AllowUserToAddRows = False
+        Me.operat0.RowHeadersVisible = False
+        Me.operat0.ReadOnly = True
         Me.Panel2.Controls.Add(Me.operat0)
         '
         'Panel8
         '
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Location = New System.Drawing.Point(8, 1250)
+        Me.Panel8.Location = New System.Drawing.Point(8, 1556)
         Me.Panel8.Size = New System.Drawing.Size(660, 300)
         Me.base.Controls.Add(Me.Panel8)
         '
         'btnStampa
         '
         Me.btnStampa.Name = "btnStampa"
-        Me.btnStampa.Location = New System.Drawing.Point(674, 1250)
+        Me.btnStampa.Location = New System.Drawing.Point(674, 1556)
         Me.btnStampa.Size = New System.Drawing.Size(110, 32)
         Me.btnStampa.Text = "STAMPA"
         Me.base.Controls.Add(Me.btnStampa)
@@ -265,50 +310,102 @@ Partial Class resocon
         '
         'GroupTuttoOp
         '
+        Me.GroupTuttoOp.Name = "GroupTuttoOp"
+        Me.GroupTuttoOp.Location = New System.Drawing.Point(40, 40)
+        Me.GroupTuttoOp.Size = New System.Drawing.Size(700, 420)
+        Me.GroupTuttoOp.Text = ""
+        Me.GroupTuttoOp.Visible = False
         Me.Controls.Add(Me.GroupTuttoOp)
         '
         'labDettaglio
         '
+        Me.labDettaglio.Name = "labDettaglio"
+        Me.labDettaglio.Location = New System.Drawing.Point(8, 252)
+        Me.labDettaglio.Size = New System.Drawing.Size(130, 20)
+        Me.labDettaglio.Text = " DETTAGLIO INCASSO "
         Me.Panel8.Controls.Add(Me.labDettaglio)
         '
         'PanDett
         '
+        Me.PanDett.Name = "PanDett"
+        Me.PanDett.Location = New System.Drawing.Point(40, 40)
+        Me.PanDett.Size = New System.Drawing.Size(660, 300)
+        Me.PanDett.Visible = False
         Me.Controls.Add(Me.PanDett)
         '
         'dgProspetto
         '
+        Me.dgProspetto.Name = "dgProspetto"
+        Me.dgProspetto.Location = New System.Drawing.Point(8, 26)
+        Me.dgProspetto.Size = New System.Drawing.Size(640, 220)
+        Me.dgProspetto.AllowUserToAddRows = False
+        Me.dgProspetto.RowHeadersVisible = False
+        Me.dgProspetto.ReadOnly = True
         Me.PanDett.Controls.Add(Me.dgProspetto)
         '
         'labTotIva
         '
+        Me.labTotIva.Name = "labTotIva"
+        Me.labTotIva.Location = New System.Drawing.Point(654, 26)
+        Me.labTotIva.Size = New System.Drawing.Size(130, 20)
+        Me.labTotIva.Text = ""
         Me.PanDett.Controls.Add(Me.labTotIva)
         '
         'Label11
         '
+        Me.Label11.Name = "Label11"
+        Me.Label11.Location = New System.Drawing.Point(8, 252)
+        Me.Label11.Size = New System.Drawing.Size(130, 20)
+        Me.Label11.Text = "PROSPETTO IVA"
         Me.PanDett.Controls.Add(Me.Label11)
         '
         'labTot
         '
+        Me.labTot.Name = "labTot"
+        Me.labTot.Location = New System.Drawing.Point(144, 252)
+        Me.labTot.Size = New System.Drawing.Size(130, 20)
+        Me.labTot.Text = ""
         Me.PanDett.Controls.Add(Me.labTot)
         '
         'labCassa
         '
+        Me.labCassa.Name = "labCassa"
+        Me.labCassa.Location = New System.Drawing.Point(280, 252)
+        Me.labCassa.Size = New System.Drawing.Size(130, 20)
+        Me.labCassa.Text = ""
         Me.PanDett.Controls.Add(Me.labCassa)
         '
         'labGuide
         '
+        Me.labGuide.Name = "labGuide"
+        Me.labGuide.Location = New System.Drawing.Point(416, 252)
+        Me.labGuide.Size = New System.Drawing.Size(130, 20)
+        Me.labGuide.Text = ""
         Me.PanDett.Controls.Add(Me.labGuide)
         '
         'labAcc
         '
+        Me.labAcc.Name = "labAcc"
+        Me.labAcc.Location = New System.Drawing.Point(552, 252)
+        Me.labAcc.Size = New System.Drawing.Size(130, 20)
+        Me.labAcc.Text = ""
         Me.PanDett.Controls.Add(Me.labAcc)
         '
         'panScontrini
         '
+        Me.panScontrini.Name = "panScontrini"
+        Me.panScontrini.Location = New System.Drawing.Point(8, 1862)
+        Me.panScontrini.Size = New System.Drawing.Size(660, 300)
+        Me.panScontrini.Visible = False
         Me.base.Controls.Add(Me.panScontrini)
         '
         'labCancellato
         '
+        Me.labCancellato.Name = "labCancellato"
+        Me.labCancellato.Location = New System.Drawing.Point(280, 252)
+        Me.labCancellato.Size = New System.Drawing.Size(130, 20)
+        Me.labCancellato.Text = "* operatore cancellato"
+        Me.labCancellato.Visible = False
         Me.Panel1.Controls.Add(Me.labCancellato)
         '
         'btnPeriodico
@@ -321,10 +418,16 @@ Partial Class resocon
         '
         'codautos
         '
+        Me.codautos.Name = "codautos"
+        Me.codautos.Location = New System.Drawing.Point(396, 26)
+        Me.codautos.Size = New System.Drawing.Size(150, 22)
         Me.PanSingolo.Controls.Add(Me.codautos)
         '
         'codautos2
         '
+        Me.codautos2.Name = "codautos2"
+        Me.codautos2.Location = New System.Drawing.Point(124, 26)
+        Me.codautos2.Size = New System.Drawing.Size(150, 22)
         Me.panPeriodico.Controls.Add(Me.codautos2)
         '
         'eleOperatori columns

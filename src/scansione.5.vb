@@ -191,17 +191,18 @@ Partial Public Class scansione
             Dim arrdatalog = Split(mysta.Substring(2), "£", , CompareMethod.Binary)
             For iok As Integer = 0 To arrdatalog.Count - 1
                 eleIscritti.Rows.Add()
-                eleIscritti.Item("elecodf", eleIscritti.RowCount - 1).Value = arrdatalog(iok).Substring(0, 16).ToUpper()
+                eleIscritti.Item("eleCodf", eleIscritti.RowCount - 1).Value = arrdatalog(iok).Substring(0, 16).ToUpper()
                 eleIscritti.Item("eleTipo", eleIscritti.RowCount - 1).Value = arrdatalog(iok).Substring(16, 2).ToUpper()
                 eleIscritti.Item("eleData", eleIscritti.RowCount - 1).Value = Format(CDate(arrdatalog(iok).Substring(22).ToUpper()), "dd/MM/yyyy HH:mm:ss")
                 eleIscritti.Item("linkimage", eleIscritti.RowCount - 1).Value = arrdatalog(iok).Substring(0, 22).ToUpper()
 
             Next
-            eleIscritti_SelectionChanged(eleIscritti, New System.EventArgs())
-
+            ' The list is shown first: a grid not yet shown has no current row to preview.
             fraiscr.BringToFront()
             fraiscr.Visible = True
             gbLoaddati.Enabled = False
+
+            eleIscritti_SelectionChanged(eleIscritti, New System.EventArgs())
         End If
 
         attesa2.Visible = False

@@ -146,7 +146,7 @@ Partial Class scansione
         Me.firmapresa.Name = "firmapresa"
         Me.firmapresa.Size = New System.Drawing.Size(40, 20)
         Me.firmapresa.TabIndex = 0
-        Me.firmapresa.Text = "firmapresa"
+        Me.firmapresa.Text = ""
         Me.firmapresa.Visible = False
         '
         'fotopresa
@@ -155,7 +155,7 @@ Partial Class scansione
         Me.fotopresa.Name = "fotopresa"
         Me.fotopresa.Size = New System.Drawing.Size(40, 20)
         Me.fotopresa.TabIndex = 1
-        Me.fotopresa.Text = "fotopresa"
+        Me.fotopresa.Text = ""
         Me.fotopresa.Visible = False
         '
         'firmaprimagomma
@@ -208,7 +208,7 @@ Partial Class scansione
         Me.modAccesso.Name = "modAccesso"
         Me.modAccesso.Size = New System.Drawing.Size(30, 20)
         Me.modAccesso.TabIndex = 6
-        Me.modAccesso.Text = "modAccesso"
+        Me.modAccesso.Text = ""
         Me.modAccesso.Visible = False
         '
         'unlockf
@@ -669,7 +669,7 @@ Partial Class scansione
         Me.firmasi.Name = "firmasi"
         Me.firmasi.Size = New System.Drawing.Size(40, 20)
         Me.firmasi.TabIndex = 48
-        Me.firmasi.Text = "firmasi"
+        Me.firmasi.Text = ""
         Me.firmasi.Visible = False
         '
         'fotosi
@@ -678,7 +678,7 @@ Partial Class scansione
         Me.fotosi.Name = "fotosi"
         Me.fotosi.Size = New System.Drawing.Size(40, 20)
         Me.fotosi.TabIndex = 49
-        Me.fotosi.Text = "fotosi"
+        Me.fotosi.Text = ""
         Me.fotosi.Visible = False
         '
         'picDest

@@ -37,6 +37,10 @@ Public Module stampepdf
         Return campo(formcall, "codautos")
     End Function
 
+    Private Function conprov(luogo As String, provincia As String) As String
+        Return If(provincia = "", luogo, luogo & " (" & provincia & ")")
+    End Function
+
     ''' <summary>The identity rows (label, value) every document carries.</summary>
     Friend Function datianagrafici(formcall As Object) As List(Of String())
         Dim estero As Boolean = False
@@ -44,12 +48,12 @@ Public Module stampepdf
             estero = formcall.STAEST.SelectedIndex > 0
         Catch
         End Try
-        Dim nascita As String = If(estero, campo(formcall, "Loce") & " (" & campo(formcall, "STAEST") & ")", campo(formcall, "Locn") & " (" & campo(formcall, "PROVN") & ")")
+        Dim nascita As String = If(estero, conprov(campo(formcall, "Loce"), campo(formcall, "STAEST")), conprov(campo(formcall, "Locn"), campo(formcall, "PROVN")))
         Return New List(Of String()) From {
             New String() {"Cognome e nome", campo(formcall, "cog") & "  " & campo(formcall, "Nom")},
             New String() {"Luogo di nascita", nascita},
             New String() {"Data di nascita", campo(formcall, "datn")},
-            New String() {"Residenza", campo(formcall, "Locr") & " (" & campo(formcall, "PROVR") & ")"},
+            New String() {"Residenza", conprov(campo(formcall, "Locr"), campo(formcall, "PROVR"))},
             New String() {"Indirizzo", campo(formcall, "Topr") & " " & campo(formcall, "Indr") & " " & campo(formcall, "NCIVR")},
             New String() {"Codice fiscale", campo(formcall, "Codf")}}
     End Function
@@ -215,7 +219,7 @@ Public Module stampepdf
 
     ''' <summary>
     ''' Copies the template, writes on page 1 the title, the identity rows, the document's rows and
-    ''' paragraphs (blank values when modo is "VUOTO", no title when it is ""), the date and the
+    ''' paragraphs (blank values when modo is "VUOTO"), the date and the
     ''' signature image if given, then opens the copy. Returns the copy's path, or "NO" when the
     ''' template is missing.
     ''' </summary>
@@ -237,10 +241,8 @@ Public Module stampepdf
         Dim righe = datianagrafici(formcall)
         righe.AddRange(doc.Skip(1))
         cb.BeginText()
-        If modo <> "" Then
-            cb.SetFontAndSize(bfb, 12)
-            cb.ShowTextAligned(PdfContentByte.ALIGN_CENTER, doc(0)(0), pagina.Width / 2, y, 0)
-        End If
+        cb.SetFontAndSize(bfb, 12)
+        cb.ShowTextAligned(PdfContentByte.ALIGN_CENTER, doc(0)(0), pagina.Width / 2, y, 0)
         y -= 40
         For Each r In righe
             If r.Length = 2 Then
@@ -342,7 +344,7 @@ Public Module stampepdf
 
     ''' <summary>Data only, for the preprinted form: no title is written.</summary>
     Public Function tt2112pdfOLD(firma As Object, programma As String, percorso As String, stafirma As Object, modo As String, formcall As Object) As String
-        Return compilapdf(percorso, "", modello("", "", formcall), formcall, immaginefirma(firma, stafirma))
+        Return compilapdf(percorso, modo, modello("", "", formcall), formcall, immaginefirma(firma, stafirma))
     End Function
 
     Public Function tt2112pdfA3FR(percorso As String, fg As Boolean, modo As String, formcall As Object) As String

@@ -28,10 +28,6 @@ Public Class userMobile
             MsgBox("Selezionare il corso dell'App per il candidato.")
             Exit Sub
         End If
-        If txtemail.Text.Trim <> "" AndAlso Not txtemail.Text.Contains("@") Then
-            MsgBox("Indirizzo e-mail non valido.")
-            Exit Sub
-        End If
         Dim connesduck As String = "allowuservariables=True;server=" & codserver & ";userid=" & usserver & ";password=" & paserver & ";database=quizmobile;old guids=True"
         Try
             Using cn As New MySqlConnection(connesduck)

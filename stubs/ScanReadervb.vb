@@ -46,7 +46,7 @@ Public Class ScanReadervb
         If d.ContainsKey("COGNOME") Then frm.cog.Text = d("COGNOME").ToUpper
         If d.ContainsKey("NOME") Then frm.Nom.Text = d("NOME").ToUpper
         frm.Codf.Text = d("CODICEFISCALE").ToUpper
-        If d.ContainsKey("DATANASCITA") Then frm.datn.MyDate.Text = d("DATANASCITA")
+        If d.ContainsKey("DATANASCITA") Then frm.datn.Text = d("DATANASCITA")
         If d.ContainsKey("SESSO") Then frm.SESSO.SelectedIndex = If(d("SESSO").ToUpper.StartsWith("F"), 2, 1)
         If d.ContainsKey("LUOGONASCITA") Then frm.Locn.Text = d("LUOGONASCITA").ToUpper
         If d.ContainsKey("PROVINCIA") Then frm.PROVN.Text = d("PROVINCIA").ToUpper

@@ -132,7 +132,7 @@ Public Class AnagrafeTests
         GarbeTo.modulo.livcooper = 1
         Using w As New DialogWatcher
             f.btmdel.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("autorizzazione"))
+            Assert.Contains(w.Seen, Function(s) s.Contains("Sicurezza Account"))
         End Using
         Assert.Equal(1, Sql("SELECT * FROM iscritti WHERE cod_ana = @p0", id).Rows.Count)
         GarbeTo.modulo.livcooper = 3
@@ -152,7 +152,7 @@ Public Class AnagrafeTests
         GarbeTo.modulo.livcooper = 1
         Using w As New DialogWatcher
             f.brnArchiviaRipristina.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("autorizzazione"))
+            Assert.Contains(w.Seen, Function(s) s.Contains("Sicurezza Account"))
         End Using
         GarbeTo.modulo.livcooper = 3
         Using w As New DialogWatcher(AddressOf ConfermaSi)

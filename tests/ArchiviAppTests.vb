@@ -26,6 +26,9 @@ Public Class ArchiviAppTests
         Public patApp As New TextBox
         Public codf As New TextBox
         Public tipoiscr As New ComboBox
+        Public foto As New PictureBox, firma As New PictureBox
+        Public delfoto As New Button, delfirma As New Button
+        Public Label49 As New Label, Label50 As New Label
     End Class
 
     Private Shared Sub Quiz(query As String, ParamArray args As Object())
@@ -245,6 +248,51 @@ Public Class ArchiviAppTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub StrumentiElencoPraticheConsegnate()
+        Sql("DELETE statini, interno, iscritti FROM iscritti JOIN interno ON interno.iscritti_cod_ana = cod_ana JOIN statini ON statini.iscritti_cod_ana = cod_ana WHERE codfis = 'TSTPRA80A01L424A'")
+        Sql("INSERT INTO iscritti (cogn, nom, codfis) VALUES ('PRATICA','CONSEGNATA','TSTPRA80A01L424A')")
+        Dim cod = Sql("SELECT cod_ana FROM iscritti WHERE codfis = 'TSTPRA80A01L424A'").Rows(0)(0)
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, patrich) VALUES (@p0, 'TO0001', 'IN', 'B')", cod)
+        Sql("INSERT INTO statini (iscritti_cod_ana, statino, datains) VALUES (@p0, 'TO1234567', '2026-03-02')", cod)
+        Dim f As New GarbeTo.MENUSTRUMENTI()
+        f.Show()
+        f.listStampe.SelectedIndex = 2
+        f.codautos.SelectedIndex = 1
+        ' What the register picker (btmadd) hands back: enrolment type + code.
+        f.btnElabora.Tag = "IN" & cod.ToString
+        f.btnElabora.PerformClick()
+        f.btnElabora.PerformClick()
+        Assert.Equal(1, f.eleCandidati.RowCount)
+        Assert.Equal("PATENTE - INTERNO|TO1234567|02/03/2026", f.eleCandidati("elerichiesta", 0).Value & "|" & f.eleCandidati("elestatino", 0).Value & "|" & f.eleCandidati("eledatino", 0).Value)
+        Dim pagine As New PreviewPrintController()
+        f.documentodastampare.PrintController = pagine
+        f.documentodastampare.Print()
+        Assert.Equal(1, pagine.GetPreviewPageInfo().Length)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StrumentiPresenzeEdEsitiEsaminatori()
+        Sql("DELETE esacand, sedute FROM sedute LEFT JOIN esacand ON sedute_idseduta = idseduta WHERE esaminat = 'ESAMINATORE PROVA'")
+        Sql("INSERT INTO sedute (desame, tipo, esaminat) VALUES ('1999-06-01', 'G', 'ESAMINATORE PROVA')")
+        Sql("INSERT INTO esacand (sedute_idseduta, iscritti_cod_ana, esito) SELECT idseduta, v.c, v.e FROM sedute, (SELECT 1 c, 'I' e UNION SELECT 2, 'R' UNION SELECT 3, 'A') v WHERE esaminat = 'ESAMINATORE PROVA'")
+        Dim f As New GarbeTo.MENUSTRUMENTI()
+        f.Show()
+        f.listStampe.SelectedIndex = 9
+        f.dalEsamin.MyDate.Text = "01/06/1999"
+        f.alEsamin.MyDate.Text = "30/06/1999"
+        Using w As New DialogWatcher
+            f.btnEsamin.PerformClick()
+            Assert.Single(w.Seen)
+        End Using
+        f.cbNominativi.SelectedIndex = f.cbNominativi.FindStringExact("ESAMINATORE PROVA")
+        f.btnEsamin.PerformClick()
+        Assert.True(f.gbEsaminat.Visible)
+        Assert.Equal("ESAMINATORE PROVA|1|3|1|1|1", String.Join("|", f.dgEsaminat.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value.ToString)))
+        f.Close()
+    End Sub
+
     ''' <summary>scansione opened by an enrolment form, as its photo button does.</summary>
     Private Shared Function Scansione() As GarbeTo.scansione
         Dim iscr As New Iscrizione()
@@ -272,6 +320,55 @@ Public Class ArchiviAppTests
         s.ScansImage.PerformClick()
         Assert.Equal(New Size(600, 800), s.originale.Image.Size)
         Assert.NotNull(s.immagine.Image)
+    End Sub
+
+    <Fact>
+    Public Sub FotoEFirmaConsegnateAllIscrizione()
+        Dim s = Scansione()
+        Dim iscr As Iscrizione = s.Owner
+        Dim caso As New Random(7)
+        Dim rumore = Function(w As Integer, h As Integer)
+                         Dim b As New Bitmap(w, h)
+                         For x As Integer = 0 To w - 1
+                             For y As Integer = 0 To h - 1
+                                 b.SetPixel(x, y, Color.FromArgb(caso.Next(256), caso.Next(256), caso.Next(256)))
+                             Next
+                         Next
+                         Return b
+                     End Function
+        s.foto2.Image = rumore(400, 480) : s.fotopresa.Text = "si"
+        s.firma2.Image = rumore(360, 72) : s.firmapresa.Text = "si"
+        Dim inizio = Now.AddSeconds(-1)
+        s.btnconf.PerformClick()
+        Assert.Equal(New Size(260, 315), iscr.foto.Image.Size)
+        Assert.Equal(New Size(360, 72), iscr.firma.Image.Size)
+        Assert.Equal("S|S", iscr.delfoto.Tag & "|" & iscr.delfirma.Tag)
+        Dim jpg = New DirectoryInfo(Path.GetTempPath()).GetFiles("gec*.jpg").Where(Function(f) f.LastWriteTime >= inizio).ToList()
+        Assert.NotEmpty(jpg)
+        Assert.All(jpg, Sub(f) Assert.True(f.Length < 34900))
+    End Sub
+
+    <Fact>
+    Public Sub FileCaricatiDalCliente()
+        Using c As New WebClient, ms As New MemoryStream
+            Using b As New Bitmap(320, 240)
+                b.Save(ms, Imaging.ImageFormat.Png)
+            End Using
+            c.UploadData(GarbeTo.My.Settings.urlloaddati & "file?seriale=1001&cf=TSTLOA80A01L424A&tipo=FO", "POST", ms.ToArray())
+        End Using
+        Dim s = Scansione()
+        CType(s.Owner, Iscrizione).codf.Text = "TSTLOA80A01"
+        s.btnLoadDati.PerformClick()
+        Using w As New DialogWatcher
+            s.Button13.PerformClick()
+            Assert.Single(w.Seen)
+        End Using
+        s.txtcodf.Text = "TSTLOA80A01L424A"
+        s.Button13.PerformClick()
+        Assert.True(s.fraiscr.Visible)
+        Assert.Equal("TSTLOA80A01L424A|FO", s.eleIscritti("eleCodf", 0).Value & "|" & s.eleIscritti("eleTipo", 0).Value)
+        s.btnUsaFile.PerformClick()
+        Assert.Equal(New Size(320, 240), s.originale.Image.Size)
     End Sub
 
     <Fact>

@@ -98,6 +98,7 @@ Public Class StampeTests
         End Using
         Dim testo = TestoPdf(UltimoPdf(inizio))
         Assert.Contains("ROSSI  MARIA", testo)
+        Assert.Contains("DICHIARAZIONE SOSTITUTIVA DI CERTIFICAZIONE", testo)
         Assert.Contains("di essere nato nel luogo", testo)
         s.Close()
     End Sub
@@ -148,16 +149,15 @@ Public Class StampeTests
 
     <Fact>
     Public Sub InformativaPrivacyDallIscrizione()
-        LoginAsOperator()
         Dim f = Iscrizione()
-        f.Show()
         Dim pagine As New PreviewPrintController()
         f.documentodastampare.PrintController = pagine
         Using w As New DialogWatcher(AddressOf Conferma)
-            f.BtnNotaInf.PerformClick()
+            ' The privacy tab's print button, whose handler prints Mostampe.informativa.
+            f.GetType().GetMethod("BtnNotaInf_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.BtnNotaInf, EventArgs.Empty})
         End Using
         Assert.Equal(1, pagine.GetPreviewPageInfo().Length)
-        f.Close()
+        f.Dispose()
     End Sub
 
 End Class

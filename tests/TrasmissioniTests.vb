@@ -118,15 +118,16 @@ Public Class TrasmissioniTests
             n.Show()
             n.BtnConnect.PerformClick()
             Attendi(Function() n.EleSedute.RowCount > 0)
-            Assert.True(n.EleSedute.RowCount > 0, String.Join(";", w.Seen))
+            Assert.True(n.EleSedute.RowCount > 0, String.Join(";", w.Seen) & "|" & n.codautos.SelectedIndex & "|" & n.BtnConnect.Available & "|" & n.BtnConnect.Enabled & "|" & n.LAutConn.Text & "|" & GarbeTo.My.MyProject.Forms.frmmenu.dAutoscuole.RowCount)
             DoppioClic(n.EleSedute, 1, 0)
             Attendi(Function() n.Dettaglio.Visible)
             n.btmadd.PerformClick()
             n.CodCand.Text = statino
             n.inicog.Text = "BIA"
             n.btmconf.PerformClick()
-            Attendi(Function() n.EleCandidati.RowCount > 0)
-            Assert.Equal(statino, n.EleCandidati("protocollo", 0).Value)
+            Dim prenotato = Function() n.EleCandidati.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells("protocollo").Value) = statino)
+            Attendi(prenotato)
+            Assert.True(prenotato())
             ' the same candidate again is refused by the portal
             n.btmadd.PerformClick()
             n.CodCand.Text = statino

@@ -323,20 +323,24 @@ Public Class MinisteroStub
     End Function
 
     ' ===================== portal pages =====================
+    Private Shared Function Esc(s As String) As String
+        Return If(s, "").Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;").Replace("""", "&quot;")
+    End Function
+
     Private Shared Function Html(corpo As String) As String
         Return "<html><head><meta charset=""utf-8""><title>Il Portale dell'Automobilista</title></head><body>" & corpo & "</body></html>"
     End Function
 
     Private Shared Function Inp(nome As String, valore As String) As String
-        Return "<input type=""text"" name=""" & nome & """ value=""" & Net.WebUtility.HtmlEncode(If(valore, "")) & """/>"
+        Return "<input type=""text"" name=""" & nome & """ value=""" & Esc(If(valore, "")) & """/>"
     End Function
 
     Private Shared Function PaginaErrore(testo As String) As String
-        Return Html("<div class=""errore-desc"">" & Net.WebUtility.HtmlEncode(testo) & "</div>")
+        Return Html("<div class=""errore-desc"">" & Esc(testo) & "</div>")
     End Function
 
     Private Shared Function PaginaLogin(errore As String) As String
-        Return Html(If(errore = "", "", "<div class=""errore-desc"">" & Net.WebUtility.HtmlEncode(errore) & "</div>") &
+        Return Html(If(errore = "", "", "<div class=""errore-desc"">" & Esc(errore) & "</div>") &
             "<form id=""LoginFom"" method=""post"" action=""/ministero/SSO/SSOLogin/Login_executeLogin.action"">" &
             "<input id=""LoginFom_loginView_beanUtente_userName"" name=""loginView.beanUtente.userName""/>" &
             "<input id=""LoginFom_loginView_beanUtente_password"" name=""loginView.beanUtente.password"" type=""password""/>" &
@@ -344,7 +348,7 @@ Public Class MinisteroStub
     End Function
 
     Private Function PaginaHome(base As String, utente As String) As String
-        Return Html("<div id=""login-user"">" & Net.WebUtility.HtmlEncode(utente) & " <a href=""" & base & "web/portale-automobilista/homepage-professionista"">Area professionisti</a></div>" &
+        Return Html("<div id=""login-user"">" & Esc(utente) & " <a href=""" & base & "web/portale-automobilista/homepage-professionista"">Area professionisti</a></div>" &
             "<ul><li id=""label.menu.cqc.pat.ita.pren"">Prenotazioni</li><li id=""Sessioni Approvate - Cons."">Sessioni</li></ul>")
     End Function
 
@@ -392,11 +396,11 @@ Public Class MinisteroStub
 
         Dim pagina As String
         If percorso.StartsWith("prenotazione/disponibilitaSessioneEsameEP/") Then
-            pagina = Prenotazioni(percorso.Substring(41), c)
+            pagina = Prenotazioni(percorso.Substring("prenotazione/disponibilitaSessioneEsameEP/".Length), c)
         ElseIf percorso.StartsWith("prenotazione/sessioneEsameAbilitazioneEP/") Then
-            pagina = Verbali(percorso.Substring(41), c)
+            pagina = Verbali(percorso.Substring("prenotazione/sessioneEsameAbilitazioneEP/".Length), c)
         ElseIf percorso.StartsWith("RichiestaPatenti/") Then
-            pagina = PagineRichieste(percorso.Substring(17), c)
+            pagina = PagineRichieste(percorso.Substring("RichiestaPatenti/".Length), c)
         Else
             pagina = PaginaHome(base, utenteSess)
         End If
@@ -420,7 +424,7 @@ Public Class MinisteroStub
         If chiave = "" Then chiave = c("protocollo")
         Dim trovata = Trova(New Dictionary(Of String, String) From {{"marcaOperativa", chiave}})
         If p.StartsWith("richiestaEsame/PatenteANoEsami_") Then
-            Dim modo = p.Substring(31).Replace(".action", "")
+            Dim modo = p.Substring("richiestaEsame/PatenteANoEsami_".Length).Replace(".action", "")
             If modo = "new" Then
                 If c("codiceFiscale").Length <> 16 Then Return PaginaErrore("Il codice fiscale indicato non è valido.")
                 Dim r As New Dictionary(Of String, String) From {{"tipo", "PatenteA"}, {"protocollo", NuovoProtocollo("PatenteA", "")}, {"idRichiesta", ""}, {"codiceStatino", ""}, {"stato", "INSERITA"}, {"dataInserimento", Oggi()}}
@@ -445,7 +449,7 @@ Public Class MinisteroStub
         End If
         If p.StartsWith("richiestaEsame/Stampa") Then
             If trovata Is Nothing Then Return PaginaErrore("La richiesta " & chiave & " non è presente in archivio.")
-            Return Html(Inp("documento", Convert.ToBase64String(Pdf({p.Substring(15).Replace(".action", "").ToUpper, "Protocollo " & trovata("protocollo"), Valore(trovata, "cognome") & " " & Valore(trovata, "nome"), "Categoria " & Valore(trovata, "categoria")}))))
+            Return Html(Inp("documento", Convert.ToBase64String(Pdf({p.Substring("richiestaEsame/".Length).Replace(".action", "").ToUpper, "Protocollo " & trovata("protocollo"), Valore(trovata, "cognome") & " " & Valore(trovata, "nome"), "Categoria " & Valore(trovata, "categoria")}))))
         End If
         If p.StartsWith("richiestaEsame/AddCia_execute") Or p.StartsWith("richiestaEsame/CambioCodice_execute") Then
             If trovata Is Nothing Then Return PaginaErrore("La richiesta " & chiave & " non è presente in archivio.")

@@ -1,0 +1,224 @@
+Imports System.Net
+Imports System.Reflection
+
+''' <summary>
+''' Cash desk, accounting summary and e-invoicing (issue 8) and payments (issue 9): the forms driven
+''' through their own buttons against db1001, the scontrini database and the stand-in services.
+''' </summary>
+Public Class CassaTests
+
+    Private ReadOnly menu As GarbeTo.frmmenu
+
+    Public Sub New()
+        LoginAsOperator(3)
+        menu = GarbeTo.My.MyProject.Forms.frmmenu
+        GarbeTo.modulo.caricaautoscuole(menu)
+        GetType(GarbeTo.frmmenu).GetMethod("caricadati", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, Nothing)
+        ' Local runs may point the stand-ins elsewhere (CI uses the settings as they are).
+        Dim base = Environment.GetEnvironmentVariable("STUB_BASE")
+        If base <> "" Then
+            With GarbeTo.My.Settings
+                .urlade = base & "ade/" : .urlfreeinvoice = base & "freeinvoice/" : .urlfatturapertutti = base & "fatturapertutti/"
+                .urlpagopasso = base & "pagopasso/" : .urlpagopa = base & "pagopa/"
+                .smtpcassaporta = Environment.GetEnvironmentVariable("STUB_SMTP_PORT")
+            End With
+        End If
+        Sql("DELETE FROM datifatt WHERE codautos = 'TO0001'")
+        Sql("INSERT INTO datifatt (codautos, denom, indi, localita, cap, prov, piva, regime, chiavefatt, faptu, cfdc, passdc, pindc, statodc, tipazdc, cfazdc, tiputdc) " &
+            "VALUES ('TO0001','AUTOSCUOLA PROVA','VIA ROMA 1','TORINO','10100','TO','01234567890','RF01','chiave-prova','acc-prova','RSSMRA80A01L219X','segreta','12345','S','1','01234567890','1')")
+    End Sub
+
+    Private Shared Function Base() As String
+        Return GarbeTo.My.Settings.urlpagopa.Replace("pagopa/", "")
+    End Function
+
+    Private Shared Sub Attendi(condizione As Func(Of Boolean), Optional secondi As Integer = 20)
+        Dim fine = Now.AddSeconds(secondi)
+        While Not condizione() AndAlso Now < fine
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    Private Shared Sub Invoca(f As Object, metodo As String, ParamArray args As Object())
+        f.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(f, args)
+    End Sub
+
+    Private Shared Function Posta(url As String, json As String) As String
+        Using c As New WebClient()
+            c.Headers("Content-Type") = "application/json"
+            Return c.UploadString(url, json)
+        End Using
+    End Function
+
+    ''' <summary>The cash desk with one line of 2 × 25,00 at 22%, paid in cash, as a user composes it.</summary>
+    Private Shared Function Scontrino(descrizione As String) As GarbeTo.cassa
+        Dim f As New GarbeTo.cassa()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.txtDescr.Text = descrizione
+        f.txtQta.Text = "2"
+        f.timpo.Text = "25"
+        f.cmbIva.SelectedIndex = 1
+        f.btnSend.PerformClick()
+        f.rbContanti.Checked = True
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Cassa_ComposesAndSavesTheReceiptInTheArchive()
+        Dim f = Scontrino("GUIDA PRATICA CASSA1")
+        Assert.Equal(1, f.dgDett.Rows.Count)
+        Assert.Equal(50.0, CDbl(f.labTotale.Text))
+        Assert.Equal("CONTANTI", f.cmbPagam.SelectedItem)
+        Using w As New DialogWatcher
+            f.btnSendAdE.PerformClick()
+        End Using
+        Dim r = Sql("SELECT s.codaut, s.tippag, s.tiposco, s.operatore, d.qta, d.importo, d.iva FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino WHERE d.descr = 'GUIDA PRATICA CASSA1'")
+        Assert.Equal(1, r.Rows.Count)
+        Assert.Equal("TO0001|C|V|1|2|25.00|22", String.Join("|", r.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_RefusesALineWithoutDescription()
+        Dim f As New GarbeTo.cassa()
+        f.Show()
+        f.timpo.Text = "10"
+        f.cmbIva.SelectedIndex = 1
+        Using w As New DialogWatcher
+            f.btnSend.PerformClick()
+            Attendi(Function() w.Seen.Count > 0, 5)
+            Assert.Contains("Inserire descrizione", w.Seen.Single)
+        End Using
+        Assert.Equal(0, f.dgDett.Rows.Count)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_FreeItemIsAddedToTheArchiveAndOffered()
+        Dim f As New GarbeTo.cassa()
+        f.Show()
+        f.btnOrDe.PerformClick()
+        f.Button6.PerformClick()
+        f.elDescr.Text = "BOLLO PROVA FREE"
+        f.elImp.Text = "16"
+        f.elIva.SelectedIndex = 8
+        Using w As New DialogWatcher
+            f.btnElconf.PerformClick()
+        End Using
+        Assert.Equal(1, Sql("SELECT * FROM scontrini.dettfree WHERE descr = 'BOLLO PROVA FREE' AND dbname = '1001'").Rows.Count)
+        Assert.Contains(f.dgSelDett.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("dgseldettdescr").Value.ToString = "BOLLO PROVA FREE")
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_EmailsTheReceiptAndFindsItInTheArchive()
+        Dim f = Scontrino("GUIDA PRATICA MAIL")
+        Using w As New DialogWatcher
+            f.btnSendAdE.PerformClick()
+            f.txtemail.Text = "allievo@prova.it"
+            f.btnEmail.PerformClick()
+            Attendi(Function() w.Seen.Count > 0)
+            Assert.Contains("inviata correttamente", String.Join(" ", w.Seen))
+        End Using
+        Using c As New WebClient()
+            Dim posta = c.DownloadString(Base() & "smtp/messages")
+            Assert.Contains("allievo@prova.it", posta)
+        End Using
+        f.dalArc.MyDate.Text = Now.ToString("dd/MM/yyyy")
+        f.alArc.MyDate.Text = Now.ToString("dd/MM/yyyy")
+        f.cbAutArc.SelectedItem = "TO0001"
+        f.Button4.PerformClick()
+        Assert.Contains(f.dgRic.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("ricScIdscontrino").Value.ToString = f.txtidscontrino.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_AdeSearchIsRefusedWhenTheSchoolIsNotEnabled()
+        Sql("UPDATE datifatt SET statodc = NULL WHERE codautos = 'TO0001'")
+        Dim f As New GarbeTo.cassa()
+        f.Show()
+        f.panParamRic.Visible = True
+        f.autosR.SelectedItem = "TO0001"
+        f.ricSing.MyDate.Text = Now.ToString("dd/MM/yyyy")
+        Using w As New DialogWatcher
+            f.BtnSendRic.PerformClick()
+            Attendi(Function() w.Seen.Count > 0)
+            Assert.Contains("Utente non abilitato", String.Join(" ", w.Seen))
+        End Using
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_AdeSearchListsTheDocumentsOfThePortal()
+        Posta(GarbeTo.My.Settings.urlade & "_stub/documenti", "{""piva"":""01234567890"",""numeroProgressivo"":""0001-0042"",""data"":""" & Now.ToString("dd/MM/yyyy") & """,""tipoOperazione"":""V"",""ammontareComplessivo"":61.00,""aliquotaIva"":22}")
+        Dim f As New GarbeTo.cassa()
+        f.Show()
+        f.panParamRic.Visible = True
+        f.autosR.SelectedItem = "TO0001"
+        f.ricSing.MyDate.Text = Now.ToString("dd/MM/yyyy")
+        Using w As New DialogWatcher
+            f.BtnSendRic.PerformClick()
+            Attendi(Function() f.dgRic.Rows.Count > 0 OrElse w.Seen.Count > 0)
+            Assert.Empty(w.Seen)
+        End Using
+        Assert.Contains(f.dgRic.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("ricsconsco").Value.ToString = "0001-0042")
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_StoredPasswordIsShownOnlyAfterALevel3Pin()
+        Dim f As New GarbeTo.cassa()
+        f.Show()
+        f.pinpin.Text = "0000-non-valido"
+        Using w As New DialogWatcher
+            f.btnConf.PerformClick()
+            Attendi(Function() w.Seen.Count > 0, 5)
+            Assert.Contains("non è valido", w.Seen.Single)
+        End Using
+        Assert.False(f.BtmHide.Visible)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Datifisc_SavesTheSchoolDataAndRejectsABadVatNumber()
+        Dim f As New GarbeTo.datifisc()
+        f.Show()
+        f.fatCodautos.SelectedItem = "TO0001"
+        Assert.Equal("AUTOSCUOLA PROVA", f.fatDenom.Text)
+        f.fatPiva.Text = "123"
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Attendi(Function() w.Seen.Count > 0, 5)
+            Assert.Contains("11 cifre", w.Seen.Single)
+        End Using
+        f.fatPiva.Text = "09876543210"
+        f.txtIban.Text = "IT60X0542811101000000123456"
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+        End Using
+        Assert.Equal("09876543210|IT60X0542811101000000123456|RF01", String.Join("|", Sql("SELECT piva, iban, regime FROM datifatt WHERE codautos = 'TO0001'").Rows(0).ItemArray))
+    End Sub
+
+    <Fact>
+    Public Sub Resocon_DailyIncomeSumsTheReceiptsOfTheOperator()
+        Dim c = Scontrino("GUIDA PRATICA RESOCON")
+        Using w As New DialogWatcher
+            c.btnSendAdE.PerformClick()
+        End Using
+        c.Dispose()
+        Dim f As New GarbeTo.resocon()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.dataelabora.MyDate.Text = Now.ToString("dd/MM/yyyy")
+        f.btmElabora.PerformClick()
+        Dim riga = f.eleOperatori.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("elecodiceoperatore").Value.ToString = "1")
+        Dim atteso = CDbl(Sql("SELECT SUM(d.qta * d.importo * IF(s.tiposco = 'A', -1, 1)) FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino " &
+                              "WHERE DATE(s.dataoraade) = CURDATE() AND s.codaut = 'TO0001' AND s.operatore = 1 AND s.tippag = 'C'").Rows(0)(0))
+        Assert.True(atteso >= 50)
+        Assert.Equal(atteso, CDbl(riga.Cells("eleContanti").Value), 2)
+        f.Dispose()
+    End Sub
+
+End Class
