@@ -4,8 +4,9 @@
 set -e
 cd "$(dirname "$0")"
 export MONO_IOMAP=all LANG=it_IT.UTF-8 DOTNET_CLI_UI_LANGUAGE=en
-command -v mono >/dev/null && command -v mysqld_safe >/dev/null || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth mariadb-server; }
+command -v mono >/dev/null && command -v mysqld_safe >/dev/null && command -v cupsd >/dev/null || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth mariadb-server cups-daemon cups-client; }
 bash db/start.sh
+bash .ci/printer.sh
 dotnet build stubs/services/StubServer.vbproj -nologo -v q
 dotnet build src/GarbeTo.vbproj -nologo -v q
 (mono stubs/services/bin/Debug/net48/StubServer.exe >/tmp/stubserver.log 2>&1 &)

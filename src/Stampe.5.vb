@@ -142,7 +142,7 @@ Partial Public Class Stampe
                 ' The template is copied, so the viewer opens the temporary copy and not the file
                 ' under \pdf.
                 FileIO.FileSystem.CopyFile(posizione2 & "\pdf\" & az & eledocumentipdf.Items(EleDocumenti.SelectedIndex).ToString & ".pdf", fil, True)
-                Process.Start(fil)
+                apripdf(fil)
 
                 Exit Sub
             End If

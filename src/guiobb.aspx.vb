@@ -399,6 +399,9 @@ Partial Public Class guiobb
 
 
                         OleDbTran.Commit()
+                        ' The reload needs a command of its own: the insert's positional (?) parameters
+                        ' leave this one refusing the named @codcand, and its transaction is closed.
+                        commgeca = New MySqlCommand With {.Connection = cngeca}
                         '
                         ' Ricarico la griglia nel caso di deinserimento di una occupazione e successiva conferma prima di aver effettuato un nuovo inserimento
 

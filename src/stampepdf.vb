@@ -219,9 +219,8 @@ Public Module stampepdf
 
     ''' <summary>
     ''' Copies the template, writes on page 1 the title, the identity rows, the document's rows and
-    ''' paragraphs (blank values when modo is "VUOTO"), the date and the
-    ''' signature image if given, then opens the copy. Returns the copy's path, or "NO" when the
-    ''' template is missing.
+    ''' paragraphs (blank values when modo is "VUOTO"), the date and the signature image if given,
+    ''' then opens the copy. Returns the copy's path, or "NO" when the template is missing.
     ''' </summary>
     Friend Function compilapdf(modello As String, modo As String, doc As List(Of String()), formcall As Object, Optional firma As Image = Nothing) As String
         If Not FileExist(modello) Then
@@ -275,15 +274,20 @@ Public Module stampepdf
         End If
         timbro.Close()
         lettore.Close()
+        apripdf(fil)
+        Return fil
+    End Function
+
+    ''' <summary>Opens the PDF with the default viewer; where the system has none (Mono hands no
+    ''' document to a viewer), tells where the file was saved.</summary>
+    Friend Sub apripdf(fil As String)
         Try
             Process.Start(fil)
-        Catch ex As Exception
-            ' No PDF viewer on this system: the filled copy stays in the temporary folder.
+        Catch ex As ComponentModel.Win32Exception
             msgeca.avviso.Text = "Documento creato: " & fil
             msgeca.ShowDialog()
         End Try
-        Return fil
-    End Function
+    End Sub
 
     ''' <summary>Splits a paragraph into lines no wider than larghezza points.</summary>
     Private Function a_capo(testo As String, bf As BaseFont, corpo As Single, larghezza As Single) As List(Of String)
@@ -311,7 +315,7 @@ Public Module stampepdf
     End Function
 
     ''' <summary>Rows of the ministry application forms (TT2112, TT746, TT746C).</summary>
-    Private Function modello(titolo As String, programma As String, formcall As Object) As List(Of String())
+    Private Function righemodello(titolo As String, programma As String, formcall As Object) As List(Of String())
         Dim d = testodoc("", formcall, titolo)
         If Stampe.testolibero.Visible AndAlso Stampe.testolibero.Text.Trim <> "" Then d(1)(1) = Stampe.testolibero.Text.Trim
         d.Add(New String() {"Abilitazioni richieste", campo(formcall, "abirich")})
@@ -335,40 +339,40 @@ Public Module stampepdf
     End Function
 
     Public Function tt2112pdf(firma As Object, programma As String, percorso As String, stafirma As Object, modo As String, formcall As Object) As String
-        Return compilapdf(percorso, modo, modello("MODELLO TT2112", programma, formcall), formcall, immaginefirma(firma, stafirma))
+        Return compilapdf(percorso, modo, righemodello("MODELLO TT2112", programma, formcall), formcall, immaginefirma(firma, stafirma))
     End Function
 
     Public Function tt2112pdfsingola(firma As Object, programma As String, percorso As String, stafirma As Object, modo As String, formcall As Object) As String
-        Return compilapdf(percorso, modo, modello("MODELLO TT2112 - COPIA UFFICIO", programma, formcall), formcall, immaginefirma(firma, stafirma))
+        Return compilapdf(percorso, modo, righemodello("MODELLO TT2112 - COPIA UFFICIO", programma, formcall), formcall, immaginefirma(firma, stafirma))
     End Function
 
     ''' <summary>Data only, for the preprinted form: no title is written.</summary>
     Public Function tt2112pdfOLD(firma As Object, programma As String, percorso As String, stafirma As Object, modo As String, formcall As Object) As String
-        Return compilapdf(percorso, modo, modello("", "", formcall), formcall, immaginefirma(firma, stafirma))
+        Return compilapdf(percorso, modo, righemodello("", "", formcall), formcall, immaginefirma(firma, stafirma))
     End Function
 
     Public Function tt2112pdfA3FR(percorso As String, fg As Boolean, modo As String, formcall As Object) As String
-        Return compilapdf(percorso, modo, modello("MODELLO TT2112 - FOGLIO A3", "", formcall), formcall)
+        Return compilapdf(percorso, modo, righemodello("MODELLO TT2112 - FOGLIO A3", "", formcall), formcall)
     End Function
 
     Public Function tt746pdf(firma As Object, percorso As String, modo As String, formcall As Object) As String
-        Return compilapdf(percorso, modo, modello("MODELLO TT746", "", formcall), formcall, immaginefirma(firma, Stampe.stafirma2))
+        Return compilapdf(percorso, modo, righemodello("MODELLO TT746", "", formcall), formcall, immaginefirma(firma, Stampe.stafirma2))
     End Function
 
     Public Function tt746Cpdf(firma As Object, percorso As String, modo As String, formcall As Object) As String
-        Return compilapdf(percorso, modo, modello("MODELLO TT746C (CAP E C.Q.C.)", "", formcall), formcall, immaginefirma(firma, Stampe.stafirmacap))
+        Return compilapdf(percorso, modo, righemodello("MODELLO TT746C (CAP E C.Q.C.)", "", formcall), formcall, immaginefirma(firma, Stampe.stafirmacap))
     End Function
 
     ''' <summary>The inner pages of the A3 TT746C, or the data alone on VUOTO.pdf for the preprinted form.</summary>
     Public Function tt746Cpdfsingola(firma As Object, percorso As String, modo As String, formcall As Object) As String
-        Return compilapdf(percorso, modo, modello("MODELLO TT746C (CAP E C.Q.C.) - PAGINE INTERNE", "", formcall), formcall, immaginefirma(firma, Stampe.stafirmacap))
+        Return compilapdf(percorso, modo, righemodello("MODELLO TT746C (CAP E C.Q.C.) - PAGINE INTERNE", "", formcall), formcall, immaginefirma(firma, Stampe.stafirmacap))
     End Function
 
     ''' <summary>filefirma is the path of the signature image file.</summary>
     Public Function tt746cpdfA3(filefirma As String, programma As String, percorso As String, stafirma As Object, modo As String, formcall As Object) As String
         Dim img As Image = Nothing
         If stafirma.Checked AndAlso FileExist(filefirma) Then img = CaricaImmagine(filefirma, True)
-        Return compilapdf(percorso, modo, modello("MODELLO TT746C (CAP E C.Q.C.) - FOGLIO A3", programma, formcall), formcall, img)
+        Return compilapdf(percorso, modo, righemodello("MODELLO TT746C (CAP E C.Q.C.) - FOGLIO A3", programma, formcall), formcall, img)
     End Function
 
     Public Function PERMESPE(percorso As String, modo As String, formcall As Object) As String

@@ -10,7 +10,7 @@ Public Class GuideTests
     ''' <summary>A candidate of the archive with his statino; returns cod_ana.</summary>
     Private Shared Function Candidato(cognome As String, Optional npatposs As String = Nothing) As Integer
         Dim cod As Integer = CInt(Sql("insert into iscritti (cogn, nom, datan, sess) values (@p0, 'MARIO', '1990-05-04', 'M'); select last_insert_id()", cognome).Rows(0)(0))
-        Sql("insert into interno (iscritti_cod_ana, codautos, tipoiscrn, patrich, nreg, datareg) values (@p0, 'GO01', 'IN', 'B', 12, curdate())", cod)
+        Sql("insert into interno (iscritti_cod_ana, codautos, tipoiscrn, patrich, nreg, datareg) values (@p0, 'TO0001', 'IN', 'B', 12, curdate())", cod)
         Sql("insert into statini (statino, iscritti_cod_ana, datains, marchetta) values (@p0, @p1, curdate(), 'M123')", Statino(cod), cod)
         If npatposs IsNot Nothing Then Sql("insert into patentiposs (iscritti_cod_ana, npatposs) values (@p0, @p1)", cod, npatposs)
         Return cod
@@ -80,8 +80,9 @@ Public Class GuideTests
 
     <Fact>
     Public Sub GuideCertificateAggiuntaConLimiteGiornaliero()
-        LoginAsOperator()
+        Scuole()
         Dim cod = Candidato("NERIOBB")
+        Sql("delete from guiobb where datag = '2026-03-10'")
         GarbeTo.modulo.codicecandidatoricerca = cod
         Dim f As New GarbeTo.guiobb()
         f.Show()

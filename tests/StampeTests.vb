@@ -81,7 +81,9 @@ Public Class StampeTests
         Dim carta As PaperSize = Nothing
         AddHandler s.documentodastampare.PrintPage, Sub(o, e) carta = e.PageSettings.PaperSize
         Dim orizzontale = s.documentodastampare.DefaultPageSettings.Landscape
-        Using w As New DialogWatcher()
+        Dim fine = Now.AddSeconds(10)
+        ' The preview stays open until it has drawn its page.
+        Using w As New DialogWatcher(Function(f) carta Is Nothing AndAlso Now < fine)
             s.BtnAnteprima.PerformClick()
         End Using
         Assert.Equal(1300, carta.Height)
