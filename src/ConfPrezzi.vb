@@ -36,7 +36,7 @@ Public Class ConfPrezzi
             Exit Sub
         End If
         If Owner Is Nothing Then Exit Sub
-        Dim dg As DataGridView = CType(CType(Owner, Object).dgPrezzi, DataGridView)
+        Dim dg As DataGridView = CType(ctlis(Owner, "dgPrezzi"), DataGridView)
         Dim r As Integer
         If CStr(btnConf.Tag) = "EDIT" AndAlso dg.CurrentRow IsNot Nothing Then
             r = dg.CurrentRow.Index

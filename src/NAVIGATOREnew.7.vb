@@ -213,8 +213,14 @@ Partial Public Class NAVIGATOREnew
             EleCandidati("Patente", r).Value = tr("PATENTE")
             EleCandidati("audio", r).Value = tr("AUDIO")
             EleCandidati("lingua", r).Value = tr("LINGUA")
-            EleCandidati("codicecandidatogeca", r).Value = candidatolocale(tr("PROTOCOLLO"))
+            Dim locale = candidatolocale(tr("PROTOCOLLO"))
+            EleCandidati("codicecandidatogeca", r).Value = locale(0)
+            EleCandidati("idstatin", r).Value = locale(1)
         Next
+        lTipoesame.Text = If(TipoEsame.SelectedItem.ToString = "QUIZ", "T", TipoEsame.SelectedItem.ToString.Substring(0, 1))
+        lFasciaesame.Text = EleSedute("fasciaora", EleSedute.CurrentRow.Index).Value.ToString
+        ' The school's own candidates of a quiz session are kept in the archive (sedute, esacand).
+        If TipoEsame.SelectedItem.ToString = "QUIZ" AndAlso EleCandidati.Rows.Cast(Of DataGridViewRow).Any(Function(x) CInt(x.Cells("codicecandidatogeca").Value) > 0) Then sistemacandidati()
         Dettaglio.BringToFront()
         Dettaglio.Visible = True
         Dettaglio.Enabled = True
@@ -244,18 +250,19 @@ Partial Public Class NAVIGATOREnew
         Return l
     End Function
 
-    ''' <summary>The local candidate whose statino (or CQC protocol) is the given one, 0 when none.</summary>
-    Private Function candidatolocale(prot As String) As Integer
+    ''' <summary>The local candidate whose statino (or CQC protocol) is the given one and the statino's id; 0 when none.</summary>
+    Private Function candidatolocale(prot As String) As Integer()
         Try
-            Using cn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand("SELECT iscritti_cod_ana FROM statini WHERE marchetta = @p UNION SELECT iscritti_cod_ana FROM patenticqc WHERE protocollo = @p LIMIT 1", cn)
+            Using cn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand("SELECT iscritti_cod_ana, idstatino FROM statini WHERE marchetta = @p UNION SELECT iscritti_cod_ana, 0 FROM patenticqc WHERE protocollo = @p LIMIT 1", cn)
                 cmd.Parameters.AddWithValue("@p", prot)
                 cn.Open()
-                Dim v = cmd.ExecuteScalar()
-                Return If(v Is Nothing OrElse IsDBNull(v), 0, CInt(v))
+                Using r = cmd.ExecuteReader()
+                    If r.Read() Then Return {CInt(r(0)), CInt(r(1))}
+                End Using
             End Using
         Catch
-            Return 0
         End Try
+        Return {0, 0}
     End Function
 
     ''' <summary>The session detail in automatic mode, with the chosen list's candidates in newDg.</summary>

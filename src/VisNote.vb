@@ -5,7 +5,7 @@
 Public Class VisNote
 
     Private Sub btmConf_Click(sender As Object, e As EventArgs) Handles btmConf.Click
-        If Owner IsNot Nothing AndAlso Not txtNote.ReadOnly Then CType(Owner, Object).txtNote.Text = txtNote.Text
+        If Owner IsNot Nothing AndAlso Not txtNote.ReadOnly Then ctlis(Owner, "txtNote").Text = txtNote.Text
         Close()
     End Sub
 

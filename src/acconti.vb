@@ -182,8 +182,7 @@ Partial Public Class acconti
     ''' </summary>
     Private Sub acconti_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            wb1 = New WebBrowser With {.Visible = False}
-            Controls.Add(wb1)
+            wb1 = New WebBrowser
         Catch
         End Try
         cmbCausali.Items.AddRange(firstAcco.causali)

@@ -188,13 +188,13 @@ RW2:
                 acconti.foto.Image = foto.Image
                 acconti.txttel.Text = txtTel.Text
                 acconti.txtemail.Text = txtEmail.Text
-                acconti.lcognome.Text = eleIscritti("elecognome", eleIscritti.CurrentRow.Index).Value.ToString
-                acconti.lnome.Text = eleIscritti("elenome", eleIscritti.CurrentRow.Index).Value.ToString
-                acconti.lcodaut.Text = eleIscritti("elecodaut", eleIscritti.CurrentRow.Index).Value.ToString
+                acconti.lcognome.Text = eleIscritti("eleCognome", eleIscritti.CurrentRow.Index).Value.ToString
+                acconti.lnome.Text = eleIscritti("eleNome", eleIscritti.CurrentRow.Index).Value.ToString
+                acconti.lcodaut.Text = eleIscritti("eleCodaut", eleIscritti.CurrentRow.Index).Value.ToString
                 ' The registration date is shown as day/month/year, for example 05/03/2021.
                 acconti.ldatareg.Text = Format(eleIscritti("eleDataRegis", eleIscritti.CurrentRow.Index).Value, "dd/MM/yyyy")
                 acconti.ltipoiscr.Text = eleIscritti("eleTipoIscrizione", eleIscritti.CurrentRow.Index).Value.ToString
-                acconti.lpatente.Text = eleIscritti("elepat", eleIscritti.CurrentRow.Index).Value.ToString
+                acconti.lpatente.Text = eleIscritti("elePat", eleIscritti.CurrentRow.Index).Value.ToString
                 codicecandidatoricerca = eleIscritti("codcand", eleIscritti.CurrentRow.Index).Value
                 acconti.ShowDialog()
                 codicecandidatoricerca = 0
@@ -204,12 +204,12 @@ RW2:
 
             If BtnSeleziona.Tag = "esamicandidato" Then
                 codicecandidatoricerca = 0
-                esamican.lcognome.Text = eleIscritti("elecognome", eleIscritti.CurrentRow.Index).Value.ToString
-                esamican.lnome.Text = eleIscritti("elenome", eleIscritti.CurrentRow.Index).Value.ToString
-                esamican.lcodaut.Text = eleIscritti("elecodaut", eleIscritti.CurrentRow.Index).Value.ToString
+                esamican.lcognome.Text = eleIscritti("eleCognome", eleIscritti.CurrentRow.Index).Value.ToString
+                esamican.lnome.Text = eleIscritti("eleNome", eleIscritti.CurrentRow.Index).Value.ToString
+                esamican.lcodaut.Text = eleIscritti("eleCodaut", eleIscritti.CurrentRow.Index).Value.ToString
                 esamican.ldatareg.Text = Format(eleIscritti("eleDataRegis", eleIscritti.CurrentRow.Index).Value, "dd/MM/yyyy")
                 esamican.ltipoiscr.Text = eleIscritti("eleTipoIscrizione", eleIscritti.CurrentRow.Index).Value.ToString
-                esamican.lpatente.Text = eleIscritti("elepat", eleIscritti.CurrentRow.Index).Value.ToString
+                esamican.lpatente.Text = eleIscritti("elePat", eleIscritti.CurrentRow.Index).Value.ToString
                 codicecandidatoricerca = eleIscritti("codcand", eleIscritti.CurrentRow.Index).Value
                 esamican.ShowDialog()
                 codicecandidatoricerca = 0
@@ -231,11 +231,11 @@ RW2:
             If BtnSeleziona.Tag = "schedacontabile" Then
                 codicecandidatoricerca = 0
 
-                newschecont.lcognome.Text = eleIscritti("elecognome", eleIscritti.CurrentRow.Index).Value.ToString.Trim + " " + eleIscritti("elenome", eleIscritti.CurrentRow.Index).Value.ToString.Trim
-                newschecont.lcodaut.Text = eleIscritti("elecodaut", eleIscritti.CurrentRow.Index).Value.ToString
+                newschecont.lcognome.Text = eleIscritti("eleCognome", eleIscritti.CurrentRow.Index).Value.ToString.Trim + " " + eleIscritti("eleNome", eleIscritti.CurrentRow.Index).Value.ToString.Trim
+                newschecont.lcodaut.Text = eleIscritti("eleCodaut", eleIscritti.CurrentRow.Index).Value.ToString
                 newschecont.ldatareg.Text = Format(eleIscritti("eleDataRegis", eleIscritti.CurrentRow.Index).Value, "dd/MM/yyyy")
                 newschecont.ltipoiscr.Text = eleIscritti("eleTipoIscrizione", eleIscritti.CurrentRow.Index).Value.ToString
-                newschecont.lpatente.Text = eleIscritti("elepat", eleIscritti.CurrentRow.Index).Value.ToString
+                newschecont.lpatente.Text = eleIscritti("elePat", eleIscritti.CurrentRow.Index).Value.ToString
                 codicecandidatoricerca = eleIscritti("codcand", eleIscritti.CurrentRow.Index).Value
                 newschecont.foto.Image = foto.Image
                 newschecont.ShowDialog()
@@ -266,12 +266,12 @@ RW2:
         codicecandidatoricerca = 0
         ' Only visible rows count, so a fully filtered grid is treated as empty.
         If eleIscritti.Rows.GetRowCount(DataGridViewElementStates.Visible) = 0 Then Exit Sub
-        frmstatini.lcognome.Text = eleIscritti("elecognome", eleIscritti.CurrentRow.Index).Value.ToString
-        frmstatini.lnome.Text = eleIscritti("elenome", eleIscritti.CurrentRow.Index).Value.ToString
-        frmstatini.lcodaut.Text = eleIscritti("elecodaut", eleIscritti.CurrentRow.Index).Value.ToString
+        frmstatini.lcognome.Text = eleIscritti("eleCognome", eleIscritti.CurrentRow.Index).Value.ToString
+        frmstatini.lnome.Text = eleIscritti("eleNome", eleIscritti.CurrentRow.Index).Value.ToString
+        frmstatini.lcodaut.Text = eleIscritti("eleCodaut", eleIscritti.CurrentRow.Index).Value.ToString
         frmstatini.ldatareg.Text = Format(eleIscritti("eleDataRegis", eleIscritti.CurrentRow.Index).Value, "dd/MM/yyyy")
         frmstatini.ltipoiscr.Text = eleIscritti("eleTipoIscrizione", eleIscritti.CurrentRow.Index).Value.ToString
-        frmstatini.lpatente.Text = eleIscritti("elepat", eleIscritti.CurrentRow.Index).Value.ToString
+        frmstatini.lpatente.Text = eleIscritti("elePat", eleIscritti.CurrentRow.Index).Value.ToString
         codicecandidatoricerca = eleIscritti("codcand", eleIscritti.CurrentRow.Index).Value
         frmstatini.ShowDialog()
         codicecandidatoricerca = 0

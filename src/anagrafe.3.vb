@@ -45,8 +45,8 @@ Partial Public Class anagrafe
             If IsDBNull(eleIscritti.Item("idiscritnew", eleIscritti.CurrentRow.Index).Value) Then
                 msgBoxs = "Si conferma di voler 'RIPRISTINARE' " &
                            "l'iscritto " & vbLf &
-                           eleIscritti.Item("elecognome", eleIscritti.CurrentRow.Index).Value.ToString & " " &
-                           eleIscritti.Item("elenome", eleIscritti.CurrentRow.Index).Value.ToString & vbLf &
+                           eleIscritti.Item("eleCognome", eleIscritti.CurrentRow.Index).Value.ToString & " " &
+                           eleIscritti.Item("eleNome", eleIscritti.CurrentRow.Index).Value.ToString & vbLf &
                            " nell'archivio corrente ?"
                 sApp = "Ge.C.A. Future - Conferma Ripristino Iscrizione "
                 msgIcons = MessageBoxIcon.Exclamation
@@ -62,8 +62,8 @@ Partial Public Class anagrafe
             If Not IsDBNull(eleIscritti.Item("idiscritnew", eleIscritti.CurrentRow.Index).Value) Then
                 msgBoxs = "Si conferma di voler 'ARCHIVIARE' " &
                            "l'iscritto " & vbLf &
-                           eleIscritti.Item("elecognome", eleIscritti.CurrentRow.Index).Value.ToString & " " &
-                           eleIscritti.Item("elenome", eleIscritti.CurrentRow.Index).Value.ToString & vbLf &
+                           eleIscritti.Item("eleCognome", eleIscritti.CurrentRow.Index).Value.ToString & " " &
+                           eleIscritti.Item("eleNome", eleIscritti.CurrentRow.Index).Value.ToString & vbLf &
                            " nell'archivio storico ?"
                 sApp = "Ge.C.A. Future - Conferma Archiviazione Iscrizione "
                 msgIcons = MessageBoxIcon.Exclamation
@@ -133,12 +133,12 @@ Partial Public Class anagrafe
                             commgeca.Parameters.Add("@datan", MySqlDbType.Date)
 
                             commgeca.Parameters("@iscritti_cod_ana").Value = eleIscritti.SelectedRows(i).Cells.Item("codcand").Value.ToString
-                            commgeca.Parameters("@cogn").Value = eleIscritti.SelectedRows(i).Cells.Item("elecognome").Value.ToString
-                            commgeca.Parameters("@nom").Value = eleIscritti.SelectedRows(i).Cells.Item("elenome").Value.ToString
+                            commgeca.Parameters("@cogn").Value = eleIscritti.SelectedRows(i).Cells.Item("eleCognome").Value.ToString
+                            commgeca.Parameters("@nom").Value = eleIscritti.SelectedRows(i).Cells.Item("eleNome").Value.ToString
                             ' CDate parses the grid text with the current culture and MySQL gets
                             ' ISO order, e.g. "05/03/1990" under it-IT becomes "1990-03-05". An
                             ' empty cell makes CDate throw, which rolls back the batch.
-                            commgeca.Parameters("@datan").Value = Format(CDate(eleIscritti.SelectedRows(i).Cells.Item("eledatanascita").Value.ToString), "yyyy-MM-dd")
+                            commgeca.Parameters("@datan").Value = Format(CDate(eleIscritti.SelectedRows(i).Cells.Item("eleDataNascita").Value.ToString), "yyyy-MM-dd")
 
                             commgeca.ExecuteNonQuery()
                         Else
@@ -346,7 +346,7 @@ Partial Public Class anagrafe
         If IsDBNull(eleIscritti.Item("elenote", eleIscritti.CurrentRow.Index).Value) Then
             Exit Sub
         End If
-        VisNote.Text = "Note su " & eleIscritti.Item("elecognome", eleIscritti.CurrentRow.Index).Value.ToString & " " & eleIscritti.Item("elenome", eleIscritti.CurrentRow.Index).Value.ToString
+        VisNote.Text = "Note su " & eleIscritti.Item("eleCognome", eleIscritti.CurrentRow.Index).Value.ToString & " " & eleIscritti.Item("eleNome", eleIscritti.CurrentRow.Index).Value.ToString
         VisNote.txtNote.Text = eleIscritti.Item("elenote", eleIscritti.CurrentRow.Index).Value.ToString
         ' The notes window is opened read-only with its confirm button hidden, so nothing can be
         ' saved from here.

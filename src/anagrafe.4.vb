@@ -143,8 +143,10 @@ Partial Public Class anagrafe
             msgErrore = "Errore caricamento elenco iscrizioni :" & vbLf & ex.Message
         End Try
         If Bs Is Nothing Then Bs = New BindingSource
+        eleIscritti.DataSource = Nothing
         Bs.DataSource = dt
         eleIscritti.DataSource = Bs
+        If eleIscritti.RowCount > 0 Then eleIscritti.CurrentCell = eleIscritti("eleCognome", 0)
         If codsel <> "" Then posizionacandidato(codsel)
         FATTO = True
         If msgErrore <> "" Then
@@ -239,7 +241,7 @@ Partial Public Class anagrafe
     Private Sub btmedit_Click(sender As Object, e As EventArgs) Handles btmedit.Click
         If eleIscritti.CurrentRow Is Nothing Then Exit Sub
         Dim codice As String = eleIscritti("codcand", eleIscritti.CurrentRow.Index).Value.ToString
-        Dim frm As Object = formiscrizione(eleIscritti("eleTipoIscrizione", eleIscritti.CurrentRow.Index).Value.ToString)
+        Dim frm As Form = formiscrizione(eleIscritti("eleTipoIscrizione", eleIscritti.CurrentRow.Index).Value.ToString)
         If frm Is Nothing Then Exit Sub
         apriiscrizione(frm, codice)
     End Sub
@@ -268,20 +270,12 @@ Partial Public Class anagrafe
     Friend Sub nuovaiscrizione(tipo As Integer)
         Dim sigla As String = cmbtipisigle.Items(tipo).ToString
         sigla = sigla.Substring(sigla.IndexOf("'") + 1, 2)
-        Dim frm As Object = formiscrizione(sigla)
+        Dim frm As Form = formiscrizione(sigla)
         If frm Is Nothing Then Exit Sub
-        Select Case sigla
-            Case "EG" : frm.TIPOISCR.SelectedIndex = 0
-            Case "AD" : frm.TIPOISCR.SelectedIndex = 1
-            Case "PI" : frm.TIPOISCR.SelectedIndex = 2
-            Case "PP" : frm.TIPOISCR.SelectedIndex = 3
-            Case "RP" : frm.TIPOISCR.SelectedIndex = 0
-            Case "CQ" : frm.TIPOISCR.SelectedIndex = 1
-            Case "CA" : frm.TIPOISCR.SelectedIndex = 2
-            Case "PC" : frm.tipoiscr.SelectedIndex = 0
-            Case "CC" : frm.tipoiscr.SelectedIndex = 1
-            Case "E|" : frm.tipoiscr.SelectedIndex = 6
-        End Select
+        ' The form's own type list (TIPOISCR or tipoiscr) is set to the chosen type.
+        Dim indice As Integer = Array.IndexOf({"EG", "AD", "PI", "PP", "RP", "CQ", "CA", "PC", "CC"}, sigla)
+        If indice >= 0 Then CType(ctlis(frm, "TIPOISCR"), ComboBox).SelectedIndex = {0, 1, 2, 3, 0, 1, 2, 0, 1}(indice)
+        If sigla = "E|" Then CType(ctlis(frm, "tipoiscr"), ComboBox).SelectedIndex = 6
         apriiscrizione(frm, "0")
     End Sub
 
@@ -289,9 +283,9 @@ Partial Public Class anagrafe
     ''' Shows an enrolment form for the candidate codice ("0" = new). The form hands the saved
     ''' candidate back in codicecandidatoricerca; the list is then reloaded on that candidate.
     ''' </summary>
-    Private Sub apriiscrizione(frm As Object, codice As String)
+    Private Sub apriiscrizione(frm As Form, codice As String)
         codicecandidatoricerca = 0
-        frm.codicecandidato.Text = codice
+        ctlis(frm, "codicecandidato").Text = codice
         frm.ShowDialog(Me)
         Dim salvato As Integer = codicecandidatoricerca
         codicecandidatoricerca = 0

@@ -42,6 +42,13 @@ Partial Class dettcrediti
         Me.eleCrediti.ReadOnly = True
         Me.eleCrediti.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.eleCrediti.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.eleCrediti.Columns.Add("crtipo", "Tipo")
+        Me.eleCrediti.Columns.Add("crautos", "Autoscuola")
+        Me.eleCrediti.Columns.Add("crprotocollo", "Protocollo")
+        Me.eleCrediti.Columns.Add("crcognome", "Cognome")
+        Me.eleCrediti.Columns.Add("crnome", "Nome")
+        Me.eleCrediti.Columns.Add("crdata", "Data")
+        Me.eleCrediti.Columns.Add("crimporto", "Importo")
         Me.btnChiudi.Location = New System.Drawing.Point(12, 410)
         Me.btnChiudi.Name = "btnChiudi"
         Me.btnChiudi.Size = New System.Drawing.Size(110, 34)

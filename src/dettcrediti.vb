@@ -5,14 +5,6 @@
 ''' </summary>
 Public Class dettcrediti
 
-    Private Sub dettcrediti_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If eleCrediti.Columns.Count = 0 Then
-            For Each c In {"crtipo|Tipo", "crautos|Autoscuola", "crprotocollo|Protocollo", "crcognome|Cognome", "crnome|Nome", "crdata|Data", "crimporto|Importo"}
-                eleCrediti.Columns.Add(c.Split("|"c)(0), c.Split("|"c)(1))
-            Next
-        End If
-    End Sub
-
     Private Sub impProtRC_Click(sender As Object, e As EventArgs) Handles impProtRC.Click
         If eleCrediti.CurrentRow Is Nothing Then
             MsgBox("Selezionare la richiesta da cui recuperare il credito.")

@@ -17,7 +17,7 @@ Public Class diacritici
 
     Private Sub lettera_Click(sender As Object, e As EventArgs)
         If Owner Is Nothing Then Exit Sub
-        Dim campo As Object = If(CStr(Tag) = "nDia", CType(Owner, Object).Nom, CType(Owner, Object).cog)
+        Dim campo As Control = ctlis(Owner, If(CStr(Tag) = "nDia", "Nom", "cog"))
         campo.Text = campo.Text & CType(sender, Button).Text
     End Sub
 

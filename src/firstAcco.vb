@@ -40,11 +40,10 @@ Public Class firstAcco
                 Exit Sub
             End Try
         ElseIf Owner IsNot Nothing Then
-            Dim chi As Object = Owner
-            chi.impoold.Text = CDbl(importo).ToString
-            chi.dataaccold.MyDate.Text = dataacc.MyDate.Text
-            chi.cmbCausaliCod.SelectedIndex = cmbCausali.SelectedIndex
-            chi.txtCausale.Text = txtCausale.Text.Trim
+            ctlis(Owner, "impoold").Text = CDbl(importo).ToString
+            CType(ctlis(Owner, "dataaccold"), MiaData).MyDate.Text = dataacc.MyDate.Text
+            CType(ctlis(Owner, "cmbCausaliCod"), ComboBox).SelectedIndex = cmbCausali.SelectedIndex
+            ctlis(Owner, "txtCausale").Text = txtCausale.Text.Trim
         End If
         Close()
     End Sub

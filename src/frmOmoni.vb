@@ -7,7 +7,7 @@ Public Class frmOmoni
 
     Private Sub btmconf_Click(sender As Object, e As EventArgs) Handles btmconf.Click
         If eleIscritti.CurrentRow Is Nothing OrElse Owner Is Nothing Then Exit Sub
-        CType(Owner, Object).BTMRECU.Tag = CInt(eleIscritti("cod_ana", eleIscritti.CurrentRow.Index).Value)
+        ctlis(Owner, "BTMRECU").Tag = CInt(eleIscritti("cod_ana", eleIscritti.CurrentRow.Index).Value)
         Close()
     End Sub
 

@@ -1405,10 +1405,10 @@ Public Module modulo
         Return True
     End Function
 
-    ''' <summary>The retry-payment check of the medical-certificate form: only PAGOPA can be retried.</summary>
+    ''' <summary>The payment check of the medical-certificate form: a payment method must be chosen.</summary>
     Public Function controllapagamRP(frm As Object) As Boolean
-        If If(frm.cmPagam.SelectedItem, "").ToString <> "PAGOPA" Then
-            MsgBox("E' possibile ritentare il pagamento solo con la modalità di pagamento 'PAGOPA'.")
+        If frm.cmPagam.SelectedIndex < 1 Then
+            MsgBox("Selezionare la 'Modalità di Pagamento' della richiesta.")
             Return False
         End If
         Return True
@@ -1416,7 +1416,7 @@ Public Module modulo
 
     ''' <summary>
     ''' Searches the requests with a credit to recover (sTipo ESAME, PATENTE, RINNOVO, PATENTECQC,
-    ''' CQCCARD) between dDa and dA. Returns "OK" + number of result pages, or "NO" / "KO".
+    ''' CQCCARD) between dDa and dA. Returns "OK" + number of result pages ("OK0" when none) or "KO".
     ''' </summary>
     Public Function ricercacrediti(sTipo As String, sUser As String, sPass As String, dDa As String, dA As String, sCodaut As String, iIndice As Integer) As String
         Return mostracrediti(sTipo, sUser, sPass, 0, dDa, dA, sCodaut, iIndice)
@@ -1433,12 +1433,11 @@ Public Module modulo
             "<dtt:dataDa>" & dDa & "</dtt:dataDa>" & vbLf & "<dtt:dataA>" & dA & "</dtt:dataA>" & vbLf &
             "<dtt:numeroPagina>" & Math.Max(iPagina, 1) & "</dtt:numeroPagina>"
         Dim risp As String = inviows("/services/ricercaCrediti", wsRichiesta("ricercaCreditiRequest", corpo), sUser, sPass)
-        Dim errore As String = wsErrore(risp)
-        If errore <> "" Then Return "KO" & errore
+        If Not wsOk(risp) Then Return "KO"
         Dim doc As New Xml.XmlDocument
         doc.LoadXml(risp)
         Dim crediti = doc.GetElementsByTagName("pren:credito")
-        If crediti.Count = 0 Then Return "NO"
+        If crediti.Count = 0 Then Return "OK0"
         Dim pagine As String = wsValore(risp, "pren:numeroPagine")
         If iPagina > 0 Then
             For Each n As Xml.XmlNode In crediti
@@ -1461,7 +1460,10 @@ Public Module modulo
     End Function
 
     Public Function mostracredititutti(sTipo As String, sUser As String, sPass As String, iPagina As Integer, dDa As String, dA As String, sCodaut As String, iIndice As Integer) As String
-        Return mostracrediti(sTipo, sUser, sPass, iPagina, dDa, dA, sCodaut, iIndice)
+        Dim esito As String = mostracrediti(sTipo, sUser, sPass, iPagina, dDa, dA, sCodaut, iIndice)
+        ' menuonline opens the credits dialog at the end only when some page added a request.
+        If dettcrediti.eleCrediti.RowCount > 0 Then menuonline.crediti.Text = "SI"
+        Return esito
     End Function
 
     ''' <summary>The issue date of a protocol from the date-time of its request: the calendar day.</summary>

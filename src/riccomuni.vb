@@ -11,21 +11,10 @@ Public Class riccomuni
         Dim comune As String = eleComuni("comune", r).Value.ToString
         Dim sigla As String = eleComuni("sigla", r).Value.ToString
         Dim cap As String = eleComuni("cap", r).Value.ToString
-        Dim chi As Object = Owner
-        Select Case posizione.Text
-            Case "0"
-                chi.Locn.Text = comune
-                chi.PROVN.Text = sigla
-                chi.CODCODF.Text = eleComuni("codf", r).Value.ToString
-            Case "1"
-                chi.Locr.Text = comune
-                chi.PROVR.Text = sigla
-                chi.Capr.Text = cap
-            Case "2"
-                chi.LocSped.Text = comune
-                chi.ProvSped.Text = sigla
-                chi.CapSped.Text = cap
-        End Select
+        Dim campi As String() = {"Locn|PROVN|CODCODF", "Locr|PROVR|Capr", "LocSped|ProvSped|CapSped"}(CInt(Val(posizione.Text))).Split("|"c)
+        ctlis(Owner, campi(0)).Text = comune
+        ctlis(Owner, campi(1)).Text = sigla
+        ctlis(Owner, campi(2)).Text = If(posizione.Text = "0", eleComuni("codf", r).Value.ToString, cap)
         Close()
     End Sub
 

@@ -6,6 +6,9 @@ Imports System.Reflection
 ''' </summary>
 Public Class AnagrafeTests
 
+    ' Surnames of this run, so that rows left by an earlier run are never counted.
+    Private Shared ReadOnly Giro As String = "Z" & (Now.Ticks \ 10000000 Mod 100000).ToString
+
     Public Sub New()
         LoginAsOperator(3)
         Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
@@ -15,6 +18,7 @@ Public Class AnagrafeTests
 
     ''' <summary>A candidate as the enrolment forms store it; returns cod_ana.</summary>
     Private Shared Function Candidato(cognome As String, tipo As String, Optional corrente As Boolean = True) As Integer
+        cognome &= Giro
         Sql("INSERT INTO iscritti (cogn, nom, datan, sess, codfis) VALUES (@p0,'MARIO','1991-03-05','M','XXXMRA91C05L219X')", cognome)
         Dim id = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
         Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, datiscr, patrich) VALUES (@p0,'TO0001',@p1,CURDATE(),'B')", id, tipo)
@@ -26,6 +30,7 @@ Public Class AnagrafeTests
 
     ''' <summary>The register as the menu's Iscrizioni button opens it, filtered on a surname.</summary>
     Private Shared Function Registro(cognome As String) As GarbeTo.anagrafe
+        cognome &= Giro
         Dim f As New GarbeTo.anagrafe()
         f.PanIscriz.Visible = True
         f.Show()
@@ -72,7 +77,7 @@ Public Class AnagrafeTests
         Candidato("TIMERANA", "CM")
         Dim f = Registro("NESSUNOCOSI")
         Assert.Equal(0, Righe(f.eleIscritti))
-        f.cogno.Text = "TIMERANA"
+        f.cogno.Text = "TIMERANA" & Giro
         Dim fine = Now.AddSeconds(5)
         While Righe(f.eleIscritti) = 0 AndAlso Now < fine
             Application.DoEvents()
@@ -294,7 +299,7 @@ Public Class AnagrafeTests
         Dim id = Candidato("OMONIMOANA", "CM")
         Sql("UPDATE interno SET nreg = 4321, datareg = CURDATE() WHERE iscritti_cod_ana = @p0", id)
         Assert.Equal("blocca", GarbeTo.modulo.ricercaOmoni("NESSUNOCOSIXX", ""))
-        Assert.Equal("1", GarbeTo.modulo.ricercaOmoni("OMONIMOANA", "MAR"))
+        Assert.Equal("1", GarbeTo.modulo.ricercaOmoni("OMONIMOANA" & Giro, "MAR"))
         Dim owner As New GarbeTo.iscrNaut()
         owner.Show()
         Using w As New DialogWatcher

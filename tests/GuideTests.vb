@@ -240,14 +240,17 @@ Public Class GuideTests
 
         ' The lesson's attendance: the student marked present.
         f.eleCalendario.CurrentCell = f.eleCalendario(1, 0)
+        Dim fatto As Boolean = False
         Using w As New DialogWatcher(Function(d)
-                                         If Not TypeOf d Is GarbeTo.PRESENZECORSI Then Return False
+                                         If fatto OrElse Not TypeOf d Is GarbeTo.PRESENZECORSI Then Return False
+                                         fatto = True
                                          Dim p = CType(d, GarbeTo.PRESENZECORSI)
                                          p.btnPres.PerformClick()
                                          p.Button2.PerformClick()
                                          Return True
                                      End Function)
             f.btnPresenze.PerformClick()
+            IO.File.WriteAllLines("/tmp/seen.txt", w.Seen)
         End Using
         Assert.Equal(1, CInt(Sql("select presente from presenze where corsi_idcorso = @p0", idcorso).Rows(0)(0)))
 

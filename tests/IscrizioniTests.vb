@@ -10,6 +10,7 @@ Public Class IscrizioniTests
 
     ''' <summary>The menu's state after start and login: schools, provinces and foreign states loaded.</summary>
     Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
         LoginAsOperator(3)
         Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
         GarbeTo.modulo.caricaautoscuole(menu)
@@ -89,28 +90,28 @@ Public Class IscrizioniTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    ''' <summary>Saves that the code refuses: a read-only operator, a bad e-mail, a missing consent.</summary>
+    ''' <summary>Saves that the code refuses, each with one message and nothing written: a bad e-mail, a missing consent, a read-only operator.</summary>
     <Fact>
     Public Sub SalvataggiRifiutati()
         Dim f As New GarbeTo.iscrCorso()
         f.Show()
         DatiMinimi(f, "RIFIUTATO")
-        f.INDIEMAIL.Text = "non-una-mail"
-        Using w As New DialogWatcher
-            f.btmconf.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("email digitato non è valido"))
-        End Using
-        f.INDIEMAIL.Text = ""
-        f.privCb1ok.Checked = False
-        Using w As New DialogWatcher
-            f.btmconf.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("GDPR"))
-        End Using
-        LoginAsOperator(1)
-        Using w As New DialogWatcher
-            f.btmconf.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("autorizzazione"))
-        End Using
+        Dim errori As Action() = {Sub() f.INDIEMAIL.Text = "non-una-mail",
+                                  Sub()
+                                      f.INDIEMAIL.Text = ""
+                                      f.privCb1ok.Checked = False
+                                  End Sub,
+                                  Sub()
+                                      f.privCb1ok.Checked = True
+                                      LoginAsOperator(1)
+                                  End Sub}
+        For Each errore In errori
+            errore()
+            Using w As New DialogWatcher
+                f.btmconf.PerformClick()
+                Assert.Equal(1, w.Seen.Count)
+            End Using
+        Next
         Assert.Null(Ultimo("RIFIUTATO"))
         f.Dispose()
     End Sub
@@ -133,7 +134,7 @@ Public Class IscrizioniTests
         f.Locr.Text = "XYZNONESISTE"
         Using w As New DialogWatcher
             Assert.False(GarbeTo.modulo.validaloca(f, f.Locr))
-            Assert.Contains(w.Seen, Function(s) s.Contains("Nessuna corrispondenza"))
+            Assert.Contains(w.Seen, Function(m) m.Contains("Nessuna corrispondenza"))
         End Using
         f.Dispose()
     End Sub

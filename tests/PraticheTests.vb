@@ -9,7 +9,7 @@ Public Class PraticheTests
 
     Private Const XmlEsame As String = "<pren:richiesta xmlns:pren=""http://www.dtt.it/xsd/PrenotaPatenteWS""><pren:marcaOperativa>75TO123456</pren:marcaOperativa>" &
         "<pren:cognome>ROSSI</pren:cognome><pren:nome>MARIA</pren:nome><pren:sesso>F</pren:sesso><pren:dataNascita>1999-04-03</pren:dataNascita>" &
-        "<pren:codiceFiscale>RSSMRA99D43L219X</pren:codiceFiscale><pren:categoria>B</pren:categoria><pren:statoRichiesta>DA_PAGARE</pren:statoRichiesta>" &
+        "<pren:codiceFiscale>RSSMRA99D43L219O</pren:codiceFiscale><pren:categoria>B</pren:categoria><pren:statoRichiesta>DA_PAGARE</pren:statoRichiesta>" &
         "<pren:codiceOperatore>TO0001</pren:codiceOperatore><pren:ufficioOperativo>TO</pren:ufficioOperativo></pren:richiesta>"
 
     Public Sub New()
@@ -93,7 +93,7 @@ Public Class PraticheTests
         d.BtnAcquisisci.Visible = True
         Dim visto As GarbeTo.iscrEsame = Nothing
         Using w As New DialogWatcher(Function(f)
-                                         If TypeOf f Is GarbeTo.iscrEsame Then visto = f : f.Close() : Return True
+                                         If TypeOf f Is GarbeTo.iscrEsame Then visto = f : f.BeginInvoke(New Action(AddressOf f.Close)) : Return True
                                          Return False
                                      End Function)
             d.BtnAcquisisci.PerformClick()

@@ -54,7 +54,9 @@ Public Class TrasmissioniTests
             t.Dispose()
         End Using
         Assert.StartsWith("98", f.PROTOCO.Text)
-        Assert.Equal(1, Sql("SELECT * FROM logope WHERE azione LIKE @p0", "%ESAME N° " & f.PROTOCO.Text & "%").Rows.Count)
+        Dim log = Sql("SELECT azione, operazione FROM logope ORDER BY idlogope DESC LIMIT 1")
+        Assert.Contains("ESAME N° " & f.PROTOCO.Text, log.Rows(0)("azione").ToString)
+        Assert.Equal("WE", log.Rows(0)("operazione"))
     End Sub
 
     <Fact>
@@ -137,5 +139,142 @@ Public Class TrasmissioniTests
             Assert.Contains(w.Seen, Function(s) s.Contains("già prenotato"))
         End Using
         n.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub StampaFacsimileRichiestaEsame()
+        Dim f = Esame("GIALLI", "GLLLCU90E12L219Q")
+        Using w As New DialogWatcher()
+            Invia(f, "operaz1").Dispose()
+            Dim prima = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").Length
+            Invia(f, "stam2").Dispose()
+            Dim pdf = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").OrderBy(Function(x) IO.File.GetLastWriteTime(x)).Last
+            Assert.True(IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").Length > prima, String.Join(";", w.Seen))
+            Dim testo = Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(pdf))
+            Assert.StartsWith("%PDF", testo)
+            Assert.Contains(f.PROTOCO.Text, testo)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoPrimaESecondaFase()
+        Dim r = GarbeTo.My.MyProject.Forms.iscrRinnovo
+        If Not r.Visible Then r.Show()
+        If r.codautos.Items.Count = 0 Then r.codautos.Items.AddRange({"****", "TO0001"})
+        r.codautos.SelectedIndex = 1
+        r.cog.Text = "ROSA"
+        r.Nom.Text = "ELENA"
+        r.datn.MyDate.Text = "03/04/1960"
+        r.Codf.Text = "RSOLNE60D43L219W"
+        r.npatposs.Text = "TO1234567A"
+        r.TIPPAG.SelectedItem = "RECUPERO CREDITO"
+        r.propat.Text = ""
+        r.codicecandidato.Text = "0"
+        Using w As New DialogWatcher()
+            Invia(r, "Oprinn1").Dispose()
+            Assert.StartsWith("CVA", r.propat.Text)
+            ' the second phase is the doctor's: with his credentials given, the CED activates the renewal
+            GarbeTo.modulo.userMedico = "medico01"
+            GarbeTo.modulo.passMedico = "pwmedico"
+            r.datvis.MyDate.Text = Now.ToShortDateString
+            Invia(r, "Oprinn5").Dispose()
+        End Using
+        Dim stato = GarbeTo.modulo.wsValore(GarbeTo.modulo.inviows("/services/dettaglioRinnovoPatente", GarbeTo.modulo.wsRichiesta("dettaglioRinnovoPatenteRequest", "<dtt:protocollo>" & r.propat.Text & "</dtt:protocollo>"), "utenteportale", "passportale"), "pren:stato")
+        Assert.Equal("ATTIVO", stato)
+        GarbeTo.modulo.userMedico = ""
+        GarbeTo.modulo.passMedico = ""
+    End Sub
+
+    <Fact>
+    Public Sub CertificatoMedicoPrimaFaseESenzaPagamento()
+        Dim c = GarbeTo.My.MyProject.Forms.iscrCerMed
+        If Not c.Visible Then c.Show()
+        If c.codautos.Items.Count = 0 Then c.codautos.Items.AddRange({"****", "TO0001"})
+        c.codautos.SelectedIndex = 1
+        c.cog.Text = "NERO"
+        c.Nom.Text = "PAOLO"
+        c.datn.MyDate.Text = "01/02/1985"
+        c.Codf.Text = "NREPLA85B01L219T"
+        c.idRichiesta.Text = ""
+        c.codicecandidato.Text = "0"
+        Using w As New DialogWatcher()
+            c.cmPagam.SelectedIndex = 0
+            Invia(c, "opmed1")
+            Assert.Contains(w.Seen, Function(x) x.Contains("Modalità di Pagamento"))
+            c.cmPagam.SelectedItem = "NESSUNO"
+            Invia(c, "opmed1").Dispose()
+        End Using
+        Assert.NotEqual("", c.idRichiesta.Text)
+        Assert.Equal("PRIMA FASE", c.statorichiesta.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PortaleRecuperaDatiRichiesta()
+        Dim risp = GarbeTo.modulo.inviows("/services/inserimentoPrenotazioneDuplicato", GarbeTo.modulo.wsRichiesta("inserimentoPrenotazioneDuplicatoRequest",
+            "<dtt:cognome>AZZURRI</dtt:cognome><dtt:nome>GINO</dtt:nome><dtt:codiceFiscale>ZZRGNI70A01L219U</dtt:codiceFiscale><dtt:comuneResidenza>TORINO</dtt:comuneResidenza>"), "utenteportale", "passportale")
+        Dim prot = GarbeTo.modulo.wsValore(risp, "pren:protocollo")
+        Dim f = Esame("", "")
+        f.Nom.Text = ""
+        Using w As New DialogWatcher(Function(x) TypeOf x Is GarbeTo.Portale OrElse TypeOf x Is GarbeTo.connessioneportalenew)
+            Dim p = GarbeTo.My.MyProject.Forms.Portale
+            f.BeginInvoke(Sub()
+                              p.txtProtocollo.Text = prot
+                              p.btnCerca.PerformClick()
+                          End Sub)
+            p.ShowDialog(f)
+        End Using
+        Assert.Equal("AZZURRI", f.cog.Text)
+        Assert.Equal("ZZRGNI70A01L219U", f.Codf.Text)
+        Assert.Equal("TORINO", f.Locr.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RicercaCreditiRichiesteCancellate()
+        Dim risp = GarbeTo.modulo.inviows("/services/inserimentoRichiestaEsame", GarbeTo.modulo.wsRichiesta("inserimentoRichiestaEsameRequest",
+            "<dtt:cognome>CELESTI</dtt:cognome><dtt:nome>ADA</dtt:nome><dtt:codiceFiscale>CLSDAA80A41L219S</dtt:codiceFiscale><dtt:tipologiaPagamento>PA</dtt:tipologiaPagamento>"), "utenteportale", "passportale")
+        Dim prot = GarbeTo.modulo.wsValore(risp, "pren:marcaOperativa")
+        GarbeTo.modulo.inviows("/services/cancellazioneRichiestaEsame", GarbeTo.modulo.wsRichiesta("cancellazioneRichiestaEsameRequest", "<dtt:marcaOperativa>" & prot & "</dtt:marcaOperativa>"), "utenteportale", "passportale")
+        Dim m = GarbeTo.My.MyProject.Forms.menuonline
+        Dim righe As New List(Of String)
+        Using w As New DialogWatcher(Function(x)
+                                         If TypeOf x Is GarbeTo.dettcrediti Then righe.AddRange(DirectCast(x, GarbeTo.dettcrediti).eleCrediti.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("crprotocollo").Value)))
+                                         Return False
+                                     End Function)
+            m.Show()
+            m.btnRicCrediti.PerformClick()
+            m.CodautosStaRin.SelectedIndex = 1
+            m.Button4.PerformClick()
+        End Using
+        Assert.Contains(prot, righe)
+        m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CambioPasswordPortaleSalvataPerLAutoscuola()
+        Dim m As New GarbeTo.menuonline
+        Dim cambia = Sub(nuova As String)
+                         m.Button3.PerformClick()
+                         m.codautos2.SelectedIndex = 1
+                         m.newpassw.Text = nuova
+                         m.confNewPassw.Text = nuova
+                         m.invio.PerformClick()
+                     End Sub
+        Try
+            Using w As New DialogWatcher()
+                m.Show()
+                cambia("corta")
+                Assert.Contains(w.Seen, Function(x) x.Contains("8 caratteri"))
+                cambia("Nuov!202")
+            End Using
+            Assert.Equal("Nuov!202", Sql("SELECT pasportdec FROM autoscuole WHERE idautoscuole = 1").Rows(0)(0))
+        Finally
+            ' the school's first password again, on the portal and in the archive, for the other tests
+            Using wc As New Net.WebClient()
+                wc.UploadString(GarbeTo.My.Settings.urlministero & "eai/sicurezza-ws-pass/services/cambioPassword", "<Envelope><idUtente>utenteportale</idUtente><vecchiaPassword>Nuov!202</vecchiaPassword>" &
+                                "<nuovaPassword>passportale</nuovaPassword><confermaNuovaPassword>passportale</confermaNuovaPassword></Envelope>")
+            End Using
+            Sql("UPDATE autoscuole SET pasportdec = 'passportale' WHERE idautoscuole = 1")
+            m.Dispose()
+        End Try
     End Sub
 End Class

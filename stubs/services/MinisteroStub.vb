@@ -117,12 +117,12 @@ Public Class MinisteroStub
         Return {tp}
     End Function
 
-    ''' <summary>A new protocol in the ministry's format: 98 exams, 75 duplicates/conversions, 74 CQC (2 digits, office, letter, 5 digits); renewals CV+7 digits; certificates CMA+15 digits.</summary>
+    ''' <summary>A new protocol in the ministry's format: 98 exams, 75 duplicates/conversions, 74 CQC (2 digits, office, letter, 5 digits); renewals CVA+7 digits; certificates CMA+15 digits.</summary>
     Private Shared Function NuovoProtocollo(tipo As String, ufficio As String) As String
         contatore += 1
         Dim uff As String = (New String(If(ufficio, "").ToUpper.Where(AddressOf Char.IsLetter).ToArray) & "TO").Substring(0, 2)
         Select Case tipo
-            Case "RinnovoPatente" : Return "CV" & (1000000 + contatore).ToString("0000000")
+            Case "RinnovoPatente" : Return "CVA" & (1000000 + contatore).ToString("0000000")
             Case "CertificatoMedico" : Return "CMA" & (contatore).ToString("000000000000000")
             Case "PrenotazioneDuplicato", "PrenotazioneConversione" : Return "75" & uff & "A" & contatore.ToString("00000")
             Case "PrenotazionePatentiCqc", "PrenotazioneCQC" : Return "74" & uff & "A" & contatore.ToString("00000")
@@ -184,7 +184,7 @@ Public Class MinisteroStub
             r("codiceStatino") = If(tipo = "RichiestaEsame", CodiceStatino(), "")
             r("dataInserimento") = Oggi()
             r("codiceOperatore") = Valore(f, "codOperatore")
-            r("stato") = If(Valore(f, "tipologiaPagamento") = "PA", "DA PAGARE", If(tipo = "RinnovoPatente", "PRIMA FASE RINNOVO COMPLETATA", If(tipo = "CertificatoMedico", If(op.Contains("PrimaFase"), "PRIMA FASE", "INSERITA"), "INSERITA")))
+            r("stato") = If(Valore(f, "tipologiaPagamento") = "PA" OrElse Valore(f, "tipologiaPagamento") = "P", "DA PAGARE", If(tipo = "RinnovoPatente", "PRIMA FASE RINNOVO COMPLETATA", If(tipo = "CertificatoMedico", If(op.Contains("PrimaFase"), "PRIMA FASE", "INSERITA"), "INSERITA")))
             richieste.Add(r)
             Return Busta("<pren:" & risposta & ">" & El("descrizioneMessaggio", "Richiesta inserita correttamente con protocollo " & r("protocollo") & ".") & Campi(r) & "</pren:" & risposta & ">")
         End If
