@@ -49,7 +49,8 @@ CREATE TABLE IF NOT EXISTS iscritnew (
 CREATE TABLE IF NOT EXISTS interno (
   iscritti_cod_ana INT PRIMARY KEY, codautos VARCHAR(10), tipoiscrn VARCHAR(2), rich VARCHAR(4), datiscr DATE, datareg DATE,
   nreg SMALLINT, priv1 VARCHAR(2), priv2 VARCHAR(2), categpat VARCHAR(60), patrich VARCHAR(4), cambio VARCHAR(2),
-  anoes VARCHAR(2), patapp VARCHAR(10), teogui VARCHAR(2), datpagopa VARCHAR(120));
+  anoes VARCHAR(2), patapp VARCHAR(10), teogui VARCHAR(2), datpagopa VARCHAR(120),
+  tippag VARCHAR(30), espagam VARCHAR(60), protrecu VARCHAR(20), codrecu VARCHAR(30), datappr DATE NULL);
 CREATE TABLE IF NOT EXISTS recapititel (
   iscritti_cod_ana INT PRIMARY KEY, tel1 VARCHAR(30), tel2 VARCHAR(30), tel3 VARCHAR(30), ubi1 VARCHAR(40), ubi2 VARCHAR(40),
   ubi3 VARCHAR(40), email VARCHAR(120));
@@ -57,7 +58,7 @@ CREATE TABLE IF NOT EXISTS fotodb (iscritti_cod_ana INT PRIMARY KEY, foto MEDIUM
 CREATE TABLE IF NOT EXISTS note (idnota INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT NOT NULL UNIQUE, txtnote TEXT);
 CREATE TABLE IF NOT EXISTS patentiposs (
   idpatposs INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT NOT NULL UNIQUE, npatposs VARCHAR(20), emisspat DATE,
-  scadpat DATE, luogopat VARCHAR(80));
+  scadpat DATE, luogopat VARCHAR(80), pscadm DATE NULL, pscadp DATE NULL);
 CREATE TABLE IF NOT EXISTS documenti (
   iddocum INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT NOT NULL UNIQUE, tipdoc SMALLINT, ndocum VARCHAR(30),
   emiss DATE, scadenza DATE, luogo VARCHAR(80));
@@ -67,7 +68,7 @@ CREATE TABLE IF NOT EXISTS daticqc (
 CREATE TABLE IF NOT EXISTS abilitazioni (
   idabili INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT NOT NULL, tipo VARCHAR(4) NOT NULL, annotaz1 VARCHAR(10),
   annotaz2 VARCHAR(10), annotaz3 VARCHAR(10), annotaz4 VARCHAR(10), annotaz5 VARCHAR(10), dataabilita DATE,
-  indicatore VARCHAR(1), UNIQUE KEY (iscritti_cod_ana, tipo));
+  indicatore VARCHAR(1), teoriaE VARCHAR(2), UNIQUE KEY (iscritti_cod_ana, tipo));
 CREATE TABLE IF NOT EXISTS altro (
   iscritti_cod_ana INT PRIMARY KEY, punti INT, mctc VARCHAR(20), cqcrich VARCHAR(2), protrichpat VARCHAR(20), statoestero VARCHAR(80));
 CREATE TABLE IF NOT EXISTS newprezzi (
@@ -79,7 +80,7 @@ CREATE TABLE IF NOT EXISTS contab (
 CREATE TABLE IF NOT EXISTS notecontab (acc_idacconto INT PRIMARY KEY, txtnotaC VARCHAR(250));
 CREATE TABLE IF NOT EXISTS statini (
   idstatino INT AUTO_INCREMENT PRIMARY KEY, statino VARCHAR(20), iscritti_cod_ana INT, datains DATE, nreg VARCHAR(10),
-  datareg DATE, datafrosa DATE, scadfrosa DATE, datscad DATE, marchetta VARCHAR(30), mctc VARCHAR(20), KEY (iscritti_cod_ana));
+  datareg DATE, datafrosa DATE, scadfrosa DATE, datscad DATE, marchetta VARCHAR(30), mctc VARCHAR(20), stato VARCHAR(40), KEY (iscritti_cod_ana));
 CREATE TABLE IF NOT EXISTS guiaccomp (
   iscritti_cod_ana INT PRIMARY KEY, nominativo VARCHAR(120), datan DATE, cittan VARCHAR(80), provn VARCHAR(4), stat VARCHAR(80),
   siglas VARCHAR(10), cittae VARCHAR(80),
@@ -88,18 +89,20 @@ CREATE TABLE IF NOT EXISTS guiaccomp (
   nominativoa3 VARCHAR(120), datemissa3 DATE, npatpossa3 VARCHAR(20), datana3 DATE, cittana3 VARCHAR(80), provna3 VARCHAR(4), stata3 VARCHAR(80), siglaa3 VARCHAR(10), cittaea3 VARCHAR(80),
   genitore SMALLINT);
 CREATE TABLE IF NOT EXISTS certmedico (
-  idcert INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, idrichiesta VARCHAR(30), data DATE, protocollo VARCHAR(20),
+  idcertmed INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, idrichiesta VARCHAR(30), data DATE, protocollo VARCHAR(20),
   stato VARCHAR(40), ricvol VARCHAR(10), cmboll VARCHAR(30), cmcodpagam VARCHAR(40), cmpagamento VARCHAR(20), cmautos VARCHAR(10),
   noterich VARCHAR(250), patm VARCHAR(4), cml VARCHAR(10), ann1 VARCHAR(10), ann2 VARCHAR(10), ann3 VARCHAR(10), ann4 VARCHAR(10),
-  ann5 VARCHAR(10), KEY (iscritti_cod_ana));
+  ann5 VARCHAR(10), UNIQUE KEY (iscritti_cod_ana));
 CREATE TABLE IF NOT EXISTS visite (
-  idvisita INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, datvis DATE, codmed VARCHAR(20), protmed VARCHAR(30),
+  idvisite INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, datvis DATE, codmed VARCHAR(20), protmed VARCHAR(30),
   newscad DATE, note VARCHAR(250), extratime VARCHAR(2), reaz VARCHAR(2), eliam VARCHAR(1), elia VARCHAR(1), espgui INT,
-  KEY (iscritti_cod_ana));
+  UNIQUE KEY (iscritti_cod_ana));
 CREATE TABLE IF NOT EXISTS presctecn (
   idprescrizione INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, prescrizione VARCHAR(10), velocita VARCHAR(10),
   distanza VARCHAR(10), KEY (iscritti_cod_ana));
 
+-- candidate register (issue 3): the older price table, only joined (on iscritti_cod_ana) by frmRiepilogo.
+CREATE TABLE IF NOT EXISTS prezzi (iscritti_cod_ana INT PRIMARY KEY);
 -- candidate register (issue 3): price lists of the schools, read by modulo.impostaprezzi.
 CREATE TABLE IF NOT EXISTS listini (
   idlistino INT AUTO_INCREMENT PRIMARY KEY, codautos VARCHAR(10), tipoiscr VARCHAR(2), motivo VARCHAR(2), descr VARCHAR(200),
@@ -246,6 +249,20 @@ CREATE TABLE IF NOT EXISTS presenze (
 -- == prints (issue 7) ==
 
 -- == cash desk and e-invoicing (issue 8) ==
+-- resocon.trovaguide joins the enrolment on interno.cod_ana: the same key as iscritti_cod_ana
+ALTER TABLE interno ADD COLUMN IF NOT EXISTS cod_ana INT AS (iscritti_cod_ana) VIRTUAL;
+-- paid lessons and exams per operator and day, read by resocon.trovaguide
+CREATE TABLE IF NOT EXISTS guide (
+  idguida INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, data_guida DATE, operatori_idoperatori INT, soldi DECIMAL(10,2),
+  KEY (data_guida, operatori_idoperatori)
+);
+CREATE TABLE IF NOT EXISTS guiesa (
+  idguiesa INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, dataesa DATE, operatori_idoperatori INT, soldi DECIMAL(10,2),
+  KEY (dataesa, operatori_idoperatori)
+);
+-- resocon and the receipt archive read the operators as nome/cancella: the same data as nominativo/cancellato
+ALTER TABLE operatori ADD COLUMN IF NOT EXISTS nome VARCHAR(60) AS (nominativo) VIRTUAL,
+  ADD COLUMN IF NOT EXISTS cancella TINYINT(1) AS (cancellato) VIRTUAL;
 -- schools' fiscal data, e-invoicing and tax-agency portal credentials (datifisc, cassa, newfatturaz, arubafattura)
 CREATE TABLE IF NOT EXISTS datifatt (
   idautos INT AUTO_INCREMENT PRIMARY KEY, codautos VARCHAR(10) NOT NULL UNIQUE,
@@ -325,6 +342,15 @@ CREATE TABLE IF NOT EXISTS iuvpagam (
   dominio VARCHAR(20), fee DOUBLE, imptot DOUBLE, datapag DATETIME, staiuvpt VARCHAR(1), idpagamento VARCHAR(60), operid VARCHAR(60),
   verifcode VARCHAR(60), KEY (richiesta_idrichiesta)
 );
+-- pagoPA price list behind the tariff lists of pagoPA "Crea Carrelli" (tariffe = amount in euro)
+CREATE TABLE IF NOT EXISTS tariffepagopa (
+  idtariffa INT AUTO_INCREMENT PRIMARY KEY, desctariffario VARCHAR(20), categoria VARCHAR(60), catalogo VARCHAR(60), codtarif VARCHAR(10),
+  desctipprat VARCHAR(150), importi VARCHAR(60), codtipprat VARCHAR(10), tariffe DOUBLE
+);
+INSERT INTO tariffepagopa (desctariffario, categoria, catalogo, codtarif, desctipprat, importi, codtipprat, tariffe)
+  SELECT * FROM (SELECT 'NAZIONALE' a, 'PATENTI' b, 'CONSEGUIMENTO' c, 'N001' d, 'DIRITTI MOTORIZZAZIONE PATENTE' e, '10,20' f, 'PB' g, 10.2 h
+  UNION ALL SELECT 'NAZIONALE', 'PATENTI', 'CONSEGUIMENTO', 'N002', 'IMPOSTA DI BOLLO PATENTE', '16,00', '7O', 16.0) x
+  WHERE NOT EXISTS (SELECT 1 FROM tariffepagopa);
 -- request summaries of Satispay payments, in their own database
 CREATE DATABASE IF NOT EXISTS satispay;
 CREATE TABLE IF NOT EXISTS satispay.iuvrich (

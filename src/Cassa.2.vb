@@ -175,10 +175,10 @@ Partial Public Class cassa
 
                             For iriga = 0 To dgDett.Rows.Count - 1
                                 sqlCmd.Parameters("@scontrino_idscontrino").Value = CInt(txtidscontrino.Text)
-                                sqlCmd.Parameters("@qta").Value = CInt(dgDett.Item("dgqtadett", iriga).Value.ToString())
-                                sqlCmd.Parameters("@descr").Value = (dgDett.Item("dgdescrdett", iriga).Value.ToString())
-                                sqlCmd.Parameters("@importo").Value = CDec(dgDett.Item("dgimpdett", iriga).Value.ToString())
-                                sqlCmd.Parameters("@iva").Value = dgDett.Item("dgivadett", iriga).Value.ToString()
+                                sqlCmd.Parameters("@qta").Value = CInt(dgDett.Item("dgqtaDett", iriga).Value.ToString())
+                                sqlCmd.Parameters("@descr").Value = (dgDett.Item("dgDescrDett", iriga).Value.ToString())
+                                sqlCmd.Parameters("@importo").Value = CDec(dgDett.Item("dgImpDett", iriga).Value.ToString())
+                                sqlCmd.Parameters("@iva").Value = dgDett.Item("dgIvaDett", iriga).Value.ToString()
                                 ' Line discounts are always saved as zero.
                                 sqlCmd.Parameters("@sconto").Value = 0.0
                                 sqlCmd.ExecuteNonQuery()
@@ -490,10 +490,9 @@ Partial Public Class cassa
             Dim basicAuthenticationInfo As New System.Net.NetworkCredential(My.Settings.smtpcassautente, My.Settings.smtpcassapassword)
             SmtpMail.Host = My.Settings.smtpcassa
             SmtpMail.Port = CInt(My.Settings.smtpcassaporta)
-            ' UseDefaultCredentials must be set before Credentials. Setting it to True replaces
-            ' the credentials with the default ones, so in the reverse order the explicit login
-            ' would be lost.
-            SmtpMail.UseDefaultCredentials = True
+            ' The explicit login below is what is sent (Mono does not implement default
+            ' credentials, so they are switched off rather than on).
+            SmtpMail.UseDefaultCredentials = False
             SmtpMail.Credentials = basicAuthenticationInfo
             SmtpMail.Send(message)
 

@@ -342,9 +342,10 @@ Public Class GeCorsi
         p.txtNcorso.Text = ncorso.Text & "/" & AnnCorso.Text
         p.txtCodaut.Text = codautos.SelectedItem.ToString
         p.txtTipoCorso.Text = cmbTipocorso.SelectedItem.ToString
+        ' One panel at a time: base the lesson's register, base2 the association, base3 one candidate.
         p.base.Visible = (sender Is btnPresenze)
         p.base2.Visible = (sender Is btnAssocia)
-        p.PresenzeSingolo.Visible = (sender Is btnPresSingolo)
+        p.base3.Visible = (sender Is btnPresSingolo)
         If sender Is btnPresSingolo Then
             If eleIscritti.CurrentRow Is Nothing OrElse IsDBNullOrEmpty(If(eleIscritti("iscrIdcand", eleIscritti.CurrentRow.Index).Value, "").ToString) Then Exit Sub
             Dim r As Integer = eleIscritti.CurrentRow.Index

@@ -173,7 +173,18 @@ Partial Public Class NAVIGATOREnew
 
     Private Async Sub EleSedute_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles EleSedute.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
-        Await caricadettagliosessioneAsync()
+        If Not automatic Then
+            Await caricadettagliosessioneAsync()
+            Exit Sub
+        End If
+        ' automatic mode: the chosen list's candidates are booked in this session one by one
+        Await caricadettagliosessioneAUTAsync()
+        If newDg.RowCount = 0 Then
+            MsgBox("Nessun candidato nell'elenco selezionato per la prenotazione automatica.")
+            Exit Sub
+        End If
+        newDg.CurrentCell = newDg("newDgNom", 0)
+        avviaautomatico()
     End Sub
 
     ''' <summary>Reads the selected session's detail (turns and booked candidates) into SchemaTurni and EleCandidati.</summary>
@@ -269,8 +280,30 @@ Partial Public Class NAVIGATOREnew
     Private Async Function caricadettagliosessioneAUTAsync() As Task
         Await caricadettagliosessioneAsync()
         If EleDateAut.CurrentRow IsNot Nothing Then caricanominativi(CInt(EleDateAut("iddateesame", EleDateAut.CurrentRow.Index).Value))
-        newDg.DataSource = EleNominativi.DataSource
+        newDg.DataSource = Nothing
+        newDg.Rows.Clear()
+        Dim lista = TryCast(EleNominativi.DataSource, DataTable)
+        If lista Is Nothing Then Exit Function
+        For Each c As DataRow In lista.Rows
+            newDg.Rows.Add(c("cognome"), c("idprecandidati"), c("codice"), c("lingua"), c("audio"), If(Val(c("turno").ToString) = 0, 1, c("turno")), "")
+        Next
     End Function
+
+    ''' <summary>Starts (or restarts from the current candidate) the automatic booking of the list in newDg.</summary>
+    Private Sub avviaautomatico()
+        arresta = False
+        continuaprocedura = True
+        avviaautomaticoillimitato()
+    End Sub
+
+    Private Sub btnStop_Click(sender As Object, e As EventArgs) Handles btnStop.Click
+        If btnStop.Text = "RIAVVIA" Then
+            avviaautomatico()
+        Else
+            continuaprocedura = False
+            btnStop.Text = "RIAVVIA"
+        End If
+    End Sub
 
     ''' <summary>
     ''' Sends the candidate of GroupCandidato (code, surname initials, turn, language, audio) to the

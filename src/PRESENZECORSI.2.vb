@@ -236,7 +236,7 @@ Partial Public Class PRESENZECORSI
                         If dtpresedit.Rows.Count > 0 Then
                             If dtpresedit.Rows(0)("presente") = True Then elePresenze("lezPresente", z1).Value = True
                             If dtpresedit.Rows(0)("assente") = True Then elePresenze("lezAssente", z1).Value = True
-                            elePresenze("lezidpresenza", z1).Value = dtpresedit.Rows(0)("idpresenza")
+                            elePresenze("lezidPresenza", z1).Value = dtpresedit.Rows(0)("idpresenza")
                         End If
                     Catch ex As Exception
                         messag = "Errore durante il caricamento delle presenze :" & vbLf & ex.Message

@@ -78,7 +78,7 @@ Partial Public Class PRESENZECORSI
                 Try
                     If sender Is Button2 Then
                         For i As Integer = 0 To elePresenze.RowCount - 1
-                            salvapresenza(cmd, elePresenze("lezidpresenza", i).Value, elePresenze("lezIdcand", i).Value, idlez,
+                            salvapresenza(cmd, elePresenze("lezidPresenza", i).Value, elePresenze("lezIdcand", i).Value, idlez,
                                           CBool(If(elePresenze("lezPresente", i).Value, False)), CBool(If(elePresenze("lezAssente", i).Value, False)))
                         Next
                     Else

@@ -116,7 +116,7 @@ Partial Public Class resocon
                             ' then hidden. This keeps row indexes the same as the query order in
                             ' both grids.
                             If result.Rows(nRig)("cancella") = True Then
-                                eleOperatori.Item("eleopcancellato", eleOperatori.RowCount - 1).Value = True
+                                eleOperatori.Item("eleOpCancellato", eleOperatori.RowCount - 1).Value = True
                                 eleOperatori.Item("elenomeoperatore", eleOperatori.RowCount - 1).Value = "*" & result.Rows(nRig)("nome").ToString
                                 eleOperatori.Item("eleContanti", eleOperatori.RowCount - 1).Value = 0
                                 eleOperatori.Item("eleElettronico", eleOperatori.RowCount - 1).Value = 0
@@ -126,7 +126,7 @@ Partial Public Class resocon
                                 ' the row just added.
                                 eleOperatori.Rows(nRig).Visible = False
                             Else
-                                eleOperatori.Item("eleopcancellato", eleOperatori.RowCount - 1).Value = False
+                                eleOperatori.Item("eleOpCancellato", eleOperatori.RowCount - 1).Value = False
                                 eleOperatori.Item("elenomeoperatore", eleOperatori.RowCount - 1).Value = result.Rows(nRig)("nome").ToString
                                 eleOperatori.Item("eleContanti", eleOperatori.RowCount - 1).Value = 0
                                 eleOperatori.Item("eleElettronico", eleOperatori.RowCount - 1).Value = 0
@@ -258,7 +258,7 @@ Partial Public Class resocon
 
             Using conn As MySqlConnection = New MySqlConnection(strMySqlConn)
                 conn.Open()
-                comando = " Select interno.codautos, interno.datiscr, interno.tipoiscrn, iscritti.cogn, iscritti.nom,iscritti_cod_ana, soldi from guide "
+                comando = " Select interno.codautos, interno.datiscr, interno.tipoiscrn, iscritti.cogn, iscritti.nom,guide.iscritti_cod_ana, soldi from guide "
                 comando &= "INNER JOIN ISCRITTI on iscritti.cod_ana = guide.iscritti_cod_ana "
                 comando &= "INNER JOIN INTERNO on interno.cod_ana = guide.iscritti_cod_ana "
                 ' Only positive amounts are taken, so entries with soldi of 0 or less never
@@ -291,7 +291,7 @@ Partial Public Class resocon
                     ' The same command is reused with only the text replaced, so the earlier
                     ' parameters stay attached. Both queries must therefore keep the names
                     ' @dataelab and @idoper.
-                    comando = " Select interno.codautos, interno.datiscr, interno.tipoiscrn, iscritti.cogn, iscritti.nom,iscritti_cod_ana, soldi from guiesa "
+                    comando = " Select interno.codautos, interno.datiscr, interno.tipoiscrn, iscritti.cogn, iscritti.nom,guiesa.iscritti_cod_ana, soldi from guiesa "
                     comando &= "INNER JOIN ISCRITTI on iscritti.cod_ana = guiesa.iscritti_cod_ana "
                     comando &= "INNER JOIN INTERNO on interno.cod_ana = guiesa.iscritti_cod_ana "
                     comando &= "where dataesa = @dataelab And operatori_idoperatori = @idoper And soldi > " & 0
@@ -460,8 +460,8 @@ Partial Public Class resocon
                 e.Graphics.DrawString(CDbl(dgProspetto.Item("dgPgui", nRig).Value.ToString).ToString("C"), fontdaf42, Brushes.Black, rettangolo, SV)
             End If
             rettangolo = New Rectangle(525, ottaviopag, 100, 20)
-            If Not IsNothing(dgProspetto.Item("dgPcassa", nRig).Value) Then
-                e.Graphics.DrawString(CDbl(dgProspetto.Item("dgPcassa", nRig).Value.ToString).ToString("C"), fontdaf42, Brushes.Black, rettangolo, SV)
+            If Not IsNothing(dgProspetto.Item("dgPCassa", nRig).Value) Then
+                e.Graphics.DrawString(CDbl(dgProspetto.Item("dgPCassa", nRig).Value.ToString).ToString("C"), fontdaf42, Brushes.Black, rettangolo, SV)
             End If
             rettangolo = New Rectangle(635, ottaviopag, 130, 20)
             If Not IsNothing(dgProspetto.Item("dgPtot", nRig).Value) Then

@@ -22,7 +22,7 @@ Partial Public Class acconti
     Friend WithEvents rtFinale As System.Windows.Forms.RichTextBox
     Friend WithEvents rtBody As System.Windows.Forms.RichTextBox
     Friend WithEvents rtEsenzione As System.Windows.Forms.RichTextBox
-    Friend WithEvents wb1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents wb1 As WebBrowserStampa
     Friend WithEvents codautos As System.Windows.Forms.ComboBox
     Friend WithEvents txttiposco As System.Windows.Forms.TextBox
 
@@ -182,7 +182,7 @@ Partial Public Class acconti
     ''' </summary>
     Private Sub acconti_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            wb1 = New WebBrowser
+            wb1 = New WebBrowserStampa
         Catch
         End Try
         cmbCausali.Items.AddRange(firstAcco.causali)

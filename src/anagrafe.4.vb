@@ -83,12 +83,16 @@ Partial Public Class anagrafe
         cmbpat.Enabled = False
         tipArch.SelectedIndex = 0
         mesiScad.SelectedIndex = 0
-        panscad.Visible = panFRPAT.Visible
         menuNuova = New ContextMenuStrip
         For i As Integer = 1 To cmbTipi.Items.Count - 1
             menuNuova.Items.Add(cmbTipi.Items(i).ToString).Tag = i
         Next
         CaricaDatiGriglia()
+    End Sub
+
+    ''' <summary>The foglio-rosa expiry filter belongs to the "Fogli Rosa e Patenti" mode (panFRPAT shown).</summary>
+    Private Sub anagrafe_Shown_scadenze(sender As Object, e As EventArgs) Handles Me.Shown
+        panscad.Visible = panFRPAT.Visible
     End Sub
 
     ''' <summary>

@@ -19,7 +19,7 @@ Partial Public Class arubafattura
         ' below throw.
         For i = 0 To gridIVA.RowCount - 1
             AliIva.Items.Add(gridIVA.Item("ivaDescrizione", i).Value.ToString)
-            siglaAliquote.Items.Add(gridIVA.Item("ivasigla", i).Value.ToString)
+            siglaAliquote.Items.Add(gridIVA.Item("ivaSigla", i).Value.ToString)
             ALIQUOTE.Items.Add(gridIVA.Item("ivapercentuale", i).Value.ToString)
         Next
         cmbTipoRitenuta.SelectedIndex = 0
@@ -234,7 +234,7 @@ Partial Public Class arubafattura
                                         If CDbl(dt.Rows(i)("sconto").ToString) > 0 Then elefatture.Item("elesconto", elefatture.RowCount - 1).Value = CDbl(dt.Rows(i)("sconto").ToString).ToString("0.00")
                                     End If
 
-                                    If Not IsDBNullOrEmpty(dt.Rows(i)("siglaae").ToString) Then elefatture.Item("elesiglaae", elefatture.RowCount - 1).Value = dt.Rows(i)("siglaae").ToString
+                                    If Not IsDBNullOrEmpty(dt.Rows(i)("siglaae").ToString) Then elefatture.Item("ELESIGLAAE", elefatture.RowCount - 1).Value = dt.Rows(i)("siglaae").ToString
 
                                     If Not IsDBNullOrEmpty(dt.Rows(i)("descrizione").ToString) Then elefatture.Item("eledescrizione", elefatture.RowCount - 1).Value = dt.Rows(i)("descrizione").ToString
 

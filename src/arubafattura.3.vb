@@ -82,7 +82,7 @@ Partial Public Class arubafattura
             ' AliIva entry i + 1 matches gridIVA row i because AliIva has one extra entry at index
             ' 0. With no matching code, the rate stays at index 0.
             For i As Integer = 0 To gridIVA.RowCount - 1
-                If elefatture.Item("eleivacod", elefatture.CurrentRow.Index).Value.ToString.Trim = gridIVA.Item("ivasigla", i).Value.ToString.Trim Then
+                If elefatture.Item("ELEIVACOD", elefatture.CurrentRow.Index).Value.ToString.Trim = gridIVA.Item("ivaSigla", i).Value.ToString.Trim Then
                     AliIva.SelectedIndex = i + 1
                     Exit For
                 End If
@@ -133,11 +133,11 @@ Partial Public Class arubafattura
 
         ' Issuer data is read from the gridAutos row at the combo's selected index, so the combo
         ' items and the grid rows must be in the same order.
-        e.Graphics.DrawString(gridAutos.Item("autdenom", codautos.SelectedIndex).Value.ToString, fontArial8, Brushes.Black, 25, 40)
-        e.Graphics.DrawString(gridAutos.Item("autindir", codautos.SelectedIndex).Value.ToString, fontArial8, Brushes.Black, 25, 55)
-        e.Graphics.DrawString(gridAutos.Item("autloc", codautos.SelectedIndex).Value.ToString + " - " + gridAutos.Item("autcap", codautos.SelectedIndex).Value.ToString + " (" + gridAutos.Item("autprov", codautos.SelectedIndex).Value.ToString + ")", fontArial8, Brushes.Black, 25, 70)
-        e.Graphics.DrawString("TEL. " + gridAutos.Item("autrecap", codautos.SelectedIndex).Value.ToString, fontArial8, Brushes.Black, 25, 85)
-        e.Graphics.DrawString("PARTITA I.V.A.  : " + gridAutos.Item("autiva", codautos.SelectedIndex).Value.ToString, fonttitiolo, Brushes.Black, 25, 100)
+        e.Graphics.DrawString(gridAutos.Item("autDenom", codautos.SelectedIndex).Value.ToString, fontArial8, Brushes.Black, 25, 40)
+        e.Graphics.DrawString(gridAutos.Item("autIndir", codautos.SelectedIndex).Value.ToString, fontArial8, Brushes.Black, 25, 55)
+        e.Graphics.DrawString(gridAutos.Item("autLoc", codautos.SelectedIndex).Value.ToString + " - " + gridAutos.Item("autCap", codautos.SelectedIndex).Value.ToString + " (" + gridAutos.Item("autProv", codautos.SelectedIndex).Value.ToString + ")", fontArial8, Brushes.Black, 25, 70)
+        e.Graphics.DrawString("TEL. " + gridAutos.Item("autRecap", codautos.SelectedIndex).Value.ToString, fontArial8, Brushes.Black, 25, 85)
+        e.Graphics.DrawString("PARTITA I.V.A.  : " + gridAutos.Item("autIva", codautos.SelectedIndex).Value.ToString, fonttitiolo, Brushes.Black, 25, 100)
 
         e.Graphics.DrawLine(blackpen, 30, 135, 770, 135)
 

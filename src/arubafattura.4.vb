@@ -120,12 +120,12 @@ Partial Public Class arubafattura
                                     ' A template stored with nature "N2" is written as "N2.2".
                                     ' Every other code is copied as it is.
                                     If dttelettera.Rows(xx).Item("siglaae").ToString = "N2" Then
-                                        elefatture.Item("elesiglaae", elefatture.RowCount - 1).Value = "N2.2"
+                                        elefatture.Item("ELESIGLAAE", elefatture.RowCount - 1).Value = "N2.2"
                                     Else
-                                        elefatture.Item("elesiglaae", elefatture.RowCount - 1).Value = dttelettera.Rows(xx).Item("siglaae").ToString
+                                        elefatture.Item("ELESIGLAAE", elefatture.RowCount - 1).Value = dttelettera.Rows(xx).Item("siglaae").ToString
                                     End If
                                 Else
-                                    elefatture.Item("elesiglaae", elefatture.RowCount - 1).Value = Nothing
+                                    elefatture.Item("ELESIGLAAE", elefatture.RowCount - 1).Value = Nothing
                                 End If
                                 If IsDBNullOrEmpty(dttelettera.Rows(xx).Item("descr").ToString) = False Then
                                     elefatture.Item("eledescrizione", elefatture.RowCount - 1).Value = dttelettera.Rows(xx).Item("descr").ToString
@@ -209,7 +209,7 @@ Partial Public Class arubafattura
             ' File name is "IT", the VAT number of the selected row in gridAutos, "_", then the
             ' number plus bis padded on the left with zeros to 5 characters: number "12" with bis
             ' "A" gives "0012A".
-            nomefile = "IT" & gridAutos.Item("autiva", codautos.SelectedIndex).Value.ToString & "_"
+            nomefile = "IT" & gridAutos.Item("autIva", codautos.SelectedIndex).Value.ToString & "_"
             If bis.Text.Trim <> "" Then
                 nomefile = nomefile & (nfattura.Text.Trim + bis.Text).ToString.PadLeft("5", "0")
             Else

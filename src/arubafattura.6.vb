@@ -75,7 +75,7 @@ Partial Public Class arubafattura
     Private Sub contaecalcola()
         Dim imponibile As Double = 0, imposta As Double = 0, nonimponibile As Double = 0
         For i As Integer = 0 To elefatture.RowCount - 1
-            If Not elefatture.Rows(i).Visible Then Continue For
+            If Not elefatture.Rows(i).Visible OrElse elefatture.Rows(i).IsNewRow Then Continue For
             Dim riga = elefatture.Rows(i)
             Dim importo As Double = Math.Round(CDbl(If(riga.Cells("eleqta").Value, 0)) * CDbl(If(riga.Cells("eleprezzo").Value, 0)), 2, MidpointRounding.AwayFromZero)
             If Not IsDBNullOrEmpty(riga.Cells("elesconto").Value) Then importo = Math.Round(importo * (1 - CDbl(riga.Cells("elesconto").Value) / 100), 2, MidpointRounding.AwayFromZero)
@@ -145,7 +145,7 @@ Partial Public Class arubafattura
         Dim riepilogo As New Dictionary(Of String, Double())
         contaecalcola()
         For i As Integer = 0 To elefatture.RowCount - 1
-            If Not elefatture.Rows(i).Visible Then Continue For
+            If Not elefatture.Rows(i).Visible OrElse elefatture.Rows(i).IsNewRow Then Continue For
             Dim r = elefatture.Rows(i)
             Dim aliquota As String = n2(r.Cells("eleiva").Value)
             Dim natura As String = If(r.Cells("ELESIGLAAE").Value, "").ToString
@@ -175,12 +175,12 @@ Partial Public Class arubafattura
         If txtCausale.Text.Trim <> "" Then documento.Add(New XElement("Causale", txtCausale.Text.Trim))
         Dim fattura As New XElement(ns + "FatturaElettronica", New XAttribute(XNamespace.Xmlns + "p", ns), New XAttribute("versione", "FPR12"),
             New XElement("FatturaElettronicaHeader",
-                New XElement("DatiTrasmissione", New XElement("IdTrasmittente", New XElement("IdPaese", "IT"), New XElement("IdCodice", aut("autiva"))),
+                New XElement("DatiTrasmissione", New XElement("IdTrasmittente", New XElement("IdPaese", "IT"), New XElement("IdCodice", aut("autIva"))),
                     New XElement("ProgressivoInvio", (nfattura.Text.Trim & bis.Text.Trim).PadLeft(5, "0"c)), New XElement("FormatoTrasmissione", "FPR12"),
                     New XElement("CodiceDestinatario", If(coddest.Text.Trim = "", "0000000", coddest.Text.Trim)),
                     If(pec.Text.Trim <> "", New XElement("PECDestinatario", pec.Text.Trim), Nothing)),
                 New XElement("CedentePrestatore",
-                    New XElement("DatiAnagrafici", New XElement("IdFiscaleIVA", New XElement("IdPaese", "IT"), New XElement("IdCodice", aut("autiva"))),
+                    New XElement("DatiAnagrafici", New XElement("IdFiscaleIVA", New XElement("IdPaese", "IT"), New XElement("IdCodice", aut("autIva"))),
                         New XElement("Anagrafica", New XElement("Denominazione", aut("autDenom"))), New XElement("RegimeFiscale", aut("autReg"))),
                     New XElement("Sede", New XElement("Indirizzo", aut("autIndir")), New XElement("CAP", aut("autCap")), New XElement("Comune", aut("autLoc")),
                         New XElement("Provincia", aut("autProv")), New XElement("Nazione", "IT"))),

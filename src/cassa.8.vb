@@ -164,4 +164,15 @@ Partial Public Class cassa
         codautos.Enabled = False
     End Sub
 
+    ''' <summary>Receipt options (print, e-mail, WhatsApp) of the document on screen.</summary>
+    Private Sub btnScontrino_Click(sender As Object, e As EventArgs) Handles btnScontrino.Click
+        If txtIdade.Text = "" Then
+            MsgBox("Il documento non risulta ancora emesso.")
+            Exit Sub
+        End If
+        gbStaScon.BringToFront()
+        gbStaScon.Visible = True
+        base.Enabled = False
+    End Sub
+
 End Class

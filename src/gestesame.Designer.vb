@@ -18,6 +18,7 @@ Partial Class gestesame
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.btnTeoria = New System.Windows.Forms.Button()
+        Me.btnCQC = New System.Windows.Forms.Button()
         Me.btnGuida = New System.Windows.Forms.Button()
         Me.btnEsamican = New System.Windows.Forms.Button()
         Me.btnNavigatore = New System.Windows.Forms.Button()
@@ -33,9 +34,18 @@ Partial Class gestesame
         Me.btnTeoria.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
         Me.Controls.Add(Me.btnTeoria)
         '
+        'btnCQC
+        '
+        Me.btnCQC.Location = New System.Drawing.Point(20, 78)
+        Me.btnCQC.Name = "btnCQC"
+        Me.btnCQC.Size = New System.Drawing.Size(300, 50)
+        Me.btnCQC.Text = "ESAMI QUIZ C.Q.C."
+        Me.btnCQC.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.Controls.Add(Me.btnCQC)
+        '
         'btnGuida
         '
-        Me.btnGuida.Location = New System.Drawing.Point(20, 78)
+        Me.btnGuida.Location = New System.Drawing.Point(20, 136)
         Me.btnGuida.Name = "btnGuida"
         Me.btnGuida.Size = New System.Drawing.Size(300, 50)
         Me.btnGuida.Text = "ESAMI DI GUIDA"
@@ -44,7 +54,7 @@ Partial Class gestesame
         '
         'btnEsamican
         '
-        Me.btnEsamican.Location = New System.Drawing.Point(20, 136)
+        Me.btnEsamican.Location = New System.Drawing.Point(20, 194)
         Me.btnEsamican.Name = "btnEsamican"
         Me.btnEsamican.Size = New System.Drawing.Size(300, 50)
         Me.btnEsamican.Text = "ESAMI DEL CANDIDATO"
@@ -53,7 +63,7 @@ Partial Class gestesame
         '
         'btnNavigatore
         '
-        Me.btnNavigatore.Location = New System.Drawing.Point(20, 194)
+        Me.btnNavigatore.Location = New System.Drawing.Point(20, 252)
         Me.btnNavigatore.Name = "btnNavigatore"
         Me.btnNavigatore.Size = New System.Drawing.Size(300, 50)
         Me.btnNavigatore.Text = "NAVIGATORE ESAMI"
@@ -62,7 +72,7 @@ Partial Class gestesame
         '
         'btmback
         '
-        Me.btmback.Location = New System.Drawing.Point(20, 262)
+        Me.btmback.Location = New System.Drawing.Point(20, 320)
         Me.btmback.Name = "btmback"
         Me.btmback.Size = New System.Drawing.Size(300, 40)
         Me.btmback.Text = "INDIETRO"
@@ -71,7 +81,7 @@ Partial Class gestesame
         'gestesame
         '
         Me.CancelButton = Me.btmback
-        Me.ClientSize = New System.Drawing.Size(340, 322)
+        Me.ClientSize = New System.Drawing.Size(340, 380)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -82,6 +92,7 @@ Partial Class gestesame
     End Sub
 
     Friend WithEvents btnTeoria As System.Windows.Forms.Button
+    Friend WithEvents btnCQC As System.Windows.Forms.Button
     Friend WithEvents btnGuida As System.Windows.Forms.Button
     Friend WithEvents btnEsamican As System.Windows.Forms.Button
     Friend WithEvents btnNavigatore As System.Windows.Forms.Button

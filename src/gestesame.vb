@@ -1,7 +1,13 @@
-''' <summary>Exams menu: theory and driving exam sessions, a candidate's exams and the ministry's exam navigator.</summary>
+''' <summary>Exams menu: theory (licence or CQC quiz) and driving exam sessions, a candidate's exams and the ministry's exam navigator.</summary>
 Public Class gestesame
 
     Private Sub btnTeoria_Click(sender As Object, e As EventArgs) Handles btnTeoria.Click
+        preTeoria.lTipo.Text = "T"
+        preTeoria.ShowDialog()
+    End Sub
+
+    Private Sub btnCQC_Click(sender As Object, e As EventArgs) Handles btnCQC.Click
+        preTeoria.lTipo.Text = "C"
         preTeoria.ShowDialog()
     End Sub
 

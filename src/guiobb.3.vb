@@ -231,7 +231,7 @@ Partial Public Class guiobb
                             ' ascending sequenza.
                             If ((CDate(dats.Rows(i)("dataguida").ToString) = CDate(dats.Rows(i - 1)("dataguida").ToString)) And dats.Rows(i)("modgui") = dats.Rows(i - 1)("modgui") And (dats.Rows(i - 1)("sequenza") + 1 = dats.Rows(i)("sequenza")) And dats.Rows(i)("targa").ToString = dats.Rows(i - 1)("targa").ToString) Then
                                 duratasejour = CInt(duratasejour + CInt(dats.Rows(i)("durata").ToString))
-                                dgGBpro("dgGBprodurata", rigapartenza).Value = duratasejour
+                                dgGBpro("dgGBproDurata", rigapartenza).Value = duratasejour
                             Else
                                 'inizio a riempire una nuova riga
                                 dgGBpro.Rows.Add()
@@ -243,14 +243,14 @@ Partial Public Class guiobb
                                 ' example, 14:00 with durata 30 and sequenza 2 gives 15:00. This
                                 ' assumes every slot of the day has the same length. The text
                                 ' follows the current culture's short time format.
-                                dgGBpro("dgGBproora", indice).Value = deb.AddMinutes(CDbl(dats.Rows(i)("durata").ToString) * CInt(dats.Rows(i)("sequenza").ToString)).ToShortTimeString.ToString
-                                dgGBpro("dgGBprotarga", indice).Value = dats.Rows(i)("targa")
-                                dgGBpro("dgGBpromodgui", indice).Value = dats.Rows(i)("modgui")
-                                dgGBpro("dgGBprodata", indice).Value = Format(CDate(dats.Rows(i)("dataguida").ToString), "dd/MM/yyyy")
-                                dgGBpro("dgGBprodurata", indice).Value = duratasejour
-                                dgGBpro("dgGBproini", indice).Value = dats.Rows(i)("orainizio")
-                                dgGBpro("dgGBprocog", indice).Value = dats.Rows(i)("cognome")
-                                dgGBpro("dgGBpronom", indice).Value = dats.Rows(i)("nome")
+                                dgGBpro("dgGBproOra", indice).Value = deb.AddMinutes(CDbl(dats.Rows(i)("durata").ToString) * CInt(dats.Rows(i)("sequenza").ToString)).ToShortTimeString.ToString
+                                dgGBpro("dgGBproTarga", indice).Value = dats.Rows(i)("targa")
+                                dgGBpro("dgGBproModgui", indice).Value = dats.Rows(i)("modgui")
+                                dgGBpro("dgGBproData", indice).Value = Format(CDate(dats.Rows(i)("dataguida").ToString), "dd/MM/yyyy")
+                                dgGBpro("dgGBproDurata", indice).Value = duratasejour
+                                dgGBpro("dgGBproIni", indice).Value = dats.Rows(i)("orainizio")
+                                dgGBpro("dgGBproCog", indice).Value = dats.Rows(i)("cognome")
+                                dgGBpro("dgGBproNom", indice).Value = dats.Rows(i)("nome")
                                 dgGBpro("dgGBproIstr", indice).Value = dats.Rows(i)("nominativoIstr")
                                 dgGBpro("dgGBproSeq", indice).Value = dats.Rows(i)("sequenza")
                                 If dats.Rows(i)("modgui").ToString = "A" Then
@@ -271,17 +271,17 @@ Partial Public Class guiobb
                             Dim deb As DateTime = CDate(dats.Rows(i)("orainizio").ToString)
                             ' Here i is used as the row index. It equals the newly added row only
                             ' while dgGBpro has no rows before this loop.
-                            dgGBpro("dgGBproora", i).Value = deb.AddMinutes(CDbl(dats.Rows(i)("durata").ToString) * CInt(dats.Rows(i)("sequenza").ToString)).ToShortTimeString.ToString
-                            dgGBpro("dgGBprotarga", i).Value = dats.Rows(i)("targa")
-                            dgGBpro("dgGBpromodgui", i).Value = dats.Rows(i)("modgui")
-                            dgGBpro("dgGBprodata", i).Value = Format(CDate(dats.Rows(i)("dataguida").ToString), "dd/MM/yyyy")
+                            dgGBpro("dgGBproOra", i).Value = deb.AddMinutes(CDbl(dats.Rows(i)("durata").ToString) * CInt(dats.Rows(i)("sequenza").ToString)).ToShortTimeString.ToString
+                            dgGBpro("dgGBproTarga", i).Value = dats.Rows(i)("targa")
+                            dgGBpro("dgGBproModgui", i).Value = dats.Rows(i)("modgui")
+                            dgGBpro("dgGBproData", i).Value = Format(CDate(dats.Rows(i)("dataguida").ToString), "dd/MM/yyyy")
                             ' The string converts to Integer on assignment. This is the first slot
                             ' of a new merged row.
                             duratasejour = dats.Rows(i)("durata").ToString
-                            dgGBpro("dgGBprodurata", i).Value = duratasejour
-                            dgGBpro("dgGBproini", i).Value = dats.Rows(i)("orainizio")
-                            dgGBpro("dgGBprocog", i).Value = dats.Rows(i)("cognome")
-                            dgGBpro("dgGBpronom", i).Value = dats.Rows(i)("nome")
+                            dgGBpro("dgGBproDurata", i).Value = duratasejour
+                            dgGBpro("dgGBproIni", i).Value = dats.Rows(i)("orainizio")
+                            dgGBpro("dgGBproCog", i).Value = dats.Rows(i)("cognome")
+                            dgGBpro("dgGBproNom", i).Value = dats.Rows(i)("nome")
                             dgGBpro("dgGBproIstr", i).Value = dats.Rows(i)("nominativoIstr")
                             dgGBpro("dgGBproSeq", i).Value = dats.Rows(i)("sequenza")
                             If dats.Rows(i)("modgui").ToString = "A" Then

@@ -373,9 +373,9 @@ aggiorna:
         End If
 
         ' The fields are filled only after both the module and the duration have been matched.
-        datagui.MyDate.Text = dgGBpro.Item("dgGBprodata", dgGBpro.CurrentRow.index).Value.ToString
-        oraigui.Text = dgGBpro.Item("dgGBproora", dgGBpro.CurrentRow.index).Value.ToString
-        targagui.Text = dgGBpro.Item("dgGBprotarga", dgGBpro.CurrentRow.index).Value.ToString
+        datagui.MyDate.Text = dgGBpro.Item("dgGBproData", dgGBpro.CurrentRow.index).Value.ToString
+        oraigui.Text = dgGBpro.Item("dgGBproOra", dgGBpro.CurrentRow.index).Value.ToString
+        targagui.Text = dgGBpro.Item("dgGBproTarga", dgGBpro.CurrentRow.index).Value.ToString
         cogistrgui.Text = dgGBpro.Item("dgGBproCog", dgGBpro.CurrentRow.index).Value.ToString
         nomistrgui.Text = dgGBpro.Item("dgGBproNom", dgGBpro.CurrentRow.index).Value.ToString
 

@@ -75,7 +75,8 @@ Partial Public Class iscrPATCQC
         datpatApp.MyDate.Text = datadb(r, "dataapp") : datfincorso.MyDate.Text = datadb(r, "dafincorso") : dComun.MyDate.Text = datadb(r, "dcomun") : dInizio.MyDate.Text = datadb(r, "diniz")
         If campodb(r, "mctc") <> "" Then prefprot.Text = campodb(r, "mctc")
         For Each a As CheckBox In {AbiC1, AbiC1E, AbiD1, AbiD1E, AbiC, AbiCE, AbiD, AbiDE}
-            a.Checked = campodb(r, a.Name.Substring(3).ToLower) = "1"
+            Dim col As String = a.Name.Substring(3).ToLower
+            a.Checked = Not IsDBNull(r(col)) AndAlso CBool(r(col))
         Next
         For Each a As DataRow In leggirighe("abilitazioni", codana).Rows
             Dim k As Integer = Array.IndexOf(categorie, campodb(a, "tipo"))

@@ -18,7 +18,6 @@ Partial Class menuCorsi
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.btnCorsi = New System.Windows.Forms.Button()
-        Me.btnPresenze = New System.Windows.Forms.Button()
         Me.btmback = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
@@ -31,18 +30,9 @@ Partial Class menuCorsi
         Me.btnCorsi.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
         Me.Controls.Add(Me.btnCorsi)
         '
-        'btnPresenze
-        '
-        Me.btnPresenze.Location = New System.Drawing.Point(20, 78)
-        Me.btnPresenze.Name = "btnPresenze"
-        Me.btnPresenze.Size = New System.Drawing.Size(300, 50)
-        Me.btnPresenze.Text = "PRESENZE CORSI"
-        Me.btnPresenze.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Controls.Add(Me.btnPresenze)
-        '
         'btmback
         '
-        Me.btmback.Location = New System.Drawing.Point(20, 146)
+        Me.btmback.Location = New System.Drawing.Point(20, 88)
         Me.btmback.Name = "btmback"
         Me.btmback.Size = New System.Drawing.Size(300, 40)
         Me.btmback.Text = "INDIETRO"
@@ -51,7 +41,7 @@ Partial Class menuCorsi
         'menuCorsi
         '
         Me.CancelButton = Me.btmback
-        Me.ClientSize = New System.Drawing.Size(340, 206)
+        Me.ClientSize = New System.Drawing.Size(340, 148)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -62,6 +52,5 @@ Partial Class menuCorsi
     End Sub
 
     Friend WithEvents btnCorsi As System.Windows.Forms.Button
-    Friend WithEvents btnPresenze As System.Windows.Forms.Button
     Friend WithEvents btmback As System.Windows.Forms.Button
 End Class

@@ -38,7 +38,7 @@ Partial Module modpagoPA
                     Else
                         ' The cart id is read from the row's dgcarrN cell and passed through CInt,
                         ' so only an integer reaches the query text.
-                        sqlstr = "Select costotot, costosati from iuvcarrelli where idcarrello = " & CInt(pagoPA.dgCarr("dgcarrN", nrigo).Value.ToString())
+                        sqlstr = "Select costotot, costosati from iuvcarrelli where idcarrello = " & CInt(pagoPA.dgCarr("dgCarrN", nrigo).Value.ToString())
                         cmdcarr.CommandText = sqlstr
                         Using myRead As MySqlDataReader = cmdcarr.ExecuteReader()
                             datacars.Load(myRead)

@@ -1041,7 +1041,7 @@ Public Module modulo
     ''' </summary>
     Public Sub caricaanagrafepratica(f As Form, r As DataRow)
         Dim c = Function(nome As String) CObj(ctlis(f, nome))
-        c("cog").Text = campodb(r, "cogn") : c("Nom").Text = campodb(r, "nom") : c("datn").MyDate.Text = datadb(r, "datan")
+        c("cog").Text = campodb(r, "cogn") : c("Nom").Text = campodb(r, "nom") : CType(c("datn"), MiaData).MyDate.Text = datadb(r, "datan")
         c("Locn").Text = campodb(r, "cittan") : c("PROVN").Text = campodb(r, "provn") : c("Loce").Text = campodb(r, "cittae") : c("SiglaEst").Text = campodb(r, "stat")
         If campodb(r, "statoesteso") <> "" Then c("STAEST").Text = campodb(r, "statoesteso")
         If campodb(r, "sess") = "M" Then c("SESSO").SelectedItem = "UOMO"
@@ -1050,15 +1050,20 @@ Public Module modulo
         c("Topr").Text = campodb(r, "topo") : c("Indr").Text = campodb(r, "indi") : c("NCIVR").Text = campodb(r, "nciv") : c("Locr").Text = campodb(r, "cittar")
         c("Capr").Text = campodb(r, "capr") : c("PROVR").Text = campodb(r, "provr")
         If campodb(r, "codautos") <> "" Then c("codautos").SelectedItem = campodb(r, "codautos")
-        If Not IsDBNull(r("datiscr")) Then c("datiscr").MyDate.Text = datadb(r, "datiscr")
-        c("datreg").MyDate.Text = datadb(r, "datareg") : c("nreg").Text = campodb(r, "nreg")
+        If Not IsDBNull(r("datiscr")) Then CType(c("datiscr"), MiaData).MyDate.Text = datadb(r, "datiscr")
+        CType(c("datreg"), MiaData).MyDate.Text = datadb(r, "datareg") : c("nreg").Text = campodb(r, "nreg")
         c("privCb1ok").Checked = campodb(r, "priv1") = "SI" : c("privCb1no").Checked = campodb(r, "priv1") = "NO"
         c("privCb2ok").Checked = campodb(r, "priv2") = "SI" : c("privCb2no").Checked = campodb(r, "priv2") = "NO"
-        If campodb(r, "tippag") <> "" Then c("TIPPAG").SelectedItem = campodb(r, "tippag")
+        ' The payment type is stored by its first letter (P = PAGOPA, R = RECUPERO CREDITO, N = NESSUN PAGAMENTO).
+        If campodb(r, "tippag") <> "" Then
+            For Each voce As Object In c("TIPPAG").Items
+                If voce.ToString.StartsWith(campodb(r, "tippag")) Then c("TIPPAG").SelectedItem = voce : Exit For
+            Next
+        End If
         c("idpagass").Text = campodb(r, "espagam") : c("idRichPA").Text = campodb(r, "datpagopa") : c("protrecucre").Text = campodb(r, "protrecu")
-        If campodb(r, "tipdoc") <> "" Then c("tipdoc").SelectedItem = campodb(r, "tipdoc")
-        c("Ndoc").Text = campodb(r, "ndocum") : c("rildoc").MyDate.Text = datadb(r, "emiss") : c("scaddoc").MyDate.Text = datadb(r, "scadenza") : c("luogodoc").Text = campodb(r, "luogo")
-        c("npatposs").Text = campodb(r, "npatposs") : c("emiss").MyDate.Text = datadb(r, "emisspat") : c("scad").MyDate.Text = datadb(r, "scadpat") : c("luogo").Text = campodb(r, "luogopat")
+        If campodb(r, "tipdoc") <> "" Then c("tipdoc").SelectedIndex = CInt(campodb(r, "tipdoc"))
+        c("Ndoc").Text = campodb(r, "ndocum") : CType(c("rildoc"), MiaData).MyDate.Text = datadb(r, "emiss") : CType(c("scaddoc"), MiaData).MyDate.Text = datadb(r, "scadenza") : c("luogodoc").Text = campodb(r, "luogo")
+        c("npatposs").Text = campodb(r, "npatposs") : CType(c("emiss"), MiaData).MyDate.Text = datadb(r, "emisspat") : CType(c("scad"), MiaData).MyDate.Text = datadb(r, "scadpat") : c("luogo").Text = campodb(r, "luogopat")
         c("txtNote").Text = campodb(r, "txtnote")
         If c("txtNote").Text <> "" Then c("btmNote").BackColor = Color.Chartreuse
         c("Ntel1").Text = campodb(r, "tel1") : c("Ntel2").Text = campodb(r, "tel2") : c("Dtel1").Text = campodb(r, "ubi1") : c("Dtel2").Text = campodb(r, "ubi2") : c("INDIEMAIL").Text = campodb(r, "email")

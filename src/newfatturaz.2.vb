@@ -47,7 +47,7 @@ Partial Public Class newfatturaz
         If elefatture.Columns(e.ColumnIndex).Name = "elecheck" Then
             ' An empty or "N" state means the invoice was never sent, so there is nothing to ask
             ' the service about.
-            If elefatture("ELESTATO", e.RowIndex).Value.ToString = "" Or elefatture("ELESTATO", e.RowIndex).Value.ToString = "N" Then
+            If elefatture("eleStato", e.RowIndex).Value.ToString = "" Or elefatture("eleStato", e.RowIndex).Value.ToString = "N" Then
                 MsgBox("Il documento risulta 'NON INVIATO'.", vbOKOnly)
                 Exit Sub
             End If
@@ -110,11 +110,11 @@ Partial Public Class newfatturaz
                 End If
 
                 If Not IsNothing(elefatture("elestatoN", elefatture.CurrentRow.Index).Value) Then
-                    If Not IsNothing(elefatture("elestato", elefatture.CurrentRow.Index).Value) Then
+                    If Not IsNothing(elefatture("eleStato", elefatture.CurrentRow.Index).Value) Then
 
                         ' Data is saved only when the state shown differs from the new state, so a
                         ' check that finds no change writes nothing.
-                        If elefatture("elestato", elefatture.CurrentRow.Index).Value.ToString <> elefatture("elestatoN", elefatture.CurrentRow.Index).Value.ToString Then
+                        If elefatture("eleStato", elefatture.CurrentRow.Index).Value.ToString <> elefatture("elestatoN", elefatture.CurrentRow.Index).Value.ToString Then
                             Dim sStatoN As String = ""
                             ' 01/01/1900 means "no date". SALVADATI leaves out any column still
                             ' holding it, so an empty grid cell never overwrites a stored date.
@@ -143,14 +143,14 @@ Partial Public Class newfatturaz
         End If
 
         If elefatture.Columns(e.ColumnIndex).Name = "elemostra" Then
-            If elefatture("ELESTATO", e.RowIndex).Value.ToString = "" Or elefatture("ELESTATO", e.RowIndex).Value.ToString = "N" Then
+            If elefatture("eleStato", e.RowIndex).Value.ToString = "" Or elefatture("eleStato", e.RowIndex).Value.ToString = "N" Then
                 MsgBox("Il documento risulta 'NON INVIATO'.", vbOKOnly)
                 Exit Sub
             End If
-            If elefatture("elestato", e.RowIndex).Value.ToString = "" Then Exit Sub
+            If elefatture("eleStato", e.RowIndex).Value.ToString = "" Then Exit Sub
             ' Notices are shown only for these states. Any other value ends the click without a
             ' request.
-            If Not (elefatture("elestato", e.RowIndex).Value.ToString = "S" Or elefatture("elestato", e.RowIndex).Value.ToString = "I" Or elefatture("elestato", e.RowIndex).Value.ToString = "D" Or elefatture("elestato", e.RowIndex).Value.ToString = "R" Or elefatture("elestato", e.RowIndex).Value.ToString = "C" Or elefatture("elestato", e.RowIndex).Value.ToString = "X" Or elefatture("elestato", e.RowIndex).Value.ToString = "Y" Or elefatture("elestato", e.RowIndex).Value.ToString = "R") Then Exit Sub
+            If Not (elefatture("eleStato", e.RowIndex).Value.ToString = "S" Or elefatture("eleStato", e.RowIndex).Value.ToString = "I" Or elefatture("eleStato", e.RowIndex).Value.ToString = "D" Or elefatture("eleStato", e.RowIndex).Value.ToString = "R" Or elefatture("eleStato", e.RowIndex).Value.ToString = "C" Or elefatture("eleStato", e.RowIndex).Value.ToString = "X" Or elefatture("eleStato", e.RowIndex).Value.ToString = "Y" Or elefatture("eleStato", e.RowIndex).Value.ToString = "R") Then Exit Sub
 
             If elefatture("newf", elefatture.CurrentRow.Index).Value.ToString() = "S" Then
                 attesa.BringToFront()
@@ -244,8 +244,8 @@ Partial Public Class newfatturaz
             Exit Sub
         End If
 
-        If Not IsNothing(elefatture("elestatoN", elefatture.CurrentRow.Index).Value) AndAlso Not IsNothing(elefatture("elestato", elefatture.CurrentRow.Index).Value) Then
-            If elefatture("elestato", elefatture.CurrentRow.Index).Value.ToString <> elefatture("elestatoN", elefatture.CurrentRow.Index).Value.ToString Then
+        If Not IsNothing(elefatture("elestatoN", elefatture.CurrentRow.Index).Value) AndAlso Not IsNothing(elefatture("eleStato", elefatture.CurrentRow.Index).Value) Then
+            If elefatture("eleStato", elefatture.CurrentRow.Index).Value.ToString <> elefatture("elestatoN", elefatture.CurrentRow.Index).Value.ToString Then
                 Dim sStatoN As String = ""
                 Dim edataCons As Date = "01/01/1900"
                 Dim sNomeF As String = ""

@@ -6,7 +6,7 @@ Partial Public Class newfatturaz
 
     ''' <summary>
     ''' Loads the schools' fiscal data (gridAutos), the VAT rates (gridIVA), the school lists
-    ''' ("TUTTE" first) and the invoice list. blocca is set when a school lacks the data an
+    ''' ("TUTTE" last) and the invoice list. blocca is set when a school lacks the data an
     ''' electronic invoice needs (VAT number, name, tax regime).
     ''' </summary>
     Private Sub newfatturaz_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -14,17 +14,18 @@ Partial Public Class newfatturaz
         gridAutos.DataSource = leggi("select * from datifatt order by codautos asc")
         gridIVA.DataSource = leggi("select idiva, descriz, iva, siglaiva, siglaAE, norma from aliquoteiva order by idiva asc")
         blocca = gridAutos.Rows.Count = 0
+        ' Item n of the school lists is gridAutos row n (the handlers rely on it); "TUTTE" is last.
         codautos.Items.Clear()
         codautosRic.Items.Clear()
-        codautos.Items.Add("TUTTE")
-        codautosRic.Items.Add("TUTTE")
         For i As Integer = 0 To gridAutos.Rows.Count - 1
             codautos.Items.Add(gridAutos("autcodautos", i).Value.ToString)
             codautosRic.Items.Add(gridAutos("autcodautos", i).Value.ToString)
             If IsDBNullOrEmpty(gridAutos("autIva", i).Value) OrElse IsDBNullOrEmpty(gridAutos("autDenom", i).Value) OrElse IsDBNullOrEmpty(gridAutos("autReg", i).Value) Then blocca = True
         Next
-        codautos.SelectedIndex = 0
-        codautosRic.SelectedIndex = 0
+        codautos.Items.Add("TUTTE")
+        codautosRic.Items.Add("TUTTE")
+        codautos.SelectedItem = "TUTTE"
+        codautosRic.SelectedItem = "TUTTE"
         If messag <> "" Then
             msgeca.avviso.Text = messag
             msgeca.ShowDialog()
@@ -74,8 +75,8 @@ Partial Public Class newfatturaz
         End If
         griglia.DataSource = dt
         For i As Integer = 0 To griglia.Rows.Count - 1
-            If idFatt > 0 AndAlso griglia("codfatt", i).Value.ToString = idFatt.ToString Then
-                griglia.CurrentCell = griglia(griglia.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index, i)
+            If idFatt > 0 AndAlso Convert.ToString(griglia("codfatt", i).Value) = idFatt.ToString Then
+                griglia.CurrentCell = griglia.Rows(i).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
                 Exit For
             End If
         Next

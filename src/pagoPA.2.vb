@@ -178,23 +178,23 @@ Partial Class pagoPA
         If dgRisult.RowCount > 0 Then
             ' Limits the IUV list to the selected request's idrich.
             bsrisiuv.Filter = "idrich='" & dgRisult("dgrIdrich", dgRisult.CurrentRow.Index).Value.ToString & "'"
-            txtPagatore.Text = dgRisult("dgrpagatore", dgRisult.CurrentRow.Index).Value.ToString
+            txtPagatore.Text = dgRisult("dgrPagatore", dgRisult.CurrentRow.Index).Value.ToString
             txtEstrPagam.Text = dgRisult("dgrEstPagam", dgRisult.CurrentRow.Index).Value.ToString
             ' PAGATA and BRUCIATA allow printing the receipt, and only DA PAGARE allows the
             ' notice.
-            If dgRisult("dgrstato", dgRisult.CurrentRow.Index).Value.ToString = "PAGATA" Or dgRisult("dgrstato", dgRisult.CurrentRow.Index).Value.ToString = "BRUCIATA" Then
+            If dgRisult("dgrStato", dgRisult.CurrentRow.Index).Value.ToString = "PAGATA" Or dgRisult("dgrStato", dgRisult.CurrentRow.Index).Value.ToString = "BRUCIATA" Then
                 btnStRicev.Visible = True
             Else
                 btnStRicev.Visible = False
             End If
-            If dgRisult("dgrstato", dgRisult.CurrentRow.Index).Value.ToString = "DA PAGARE" Then
+            If dgRisult("dgrStato", dgRisult.CurrentRow.Index).Value.ToString = "DA PAGARE" Then
                 btnStAvviso.Visible = True
             Else
                 btnStAvviso.Visible = False
             End If
             ' Abatement buttons appear only for DA PAGARE or PAGATA. dgrAbb = "S" picks the
             ' automatic one, and anything else picks the manual one.
-            If dgRisult("dgrstato", dgRisult.CurrentRow.Index).Value.ToString = "DA PAGARE" Or dgRisult("dgrstato", dgRisult.CurrentRow.Index).Value.ToString = "PAGATA" Then
+            If dgRisult("dgrStato", dgRisult.CurrentRow.Index).Value.ToString = "DA PAGARE" Or dgRisult("dgrStato", dgRisult.CurrentRow.Index).Value.ToString = "PAGATA" Then
                 If dgRisult("dgrAbb", dgRisult.CurrentRow.Index).Value.ToString = "S" Then
                     btnAbbAut.Visible = True
                     btnAbbMan.Visible = False

@@ -375,4 +375,15 @@ Partial Public Class preGuida
         e.HasMorePages = False
     End Sub
 
+    ''' <summary>The certified lessons of the selected candidate (guiobb).</summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If eleCandidati.CurrentRow Is Nothing Then
+            MsgBox("Selezionare un candidato dall'elenco.")
+            Exit Sub
+        End If
+        codicecandidatoricerca = CInt(eleCandidati("codcand", eleCandidati.CurrentRow.Index).Value)
+        guiobb.ShowDialog()
+        codicecandidatoricerca = 0
+    End Sub
+
 End Class

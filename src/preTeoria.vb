@@ -262,7 +262,7 @@ Partial Public Class preTeoria
                                     cbTipoQuiz.SelectedItem = "PATENTI"
                                     eleCandidati.Columns("elepat").Visible = True
                                     eleCandidati.Columns("elecodcand").Visible = True
-                                    eleCandidati.Columns("elecqc").Visible = False
+                                    eleCandidati.Columns("eleCQC").Visible = False
                                     btnFR.Visible = True
                                 End If
                                 ' For CQC sessions, eleidstatino and elestatino hold idpatentiCQC
@@ -271,7 +271,7 @@ Partial Public Class preTeoria
                                     btnFR.Visible = False
                                     eleCandidati.Columns("elepat").Visible = False
                                     eleCandidati.Columns("elecodcand").Visible = False
-                                    eleCandidati.Columns("elecqc").Visible = True
+                                    eleCandidati.Columns("eleCQC").Visible = True
                                     cbTipoQuiz.SelectedItem = "C.Q.C."
 
                                     If Not IsDBNull(rst.Rows(i)("idpatentiCQC")) Then

@@ -142,11 +142,11 @@ Partial Public Class resocon
 
                     ' The cell text is compared and added as a number through VB's implicit
                     ' conversion. Zero and negative amounts are left out of the totals.
-                    If eleOperatori("elecontanti", X).Value.ToString > 0 Then
-                        totcontanti = totcontanti + eleOperatori("elecontanti", X).Value.ToString
+                    If eleOperatori("eleContanti", X).Value.ToString > 0 Then
+                        totcontanti = totcontanti + eleOperatori("eleContanti", X).Value.ToString
                     End If
-                    If eleOperatori("eleelettronico", X).Value.ToString > 0 Then
-                        totelletronico = totelletronico + eleOperatori("eleelettronico", X).Value.ToString
+                    If eleOperatori("eleElettronico", X).Value.ToString > 0 Then
+                        totelletronico = totelletronico + eleOperatori("eleElettronico", X).Value.ToString
                     End If
 
                 Next
@@ -221,8 +221,8 @@ Partial Public Class resocon
                                     If Not IsNothing(operat0("elescoes0", cu).Value) Then
                                         totscontrinoaut = totscontrinoaut + operat0("elescoes0", cu).Value.ToString
                                     End If
-                                    If Not IsNothing(operat0("elescoan0", cu).Value) Then
-                                        totscontrinoaut = totscontrinoaut + operat0("elescoan0", cu).Value.ToString
+                                    If Not IsNothing(operat0("elescoAN0", cu).Value) Then
+                                        totscontrinoaut = totscontrinoaut + operat0("elescoAN0", cu).Value.ToString
                                     End If
 
                                     '----------------Acconto-
@@ -232,8 +232,8 @@ Partial Public Class resocon
                                     If Not IsNothing(operat0("eletotacconties0", cu).Value) Then
                                         totaccontiaut = totaccontiaut + operat0("eletotacconties0", cu).Value.ToString
                                     End If
-                                    If Not IsNothing(operat0("eletotaccontian0", cu).Value) Then
-                                        totaccontiaut = totaccontiaut + operat0("eletotaccontian0", cu).Value.ToString
+                                    If Not IsNothing(operat0("eletotaccontiAN0", cu).Value) Then
+                                        totaccontiaut = totaccontiaut + operat0("eletotaccontiAN0", cu).Value.ToString
                                     End If
 
                                     '-----------------Guide
@@ -244,8 +244,8 @@ Partial Public Class resocon
                                     If Not IsNothing(operat0("eletotguidees0", cu).Value) Then
                                         totGuideaut = totGuideaut + operat0("eletotguidees0", cu).Value.ToString
                                     End If
-                                    If Not IsNothing(operat0("eletotguidean0", cu).Value) Then
-                                        totGuideaut = totGuideaut + operat0("eletotguidean0", cu).Value.ToString
+                                    If Not IsNothing(operat0("eletotguideAN0", cu).Value) Then
+                                        totGuideaut = totGuideaut + operat0("eletotguideAN0", cu).Value.ToString
                                     End If
 
                                     '----- continua documento

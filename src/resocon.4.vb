@@ -78,9 +78,9 @@ Partial Public Class resocon
                     ' it. The values go through ToString and CDbl, so they are parsed with the
                     ' current culture.
                     If IsNothing(dgProspetto.Item("dgPCassa", indexpro).Value) Then
-                        dgProspetto.Item("dgpCassa", indexpro).Value = CDbl(dtRisultato.Rows(i)("importo").ToString)
+                        dgProspetto.Item("dgPCassa", indexpro).Value = CDbl(dtRisultato.Rows(i)("importo").ToString)
                     Else
-                        dgProspetto.Item("dgpCassa", indexpro).Value = CDbl(dgProspetto.Item("dgpCassa", indexpro).Value.ToString) + CDbl(dtRisultato.Rows(i)("importo").ToString)
+                        dgProspetto.Item("dgPCassa", indexpro).Value = CDbl(dgProspetto.Item("dgPCassa", indexpro).Value.ToString) + CDbl(dtRisultato.Rows(i)("importo").ToString)
                     End If
 
                     ' Every recognised type also adds to the total column, so the total is the sum

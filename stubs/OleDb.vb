@@ -120,11 +120,7 @@ Namespace Global.System.Data.OleDb
         End Property
 
         ''' <summary>The values, in the order of the "?" placeholders.</summary>
-        Public Shadows ReadOnly Property Parameters As MySqlParameterCollection
-            Get
-                Return inner.Parameters
-            End Get
-        End Property
+        Public Shadows ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Overrides Property CommandTimeout As Integer
             Get
@@ -194,8 +190,10 @@ Namespace Global.System.Data.OleDb
                     sql.Append(c)
                 End If
             Next
-            For i As Integer = 0 To inner.Parameters.Count - 1
-                inner.Parameters(i).ParameterName = "@p" & i
+            inner.Parameters.Clear()
+            For i As Integer = 0 To Parameters.Valori.Count - 1
+                Parameters.Valori(i).ParameterName = "@p" & i
+                inner.Parameters.Add(Parameters.Valori(i))
             Next
             inner.CommandText = sql.ToString
             Return inner
@@ -221,6 +219,27 @@ Namespace Global.System.Data.OleDb
             If disposing Then inner.Dispose()
             MyBase.Dispose(disposing)
         End Sub
+    End Class
+
+    ''' <summary>Values of a command, bound by position (OLE DB ignores the names, which may repeat).</summary>
+    Public Class OleDbParameterCollection
+        Friend ReadOnly Valori As New List(Of MySqlParameter)
+
+        Public Function AddWithValue(parameterName As String, value As Object) As MySqlParameter
+            Dim p As New MySqlParameter("@p" & Valori.Count, value)
+            Valori.Add(p)
+            Return p
+        End Function
+
+        Public Sub Clear()
+            Valori.Clear()
+        End Sub
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return Valori.Count
+            End Get
+        End Property
     End Class
 
     ''' <summary>Rows of a cities-database query, read from the MySQL reader it wraps.</summary>

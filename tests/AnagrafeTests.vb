@@ -10,6 +10,7 @@ Public Class AnagrafeTests
     Private Shared ReadOnly Giro As String = "Z" & (Now.Ticks \ 10000000 Mod 100000).ToString
 
     Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
         LoginAsOperator(3)
         Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
         GarbeTo.modulo.caricaautoscuole(menu)
@@ -106,8 +107,10 @@ Public Class AnagrafeTests
         f.cmbTipi.SelectedItem = "PATENTE NAUTICA"
         Dim aperti As New List(Of String)
         Using w As New DialogWatcher(Function(d)
-                                         If TypeOf d Is GarbeTo.iscrNaut Then aperti.Add(CType(d, GarbeTo.iscrNaut).codicecandidato.Text)
-                                         Return False
+                                         If TypeOf d IsNot GarbeTo.iscrNaut Then Return False
+                                         aperti.Add(CType(d, GarbeTo.iscrNaut).codicecandidato.Text)
+                                         d.Dispose()
+                                         Return True
                                      End Function)
             f.btmadd.PerformClick()
         End Using
@@ -121,8 +124,10 @@ Public Class AnagrafeTests
         Dim f = Registro("MODIFICAANA")
         Dim aperti As New List(Of String)
         Using w As New DialogWatcher(Function(d)
-                                         If TypeOf d Is GarbeTo.iscrCerMed Then aperti.Add(CType(d, GarbeTo.iscrCerMed).codicecandidato.Text)
-                                         Return False
+                                         If TypeOf d IsNot GarbeTo.iscrCerMed Then Return False
+                                         aperti.Add(CType(d, GarbeTo.iscrCerMed).codicecandidato.Text)
+                                         d.Dispose()
+                                         Return True
                                      End Function)
             f.btmedit.PerformClick()
         End Using
@@ -204,7 +209,7 @@ Public Class AnagrafeTests
         Using w As New DialogWatcher
             r.Show()
             Application.DoEvents()
-            Assert.Empty(w.Seen)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
         End Using
         Dim pagine As Integer = 0
         AddHandler r.documentodastampare.PrintPage, Sub(s, e) pagine += 1
@@ -245,17 +250,26 @@ Public Class AnagrafeTests
         Sql("INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo) VALUES (@p0,'ISCRIZIONE','TL',300)", id)
         GarbeTo.modulo.codicecandidatoricerca = id
         Dim a As New GarbeTo.acconti()
+        a.lcodaut.Text = "TO0001"
         a.Show()
+        Dim errato As New GarbeTo.firstAcco()
+        errato.Show(a)
+        errato.timpo.Text = "abc"
+        Using w As New DialogWatcher
+            errato.btnConf.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("importo"))
+        End Using
+        errato.Dispose()
+        Assert.Equal(0, Sql("SELECT * FROM contab WHERE iscritti_cod_ana = @p0", id).Rows.Count)
         Using w As New DialogWatcher(Function(d)
-                                         If TypeOf d Is GarbeTo.firstAcco Then
-                                             Dim fa = CType(d, GarbeTo.firstAcco)
-                                             If fa.timpo.Text = "" Then fa.timpo.Text = "abc" : fa.btnConf.PerformClick() : fa.timpo.Text = "120" : fa.txtCausale.Text = "PRIMA RATA" : fa.btnConf.PerformClick()
-                                             Return True
-                                         End If
-                                         Return False
+                                         If TypeOf d IsNot GarbeTo.firstAcco Then Return False
+                                         Dim fa = CType(d, GarbeTo.firstAcco)
+                                         fa.timpo.Text = "120"
+                                         fa.txtCausale.Text = "PRIMA RATA"
+                                         fa.btnConf.PerformClick()
+                                         Return True
                                      End Function)
             a.btnAdd.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("importo"))
         End Using
         Dim t = Sql("SELECT acconto, txtnotaC FROM contab LEFT JOIN notecontab ON acc_idacconto = idacconto WHERE iscritti_cod_ana = @p0", id)
         Assert.Equal(120D, CDec(t.Rows(0)("acconto")))
@@ -269,6 +283,13 @@ Public Class AnagrafeTests
             a.Button2.PerformClick()
         End Using
         Assert.Equal(180D.ToString("C"), saldo)
+        Using w As New DialogWatcher
+            a.BtnPdf.PerformClick()
+            Assert.Single(w.Seen)
+        End Using
+        Dim ricevuta = String.Join(" ", a.wb1.RigheTesto())
+        Assert.Contains("120,00", ricevuta)
+        Assert.Contains("DOCUMENTO N. " & a.eleAcconti("N", 0).Value.ToString, ricevuta)
         a.Dispose()
         GarbeTo.modulo.codicecandidatoricerca = 0
     End Sub
@@ -287,6 +308,7 @@ Public Class AnagrafeTests
                                          Return True
                                      End Function)
             Invoca(owner, "LOCN_Validaloca", owner.Locr)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
         End Using
         Assert.True(elenco >= 2)
         Assert.Equal("MONCALIERI", owner.Locr.Text)
@@ -297,17 +319,18 @@ Public Class AnagrafeTests
     <Fact>
     Public Sub OmonimiRegistroEPrezzi()
         Dim id = Candidato("OMONIMOANA", "CM")
-        Sql("UPDATE interno SET nreg = 4321, datareg = CURDATE() WHERE iscritti_cod_ana = @p0", id)
+        Dim n As Integer = 1000 + CInt(Giro.Substring(1)) Mod 30000
+        Sql("UPDATE interno SET nreg = @p1, datareg = CURDATE() WHERE iscritti_cod_ana = @p0", id, n)
         Assert.Equal("blocca", GarbeTo.modulo.ricercaOmoni("NESSUNOCOSIXX", ""))
         Assert.Equal("1", GarbeTo.modulo.ricercaOmoni("OMONIMOANA" & Giro, "MAR"))
         Dim owner As New GarbeTo.iscrNaut()
         owner.Show()
         Using w As New DialogWatcher
-            Assert.False(GarbeTo.modulo.checkregistro("INCARICHI", 0, owner, Year(Now), 4321))
+            Assert.False(GarbeTo.modulo.checkregistro("INCARICHI", 0, owner, Year(Now), n))
             Assert.Contains(w.Seen, Function(s) s.Contains("OMONIMOANA"))
         End Using
-        Assert.True(GarbeTo.modulo.checkregistro("INCARICHI", id, owner, Year(Now), 4321))
-        Assert.True(GarbeTo.modulo.checkregistro("ESAME", 0, owner, Year(Now), 4321))
+        Assert.True(GarbeTo.modulo.checkregistro("INCARICHI", id, owner, Year(Now), n))
+        Assert.True(GarbeTo.modulo.checkregistro("ESAME", 0, owner, Year(Now), n))
         Dim p = GarbeTo.My.MyProject.Forms.ConfPrezzi
         p.btnConf.Tag = "NEW"
         p.cmbSigla.SelectedItem = "SG"

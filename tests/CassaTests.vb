@@ -67,14 +67,15 @@ Public Class CassaTests
 
     <Fact>
     Public Sub Cassa_ComposesAndSavesTheReceiptInTheArchive()
-        Dim f = Scontrino("GUIDA PRATICA CASSA1")
+        Dim descrizione = "GUIDA " & Guid.NewGuid.ToString("N").Substring(0, 12)
+        Dim f = Scontrino(descrizione)
         Assert.Equal(1, f.dgDett.Rows.Count)
         Assert.Equal(50.0, CDbl(f.labTotale.Text))
         Assert.Equal("CONTANTI", f.cmbPagam.SelectedItem)
         Using w As New DialogWatcher
             f.btnSendAdE.PerformClick()
         End Using
-        Dim r = Sql("SELECT s.codaut, s.tippag, s.tiposco, s.operatore, d.qta, d.importo, d.iva FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino WHERE d.descr = 'GUIDA PRATICA CASSA1'")
+        Dim r = Sql("SELECT s.codaut, s.tippag, s.tiposco, s.operatore, d.qta, d.importo, d.iva FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino WHERE d.descr = @p0", descrizione)
         Assert.Equal(1, r.Rows.Count)
         Assert.Equal("TO0001|C|V|1|2|25.00|22", String.Join("|", r.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
         f.Dispose()
@@ -117,15 +118,18 @@ Public Class CassaTests
         Dim f = Scontrino("GUIDA PRATICA MAIL")
         Using w As New DialogWatcher
             f.btnSendAdE.PerformClick()
+            f.btnScontrino.PerformClick()
             f.txtemail.Text = "allievo@prova.it"
             f.btnEmail.PerformClick()
             Attendi(Function() w.Seen.Count > 0)
-            Assert.Contains("inviata correttamente", String.Join(" ", w.Seen))
+            Assert.True(String.Join(" ", w.Seen).Contains("inviata correttamente"), String.Join(" / ", w.Seen))
         End Using
         Using c As New WebClient()
             Dim posta = c.DownloadString(Base() & "smtp/messages")
             Assert.Contains("allievo@prova.it", posta)
         End Using
+        f.Button1.PerformClick()
+        f.Button9.PerformClick()
         f.dalArc.MyDate.Text = Now.ToString("dd/MM/yyyy")
         f.alArc.MyDate.Text = Now.ToString("dd/MM/yyyy")
         f.cbAutArc.SelectedItem = "TO0001"
@@ -139,7 +143,8 @@ Public Class CassaTests
         Sql("UPDATE datifatt SET statodc = NULL WHERE codautos = 'TO0001'")
         Dim f As New GarbeTo.cassa()
         f.Show()
-        f.panParamRic.Visible = True
+        f.btnPanDc.PerformClick()
+        f.btnRicercadc.PerformClick()
         f.autosR.SelectedItem = "TO0001"
         f.ricSing.MyDate.Text = Now.ToString("dd/MM/yyyy")
         Using w As New DialogWatcher
@@ -152,16 +157,17 @@ Public Class CassaTests
 
     <Fact>
     Public Sub Cassa_AdeSearchListsTheDocumentsOfThePortal()
-        Posta(GarbeTo.My.Settings.urlade & "_stub/documenti", "{""piva"":""01234567890"",""numeroProgressivo"":""0001-0042"",""data"":""" & Now.ToString("dd/MM/yyyy") & """,""tipoOperazione"":""V"",""ammontareComplessivo"":61.00,""aliquotaIva"":22}")
+        Posta(GarbeTo.My.Settings.urlade & "_stub/documenti", "{""cf"":""RSSMRA80A01L219X"",""piva"":""01234567890"",""numeroProgressivo"":""0001-0042"",""data"":""" & Now.ToString("dd/MM/yyyy") & """,""tipoOperazione"":""V"",""ammontareComplessivo"":61.00,""aliquotaIva"":22}")
         Dim f As New GarbeTo.cassa()
         f.Show()
-        f.panParamRic.Visible = True
+        f.btnPanDc.PerformClick()
+        f.btnRicercadc.PerformClick()
         f.autosR.SelectedItem = "TO0001"
         f.ricSing.MyDate.Text = Now.ToString("dd/MM/yyyy")
         Using w As New DialogWatcher
             f.BtnSendRic.PerformClick()
             Attendi(Function() f.dgRic.Rows.Count > 0 OrElse w.Seen.Count > 0)
-            Assert.Empty(w.Seen)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
         End Using
         Assert.Contains(f.dgRic.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("ricsconsco").Value.ToString = "0001-0042")
         f.Dispose()
@@ -171,13 +177,16 @@ Public Class CassaTests
     Public Sub Cassa_StoredPasswordIsShownOnlyAfterALevel3Pin()
         Dim f As New GarbeTo.cassa()
         f.Show()
+        f.btnPanDc.PerformClick()
+        f.btnCambPassDC.PerformClick()
+        f.BtmVedi.PerformClick()
         f.pinpin.Text = "0000-non-valido"
         Using w As New DialogWatcher
             f.btnConf.PerformClick()
             Attendi(Function() w.Seen.Count > 0, 5)
             Assert.Contains("non è valido", w.Seen.Single)
         End Using
-        Assert.False(f.BtmHide.Visible)
+        Assert.Equal("*"c, f.txtPassCas.PasswordChar)
         f.Dispose()
     End Sub
 
@@ -209,15 +218,156 @@ Public Class CassaTests
         End Using
         c.Dispose()
         Dim f As New GarbeTo.resocon()
-        f.Show()
-        f.codautos.SelectedItem = "TO0001"
-        f.dataelabora.MyDate.Text = Now.ToString("dd/MM/yyyy")
-        f.btmElabora.PerformClick()
+        Using w As New DialogWatcher
+            f.Show()
+            f.codautos.SelectedItem = "TO0001"
+            f.dataelabora.MyDate.Text = Now.ToString("dd/MM/yyyy")
+            f.btmElabora.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
         Dim riga = f.eleOperatori.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("elecodiceoperatore").Value.ToString = "1")
         Dim atteso = CDbl(Sql("SELECT SUM(d.qta * d.importo * IF(s.tiposco = 'A', -1, 1)) FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino " &
                               "WHERE DATE(s.dataoraade) = CURDATE() AND s.codaut = 'TO0001' AND s.operatore = 1 AND s.tippag = 'C'").Rows(0)(0))
         Assert.True(atteso >= 50)
         Assert.Equal(atteso, CDbl(riga.Cells("eleContanti").Value), 2)
+        f.Dispose()
+    End Sub
+
+    ''' <summary>The caller of eliminapagopaPRA as the enrolment forms are for it: a request id field.</summary>
+    Public Class Iscrizione
+        Public idRichPA As New TextBox
+        Public IdRichpaes As New TextBox
+    End Class
+
+    Private Shared Function Esegui(Of T)(lavoro As Task(Of T)) As T
+        Attendi(Function() lavoro.IsCompleted, 30)
+        Return lavoro.Result
+    End Function
+
+    ''' <summary>A request created on the payment service for school 0 (the token is renewed first).</summary>
+    Private Shared Function Richiesta(causale As String) As String
+        Esegui(GarbeTo.modpagoPA.generatokenpagopa(0))
+        Using c As New WebClient()
+            c.Headers("Content-Type") = "application/json"
+            c.Headers("Authorization") = "Bearer " & GarbeTo.modulo.pagoToken(0)
+            Dim carrello = Newtonsoft.Json.Linq.JObject.Parse(c.UploadString(GarbeTo.My.Settings.urlpagopa & "pagamenti/sh/v1/cassetto/inserimentospontaneosync",
+                "{""listaItem"":[{""causalePagamento"":""" & causale & """,""codiceTipoPraticaMctc"":""PB"",""codiceTipoTariffario"":""0""}]}"))("idCarrello").ToString
+            c.Headers("Authorization") = "Bearer " & GarbeTo.modulo.pagoToken(0)
+            Return Newtonsoft.Json.Linq.JObject.Parse(c.DownloadString(GarbeTo.My.Settings.urlpagopa & "pagamenti/sh/v1/cassetto/ricerca/richiestaPagamento?idCarrello=" & carrello))("risultato")(0)("idRichiesta").ToString
+        End Using
+    End Function
+
+    Private Sub PortaleDellaScuola()
+        Sql("UPDATE autoscuole SET usport = 'utente.portale', pasportdec = 'password' WHERE idautoscuole = (SELECT MIN(idautoscuole) FROM (SELECT idautoscuole FROM autoscuole) x)")
+        GarbeTo.modulo.caricaautoscuole(menu)
+    End Sub
+
+    <Fact>
+    Public Sub PagoPA_ContoTerziRenewsTheTokenAndReadsTheNotice()
+        PortaleDellaScuola()
+        GarbeTo.modulo.scadtoken(0) = Now.AddMinutes(-1)
+        Dim s = GarbeTo.My.MyProject.Forms.satispay
+        s.cog.Text = "BIANCHI" : s.Nom.Text = "LUCA" : s.SESSO.SelectedItem = "UOMO"
+        s.datn.MyDate.Text = "05/03/1991" : s.Codf.Text = "BNCLCU91C05Z110X" : s.Loce.Text = "PARIGI"
+        s.dgCT.Rows.Clear()
+        Dim esito As String
+        Using w As New DialogWatcher
+            esito = Esegui(GarbeTo.modpagoPA.genereIUVSingoloTerzi("PATENTE B", "PB", 0, "0"))
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal("OK", esito)
+        Assert.True(GarbeTo.modulo.scadtoken(0) > Now)
+        Dim riga = s.dgCT.Rows(s.dgCT.RowCount - 1)
+        Assert.Equal(18, riga.Cells("dgCTniuv").Value.ToString.Length)
+        Assert.Equal(16.0, CDbl(riga.Cells("dgCTImpIUV").Value))
+    End Sub
+
+    <Fact>
+    Public Sub PagoPA_DeletesAnUnpaidRequestButNotAPaidOne()
+        PortaleDellaScuola()
+        Dim libera = Richiesta("DA CANCELLARE")
+        Dim pagata = Richiesta("PAGATA")
+        Posta(GarbeTo.My.Settings.urlpagopa & "_stub/paga/" & pagata, "{}")
+        Dim iscr As New Iscrizione
+        iscr.idRichPA.Text = libera
+        Using w As New DialogWatcher
+            Esegui(GarbeTo.modpagoPA.eliminapagopaPRA(libera, 0, iscr, "0"))
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal("", iscr.idRichPA.Text)
+        iscr.IdRichpaes.Text = pagata
+        Using w As New DialogWatcher
+            Esegui(GarbeTo.modpagoPA.eliminapagopaPRA(pagata, 0, iscr, "21"))
+            Attendi(Function() w.Seen.Count > 0, 5)
+            Assert.Contains("PAGATA", String.Join(" ", w.Seen))
+        End Using
+        Assert.Equal(pagata, iscr.IdRichpaes.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Newfatturaz_UpdatesTheInvoiceStateFromTheService()
+        Dim progr = "FI-" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Sql("INSERT INTO efatture (newf, tipodoc, codautos, data, numero) VALUES ('N', 'TD01', 'TO0001', CURDATE(), 7)")
+        Dim id = CInt(Sql("SELECT MAX(idfatt) FROM efatture").Rows(0)(0))
+        Sql("INSERT INTO destinatari (efatt_idfatt, intestatario) VALUES (@p0, 'ROSSI MARIO')", id)
+        Sql("INSERT INTO datisdi (efatt_idfatt, stato, progrinvio) VALUES (@p0, 'I', @p1)", id, progr)
+        Dim oggi = Now.ToString("yyyy-MM-dd")
+        Posta(GarbeTo.My.Settings.urlfreeinvoice & "_stub/invoices", "{""id"":""" & progr & """,""status"":""CONSEGNATA"",""sent_at"":""" & oggi & """,""delivered_at"":""" & oggi & """,""file_name"":""IT01234567890_00007.xml""}")
+        Dim f As New GarbeTo.newfatturaz()
+        Using w As New DialogWatcher
+            f.Show()
+            f.codautos.SelectedItem = "TO0001"
+            Dim riga = f.elefatture.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("codfatt").Value.ToString = id.ToString)
+            f.elefatture.CurrentCell = riga.Cells("elecheck")
+            Dim m = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+            m.Invoke(f.elefatture, {New DataGridViewCellEventArgs(f.elefatture.Columns("elecheck").Index, riga.Index)})
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal("C|IT01234567890_00007.xml", String.Join("|", Sql("SELECT stato, nomfilesdi FROM datisdi WHERE efatt_idfatt = @p0", id).Rows(0).ItemArray))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PagoPA_BuildsACartFromThePriceList()
+        Dim f As New GarbeTo.pagoPA()
+        Using w As New DialogWatcher
+            f.Show()
+            f.codautos.SelectedItem = "TO0001"
+            f.cbTariffari.SelectedItem = "NAZIONALE"
+            f.cbCategoria.SelectedItem = "PATENTI"
+            f.cbCatal0.SelectedItem = "CONSEGUIMENTO"
+            f.cbTrib.SelectedIndex = 1
+            f.btnAddCarr.PerformClick()
+            f.txtEsamin.Text = "ROSSI MARIO"
+            f.nUDqta.Value = 2
+            f.btnConfMiss.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal(1, f.dgListaPagamenti.Rows.Count)
+        Dim riga = f.dgListaPagamenti.Rows(0)
+        Assert.Equal("0|ROSSI MARIO|2", riga.Cells("dgListTariffario").Value & "|" & riga.Cells("dgListDescr").Value & "|" & riga.Cells("dgListTot").Value)
+        f.btmdel.PerformClick()
+        Assert.Equal(0, f.dgListaPagamenti.Rows.Count)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Arubafattura_ExportsTheInvoiceAsFatturaPA()
+        Sql("INSERT INTO efatture (newf, tipodoc, codautos, data, numero, pagamento) VALUES ('N', 'TD01', 'TO0001', CURDATE(), 9, 'MP05')")
+        Dim id = CInt(Sql("SELECT MAX(idfatt) FROM efatture").Rows(0)(0))
+        Sql("INSERT INTO destinatari (efatt_idfatt, nome, cognome, intestatario, codfisc, indirizzo, citta, prov, cap, coddest) VALUES (@p0, 'MARIO', 'ROSSI', 'ROSSI MARIO', 'RSSMRA80A01L219X', 'VIA PO 3', 'TORINO', 'TO', '10100', '0000000')", id)
+        Sql("INSERT INTO edettaglifatt (efatt_idfatt, ritenuta, descrizione, unitario, qta, iva, ivaperc) VALUES (@p0, 'NO', 'CORSO TEORICO', 100, 2, '22', 22)", id)
+        Dim f = GarbeTo.My.MyProject.Forms.arubafattura
+        f.codricercafattura.Text = id.ToString
+        Using w As New DialogWatcher
+            f.Show()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Dim xml = CStr(GetType(GarbeTo.arubafattura).GetMethod("creafatturaxmlaruba", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, Nothing))
+        Dim doc = System.Xml.Linq.XDocument.Parse(xml)
+        Assert.Equal("244.00", doc.Descendants("ImportoTotaleDocumento").Single.Value)
+        Assert.Equal("44.00", doc.Descendants("Imposta").Single.Value)
+        Assert.Equal("RSSMRA80A01L219X", doc.Descendants("CessionarioCommittente").Descendants("CodiceFiscale").Single.Value)
         f.Dispose()
     End Sub
 

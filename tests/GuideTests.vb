@@ -41,10 +41,16 @@ Public Class GuideTests
         LoginAsOperator()
     End Sub
 
+    ''' <summary>The planner's test instructor, with an empty agenda.</summary>
+    Private Shared Sub Istruttore()
+        Sql("insert into istruttori (cognome, nome, targa, durata, orainizio) select 'AAPLANNER', 'LUCA', 'AB123CD', 60, '08:00' from dual where not exists (select 1 from istruttori where cognome = 'AAPLANNER')")
+        Sql("delete candguide from candguide join dayguide on iddayguide = dayguide_iddayguide join istruttori on idIstruttori = istruttore_idistruttore where cognome = 'AAPLANNER'")
+    End Sub
+
     <Fact>
     Public Sub PlannerPrenotaModificaECancellaUnaGuida()
         LoginAsOperator()
-        Sql("insert into istruttori (cognome, nome, targa, durata, orainizio) values ('AAPLANNER', 'LUCA', 'AB123CD', 60, '08:00')")
+        Istruttore()
         Dim cod = Candidato("VERDIPLAN")
         Dim f As New GarbeTo.newguide()
         f.Show()
@@ -75,6 +81,31 @@ Public Class GuideTests
             f.gDelBtn.PerformClick()
         End Using
         Assert.Equal(0, Sql("select * from candguide where iscritti_cod_ana = @p0", cod).Rows.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PlannerGuideDelGiornoDEsame()
+        LoginAsOperator()
+        Istruttore()
+        Dim cod = Candidato("VIOLAESAME")
+        Dim f As New GarbeTo.newguide()
+        f.Show()
+        f.cbIstruttori.SelectedItem = "AAPLANNER LUCA"
+        Evento(f, "dg_CellDoubleClick", f.dgvencand, New DataGridViewCellEventArgs(0, 1))
+        Sql("delete from canguiesa where dataesame = @p0", CDate(f.txtdayguida.Text))
+        f.cbModGui.SelectedItem = "ESAME"
+        Assert.True(f.GroupGuideEsami.Visible)
+        f.btmadd.PerformClick()
+        Using w As New DialogWatcher()
+            f.esConbtn.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("Selezionare il candidato"))
+        End Using
+        f.txtesacand.Text = cod.ToString
+        f.txtsoldies.Text = "50"
+        f.esConbtn.PerformClick()
+        Assert.Equal(1, f.eleGuideEsame.RowCount)
+        Assert.Equal("VIOLAESAME MARIO", f.eleGuideEsame("esNominativo", 0).Value)
         f.Close()
     End Sub
 
@@ -172,10 +203,9 @@ Public Class GuideTests
         If IO.File.Exists(destinazione) Then IO.File.Delete(destinazione)
         Using w As New DialogWatcher(Function(d)
                                          If Not d.Text.StartsWith("Salva File Teorie") Then Return False
-                                         Dim nome = d.Controls.Find("fileNameComboBox", True).FirstOrDefault()
-                                         If nome Is Nothing Then Return False
-                                         nome.Text = destinazione
-                                         d.AcceptButton.PerformClick()
+                                         ' Mono's save dialog: the combo with the proposed name takes the path, then Save.
+                                         d.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("Salva_File_")).Text = destinazione
+                                         d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
                                          Return True
                                      End Function)
             Evento(g, "Timer1_Tick", g.Timer1, EventArgs.Empty)
@@ -240,19 +270,23 @@ Public Class GuideTests
 
         ' The lesson's attendance: the student marked present.
         f.eleCalendario.CurrentCell = f.eleCalendario(1, 0)
-        Dim fatto As Boolean = False
+        Dim avviato As Boolean = False, finito As Boolean = False
         Using w As New DialogWatcher(Function(d)
-                                         If fatto OrElse Not TypeOf d Is GarbeTo.PRESENZECORSI Then Return False
-                                         fatto = True
+                                         If Not TypeOf d Is GarbeTo.PRESENZECORSI Then Return False
                                          Dim p = CType(d, GarbeTo.PRESENZECORSI)
-                                         p.btnPres.PerformClick()
-                                         p.Button2.PerformClick()
-                                         Return True
+                                         If Not avviato Then
+                                             avviato = True
+                                             p.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 p.btnPres.PerformClick()
+                                                                                 p.Button2.PerformClick()
+                                                                                 finito = True
+                                                                             End Sub))
+                                         End If
+                                         Return Not finito
                                      End Function)
             f.btnPresenze.PerformClick()
-            IO.File.WriteAllLines("/tmp/seen.txt", w.Seen)
         End Using
-        Assert.Equal(1, CInt(Sql("select presente from presenze where corsi_idcorso = @p0", idcorso).Rows(0)(0)))
+        Assert.True(CBool(Sql("select presente from presenze where corsi_idcorso = @p0", idcorso).Rows(0)(0)))
 
         ' The list of participants drawn by Mostampe from this form.
         f.cmbStampe.SelectedItem = "ELENCO PARTECIPANTI"

@@ -125,21 +125,21 @@ Public Class IscrizioniTests
         f.SESSO.SelectedIndex = 1
         f.Locn.Text = "TORINO"
         f.Locr.Text = "TORINO"
-        Assert.True(GarbeTo.modulo.validaloca(f, f.Locn))
-        Assert.True(GarbeTo.modulo.validaloca(f, f.Locr))
-        Assert.Equal("TO", f.PROVN.Text)
-        Assert.Equal("10100", f.Capr.Text)
-        f.btnCF.PerformClick()
-        Assert.Equal("RSSNNA85B03L219", f.Codf.Text.Substring(0, 15))
-        f.Locr.Text = "XYZNONESISTE"
         Using w As New DialogWatcher
+            Assert.True(GarbeTo.modulo.validaloca(f, f.Locn))
+            Assert.True(GarbeTo.modulo.validaloca(f, f.Locr))
+            Assert.Equal("TO", f.PROVN.Text)
+            Assert.Equal("10100", f.Capr.Text)
+            f.btnCF.PerformClick()
+            Assert.Equal("RSSNNA85B03L219", f.Codf.Text.Substring(0, 15))
+            f.Locr.Text = "XYZNONESISTE"
             Assert.False(GarbeTo.modulo.validaloca(f, f.Locr))
             Assert.Contains(w.Seen, Function(m) m.Contains("Nessuna corrispondenza"))
         End Using
         f.Dispose()
     End Sub
 
-    ''' <summary>A stored price removed from the list (answering Yes) is deleted by the save.</summary>
+    ''' <summary>A stored price removed from the list (answering Yes to the question) is deleted by the save.</summary>
     <Fact>
     Public Sub ListinoTogliVoce()
         Dim id = Candidato("LISTINO", "EG")
@@ -149,7 +149,7 @@ Public Class IscrizioniTests
         f.Show()
         f.dgPrezzi.CurrentCell = f.dgPrezzi(0, 0)
         Dim si = Function(d As Form)
-                     If Not DialogWatcher.MessageOf(d).Contains("eliminare") Then Return False
+                     If TypeOf d Is GarbeTo.msgeca Then Return False
                      d.DialogResult = DialogResult.Yes
                      Return True
                  End Function

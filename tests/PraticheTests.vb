@@ -6,6 +6,7 @@ Imports System.Reflection
 ''' through their own handlers against db1001 and the local stand-ins.
 ''' </summary>
 Public Class PraticheTests
+    Implements IDisposable
 
     Private Const XmlEsame As String = "<pren:richiesta xmlns:pren=""http://www.dtt.it/xsd/PrenotaPatenteWS""><pren:marcaOperativa>75TO123456</pren:marcaOperativa>" &
         "<pren:cognome>ROSSI</pren:cognome><pren:nome>MARIA</pren:nome><pren:sesso>F</pren:sesso><pren:dataNascita>1999-04-03</pren:dataNascita>" &
@@ -20,9 +21,16 @@ Public Class PraticheTests
         menu.Lutente.Text = "OPERATORE TEST"
     End Sub
 
+    ''' <summary>Each test ends with its forms closed, so the next one gets fresh default instances.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not TypeOf f Is GarbeTo.frmmenu Then f.Dispose()
+        Next
+    End Sub
+
     ''' <summary>Runs a form's handler as its control's event does (the control may sit on a hidden tab).</summary>
-    Private Shared Sub Clic(f As Form, handler As String, Optional sender As Object = Nothing)
-        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {sender, EventArgs.Empty})
+    Private Shared Sub Clic(f As Form, handler As String, Optional sender As Object = Nothing, Optional args As EventArgs = Nothing)
+        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {sender, If(args, EventArgs.Empty)})
     End Sub
 
     ''' <summary>A request as visced hands it to dettaglio.</summary>
@@ -56,10 +64,10 @@ Public Class PraticheTests
 
 
     ''' <summary>A candidate with enrolment and contacts, as the practice forms store it; returns cod_ana.</summary>
-    Private Shared Function Candidato(cognome As String, tipo As String, Optional patrich As String = Nothing) As Integer
+    Private Shared Function Candidato(cognome As String, tipo As String, Optional patrich As String = Nothing, Optional iscritto As String = "2026-11-20") As Integer
         Sql("INSERT INTO iscritti (cogn, nom, datan, sess, cittan, provn, codfis) VALUES (@p0,'LUCA','1970-05-12','M','TORINO','TO','XXXLCU70E12L219X')", cognome)
         Dim id = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
-        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, patrich, datiscr, priv1, priv2) VALUES (@p0,'TO0001',@p1,@p2,'2026-11-20','SI','NO')", id, tipo, If(patrich, CObj(DBNull.Value)))
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, patrich, datiscr, priv1, priv2) VALUES (@p0,'TO0001',@p1,@p2,@p3,'SI','NO')", id, tipo, If(patrich, CObj(DBNull.Value)), iscritto)
         Sql("INSERT INTO recapititel (iscritti_cod_ana, tel1, email) VALUES (@p0,'3331234567','luca@prova.it')", id)
         Return id
     End Function
@@ -89,6 +97,11 @@ Public Class PraticheTests
         d.vAzione.Text = "ESAME"
         d.RichTextBox1.Text = XmlEsame
         d.emissione.Text = "10/12/2026"
+        ' dettaglio is opened from the row chosen in visced's list.
+        Dim v = GarbeTo.My.MyProject.Forms.visced
+        v.eleRicerca.Rows.Add()
+        v.eleRicerca("eledata", 0).Value = "10/12/2026"
+        v.eleRicerca.CurrentCell = v.eleRicerca("eledata", 0)
         d.Show()
         d.BtnAcquisisci.Visible = True
         Dim visto As GarbeTo.iscrEsame = Nothing
@@ -144,6 +157,8 @@ Public Class PraticheTests
 
     <Fact>
     Public Sub EsameSalvaNuovaIscrizione()
+        Sql("DELETE FROM statini WHERE statino = '75TO555001'")
+        Sql("UPDATE iscritti SET cogn = 'ESAMEPRECEDENTE' WHERE cogn = 'ESAMENUOVO'")
         Dim f As New GarbeTo.iscrEsame()
         f.Show()
         f.codautos.SelectedItem = "TO0001"
@@ -160,7 +175,7 @@ Public Class PraticheTests
             f.btmconf.PerformClick()
             Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
         End Using
-        Dim t = Sql("SELECT cod_ana, tipoiscrn, patrich FROM iscritti JOIN interno ON cod_ana = iscritti_cod_ana WHERE cogn = 'ESAMENUOVO'")
+        Dim t = Sql("SELECT iscritti.cod_ana, tipoiscrn, patrich FROM iscritti JOIN interno ON iscritti.cod_ana = interno.iscritti_cod_ana WHERE cogn = 'ESAMENUOVO'")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal("IN", t.Rows(0)("tipoiscrn"))
         Assert.Equal(CInt(t.Rows(0)("cod_ana")), GarbeTo.modulo.codicecandidatoricerca)
@@ -267,20 +282,21 @@ Public Class PraticheTests
 
     <Fact>
     Public Sub ConteggiElaboraEDettaglio()
-        Dim a = Candidato("CONTA1", "IN", "B")
-        Dim b = Candidato("CONTA2", "PR", "B")
+        Sql("DELETE interno FROM interno JOIN iscritti ON iscritti.cod_ana = interno.iscritti_cod_ana WHERE cogn LIKE 'CONTA%'")
+        Dim a = Candidato("CONTA1", "IN", "B", "2031-03-10")
+        Dim b = Candidato("CONTA2", "PR", "B", "2031-03-10")
         Sql("INSERT INTO statini (statino, iscritti_cod_ana) VALUES ('75TO700001',@p0),('75TO700002',@p0)", a)
-        Dim c = Candidato("CONTA3", "CV")
+        Dim c = Candidato("CONTA3", "CV", , "2031-03-11")
         Dim f As New GarbeTo.conteggi()
         f.Show()
         f.codautos.SelectedItem = "TO0001"
-        f.dataini.MyDate.Text = "15/11/2026"
-        f.datafin.MyDate.Text = "25/11/2026"
+        f.dataini.MyDate.Text = "01/03/2031"
+        f.datafin.MyDate.Text = "31/03/2031"
         Clic(f, "Button1_Click")
         Assert.Equal("1(1)", f.lBI.Text)
         Assert.Equal("1", f.lBP.Text)
         Assert.StartsWith("2", f.lTB.Text)
-        Assert.NotEqual("0", f.lTRINNOVI.Text)
+        Assert.Equal("1", f.lTRINNOVI.Text)
         GetType(GarbeTo.conteggi).GetMethod("lTRINNOVI_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.lTRINNOVI, EventArgs.Empty})
         Assert.True(f.GroupDettaglio.Visible)
         Assert.Equal(1, f.eleiscrittiDup.Rows(0).Cells("ncoldup").Value)
@@ -316,6 +332,40 @@ Public Class PraticheTests
         End Using
         Assert.Equal(0, v.eleRicerca.RowCount)
         v.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub VisCedCercaRichiestaEsameEApreDettaglio()
+        Dim nuova = GarbeTo.modulo.inviows("/services/inserimentoRichiestaEsame", GarbeTo.modulo.wsRichiesta("inserimentoRichiestaEsameRequest",
+            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:uffOperativo>TO</dtt:uffOperativo><dtt:cognome>VISCED</dtt:cognome><dtt:nome>ANNA</dtt:nome>" &
+            "<dtt:codiceFiscale>VSCNNA90A41L219X</dtt:codiceFiscale><dtt:tipologiaPagamento>NP</dtt:tipologiaPagamento>"), "utenteportale", "passportale")
+        Dim prot = GarbeTo.modulo.wsValore(nuova, "pren:protocollo")
+        Assert.NotEqual("", prot)
+        Dim v = GarbeTo.My.MyProject.Forms.visced
+        v.Show()
+        v.codautos.SelectedItem = "TO0001"
+        v.TIPOISCR.SelectedIndex = 1
+        v.prefprot.Text = "TO"
+        v.ESAM1.Checked = True
+        v.ricprot.Text = prot
+        Using w As New DialogWatcher
+            Clic(v, "btmTrasm_Click")
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Assert.Equal(1, v.eleRicerca.RowCount)
+        Assert.Equal("VISCED", v.eleRicerca("elecognome", 0).Value)
+        Dim aperto As GarbeTo.dettaglio = Nothing, acquisisci As Boolean = False
+        Using w As New DialogWatcher(Function(f)
+                                         If TypeOf f Is GarbeTo.dettaglio Then aperto = f : acquisisci = aperto.BtnAcquisisci.Visible : f.BeginInvoke(New Action(AddressOf f.Close)) : Return True
+                                         Return False
+                                     End Function)
+            Clic(v, "eleRicerca_CellDoubleClick", v.eleRicerca, New DataGridViewCellEventArgs(2, 0))
+        End Using
+        Assert.NotNull(aperto)
+        Assert.Equal("ESAME", aperto.vAzione.Text)
+        Assert.Equal(prot, aperto.protoco.Text)
+        Assert.Equal("VISCED", aperto.cog.Text)
+        Assert.True(acquisisci)
     End Sub
 
 End Class

@@ -277,4 +277,37 @@ Public Class TrasmissioniTests
             m.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PrenotazioneAutomaticaDaElenco()
+        Dim risp = GarbeTo.modulo.inviows("/services/inserimentoRichiestaEsame", GarbeTo.modulo.wsRichiesta("inserimentoRichiestaEsameRequest",
+            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>VIOLA</dtt:cognome><dtt:nome>RITA</dtt:nome><dtt:codiceFiscale>VLIRTI92A41L219P</dtt:codiceFiscale>"), "utenteportale", "passportale")
+        Dim statino = GarbeTo.modulo.wsValore(risp, "pren:codiceStatino")
+        Sql("DELETE FROM precandidati")
+        Sql("DELETE FROM dateesame")
+        Sql("INSERT INTO dateesame (autosc, tipo, data, aula, fo) VALUES ('TO0001', 'QUIZ', CURDATE() + INTERVAL 3 DAY, '1', 'M')")
+        Sql("INSERT INTO precandidati (dateesame_iddateesame, cognome, codice, lingua, audio, turno, prenotato) SELECT MAX(iddateesame), 'VIOLA', @p0, 'ITALIANO', 'NO', 2, 0 FROM dateesame", statino)
+        Dim attesa = GarbeTo.modulo.tempattesa
+        GarbeTo.modulo.tempattesa = 0
+        GarbeTo.modulo.posizione2 = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        Dim n As New GarbeTo.NAVIGATOREnew
+        Try
+            Using w As New DialogWatcher(Function(f) TypeOf f Is GarbeTo.connessioneportalenew)
+                n.Show()
+                n.BtnConnect.PerformClick()
+                Attendi(Function() n.EleSedute.RowCount > 0)
+                n.btnAutomatico.PerformClick()
+                Assert.Equal(1, n.EleDateAut.RowCount)
+                DoppioClic(n.EleSedute, 1, 0)
+                Attendi(Function() n.newDg.RowCount > 0 AndAlso CStr(n.newDg("newDgEsito", 0).Value).StartsWith("PRENOTATO"))
+                Assert.True(n.newDg.RowCount > 0, String.Join(";", w.Seen))
+                Assert.Equal("PRENOTATO NEL TURNO 2", n.newDg("newDgEsito", 0).Value)
+            End Using
+            Assert.True(CBool(Sql("SELECT prenotato FROM precandidati WHERE codice = @p0", statino).Rows(0)(0)))
+        Finally
+            GarbeTo.modulo.tempattesa = attesa
+            n.Dispose()
+        End Try
+    End Sub
+
 End Class

@@ -2,7 +2,7 @@
 ' cassa (BtnSendRic_Click) reaches through My.Settings.urlade: sign-on with tax code, password and
 ' PIN, choice of the working VAT number, search of the issued sale documents and the daily summary.
 ' Documents are kept in memory; a test adds them with the stub-only POST /ade/_stub/documenti
-' (JSON {piva, numeroProgressivo, data dd/MM/yyyy, tipoOperazione V|A, ammontareComplessivo,
+' (JSON {cf of the user, piva, numeroProgressivo, data dd/MM/yyyy, tipoOperazione V|A, ammontareComplessivo,
 ' aliquotaIva, annulli, contanti}).
 Imports Newtonsoft.Json.Linq
 
@@ -55,8 +55,14 @@ Public Class AdeStub
             Reply(ctx, "<html><body><select id=""sceltapiva""><option value="""">--</option></select></body></html>", "text/html")
         ElseIf path = "portale/scelta-utenza-lavoro" Then
             Dim f = Web.HttpUtility.ParseQueryString(Body(ctx))
+            ' "Me stesso" works on the user's own VAT number: the one of his documents (field cf).
             Dim piva = If(f("sceltapiva"), If(f("sceltaincarico"), "").Replace("-FOL", ""))
-            If piva = "" AndAlso f("tipoutenza") = "" Then
+            If piva = "" AndAlso f("tipoutenza") <> "" Then
+                SyncLock documenti
+                    piva = documenti.Where(Function(d) If(d("cf"), "").ToString = s(0)).Select(Function(d) d("piva").ToString).FirstOrDefault
+                End SyncLock
+            End If
+            If String.IsNullOrEmpty(piva) Then
                 Reply(ctx, "<html><body><div class=""alert alert-error"">Selezionare un incaricante valido</div></body></html>", "text/html")
                 Return
             End If
