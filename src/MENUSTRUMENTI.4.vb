@@ -121,30 +121,30 @@ Partial Public Class MENUSTRUMENTI
             incrementorighe = incrementorighe + 1
 
             'PRIMA COLONNA GUIDE STRING - DA STAMPARE
-            e.Graphics.DrawString(Format(CDate(gridGuide.Item("guidata", rig).Value.ToString), "dd/MM/yyyy"), carattere4, Brushes.Black, 26, rigodo)
+            e.Graphics.DrawString(Format(CDate(gridGuide.Item("guiData", rig).Value.ToString), "dd/MM/yyyy"), carattere4, Brushes.Black, 26, rigodo)
             'SECONDA COLONNA CONTRATTO STRING - DA STAMPARE
-            e.Graphics.DrawString(gridGuide.Item("guiini", rig).Value.ToString, carattere4, Brushes.Black, 95, rigodo)
+            e.Graphics.DrawString(gridGuide.Item("guiIni", rig).Value.ToString, carattere4, Brushes.Black, 95, rigodo)
             'TERZA COLONNA CONTRATTO STRING - DA STAMPARE
-            e.Graphics.DrawString(gridGuide.Item("guifin", rig).Value.ToString, carattere4, Brushes.Black, 132, rigodo)
+            e.Graphics.DrawString(gridGuide.Item("guiFin", rig).Value.ToString, carattere4, Brushes.Black, 132, rigodo)
             'QUARTA COLONNA CONTRATTO STRING - DA STAMPARE
             e.Graphics.DrawString(gridGuide.Item("guidurata", rig).Value.ToString, carattere4, Brushes.Black, 170, rigodo)
             'QUINTA COLONNA CONTRATTO STRING - DA STAMPARE
-            e.Graphics.DrawString(gridGuide.Item("guitipo", rig).Value.ToString, carattere4, Brushes.Black, 215, rigodo)
+            e.Graphics.DrawString(gridGuide.Item("guiTipo", rig).Value.ToString, carattere4, Brushes.Black, 215, rigodo)
 
             ' Minutes are summed per module letter across all pages. Rows whose type is not A, B
             ' or C are printed but left out of every total.
-            If gridGuide.Item("guitipo", rig).Value.ToString = "A" Then
+            If gridGuide.Item("guiTipo", rig).Value.ToString = "A" Then
                 ' The query writes the duration as minutes followed by a space and an apostrophe.
                 ' Removing the apostrophe leaves text that is implicitly converted to Double when
                 ' added.
                 oreguideA = oreguideA + gridGuide.Item("guidurata", rig).Value.ToString.Replace("'", "")
             End If
 
-            If gridGuide.Item("guitipo", rig).Value.ToString = "B" Then
+            If gridGuide.Item("guiTipo", rig).Value.ToString = "B" Then
                 oreguideB = oreguideB + gridGuide.Item("guidurata", rig).Value.ToString.Replace("'", "")
             End If
 
-            If gridGuide.Item("guitipo", rig).Value.ToString = "C" Then
+            If gridGuide.Item("guiTipo", rig).Value.ToString = "C" Then
                 oreguideC = oreguideC + gridGuide.Item("guidurata", rig).Value.ToString.Replace("'", "")
             End If
 
@@ -360,11 +360,11 @@ Partial Public Class MENUSTRUMENTI
             'PRIMA COLONNA GUIDE STRING - DA STAMPARE
 
             Dim datavis As Date
-            datavis = CDate(gridVisite.Item("meddata", rig).Value.ToString)
+            datavis = CDate(gridVisite.Item("medData", rig).Value.ToString)
             e.Graphics.DrawString(Format(datavis, "dd/MM/yyyy"), carattere4, Brushes.Black, 26, rigodo)
 
             'SECONDA COLONNA CONTRATTO STRING - DA STAMPARE
-            e.Graphics.DrawString(gridVisite.Item("medcod", rig).Value.ToString, carattere4, Brushes.Black, 94, rigodo)
+            e.Graphics.DrawString(gridVisite.Item("MedCod", rig).Value.ToString, carattere4, Brushes.Black, 94, rigodo)
 
             'TERZA COLONNA CONTRATTO STRING - DA STAMPARE
             e.Graphics.DrawString(gridVisite.Item("medcf", rig).Value.ToString, carattere4, Brushes.Black, 156, rigodo)

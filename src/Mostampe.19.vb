@@ -186,9 +186,9 @@ Partial Module Mostampe
 		' is printed alone when there is no locality.
 		If GeCorsi.eleIscritti.Item("iscrStaest", indice).Value.ToString <> "" Then
 			If GeCorsi.eleIscritti.Item("iscrloce", indice).Value.ToString <> "" Then
-				e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrloce", indice).Value.ToString & " (" & GeCorsi.eleIscritti.Item("iscrstaest", indice).Value.ToString & ")", f4, Brushes.Black, 91, 370)
+				e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrloce", indice).Value.ToString & " (" & GeCorsi.eleIscritti.Item("iscrStaest", indice).Value.ToString & ")", f4, Brushes.Black, 91, 370)
 			Else
-				e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrstaest", indice).Value.ToString, f5, Brushes.Black, 91, 370)
+				e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrStaest", indice).Value.ToString, f5, Brushes.Black, 91, 370)
 			End If
 		Else
 			If GeCorsi.eleIscritti.Item("iscrlocn", indice).Value.ToString <> "" Then
@@ -220,7 +220,7 @@ Partial Module Mostampe
 		e.Graphics.ResetTransform()
 
 		'   POPOLA DATI DEL CORSO
-		e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrcognome", indice).Value.ToString & "  " & GeCorsi.eleIscritti.Item("iscrnome", indice).Value.ToString, f4, Brushes.Black, 123, 328)
+		e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrCognome", indice).Value.ToString & "  " & GeCorsi.eleIscritti.Item("iscrNome", indice).Value.ToString, f4, Brushes.Black, 123, 328)
 
 		If GeCorsi.eleIscritti.Item("iscrdatn", indice).Value.ToString <> "" Then
 			e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrdatn", indice).Value.ToString, f4, Brushes.Black, 695, 370)

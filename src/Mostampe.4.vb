@@ -188,8 +188,8 @@ Partial Module Mostampe
                 End If
 
                 If STIPOCORSO = "RPA" Or STIPOCORSO = "RPB" Then
-                    If Not String.IsNullOrEmpty(GeCorsi.eleIscritti("iscrcatpat", c).Value) Then
-                        e.Graphics.DrawString(GeCorsi.eleIscritti("iscrcatpat", c).Value.ToString, h, Brushes.Black, 598, dimensione)
+                    If Not String.IsNullOrEmpty(GeCorsi.eleIscritti("iscrCatPat", c).Value) Then
+                        e.Graphics.DrawString(GeCorsi.eleIscritti("iscrCatPat", c).Value.ToString, h, Brushes.Black, 598, dimensione)
                     End If
 
                 End If

@@ -139,14 +139,14 @@ Partial Module Mostampe
             If GeCorsi.eleIscritti.Rows(i).Visible Then
                 nRiga1 += 1
                 e.Graphics.DrawString(nRiga1.ToString.Trim, fontcorpo, Brushes.Black, 24, nRiga)
-                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrcognome", i).Value.ToString(), fontcorpo, Brushes.Black, 47, nRiga)
-                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrnome", i).Value.ToString(), fontcorpo, Brushes.Black, 237, nRiga)
+                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrCognome", i).Value.ToString(), fontcorpo, Brushes.Black, 47, nRiga)
+                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrNome", i).Value.ToString(), fontcorpo, Brushes.Black, 237, nRiga)
                 If GeCorsi.eleIscritti.Item("iscrStaest", i).Value.ToString <> "" Then
                     e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrdatn", i).Value.ToString() & "," & GeCorsi.eleIscritti.Item("iscrStaest", i).Value.ToString(), fontcorpo, Brushes.Black, 427, nRiga)
                 Else
                     e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrdatn", i).Value.ToString() & "," & GeCorsi.eleIscritti.Item("iscrlocn", i).Value.ToString(), fontcorpo, Brushes.Black, 427, nRiga)
                 End If
-                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrdocumento", i).Value.ToString(), fontcorpo, Brushes.Black, 675, nRiga)
+                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrDocumento", i).Value.ToString(), fontcorpo, Brushes.Black, 675, nRiga)
                 nRiga += 20
                 nRecDettaglio += 1
 
@@ -328,15 +328,15 @@ Partial Module Mostampe
         ' Every page starts from the first grid row, so each page lists the same visible names.
         ' Hidden rows and rows with an empty surname are skipped without taking a line.
         For nr5 As Integer = 0 To GeCorsi.eleIscritti.RowCount - 1
-            If GeCorsi.eleIscritti.Rows(nr5).Visible AndAlso GeCorsi.eleIscritti.Item("iscrcognome", nr5).Value.ToString() <> "" Then
+            If GeCorsi.eleIscritti.Rows(nr5).Visible AndAlso GeCorsi.eleIscritti.Item("iscrCognome", nr5).Value.ToString() <> "" Then
                 stringFormat.Alignment = StringAlignment.Near
                 stringFormat.LineAlignment = StringAlignment.Near
                 rettitolocorso = New Rectangle(61, nrlra + 23 + 2, 180, 23)
-                myWeight0 = gr.MeasureString(GeCorsi.eleIscritti.Item("iscrcognome", nr5).Value.ToString() & " " & GeCorsi.eleIscritti.Item("iscrNome", nr5).Value.ToString(), font1)
+                myWeight0 = gr.MeasureString(GeCorsi.eleIscritti.Item("iscrCognome", nr5).Value.ToString() & " " & GeCorsi.eleIscritti.Item("iscrNome", nr5).Value.ToString(), font1)
                 If myWeight0.Width > 180 Then
-                    e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrcognome", nr5).Value.ToString() & " " & GeCorsi.eleIscritti.Item("iscrNome", nr5).Value.ToString(), font1, Brushes.Black, rettitolocorso, stringFormat)
+                    e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrCognome", nr5).Value.ToString() & " " & GeCorsi.eleIscritti.Item("iscrNome", nr5).Value.ToString(), font1, Brushes.Black, rettitolocorso, stringFormat)
                 Else
-                    e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrcognome", nr5).Value.ToString() & "  " & GeCorsi.eleIscritti.Item("iscrNome", nr5).Value.ToString(), font1, Brushes.Black, 61, nrlra + 24 + 11)
+                    e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrCognome", nr5).Value.ToString() & "  " & GeCorsi.eleIscritti.Item("iscrNome", nr5).Value.ToString(), font1, Brushes.Black, 61, nrlra + 24 + 11)
                 End If
 
                 nrlra += 23

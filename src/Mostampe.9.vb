@@ -172,8 +172,8 @@ Partial Module Mostampe
                 If Not IsNothing(GeCorsi.eleIscritti.Item("iscrnreg", i).Value) Then
                     e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrnreg", i).Value.ToString.Trim, nomefont4, Brushes.Black, 140, scoordy)
                 End If
-                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrcognome", i).Value.ToString.Trim, nomefont4, Brushes.Black, 202, scoordy)
-                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrnome", i).Value.ToString.Trim, nomefont4, Brushes.Black, 442, scoordy)
+                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrCognome", i).Value.ToString.Trim, nomefont4, Brushes.Black, 202, scoordy)
+                e.Graphics.DrawString(GeCorsi.eleIscritti.Item("iscrNome", i).Value.ToString.Trim, nomefont4, Brushes.Black, 442, scoordy)
                 scoordy = scoordy + 25
 
             End If

@@ -150,7 +150,7 @@ Partial Public Class arubafattura
             Dim aliquota As String = n2(r.Cells("eleiva").Value)
             Dim natura As String = If(r.Cells("ELESIGLAAE").Value, "").ToString
             Dim linea As New XElement("DettaglioLinee", New XElement("NumeroLinea", linee.Count + 1),
-                New XElement("Descrizione", r.Cells("eledescrizione").Value.ToString), New XElement("Quantita", n2(r.Cells("eleqta").Value)),
+                New XElement("Descrizione", Convert.ToString(r.Cells("eledescrizione").Value)), New XElement("Quantita", n2(r.Cells("eleqta").Value)),
                 New XElement("PrezzoUnitario", n2(r.Cells("eleprezzo").Value)), New XElement("PrezzoTotale", n2(r.Cells("eleimpotot").Value)),
                 New XElement("AliquotaIVA", aliquota))
             If Double.Parse(aliquota, Globalization.CultureInfo.InvariantCulture) = 0 AndAlso natura <> "" Then linea.Add(New XElement("Natura", natura))

@@ -131,9 +131,9 @@ Partial Public Class creascadenze
             mystringformat.Alignment = StringAlignment.Near
             mystringformat.LineAlignment = StringAlignment.Center
             mycoord = New Rectangle(95, rigo, 245, 15)
-            e.Graphics.DrawString((eleIscritti.Item("elecognome", i).Value.ToString), fonte9, Brushes.Black, mycoord, mystringformat)
+            e.Graphics.DrawString((eleIscritti.Item("eleCognome", i).Value.ToString), fonte9, Brushes.Black, mycoord, mystringformat)
             mycoord = New Rectangle(95, rigo + 15, 245, 15)
-            e.Graphics.DrawString((eleIscritti.Item("elenome", i).Value.ToString), fonte9, Brushes.Black, mycoord, mystringformat)
+            e.Graphics.DrawString((eleIscritti.Item("eleNome", i).Value.ToString), fonte9, Brushes.Black, mycoord, mystringformat)
 
 
             ' Types 2 and 3 share the same body layout. The birth date is split into day-month on
@@ -205,25 +205,25 @@ Partial Public Class creascadenze
             End If
 
             mycoord = New Rectangle(635, rigo, 245, 15)
-            If Not IsNothing(eleIscritti.Item("elecaprx", i).Value) Then
-                If Not IsNothing(eleIscritti.Item("ELECITTAx", i).Value) Then
-                    If eleIscritti.Item("ELECITTAx", i).Value.ToString <> "" Then
-                        e.Graphics.DrawString((eleIscritti.Item("elecaprx", i).Value.ToString) & " - " & (eleIscritti.Item("ELECITTAx", i).Value.ToString), fonte9, Brushes.Black, mycoord, mystringformat)
+            If Not IsNothing(eleIscritti.Item("elecaprX", i).Value) Then
+                If Not IsNothing(eleIscritti.Item("elecittax", i).Value) Then
+                    If eleIscritti.Item("elecittax", i).Value.ToString <> "" Then
+                        e.Graphics.DrawString((eleIscritti.Item("elecaprX", i).Value.ToString) & " - " & (eleIscritti.Item("elecittax", i).Value.ToString), fonte9, Brushes.Black, mycoord, mystringformat)
                     Else
-                        e.Graphics.DrawString(eleIscritti.Item("ELECITTAx", i).Value.ToString, fonte9, Brushes.Black, mycoord, mystringformat)
+                        e.Graphics.DrawString(eleIscritti.Item("elecittax", i).Value.ToString, fonte9, Brushes.Black, mycoord, mystringformat)
                     End If
                 End If
             Else
-                If Not IsNothing(eleIscritti.Item("ELECITTAx", i).Value) Then
-                    If eleIscritti.Item("ELECITTAx", i).Value.ToString <> "" Then
-                        e.Graphics.DrawString(eleIscritti.Item("ELECITTAx", i).Value.ToString, fonte9, Brushes.Black, mycoord, mystringformat)
+                If Not IsNothing(eleIscritti.Item("elecittax", i).Value) Then
+                    If eleIscritti.Item("elecittax", i).Value.ToString <> "" Then
+                        e.Graphics.DrawString(eleIscritti.Item("elecittax", i).Value.ToString, fonte9, Brushes.Black, mycoord, mystringformat)
                     End If
                 End If
             End If
             mycoord = New Rectangle(635, rigo + 15, 245, 15)
-            If Not IsNothing(eleIscritti.Item("ELEPROVx", i).Value) Then
-                If eleIscritti.Item("ELEPROVx", i).Value.ToString <> "" Then
-                    e.Graphics.DrawString("(" & eleIscritti.Item("ELEPROVx", i).Value.ToString & ")", fonte9, Brushes.Black, mycoord, mystringformat)
+            If Not IsNothing(eleIscritti.Item("eleprovx", i).Value) Then
+                If eleIscritti.Item("eleprovx", i).Value.ToString <> "" Then
+                    e.Graphics.DrawString("(" & eleIscritti.Item("eleprovx", i).Value.ToString & ")", fonte9, Brushes.Black, mycoord, mystringformat)
                 End If
             End If
 
@@ -233,19 +233,19 @@ Partial Public Class creascadenze
             ' only when not empty.
             Dim estraente As String = ""
 
-            If Not IsNothing(eleIscritti.Item("ELEtopo", i).Value) Then
-                If eleIscritti.Item("ELEtopo", i).Value.ToString <> "" Then
-                    estraente = eleIscritti.Item("ELEtopo", i).Value.ToString & " "
+            If Not IsNothing(eleIscritti.Item("eletopo", i).Value) Then
+                If eleIscritti.Item("eletopo", i).Value.ToString <> "" Then
+                    estraente = eleIscritti.Item("eletopo", i).Value.ToString & " "
                 End If
             End If
-            If Not IsNothing(eleIscritti.Item("ELEindi", i).Value) Then
-                If eleIscritti.Item("ELEindi", i).Value.ToString <> "" Then
-                    estraente = estraente & eleIscritti.Item("ELEindi", i).Value.ToString & " "
+            If Not IsNothing(eleIscritti.Item("eleindi", i).Value) Then
+                If eleIscritti.Item("eleindi", i).Value.ToString <> "" Then
+                    estraente = estraente & eleIscritti.Item("eleindi", i).Value.ToString & " "
                 End If
             End If
-            If Not IsNothing(eleIscritti.Item("ELEnciv", i).Value) Then
-                If eleIscritti.Item("ELEnciv", i).Value.ToString <> "" Then
-                    estraente = estraente & eleIscritti.Item("ELEnciv", i).Value.ToString
+            If Not IsNothing(eleIscritti.Item("elenciv", i).Value) Then
+                If eleIscritti.Item("elenciv", i).Value.ToString <> "" Then
+                    estraente = estraente & eleIscritti.Item("elenciv", i).Value.ToString
                 End If
             End If
 
@@ -311,8 +311,8 @@ Partial Public Class creascadenze
             numerosospeso = ""
             ' The three label lines are address, recipient name first in print order, then
             ' postcode, city and province. Empty parts are left out so no gaps appear.
-            If Not modulo.IsDBNullOrEmpty(eleIscritti.Item("ELETOPO", i).Value.ToString) Then
-                numerosospeso = eleIscritti.Item("ELETOPO", i).Value.ToString.Trim & " "
+            If Not modulo.IsDBNullOrEmpty(eleIscritti.Item("eletopo", i).Value.ToString) Then
+                numerosospeso = eleIscritti.Item("eletopo", i).Value.ToString.Trim & " "
             End If
             If Not modulo.IsDBNullOrEmpty(eleIscritti.Item("eleindi", i).Value.ToString) Then
                 numerosospeso = numerosospeso & eleIscritti.Item("eleindi", i).Value.ToString.Trim & " "
@@ -322,11 +322,11 @@ Partial Public Class creascadenze
             End If
 
             nomesospeso = ""
-            nomesospeso = eleIscritti.Item("elecognome", i).Value.ToString.Trim & " " & eleIscritti.Item("elenome", i).Value.ToString.Trim
+            nomesospeso = eleIscritti.Item("eleCognome", i).Value.ToString.Trim & " " & eleIscritti.Item("eleNome", i).Value.ToString.Trim
             infoosped = ""
 
-            If Not modulo.IsDBNullOrEmpty(eleIscritti.Item("elecaprx", i).Value.ToString) Then
-                infoosped = eleIscritti.Item("elecaprx", i).Value.ToString.Trim & " "
+            If Not modulo.IsDBNullOrEmpty(eleIscritti.Item("elecaprX", i).Value.ToString) Then
+                infoosped = eleIscritti.Item("elecaprX", i).Value.ToString.Trim & " "
             End If
             If Not modulo.IsDBNullOrEmpty(eleIscritti.Item("elecittax", i).Value.ToString) Then
                 infoosped = infoosped & eleIscritti.Item("elecittax", i).Value.ToString.Trim & " "

@@ -140,7 +140,7 @@ Partial Public Class creascadenze
                     eleIscritti.Item("elenciv", eleIscritti.CurrentRow.Index).Value = NCIVR.Text.Trim
                     eleIscritti.Item("elecittax", eleIscritti.CurrentRow.Index).Value = Locr.Text.Trim
                     eleIscritti.Item("eleprovx", eleIscritti.CurrentRow.Index).Value = PROVR.Text.Trim
-                    eleIscritti.Item("elecaprx", eleIscritti.CurrentRow.Index).Value = Capr.Text.Trim
+                    eleIscritti.Item("elecaprX", eleIscritti.CurrentRow.Index).Value = Capr.Text.Trim
                     eleIscritti.Item("eleubi", eleIscritti.CurrentRow.Index).Value = Dtel1.Text.Trim
                     eleIscritti.Item("eletel", eleIscritti.CurrentRow.Index).Value = Ntel1.Text.Trim
 
@@ -379,7 +379,7 @@ Partial Public Class creascadenze
             If IsNothing(eleIscritti.SelectedRows(i).Cells("eleCognome").Value) OrElse eleIscritti.SelectedRows(i).Cells("eleCognome").Value.ToString.Trim = "" Then
                 esito = False
                 eleIscritti.SelectedRows(i).Cells("elemessagi").Value = "Il Cognome risulta mancante, correggere."
-            ElseIf IsNothing(eleIscritti.SelectedRows(i).Cells("elenome").Value) OrElse eleIscritti.SelectedRows(i).Cells("elenome").Value.ToString.Trim = "" Then
+            ElseIf IsNothing(eleIscritti.SelectedRows(i).Cells("eleNome").Value) OrElse eleIscritti.SelectedRows(i).Cells("eleNome").Value.ToString.Trim = "" Then
                 esito = False
                 eleIscritti.SelectedRows(i).Cells("elemessagi").Value = "Il Nome risulta mancante, correggere."
             ElseIf IsNothing(eleIscritti.SelectedRows(i).Cells("elenpatente").Value) OrElse eleIscritti.SelectedRows(i).Cells("elenpatente").Value.ToString.Trim = "" Then

@@ -92,4 +92,8 @@ Partial Public Class iscrRinnovo
     Private Sub BtnRicProt_Click(sender As Object, e As EventArgs) Handles BtnRicProt.Click
         visced.ShowDialog(Me)
     End Sub
+
+    Private Sub btmStampe_Click(sender As Object, e As EventArgs) Handles btmStampe.Click
+        Stampe.ShowDialog(Me)
+    End Sub
 End Class

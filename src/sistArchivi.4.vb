@@ -60,7 +60,7 @@ Partial Public Class sistArchivi
             ' The text is upper-cased, so the match ignores case. Any mention of a password opens
             ' the modal msgeca dialog, which blocks until closed, and no grid cell is written.
             If InStr(messaggio.ToUpper, "PASSWORD") <> 0 Then
-                If sOperaz = "STATO" Then msgeca.avviso.Text = "Per il codice autoscuola " & eleIscritti.Item("elecodaut", posingriglia).Value.ToString & " è stato ricevuto il messaggio : " & vbLf & messaggio
+                If sOperaz = "STATO" Then msgeca.avviso.Text = "Per il codice autoscuola " & eleIscritti.Item("eleCodaut", posingriglia).Value.ToString & " è stato ricevuto il messaggio : " & vbLf & messaggio
                 If sOperaz = "VISUALIZZA" Then msgeca.avviso.Text = "Per il codice autoscuola " & eleRicerca.Item("eleautosc", posingriglia).Value.ToString & " è stato ricevuto il messaggio : " & vbLf & messaggio
                 ' Count and list requests have no grid row, so the school code comes from the
                 ' selection in codautos.
@@ -105,7 +105,7 @@ Partial Public Class sistArchivi
                     messaggio = "I Web Service del CED hanno risposto che si è verificato un errore senza specificarne il tipo."
                 End If
                 If InStr(messaggio.ToUpper, "PASSWORD") <> 0 Then
-                    If sOperaz = "STATO" Then msgeca.avviso.Text = "Per il codice autoscuola " & eleIscritti.Item("elecodaut", posingriglia).Value.ToString & " è stato ricevuto il messaggio : " & vbLf & messaggio
+                    If sOperaz = "STATO" Then msgeca.avviso.Text = "Per il codice autoscuola " & eleIscritti.Item("eleCodaut", posingriglia).Value.ToString & " è stato ricevuto il messaggio : " & vbLf & messaggio
                     If sOperaz = "VISUALIZZA" Then msgeca.avviso.Text = "Per il codice autoscuola " & eleRicerca.Item("eleautosc", posingriglia).Value.ToString & " è stato ricevuto il messaggio : " & vbLf & messaggio
                     If sOperaz = "CONTARECORD" Or sOperaz = "ELENCO" Then msgeca.avviso.Text = "Per il codice autoscuola " & codautos.SelectedItem & " è stato ricevuto il messaggio : " & vbLf & messaggio
                     msgeca.ShowDialog()
@@ -154,7 +154,7 @@ Partial Public Class sistArchivi
             'server della regione Toscana ci manda questi messaggiche devono essere sempre comunicati 
             'al proprio ced di fiducia quindi alert agli utenti 
             If InStr(messaggio.ToUpper, "PASSWORD") <> 0 Then
-                If sOperaz = "STATO" Then msgeca.avviso.Text = "Per il codice autoscuola " & eleIscritti.Item("elecodaut", posingriglia).Value.ToString & " è stato ricevuto il messaggio : " & vbLf & messaggio
+                If sOperaz = "STATO" Then msgeca.avviso.Text = "Per il codice autoscuola " & eleIscritti.Item("eleCodaut", posingriglia).Value.ToString & " è stato ricevuto il messaggio : " & vbLf & messaggio
                 If sOperaz = "VISUALIZZA" Then msgeca.avviso.Text = "Per il codice autoscuola " & eleRicerca.Item("eleautosc", posingriglia).Value.ToString & " è stato ricevuto il messaggio : " & vbLf & messaggio
                 If sOperaz = "CONTARECORD" Or sOperaz = "ELENCO" Then msgeca.avviso.Text = "Per il codice autoscuola " & codautos.SelectedItem & " è stato ricevuto il messaggio : " & vbLf & messaggio
                 msgeca.ShowDialog()

@@ -573,7 +573,7 @@ Partial Public Class sistArchivi
 
             eleIscritti.ClearSelection()
             ' Moving CurrentCell to row x scrolls the grid to the request being processed.
-            eleIscritti.CurrentCell = eleIscritti.Item("elecodaut", x)
+            eleIscritti.CurrentCell = eleIscritti.Item("eleCodaut", x)
             eleIscritti.CurrentRow.Selected = True
 
             statouscita = ""
@@ -585,7 +585,7 @@ Partial Public Class sistArchivi
             ' in eleesito.
             For autos = 0 To frmmenu.dAutoscuole.RowCount - 1
 
-                If frmmenu.dAutoscuole.Item("codaut", autos).Value.ToString = eleIscritti.Item("elecodaut", x).Value.ToString Then
+                If frmmenu.dAutoscuole.Item("codaut", autos).Value.ToString = eleIscritti.Item("eleCodaut", x).Value.ToString Then
 
                     uportale = frmmenu.dAutoscuole.Item("usport", autos).Value.ToString
                     pportale = frmmenu.dAutoscuole.Item("pasportdec", autos).Value.ToString
@@ -701,7 +701,7 @@ Partial Public Class sistArchivi
             Else
                 ' parametri connessione non sufficienti
 
-                eleIscritti.Item("eleesito", x).Value = "DATI CONNESSIONE ASSENTI PER AUTOSCUOLA '" & eleIscritti.Item("elecodaut", x).Value.ToString & "'"
+                eleIscritti.Item("eleesito", x).Value = "DATI CONNESSIONE ASSENTI PER AUTOSCUOLA '" & eleIscritti.Item("eleCodaut", x).Value.ToString & "'"
 
 
             End If
