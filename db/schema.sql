@@ -293,7 +293,7 @@ CREATE TABLE IF NOT EXISTS datisdi (
 );
 CREATE TABLE IF NOT EXISTS causali (idcausale INT AUTO_INCREMENT PRIMARY KEY, efatt_idfatt INT, causale VARCHAR(500), KEY (efatt_idfatt));
 CREATE TABLE IF NOT EXISTS edettaglifatt (
-  idefatt INT AUTO_INCREMENT PRIMARY KEY, efatt_idfatt INT, ritenuta VARCHAR(2), codtipo VARCHAR(35), codval VARCHAR(35),
+  idefatt INT AUTO_INCREMENT PRIMARY KEY, efatt_idfatt INT, ritenuta TINYINT(1), codtipo VARCHAR(35), codval VARCHAR(35),
   sconto DECIMAL(10,2), siglaae VARCHAR(10), descrizione VARCHAR(1000), unitario DECIMAL(12,2), qta DECIMAL(10,2),
   iva VARCHAR(10), ivaperc DECIMAL(5,2), UM VARCHAR(10), KEY (efatt_idfatt)
 );

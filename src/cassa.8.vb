@@ -157,11 +157,32 @@ Partial Public Class cassa
         txtmodpagam.Text = cmbPagam.SelectedItem.ToString
         txtDataade.Text = Now.ToString("dd/MM/yyyy HH:mm:ss")
         txtImpo.Text = labTotale.Text
+        txtstatus.Text = "INVIATO"
         salvadati("AGGIUNGI")
+        ' The archive id is the document's progressive number, stored with the second save.
         txtIdade.Text = txtidscontrino.Text
+        salvadati("AGGIORNA")
         rbContanti.Enabled = False
         rbElettronico.Enabled = False
         codautos.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Voids the issued sale on screen: a new "ANNULLO" document with the same lines refers to it
+    ''' (riferimento/datariferim), and saving it marks the sale as voided (status A).
+    ''' </summary>
+    Private Sub btnAnnullo_Click(sender As Object, e As EventArgs) Handles btnAnnullo.Click
+        If txtIdade.Text = "" OrElse txttiposco.Text = "ANNULLO" OrElse txtstatus.Text = "ANNULLATO" Then
+            MsgBox("Richiamare dall'archivio un documento di vendita emesso.")
+            Exit Sub
+        End If
+        If MsgBox("Si conferma l'annullamento del documento N° " & txtIdade.Text & " ?", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then Exit Sub
+        txtriferim.Text = txtIdade.Text
+        txtdatarif.Text = txtDataade.Text
+        txttiposco.Text = "ANNULLO"
+        txtIdade.Text = ""
+        txtidscontrino.Text = ""
+        btnSendAdE_Click(sender, e)
     End Sub
 
     ''' <summary>Receipt options (print, e-mail, WhatsApp) of the document on screen.</summary>

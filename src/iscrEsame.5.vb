@@ -338,4 +338,10 @@ Partial Public Class iscrEsame
     Private Sub btmStampe_Click(sender As Object, e As EventArgs) Handles btmStampe.Click
         Stampe.ShowDialog(Me)
     End Sub
+
+    ' Current state of the exam request on the C.E.D.
+    Private Sub AggStato_Click(sender As Object, e As EventArgs) Handles AggStato.Click
+        If aggiornastatopratica(Me, "ricercaRichiestaEsame", "<dtt:codOperatore>" & Trim(codautos.SelectedItem) & "</dtt:codOperatore>" & vbLf & "<dtt:uffOperativo>" & prefprot.Text &
+            "</dtt:uffOperativo>" & vbLf & "<dtt:marcaOperativaProtocolloRichiesta>" & PROTOCO.Text.Trim & "</dtt:marcaOperativaProtocolloRichiesta>" & vbLf & "<dtt:numeroPagina>1</dtt:numeroPagina>", PROTOCO.Text) <> "" Then domanda = True
+    End Sub
 End Class

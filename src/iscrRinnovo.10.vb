@@ -96,4 +96,9 @@ Partial Public Class iscrRinnovo
     Private Sub btmStampe_Click(sender As Object, e As EventArgs) Handles btmStampe.Click
         Stampe.ShowDialog(Me)
     End Sub
+
+    ' Current state of the renewal on the C.E.D.
+    Private Sub AggStato_Click(sender As Object, e As EventArgs) Handles AggStato.Click
+        If aggiornastatopratica(Me, "dettaglioRinnovoPatente", "<dtt:protocollo>" & propat.Text.Trim & "</dtt:protocollo>", propat.Text) <> "" Then domanda = True
+    End Sub
 End Class

@@ -60,4 +60,10 @@ Partial Public Class iscrdup
         acconti.ShowDialog()
     End Sub
 
+
+    ' Current state of the duplicate or conversion on the C.E.D.
+    Private Sub AggStato_Click(sender As Object, e As EventArgs) Handles AggStato.Click
+        Dim servizio As String = If(InStr(CStr(tipoiscr.SelectedItem), "CONV") <> 0, "dettaglioPrenotazioneConversione", "dettaglioPrenotazioneDuplicato")
+        If aggiornastatopratica(Me, servizio, "<dtt:marcaOperativa>" & propat.Text.Trim & "</dtt:marcaOperativa>", propat.Text) <> "" Then domanda = True
+    End Sub
 End Class

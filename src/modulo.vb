@@ -1105,6 +1105,48 @@ Public Module modulo
         End Using
         Return dt
     End Function
+
+    ''' <summary>
+    ''' A GDPR consent box of a practice form: ticked it shows green (consent given) or red
+    ''' (refused) and clears the opposite answer; cleared it goes back to yellow.
+    ''' </summary>
+    Public Sub consensoprivacy(casella As CheckBox, opposta As CheckBox, consenso As Boolean)
+        If casella.Checked Then
+            casella.ForeColor = If(consenso, Color.LawnGreen, Color.Red)
+            opposta.Checked = False
+        Else
+            casella.ForeColor = Color.Yellow
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' "Aggiorna stato" of a practice form: asks the C.E.D. service (servizio, request children
+    ''' corpo) for the request with protocol protocollo, with the portal credentials of the school
+    ''' chosen on the form, and shows its state in the form's statorichiesta combo (by description
+    ''' or by code, statorichiestacod). Returns the state, "" when there is none.
+    ''' </summary>
+    Public Function aggiornastatopratica(f As Form, servizio As String, corpo As String, protocollo As String) As String
+        Dim scuola As ComboBox = ctlis(f, "codautos")
+        If scuola.SelectedIndex <= 0 Then
+            MsgBox("Selezionare il 'Codice Autoscuola'.")
+            Return ""
+        End If
+        If protocollo.Trim.Length <> 10 Then
+            MsgBox("L'iscritto risulta privo di 'PROTOCOLLO' valido." & vbLf & "Impossibile aggiornarne lo 'STATO RICHIESTA'.")
+            Return ""
+        End If
+        Dim risposta As String = inviows("/services/" & servizio, wsRichiesta(servizio & "Request", corpo),
+            frmmenu.dAutoscuole("usport", scuola.SelectedIndex - 1).Value.ToString, frmmenu.dAutoscuole("pasportdec", scuola.SelectedIndex - 1).Value.ToString)
+        If Not wsOk(risposta) Then Return ""
+        Dim stato As String = wsValore(risposta, "pren:stato")
+        Dim descr As ComboBox = ctlis(f, "statorichiesta"), codici As ComboBox = ctlis(f, "statorichiestacod")
+        Dim i As Integer = descr.Items.IndexOf(stato)
+        If i < 0 AndAlso codici IsNot Nothing Then i = codici.Items.IndexOf(stato)
+        If i >= 0 AndAlso i < descr.Items.Count Then descr.SelectedIndex = i
+        msgeca.avviso.Text = "Stato della richiesta " & protocollo.Trim & ": " & If(stato = "", "non indicato dal C.E.D.", stato)
+        msgeca.ShowDialog()
+        Return stato
+    End Function
 #End Region
 
 #Region "lessons, exams and courses (issue 6)"

@@ -356,7 +356,7 @@ Public Class CassaTests
         Sql("INSERT INTO efatture (newf, tipodoc, codautos, data, numero, pagamento) VALUES ('N', 'TD01', 'TO0001', CURDATE(), 9, 'MP05')")
         Dim id = CInt(Sql("SELECT MAX(idfatt) FROM efatture").Rows(0)(0))
         Sql("INSERT INTO destinatari (efatt_idfatt, nome, cognome, intestatario, codfisc, indirizzo, citta, prov, cap, coddest) VALUES (@p0, 'MARIO', 'ROSSI', 'ROSSI MARIO', 'RSSMRA80A01L219X', 'VIA PO 3', 'TORINO', 'TO', '10100', '0000000')", id)
-        Sql("INSERT INTO edettaglifatt (efatt_idfatt, ritenuta, descrizione, unitario, qta, iva, ivaperc) VALUES (@p0, 'NO', 'CORSO TEORICO', 100, 2, '22', 22)", id)
+        Sql("INSERT INTO edettaglifatt (efatt_idfatt, ritenuta, descrizione, unitario, qta, iva, ivaperc) VALUES (@p0, 0, 'CORSO TEORICO', 100, 2, '22', 22)", id)
         Dim f = GarbeTo.My.MyProject.Forms.arubafattura
         f.codricercafattura.Text = id.ToString
         Using w As New DialogWatcher

@@ -368,4 +368,22 @@ Public Class PraticheTests
         Assert.True(acquisisci)
     End Sub
 
+    <Fact>
+    Public Sub RinnovoAggiornaStatoDalCed()
+        Dim nuova = GarbeTo.modulo.inviows("/services/inserimentoRinnovoPatente", GarbeTo.modulo.wsRichiesta("inserimentoRinnovoPatenteRequest",
+            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>STATORIN</dtt:cognome><dtt:nome>PIO</dtt:nome><dtt:codiceFiscale>STTPIO60A01L219X</dtt:codiceFiscale>"), "utenteportale", "passportale")
+        Dim prot = GarbeTo.modulo.wsValore(nuova, "pren:protocollo")
+        Dim r As New GarbeTo.iscrRinnovo()
+        r.Show()
+        r.codautos.SelectedItem = "TO0001"
+        Using w As New DialogWatcher
+            Clic(r, "AggStato_Click")
+            Assert.Contains("privo di 'PROTOCOLLO' valido", w.Seen.Single())
+            r.propat.Text = prot
+            Clic(r, "AggStato_Click")
+            Assert.Contains("PRIMA FASE RINNOVO COMPLETATA", w.Seen(1))
+        End Using
+        Assert.Equal("PRIMA FASE RINNOVO COMPLETATA", r.statorichiesta.SelectedItem)
+    End Sub
+
 End Class
