@@ -215,8 +215,8 @@ Partial Class iscrEsame
                     dbGarbeto.Open()
                     ' The command is replaced by one created from dbGarbeto. @codana is added once,
                     ' and every query below reuses it, changing only CommandText.
-                    commgeca.Connection = dbGarbeto
                     commgeca = dbGarbeto.CreateCommand
+                    commgeca.Connection = dbGarbeto
                     commgeca.Parameters.AddWithValue("@codana", iditerdg)
                     Try
                         ' The LEFT JOINs return several rows when a joined table holds more than

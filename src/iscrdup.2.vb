@@ -181,8 +181,8 @@ Partial Public Class iscrdup
         Try
             Using dbX As New MySqlConnection(strMySqlConn)
                 dbX.Open()
-                commgeca.Connection = dbX
                 commgeca = dbX.CreateCommand
+                commgeca.Connection = dbX
                 Try
                     Dim qry As String
                     qry = "select cogn,nom,diacri,datan,cittan,provn,cittadinanza,cittae,stat,statoesteso,sess,codfis,"

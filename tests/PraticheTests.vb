@@ -33,6 +33,13 @@ Public Class PraticheTests
         f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {sender, If(args, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>Sends a request to the ministry stand-in with the school's portal credentials, as Trasmiss does; returns its protocol.</summary>
+    Private Shared Function Inserisci(servizio As String, corpo As String) As String
+        Dim s = Sql("SELECT usport, pasportdec FROM autoscuole WHERE codaut = 'TO0001'").Rows(0)
+        Dim risposta = GarbeTo.modulo.inviows("/services/" & servizio, GarbeTo.modulo.wsRichiesta(servizio & "Request", corpo), s("usport").ToString, s("pasportdec").ToString)
+        Return GarbeTo.modulo.wsValore(risposta, "pren:protocollo")
+    End Function
+
     ''' <summary>A request as visced hands it to dettaglio.</summary>
     Private Shared Function Dettaglio(azione As String, xml As String) As GarbeTo.dettaglio
         Dim d As New GarbeTo.dettaglio()
@@ -336,10 +343,8 @@ Public Class PraticheTests
 
     <Fact>
     Public Sub VisCedCercaRichiestaEsameEApreDettaglio()
-        Dim nuova = GarbeTo.modulo.inviows("/services/inserimentoRichiestaEsame", GarbeTo.modulo.wsRichiesta("inserimentoRichiestaEsameRequest",
-            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:uffOperativo>TO</dtt:uffOperativo><dtt:cognome>VISCED</dtt:cognome><dtt:nome>ANNA</dtt:nome>" &
-            "<dtt:codiceFiscale>VSCNNA90A41L219X</dtt:codiceFiscale><dtt:tipologiaPagamento>NP</dtt:tipologiaPagamento>"), "utenteportale", "passportale")
-        Dim prot = GarbeTo.modulo.wsValore(nuova, "pren:protocollo")
+        Dim prot = Inserisci("inserimentoRichiestaEsame", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:uffOperativo>TO</dtt:uffOperativo><dtt:cognome>VISCED</dtt:cognome><dtt:nome>ANNA</dtt:nome>" &
+            "<dtt:codiceFiscale>VSCNNA90A41L219X</dtt:codiceFiscale><dtt:tipologiaPagamento>NP</dtt:tipologiaPagamento>")
         Assert.NotEqual("", prot)
         Dim v = GarbeTo.My.MyProject.Forms.visced
         v.Show()
@@ -370,9 +375,7 @@ Public Class PraticheTests
 
     <Fact>
     Public Sub RinnovoAggiornaStatoDalCed()
-        Dim nuova = GarbeTo.modulo.inviows("/services/inserimentoRinnovoPatente", GarbeTo.modulo.wsRichiesta("inserimentoRinnovoPatenteRequest",
-            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>STATORIN</dtt:cognome><dtt:nome>PIO</dtt:nome><dtt:codiceFiscale>STTPIO60A01L219X</dtt:codiceFiscale>"), "utenteportale", "passportale")
-        Dim prot = GarbeTo.modulo.wsValore(nuova, "pren:protocollo")
+        Dim prot = Inserisci("inserimentoRinnovoPatente", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>STATORIN</dtt:cognome><dtt:nome>PIO</dtt:nome><dtt:codiceFiscale>STTPIO60A01L219X</dtt:codiceFiscale>")
         Dim r As New GarbeTo.iscrRinnovo()
         r.Show()
         r.codautos.SelectedItem = "TO0001"
@@ -384,6 +387,91 @@ Public Class PraticheTests
             Assert.Contains("PRIMA FASE RINNOVO COMPLETATA", w.Seen(1))
         End Using
         Assert.Equal("PRIMA FASE RINNOVO COMPLETATA", r.statorichiesta.SelectedItem)
+    End Sub
+
+    <Fact>
+    Public Sub EsameApertoPerCandidatoCaricaDati()
+        Dim id = Candidato("ESAMECARICA", "IN", "B ")
+        Sql("INSERT INTO statini (statino, iscritti_cod_ana, datains, datscad) VALUES ('75TO800001', @p0, '2026-11-20', '2027-05-20')", id)
+        Sql("INSERT INTO abilitazioni (iscritti_cod_ana, tipo, indicatore) VALUES (@p0,'AM','P')", id)
+        Dim f As New GarbeTo.iscrEsame()
+        f.codicecandidato.Text = id.ToString
+        Using w As New DialogWatcher
+            f.Show()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Assert.Equal("ESAMECARICA", f.cog.Text)
+        Assert.Equal("75TO800001", f.PROTOCO.Text)
+        Assert.True(f.CBpAM.Checked)
+        Assert.False(f.codautos.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoApertoPerCandidatoCaricaDati()
+        Dim id = Candidato("DUPCARICA", "D|")
+        Sql("INSERT INTO duplicati (iscritti_cod_ana, protocollo, stato) VALUES (@p0,'75TO900001','INSERITA')", id)
+        Sql("INSERT INTO patentiposs (iscritti_cod_ana, npatposs) VALUES (@p0,'TO7654321B')", id)
+        Dim f As New GarbeTo.iscrdup()
+        f.codicecandidato.Text = id.ToString
+        Using w As New DialogWatcher
+            f.Show()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Assert.Equal("DUPCARICA", f.cog.Text)
+        Assert.Equal("TO7654321B", f.npatposs.Text)
+        Assert.Equal("75TO900001", f.propat.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoSalvaNuovaRichiesta()
+        Sql("UPDATE iscritti SET cogn = 'DUPPRECEDENTE' WHERE cogn = 'DUPNUOVO'")
+        Dim f As New GarbeTo.iscrdup()
+        Using w As New DialogWatcher
+            f.Show()
+        End Using
+        f.codautos.SelectedItem = "TO0001"
+        f.tipoiscr.SelectedItem = "DUPL. SMARRIMENTO"
+        f.SESSO.SelectedItem = "UOMO"
+        f.cog.Text = "DUPNUOVO"
+        f.Nom.Text = "PAOLO"
+        f.datn.MyDate.Text = "03/02/1975"
+        f.npatposs.Text = "TO5550001C"
+        f.propat.Text = "75TO555002"
+        f.privCb1ok.Checked = True
+        f.privCb2ok.Checked = True
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim t = Sql("SELECT interno.tipoiscrn, duplicati.protocollo FROM iscritti JOIN interno ON iscritti.cod_ana = interno.iscritti_cod_ana LEFT JOIN duplicati ON duplicati.iscritti_cod_ana = iscritti.cod_ana WHERE cogn = 'DUPNUOVO'")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("S|", t.Rows(0)("tipoiscrn"))
+        Assert.Equal("75TO555002", t.Rows(0)("protocollo"))
+    End Sub
+
+    <Fact>
+    Public Sub PatenteCqcSalvaNuovaRichiesta()
+        Sql("UPDATE iscritti SET cogn = 'CQCPRECEDENTE' WHERE cogn = 'CQCNUOVO'")
+        Dim f As New GarbeTo.iscrPATCQC()
+        Using w As New DialogWatcher
+            f.Show()
+        End Using
+        f.codautos.SelectedItem = "TO0001"
+        f.SESSO.SelectedItem = "UOMO"
+        f.cog.Text = "CQCNUOVO"
+        f.Nom.Text = "DARIO"
+        f.datn.MyDate.Text = "03/02/1980"
+        f.AbiC.Checked = True
+        f.privCb1ok.Checked = True
+        f.privCb2no.Checked = True
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim t = Sql("SELECT interno.tipoiscrn, patentiCQC.c FROM iscritti JOIN interno ON iscritti.cod_ana = interno.iscritti_cod_ana LEFT JOIN patentiCQC ON patentiCQC.iscritti_cod_ana = iscritti.cod_ana WHERE cogn = 'CQCNUOVO'")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("PC", t.Rows(0)("tipoiscrn"))
+        Assert.True(CBool(t.Rows(0)("c")))
     End Sub
 
 End Class

@@ -18,6 +18,15 @@ Public Class TrasmissioniTests
         menu.Lutente.Text = "OPERATORE TEST"
     End Sub
 
+    ''' <summary>The school's portal user and password as the archive holds them now.</summary>
+    Private Shared Function Utente() As String
+        Return Sql("SELECT usport FROM autoscuole WHERE idautoscuole = 1").Rows(0)(0).ToString
+    End Function
+
+    Private Shared Function Password() As String
+        Return Sql("SELECT pasportdec FROM autoscuole WHERE idautoscuole = 1").Rows(0)(0).ToString
+    End Function
+
     ''' <summary>The exam practice form (default instance, as Trasmiss reads it) filled for a new request.</summary>
     Private Shared Function Esame(cognome As String, codf As String) As GarbeTo.iscrEsame
         Dim f = GarbeTo.My.MyProject.Forms.iscrEsame
@@ -80,8 +89,8 @@ Public Class TrasmissioniTests
 
     Private Shared Function Portale(azione As String, valore As String, pin As String) As GarbeTo.connessioneportalenew
         Dim c As New GarbeTo.connessioneportalenew
-        c.userp.Text = "utenteportale"
-        c.passp.Text = "passportale"
+        c.userp.Text = Utente()
+        c.passp.Text = Password()
         c.pinp.Text = pin
         c.linkdestinazione.Text = GarbeTo.My.Settings.urlministero & "RichiestaPatenti"
         c.azione.Text = azione
@@ -112,7 +121,7 @@ Public Class TrasmissioniTests
     Public Sub PrenotaCandidatoInSedutaQuiz()
         ' an exam request whose candidate code (statino) the portal knows
         Dim risp = GarbeTo.modulo.inviows("/services/inserimentoRichiestaEsame", GarbeTo.modulo.wsRichiesta("inserimentoRichiestaEsameRequest",
-            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>BIANCHI</dtt:cognome><dtt:nome>ANNA</dtt:nome><dtt:codiceFiscale>BNCNNA95A41L219Y</dtt:codiceFiscale>"), "utenteportale", "passportale")
+            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>BIANCHI</dtt:cognome><dtt:nome>ANNA</dtt:nome><dtt:codiceFiscale>BNCNNA95A41L219Y</dtt:codiceFiscale>"), Utente(), Password())
         Dim statino = GarbeTo.modulo.wsValore(risp, "pren:codiceStatino")
         Assert.NotEqual("", statino)
         Dim n As New GarbeTo.NAVIGATOREnew
@@ -179,7 +188,7 @@ Public Class TrasmissioniTests
             r.datvis.MyDate.Text = Now.ToShortDateString
             Invia(r, "Oprinn5").Dispose()
         End Using
-        Dim stato = GarbeTo.modulo.wsValore(GarbeTo.modulo.inviows("/services/dettaglioRinnovoPatente", GarbeTo.modulo.wsRichiesta("dettaglioRinnovoPatenteRequest", "<dtt:protocollo>" & r.propat.Text & "</dtt:protocollo>"), "utenteportale", "passportale"), "pren:stato")
+        Dim stato = GarbeTo.modulo.wsValore(GarbeTo.modulo.inviows("/services/dettaglioRinnovoPatente", GarbeTo.modulo.wsRichiesta("dettaglioRinnovoPatenteRequest", "<dtt:protocollo>" & r.propat.Text & "</dtt:protocollo>"), Utente(), Password()), "pren:stato")
         Assert.Equal("ATTIVO", stato)
         GarbeTo.modulo.userMedico = ""
         GarbeTo.modulo.passMedico = ""
@@ -211,7 +220,7 @@ Public Class TrasmissioniTests
     <Fact>
     Public Sub PortaleRecuperaDatiRichiesta()
         Dim risp = GarbeTo.modulo.inviows("/services/inserimentoPrenotazioneDuplicato", GarbeTo.modulo.wsRichiesta("inserimentoPrenotazioneDuplicatoRequest",
-            "<dtt:cognome>AZZURRI</dtt:cognome><dtt:nome>GINO</dtt:nome><dtt:codiceFiscale>ZZRGNI70A01L219U</dtt:codiceFiscale><dtt:comuneResidenza>TORINO</dtt:comuneResidenza>"), "utenteportale", "passportale")
+            "<dtt:cognome>AZZURRI</dtt:cognome><dtt:nome>GINO</dtt:nome><dtt:codiceFiscale>ZZRGNI70A01L219U</dtt:codiceFiscale><dtt:comuneResidenza>TORINO</dtt:comuneResidenza>"), Utente(), Password())
         Dim prot = GarbeTo.modulo.wsValore(risp, "pren:protocollo")
         Dim f = Esame("", "")
         f.Nom.Text = ""
@@ -231,9 +240,9 @@ Public Class TrasmissioniTests
     <Fact>
     Public Sub RicercaCreditiRichiesteCancellate()
         Dim risp = GarbeTo.modulo.inviows("/services/inserimentoRichiestaEsame", GarbeTo.modulo.wsRichiesta("inserimentoRichiestaEsameRequest",
-            "<dtt:cognome>CELESTI</dtt:cognome><dtt:nome>ADA</dtt:nome><dtt:codiceFiscale>CLSDAA80A41L219S</dtt:codiceFiscale><dtt:tipologiaPagamento>PA</dtt:tipologiaPagamento>"), "utenteportale", "passportale")
+            "<dtt:cognome>CELESTI</dtt:cognome><dtt:nome>ADA</dtt:nome><dtt:codiceFiscale>CLSDAA80A41L219S</dtt:codiceFiscale><dtt:tipologiaPagamento>PA</dtt:tipologiaPagamento>"), Utente(), Password())
         Dim prot = GarbeTo.modulo.wsValore(risp, "pren:marcaOperativa")
-        GarbeTo.modulo.inviows("/services/cancellazioneRichiestaEsame", GarbeTo.modulo.wsRichiesta("cancellazioneRichiestaEsameRequest", "<dtt:marcaOperativa>" & prot & "</dtt:marcaOperativa>"), "utenteportale", "passportale")
+        GarbeTo.modulo.inviows("/services/cancellazioneRichiestaEsame", GarbeTo.modulo.wsRichiesta("cancellazioneRichiestaEsameRequest", "<dtt:marcaOperativa>" & prot & "</dtt:marcaOperativa>"), Utente(), Password())
         Dim m = GarbeTo.My.MyProject.Forms.menuonline
         Dim righe As New List(Of String)
         Using w As New DialogWatcher(Function(x)
@@ -252,6 +261,7 @@ Public Class TrasmissioniTests
     <Fact>
     Public Sub CambioPasswordPortaleSalvataPerLAutoscuola()
         Dim m As New GarbeTo.menuonline
+        Dim prima = Password()
         Dim cambia = Sub(nuova As String)
                          m.Button3.PerformClick()
                          m.codautos2.SelectedIndex = 1
@@ -266,14 +276,14 @@ Public Class TrasmissioniTests
                 Assert.Contains(w.Seen, Function(x) x.Contains("8 caratteri"))
                 cambia("Nuov!202")
             End Using
-            Assert.Equal("Nuov!202", Sql("SELECT pasportdec FROM autoscuole WHERE idautoscuole = 1").Rows(0)(0))
+            Assert.Equal("Nuov!202", Password())
         Finally
-            ' the school's first password again, on the portal and in the archive, for the other tests
+            ' the school's password as it was, on the portal and in the archive, for the other tests
             Using wc As New Net.WebClient()
-                wc.UploadString(GarbeTo.My.Settings.urlministero & "eai/sicurezza-ws-pass/services/cambioPassword", "<Envelope><idUtente>utenteportale</idUtente><vecchiaPassword>Nuov!202</vecchiaPassword>" &
-                                "<nuovaPassword>passportale</nuovaPassword><confermaNuovaPassword>passportale</confermaNuovaPassword></Envelope>")
+                wc.UploadString(GarbeTo.My.Settings.urlministero & "eai/sicurezza-ws-pass/services/cambioPassword", "<Envelope><idUtente>" & Utente() & "</idUtente><vecchiaPassword>Nuov!202</vecchiaPassword>" &
+                                "<nuovaPassword>" & prima & "</nuovaPassword><confermaNuovaPassword>" & prima & "</confermaNuovaPassword></Envelope>")
             End Using
-            Sql("UPDATE autoscuole SET pasportdec = 'passportale' WHERE idautoscuole = 1")
+            Sql("UPDATE autoscuole SET pasportdec = @p0 WHERE idautoscuole = 1", prima)
             m.Dispose()
         End Try
     End Sub
@@ -281,7 +291,7 @@ Public Class TrasmissioniTests
     <Fact>
     Public Sub PrenotazioneAutomaticaDaElenco()
         Dim risp = GarbeTo.modulo.inviows("/services/inserimentoRichiestaEsame", GarbeTo.modulo.wsRichiesta("inserimentoRichiestaEsameRequest",
-            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>VIOLA</dtt:cognome><dtt:nome>RITA</dtt:nome><dtt:codiceFiscale>VLIRTI92A41L219P</dtt:codiceFiscale>"), "utenteportale", "passportale")
+            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>VIOLA</dtt:cognome><dtt:nome>RITA</dtt:nome><dtt:codiceFiscale>VLIRTI92A41L219P</dtt:codiceFiscale>"), Utente(), Password())
         Dim statino = GarbeTo.modulo.wsValore(risp, "pren:codiceStatino")
         Sql("DELETE FROM precandidati")
         Sql("DELETE FROM dateesame")

@@ -67,10 +67,11 @@ Namespace My
             End Set
         End Property
 
-        ' Service addresses (one property each, named after the service), added by each part.
+        ' Service addresses (one property each, named after the service), added by each part. They are
+        ' application settings: read from App.config and never written to the user's settings.
 
         ' Licence practices (issue 5): licence points balance of the drivers' portal (iscrdup, modConnPort)
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/portaleautomobilista/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/portaleautomobilista/")>
         Public Property urlportaleautomobilista() As String
             Get
                 Return CType(Me("urlportaleautomobilista"), String)
@@ -81,7 +82,7 @@ Namespace My
         End Property
 
         ' Archives, tools and app (issues 11, 12): push notifications to the app users (msgapp)
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/notifiche/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/notifiche/")>
         Public Property urlnotifiche() As String
             Get
                 Return CType(Me("urlnotifiche"), String)
@@ -92,7 +93,7 @@ Namespace My
         End Property
 
         ' Archives, tools and app (issues 11, 12): photographers' photo download (scansione)
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/fotonline/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/fotonline/")>
         Public Property urlfotonline() As String
             Get
                 Return CType(Me("urlfotonline"), String)
@@ -103,7 +104,7 @@ Namespace My
         End Property
 
         ' Archives, tools and app (issues 11, 12): files uploaded by the customers (scansione)
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/loaddati/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/loaddati/")>
         Public Property urlloaddati() As String
             Get
                 Return CType(Me("urlloaddati"), String)
@@ -114,7 +115,7 @@ Namespace My
         End Property
 
         ' Cash desk, e-invoicing, pagoPA and Satispay stand-ins, receipt mail (issues 8, 9)
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/ade/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/ade/")>
         Public Property urlade() As String
             Get
                 Return CType(Me("urlade"), String)
@@ -124,7 +125,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/freeinvoice/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/freeinvoice/")>
         Public Property urlfreeinvoice() As String
             Get
                 Return CType(Me("urlfreeinvoice"), String)
@@ -134,7 +135,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/fatturapertutti/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/fatturapertutti/")>
         Public Property urlfatturapertutti() As String
             Get
                 Return CType(Me("urlfatturapertutti"), String)
@@ -144,7 +145,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/pagopasso/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/pagopasso/")>
         Public Property urlpagopasso() As String
             Get
                 Return CType(Me("urlpagopasso"), String)
@@ -154,7 +155,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/pagopa/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/pagopa/")>
         Public Property urlpagopa() As String
             Get
                 Return CType(Me("urlpagopa"), String)
@@ -164,7 +165,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/satispay/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/satispay/")>
         Public Property urlsatispay() As String
             Get
                 Return CType(Me("urlsatispay"), String)
@@ -174,7 +175,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
         Public Property smtpcassa() As String
             Get
                 Return CType(Me("smtpcassa"), String)
@@ -184,7 +185,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("2525")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("2525")>
         Public Property smtpcassaporta() As String
             Get
                 Return CType(Me("smtpcassaporta"), String)
@@ -194,7 +195,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("documenticommerciali@garbeto.local")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("documenticommerciali@garbeto.local")>
         Public Property smtpcassautente() As String
             Get
                 Return CType(Me("smtpcassautente"), String)
@@ -204,7 +205,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("garbeto")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("garbeto")>
         Public Property smtpcassapassword() As String
             Get
                 Return CType(Me("smtpcassapassword"), String)
@@ -214,7 +215,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("garbeto")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("garbeto")>
         Public Property pagopaclientid() As String
             Get
                 Return CType(Me("pagopaclientid"), String)
@@ -224,7 +225,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("garbeto")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("garbeto")>
         Public Property pagopaclientsecret() As String
             Get
                 Return CType(Me("pagopaclientsecret"), String)
@@ -236,7 +237,7 @@ Namespace My
 
 
         ' Ministry web services (PrenotaPatenteWS) and portal pages (issue 10)
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/ministero/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/ministero/")>
         Public Property urlministero() As String
             Get
                 Return CType(Me("urlministero"), String)
@@ -246,7 +247,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/licenze/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/licenze/")>
         Public Property urllicenze() As String
             Get
                 Return CType(Me("urllicenze"), String)
