@@ -20,6 +20,7 @@ Partial Class menucontab
         Me.btnAcconti = New System.Windows.Forms.Button()
         Me.btnSchecont = New System.Windows.Forms.Button()
         Me.btnResocon = New System.Windows.Forms.Button()
+        Me.btnConteggi = New System.Windows.Forms.Button()
         Me.btnFatturaz = New System.Windows.Forms.Button()
         Me.btnDatifisc = New System.Windows.Forms.Button()
         Me.btmback = New System.Windows.Forms.Button()
@@ -48,13 +49,22 @@ Partial Class menucontab
         Me.btnResocon.Location = New System.Drawing.Point(20, 136)
         Me.btnResocon.Name = "btnResocon"
         Me.btnResocon.Size = New System.Drawing.Size(300, 50)
-        Me.btnResocon.Text = "RESOCONTO"
+        Me.btnResocon.Text = "RESOCONTO CASSA"
         Me.btnResocon.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
         Me.Controls.Add(Me.btnResocon)
         '
+        'btnConteggi
+        '
+        Me.btnConteggi.Location = New System.Drawing.Point(20, 194)
+        Me.btnConteggi.Name = "btnConteggi"
+        Me.btnConteggi.Size = New System.Drawing.Size(300, 50)
+        Me.btnConteggi.Text = "RESOCONTO ISCRIZIONI"
+        Me.btnConteggi.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.Controls.Add(Me.btnConteggi)
+        '
         'btnFatturaz
         '
-        Me.btnFatturaz.Location = New System.Drawing.Point(20, 194)
+        Me.btnFatturaz.Location = New System.Drawing.Point(20, 252)
         Me.btnFatturaz.Name = "btnFatturaz"
         Me.btnFatturaz.Size = New System.Drawing.Size(300, 50)
         Me.btnFatturaz.Text = "FATTURAZIONE"
@@ -63,7 +73,7 @@ Partial Class menucontab
         '
         'btnDatifisc
         '
-        Me.btnDatifisc.Location = New System.Drawing.Point(20, 252)
+        Me.btnDatifisc.Location = New System.Drawing.Point(20, 310)
         Me.btnDatifisc.Name = "btnDatifisc"
         Me.btnDatifisc.Size = New System.Drawing.Size(300, 50)
         Me.btnDatifisc.Text = "DATI FISCALI"
@@ -72,7 +82,7 @@ Partial Class menucontab
         '
         'btmback
         '
-        Me.btmback.Location = New System.Drawing.Point(20, 320)
+        Me.btmback.Location = New System.Drawing.Point(20, 378)
         Me.btmback.Name = "btmback"
         Me.btmback.Size = New System.Drawing.Size(300, 40)
         Me.btmback.Text = "INDIETRO"
@@ -81,7 +91,7 @@ Partial Class menucontab
         'menucontab
         '
         Me.CancelButton = Me.btmback
-        Me.ClientSize = New System.Drawing.Size(340, 380)
+        Me.ClientSize = New System.Drawing.Size(340, 438)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -94,6 +104,7 @@ Partial Class menucontab
     Friend WithEvents btnAcconti As System.Windows.Forms.Button
     Friend WithEvents btnSchecont As System.Windows.Forms.Button
     Friend WithEvents btnResocon As System.Windows.Forms.Button
+    Friend WithEvents btnConteggi As System.Windows.Forms.Button
     Friend WithEvents btnFatturaz As System.Windows.Forms.Button
     Friend WithEvents btnDatifisc As System.Windows.Forms.Button
     Friend WithEvents btmback As System.Windows.Forms.Button

@@ -1,4 +1,4 @@
-''' <summary>Accounting menu: a candidate's deposits and account sheet, the cash summary, invoicing and the school's fiscal data.</summary>
+''' <summary>Accounting menu: a candidate's deposits and account sheet, the cash and enrolments summaries, invoicing and the school's fiscal data.</summary>
 Public Class menucontab
 
     Private Sub btnAcconti_Click(sender As Object, e As EventArgs) Handles btnAcconti.Click
@@ -11,6 +11,10 @@ Public Class menucontab
 
     Private Sub btnResocon_Click(sender As Object, e As EventArgs) Handles btnResocon.Click
         resocon.ShowDialog()
+    End Sub
+
+    Private Sub btnConteggi_Click(sender As Object, e As EventArgs) Handles btnConteggi.Click
+        conteggi.ShowDialog()
     End Sub
 
     Private Sub btnFatturaz_Click(sender As Object, e As EventArgs) Handles btnFatturaz.Click

@@ -145,4 +145,13 @@ Partial Public Class menuonline
     Private Sub btnEsci_Click(sender As Object, e As EventArgs) Handles btnEsci.Click
         Close()
     End Sub
+
+    ''' <summary>The search of the requests on the ministry's service (visced), from which a request is acquired.</summary>
+    Private Sub btnRicRichieste_Click(sender As Object, e As EventArgs) Handles btnRicRichieste.Click
+        visced.ShowDialog()
+    End Sub
+
+    Private Sub btnSistArchivi_Click(sender As Object, e As EventArgs) Handles btnSistArchivi.Click
+        sistArchivi.ShowDialog()
+    End Sub
 End Class

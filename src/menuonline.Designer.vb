@@ -89,6 +89,8 @@ Partial Class menuonline
         Me.annCamb = New System.Windows.Forms.Button()
         Me.attesa = New System.Windows.Forms.GroupBox()
         Me.msgattesa = New System.Windows.Forms.Label()
+        Me.btnRicRichieste = New System.Windows.Forms.Button()
+        Me.btnSistArchivi = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'base
@@ -160,6 +162,20 @@ Partial Class menuonline
         Me.btnCambio.Name = "btnCambio"
         Me.btnCambio.Size = New System.Drawing.Size(330, 40)
         Me.btnCambio.Text = "CAMBIO CODICE CANDIDATO"
+        '
+        'btnRicRichieste
+        '
+        Me.btnRicRichieste.Location = New System.Drawing.Point(390, 230)
+        Me.btnRicRichieste.Name = "btnRicRichieste"
+        Me.btnRicRichieste.Size = New System.Drawing.Size(330, 40)
+        Me.btnRicRichieste.Text = "RICERCA RICHIESTE C.E.D."
+        '
+        'btnSistArchivi
+        '
+        Me.btnSistArchivi.Location = New System.Drawing.Point(390, 280)
+        Me.btnSistArchivi.Name = "btnSistArchivi"
+        Me.btnSistArchivi.Size = New System.Drawing.Size(330, 40)
+        Me.btnSistArchivi.Text = "SINCRONIZZAZIONE ARCHIVI"
         '
         'btnEsci
         '
@@ -611,7 +627,7 @@ Partial Class menuonline
         Me.msgattesa.Size = New System.Drawing.Size(380, 70)
         Me.msgattesa.ForeColor = System.Drawing.Color.White
         Me.msgattesa.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.base.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnPrimeFasi, Me.btnRicCrediti, Me.Button2, Me.btnTarga, Me.Button3, Me.Button6, Me.Button8, Me.btnAnomalia, Me.btnCambio, Me.btnEsci})
+        Me.base.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnPrimeFasi, Me.btnRicCrediti, Me.Button2, Me.btnTarga, Me.Button3, Me.Button6, Me.Button8, Me.btnAnomalia, Me.btnCambio, Me.btnRicRichieste, Me.btnSistArchivi, Me.btnEsci})
         Me.GroupStaPrimaFase.Controls.AddRange(New System.Windows.Forms.Control() {Me.CodautosStaRin, Me.labIni, Me.iniz, Me.labFine, Me.fine, Me.esitoverificastarinn, Me.crediti, Me.Button4, Me.BtnBackStaRinn})
         Me.GroupAssicurazione.Controls.AddRange(New System.Windows.Forms.Control() {Me.ListaVeicoli, Me.codListaVeicoli, Me.targassi, Me.verificaAssi, Me.Button9})
         Me.groupCodice.Controls.AddRange(New System.Windows.Forms.Control() {Me.pictAttessa, Me.TextCaptcha, Me.btnOKcap, Me.btnricalcola, Me.btnBackCap})
@@ -644,6 +660,8 @@ Partial Class menuonline
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents btnAnomalia As System.Windows.Forms.Button
     Friend WithEvents btnCambio As System.Windows.Forms.Button
+    Friend WithEvents btnRicRichieste As System.Windows.Forms.Button
+    Friend WithEvents btnSistArchivi As System.Windows.Forms.Button
     Friend WithEvents btnEsci As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents BtnBackStaRinn As System.Windows.Forms.Button
