@@ -249,8 +249,6 @@ CREATE TABLE IF NOT EXISTS presenze (
 -- == prints (issue 7) ==
 
 -- == cash desk and e-invoicing (issue 8) ==
--- resocon.trovaguide joins the enrolment on interno.cod_ana: the same key as iscritti_cod_ana
-ALTER TABLE interno ADD COLUMN IF NOT EXISTS cod_ana INT AS (iscritti_cod_ana) VIRTUAL;
 -- paid lessons and exams per operator and day, read by resocon.trovaguide
 CREATE TABLE IF NOT EXISTS guide (
   idguida INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, data_guida DATE, operatori_idoperatori INT, soldi DECIMAL(10,2),

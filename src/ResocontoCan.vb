@@ -260,7 +260,7 @@ Partial Public Class resocon
                 conn.Open()
                 comando = " Select interno.codautos, interno.datiscr, interno.tipoiscrn, iscritti.cogn, iscritti.nom,guide.iscritti_cod_ana, soldi from guide "
                 comando &= "INNER JOIN ISCRITTI on iscritti.cod_ana = guide.iscritti_cod_ana "
-                comando &= "INNER JOIN INTERNO on interno.cod_ana = guide.iscritti_cod_ana "
+                comando &= "INNER JOIN INTERNO on interno.iscritti_cod_ana = guide.iscritti_cod_ana "
                 ' Only positive amounts are taken, so entries with soldi of 0 or less never
                 ' appear.
                 comando &= "where data_guida = @dataelab And operatori_idoperatori = @idoper And soldi > " & 0
@@ -293,7 +293,7 @@ Partial Public Class resocon
                     ' @dataelab and @idoper.
                     comando = " Select interno.codautos, interno.datiscr, interno.tipoiscrn, iscritti.cogn, iscritti.nom,guiesa.iscritti_cod_ana, soldi from guiesa "
                     comando &= "INNER JOIN ISCRITTI on iscritti.cod_ana = guiesa.iscritti_cod_ana "
-                    comando &= "INNER JOIN INTERNO on interno.cod_ana = guiesa.iscritti_cod_ana "
+                    comando &= "INNER JOIN INTERNO on interno.iscritti_cod_ana = guiesa.iscritti_cod_ana "
                     comando &= "where dataesa = @dataelab And operatori_idoperatori = @idoper And soldi > " & 0
                     tabrepgge = New DataTable
                     commgeca.CommandText = comando

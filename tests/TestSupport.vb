@@ -10,6 +10,10 @@ Imports System.Threading
 ''' </summary>
 Public Module TestSupport
 
+    Sub New()
+        DialogWatcher.Sorveglia()
+    End Sub
+
     Public Const ConnString As String = "allowuservariables=True;server=localhost;userid=garbeto;password=garbeto;database=db1001;old guids=True"
 
     ''' <summary>The state after the menu's start and a login of operator 1 at the given level.</summary>
@@ -58,8 +62,38 @@ Public NotInheritable Class DialogWatcher
     Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 150}
     Private ReadOnly keepOpen As Func(Of Form, Boolean)
 
+    ''' <summary>
+    ''' A dialog that a test left open with nobody to close it would stop the whole run: the watchdog
+    ''' closes any modal dialog still open after 30 seconds and writes what it said.
+    ''' </summary>
+    Private Shared avviato As Boolean
+
+    Friend Shared Sub Sorveglia()
+        If avviato Then Exit Sub
+        avviato = True
+        Dim visti As New Dictionary(Of Form, Date)
+        Dim t As New Thread(Sub()
+                                Do
+                                    Thread.Sleep(2000)
+                                    Try
+                                        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                            If Not visti.ContainsKey(f) Then visti(f) = Now
+                                            If (Now - visti(f)).TotalSeconds > 30 Then
+                                                Console.WriteLine("watchdog: closed " & f.Text & "|" & MessageOf(f))
+                                                visti.Remove(f)
+                                                f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
+                                            End If
+                                        Next
+                                    Catch
+                                    End Try
+                                Loop
+                            End Sub) With {.IsBackground = True}
+        t.Start()
+    End Sub
+
     ''' <param name="keepOpen">Dialogs for which it returns True are left open (the test drives them).</param>
     Public Sub New(Optional keepOpen As Func(Of Form, Boolean) = Nothing)
+        Sorveglia()
         Me.keepOpen = keepOpen
         timer.Start()
     End Sub
