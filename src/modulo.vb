@@ -415,11 +415,11 @@ Public Module modulo
                     "codautos,tipoiscrn,rich,datiscr,datareg,nreg,priv1,priv2,categpat,patrich,cambio,anoes,patapp,teogui,datpagopa," &
                     "iddocum,tipdoc,ndocum,emiss,scadenza,luogo,idpatposs,npatposs,emisspat,scadpat,luogopat,foto,firma,idnota,txtnote," &
                     "tel1,tel2,ubi1,ubi2,email,punti,mctc,cqcrich,protrichpat,statoestero,tipocqc,ncqccard,allpagopa from iscritti " &
-                    "LEFT JOIN interno on cod_ana = interno.iscritti_cod_ana LEFT JOIN documenti on cod_ana = documenti.iscritti_cod_ana " &
-                    "LEFT JOIN patentiposs on cod_ana = patentiposs.iscritti_cod_ana LEFT JOIN fotodb on cod_ana = fotodb.iscritti_cod_ana " &
-                    "LEFT JOIN note on cod_ana = note.iscritti_cod_ana LEFT JOIN recapititel on cod_ana = recapititel.iscritti_cod_ana " &
-                    "LEFT JOIN altro on cod_ana = altro.iscritti_cod_ana LEFT JOIN daticqc on cod_ana = daticqc.iscritti_cod_ana " &
-                    "LEFT JOIN pagamesami on cod_ana = pagamesami.iscritti_cod_ana WHERE cod_ana = @coda"
+                    "LEFT JOIN interno on iscritti.cod_ana = interno.iscritti_cod_ana LEFT JOIN documenti on iscritti.cod_ana = documenti.iscritti_cod_ana " &
+                    "LEFT JOIN patentiposs on iscritti.cod_ana = patentiposs.iscritti_cod_ana LEFT JOIN fotodb on iscritti.cod_ana = fotodb.iscritti_cod_ana " &
+                    "LEFT JOIN note on iscritti.cod_ana = note.iscritti_cod_ana LEFT JOIN recapititel on iscritti.cod_ana = recapititel.iscritti_cod_ana " &
+                    "LEFT JOIN altro on iscritti.cod_ana = altro.iscritti_cod_ana LEFT JOIN daticqc on iscritti.cod_ana = daticqc.iscritti_cod_ana " &
+                    "LEFT JOIN pagamesami on iscritti.cod_ana = pagamesami.iscritti_cod_ana WHERE iscritti.cod_ana = @coda"
                 Using r = cmd.ExecuteReader : t.Load(r) : End Using
                 cmd.CommandText = "select * from newprezzi where iscritti_cod_ana = @coda"
                 Using r = cmd.ExecuteReader : pr.Load(r) : End Using

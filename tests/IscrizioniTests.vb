@@ -40,8 +40,19 @@ Public Class IscrizioniTests
         CType(c("privCb2no"), CheckBox).Checked = True
     End Sub
 
+    ''' <summary>Opens the form as the register does (Load, then Shown); the load must raise no message.</summary>
+    Private Shared Function Apri(Of T As Form)(f As T, Optional codice As Integer = 0) As T
+        GarbeTo.modulo.ctlis(f, "codicecandidato").Text = codice.ToString
+        Using w As New DialogWatcher
+            f.Show()
+            Application.DoEvents()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Return f
+    End Function
+
     Private Shared Function Ultimo(cognome As String) As DataRow
-        Dim t = Sql("SELECT * FROM iscritti JOIN interno ON cod_ana = iscritti_cod_ana WHERE cogn = @p0 ORDER BY cod_ana DESC", cognome)
+        Dim t = Sql("SELECT * FROM iscritti JOIN interno ON iscritti.cod_ana = interno.iscritti_cod_ana WHERE cogn = @p0 ORDER BY iscritti.cod_ana DESC", cognome)
         Return If(t.Rows.Count > 0, t.Rows(0), Nothing)
     End Function
 
@@ -50,9 +61,7 @@ Public Class IscrizioniTests
         Dim id = Candidato("CARICACORSO", "RP", "B")
         Sql("INSERT INTO abilitazioni (iscritti_cod_ana, tipo, indicatore) VALUES (@p0,'B','P')", id)
         Sql("INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo) VALUES (@p0,'CORSO',  'TL', 150), (@p0,'SCONTO','EV', 10)", id)
-        Dim f As New GarbeTo.iscrCorso()
-        f.codicecandidato.Text = id.ToString
-        f.Show()
+        Dim f = Apri(New GarbeTo.iscrCorso(), id)
         Assert.Equal("CARICACORSO", f.cog.Text)
         Assert.Equal("RECUPERO PUNTI", f.TIPOISCR.SelectedItem)
         Assert.Equal("PATENTE SUPERIORE", f.TIPCORSO.SelectedItem)
@@ -66,8 +75,7 @@ Public Class IscrizioniTests
 
     <Fact>
     Public Sub CorsoSalvaNuovaIscrizione()
-        Dim f As New GarbeTo.iscrCorso()
-        f.Show()
+        Dim f = Apri(New GarbeTo.iscrCorso())
         DatiMinimi(f, "NUOVOCORSO")
         f.TIPOISCR.SelectedIndex = 1
         f.cmbCorsi.SelectedIndex = 5
@@ -93,8 +101,7 @@ Public Class IscrizioniTests
     ''' <summary>Saves that the code refuses, each with one message and nothing written: a bad e-mail, a missing consent, a read-only operator.</summary>
     <Fact>
     Public Sub SalvataggiRifiutati()
-        Dim f As New GarbeTo.iscrCorso()
-        f.Show()
+        Dim f = Apri(New GarbeTo.iscrCorso())
         DatiMinimi(f, "RIFIUTATO")
         Dim errori As Action() = {Sub() f.INDIEMAIL.Text = "non-una-mail",
                                   Sub()
@@ -119,8 +126,7 @@ Public Class IscrizioniTests
     ''' <summary>Birth and residence places from the cities database, then the fiscal code from the data.</summary>
     <Fact>
     Public Sub LuoghiECodiceFiscale()
-        Dim f As New GarbeTo.iscrCorso()
-        f.Show()
+        Dim f = Apri(New GarbeTo.iscrCorso())
         DatiMinimi(f, "ROSSI")
         f.SESSO.SelectedIndex = 1
         f.Locn.Text = "TORINO"
@@ -144,13 +150,13 @@ Public Class IscrizioniTests
     Public Sub ListinoTogliVoce()
         Dim id = Candidato("LISTINO", "EG")
         Sql("INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo) VALUES (@p0,'GUIDA','SG', 40)", id)
-        Dim f As New GarbeTo.iscrAltro()
-        f.codicecandidato.Text = id.ToString
-        f.Show()
+        Dim f = Apri(New GarbeTo.iscrAltro(), id)
+        f.schede.SelectedTab = f.TabPage3
         f.dgPrezzi.CurrentCell = f.dgPrezzi(0, 0)
         Dim si = Function(d As Form)
-                     If TypeOf d Is GarbeTo.msgeca Then Return False
-                     d.DialogResult = DialogResult.Yes
+                     Dim b = d.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = "Yes" OrElse x.Text.Replace("&", "") = "Sì")
+                     If b Is Nothing Then Return False
+                     b.PerformClick()
                      Return True
                  End Function
         Using w As New DialogWatcher(si)
@@ -163,8 +169,7 @@ Public Class IscrizioniTests
 
     <Fact>
     Public Sub AltroSalvaPermessoProvvisorio()
-        Dim f As New GarbeTo.iscrAltro()
-        f.Show()
+        Dim f = Apri(New GarbeTo.iscrAltro())
         DatiMinimi(f, "PERMESSO")
         f.TIPOISCR.SelectedIndex = 3
         f.npatposs.Text = "TO1234567A"
@@ -178,9 +183,7 @@ Public Class IscrizioniTests
         Assert.Equal("PP", r("tipoiscrn"))
         Assert.Equal("TO1234567A", Sql("SELECT npatposs FROM patentiposs WHERE iscritti_cod_ana=@p0", r("cod_ana")).Rows(0)(0))
         Assert.Equal(50D, CDec(Sql("SELECT acconto FROM contab WHERE iscritti_cod_ana=@p0", r("cod_ana")).Rows(0)(0)))
-        Dim g As New GarbeTo.iscrAltro()
-        g.codicecandidato.Text = r("cod_ana").ToString
-        g.Show()
+        Dim g = Apri(New GarbeTo.iscrAltro(), r("cod_ana"))
         Assert.Equal("PERMESSO PROVV. DI GUIDA", g.TIPOISCR.SelectedItem)
         Assert.True(g.CBpB.Checked)
         g.Dispose()
@@ -188,8 +191,7 @@ Public Class IscrizioniTests
 
     <Fact>
     Public Sub CertificatoMedicoSalvaERicarica()
-        Dim f As New GarbeTo.iscrCerMed()
-        f.Show()
+        Dim f = Apri(New GarbeTo.iscrCerMed())
         DatiMinimi(f, "CERTIFICATO")
         f.idRichiesta.Text = "12345"
         f.statorichiesta.SelectedItem = "PRIMA FASE"
@@ -201,9 +203,7 @@ Public Class IscrizioniTests
         End Using
         Dim r = Ultimo("CERTIFICATO")
         Assert.Equal("CM", r("tipoiscrn"))
-        Dim g As New GarbeTo.iscrCerMed()
-        g.codicecandidato.Text = r("cod_ana").ToString
-        g.Show()
+        Dim g = Apri(New GarbeTo.iscrCerMed(), r("cod_ana"))
         Assert.Equal("12345", g.idRichiesta.Text)
         Assert.Equal("PRIMA FASE", g.statorichiesta.SelectedItem)
         Assert.Equal(4, g.PRESTEC1.SelectedIndex)
@@ -214,13 +214,7 @@ Public Class IscrizioniTests
     <Fact>
     Public Sub NauticaCaricaIscrizione()
         Dim id = Candidato("NAUTICA", "PN", "C")
-        Dim f As New GarbeTo.iscrNaut()
-        f.codicecandidato.Text = id.ToString
-        Using w As New DialogWatcher
-            f.Show()
-            Application.DoEvents()
-            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
-        End Using
+        Dim f = Apri(New GarbeTo.iscrNaut(), id)
         Assert.Equal("NAUTICA", f.cog.Text)
         Assert.Equal("CONSEGUIMENTO", f.motRich.SelectedItem)
         f.Dispose()
@@ -231,14 +225,31 @@ Public Class IscrizioniTests
         Dim id = Candidato("ACCOMPAGNATA", "GA")
         Sql("INSERT INTO statini (statino, iscritti_cod_ana, datains, nreg) VALUES ('TOGA123456',@p0,CURDATE(),'0')", id)
         Sql("INSERT INTO guiaccomp (iscritti_cod_ana, nominativo, nominativoa1, cittana1, genitore) VALUES (@p0,'PADRE','ZIO','TORINO',1)", id)
-        Dim f As New GarbeTo.iscrGUIACC()
-        f.codicecandidato.Text = id.ToString
-        f.Show()
+        Dim f = Apri(New GarbeTo.iscrGUIACC(), id)
         Assert.Equal("ACCOMPAGNATA", f.cog.Text)
         Assert.Equal("PADRE", f.nomgen.Text)
         Assert.Equal("ZIO", f.noma1.Text)
         Assert.True(f.gentut1.Checked)
         f.Dispose()
+    End Sub
+
+    ''' <summary>The supervised-driving save writes the statino and the companions (guiaccomp) with the enrolment.</summary>
+    <Fact>
+    Public Sub GuidaAccompagnataSalva()
+        Dim f = Apri(New GarbeTo.iscrGUIACC())
+        DatiMinimi(f, "GUIDAACC")
+        f.nomgen.Text = "GENITORE"
+        f.noma1.Text = "ACCOMPAGNATORE"
+        f.gentut1.Checked = True
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim r = Ultimo("GUIDAACC")
+        Assert.Equal("GA", r("tipoiscrn"))
+        Dim g = Sql("SELECT nominativo, nominativoa1, genitore FROM guiaccomp WHERE iscritti_cod_ana=@p0", r("cod_ana")).Rows(0)
+        Assert.Equal("GENITORE|ACCOMPAGNATORE|1", String.Join("|", g.ItemArray))
+        Assert.Equal(1, Sql("SELECT * FROM statini WHERE iscritti_cod_ana=@p0", r("cod_ana")).Rows.Count)
     End Sub
 
     ''' <summary>The card reader fills the personal data from the card; with no card it says so.</summary>
@@ -247,8 +258,7 @@ Public Class IscrizioniTests
         Dim carta = Path.GetTempFileName()
         File.WriteAllLines(carta, {"COGNOME=Verdi", "NOME=Paolo", "CODICEFISCALE=vrdpla70a01l219x", "DATANASCITA=01/01/1970", "SESSO=M", "LUOGONASCITA=Torino", "PROVINCIA=TO"})
         Environment.SetEnvironmentVariable("GARBETO_CARDFILE", carta)
-        Dim f As New GarbeTo.iscrCorso()
-        f.Show()
+        Dim f = Apri(New GarbeTo.iscrCorso())
         Using w As New DialogWatcher(Function(d) TypeOf d Is GarbeTo.ScanReadervb)
             f.btnTS.PerformClick()
         End Using

@@ -6,8 +6,22 @@ Public Class MenuTests
     Private ReadOnly menu As frmmenu = MyProject.Forms.frmmenu
 
     Public Sub New()
-        If Not menu.Visible Then menu.Show()
-        Application.DoEvents()
+        If Not menu.Visible Then
+            menu.Show()
+            ' Shown (connection and login button) runs from the message queue.
+            For i = 1 To 40
+                Application.DoEvents()
+                If menu.btmLogin.Enabled Then Exit For
+                Threading.Thread.Sleep(50)
+            Next
+        End If
+        ' The menu as a user finds it: no other window over it, no panel left open.
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot menu AndAlso Not x.Modal).ToList()
+            f.Hide()
+        Next
+        menu.Enabled = True
+        menu.base.Enabled = True
+        menu.grouProtocollo.Visible = False
         LoginAsOperator()
     End Sub
 
@@ -97,7 +111,6 @@ Public Class MenuTests
             Assert.Contains("non è stato trovato in archivio", w.Seen(1))
             Assert.Contains(w.Seen, Function(s) s.StartsWith("Modifica Dati Iscrizione - Conferma di Validità"))
         End Using
-        menu.backCand.PerformClick()
     End Sub
 
     <Fact>
