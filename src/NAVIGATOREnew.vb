@@ -184,8 +184,8 @@ Partial Public Class NAVIGATOREnew
                     ' handler, so nothing is deleted.
                     Dim iddatemodificata As Integer = CInt(EleDateAut("iddateesame", EleDateAut.CurrentRow.Index).Value)
                     For p = 0 To EleNominativi.RowCount - 1
-                        If Not IsNothing(EleNominativi("okcand", p).Value) Then
-                            If EleNominativi("okcand", p).Value.ToString = "OK" Then
+                        If Not IsNothing(EleNominativi("OkCand", p).Value) Then
+                            If EleNominativi("OkCand", p).Value.ToString = "OK" Then
                                 transationOK = transationOK + 1
                             End If
                         End If
@@ -200,8 +200,8 @@ Partial Public Class NAVIGATOREnew
                         commgeca.ExecuteNonQuery()
                     Else
                         For p = 0 To EleNominativi.RowCount - 1
-                            If Not IsNothing(EleNominativi("okcand", p).Value) Then
-                                If EleNominativi("okcand", p).Value.ToString = "OK" Then
+                            If Not IsNothing(EleNominativi("OkCand", p).Value) Then
+                                If EleNominativi("OkCand", p).Value.ToString = "OK" Then
                                     cancnomin = "DELETE  from precandidati where idprecandidati  = @idprecandidati"
                                     commgeca.CommandText = cancnomin
                                     commgeca.Parameters.Clear()
@@ -330,7 +330,7 @@ Partial Public Class NAVIGATOREnew
         SchemaTurni.Columns("sTurno").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         SchemaTurni.Columns("tOrario").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         SchemaTurni.Columns("sDurata").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
-        SchemaTurni.Columns("sliberi").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
+        SchemaTurni.Columns("Sliberi").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         SchemaTurni.Columns("sPrenotati").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         SchemaTurni.Columns("sPossibili").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         SchemaTurni.Columns("sTotTempo").HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter

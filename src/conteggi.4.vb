@@ -466,7 +466,7 @@ Partial Public Class conteggi
         eleIscritti.Columns("ncol").DisplayIndex = 0
         eleIscritti.Columns("eleCodaut").DisplayIndex = 1
         eleIscritti.Columns("eleCognome").DisplayIndex = 2
-        eleIscritti.Columns("elenome").DisplayIndex = 3
+        eleIscritti.Columns("eleNome").DisplayIndex = 3
         eleIscritti.Columns("eleTipoIscrizione").DisplayIndex = 4
         eleIscritti.Columns("elenregistro").DisplayIndex = 5
         eleIscritti.Columns("eleDataRegis").DisplayIndex = 6

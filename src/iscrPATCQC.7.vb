@@ -202,10 +202,10 @@ Partial Public Class iscrPATCQC
                 dgPrezzi.Rows.Add()
                 ' Every row loaded from the price list is marked "S" in dgModi.
                 dgPrezzi.Item("dgModi", dgPrezzi.RowCount - 1).Value = "S"
-                If Not IsDBNull(dt.Rows(i).Item("descr")) Then dgPrezzi.Item("dgdescr", dgPrezzi.RowCount - 1).Value = dt.Rows(i).Item("descr").ToString
+                If Not IsDBNull(dt.Rows(i).Item("descr")) Then dgPrezzi.Item("dgDescr", dgPrezzi.RowCount - 1).Value = dt.Rows(i).Item("descr").ToString
                 ' The amount goes through its string form and is shown as currency in the current
                 ' culture.
-                If Not IsDBNull(dt.Rows(i).Item("importo")) Then dgPrezzi.Item("dgimp", dgPrezzi.RowCount - 1).Value = CDbl(dt.Rows(i).Item("importo").ToString).ToString("C")
+                If Not IsDBNull(dt.Rows(i).Item("importo")) Then dgPrezzi.Item("dgImp", dgPrezzi.RowCount - 1).Value = CDbl(dt.Rows(i).Item("importo").ToString).ToString("C")
                 If Not IsDBNull(dt.Rows(i).Item("coddett")) Then dgPrezzi.Item("dgMulti", dgPrezzi.RowCount - 1).Value = dt.Rows(i).Item("coddett").ToString
                 If Not IsDBNull(dt.Rows(i).Item("escl")) Then dgPrezzi.Item("dgCompr", dgPrezzi.RowCount - 1).Value = dt.Rows(i).Item("escl").ToString
             Next

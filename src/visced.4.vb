@@ -93,7 +93,7 @@ Partial Public Class visced
                 Else
                     ' CERTIFICATI rows show the request id. All other types read the ELEPROTOCOLLO
                     ' cell.
-                    e.Graphics.DrawString(eleRicerca("ELEPROTOCOLLO", linea).Value, Font, Brushes.Black, 422, rigo)
+                    e.Graphics.DrawString(eleRicerca("eleprotocollo", linea).Value, Font, Brushes.Black, 422, rigo)
                 End If
                 If InStr(eleRicerca("ELETIPOISCR", 0).Value.ToString, "ESAME") Or InStr(eleRicerca("ELETIPOISCR", 0).Value.ToString, "RINNOVI") Or InStr(eleRicerca("ELETIPOISCR", 0).Value.ToString, "CERTIFICATI") Then
                     e.Graphics.DrawString(eleRicerca("elestato", linea).Value.ToString, Font, Brushes.Black, 586, rigo)
