@@ -103,7 +103,7 @@ Partial Public Class creaarchivio
         svuotatutto()
 
         'Carica url del posrale automobilista
-        Dim url_portale As String = "https://www.ilportaledellautomobilista.it/RichiestaPatenti"
+        Dim url_portale As String = My.Settings.urlministero & "RichiestaPatenti"
 
         Dim dlg_login As New connessioneportalenew
         ' The minus one lines up the combo index with the school rows in dAutoscuole.

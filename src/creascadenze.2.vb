@@ -280,7 +280,7 @@ Partial Public Class creascadenze
             Exit Sub
         End If
         svuotatutto()
-        radicex1 = "https://www.ilportaledellautomobilista.it/RichiestaPatenti"
+        radicex1 = My.Settings.urlministero & "RichiestaPatenti"
         Dim oPat As New connessioneportalenew
         ' The credentials come from the row of the selected school. The offset of one skips the
         ' "****" item.

@@ -330,7 +330,7 @@ Partial Public Class iscrCerMed
         End If
 
         Try
-            risk = New JsonPost("https://www.ilportaledeltrasporto.it/")
+            risk = New JsonPost(My.Settings.urlpagopa)
 
             rispostaJson = risk.getDatapago("pagamenti/sh/v1/cassetto/saldo?codiceTipoPraticaMctc=" & cosaprendere & "&codiceTipoTariffario=" & codTap, pagoToken(codautos.SelectedIndex - 1))
 

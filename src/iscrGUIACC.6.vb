@@ -230,7 +230,7 @@ Partial Public Class iscrGUIACC
         Dim retur As String = ""
         Dim erro As String = ""
         Try
-            datajson1 = New JsonPost("https://www.ilportaledeltrasporto.it/")
+            datajson1 = New JsonPost(My.Settings.urlpagopa)
             retur = datajson1.getDatapago("pagamenti/sh/v1/cassetto/saldo?codiceTipoPraticaMctc=7O&codiceTipoTariffario=" & codTap, pagoToken(codautos.SelectedIndex - 1))
         Catch ex As Exception
             erro = "Errore durante l'invio della richiesta :" & ex.Message

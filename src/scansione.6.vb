@@ -197,11 +197,11 @@ Partial Public Class scansione
         a.userp.Text = frmmenu.dAutoscuole.Item("usport", codautos.SelectedIndex - 1).Value.ToString
         a.passp.Text = frmmenu.dAutoscuole.Item("pasportdec", codautos.SelectedIndex - 1).Value.ToString
         a.pinp.Text = frmmenu.dAutoscuole.Item("pinportdec", codautos.SelectedIndex - 1).Value.ToString
-        a.linkdestinazione.Text = "https://www.ilportaledellautomobilista.it/web/portale-automobilista/verifica-foto-patente-professionista"
+        a.linkdestinazione.Text = My.Settings.urlministero & "web/portale-automobilista/verifica-foto-patente-professionista"
         a.azione.Text = "VERIFICAFOTO"
         a.ShowDialog(Me)
-        ' Nothing further happens unless the login dialog reports "loggato".
-        If CStr(a.DATO) = "loggato" Then
+        ' Nothing further happens unless the login went through: the VERIFICAFOTO action then leaves "FATTO".
+        If CStr(a.DATO) = "FATTO" Then
             Me.attesa2.BringToFront()
             Me.msgattesa.Text = "Attendere. Connessione Portale In corso ....."
             Me.attesa2.Visible = True

@@ -607,7 +607,7 @@ Partial Public Class sistArchivi
                     Dim connesso2 As New connessioneportalenew
 
 
-                    Dim ALGO As String = "https://www.ilportaledellautomobilista.it/prenotazione"
+                    Dim ALGO As String = My.Settings.urlministero & "prenotazione"
 
                     connesso2.userp.Text = uportale
                     connesso2.passp.Text = pportale
