@@ -290,7 +290,7 @@ Partial Public Class frmmenu
         If AdviceUpdate = True And okk = False Then
             Dim client As WebClient = New WebClient()
             Try
-                Dim uriString = "http://updates.example/GarbetoFuture/update/onlineversion.txt"
+                Dim uriString = My.Settings.urlaggiornamenti & "onlineversion.txt"
                 Dim uri As Uri = New Uri(uriString)
                 client.OpenRead(uri)
                 Dim Lines As String = New StreamReader(client.OpenRead(uri)).ReadToEnd

@@ -5,11 +5,9 @@
 ''' </summary>
 Public Class msgeca
 
-    Private Const PaginaAggiornamenti As String = "http://updates.example/GarbetoFuture/update/"
-
     Private Sub btndownload_Click(sender As Object, e As EventArgs) Handles btndownload.Click
         Try
-            Process.Start(PaginaAggiornamenti)
+            Process.Start(My.Settings.urlaggiornamenti)
         Catch ex As Exception
             avviso.Text = "Impossibile aprire la pagina degli aggiornamenti :" & vbLf & ex.Message
             Exit Sub

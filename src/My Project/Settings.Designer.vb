@@ -70,6 +70,16 @@ Namespace My
         ' Service addresses (one property each, named after the service), added by each part. They are
         ' application settings: read from App.config and never written to the user's settings.
 
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/aggiornamenti/")>
+        Public Property urlaggiornamenti() As String
+            Get
+                Return CType(Me("urlaggiornamenti"), String)
+            End Get
+            Set(value As String)
+                Me("urlaggiornamenti") = value
+            End Set
+        End Property
+
         ' Licence practices (issue 5): licence points balance of the drivers' portal (iscrdup, modConnPort)
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/portaleautomobilista/")>
         Public Property urlportaleautomobilista() As String
