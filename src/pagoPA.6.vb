@@ -15,6 +15,11 @@ Partial Class pagoPA
             codautos.Items.Add(frmmenu.dAutoscuole.Item("codaut", i).Value.ToString)
         Next
         codautos.SelectedIndex = If(codautos.Items.Count = 2, 1, 0)
+        For Each cb In {codautos2, codautos3}
+            cb.Items.Clear()
+            cb.Items.AddRange(codautos.Items.Cast(Of Object).ToArray)
+            cb.SelectedIndex = 0
+        Next
         Dim dt As New DataTable
         Try
             Using cn As New MySqlConnection(strMySqlConn)

@@ -184,4 +184,39 @@ Partial Public Class preTeoria
         e.ThrowException = False
     End Sub
 
+    ''' <summary>"FOGLI ROSA": the fogli rosa (statini) of the candidate of the current row, as the archive's button shows them.</summary>
+    Private Sub btnFR_Click(sender As Object, e As EventArgs) Handles btnFR.Click
+        If eleCandidati.CurrentRow Is Nothing Then Exit Sub
+        Dim i As Integer = eleCandidati.CurrentRow.Index
+        frmstatini.lcognome.Text = If(eleCandidati("elecognome", i).Value, "").ToString
+        frmstatini.lnome.Text = If(eleCandidati("elenome", i).Value, "").ToString
+        frmstatini.lcodaut.Text = If(eleCandidati("elecodaut", i).Value, "").ToString
+        frmstatini.lpatente.Text = If(eleCandidati("elepat", i).Value, "").ToString
+        codicecandidatoricerca = CInt(eleCandidati("codcand", i).Value)
+        frmstatini.ShowDialog()
+        codicecandidatoricerca = 0
+    End Sub
+
+    ''' <summary>
+    ''' "ESITI DAL PORTALE": the portal (action ESITI) writes each candidate's outcome in eleesitoori;
+    ''' an outcome the list knows becomes the row's outcome, to be saved.
+    ''' </summary>
+    Private Sub btnEsitiAutomatici_Click(sender As Object, e As EventArgs) Handles btnEsitiAutomatici.Click
+        If eleCandidati.RowCount = 0 OrElse codautos.SelectedIndex < 0 Then Exit Sub
+        Dim conn As New connessioneportalenew
+        conn.userp.Text = frmmenu.dAutoscuole("usport", codautos.SelectedIndex).Value.ToString
+        conn.passp.Text = frmmenu.dAutoscuole("pasportdec", codautos.SelectedIndex).Value.ToString
+        conn.pinp.Text = frmmenu.dAutoscuole("pinportdec", codautos.SelectedIndex).Value.ToString
+        conn.linkdestinazione.Text = My.Settings.urlministero & "prenotazione"
+        conn.azione.Text = "ESITI"
+        conn.ShowDialog(Me)
+        For i As Integer = 0 To eleCandidati.RowCount - 1
+            Dim esito As String = If(eleCandidati("eleesitoori", i).Value, "").ToString.ToUpper
+            If eleesito.Items.Contains(esito) AndAlso Not esito.StartsWith("*") Then
+                eleCandidati("eleesito", i).Value = esito
+                Domanda = True
+            End If
+        Next
+    End Sub
+
 End Class

@@ -70,7 +70,7 @@ Namespace My
         ' Service addresses (one property each, named after the service), added by each part. They are
         ' application settings: read from App.config and never written to the user's settings.
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/aggiornamenti/")>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.2:8765/aggiornamenti/")>
         Public Property urlaggiornamenti() As String
             Get
                 Return CType(Me("urlaggiornamenti"), String)

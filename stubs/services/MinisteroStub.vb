@@ -193,7 +193,9 @@ Public Class MinisteroStub
         If rec Is Nothing Then Return Errore(op, "La richiesta indicata non è presente in archivio.")
 
         If op.StartsWith("dettaglio") Then
-            Return Busta("<pren:" & risposta & "><pren:dettaglioPrenotazione>" & Campi(rec) & "</pren:dettaglioPrenotazione>" & El("descrizioneMessaggio", "Dettaglio della richiesta " & rec("protocollo")) & "</pren:" & risposta & ">")
+            ' the state under the name each detail reply gives it (sistArchivi reads these)
+            Dim statoTag = If(rec("tipo") = "RinnovoPatente", "StatoRichiestaRinnovo", If(rec("tipo").StartsWith("Prenotazione"), "statoPrenotazione", ""))
+            Return Busta("<pren:" & risposta & "><pren:dettaglioPrenotazione>" & Campi(rec) & If(statoTag = "", "", El(statoTag, rec("stato"))) & "</pren:dettaglioPrenotazione>" & El("descrizioneMessaggio", "Dettaglio della richiesta " & rec("protocollo")) & "</pren:" & risposta & ">")
         End If
         If op.StartsWith("stampa") OrElse op.StartsWith("ristampa") Then
             Dim righe As New List(Of String) From {op.ToUpper, "Protocollo " & rec("protocollo") & "   Stato " & rec("stato")}

@@ -1,6 +1,6 @@
 ' Stand-in for the outside network services the program calls (ministry portal and web services,
 ' payment and e-invoicing APIs, push notifications, mail, licence server). One local HTTP server
-' on 127.0.0.1 (port from the first argument, 8765 by default); each service is a class that
+' on 127.0.0.1 and 127.0.0.2 (port from the first argument, 8765 by default); each service is a class that
 ' implements IStubHandler and answers the paths under its Prefix. The program reaches them through
 ' its settings, which point at this address.
 
@@ -37,6 +37,9 @@ Public Module Program
             OrderByDescending(Function(h) h.Prefix.Length).ToList()
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        ' A second loopback address for the update site: the menu's update check leaves its
+        ' connections open, and a client keeps only two per address.
+        listener.Prefixes.Add("http://127.0.0.2:" & port & "/")
         listener.Start()
         Console.WriteLine("stub services on 127.0.0.1:" & port & ": " & String.Join(" ", handlers.Select(Function(h) h.Prefix)))
         Do
