@@ -211,6 +211,8 @@ CREATE TABLE IF NOT EXISTS esacand (
   aula INT DEFAULT 1, turno INT DEFAULT 1, lingua VARCHAR(10), audio VARCHAR(10),
   KEY (sedute_idseduta), KEY (iscritti_cod_ana)
 );
+-- driving-exam fee of a candidate (preGuida groupBollettino): payment mode, pagoPA request, IUV
+ALTER TABLE esacand ADD COLUMN IF NOT EXISTS modpagam VARCHAR(10), ADD COLUMN IF NOT EXISTS idrichiesta VARCHAR(40), ADD COLUMN IF NOT EXISTS estpag VARCHAR(60);
 CREATE TABLE IF NOT EXISTS schedees (
   idscheda INT AUTO_INCREMENT PRIMARY KEY,
   esacand_idesacand INT, KEY (esacand_idesacand)
@@ -395,6 +397,10 @@ CREATE TABLE IF NOT EXISTS recdbpat (dbpatenti_id INT PRIMARY KEY, tel1 VARCHAR(
 ALTER TABLE rilasci ADD COLUMN IF NOT EXISTS elaborato DATE NULL;
 -- examiner of a driving-exam session (MENUSTRUMENTI: examiner attendance and results)
 ALTER TABLE sedute ADD COLUMN IF NOT EXISTS esaminat VARCHAR(100);
+-- requests recovered from the ministry (sistArchivi): licence validity of a duplicate, renewal declaration and visit place
+ALTER TABLE duplicati ADD COLUMN IF NOT EXISTS validiA VARCHAR(4), ADD COLUMN IF NOT EXISTS validiM VARCHAR(4);
+ALTER TABLE rinnovi ADD COLUMN IF NOT EXISTS dichiarazione SMALLINT NULL, ADD COLUMN IF NOT EXISTS cittavisita VARCHAR(60),
+  ADD COLUMN IF NOT EXISTS provisita VARCHAR(4), ADD COLUMN IF NOT EXISTS mctc VARCHAR(4);
 -- central reminder-letter service (creascadenze, btnPanSP)
 CREATE DATABASE IF NOT EXISTS lettere CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS lettere.accesso (idaccesso INT AUTO_INCREMENT PRIMARY KEY, usersped VARCHAR(60), passw VARCHAR(60));

@@ -193,9 +193,12 @@ Partial Public Class cassa
                         If txttiposco.Text = "ANNULLO" And txtriferim.Text <> "" Then
                             If txtstatus.Text = "INVIATO" Then
                                 sSql = "update scontrino set status = 'A' where prograde = @rifprograde limit 1"
-                                sqlCmd.CommandText = sSql
-                                sqlCmd.Parameters.AddWithValue("@rifprograde", txtriferim.Text.Trim)
-                                sqlCmd.ExecuteNonQuery()
+                                ' A command of its own: sqlCmd has bound "?" markers, and the
+                                ' connector then refuses a named parameter on it.
+                                Using cmdAnn As New MySqlCommand(sSql, conn, tran)
+                                    cmdAnn.Parameters.AddWithValue("@rifprograde", txtriferim.Text.Trim)
+                                    cmdAnn.ExecuteNonQuery()
+                                End Using
                             End If
                         End If
 

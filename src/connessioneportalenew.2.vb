@@ -424,7 +424,7 @@ Partial Public Class connessioneportalenew
                         If formdariempirePORT.eleIscritti.Item("elecodf", i).Value.ToString <> "" Then
                             For x = 0 To formdariempirePORT.codicifiscali.Items.Count - 1
                                 If formdariempirePORT.codicifiscali.Items.Item(x) = formdariempirePORT.eleIscritti.Item("elecodf", i).Value.ToString Then
-                                    formdariempirePORT.eleIscritti.Item("ELEMESSAGI", i).Value = "Elaborazione già effettuata in questa sessione."
+                                    formdariempirePORT.eleIscritti.Item("elemessagi", i).Value = "Elaborazione già effettuata in questa sessione."
                                     prendo = True
                                     Exit For
                                 End If
@@ -450,8 +450,8 @@ Partial Public Class connessioneportalenew
                         If arresta Then Exit Function
                         ' A surname of "SCONOSCIUTO" means the progress text names the codice
                         ' fiscale, or the licence number on a retry.
-                        If formdariempirePORT.eleIscritti.Item("elecognome", i).Value.ToString <> "SCONOSCIUTO" Then
-                            msgattesa.Text = "Recupero Dati Patente di '" & formdariempirePORT.eleIscritti.Item("elecognome", i).Value.ToString & " " & formdariempirePORT.eleIscritti.Item("elenome", i).Value.ToString & "'"
+                        If formdariempirePORT.eleIscritti.Item("eleCognome", i).Value.ToString <> "SCONOSCIUTO" Then
+                            msgattesa.Text = "Recupero Dati Patente di '" & formdariempirePORT.eleIscritti.Item("eleCognome", i).Value.ToString & " " & formdariempirePORT.eleIscritti.Item("eleNome", i).Value.ToString & "'"
                         ElseIf primacf <> "" And primacf <> "XX" Then
                             msgattesa.Text = "Recupero Dati dal Codice Fiscale '" & primacf & "'"
 
@@ -477,15 +477,15 @@ Partial Public Class connessioneportalenew
                                 i = i - 1
                                 primacf = "XX"
                             Else
-                                formdariempirePORT.eleIscritti.Item("ELEMESSAGI", i).Value = "Codice Fiscale non presente nell'archivio del CED."
+                                formdariempirePORT.eleIscritti.Item("elemessagi", i).Value = "Codice Fiscale non presente nell'archivio del CED."
                             End If
                         ElseIf esito = "MANCACF" Then
-                            If formdariempirePORT.eleIscritti.Item("elecognome", i).Value.ToString <> "SCONOSCIUTO" And codf <> "" Then
+                            If formdariempirePORT.eleIscritti.Item("eleCognome", i).Value.ToString <> "SCONOSCIUTO" And codf <> "" Then
                                 formdariempirePORT.npatposs.text = codf
-                                formdariempirePORT.cog.Text = formdariempirePORT.eleIscritti.Item("elecognome", i).Value.ToString
+                                formdariempirePORT.cog.Text = formdariempirePORT.eleIscritti.Item("eleCognome", i).Value.ToString
                                 esito = "FATTO"
                             Else
-                                formdariempirePORT.eleIscritti.Item("ELEMESSAGI", i).Value = "Patente mancante di Codice Fiscale nell'archivio del CED."
+                                formdariempirePORT.eleIscritti.Item("elemessagi", i).Value = "Patente mancante di Codice Fiscale nell'archivio del CED."
                             End If
                         Else
                             If arresta Then Exit Function
@@ -493,7 +493,7 @@ Partial Public Class connessioneportalenew
                             ' results. For example, "ERROREtimeout" writes "timeout" to the row.
                             If esito.Length > 6 Then
                                 If esito.Substring(0, 6) = "ERRORE" Then
-                                    formdariempirePORT.eleIscritti.Item("ELEMESSAGI", i).Value = esito.Substring(6)
+                                    formdariempirePORT.eleIscritti.Item("elemessagi", i).Value = esito.Substring(6)
                                 End If
                             End If
                         End If
@@ -517,7 +517,7 @@ Partial Public Class connessioneportalenew
                         If esito = "NONESISTE" Then i = i - 1
                         If esito.Length > 6 Then
                             If esito.Substring(0, 6) = "ERRORE" Then
-                                formdariempirePORT.eleIscritti.Item("ELEMESSAGI", i).Value = esito.Substring(6)
+                                formdariempirePORT.eleIscritti.Item("elemessagi", i).Value = esito.Substring(6)
                             End If
                         End If
                         ' "COMPLETO" saves the row under its codcand. CInt fails if that cell is
@@ -526,9 +526,9 @@ Partial Public Class connessioneportalenew
                             Dim risultaggiorna As String = ""
                             risultaggiorna = formdariempirePORT.salvadati(CInt(formdariempirePORT.eleIscritti.Item("codcand", i).Value.ToString), i)
                             If risultaggiorna = "OK" Then
-                                formdariempirePORT.eleIscritti.Item("ELEMESSAGI", i).Value = "Aggiornamento ed inserimento in archivio patenti effettuato correttamente."
+                                formdariempirePORT.eleIscritti.Item("elemessagi", i).Value = "Aggiornamento ed inserimento in archivio patenti effettuato correttamente."
                             Else
-                                formdariempirePORT.eleIscritti.Item("ELEMESSAGI", i).Value = "Errore :" & risultaggiorna
+                                formdariempirePORT.eleIscritti.Item("elemessagi", i).Value = "Errore :" & risultaggiorna
                             End If
                         End If
                     End If

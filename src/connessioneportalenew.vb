@@ -27,6 +27,7 @@ Partial Public Class connessioneportalenew
 
     Friend WithEvents msgattesa As System.Windows.Forms.Label
 
+    ' MiaData.MyDate is not Public, so late binding cannot reach it: the date controls are cast.
     Private Sub leggiabilitazioni(ByVal strEsito As String)
         ' Any failing statement is skipped silently, so a field the page lacks just leaves its
         ' control unchanged.
@@ -41,7 +42,7 @@ Partial Public Class connessioneportalenew
                 ' Boxes are only ticked, never cleared, so earlier ticks remain.
                 formdariempirePORT.matrPatP(i).Checked = True
                 If Not IsNothing(documHttp.DocumentNode.SelectSingleNode("//input[@name='elencoAbilitazioni.abil" & Trim(formdariempirePORT.matrPatp(i).Name.Substring(3).ToString) & ".dataAbilitazione']")) Then
-                    formdariempirePORT.matrPatPData(i).MyDate.Text = documHttp.DocumentNode.SelectSingleNode("//input[@name='elencoAbilitazioni.abil" & Trim(formdariempirePORT.matrPatp(i).Name.Substring(3).ToString) & ".dataAbilitazione']").GetAttributeValue("value", "")
+                    CType(formdariempirePORT.matrPatPData(i), MiaData).MyDate.Text = documHttp.DocumentNode.SelectSingleNode("//input[@name='elencoAbilitazioni.abil" & Trim(formdariempirePORT.matrPatp(i).Name.Substring(3).ToString) & ".dataAbilitazione']").GetAttributeValue("value", "")
 
                 End If
                 ' Only an option marked selected='selected' is read; annotazione1 to 5 go to
@@ -96,21 +97,21 @@ Partial Public Class connessioneportalenew
 
 
         If rilasciopat <> "" Then
-            formdariempirePORT.emiss.MyDate.Text = rilasciopat
+            CType(formdariempirePORT.emiss, MiaData).MyDate.Text = rilasciopat
             ' emiss must be set first because calcololuogo2 is given emiss.MyDate.Text.
-            formdariempirePORT.luogo.Text = calcololuogo2(formdariempirePORT.npatposs.Text, formdariempirePORT.emiss.MyDate.Text)
+            formdariempirePORT.luogo.Text = calcololuogo2(formdariempirePORT.npatposs.Text, CType(formdariempirePORT.emiss, MiaData).MyDate.Text)
             ' The identity-document fields are filled from the licence only when the chosen
             ' document is the driving licence.
             If formdariempirePORT.tipdoc.selecteditem = "PATENTE DI GUIDA" Then
-                formdariempirePORT.rildoc.MyDate.Text = rilasciopat
+                CType(formdariempirePORT.rildoc, MiaData).MyDate.Text = rilasciopat
                 formdariempirePORT.luogodoc.text = formdariempirePORT.luogo.Text
             End If
         End If
 
         If scadenzapat <> "" Then
-            formdariempirePORT.scad.MyDate.Text = scadenzapat
+            CType(formdariempirePORT.scad, MiaData).MyDate.Text = scadenzapat
             If formdariempirePORT.tipdoc.selecteditem = "PATENTE DI GUIDA" Then
-                formdariempirePORT.scaddoc.mydate.text = scadenzapat
+                CType(formdariempirePORT.scaddoc, MiaData).MyDate.Text = scadenzapat
             End If
         End If
 

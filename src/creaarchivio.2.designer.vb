@@ -96,7 +96,7 @@ Partial Class creaarchivio
     Friend WithEvents eleemail As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ELEMESSAGI As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents elepatente2 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents codicifiscali As System.Windows.Forms.ListBox
+    Public WithEvents codicifiscali As System.Windows.Forms.ListBox
     Friend WithEvents dataAM As GarbeTo.MiaData
     Friend WithEvents dataDE As GarbeTo.MiaData
     Friend WithEvents dataD1E As GarbeTo.MiaData

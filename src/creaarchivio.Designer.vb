@@ -648,7 +648,7 @@ Partial Class creaarchivio
         '
         Me.ELEMESSAGI.DataPropertyName = "messagi"
         Me.ELEMESSAGI.HeaderText = "ESITO ELABORAZIONE"
-        Me.ELEMESSAGI.Name = "ELEMESSAGI"
+        Me.ELEMESSAGI.Name = "elemessagi"
         Me.ELEMESSAGI.ReadOnly = True
         Me.ELEMESSAGI.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.ELEMESSAGI.Width = 400

@@ -118,7 +118,7 @@ Partial Public Class creaarchivio
         ' Rows whose message contains "AGGIORNAMENTO ED INSERIMENTO" get today's date at midnight,
         ' with no time part.
         For icsc As Integer = eleIscritti.RowCount - 1 To 0 Step -1
-            If InStr(eleIscritti("ELEMESSAGI", icsc).Value.ToString.ToUpper, "AGGIORNAMENTO ED INSERIMENTO") Then
+            If InStr(eleIscritti("elemessagi", icsc).Value.ToString.ToUpper, "AGGIORNAMENTO ED INSERIMENTO") Then
                 eleIscritti("eledataelab", icsc).Value = CDate(Now.ToShortDateString)
             End If
         Next
@@ -303,15 +303,16 @@ Partial Public Class creaarchivio
                     cmdM.ExecuteNonQuery()
                     ' inserisce le abilitazioni della patente
                     strsql = "select iddbpatenti from dbpatenti where codfis = @codfisric"
-                    cmdM.CommandText = strsql
-                    ' This parameter joins the 24 insert parameters still in the collection. They
-                    ' are cleared after the DELETE.
-                    cmdM.Parameters.AddWithValue("@codfisric", Codf.Text.Trim)
-                    Using dr As MySqlDataReader = cmdM.ExecuteReader
-                        If dr.HasRows Then
-                            dr.Read()
-                            nCodiceDBPAT = dr.Item(0)
-                        End If
+                    ' A command that has bound unnamed (?) parameters refuses a named one, so this
+                    ' select runs on a command of its own, in the same transaction.
+                    Using cmdC As New MySqlCommand(strsql, cn, cMySqlTrans)
+                        cmdC.Parameters.AddWithValue("@codfisric", Codf.Text.Trim)
+                        Using dr As MySqlDataReader = cmdC.ExecuteReader
+                            If dr.HasRows Then
+                                dr.Read()
+                                nCodiceDBPAT = dr.Item(0)
+                            End If
+                        End Using
                     End Using
                     ' All stored categories are deleted before the checked ones are inserted, so
                     ' the table ends up matching the checkboxes exactly, and unchecked categories

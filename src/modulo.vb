@@ -1147,6 +1147,128 @@ Public Module modulo
         msgeca.ShowDialog()
         Return stato
     End Function
+
+    ''' <summary>The open practice form of a request type (the caller's azione), for ritentapag.</summary>
+    Public Function formpratica(sTipo As String) As Object
+        Select Case sTipo
+            Case "CERTIFICATO" : Return iscrCerMed
+            Case "ESAME" : Return iscrEsame
+            Case "RINNOVO" : Return iscrRinnovo
+            Case "PATENTE", "CONVERSIONE", "RE" : Return iscrdup
+        End Select
+        Return iscrPATCQC
+    End Function
+
+    ''' <summary>
+    ''' "RITENTA PAGAMENTO" of iscrEsame, iscrRinnovo and iscrdup, with iscrPATCQC's checks: school
+    ''' chosen, request in 'PAGAMENTO DA RIPETERE', mode PAGOPA, controllapagam; then ritentapag.
+    ''' </summary>
+    Public Function ritentapagpratica(f As Form) As String
+        Dim codautos As ComboBox = ctlis(f, "codautos"), stato As ComboBox = ctlis(f, "statorichiesta"), TIPPAG As ComboBox = ctlis(f, "TIPPAG")
+        Dim azione As String = ctlis(f, "azione").Text, attesa As Control = ctlis(f, "attesa")
+        If codautos.SelectedIndex = 0 Then
+            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'.")
+            Return "NO"
+        End If
+        If stato.Text <> "PAGAMENTO DA RIPETERE" Then
+            MsgBox("Il servizio di 'RITENTA PAGAMENTO' è accessibile solo se lo stato della richiesta è 'PAGAMENTO DA RIPETERE'.")
+            Return "NO"
+        End If
+        If TIPPAG.Text <> "PAGOPA" Then
+            MsgBox("E' possibile ritentare il pagamento solo con la modalità di pagamento 'PAGOPA'.")
+            Return "NO"
+        End If
+        If Not controllapagam(azione, stato.Text, f) Then Return "NO"
+        Dim n As Integer = codautos.SelectedIndex - 1
+        attesa.Visible = True
+        attesa.BringToFront()
+        Application.DoEvents()
+        Dim esito As String = ritentapag(frmmenu.dAutoscuole("usport", n).Value.ToString, frmmenu.dAutoscuole("pasportdec", n).Value.ToString, azione)
+        attesa.Visible = False
+        Return esito
+    End Function
+
+    ''' <summary>
+    ''' "Ricerca crediti" of iscrEsame, iscrRinnovo and iscrdup, as iscrPATCQC's BtnRicCre: every page
+    ''' of the requests with a credit since 01/01/2013 goes into dettcrediti, which then opens.
+    ''' </summary>
+    Public Sub ricercacreditipratica(f As Form)
+        Dim codautos As ComboBox = ctlis(f, "codautos"), azione As String = ctlis(f, "azione").Text
+        Dim attesa As Control = ctlis(f, "attesa"), base As Control = ctlis(f, "BASE")
+        If codautos.SelectedIndex = 0 Then
+            MsgBox("E' necessario selezionare prima il 'CODICE AUTOSCUOLA'.")
+            Return
+        End If
+        Dim n As Integer = codautos.SelectedIndex - 1
+        Dim utente As String = frmmenu.dAutoscuole("usport", n).Value.ToString, pass As String = frmmenu.dAutoscuole("pasportdec", n).Value.ToString
+        Dim dal As String = "2013-01-01", al As String = Format(Today, "yyyy-MM-dd")
+        base.Enabled = False
+        attesa.BringToFront()
+        attesa.Visible = True
+        Application.DoEvents()
+        Dim esito As String = ricercacrediti(azione, utente, pass, dal, al, codautos.Text, codautos.SelectedIndex)
+        attesa.Visible = False
+        If esito <> "KO" AndAlso esito <> "NO" AndAlso esito <> "TERMINA" Then
+            For pagina As Integer = 1 To CInt(Val(esito.Substring(2)))
+                If mostracrediti(azione, utente, pass, pagina, dal, al, codautos.Text, codautos.SelectedIndex) = "NO" Then
+                    MsgBox("Attenzione. La ricerca delle richieste non è stata del tutto completata. Riprovare.")
+                    Exit For
+                End If
+            Next
+            dettcrediti.codpoeratore.Text = codautos.Text
+            dettcrediti.ShowDialog(f)
+        End If
+        base.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' "GENERAZIONE E PAGAMENTO IUV" of the practice forms, as iscrGUIACC's btnGenIUV: the pagoPA
+    ''' request already linked (idRich) is read into satispay, which opens for candidate codcand.
+    ''' </summary>
+    Public Async Function generaiuvpratica(f As Form, idRich As String, codcand As String) As Task
+        Dim codautos As ComboBox = ctlis(f, "codautos"), attesa As Control = ctlis(f, "attesa"), base As Control = ctlis(f, "BASE")
+        If codautos.SelectedIndex = 0 Then
+            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'", MsgBoxStyle.OkOnly)
+            Return
+        End If
+        If idRich.Trim <> "" Then
+            attesa.BringToFront()
+            attesa.Visible = True
+            Application.DoEvents()
+            base.Enabled = False
+            Await recxpagare(idRich.Trim, "", codautos.SelectedIndex - 1, "S")
+            base.Enabled = True
+            attesa.Visible = False
+            satispay.cbEleTrib.Items.Add(idRich & "- (" & satispay.txtTrib.Text & ")")
+        End If
+        satispay.codautos.Tag = If(codcand <> "", codcand, "0")
+        satispay.txtAutoscuola.Text = codautos.SelectedIndex
+        satispay.codautos.Enabled = False
+        satispay.ShowDialog(f)
+    End Function
+
+    ''' <summary>
+    ''' The payment panels of a practice form follow the payment type chosen in TIPPAG, as in
+    ''' iscrPATCQC (the lists differ: iscrRinnovo has no "NESSUN PAGAMENTO").
+    ''' </summary>
+    Public Sub pannellipagamento(f As Form)
+        Dim tipo As ComboBox = ctlis(f, "TIPPAG"), nopag As Control = ctlis(f, "Pannopag")
+        ctlis(f, "labpagpat").Visible = tipo.SelectedIndex <= 0
+        ctlis(f, "panPagopa").Visible = tipo.Text = "PAGOPA"
+        ctlis(f, "Panrecucre").Visible = tipo.Text = "RECUPERO CREDITO"
+        If nopag IsNot Nothing Then nopag.Visible = tipo.Text = "NESSUN PAGAMENTO"
+        If tipo.Text = "RECUPERO CREDITO" Then ctlis(f, "Label147").Text = "DIGITARE IL PROTOCOLLO DELLA RICHIESTA DA CUI RECUPERARE IL CREDITO"
+    End Sub
+
+    ''' <summary>
+    ''' The state description and code combos mirror each other by index (sender is the one
+    ''' changed); the retry-payment button shows only for 'PAGAMENTO DA RIPETERE'.
+    ''' </summary>
+    Public Sub statopratica(f As Form, sender As ComboBox)
+        Dim descr As ComboBox = ctlis(f, "statorichiesta"), cod As ComboBox = ctlis(f, "statorichiestacod")
+        If sender Is descr Then cod.SelectedIndex = descr.SelectedIndex Else descr.SelectedIndex = cod.SelectedIndex
+        ctlis(f, "RitPag").Visible = descr.Text = "PAGAMENTO DA RIPETERE"
+    End Sub
 #End Region
 
 #Region "lessons, exams and courses (issue 6)"
@@ -1421,8 +1543,8 @@ Public Module modulo
 
     ''' <summary>Asks the CED to retry the pagoPA payment of the current request (sTipo = caller's azione).</summary>
     Public Function ritentapag(sUser As String, sPass As String, sTipo As String) As String
-        Dim frm As Object = If(sTipo = "CERTIFICATO", CObj(iscrCerMed), CObj(iscrPATCQC))
-        Dim corpo As String = "<dtt:tipoPratica>" & sTipo & "</dtt:tipoPratica>" & vbLf & "<dtt:protocollo>" & frm.propat.Text.Trim & "</dtt:protocollo>"
+        Dim frm As Object = formpratica(sTipo)
+        Dim corpo As String = "<dtt:tipoPratica>" & sTipo & "</dtt:tipoPratica>" & vbLf & "<dtt:protocollo>" & CStr(If(sTipo = "ESAME", frm.PROTOCO.Text, frm.propat.Text)).Trim & "</dtt:protocollo>"
         Dim risp As String = inviows("/services/ritentaPagamento", wsRichiesta("ritentaPagamentoRequest", corpo), sUser, sPass)
         If Not wsOk(risp) Then Return "NO"
         msgeca.avviso.Text = "Pagamento ritentato: " & wsValore(risp, "pren:descrizioneMessaggio")

@@ -238,6 +238,17 @@ Partial Class pagoPA
         Me.dgrPagatore.HeaderText = "PAGATORE"
         Me.dgrEstPagam.Name = "dgrEstPagam"
         Me.dgrEstPagam.HeaderText = "ESTREMI PAG."
+        Me.dgRidCarr.DataPropertyName = "idcarr"
+        Me.dgrIdrich.DataPropertyName = "idrich"
+        Me.dgRdatacreaz.DataPropertyName = "datac"
+        Me.dgrTrib.DataPropertyName = "trib"
+        Me.dgrStato.DataPropertyName = "stato"
+        Me.dgrAbb.DataPropertyName = "abb"
+        Me.dgrUrg.DataPropertyName = "urg"
+        Me.dgrCum.DataPropertyName = "cum"
+        Me.dgrEse.DataPropertyName = "ese"
+        Me.dgrPagatore.DataPropertyName = "pagatore"
+        Me.dgrEstPagam.DataPropertyName = "espag"
         Me.dgRisult.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgrN, Me.dgRidCarr, Me.dgrIdrich, Me.dgRdatacreaz, Me.dgrTrib, Me.dgrStato, Me.dgrAbb, Me.dgrUrg, Me.dgrCum, Me.dgrEse, Me.dgrPagatore, Me.dgrEstPagam})
     End Sub
 

@@ -83,8 +83,21 @@ Partial Class pagoPA
             MsgBox("La ricevuta è disponibile solo per le richieste 'PAGATA' o 'BRUCIATA'.")
             Exit Sub
         End If
-        Stampa("RICEVUTA DI PAGAMENTO pagoPA - RICHIESTA " & idrich & " - " & dgRich("dgRichEP", dgRich.CurrentRow.Index).Value.ToString,
+        Ricevuta(idrich, dgRich("dgRichEP", dgRich.CurrentRow.Index).Value.ToString)
+    End Sub
+
+    Private Sub Ricevuta(idrich As String, estremi As String)
+        Stampa("RICEVUTA DI PAGAMENTO pagoPA - RICHIESTA " & idrich & " - " & estremi,
                Leggi("select r.idrichiesta, r.descr, p.niuv, p.dominio, p.impo, p.staiuvpa from iuvrich r join iuvpagam p on p.richiesta_idrichiesta = r.idrichiesta where r.idrichiesta = @id", idrich))
+    End Sub
+
+    ''' <summary>Notice and receipt of the request picked in the search results (the buttons show only for its state).</summary>
+    Private Async Sub btnStAvviso_Click(sender As Object, e As EventArgs) Handles btnStAvviso.Click
+        If dgRisult.CurrentRow IsNot Nothing Then Await stampaavvisopag(codautos3.SelectedIndex - 1, dgRisult("dgrIdrich", dgRisult.CurrentRow.Index).Value.ToString)
+    End Sub
+
+    Private Sub btnStRicev_Click(sender As Object, e As EventArgs) Handles btnStRicev.Click
+        If dgRisult.CurrentRow IsNot Nothing Then Ricevuta(dgRisult("dgrIdrich", dgRisult.CurrentRow.Index).Value.ToString, txtEstrPagam.Text)
     End Sub
 
     Private Sub btnStampaIUV_Click(sender As Object, e As EventArgs) Handles btnStampaIUV.Click

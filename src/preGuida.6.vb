@@ -41,6 +41,9 @@ Partial Public Class preGuida
                     Dim n As Integer = aggiungicandidato(r)
                     eleCandidati("codinesacand", n).Value = r("idesacand")
                     eleCandidati("eleesito", n).Value = esitoesteso(r("esito").ToString)
+                    eleCandidati("elepagam", n).Value = r("modpagam").ToString
+                    eleCandidati("eleidrichiesta", n).Value = r("idrichiesta").ToString
+                    eleCandidati("eleestpag", n).Value = r("estpag").ToString
                     eleCandidati("elenpatente", n).Value = r("npatente").ToString
                     If Not IsDBNull(r("datarilas")) Then eleCandidati("eleemisspat", n).Value = Format(r("datarilas"), "dd/MM/yyyy")
                     If Not IsDBNull(r("datascad")) Then eleCandidati("elescadpat", n).Value = Format(r("datascad"), "dd/MM/yyyy")
@@ -169,6 +172,7 @@ Partial Public Class preGuida
     ''' <summary>Saves the session, its candidates and their outcomes; a licence issued goes to rilasci.</summary>
     Private Sub btnsalva_Click(sender As Object, e As EventArgs) Handles btnsalva.Click, Button9.Click
         If groupEsito.Visible Then salvaesitorigo()
+        If groupBollettino.Visible Then salvapagamento()
         If Not IsDate(dEsame.MyDate.Text) Then
             MsgBox("Indicare la data della seduta d'esame.")
             Exit Sub
@@ -202,14 +206,17 @@ Partial Public Class preGuida
                     For i As Integer = 0 To eleCandidati.RowCount - 1
                         commgeca.Parameters.Clear()
                         Dim idesa As Integer = CInt(Val(If(eleCandidati("codinesacand", i).Value, "").ToString))
-                        commgeca.CommandText = If(idesa = 0, "insert into esacand (sedute_idseduta, iscritti_cod_ana, statini_idstatino, esito) values (@sed, @cod, @stat, @esito)",
-                                                             "update esacand set esito=@esito where idesacand=@idesa")
+                        commgeca.CommandText = If(idesa = 0, "insert into esacand (sedute_idseduta, iscritti_cod_ana, statini_idstatino, esito, modpagam, idrichiesta, estpag) values (@sed, @cod, @stat, @esito, @mp, @rich, @est)",
+                                                             "update esacand set esito=@esito, modpagam=@mp, idrichiesta=@rich, estpag=@est where idesacand=@idesa")
                         commgeca.Parameters.AddWithValue("@idesa", idesa)
                         commgeca.Parameters.AddWithValue("@sed", id)
                         commgeca.Parameters.AddWithValue("@cod", CInt(eleCandidati("codcand", i).Value))
                         commgeca.Parameters.AddWithValue("@stat", If(IsDBNullOrEmpty(If(eleCandidati("eleidstatino", i).Value, "").ToString), CObj(DBNull.Value), eleCandidati("eleidstatino", i).Value))
                         Dim esito As String = If(eleCandidati("eleesito", i).Value, "").ToString
                         commgeca.Parameters.AddWithValue("@esito", If(esito = "", CObj(DBNull.Value), esito.Substring(0, 1)))
+                        commgeca.Parameters.AddWithValue("@mp", If(eleCandidati("elepagam", i).Value, "").ToString)
+                        commgeca.Parameters.AddWithValue("@rich", If(eleCandidati("eleidrichiesta", i).Value, "").ToString)
+                        commgeca.Parameters.AddWithValue("@est", If(eleCandidati("eleestpag", i).Value, "").ToString)
                         commgeca.ExecuteNonQuery()
                         If idesa = 0 Then eleCandidati("codinesacand", i).Value = CInt(commgeca.LastInsertedId)
                         If esito = "IDONEO" AndAlso If(eleCandidati("elenpatente", i).Value, "").ToString.Trim <> "" Then
@@ -384,6 +391,93 @@ Partial Public Class preGuida
         codicecandidatoricerca = CInt(eleCandidati("codcand", eleCandidati.CurrentRow.Index).Value)
         guiobb.ShowDialog()
         codicecandidatoricerca = 0
+    End Sub
+
+    ''' <summary>Outcomes and licences issued, fetched from the portal (action ESITIEPATENTI) with the school's credentials.</summary>
+    Private Sub btnRecEsPat_Click(sender As Object, e As EventArgs) Handles btnRecEsPat.Click
+        If eleCandidati.RowCount = 0 OrElse codautos.SelectedIndex < 0 Then Exit Sub
+        Dim conn As New connessioneportalenew
+        conn.userp.Text = frmmenu.dAutoscuole("usport", codautos.SelectedIndex).Value.ToString
+        conn.passp.Text = frmmenu.dAutoscuole("pasportdec", codautos.SelectedIndex).Value.ToString
+        conn.pinp.Text = frmmenu.dAutoscuole("pinportdec", codautos.SelectedIndex).Value.ToString
+        conn.linkdestinazione.Text = My.Settings.urlministero & "RichiestaPatenti"
+        conn.azione.Text = "ESITIEPATENTI"
+        conn.ShowDialog(Me)
+    End Sub
+
+    ' ---- exam fee (groupBollettino): payment mode, pagoPA request and IUV, one candidate at a time ----
+    Private rigoBoll As Integer
+
+    Private Sub btntributiItalia_Click(sender As Object, e As EventArgs) Handles btntributiItalia.Click
+        If eleCandidati.RowCount = 0 Then Exit Sub
+        rigoBoll = If(eleCandidati.CurrentRow Is Nothing, 0, eleCandidati.CurrentRow.Index)
+        mostrapagamento()
+        groupBollettino.Visible = True
+        groupBollettino.BringToFront()
+    End Sub
+
+    Private Sub mostrapagamento()
+        lcognome2.Text = eleCandidati("elecognome", rigoBoll).Value & " " & eleCandidati("elenome", rigoBoll).Value
+        idRichPAES.Text = If(eleCandidati("eleidrichiesta", rigoBoll).Value, "").ToString
+        pagopaes.Text = If(eleCandidati("eleestpag", rigoBoll).Value, "").ToString
+        modapagamento.SelectedIndex = Math.Max(0, modapagamento.Items.IndexOf(If(eleCandidati("elepagam", rigoBoll).Value, "").ToString))
+        modapagamento_SelectedIndexChanged(modapagamento, EventArgs.Empty)
+    End Sub
+
+    Private Sub salvapagamento()
+        eleCandidati("elepagam", rigoBoll).Value = modapagamento.Text
+        eleCandidati("eleidrichiesta", rigoBoll).Value = idRichPAES.Text.Trim
+        eleCandidati("eleestpag", rigoBoll).Value = pagopaes.Text.Trim
+        domanda = True
+    End Sub
+
+    Private Sub modapagamento_SelectedIndexChanged(sender As Object, e As EventArgs) Handles modapagamento.SelectedIndexChanged
+        panPagopa.Visible = (modapagamento.Text = "PAGOPA")
+        PANNOPAGAM.Visible = Not panPagopa.Visible
+    End Sub
+
+    Private Sub btnAvanti_Click(sender As Object, e As EventArgs) Handles btnAvanti.Click, btnIndietro.Click
+        salvapagamento()
+        rigoBoll = Math.Max(0, Math.Min(eleCandidati.RowCount - 1, rigoBoll + If(sender Is btnAvanti, 1, -1)))
+        mostrapagamento()
+    End Sub
+
+    Private Sub backBoll_Click(sender As Object, e As EventArgs) Handles backBoll.Click
+        groupBollettino.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' "GENERAZIONE E PAGAMENTO IUV": the payment window for the candidate, with the request
+    ''' already linked to him (idRichPAES) read first; the request it creates comes back in idRichPAES.
+    ''' </summary>
+    Private Async Sub btnGenIUV_Click(sender As Object, e As EventArgs) Handles btnGenIUV.Click
+        If codautos.SelectedIndex < 0 Then
+            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'", MsgBoxStyle.OkOnly)
+            Exit Sub
+        End If
+        If idRichPAES.Text.Trim <> "" Then
+            Await modpagoPA.recxpagare(idRichPAES.Text.Trim, "", codautos.SelectedIndex, "S")
+            satispay.cbEleTrib.Items.Add(idRichPAES.Text & "- (" & satispay.txtTrib.Text & ")")
+        End If
+        satispay.codautos.Tag = eleCandidati("codcand", rigoBoll).Value.ToString
+        satispay.txtAutoscuola.Text = (codautos.SelectedIndex + 1).ToString
+        satispay.codautos.Enabled = False
+        satispay.ShowDialog(Me)
+        salvapagamento()
+    End Sub
+
+    ''' <summary>The detail of the candidate's pagoPA request.</summary>
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        If idRichPAES.Text.Trim = "" OrElse codautos.SelectedIndex < 0 Then Exit Sub
+        modpagoPA.showdettIUV(idRichPAES.Text.Trim, codautos.SelectedIndex)
+    End Sub
+
+    ''' <summary>Cancels the candidate's pagoPA request, when its state allows it (type "21" clears idRichPAES).</summary>
+    Private Async Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        If idRichPAES.Text.Trim = "" OrElse codautos.SelectedIndex < 0 Then Exit Sub
+        If MsgBox("Si conferma di voler eliminare la richiesta di pagamento abbinata a questo candidato ?", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then Exit Sub
+        Await modpagoPA.eliminapagopaPRA(idRichPAES.Text.Trim, codautos.SelectedIndex, Me, "21")
+        salvapagamento()
     End Sub
 
 End Class

@@ -162,7 +162,7 @@ Partial Public Class preGuida
     Friend WithEvents Button13 As System.Windows.Forms.Button
     Friend WithEvents pagopaes As GarbeTo.MyTextBox
     Friend WithEvents Button12 As System.Windows.Forms.Button
-    Friend WithEvents idRichPAES As GarbeTo.MyTextBox
+    Public WithEvents idRichPAES As GarbeTo.MyTextBox
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label96 As System.Windows.Forms.Label
     Friend WithEvents elevecchiapat As System.Windows.Forms.DataGridViewTextBoxColumn

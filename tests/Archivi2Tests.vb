@@ -12,10 +12,10 @@ Public Class Archivi2Tests
     End Sub
 
     ''' <summary>A request sent to the stand-in with the school's credentials; returns its protocol.</summary>
-    Private Shared Function Inserisci(servizio As String, cognome As String, codf As String) As String
+    Private Shared Function Inserisci(servizio As String, cognome As String, codf As String, Optional altro As String = "") As String
         Dim u = Sql("SELECT usport, pasportdec FROM autoscuole WHERE idautoscuole = 1").Rows(0)
         Dim risp = GarbeTo.modulo.inviows("/services/inserimento" & servizio, GarbeTo.modulo.wsRichiesta("inserimento" & servizio & "Request",
-            "<dtt:cognome>" & cognome & "</dtt:cognome><dtt:nome>LUCA</dtt:nome><dtt:codiceFiscale>" & codf & "</dtt:codiceFiscale><dtt:dataNascita>1970-05-12</dtt:dataNascita>"), u(0).ToString, u(1).ToString)
+            "<dtt:cognome>" & cognome & "</dtt:cognome><dtt:nome>LUCA</dtt:nome><dtt:codiceFiscale>" & codf & "</dtt:codiceFiscale><dtt:dataNascita>12/05/1970</dtt:dataNascita><dtt:motivoRichiesta>DETERIORAMENTO</dtt:motivoRichiesta>" & altro), u(0).ToString, u(1).ToString)
         Return GarbeTo.modulo.wsValore(risp, "pren:protocollo")
     End Function
 
@@ -47,5 +47,66 @@ Public Class Archivi2Tests
         Dim r = Sql("SELECT stato, datains FROM duplicati WHERE iscritti_cod_ana = @p0", id).Rows(0)
         Assert.Equal("IN", r("stato"))
         Assert.Equal(Today, CDate(r("datains")))
+    End Sub
+
+    <Fact>
+    Public Sub RecuperaDuplicatiMancantiInArchivio()
+        Dim prot = Inserisci("PrenotazioneDuplicato", "RECUPERATO", "RCPLCU70E12L219X")
+        Sql("DELETE FROM duplicati WHERE protocollo = @p0", prot)   ' a protocol left by an earlier run of the stand-in
+        Dim f As New GarbeTo.sistArchivi()
+        f.Show()
+        f.ListTipi.SelectedIndex = 5
+        f.codautos.SelectedItem = "TO0001"
+        f.dalpatcqc.MyDate.Text = Today.ToString("dd/MM/yyyy")
+        f.alpatcqc.MyDate.Text = Today.ToString("dd/MM/yyyy")
+        Using w As New DialogWatcher()
+            f.btnRecupera.PerformClick()
+        End Using
+        Assert.Contains(f.eleRicerca.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("eleprotocollo").Value) = prot)
+        Dim d = Sql("SELECT i.cogn, d.stato FROM duplicati d JOIN iscritti i ON i.cod_ana = d.iscritti_cod_ana WHERE d.protocollo = @p0", prot).Rows(0)
+        Assert.Equal("RECUPERATO", d("cogn"))
+        Assert.Equal("IN", d("stato"))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RecuperaDateEdEsitiEsami()
+        Dim id = Candidato("ESAMINATO", "IN")
+        Sql("INSERT INTO statini (statino, iscritti_cod_ana, datains) VALUES ('PZZZ9X', @p0, CURDATE())", id)
+        ' the program opens the archive window as its default instance, which the portal session fills
+        Dim f = GarbeTo.My.MyProject.Forms.sistArchivi
+        f.Show()
+        f.autEsami.SelectedItem = "TO0001"
+        f.ListTipi.SelectedIndex = 7
+        Using w As New DialogWatcher(Function(x) TypeOf x Is GarbeTo.connessioneportalenew)
+            f.BtnAggiorna.PerformClick()
+        End Using
+        Dim riga = f.eleIscritti.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells("codcand").Value) = id)
+        Assert.Equal("ESAME NON ANCORA SVOLTO", riga.Cells("eleesito").Value)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ArchivioPatentiDalPortale()
+        Dim anno = Year(Now) - 9
+        Inserisci("PrenotazioneDuplicato", "PORTALE", "TSTPRT80A01L219C", "<dtt:numeroPatente>TO7654321P</dtt:numeroPatente><dtt:categoria>B</dtt:categoria><dtt:dataRilascio>02/05/" & anno & "</dtt:dataRilascio><dtt:dataScadenza>02/05/" & (anno + 10) & "</dtt:dataScadenza>")
+        Sql("DELETE FROM dbpatenti WHERE codfis = 'TSTPRT80A01L219C'")
+        Sql("DELETE rilasci, iscritti FROM iscritti JOIN rilasci ON iscritti_cod_ana = cod_ana WHERE codfis = 'TSTPRT80A01L219C'")
+        Sql("INSERT INTO iscritti (cogn, nom, codfis) VALUES ('PORTALE','LUCA','TSTPRT80A01L219C')")
+        Sql("INSERT INTO rilasci (iscritti_cod_ana, npatente, datarilas, datascad) SELECT cod_ana, 'TO7654321P', @p0, @p1 FROM iscritti WHERE codfis = 'TSTPRT80A01L219C'", New Date(anno, 5, 2), New Date(anno + 10, 5, 2))
+        Dim f As New GarbeTo.creaarchivio()
+        Using w As New DialogWatcher(Function(x) TypeOf x Is GarbeTo.connessioneportalenew)
+            f.Show()
+            Application.DoEvents()
+            f.cmbAnno.SelectedItem = CStr(anno)
+            f.codautos.SelectedItem = "TO0001"
+            f.BtnAvvia.PerformClick()
+        End Using
+        Dim d = Sql("SELECT npatposs, emisspat, tipo, dataabi FROM dbpatenti JOIN abidbpat ON dbpatenti_id = iddbpatenti WHERE codfis = 'TSTPRT80A01L219C'").Rows(0)
+        Assert.Equal("TO7654321P", d("npatposs"))
+        Assert.Equal(New Date(anno, 5, 2), CDate(d("emisspat")))
+        Assert.Equal("B", d("tipo"))
+        Assert.Equal(New Date(anno, 5, 2), CDate(d("dataabi")))
+        f.Close()
     End Sub
 End Class

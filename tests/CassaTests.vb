@@ -371,4 +371,108 @@ Public Class CassaTests
         f.Dispose()
     End Sub
 
+    ''' <summary>Answers Yes to a confirmation message box (the other dialogs are closed and recorded).</summary>
+    Private Shared Function RispondiSi(f As Form) As Boolean
+        Dim si = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse {"Yes", "Sì", "Si"}.Contains(b.Text.Replace("&", "")))
+        If si Is Nothing Then Return False
+        si.PerformClick()
+        Return True
+    End Function
+
+    ''' <summary>A cart of one line confirmed on pagoPA "Crea Carrelli"; returns the cart number saved.</summary>
+    Private Function CarrelloConfermato(f As GarbeTo.pagoPA, w As DialogWatcher) As String
+        PortaleDellaScuola()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.cbTariffari.SelectedItem = "NAZIONALE"
+        f.cbCategoria.SelectedItem = "PATENTI"
+        f.cbCatal0.SelectedItem = "CONSEGUIMENTO"
+        f.cbTrib.SelectedIndex = 1
+        f.btnAddCarr.PerformClick()
+        f.txtEsamin.Text = "VERDI ANNA"
+        f.btnConfMiss.PerformClick()
+        f.btnConCarr.PerformClick()
+        Attendi(Function() w.Seen.Count > 0)
+        Dim msg = String.Join(" / ", w.Seen)
+        Assert.Matches("Carrello N° \d+ creato correttamente", msg)
+        w.Seen.Clear()
+        Return Text.RegularExpressions.Regex.Match(msg, "N° (\d+)").Groups(1).Value
+    End Function
+
+    <Fact>
+    Public Sub PagoPA_ConfirmsTheCartWithARenewedTokenAndSavesItsRequests()
+        GarbeTo.modulo.scadtoken(0) = Now.AddMinutes(-1)
+        GarbeTo.My.MyProject.Forms.pagoPA.Dispose() ' a form left by an earlier test
+        Dim f = GarbeTo.My.MyProject.Forms.pagoPA
+        Dim carrello As String
+        Using w As New DialogWatcher(AddressOf RispondiSi)
+            carrello = CarrelloConfermato(f, w)
+        End Using
+        Assert.True(GarbeTo.modulo.scadtoken(0) > Now)
+        Assert.Equal(0, f.dgListaPagamenti.Rows.Count)
+        Assert.Equal("TO0001", Sql("SELECT matri FROM iuvcarrelli WHERE idcarrello = @p0", carrello).Rows(0)(0))
+        Assert.Equal("D|VERDI ANNA|D", String.Join("|", Sql("SELECT r.starich, r.descr, p.staiuvpa FROM iuvrich r JOIN iuvpagam p ON p.richiesta_idrichiesta = r.idrichiesta WHERE r.carrello_idcarrello = @p0", carrello).Rows(0).ItemArray))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PagoPA_ManagesCarts_ListsRefreshesAndCancelsARequest()
+        GarbeTo.My.MyProject.Forms.pagoPA.Dispose() ' a form left by an earlier test
+        Dim f = GarbeTo.My.MyProject.Forms.pagoPA
+        Using w As New DialogWatcher(AddressOf RispondiSi)
+            Dim carrello = CarrelloConfermato(f, w)
+            f.tabPag.SelectedTab = f.TabPage2
+            f.codautos2.SelectedItem = "TO0001"
+            Dim riga = f.dgCarr.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("dgCarrN").Value.ToString = carrello)
+            f.dgCarr.CurrentCell = riga.Cells("dgCarrN")
+            Assert.Equal(1, f.dgRich.Rows.Count)
+            f.dgRich.CurrentCell = f.dgRich.Rows(0).Cells("dgRichIdR")
+            Dim idrich = f.dgRich.Rows(0).Cells("dgRichIdR").Value.ToString
+            f.btnStampaRic.PerformClick()
+            Assert.Contains("PAGATA", String.Join(" / ", w.Seen))
+            w.Seen.Clear()
+            Dim inizio = Now
+            Dim avviso As Func(Of IO.FileInfo) = Function() New IO.DirectoryInfo(IO.Path.GetTempPath()).GetFiles("gec*.pdf").FirstOrDefault(Function(x) x.LastWriteTime >= inizio.AddSeconds(-1))
+            f.btnStampaAvv.PerformClick()
+            Attendi(Function() avviso() IsNot Nothing)
+            Assert.StartsWith("%PDF", IO.File.ReadAllText(avviso().FullName))
+            f.btnDelIUV.PerformClick()
+            Attendi(Function() f.dgRich.Rows(0).Cells("dgrichStato").Value.ToString = "L")
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+            Assert.Equal("L", Sql("SELECT starich FROM iuvrich WHERE idrichiesta = @p0", idrich).Rows(0)(0))
+            Assert.Equal(0.0, CDbl(f.dgCarr("dgCarrImp", riga.Index).Value))
+        End Using
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PagoPA_SearchesTheCartAndReadsTheCreditsOfAPaidRequest()
+        GarbeTo.My.MyProject.Forms.pagoPA.Dispose() ' a form left by an earlier test
+        Dim f = GarbeTo.My.MyProject.Forms.pagoPA
+        Using w As New DialogWatcher(AddressOf RispondiSi)
+            Dim carrello = CarrelloConfermato(f, w)
+            f.tabPag.SelectedTab = f.TabPage3
+            f.codautos3.SelectedItem = "TO0001"
+            f.btnCaricaCarrelli.PerformClick()
+            Assert.Contains("Selezionare un'opzione di ricerca", String.Join(" / ", w.Seen))
+            w.Seen.Clear()
+            f.cbIdCarr.Checked = True
+            f.txtCampoRic.Text = carrello
+            f.btnCaricaCarrelli.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+            Assert.True(f.gbRisult.Visible)
+            Assert.Equal(1, f.dgRisult.Rows.Count)
+            Assert.Equal("DA PAGARE", f.dgRisult("dgrStato", 0).Value)
+            Assert.Equal(1, f.dgRisulIuv.Rows.Count)
+            Dim idrich = f.dgRisult("dgrIdrich", 0).Value.ToString
+            f.Button11.PerformClick()
+            Posta(GarbeTo.My.Settings.urlpagopa & "_stub/paga/" & idrich, "{}")
+            f.tabPag.SelectedTab = f.TabPage1
+            f.BtnSalCred.PerformClick()
+            Attendi(Function() w.Seen.Count > 0)
+            Assert.Matches("Crediti disponibili per il tributo \S+ : [1-9]", String.Join(" / ", w.Seen))
+        End Using
+        f.Dispose()
+    End Sub
+
 End Class

@@ -179,6 +179,10 @@ Public Class MinisteroStub
             If Valore(f, "cognome") = "" Or Valore(f, "nome") = "" Then Return Errore(op, "Cognome e nome sono obbligatori.")
             Dim r As New Dictionary(Of String, String)(f)
             r("tipo") = tipo
+            ' a duplicate or conversion always has its reason on the ministry's side
+            If tipo.StartsWith("PrenotazioneDuplicato") Or tipo.StartsWith("PrenotazioneConversione") Then
+                If Valore(r, "motivoRichiesta") = "" Then r("motivoRichiesta") = If(tipo = "PrenotazioneConversione", "ESTERA", "DUPLICATO")
+            End If
             r("protocollo") = NuovoProtocollo(tipo, Valore(f, "uffOperativo"))
             r("idRichiesta") = (500000 + contatore).ToString
             r("codiceStatino") = If(tipo = "RichiestaEsame", CodiceStatino(), "")
@@ -253,10 +257,14 @@ Public Class MinisteroStub
         Next
         If Valore(f, "dataInserimentoDa") <> "" Then l = l.Where(Function(r) r("dataInserimento") >= f("dataInserimentoDa")).ToList
         If Valore(f, "dataInserimentoA") <> "" Then l = l.Where(Function(r) r("dataInserimento") <= f("dataInserimentoA")).ToList
+        ' search by state and date of the state (sistArchivi's recovery): the state is dated from the insertion
+        If Valore(f, "statoPrenotazione") <> "" Then l = l.Where(Function(r) r("stato") = f("statoPrenotazione")).ToList
+        If Valore(f, "dataVariazioneStatoDA") <> "" Then l = l.Where(Function(r) r("dataInserimento") >= f("dataVariazioneStatoDA")).ToList
+        If Valore(f, "dataVariazioneStatoA") <> "" Then l = l.Where(Function(r) r("dataInserimento") <= f("dataVariazioneStatoA")).ToList
         Dim pagina As Integer = Math.Max(1, CInt(Val(If(Valore(f, "numeroPagina"), "1"))))
         Dim corpo As New StringBuilder("<pren:" & op & "Response>" & El("numeroRecordTotali", l.Count.ToString) & El("numeroRecordPagina", "10"))
         For Each r In l.Skip((pagina - 1) * 10).Take(10)
-            corpo.Append("<" & elemento & ">" & Campi(r) & "</" & elemento & ">")
+            corpo.Append("<" & elemento & ">" & Campi(r) & El("statoPrenotazione", r("stato")) & El("dataVariazioneStato", r("dataInserimento")) & "</" & elemento & ">")
         Next
         If l.Count = 0 Then corpo.Append(El("descrizioneMessaggio", "Nessuna richiesta corrisponde ai criteri di ricerca."))
         Return Busta(corpo.ToString & "</pren:" & op & "Response>")

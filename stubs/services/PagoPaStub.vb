@@ -9,7 +9,8 @@ Public Class PagoPaStub
     Implements IStubHandler
 
     Private ReadOnly richieste As New List(Of JObject)
-    Private prossimo As Integer = 1000
+    ''' <summary>Numbers carts and requests; seeded from the clock so a restarted stand-in does not reuse numbers a database kept.</summary>
+    Private prossimo As Integer = CInt((Date.UtcNow - New Date(2020, 1, 1)).TotalSeconds)
 
     Public ReadOnly Property Prefix As String Implements IStubHandler.Prefix
         Get
@@ -98,7 +99,7 @@ Public Class PagoPaStub
                 Dim r = Trova(path.Substring(18))
                 If r Is Nothing Then Reply(ctx, Esito("KO", "Richiesta non trovata")) : Return
                 If r("statoRichiesta").ToString = "PAGATA" Then Reply(ctx, Esito("KO", "Richiesta pagata, non cancellabile")) : Return
-                r("statoRichiesta") = "ANNULLATA"
+                r("statoRichiesta") = "CANCELLATA"
                 For Each iuv As JObject In r("listaIuv")
                     iuv("statoIuv") = "ANNULLATO"
                 Next

@@ -1,0 +1,160 @@
+Imports System.Reflection
+
+''' <summary>
+''' Issue 8, second round: the invoice editor's lines (arubafattura), the issued-invoice summary
+''' with its print (newfatturaz) and the void of a cash-desk sale (cassa).
+''' </summary>
+Public Class Fatture2Tests
+
+    Public Sub New()
+        LoginAsOperator(3)
+        Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
+        GarbeTo.modulo.caricaautoscuole(menu)
+        GetType(GarbeTo.frmmenu).GetMethod("caricadati", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, Nothing)
+        Sql("DELETE FROM datifatt WHERE codautos = 'TO0001'")
+        Sql("INSERT INTO datifatt (codautos, denom, indi, localita, cap, prov, piva, regime, statodc) VALUES ('TO0001','AUTOSCUOLA PROVA','VIA ROMA 1','TORINO','10100','TO','01234567890','RF01','S')")
+    End Sub
+
+    Private Shared Function ConfermaSi(f As Form) As Boolean
+        For Each b In f.Controls.OfType(Of Button)()
+            If b.Text.Replace("&", "") = "Yes" OrElse b.Text.Replace("&", "") = "Sì" Then b.PerformClick() : Return True
+        Next
+        Return False
+    End Function
+
+    Private Shared Function Fattura(tipodoc As String, data As String, descrizione As String, unitario As Double) As Integer
+        Sql("INSERT INTO efatture (newf, tipodoc, codautos, data, numero) VALUES ('N', @p0, 'TO0001', @p1, 11)", tipodoc, data)
+        Dim id = CInt(Sql("SELECT MAX(idfatt) FROM efatture").Rows(0)(0))
+        Sql("INSERT INTO destinatari (efatt_idfatt, nome, cognome, intestatario, codfisc, indirizzo, citta, prov, cap) VALUES (@p0, 'MARIO', 'ROSSI', 'ROSSI MARIO', 'RSSMRA80A01L219X', 'VIA PO 3', 'TORINO', 'TO', '10100')", id)
+        Sql("INSERT INTO edettaglifatt (efatt_idfatt, ritenuta, descrizione, unitario, qta, iva, ivaperc) VALUES (@p0, 0, @p1, @p2, 1, '22', 22)", id, descrizione, unitario)
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub Arubafattura_AddsAndDeletesInvoiceLines()
+        Dim f As New GarbeTo.arubafattura()
+        f.codricercafattura.Text = Fattura("TD01", Now.ToString("yyyy-MM-dd"), "CORSO TEORICO", 100).ToString
+        Using w As New DialogWatcher(AddressOf ConfermaSi)
+            f.Show()
+            f.btnAddDEtt.PerformClick()
+            f.btmconfdett.PerformClick()
+            Assert.Contains("descrizione", String.Join(" ", w.Seen))
+            f.descr.Text = "ESAME TEORIA"
+            f.qta.Text = "2"
+            f.costo1.Text = "61"
+            f.AliIva.SelectedItem = "IVA 22%"
+            f.modIva.SelectedItem = "GIA' COMPRESA"
+            f.btmconfdett.PerformClick()
+            Assert.Equal("50,00|2,00", f.elefatture.Item("eleprezzo", 1).Value & "|" & f.elefatture.Item("eleqta", 1).Value)
+            Assert.Equal((244.0).ToString("C"), f.totFatt.Text)
+            f.elefatture.CurrentCell = f.elefatture.Item("eledescrizione", 0)
+            f.btndelDett.PerformClick()
+        End Using
+        Assert.Equal((122.0).ToString("C"), f.totFatt.Text)
+        Assert.Equal(1, f.elefatture.Rows.GetRowCount(DataGridViewElementStates.Visible))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Arubafattura_SavesANewInvoiceAndReopensIt()
+        Dim f As New GarbeTo.arubafattura()
+        Using w As New DialogWatcher
+            f.Show()
+            f.codautos.SelectedItem = "TO0001"
+            f.nfattura.Text = "77"
+            f.cognome.Text = "ROSSI" : f.nome.Text = "MARIO" : f.codfisc.Text = "RSSMRA80A01L219X"
+            f.indicompleto.Text = "VIA PO 3" : f.citta.Text = "TORINO" : f.cap.Text = "10100" : f.prov.Text = "TO"
+            f.btnAddDEtt.PerformClick()
+            f.descr.Text = "LEZIONE DI GUIDA"
+            f.costo1.Text = "50"
+            f.AliIva.SelectedItem = "IVA 22%"
+            f.btmconfdett.PerformClick()
+            f.Button1.PerformClick()
+            Assert.Contains("salvato", String.Join(" ", w.Seen))
+        End Using
+        Dim id = CInt(f.codricercafattura.Text)
+        f.Dispose()
+        Assert.Equal("TD01|77|ROSSI MARIO|N|LEZIONE DI GUIDA|50.00", String.Join("|", Sql("SELECT e.tipodoc, e.numero, d.intestatario, s.stato, l.descrizione, l.unitario FROM efatture e " &
+            "JOIN destinatari d ON d.efatt_idfatt = e.idfatt JOIN datisdi s ON s.efatt_idfatt = e.idfatt JOIN edettaglifatt l ON l.efatt_idfatt = e.idfatt WHERE e.idfatt = @p0", id).Rows.Cast(Of DataRow).Single.ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+        Dim g As New GarbeTo.arubafattura()
+        g.codricercafattura.Text = id.ToString
+        g.Show()
+        Assert.Equal((61.0).ToString("C"), g.totFatt.Text)
+        g.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Arubafattura_LinksAnEarlierInvoice()
+        Sql("UPDATE efatture SET numero = 4321 WHERE idfatt = @p0", Fattura("TD01", "2002-05-06", "CORSO", 100))
+        Dim f As New GarbeTo.arubafattura()
+        f.codricercafattura.Text = Fattura("TD04", Now.ToString("yyyy-MM-dd"), "STORNO CORSO", 100).ToString
+        Using w As New DialogWatcher
+            f.Show()
+            f.btmadd.PerformClick()
+            f.BtmConfRif.PerformClick()
+            Assert.Contains("numero del documento collegato", String.Join(" ", w.Seen))
+            f.ndocrif.Text = "4321"
+            f.btncerca.PerformClick()
+            DoppioClic(f.fattCollegate, f.fattCollegate.Columns("elenfattura").Index, 0)
+            f.BtmConfRif.PerformClick()
+        End Using
+        Dim r = f.dgFattColl.Rows(0)
+        Assert.Equal("DatiFattureCollegate|4321|06/05/2002", r.Cells("dgfattcolltipo").Value & "|" & r.Cells("dgfattcollnumero").Value & "|" & r.Cells("dgfattcolldata").Value)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Newfatturaz_SumsTheIssuedDocumentsPerVatRateAndPrintsThem()
+        Sql("DELETE d, e FROM efatture e LEFT JOIN edettaglifatt d ON d.efatt_idfatt = e.idfatt WHERE e.data = '2001-02-03'")
+        Fattura("TD01", "2001-02-03", "CORSO", 100)
+        Fattura("TD04", "2001-02-03", "STORNO", 20)
+        Dim f As New GarbeTo.newfatturaz()
+        Using w As New DialogWatcher
+            f.Show()
+            f.btnExport.PerformClick()
+            f.codautosRic.SelectedItem = "TO0001"
+            f.DATAINIZIO.MyDate.Text = "04/02/2001"
+            f.DATAFINE.MyDate.Text = "03/02/2001"
+            f.btmTrasm.PerformClick()
+            Assert.Contains("intervallo", String.Join(" ", w.Seen))
+            f.DATAINIZIO.MyDate.Text = "03/02/2001"
+            f.btmTrasm.PerformClick()
+        End Using
+        Assert.True(f.PanDett.Visible)
+        Assert.Equal(1, f.dgProspetto.Rows.Count)
+        Assert.Equal("22", f.dgProspetto.Item("dgPCodIVA", 0).Value)
+        Assert.Equal((80.0).ToString("C") & "|" & (17.6).ToString("C") & "|" & (97.6).ToString("C"), f.labImponibile.Text & "|" & f.labIva.Text & "|" & f.labTotale.Text)
+        Dim anteprima As New Printing.PreviewPrintController()
+        f.documentodastampare.PrintController = anteprima
+        f.documentodastampare.Print()
+        Assert.Equal(1, anteprima.GetPreviewPageInfo().Length)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_VoidsAnIssuedSale()
+        Dim descrizione = "VOID " & Guid.NewGuid.ToString("N").Substring(0, 12)
+        Dim f As New GarbeTo.cassa()
+        Using w As New DialogWatcher(AddressOf ConfermaSi)
+            f.Show()
+            f.btnAnnullo.PerformClick()
+            Assert.Contains("Richiamare", String.Join(" ", w.Seen))
+            f.codautos.SelectedItem = "TO0001"
+            f.txtDescr.Text = descrizione
+            f.txtQta.Text = "1"
+            f.timpo.Text = "30"
+            f.cmbIva.SelectedIndex = 1
+            f.btnSend.PerformClick()
+            f.rbContanti.Checked = True
+            f.btnSendAdE.PerformClick()
+            Dim venduto = f.txtIdade.Text
+            f.btnAnnullo.PerformClick()
+            Dim r = Sql("SELECT s.tiposco, s.status, s.riferimento FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino WHERE d.descr = @p0 ORDER BY s.idscontrino", descrizione)
+            Assert.True(r.Rows.Count = 2, String.Join(" / ", w.Seen))
+            Assert.Equal("V|A|", String.Join("|", r.Rows(0).ItemArray))
+            Assert.Equal("A|I|" & venduto, String.Join("|", r.Rows(1).ItemArray))
+        End Using
+        f.Dispose()
+    End Sub
+
+End Class

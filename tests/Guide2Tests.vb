@@ -1,0 +1,145 @@
+''' <summary>
+''' Lessons and exams (issue 6), second round: the theory session's fogli rosa and portal outcomes
+''' (preTeoria), the planner's WhatsApp notice (newguide).
+''' </summary>
+Public Class Guide2Tests
+
+    ''' <summary>The menu started with its schools, which the exam forms list.</summary>
+    Private Shared Sub Scuole()
+        LoginAsOperator()
+        If Not GarbeTo.My.MyProject.Forms.frmmenu.Visible Then GarbeTo.My.MyProject.Forms.frmmenu.Show()
+        GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)
+    End Sub
+
+    ''' <summary>A theory session with one candidate who has a statino; the form is the default instance the portal fills.</summary>
+    Private Shared Function Seduta(cognome As String) As GarbeTo.preTeoria
+        Scuole()
+        Dim altro = Environment.GetEnvironmentVariable("GARBETO_URLMINISTERO")
+        If Not String.IsNullOrEmpty(altro) Then GarbeTo.My.Settings.urlministero = altro
+        Dim cod As Integer = CInt(Sql("insert into iscritti (cogn, nom, datan, sess) values (@p0, 'MARIO', '1990-05-04', 'M'); select last_insert_id()", cognome).Rows(0)(0))
+        Sql("insert into interno (iscritti_cod_ana, codautos, tipoiscrn, patrich) values (@p0, 'TO0001', 'IN', 'B')", cod)
+        Sql("insert into statini (statino, iscritti_cod_ana, datains, marchetta) values (@p0, @p0, curdate(), 'M123')", cod)
+        Sql("insert into patentiposs (iscritti_cod_ana, npatposs) values (@p0, @p1)", cod, "G2" & cod)
+        GarbeTo.My.MyProject.Forms.preTeoria = Nothing
+        Dim f = GarbeTo.My.MyProject.Forms.preTeoria
+        f.lTipo.Text = "T"
+        f.Show()
+        f.dEsame.MyDate.Text = Today.ToString("dd/MM/yyyy")
+        f.tprot.Text = "G2" & cod
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub TeoriaFogliRosaDelCandidato()
+        Dim f = Seduta("ROSSIFR")
+        Dim righe As Integer = -1
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d Is GarbeTo.frmstatini Then
+                                             righe = CType(d.Controls.Find("eleStatini", True)(0), DataGridView).RowCount
+                                             Assert.Equal("ROSSIFR", CType(d, GarbeTo.frmstatini).lcognome.Text)
+                                         End If
+                                         Return False
+                                     End Function)
+            f.btnFR.PerformClick()
+        End Using
+        Assert.Equal(1, righe)
+        Assert.Equal(0, GarbeTo.modulo.codicecandidatoricerca)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TeoriaEsitiDalPortale()
+        Dim f = Seduta("BIANCHIESITI")
+        Dim portale As GarbeTo.connessioneportalenew = Nothing
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d Is GarbeTo.connessioneportalenew Then portale = d
+                                         Return portale Is d
+                                     End Function)
+            f.btnEsitiAutomatici.PerformClick()
+            Assert.Equal("ESITI", portale.azione.Text)
+            ' The portal has no exam of this candidate: nothing is reported and the outcome stays to be chosen.
+            Assert.DoesNotContain(w.Seen, Function(s) s.Contains("Errore") Or s.Contains("Impossibile"))
+        End Using
+        Assert.Equal("*SELEZIONA*", f.eleCandidati("eleesito", 0).Value)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PlannerWhatsAppSenzaNumeroValido()
+        LoginAsOperator()
+        Dim f As New GarbeTo.newguide()
+        f.Show()
+        f.gbGuida.Visible = True
+        f.btnWA.Tag = "12 34"
+        Using w As New DialogWatcher()
+            f.btnWA.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("numero valido"))
+            w.Seen.Clear()
+            f.btnWA.Tag = "333 123 4567"
+            f.btnWA.PerformClick()
+            Assert.Empty(w.Seen)
+        End Using
+        f.Dispose()
+    End Sub
+
+    ''' <summary>A new driving-exam session with the given candidates, each with a statino the booking's mask takes.</summary>
+    Private Shared Function SedutaGuida(ParamArray cognomi As String()) As GarbeTo.preGuida
+        Scuole()
+        GarbeTo.My.MyProject.Forms.preGuida = Nothing
+        Dim f = GarbeTo.My.MyProject.Forms.preGuida
+        f.Show()
+        f.dEsame.MyDate.Text = "12/03/2026"
+        f.Fascia.SelectedIndex = 1
+        For Each c In cognomi
+            Dim cod As Integer = CInt(Sql("insert into iscritti (cogn, nom, datan, sess) values (@p0, 'MARIO', '1990-05-04', 'M'); select last_insert_id()", c).Rows(0)(0))
+            Sql("insert into interno (iscritti_cod_ana, codautos, tipoiscrn, patrich) values (@p0, 'TO0001', 'IN', 'B')", cod)
+            Sql("insert into statini (statino, iscritti_cod_ana, datains, marchetta) values (@p0, @p1, curdate(), 'M123')", "26GOX" & (cod Mod 100000).ToString("00000"), cod)
+            f.btmadd.PerformClick()
+            f.tprot.Text = "26GOX" & (cod Mod 100000).ToString("00000")
+            f.btnConf.PerformClick()
+        Next
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub EsameGuidaTributoPerCandidato()
+        Dim f = SedutaGuida("PRIMOTRIB", "SECONDOTRIB")
+        Using w As New DialogWatcher()
+            f.eleCandidati.CurrentCell = f.eleCandidati("elecognome", 0)
+            f.btntributiItalia.PerformClick()
+            Assert.StartsWith("PRIMOTRIB", f.lcognome2.Text)
+            f.modapagamento.SelectedItem = "PAGOPA"
+            Assert.True(f.panPagopa.Visible)
+            f.pagopaes.Text = "301000000000000001"
+            f.btnAvanti.PerformClick()
+            Assert.StartsWith("SECONDOTRIB", f.lcognome2.Text)
+            Assert.False(f.panPagopa.Visible)
+            f.btnIndietro.PerformClick()
+            Assert.Equal("301000000000000001", f.pagopaes.Text)
+            f.btnsalva.PerformClick()
+            Assert.Empty(w.Seen)
+        End Using
+        Dim r = Sql("select modpagam, estpag from esacand where sedute_idseduta = @p0 order by idesacand", CInt(f.codidseduta.Text))
+        Assert.Equal("PAGOPA|301000000000000001|NESSUNO|", r.Rows(0)(0) & "|" & r.Rows(0)(1) & "|" & r.Rows(1)(0) & "|" & r.Rows(1)(1))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub EsameGuidaEsitiEPatentiDalPortale()
+        Dim f = SedutaGuida("TERZOPORT")
+        Dim portale As GarbeTo.connessioneportalenew = Nothing
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d Is GarbeTo.connessioneportalenew Then portale = d
+                                         Return portale Is d
+                                     End Function)
+            f.btnInsEsiti.PerformClick()
+            f.btnRecEsPat.PerformClick()
+            Assert.Equal("ESITIEPATENTI", portale.azione.Text)
+            Assert.DoesNotContain(w.Seen, Function(s) s.Contains("Errore") Or s.Contains("Impossibile"))
+        End Using
+        ' No licence issued on the portal for this statino: nothing is noted on the row.
+        Assert.Equal("", f.eleCandidati("elestatino", 0).ToolTipText)
+        f.Dispose()
+    End Sub
+
+End Class
