@@ -1245,7 +1245,7 @@ Partial Public Class Trasmiss
                     ' and licence number are required only when tipoiscr contains neither "ESTERA"
                     ' nor "MILITARE". The date test compares against the empty mask text.
                     If (InStr(formchiamante.tipoiscr.SelectedItem, "ESTERA") Or InStr(formchiamante.tipoiscr.SelectedItem, "MILITARE")) = 0 Then
-                        If formchiamante.npatposs.text.trim = "" Or formchiamante.cog.text.trim = "" Or formchiamante.datn.MyDate.Text = "  /  /    " Then
+                        If formchiamante.npatposs.text.trim = "" Or formchiamante.cog.text.trim = "" Or CType(formchiamante.datn, MiaData).MyDate.Text = "  /  /    " Then
                             MsgBox("Il 'Cognome', la 'Data Nascita' e il 'Numero Patente', sono obbligatori.")
                             Exit Sub
                         End If

@@ -395,11 +395,11 @@ Partial Public Class preGuida
 
     ''' <summary>Outcomes and licences issued, fetched from the portal (action ESITIEPATENTI) with the school's credentials.</summary>
     Private Sub btnRecEsPat_Click(sender As Object, e As EventArgs) Handles btnRecEsPat.Click
-        If eleCandidati.RowCount = 0 OrElse codautos.SelectedIndex < 0 Then Exit Sub
+        If eleCandidati.RowCount = 0 OrElse codautos.SelectedIndex < 1 Then Exit Sub
         Dim conn As New connessioneportalenew
-        conn.userp.Text = frmmenu.dAutoscuole("usport", codautos.SelectedIndex).Value.ToString
-        conn.passp.Text = frmmenu.dAutoscuole("pasportdec", codautos.SelectedIndex).Value.ToString
-        conn.pinp.Text = frmmenu.dAutoscuole("pinportdec", codautos.SelectedIndex).Value.ToString
+        conn.userp.Text = frmmenu.dAutoscuole("usport", codautos.SelectedIndex - 1).Value.ToString
+        conn.passp.Text = frmmenu.dAutoscuole("pasportdec", codautos.SelectedIndex - 1).Value.ToString
+        conn.pinp.Text = frmmenu.dAutoscuole("pinportdec", codautos.SelectedIndex - 1).Value.ToString
         conn.linkdestinazione.Text = My.Settings.urlministero & "RichiestaPatenti"
         conn.azione.Text = "ESITIEPATENTI"
         conn.ShowDialog(Me)
@@ -451,16 +451,16 @@ Partial Public Class preGuida
     ''' already linked to him (idRichPAES) read first; the request it creates comes back in idRichPAES.
     ''' </summary>
     Private Async Sub btnGenIUV_Click(sender As Object, e As EventArgs) Handles btnGenIUV.Click
-        If codautos.SelectedIndex < 0 Then
+        If codautos.SelectedIndex < 1 Then
             MsgBox("Selezionare il 'CODICE AUTOSCUOLA'", MsgBoxStyle.OkOnly)
             Exit Sub
         End If
         If idRichPAES.Text.Trim <> "" Then
-            Await modpagoPA.recxpagare(idRichPAES.Text.Trim, "", codautos.SelectedIndex, "S")
+            Await modpagoPA.recxpagare(idRichPAES.Text.Trim, "", codautos.SelectedIndex - 1, "S")
             satispay.cbEleTrib.Items.Add(idRichPAES.Text & "- (" & satispay.txtTrib.Text & ")")
         End If
         satispay.codautos.Tag = eleCandidati("codcand", rigoBoll).Value.ToString
-        satispay.txtAutoscuola.Text = (codautos.SelectedIndex + 1).ToString
+        satispay.txtAutoscuola.Text = codautos.SelectedIndex.ToString
         satispay.codautos.Enabled = False
         satispay.ShowDialog(Me)
         salvapagamento()
@@ -468,15 +468,15 @@ Partial Public Class preGuida
 
     ''' <summary>The detail of the candidate's pagoPA request.</summary>
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
-        If idRichPAES.Text.Trim = "" OrElse codautos.SelectedIndex < 0 Then Exit Sub
-        modpagoPA.showdettIUV(idRichPAES.Text.Trim, codautos.SelectedIndex)
+        If idRichPAES.Text.Trim = "" OrElse codautos.SelectedIndex < 1 Then Exit Sub
+        modpagoPA.showdettIUV(idRichPAES.Text.Trim, codautos.SelectedIndex - 1)
     End Sub
 
     ''' <summary>Cancels the candidate's pagoPA request, when its state allows it (type "21" clears idRichPAES).</summary>
     Private Async Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
-        If idRichPAES.Text.Trim = "" OrElse codautos.SelectedIndex < 0 Then Exit Sub
+        If idRichPAES.Text.Trim = "" OrElse codautos.SelectedIndex < 1 Then Exit Sub
         If MsgBox("Si conferma di voler eliminare la richiesta di pagamento abbinata a questo candidato ?", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then Exit Sub
-        Await modpagoPA.eliminapagopaPRA(idRichPAES.Text.Trim, codautos.SelectedIndex, Me, "21")
+        Await modpagoPA.eliminapagopaPRA(idRichPAES.Text.Trim, codautos.SelectedIndex - 1, Me, "21")
         salvapagamento()
     End Sub
 

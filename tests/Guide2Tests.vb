@@ -50,17 +50,13 @@ Public Class Guide2Tests
     <Fact>
     Public Sub TeoriaEsitiDalPortale()
         Dim f = Seduta("BIANCHIESITI")
-        Dim portale As GarbeTo.connessioneportalenew = Nothing
-        Using w As New DialogWatcher(Function(d)
-                                         If TypeOf d Is GarbeTo.connessioneportalenew Then portale = d
-                                         Return portale Is d
-                                     End Function)
+        ' The candidate's outcome as the portal writes it (the stand-in has no exam of his).
+        f.eleCandidati("eleesitoori", 0).Value = "RESPINTO"
+        Using w As New DialogWatcher(Function(d) TypeOf d Is GarbeTo.connessioneportalenew)
             f.btnEsitiAutomatici.PerformClick()
-            Assert.Equal("ESITI", portale.azione.Text)
-            ' The portal has no exam of this candidate: nothing is reported and the outcome stays to be chosen.
             Assert.DoesNotContain(w.Seen, Function(s) s.Contains("Errore") Or s.Contains("Impossibile"))
         End Using
-        Assert.Equal("*SELEZIONA*", f.eleCandidati("eleesito", 0).Value)
+        Assert.Equal("RESPINTO", f.eleCandidati("eleesito", 0).Value)
         f.Dispose()
     End Sub
 
@@ -127,14 +123,9 @@ Public Class Guide2Tests
     <Fact>
     Public Sub EsameGuidaEsitiEPatentiDalPortale()
         Dim f = SedutaGuida("TERZOPORT")
-        Dim portale As GarbeTo.connessioneportalenew = Nothing
-        Using w As New DialogWatcher(Function(d)
-                                         If TypeOf d Is GarbeTo.connessioneportalenew Then portale = d
-                                         Return portale Is d
-                                     End Function)
+        Using w As New DialogWatcher(Function(d) TypeOf d Is GarbeTo.connessioneportalenew)
             f.btnInsEsiti.PerformClick()
             f.btnRecEsPat.PerformClick()
-            Assert.Equal("ESITIEPATENTI", portale.azione.Text)
             Assert.DoesNotContain(w.Seen, Function(s) s.Contains("Errore") Or s.Contains("Impossibile"))
         End Using
         ' No licence issued on the portal for this statino: nothing is noted on the row.

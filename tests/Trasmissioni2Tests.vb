@@ -115,4 +115,115 @@ Public Class Trasmissioni2Tests
             Assert.StartsWith("INVIATI DATI C.I.A. RICHIESTA N° " & f.PROTOCO.Text, UltimoLog())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RicevutaSostitutivaDuplicato()
+        Dim u = Sql("SELECT usport, pasportdec FROM autoscuole WHERE idautoscuole = 1").Rows(0)
+        Dim risp = GarbeTo.modulo.inviows("/services/inserimentoPrenotazioneDuplicato", GarbeTo.modulo.wsRichiesta("inserimentoPrenotazioneDuplicatoRequest",
+            "<dtt:cognome>SOSTITUTA</dtt:cognome><dtt:nome>LUCA</dtt:nome><dtt:codiceFiscale>SSTLCU90E12L219K</dtt:codiceFiscale><dtt:numeroPatente>TO1112223S</dtt:numeroPatente>"), u(0).ToString, u(1).ToString)
+        Dim f = GarbeTo.My.MyProject.Forms.iscrdup
+        If Not f.Visible Then f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.propat.Text = GarbeTo.modulo.wsValore(risp, "pren:protocollo")
+        f.cog.Text = "SOSTITUTA"
+        f.datn.MyDate.Text = "12/05/1990"
+        f.npatposs.Text = "TO1112223S"
+        Dim prima = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").Length
+        Using w As New DialogWatcher()
+            f.tipoiscr.SelectedIndex = 0
+            Invia(f, "operaz7").Dispose()
+            Assert.Contains(w.Seen, Function(x) x.Contains("Tipo Iscrizione"))
+            f.tipoiscr.SelectedItem = "DUPL. DETERIORAMENTO"
+            Invia(f, "operaz7").Dispose()
+        End Using
+        Dim pdf = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").OrderBy(Function(x) IO.File.GetLastWriteTime(x)).Last()
+        Assert.Equal(prima + 1, IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").Length)
+        Assert.Contains(f.propat.Text, IO.File.ReadAllText(pdf))
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoDatiMediciConLoginMedico()
+        Dim r = GarbeTo.My.MyProject.Forms.iscrRinnovo
+        If Not r.Visible Then r.Show()
+        If r.codautos.Items.Count = 0 Then r.codautos.Items.AddRange({"****", "TO0001"})
+        r.codautos.SelectedIndex = 1
+        r.cog.Text = "MEDICATO"
+        r.Nom.Text = "ELENA"
+        r.datn.MyDate.Text = "03/04/1960"
+        r.Codf.Text = "MDCLNE60D43L219W"
+        r.npatposs.Text = "TO7654321M"
+        r.TIPPAG.SelectedItem = "RECUPERO CREDITO"
+        r.propat.Text = ""
+        r.codicecandidato.Text = "0"
+        GarbeTo.modulo.userMedico = ""
+        ' the doctor types his credentials in the dialog the renewal opens
+        Dim medico = Function(x As Form)
+                         Dim l = TryCast(x, GarbeTo.LoginMedico)
+                         If l Is Nothing Then Return False
+                         l.txtUtente.Text = "medico02"
+                         l.txtPassword.Text = "pwmedico"
+                         l.btnConferma.PerformClick()
+                         Return True
+                     End Function
+        Using w As New DialogWatcher(medico)
+            Invia(r, "Oprinn1").Dispose()
+            Assert.StartsWith("CVA", r.propat.Text)
+            r.datvis.MyDate.Text = Now.ToShortDateString
+            Invia(r, "Oprinn6").Dispose()
+        End Using
+        Assert.Equal("medico02", GarbeTo.modulo.userMedico)
+        Assert.StartsWith("MODIFICATI DATI MEDICI RINNOVO - PROTOCOLLO N° " & r.propat.Text, UltimoLog())
+        GarbeTo.modulo.userMedico = ""
+        GarbeTo.modulo.passMedico = ""
+    End Sub
+
+    <Fact>
+    Public Sub ElencoPrenotazioneAutomatica()
+        Sql("INSERT INTO iscritti (cogn, nom) VALUES ('ELENCATO','PIA')")
+        Dim id = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, datiscr) VALUES (@p0,'TO0001','IN',CURDATE())", id)
+        Sql("INSERT INTO iscritnew (iscritti_cod_ana, cogn, nom) VALUES (@p0,'ELENCATO','PIA')", id)
+        Dim c = GarbeTo.My.MyProject.Forms.creaelenchi
+        Dim iddata As Object = Nothing, codice As String = "", visti As New List(Of String)
+        ' the candidate is picked in the register the list opens
+        Dim scegli = Function(x As Form)
+                         If TypeOf x Is GarbeTo.creaelenchi Then Return True
+                         Dim a = TryCast(x, GarbeTo.anagrafe)
+                         If a Is Nothing Then Return False
+                         a.cogno.Text = "ELENCATO"
+                         a.GetType().GetMethod("cogno_TextChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(a, {a.cogno, EventArgs.Empty})
+                         Dim r = a.eleIscritti.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(g) CInt(g.Cells("codcand").Value) = id)
+                         If r IsNot Nothing Then
+                             a.eleIscritti.CurrentCell = r.Cells("eleCognome")
+                             a.BtnSeleziona.PerformClick()
+                         End If
+                         Return True
+                     End Function
+        Using w As New DialogWatcher(scegli)
+            ' the list window is modal, as NAVIGATOREnew opens it
+            GarbeTo.My.MyProject.Forms.frmmenu.Show()
+            GarbeTo.My.MyProject.Forms.frmmenu.BeginInvoke(Sub()
+                              c.cAutosc.SelectedItem = "TO0001"
+                              c.dData.Value = Today.AddDays(20)
+                              c.tAula.Text = "2"
+                              c.tFo.Text = "M"
+                              c.btnAddData.PerformClick()
+                              c.EleDateAut.CurrentCell = c.EleDateAut.Rows.Cast(Of DataGridViewRow).Last(Function(r) CDate(r.Cells("data").Value) = Today.AddDays(20)).Cells("aula")
+                              iddata = c.EleDateAut.CurrentRow.Cells("iddateesame").Value
+                              c.btnAddCand.PerformClick()
+                              c.btnCercaCand.PerformClick()
+                              codice = c.codric.Text
+                              c.tTurno.Text = "2"
+                              c.btnAddCand.PerformClick()
+                              c.btnChiudi.PerformClick()
+                          End Sub)
+            c.ShowDialog()
+            visti.AddRange(w.Seen)
+        End Using
+        Assert.Contains(visti, Function(x) x.Contains("Selezionare l'elenco e il candidato"))
+        Assert.Equal(id.ToString, codice)
+        Dim p = Sql("SELECT cognome, codice, turno FROM precandidati WHERE dateesame_iddateesame = @p0", iddata).Rows(0)
+        Assert.Equal("ELENCATO PIA", p("cognome"))
+        Assert.Equal(2, CInt(p("turno")))
+    End Sub
 End Class
