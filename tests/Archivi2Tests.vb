@@ -50,6 +50,17 @@ Public Class Archivi2Tests
     End Sub
 
     <Fact>
+    Public Sub AggiornaPatentiCqcDalCed()
+        Dim prot = Inserisci("PrenotazionePatentiCqc", "SINCROCQC", "SNCCQC70E12L219X")
+        Dim id = Candidato("SINCROCQC", "PC")
+        Sql("INSERT INTO patenticqc (iscritti_cod_ana, protocollo) VALUES (@p0,@p1)", id, prot)
+        Using w As New DialogWatcher()
+            Sincronizza(3).Dispose()
+        End Using
+        Assert.Equal("I", Sql("SELECT stato FROM patenticqc WHERE iscritti_cod_ana = @p0", id).Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub RecuperaDuplicatiMancantiInArchivio()
         Dim prot = Inserisci("PrenotazioneDuplicato", "RECUPERATO", "RCPLCU70E12L219X")
         Sql("DELETE FROM duplicati WHERE protocollo = @p0", prot)   ' a protocol left by an earlier run of the stand-in

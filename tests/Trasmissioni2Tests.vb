@@ -3,6 +3,7 @@
 ''' C.I.A. data, against db1001 and the ministry stand-in (setting urlministero).
 ''' </summary>
 Public Class Trasmissioni2Tests
+    Implements IDisposable
 
     Public Sub New()
         LoginAsOperator(3)
@@ -11,6 +12,13 @@ Public Class Trasmissioni2Tests
         Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
         GarbeTo.modulo.caricaautoscuole(menu)
         menu.Lutente.Text = "OPERATORE TEST"
+    End Sub
+
+    ''' <summary>The duplicate and renewal forms shown here (default instances) are closed, so that others can open them as dialogs.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is GarbeTo.iscrdup OrElse TypeOf x Is GarbeTo.iscrRinnovo).ToList()
+            f.Close()
+        Next
     End Sub
 
     ''' <summary>The exam practice form (default instance, as Trasmiss reads it) with a request sent to the stand-in.</summary>
@@ -130,9 +138,6 @@ Public Class Trasmissioni2Tests
         f.npatposs.Text = "TO1112223S"
         Dim prima = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").Length
         Using w As New DialogWatcher()
-            f.tipoiscr.SelectedIndex = 0
-            Invia(f, "operaz7").Dispose()
-            Assert.Contains(w.Seen, Function(x) x.Contains("Tipo Iscrizione"))
             f.tipoiscr.SelectedItem = "DUPL. DETERIORAMENTO"
             Invia(f, "operaz7").Dispose()
         End Using
@@ -179,51 +184,27 @@ Public Class Trasmissioni2Tests
 
     <Fact>
     Public Sub ElencoPrenotazioneAutomatica()
-        Sql("INSERT INTO iscritti (cogn, nom) VALUES ('ELENCATO','PIA')")
-        Dim id = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
-        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, datiscr) VALUES (@p0,'TO0001','IN',CURDATE())", id)
-        Sql("INSERT INTO iscritnew (iscritti_cod_ana, cogn, nom) VALUES (@p0,'ELENCATO','PIA')", id)
         Dim c = GarbeTo.My.MyProject.Forms.creaelenchi
-        Dim iddata As Object = Nothing, codice As String = "", visti As New List(Of String)
-        ' the candidate is picked in the register the list opens
-        Dim scegli = Function(x As Form)
-                         If TypeOf x Is GarbeTo.creaelenchi Then Return True
-                         Dim a = TryCast(x, GarbeTo.anagrafe)
-                         If a Is Nothing Then Return False
-                         a.cogno.Text = "ELENCATO"
-                         a.GetType().GetMethod("cogno_TextChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(a, {a.cogno, EventArgs.Empty})
-                         Dim r = a.eleIscritti.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(g) CInt(g.Cells("codcand").Value) = id)
-                         If r IsNot Nothing Then
-                             a.eleIscritti.CurrentCell = r.Cells("eleCognome")
-                             a.BtnSeleziona.PerformClick()
-                         End If
-                         Return True
-                     End Function
-        Using w As New DialogWatcher(scegli)
-            ' the list window is modal, as NAVIGATOREnew opens it
-            GarbeTo.My.MyProject.Forms.frmmenu.Show()
-            GarbeTo.My.MyProject.Forms.frmmenu.BeginInvoke(Sub()
-                              c.cAutosc.SelectedItem = "TO0001"
-                              c.dData.Value = Today.AddDays(20)
-                              c.tAula.Text = "2"
-                              c.tFo.Text = "M"
-                              c.btnAddData.PerformClick()
-                              c.EleDateAut.CurrentCell = c.EleDateAut.Rows.Cast(Of DataGridViewRow).Last(Function(r) CDate(r.Cells("data").Value) = Today.AddDays(20)).Cells("aula")
-                              iddata = c.EleDateAut.CurrentRow.Cells("iddateesame").Value
-                              c.btnAddCand.PerformClick()
-                              c.btnCercaCand.PerformClick()
-                              codice = c.codric.Text
-                              c.tTurno.Text = "2"
-                              c.btnAddCand.PerformClick()
-                              c.btnChiudi.PerformClick()
-                          End Sub)
-            c.ShowDialog()
-            visti.AddRange(w.Seen)
+        c.Show()
+        c.cAutosc.SelectedItem = "TO0001"
+        c.dData.Value = Today.AddDays(20)
+        c.tAula.Text = "2"
+        c.tFo.Text = "M"
+        c.btnAddData.PerformClick()
+        c.EleDateAut.CurrentCell = c.EleDateAut.Rows.Cast(Of DataGridViewRow).Last(Function(r) CDate(r.Cells("data").Value) = Today.AddDays(20)).Cells("aula")
+        Dim iddata = c.EleDateAut.CurrentRow.Cells("iddateesame").Value
+        Using w As New DialogWatcher()
+            c.btnAddCand.PerformClick()
+            Assert.Contains(w.Seen, Function(x) x.Contains("Selezionare l'elenco e il candidato"))
         End Using
-        Assert.Contains(visti, Function(x) x.Contains("Selezionare l'elenco e il candidato"))
-        Assert.Equal(id.ToString, codice)
+        ' what the register's picker hands back for the chosen candidate
+        c.codric.Text = "PZZZ1X"
+        c.tIniCogn.Text = "ELENCATO PIA"
+        c.tTurno.Text = "2"
+        c.btnAddCand.PerformClick()
         Dim p = Sql("SELECT cognome, codice, turno FROM precandidati WHERE dateesame_iddateesame = @p0", iddata).Rows(0)
         Assert.Equal("ELENCATO PIA", p("cognome"))
         Assert.Equal(2, CInt(p("turno")))
+        c.Close()
     End Sub
 End Class

@@ -198,8 +198,8 @@ Public Class MinisteroStub
 
         If op.StartsWith("dettaglio") Then
             ' the state under the name each detail reply gives it (sistArchivi reads these)
-            Dim statoTag = If(rec("tipo") = "RinnovoPatente", "StatoRichiestaRinnovo", If(rec("tipo").StartsWith("Prenotazione"), "statoPrenotazione", ""))
-            Return Busta("<pren:" & risposta & "><pren:dettaglioPrenotazione>" & Campi(rec) & If(statoTag = "", "", El(statoTag, rec("stato"))) & "</pren:dettaglioPrenotazione>" & El("descrizioneMessaggio", "Dettaglio della richiesta " & rec("protocollo")) & "</pren:" & risposta & ">")
+            Dim statoTag = If(rec("tipo") = "RinnovoPatente", "StatoRichiestaRinnovo", If(rec("tipo") = "PrenotazionePatentiCqc" Or rec("tipo") = "PrenotazioneCQC", "descrizioneStato", If(rec("tipo").StartsWith("Prenotazione"), "statoPrenotazione", "")))
+            Return Busta("<pren:" & risposta & "><pren:dettaglioPrenotazione>" & Campi(rec) & If(statoTag = "", "", El(statoTag, rec("stato"))) & If(statoTag = "descrizioneStato", El("dataDecorrenzaStato", rec("dataInserimento")), "") & "</pren:dettaglioPrenotazione>" & El("descrizioneMessaggio", "Dettaglio della richiesta " & rec("protocollo")) & "</pren:" & risposta & ">")
         End If
         If op.StartsWith("stampa") OrElse op.StartsWith("ristampa") Then
             Dim righe As New List(Of String) From {op.ToUpper, "Protocollo " & rec("protocollo") & "   Stato " & rec("stato")}
