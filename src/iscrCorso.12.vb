@@ -263,23 +263,11 @@ Partial Public Class iscrCorso
 
     ''' <summary>Details of the course's pagoPA request (dettPA) or of the exam's one (dettPAes).</summary>
     Private Sub dettPA_Click(sender As Object, e As EventArgs) Handles dettPA.Click, dettPAes.Click
-        Dim id = If(sender Is dettPA, idRichPA, IdRichpaes).Text.Trim
-        If id = "" Then Exit Sub
-        If codautos.SelectedIndex = 0 Then
-            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
-            Exit Sub
-        End If
-        showdettIUV(id, codautos.SelectedIndex - 1)
+        dettagliopagopapratica(Me, If(sender Is dettPA, idRichPA, IdRichpaes).Text)
     End Sub
 
     ''' <summary>Deletes, after confirmation, the course's (elipag) or the exam's (elipages) pagoPA request.</summary>
     Private Sub elipag_Click(sender As Object, e As EventArgs) Handles elipag.Click, elipages.Click
-        Dim id = If(sender Is elipag, idRichPA, IdRichpaes).Text.Trim
-        If id = "" Then Exit Sub
-        If codautos.SelectedIndex = 0 Then
-            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
-        ElseIf MsgBox("Si conferma di voler eliminare la richiesta di pagamento abbinata a questo iscritto ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
-            eliminapagopaPRA(id, codautos.SelectedIndex - 1, Me, "0")
-        End If
+        eliminapagopapratica(Me, If(sender Is elipag, idRichPA, IdRichpaes).Text, "0")
     End Sub
 End Class

@@ -15,25 +15,12 @@ Partial Public Class iscrEsame
 
     ''' <summary>Details of the enrolment's pagoPA request (dettPA) or of the exam's one (dettPAes).</summary>
     Private Sub dettPA_Click(sender As Object, e As EventArgs) Handles dettPA.Click, dettPAes.Click
-        Dim id = If(sender Is dettPA, idRichPA, IdRichpaes).Text.Trim
-        If id = "" Then Exit Sub
-        If codautos.SelectedIndex = 0 Then
-            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
-            Exit Sub
-        End If
-        showdettIUV(id, codautos.SelectedIndex - 1)
+        dettagliopagopapratica(Me, If(sender Is dettPA, idRichPA, IdRichpaes).Text)
     End Sub
 
     ''' <summary>Deletes, after confirmation, the enrolment's (Button11) or the exam's (Button9) pagoPA request.</summary>
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click, Button9.Click
-        Dim id = If(sender Is Button11, idRichPA, IdRichpaes).Text.Trim
-        If id = "" Then Exit Sub
-        If codautos.SelectedIndex = 0 Then
-            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
-        ElseIf MsgBox("Si conferma di voler eliminare la richiesta di pagamento abbinata a questo iscritto ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
-            eliminapagopaPRA(id, codautos.SelectedIndex - 1, Me, If(sender Is Button9, "21", "0"))
-            domanda = True
-        End If
+        If eliminapagopapratica(Me, If(sender Is Button11, idRichPA, IdRichpaes).Text, If(sender Is Button9, "21", "0")) Then domanda = True
     End Sub
 
     Private Sub TIPPAG_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TIPPAG.SelectedIndexChanged

@@ -15,23 +15,12 @@ Partial Public Class iscrdup
 
     ''' <summary>Details of the candidate's pagoPA request.</summary>
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
-        If idRichPA.Text.Trim = "" Then Exit Sub
-        If codautos.SelectedIndex = 0 Then
-            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
-            Exit Sub
-        End If
-        showdettIUV(idRichPA.Text.Trim, codautos.SelectedIndex - 1)
+        dettagliopagopapratica(Me, idRichPA.Text)
     End Sub
 
     ''' <summary>Deletes, after confirmation, the candidate's pagoPA request.</summary>
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        If idRichPA.Text.Trim = "" Then Exit Sub
-        If codautos.SelectedIndex = 0 Then
-            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
-        ElseIf MsgBox("Si conferma di voler eliminare la richiesta di pagamento abbinata a questo iscritto ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
-            eliminapagopaPRA(idRichPA.Text.Trim, codautos.SelectedIndex - 1, Me, "0")
-            domanda = True
-        End If
+        If eliminapagopapratica(Me, idRichPA.Text, "0") Then domanda = True
     End Sub
 
     Private Sub TIPPAG_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TIPPAG.SelectedIndexChanged

@@ -1221,6 +1221,30 @@ Public Module modulo
         base.Enabled = True
     End Sub
 
+    ''' <summary>Details of a form's pagoPA request, for the school chosen in its codautos.</summary>
+    Public Sub dettagliopagopapratica(f As Form, idRich As String)
+        Dim codautos As ComboBox = ctlis(f, "codautos")
+        If idRich.Trim = "" Then Exit Sub
+        If codautos.SelectedIndex = 0 Then
+            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
+            Exit Sub
+        End If
+        showdettIUV(idRich.Trim, codautos.SelectedIndex - 1)
+    End Sub
+
+    ''' <summary>Deletes, after confirmation, a form's pagoPA request (eliminapagopaPRA of the given type); True when asked to.</summary>
+    Public Function eliminapagopapratica(f As Form, idRich As String, tipo As String) As Boolean
+        Dim codautos As ComboBox = ctlis(f, "codautos")
+        If idRich.Trim = "" Then Return False
+        If codautos.SelectedIndex = 0 Then
+            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
+        ElseIf MsgBox("Si conferma di voler eliminare la richiesta di pagamento abbinata a questo iscritto ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
+            eliminapagopaPRA(idRich.Trim, codautos.SelectedIndex - 1, f, tipo)
+            Return True
+        End If
+        Return False
+    End Function
+
     ''' <summary>
     ''' "GENERAZIONE E PAGAMENTO IUV" of the practice forms, as iscrGUIACC's btnGenIUV: the pagoPA
     ''' request already linked (idRich) is read into satispay, which opens for candidate codcand.
