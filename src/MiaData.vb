@@ -5,7 +5,7 @@
 Public Class MiaData
     Inherits UserControl
 
-    Friend WithEvents MyDate As MaskedTextBox
+    Public WithEvents MyDate As MaskedTextBox
 
     Public Sub New()
         MyDate = New MaskedTextBox With {.Mask = "00/00/0000", .PromptChar = " "c, .Dock = DockStyle.Fill,

@@ -1,4 +1,4 @@
-Imports MySql.Data.MySqlClient
+﻿Imports MySql.Data.MySqlClient
 Imports HtmlAgilityPack
 
 Partial Public Class NAVIGATOREnew
@@ -109,6 +109,13 @@ Partial Public Class NAVIGATOREnew
             BtnAggiorna.Enabled = True
             BtnAggiorna_Click(BtnAggiorna, EventArgs.Empty)
         End If
+    End Sub
+
+    ''' <summary>The stop button of the wait panel ("Interrompe la connessione"): the loops in progress end at their next check.</summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        arresta = True
+        continuaprocedura = False
+        stoppaconnecthttp()
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click

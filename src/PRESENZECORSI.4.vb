@@ -108,7 +108,7 @@ Partial Public Class PRESENZECORSI
             msgeca.ShowDialog()
         Else
             domandanew = False
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

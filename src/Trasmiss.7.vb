@@ -1,4 +1,4 @@
-Imports MySql.Data.MySqlClient
+﻿Imports MySql.Data.MySqlClient
 
 ' The web-service operations of Trasmiss (issue 10): each sends the practice of the calling form
 ' to the ministry's PrenotaPatenteWS (modulo.inviows), shows the request/answer and returns "NO"
@@ -257,6 +257,8 @@ Partial Public Class Trasmiss
         Dim servizio As String = If(fase.StartsWith("N"), "inserimento", "modifica") & If(fase.EndsWith("PF"), "PrimaFase", "SecondaFase") & "CertificatoMedico"
         Dim risp = wsinvia("/services/" & servizio, servizio & "Request",
             el("idRichiesta", iscrCerMed.idRichiesta.Text) & datiPersona(iscrCerMed) & el("categoria", iscrCerMed.patrich.SelectedItem) & datiVisita(iscrCerMed) & datiPagamento(vpagam, "") & datiFoto(iscrCerMed), u, p)
+        ' the second phase gives the certificate its protocol
+        If fase.EndsWith("SF") AndAlso risp <> "NO" Then iscrCerMed.propat.Text = wsValore(risp, "pren:protocollo")
         Return salvaprotocollo(risp, iscrCerMed, "idRichiesta", If(fase = "NPF", "datpatins", ""), "pren:idRichiesta")
     End Function
 
@@ -273,8 +275,8 @@ Partial Public Class Trasmiss
     End Function
 
     Private Function cancCM(u As String, p As String, opzione As Object) As String
-        Dim risp = wsinvia("/services/cancellazioneRichiestaCertificatoMedico", "cancellazioneRichiestaCertificatoMedicoRequest", el("idRichiesta", iscrCerMed.idRichiesta.Text) & el("tipoCancellazione", opzione), u, p)
-        Return If(risp = "NO", "NO", "SI")
+        Dim risp = wsinvia("/services/cancellazioneRichiestaCertificatoMedico", "cancellazioneRichiestaCertificatoMedicoRequest", CStr(opzione), u, p)
+        Return If(risp = "NO", "NO", "OK")
     End Function
 
     Private Function stampapfcm(u As String, p As String) As String
@@ -300,7 +302,7 @@ Partial Public Class Trasmiss
 
     ''' <summary>The TT2112 form of a request (vmod: the model, e.g. signed).</summary>
     Private Function stampatt2112(codaut As Object, uff As String, tipo As String, prot As String, u As String, p As String, vmod As Object) As String
-        Return stampa("stampaTT2112", el("codOperatore", codaut) & el("uffOperativo", uff) & el("tipoPratica", tipo) & el("marcaOperativa", prot) & el("modello", vmod), u, p)
+        Return stampa("stampaTT2112", el("codOperatore", codaut) & el("uffOperativo", uff) & el("tipoPratica", tipo) & If(prot.StartsWith("<"), prot, el("marcaOperativa", prot)) & el("modello", vmod), u, p)
     End Function
 
     ''' <summary>The facsimile (sModo "pdf", "facsimile" or "documento") of the request of the given type.</summary>

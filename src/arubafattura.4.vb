@@ -343,7 +343,7 @@ Partial Public Class arubafattura
         End If
     End Sub
 
-    Private Sub txtRitenuta_GOTFocus(sender As Object, e As EventArgs) Handles txtTipo.GotFocus, txtValore.GotFocus
+    Private Sub txtRitenuta_GOTFocus(sender As Object, e As EventArgs) Handles txtTipo.GotFocus, txtValore.GotFocus, qta.GotFocus, SCONTO.GotFocus
         sender.BackColor = Color.Yellow
         If sender.Text.Trim.Length > 0 Then
             sender.SelectionStart = 0
@@ -351,7 +351,7 @@ Partial Public Class arubafattura
         End If
     End Sub
 
-    Private Sub txtRitenuta_LostFocus(sender As Object, e As EventArgs) Handles txtTipo.LostFocus, txtValore.LostFocus
+    Private Sub txtRitenuta_LostFocus(sender As Object, e As EventArgs) Handles txtTipo.LostFocus, txtValore.LostFocus, qta.LostFocus, SCONTO.LostFocus
         sender.BackColor = Color.White
     End Sub
 

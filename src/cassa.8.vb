@@ -185,6 +185,11 @@ Partial Public Class cassa
         btnSendAdE_Click(sender, e)
     End Sub
 
+    ''' <summary>The issued document's reference by WhatsApp to the number in txttel.</summary>
+    Private Sub btnWA_Click(sender As Object, e As EventArgs) Handles btnWA.Click
+        apriwhatsapp(txttel.Text, "Scontrino Elettronico N° " & txtIdade.Text & " del " & txtDataade.Text & " - importo " & txtImpo.Text)
+    End Sub
+
     ''' <summary>Receipt options (print, e-mail, WhatsApp) of the document on screen.</summary>
     Private Sub btnScontrino_Click(sender As Object, e As EventArgs) Handles btnScontrino.Click
         If txtIdade.Text = "" Then

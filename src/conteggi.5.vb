@@ -219,4 +219,10 @@ Partial Public Class conteggi
         Dim r = TryCast(eleiscrittiDup.Rows(e.RowIndex).DataBoundItem, DataRowView)
         If r IsNot Nothing AndAlso r.Row.Table.Columns.Contains("protoaggiuntivi") AndAlso Convert.ToString(r("protoaggiuntivi")) <> "" Then e.CellStyle.BackColor = Color.Yellow
     End Sub
+
+    ' Closes the detail and gives back the totals panel that the drill-down disabled.
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        GroupDettaglio.Visible = False
+        base.Enabled = True
+    End Sub
 End Class

@@ -1622,7 +1622,7 @@ Partial Class creascadenze
         '
         Me.ELECODF.DataPropertyName = "CODFIS"
         Me.ELECODF.HeaderText = "Codice Fiscale"
-        Me.ELECODF.Name = "ELECODF"
+        Me.ELECODF.Name = "elecodf"
         Me.ELECODF.Width = 130
         '
         'elenpatente

@@ -301,4 +301,106 @@ Partial Public Class creascadenze
     Private Sub btnAntPDF_Click(sender As Object, e As EventArgs) Handles btnAntPDF.Click
         creamodello(True)
     End Sub
+
+    ''' <summary>Closes the mailing panel and shows the list again (btnPanSP opens it).</summary>
+    Private Sub btnCloseSp_Click(sender As Object, e As EventArgs) Handles btnCloseSp.Click
+        gbSpedizioni.Visible = False
+        panBase.Visible = True
+    End Sub
+
+    ''' <summary>The letter body of the chosen document type (cmbTipodoc order).</summary>
+    Private Function corpoLettera() As RichTextBox
+        Return {corpo2, corpoCQC, corpo16, corpo18}(Math.Max(0, cmbTipodoc.SelectedIndex))
+    End Function
+
+    ''' <summary>Opens the letter editor; the text is kept for Ripristina and for Annulla (btmAnnPdf).</summary>
+    Private Sub btnCreaLettera_Click(sender As Object, e As EventArgs) Handles btnCreaLettera.Click
+        testoprecrtf = corpoLettera().Rtf
+        base.Enabled = False
+        gblettera.Visible = True
+        gblettera.BringToFront()
+    End Sub
+
+    Private Sub btnRpristina_Click(sender As Object, e As EventArgs) Handles btnRpristina.Click
+        corpoLettera().Rtf = testoprecrtf
+    End Sub
+
+    ''' <summary>Saves the letter of the chosen type where caricaspedizioni reads it, and closes the editor.</summary>
+    Private Sub btnSalvaPdf_Click(sender As Object, e As EventArgs) Handles btnSalvaPdf.Click
+        If Not salvalettere({"lettera", "letteraCQC", "lettera16", "lettera18"}(Math.Max(0, cmbTipodoc.SelectedIndex)), System.Text.Encoding.UTF8.GetBytes(corpoLettera().Rtf)) Then Exit Sub
+        testoprecrtf = corpoLettera().Rtf
+        base.Enabled = True
+        gblettera.Visible = False
+    End Sub
+
+    ''' <summary>Picks the school's logo from an image file and shows it for confirmation.</summary>
+    Private Sub btnLogo_Click(sender As Object, e As EventArgs) Handles btnLogo.Click
+        Using apri As New OpenFileDialog With {.Title = "Seleziona il logo dell'autoscuola", .Filter = "Immagini|*.jpg;*.jpeg;*.png;*.bmp;*.gif"}
+            If apri.ShowDialog() <> DialogResult.OK Then Exit Sub
+            pictLogo.Image = CaricaImmagine(apri.FileName, True)
+        End Using
+        gbLogo.Visible = True
+        gbLogo.BringToFront()
+    End Sub
+
+    Private Sub btnConfLogo_Click(sender As Object, e As EventArgs) Handles btnConfLogo.Click
+        If salvalettere("logo", CopyImageToByteArray(pictLogo.Image)) Then pict1.Image = pictLogo.Image
+        gbLogo.Visible = False
+    End Sub
+
+    Private Sub btnAnnLogo_Click(sender As Object, e As EventArgs) Handles btnAnnLogo.Click
+        gbLogo.Visible = False
+    End Sub
+
+    ''' <summary>The letters already sent to the person of the detail panel (flussi and spediz of the service).</summary>
+    Private Sub btnStorico_Click(sender As Object, e As EventArgs) Handles btnStorico.Click
+        Dim dt As New DataTable
+        Try
+            Using cn As New MySqlConnection(connLettere()), cmd As New MySqlCommand("SELECT nflusso, nlotto, datainvio, npatente, scadpat FROM flussi JOIN spediz ON flussi.idflussi = spediz.flussi_idflussi WHERE flussi.autos = @autos AND spediz.dbpatenti_idDbPatenti = @id ORDER BY datainvio", cn)
+                cmd.Parameters.AddWithValue("@autos", frmmenu.codseri.Text.Trim)
+                cmd.Parameters.AddWithValue("@id", CInt(eleIscritti.Item("codcand", eleIscritti.CurrentRow.Index).Value))
+                cn.Open()
+                Using r = cmd.ExecuteReader()
+                    dt.Load(r)
+                End Using
+            End Using
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore Connessione Archivi :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+            Exit Sub
+        End Try
+        dgStorico.Rows.Clear()
+        For i = 0 To dt.Rows.Count - 1
+            dgStorico.Rows.Add(i + 1, dt.Rows(i)("nflusso"), dt.Rows(i)("nlotto"), dt.Rows(i)("datainvio"), dt.Rows(i)("npatente"), dt.Rows(i)("scadpat"))
+        Next
+        stNominativo.Text = cog.Text.Trim & " " & Nom.Text.Trim
+        gbStorico.Visible = True
+        gbStorico.BringToFront()
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        gbStorico.Visible = False
+    End Sub
+
+    ''' <summary>The central letter-service database (the one caricaspedizioni opens).</summary>
+    Private Function connLettere() As String
+        Return "allowuservariables=True;server=" & codserver & ";userid=" & usserver & ";password=" & paserver & ";database=lettere;old guids=True"
+    End Function
+
+    ''' <summary>Writes one column of the school's row (autos = codseri) in autoscu; False after showing the error.</summary>
+    Private Function salvalettere(colonna As String, valore As Byte()) As Boolean
+        Try
+            Using cn As New MySqlConnection(connLettere()), cmd As New MySqlCommand("UPDATE autoscu SET " & colonna & " = @valore WHERE autos = @autos", cn)
+                cmd.Parameters.AddWithValue("@valore", valore)
+                cmd.Parameters.AddWithValue("@autos", frmmenu.codseri.Text.Trim)
+                cn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+            Return True
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore durante il salvataggio nel servizio lettere :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+            Return False
+        End Try
+    End Function
 End Class

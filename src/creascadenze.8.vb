@@ -6,10 +6,7 @@ Partial Public Class creascadenze
     ''' anteprima the PDF is opened. Returns the PDF path.
     ''' </summary>
     Private Function creamodello(anteprima As Boolean) As String
-        Dim corpo As RichTextBox = corpo2
-        If cmbTipodoc.SelectedItem = "PATENTE C.Q.C." Then corpo = corpoCQC
-        If cmbTipodoc.SelectedItem = "COMPIMENTO 16 ANNI" Then corpo = corpo16
-        If cmbTipodoc.SelectedItem = "COMPIMENTO 18 ANNI" Then corpo = corpo18
+        Dim corpo As RichTextBox = corpoLettera()
         Dim nomefile As String = modulo.CreateTemporaryFile("gec")
         nomefile = nomefile.Substring(0, nomefile.Length - 4)
         ' A4 at 100 dpi, drawn as an image so the PDF needs no fonts of its own.

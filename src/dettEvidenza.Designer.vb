@@ -24,6 +24,7 @@ Partial Class dettEvidenza
         Me.Label3 = New System.Windows.Forms.Label()
         Me.levento = New System.Windows.Forms.TextBox()
         Me.btmback = New System.Windows.Forms.Button()
+        Me.btnApri = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -85,6 +86,15 @@ Partial Class dettEvidenza
         Me.btmback.Text = "INDIETRO"
         Me.Controls.Add(Me.btmback)
         '
+        'btnApri
+        '
+        Me.btnApri.Location = New System.Drawing.Point(380, 205)
+        Me.btnApri.Name = "btnApri"
+        Me.btnApri.Size = New System.Drawing.Size(120, 36)
+        Me.btnApri.Text = "APRI SEDUTA"
+        Me.btnApri.Visible = False
+        Me.Controls.Add(Me.btnApri)
+        '
         'dettEvidenza
         '
         Me.CancelButton = Me.btmback
@@ -105,4 +115,5 @@ Partial Class dettEvidenza
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents levento As System.Windows.Forms.TextBox
     Friend WithEvents btmback As System.Windows.Forms.Button
+    Friend WithEvents btnApri As System.Windows.Forms.Button
 End Class

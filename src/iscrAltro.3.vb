@@ -419,6 +419,13 @@ Partial Public Class iscrAltro
         Next
     End Sub
 
+    ''' <summary>The categories held, under the name the documents (Stampe, stampepdf) read late-bound: tPatPoss.</summary>
+    Public ReadOnly Property abiposs As MyTextBox
+        Get
+            Return tPatPoss
+        End Get
+    End Property
+
 
     Private Sub patrich_gotfocus(sender As Object, e As System.EventArgs) Handles STAEST.GotFocus, PROVN.GotFocus, PROVR.GotFocus, codautos.GotFocus, SESSO.GotFocus
         ' Yellow marks the combo that has focus. patrich_LOSTFocus sets it back to white.

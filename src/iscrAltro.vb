@@ -127,7 +127,7 @@ Partial Public Class iscrAltro
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Label38 As System.Windows.Forms.Label
-    Friend WithEvents idRichPApp As GarbeTo.MyTextBox
+    Public WithEvents idRichPApp As GarbeTo.MyTextBox
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents pagopapp As GarbeTo.MyTextBox
     Friend WithEvents Button7 As System.Windows.Forms.Button

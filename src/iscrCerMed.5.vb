@@ -203,6 +203,10 @@ Partial Public Class iscrCerMed
         CODCODF.Text = If(STAEST.SelectedIndex > 0, frmmenu.Desteri.Item("codf", STAEST.SelectedIndex - 1).Value.ToString, "")
     End Sub
 
+    Private Sub STAEST_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles STAEST.Validating
+        validastaest(Me)
+    End Sub
+
     Private Sub foto_DoubleClick(sender As Object, e As EventArgs) Handles foto.DoubleClick, firma.DoubleClick, Label49.DoubleClick, Label50.DoubleClick
         scansioneiscr(Me)
     End Sub

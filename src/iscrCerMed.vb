@@ -49,7 +49,7 @@ Partial Public Class iscrCerMed
     Friend WithEvents CBpA1 As System.Windows.Forms.CheckBox
     Friend WithEvents CBpAM As System.Windows.Forms.CheckBox
     Friend WithEvents CBpC1E As System.Windows.Forms.CheckBox
-    Friend WithEvents abiPoss As MyTextBox
+    Public WithEvents abiPoss As MyTextBox
     Friend WithEvents Label98 As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents noteRich As MyTextBox

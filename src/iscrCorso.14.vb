@@ -14,19 +14,7 @@ Partial Public Class iscrCorso
         End If
     End Sub
 
-    ''' <summary>
-    ''' A foreign state of birth excludes an Italian place or province of birth (as in iscrAltro):
-    ''' Yes clears them, otherwise the state choice is undone.
-    ''' </summary>
     Private Sub STAEST_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles STAEST.Validating
-        If STAEST.SelectedIndex <= 0 OrElse (Locn.Text.Trim = "" AndAlso PROVN.SelectedIndex <= 0) Then Exit Sub
-        Dim cosa As String = If(Locn.Text.Trim <> "", "inserita una Località' Nascita Italiana", "selezionata Provincia Nascita Italiana")
-        If MsgBox("Attenzione. Risulta " & cosa & ". Si desidera cancellarla per selezionare uno Stato Estero ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
-            Locn.Text = "" : PROVN.SelectedIndex = 0
-            Loce.Focus()
-        Else
-            STAEST.SelectedIndex = 0 : Loce.Text = ""
-            Codf.Focus()
-        End If
+        validastaest(Me)
     End Sub
 End Class

@@ -214,6 +214,13 @@ Partial Public Class iscrCorso
 
     End Sub
 
+    ''' <summary>The categories held, under the name the documents (Stampe, stampepdf) read late-bound: tPatPoss.</summary>
+    Public ReadOnly Property abiposs As MyTextBox
+        Get
+            Return tPatPoss
+        End Get
+    End Property
+
     Private Sub ann1AM_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ann5BE.SelectedIndexChanged, ann4BE.SelectedIndexChanged, ann3BE.SelectedIndexChanged, ann2BE.SelectedIndexChanged, ann5D.SelectedIndexChanged, ann1BE.SelectedIndexChanged, ann4D.SelectedIndexChanged, ann3D.SelectedIndexChanged, ann2D.SelectedIndexChanged, ann5D1.SelectedIndexChanged, ann1D.SelectedIndexChanged, ann4D1.SelectedIndexChanged, ann3D1.SelectedIndexChanged, ann2D1.SelectedIndexChanged, ann5C.SelectedIndexChanged, ann1D1.SelectedIndexChanged, ann5B.SelectedIndexChanged, ann4C.SelectedIndexChanged, ann5C1.SelectedIndexChanged, ann3C.SelectedIndexChanged, ann2C.SelectedIndexChanged, ann4C1.SelectedIndexChanged, ann4B.SelectedIndexChanged, ann1C.SelectedIndexChanged, ann3C1.SelectedIndexChanged, ann5B1.SelectedIndexChanged, ann2C1.SelectedIndexChanged, ann3B.SelectedIndexChanged, ann1C1.SelectedIndexChanged, ann2B.SelectedIndexChanged, ann4B1.SelectedIndexChanged, ann1B.SelectedIndexChanged, ann3B1.SelectedIndexChanged, ann2B1.SelectedIndexChanged, ann1B1.SelectedIndexChanged, ann5A.SelectedIndexChanged, ann4A.SelectedIndexChanged, ann3A.SelectedIndexChanged, ann2A.SelectedIndexChanged, ann1A.SelectedIndexChanged, ann5A2.SelectedIndexChanged, ann5A1.SelectedIndexChanged, ann4A2.SelectedIndexChanged, ann3A2.SelectedIndexChanged, ann4A1.SelectedIndexChanged, ann2A2.SelectedIndexChanged, ann5AM.SelectedIndexChanged, ann3A1.SelectedIndexChanged, ann4AM.SelectedIndexChanged, ann2A1.SelectedIndexChanged, ann1A1.SelectedIndexChanged, ann1A2.SelectedIndexChanged, ann3AM.SelectedIndexChanged, ann2AM.SelectedIndexChanged, ann1AM.SelectedIndexChanged
 
     End Sub

@@ -31,13 +31,13 @@ Partial Public Class iscrCorso
     Friend WithEvents ncqcposs As MyTextBox
     Friend WithEvents Label29 As Label
     Friend WithEvents panCQC As Panel
-    Friend WithEvents cmbCQCrich As ComboBox
+    Public WithEvents cmbCQCrich As ComboBox
     Friend WithEvents Label30 As Label
     Friend WithEvents lorecqc As Label
     Friend WithEvents Label34 As Label
     Friend WithEvents Button1 As Button
     Friend WithEvents lncorsocqc As Label
-    Friend WithEvents cmbCorsi As ComboBox
+    Public WithEvents cmbCorsi As ComboBox
     Friend WithEvents Label43 As Label
     Friend WithEvents Label44 As Label
     Friend WithEvents Label45 As Label

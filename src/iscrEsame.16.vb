@@ -47,4 +47,103 @@ Partial Public Class iscrEsame
         VisRegistro.tipo.Text = "Conseguimenti Patente"
         VisRegistro.ShowDialog(Me)
     End Sub
+
+    Private Async Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        Await saldopuntipratica(Me, ToolTip1)
+    End Sub
+
+    ''' <summary>State (cmAggStato) and payment retry (cmRitPag) of the medical certificate.</summary>
+    Private Sub cmAggStato_Click(sender As Object, e As EventArgs) Handles cmAggStato.Click, cmRitPag.Click
+        If certificatopratica(Me, If(sender Is cmRitPag, "ritentaPagamento", "dettaglioRichiestaCertificatoMedico")) <> "NO" Then domanda = True
+    End Sub
+
+    Private Sub cmStatorich_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmStatorich.SelectedIndexChanged, cmStatorichCod.SelectedIndexChanged
+        statopratica(Me, sender, True)
+    End Sub
+
+    Private Sub btnAddPr_Click(sender As Object, e As EventArgs) Handles btnAddPr.Click, btnModPr.Click
+        If prezzoiscr(Me, sender Is btnAddPr) Then savevariaz = True
+    End Sub
+
+    Private Sub btnDelPr_Click(sender As Object, e As EventArgs) Handles btnDelPr.Click
+        If togliprezzoiscr(Me) Then savevariaz = True
+    End Sub
+
+    Private Sub dgPrezzi_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgPrezzi.CellFormatting
+        formattaprezzi(dgPrezzi, e)
+    End Sub
+
+    ''' <summary>Candidate's data from the ministry portal by protocol (Portale).</summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Portale.ShowDialog(Me)
+    End Sub
+
+    Private Sub categoria_CheckedChanged(sender As Object, e As EventArgs) Handles CBpAM.CheckedChanged, CBpA1.CheckedChanged, CBpA2.CheckedChanged, CBpA.CheckedChanged, CBpB1.CheckedChanged, CBpB.CheckedChanged, CBpC1.CheckedChanged, CBpC.CheckedChanged, CBpD1.CheckedChanged, CBpD.CheckedChanged, CBpBE.CheckedChanged, CBpC1E.CheckedChanged, CBpCE.CheckedChanged, CBpD1E.CheckedChanged, CBpDE.CheckedChanged, CBrAM.CheckedChanged, CBrA1.CheckedChanged, CBrA2.CheckedChanged, CBrA.CheckedChanged, CBrB1.CheckedChanged, CBrB.CheckedChanged, CBrC1.CheckedChanged, CBrC.CheckedChanged, CBrD1.CheckedChanged, CBrD.CheckedChanged, CBrBE.CheckedChanged, CBrC1E.CheckedChanged, CBrCE.CheckedChanged, CBrD1E.CheckedChanged, CBrDE.CheckedChanged
+        categoriaiscr(sender, matrANN, matrPatPData)
+        RIEMPICAMPI()
+    End Sub
+
+    Private Sub btnCF_Click(sender As Object, e As EventArgs) Handles btnCF.Click
+        calcolacfiscr(Me, SEX)
+    End Sub
+
+    ' Surname and name keep their accents only when the name has diacritics.
+    Private Sub cog_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cog.KeyPress, Nom.KeyPress
+        sender.CharacterCasing = If(diacritico.Checked, CharacterCasing.Normal, CharacterCasing.Upper)
+    End Sub
+
+    ' Enter confirms the place typed.
+    Private Sub Locn_KeyDown(sender As Object, e As KeyEventArgs) Handles Locn.KeyDown, Locr.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            LOCN_Validaloca(sender)
+        End If
+    End Sub
+
+    ''' <summary>Payment of the medical certificate: its pagoPA panel, IUV generation and detail (cmIdRich), for the school in cmCodautos.</summary>
+    Private Sub cmPagam_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmPagam.SelectedIndexChanged
+        domanda = True
+        panCertpagoPA.Visible = cmPagam.Text = "PAGOPA"
+    End Sub
+
+    Private Async Sub btnGenIUVmedico_Click(sender As Object, e As EventArgs) Handles btnGenIUVmedico.Click
+        Await generaiuvpratica(Me, cmIdRich.Text, codicecandidato.Text, "cmCodautos")
+    End Sub
+
+    Private Sub btnDettIUV_Click(sender As Object, e As EventArgs) Handles btnDettIUV.Click
+        dettagliopagopapratica(Me, cmIdRich.Text, "cmCodautos")
+    End Sub
+
+    ' Recovery of personal data from a namesake already in the archive.
+    Private Sub BTMRECU_Click(sender As Object, e As EventArgs) Handles BTMRECU.Click
+        Dim sess As String = omonimipratica(Me)
+        If sess IsNot Nothing Then SEX = sess
+    End Sub
+
+    ' Protocol panel: edit, cancel or confirm protocol, dates, candidate code and register, as in iscrPATCQC.
+    Private Sub btmModProt_Click(sender As Object, e As EventArgs) Handles btmModProt.Click
+        protocollopratica(Me, True)
+    End Sub
+
+    Private Sub btnAnnulla_Click(sender As Object, e As EventArgs) Handles btnAnnulla.Click
+        annullaprotpratica(Me)
+    End Sub
+
+    Private Sub BtmConfProt_Click(sender As Object, e As EventArgs) Handles BtmConfProt.Click
+        confermaprotpratica(Me, "RE", "ESAME")
+    End Sub
+
+    ' A changed choice marks the form as modified, as the typed fields do.
+    Private Sub scelta_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PROVN.SelectedIndexChanged, PROVR.SelectedIndexChanged, codautos.SelectedIndexChanged, cmCodautos.SelectedIndexChanged, PRESTEC1.SelectedIndexChanged, PRESTEC2.SelectedIndexChanged, PRESTEC3.SelectedIndexChanged, PRESTEC4.SelectedIndexChanged, PRESTEC5.SelectedIndexChanged, PRESTEC6.SelectedIndexChanged, PRESTEC7.SelectedIndexChanged, PRESTEC8.SelectedIndexChanged
+        domanda = True
+    End Sub
+
+    ' On an empty protocol box the caret goes to the start, as in iscrPATCQC.
+    Private Sub propat_MouseClick(sender As Object, e As MouseEventArgs) Handles PROTOCO.MouseClick, CodCan.MouseClick
+        If sender.text.trim = "" Then sender.Select(0, 0)
+    End Sub
+
+    Private Sub btnVediAnnot_Click(sender As Object, e As EventArgs) Handles btnVediAnnot.Click
+        Annoteadatt.ShowDialog()
+    End Sub
 End Class

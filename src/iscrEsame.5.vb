@@ -182,11 +182,11 @@ Partial Public Class iscrEsame
     ''' sender is late bound, so every listed control must expose BackColor. cmCodautos is only
     ''' reset on LostFocus.
     ''' </summary>
-    Private Sub patrich_gotfocus(sender As Object, e As EventArgs) Handles SESSO.GotFocus, STAEST.GotFocus, TIPPAG.GotFocus, PROVN.GotFocus, PROVR.GotFocus, codautos.GotFocus, statorichiesta.GotFocus, PRESTEC1.GotFocus, PRESTEC2.GotFocus, PRESTEC3.GotFocus, PRESTEC4.GotFocus, PRESTEC5.GotFocus, PRESTEC6.GotFocus, PRESTEC7.GotFocus, PRESTEC8.GotFocus
+    Private Sub patrich_gotfocus(sender As Object, e As EventArgs) Handles SESSO.GotFocus, STAEST.GotFocus, TIPPAG.GotFocus, PROVN.GotFocus, PROVR.GotFocus, codautos.GotFocus, statorichiesta.GotFocus, PRESTEC1.GotFocus, PRESTEC2.GotFocus, PRESTEC3.GotFocus, PRESTEC4.GotFocus, PRESTEC5.GotFocus, PRESTEC6.GotFocus, PRESTEC7.GotFocus, PRESTEC8.GotFocus, CodCan.GotFocus, PROTOCO.GotFocus
         sender.backcolor = Color.Yellow
     End Sub
 
-    Private Sub patrich_LOSTFocus(sender As Object, e As EventArgs) Handles SESSO.LostFocus, STAEST.LostFocus, TIPPAG.LostFocus, PROVN.LostFocus, PROVR.LostFocus, codautos.LostFocus, statorichiesta.LostFocus, PRESTEC1.LostFocus, PRESTEC2.LostFocus, PRESTEC3.LostFocus, PRESTEC4.LostFocus, PRESTEC5.LostFocus, PRESTEC6.LostFocus, PRESTEC7.LostFocus, PRESTEC8.LostFocus, cmCodautos.LostFocus
+    Private Sub patrich_LOSTFocus(sender As Object, e As EventArgs) Handles SESSO.LostFocus, STAEST.LostFocus, TIPPAG.LostFocus, PROVN.LostFocus, PROVR.LostFocus, codautos.LostFocus, statorichiesta.LostFocus, PRESTEC1.LostFocus, PRESTEC2.LostFocus, PRESTEC3.LostFocus, PRESTEC4.LostFocus, PRESTEC5.LostFocus, PRESTEC6.LostFocus, PRESTEC7.LostFocus, PRESTEC8.LostFocus, cmCodautos.LostFocus, CodCan.LostFocus, PROTOCO.LostFocus
         sender.backcolor = Color.White
     End Sub
 

@@ -22,11 +22,11 @@ Partial Public Class iscrEsame
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents filefirma As Label
-    Friend WithEvents filefoto As Label
-    Friend WithEvents datvis As MiaData
-    Friend WithEvents codmed As MyTextBox
-    Friend WithEvents idpagass As MyTextBox
+    Public WithEvents filefirma As Label
+    Public WithEvents filefoto As Label
+    Public WithEvents datvis As MiaData
+    Public WithEvents codmed As MyTextBox
+    Public WithEvents idpagass As MyTextBox
     Friend WithEvents scaddoc As MiaData
     Friend WithEvents scad As MiaData
     Friend WithEvents TabPage3 As TabPage
@@ -41,7 +41,7 @@ Partial Public Class iscrEsame
     Friend WithEvents BtnRicProt As Button
     Friend WithEvents BTMRECU As Button
     Friend WithEvents Label57 As Label
-    Friend WithEvents prefprot As MaskedTextBox
+    Public WithEvents prefprot As MaskedTextBox
     Friend WithEvents Protprec As MaskedTextBox
     Friend WithEvents btnVediAnnot As Button
     Friend WithEvents Button1 As Button
@@ -145,7 +145,7 @@ Partial Public Class iscrEsame
     Friend WithEvents btnAcc As Button
     Friend WithEvents btnTS As Button
     Friend WithEvents Label81 As Label
-    Friend WithEvents diacritico As CheckBox
+    Public WithEvents diacritico As CheckBox
     Friend WithEvents picDiacri As PictureBox
     Friend WithEvents nDia As Button
     Friend WithEvents cDia As Button

@@ -374,4 +374,11 @@ Partial Public Class iscrNaut
     Private Sub patrich_LOSTFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles codautos.LostFocus, SESSO.LostFocus, PROVN.LostFocus, STAEST.LostFocus, PROVR.LostFocus
         sender.backcolor = Color.White
     End Sub
+
+    ''' <summary>The category requested, under the name the documents (Stampe, stampepdf) read late-bound: catr, saved as interno.patrich.</summary>
+    Public ReadOnly Property patrich As ComboBox
+        Get
+            Return catr
+        End Get
+    End Property
 End Class

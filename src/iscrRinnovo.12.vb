@@ -47,4 +47,82 @@ Partial Public Class iscrRinnovo
         VisRegistro.tipo.Text = "Incarichi"
         VisRegistro.ShowDialog(Me)
     End Sub
+
+    Private Sub btnAddPr_Click(sender As Object, e As EventArgs) Handles btnAddPr.Click, btnModPr.Click
+        If prezzoiscr(Me, sender Is btnAddPr) Then savevariaz = True
+    End Sub
+
+    Private Sub btnDelPr_Click(sender As Object, e As EventArgs) Handles btnDelPr.Click
+        If togliprezzoiscr(Me) Then savevariaz = True
+    End Sub
+
+    ''' <summary>Candidate's data from the ministry portal by protocol (Portale).</summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles BtnRecuperadati.Click
+        Portale.ShowDialog(Me)
+    End Sub
+
+    Private Sub categoria_CheckedChanged(sender As Object, e As EventArgs) Handles CBpAM.CheckedChanged, CBpA1.CheckedChanged, CBpA2.CheckedChanged, CBpA.CheckedChanged, CBpB1.CheckedChanged, CBpB.CheckedChanged, CBpC1.CheckedChanged, CBpC.CheckedChanged, CBpD1.CheckedChanged, CBpD.CheckedChanged, CBpBE.CheckedChanged, CBpC1E.CheckedChanged, CBpCE.CheckedChanged, CBpD1E.CheckedChanged, CBpDE.CheckedChanged
+        categoriaiscr(sender, Nothing, matrPatPData)
+        RIEMPICAMPI()
+    End Sub
+
+    Private Sub btnCF_Click(sender As Object, e As EventArgs) Handles btnCF.Click
+        calcolacfiscr(Me, SEX)
+    End Sub
+
+    ' Surname and name keep their accents only when the name has diacritics.
+    Private Sub cog_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cog.KeyPress, Nom.KeyPress
+        sender.CharacterCasing = If(diacritico.Checked, CharacterCasing.Normal, CharacterCasing.Upper)
+    End Sub
+
+    ' Recovery of personal data from a namesake already in the archive.
+    Private Sub BTMRECU_Click(sender As Object, e As EventArgs) Handles BTMRECU.Click
+        Dim sess As String = omonimipratica(Me)
+        If sess IsNot Nothing Then SEX = sess
+    End Sub
+
+    ' The places of issue follow the document's and the licence's number and date, as in iscrEsame.
+    Private Sub rildoc_Validated(sender As Object, e As EventArgs) Handles rildoc.Validated
+        domanda = True
+        If Trim(Ndoc.Text) <> "" Then luogodoc.Text = calcololuogo(tipdoc.SelectedItem, Ndoc.Text, rildoc.MyDate.Text, luogodoc.Text)
+    End Sub
+
+    Private Sub emiss_Validated(sender As Object, e As EventArgs) Handles emiss.Validated, luogo.Validated
+        domanda = True
+        If npatposs.Text.Trim <> "" Then luogo.Text = calcololuogo2(npatposs.Text, emiss.MyDate.Text)
+    End Sub
+
+    Private Sub npatposs_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles npatposs.Validating
+        If npatposs.Text.Trim <> "" AndAlso npatposs.Text.Trim.Length < 9 Then
+            MsgBox("Attenzione. Il numero Patente digitato non è valido.")
+            e.Cancel = True
+        End If
+    End Sub
+
+    ' Protocol panel: edit, cancel or confirm protocol, date, state and register, as in iscrPATCQC.
+    Private Sub btmModProt_Click(sender As Object, e As EventArgs) Handles btmModProt.Click
+        protocollopratica(Me, True)
+    End Sub
+
+    Private Sub btnAnnulla_Click(sender As Object, e As EventArgs) Handles btnAnnulla.Click
+        annullaprotpratica(Me)
+    End Sub
+
+    Private Sub BtmConfProt_Click(sender As Object, e As EventArgs) Handles BtmConfProt.Click
+        confermaprotpratica(Me, "CV")
+    End Sub
+
+    ' A changed choice marks the form as modified, as the typed fields do.
+    Private Sub scelta_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PROVN.SelectedIndexChanged, PROVR.SelectedIndexChanged, ProvSped.SelectedIndexChanged, provv.SelectedIndexChanged, codautos.SelectedIndexChanged
+        domanda = True
+    End Sub
+
+    ' On an empty protocol box the caret goes to the start, as in iscrPATCQC.
+    Private Sub propat_MouseClick(sender As Object, e As MouseEventArgs) Handles propat.MouseClick
+        If sender.text.trim = "" Then sender.Select(0, 0)
+    End Sub
+
+    Private Async Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        Await saldopuntipratica(Me, ToolTip1)
+    End Sub
 End Class

@@ -32,7 +32,7 @@ Partial Public Class iscrRinnovo
     Friend WithEvents Ntel1 As MyTextBox
     Friend WithEvents BTMRECU As Button
     Friend WithEvents picDiacri As PictureBox
-    Friend WithEvents diacritico As CheckBox
+    Public WithEvents diacritico As CheckBox
     Friend WithEvents PRESTEC1 As ComboBox
     Friend WithEvents PRESTEC2 As ComboBox
     Friend WithEvents PRESTEC3 As ComboBox

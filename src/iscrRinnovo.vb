@@ -447,8 +447,8 @@ Partial Public Class iscrRinnovo
 
     End Sub
 
-    Private Sub Button6_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
-
+    Private Sub Button6_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAcc.Click
+        accontipratica(Me, tipoiscr)
     End Sub
     Private Function quadropatenti() As Boolean
         Dim trov As Boolean = True
@@ -474,12 +474,12 @@ Partial Public Class iscrRinnovo
     End Sub
 
 
-    Private Sub patrich_gotfocus(sender As Object, e As EventArgs) Handles tipdoc.GotFocus, tipoiscr.GotFocus, SESSO.GotFocus, PROVR.GotFocus, STAEST.GotFocus, PROVN.GotFocus, TIPPAG.GotFocus, statorichiesta.GotFocus, codautos.GotFocus
+    Private Sub patrich_gotfocus(sender As Object, e As EventArgs) Handles tipdoc.GotFocus, tipoiscr.GotFocus, SESSO.GotFocus, PROVR.GotFocus, STAEST.GotFocus, PROVN.GotFocus, TIPPAG.GotFocus, statorichiesta.GotFocus, codautos.GotFocus, propat.GotFocus, cost11.GotFocus
         ' The yellow highlight marks the combo that has focus, and LostFocus sets it back to
         ' white.
         sender.backcolor = Color.Yellow
     End Sub
-    Private Sub patrich_LOSTFocus(sender As Object, e As EventArgs) Handles tipdoc.LostFocus, tipoiscr.LostFocus, SESSO.LostFocus, PROVR.LostFocus, STAEST.LostFocus, PROVN.LostFocus, TIPPAG.LostFocus, statorichiesta.LostFocus, ProvSped.LostFocus, codautos.LostFocus
+    Private Sub patrich_LOSTFocus(sender As Object, e As EventArgs) Handles tipdoc.LostFocus, tipoiscr.LostFocus, SESSO.LostFocus, PROVR.LostFocus, STAEST.LostFocus, PROVN.LostFocus, TIPPAG.LostFocus, statorichiesta.LostFocus, ProvSped.LostFocus, codautos.LostFocus, propat.LostFocus, cost11.LostFocus
         sender.backcolor = Color.White
     End Sub
 

@@ -52,12 +52,7 @@ Partial Public Class iscrdup
 
     ' Deposits of the candidate.
     Private Sub btnAcc_Click(sender As Object, e As EventArgs) Handles btnAcc.Click
-        acconti.lnome.Text = Nom.Text
-        acconti.lcognome.Text = cog.Text
-        If codautos.SelectedIndex > 0 Then acconti.lcodaut.Text = codautos.SelectedItem
-        acconti.ldatareg.Text = datiscr.MyDate.Text
-        If tipoiscr.SelectedIndex > 0 Then acconti.ltipoiscr.Text = tipoiscr.SelectedItem
-        acconti.ShowDialog()
+        accontipratica(Me, tipoiscr)
     End Sub
 
 

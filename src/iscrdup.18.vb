@@ -47,4 +47,139 @@ Partial Public Class iscrdup
         VisRegistro.tipo.Text = "Incarichi"
         VisRegistro.ShowDialog(Me)
     End Sub
+
+    ''' <summary>State (cmAggStato) and payment retry (cmRitPag) of the medical certificate.</summary>
+    Private Sub cmAggStato_Click(sender As Object, e As EventArgs) Handles cmAggStato.Click, cmRitPag.Click
+        If certificatopratica(Me, If(sender Is cmRitPag, "ritentaPagamento", "dettaglioRichiestaCertificatoMedico")) <> "NO" Then domanda = True
+    End Sub
+
+    Private Sub cmStatorich_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmStatorich.SelectedIndexChanged, cmStatorichCod.SelectedIndexChanged
+        statopratica(Me, sender, True)
+    End Sub
+
+    Private Sub btnAddPr_Click(sender As Object, e As EventArgs) Handles btnAddPr.Click, btnModPr.Click
+        If prezzoiscr(Me, sender Is btnAddPr) Then savevariaz = True
+    End Sub
+
+    Private Sub btnDelPr_Click(sender As Object, e As EventArgs) Handles btnDelPr.Click
+        If togliprezzoiscr(Me) Then savevariaz = True
+    End Sub
+
+    ''' <summary>Candidate's data from the ministry portal by protocol (Portale).</summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Portale.ShowDialog(Me)
+    End Sub
+
+    Private Sub categoria_CheckedChanged(sender As Object, e As EventArgs) Handles CBpAM.CheckedChanged, CBpA1.CheckedChanged, CBpA2.CheckedChanged, CBpA.CheckedChanged, CBpB1.CheckedChanged, CBpB.CheckedChanged, CBpC1.CheckedChanged, CBpC.CheckedChanged, CBpD1.CheckedChanged, CBpD.CheckedChanged, CBpBE.CheckedChanged, CBpC1E.CheckedChanged, CBpCE.CheckedChanged, CBpD1E.CheckedChanged, CBpDE.CheckedChanged, CBrAM.CheckedChanged, CBrA1.CheckedChanged, CBrA2.CheckedChanged, CBrA.CheckedChanged, CBrB1.CheckedChanged, CBrB.CheckedChanged, CBrC1.CheckedChanged, CBrC.CheckedChanged, CBrD1.CheckedChanged, CBrD.CheckedChanged, CBrBE.CheckedChanged, CBrC1E.CheckedChanged, CBrCE.CheckedChanged, CBrD1E.CheckedChanged, CBrDE.CheckedChanged, CBeAM.CheckedChanged, CBeA1.CheckedChanged, CBeA2.CheckedChanged, CBeA.CheckedChanged, CBeB1.CheckedChanged, CBeB.CheckedChanged, CBeC1.CheckedChanged, CBeC.CheckedChanged, CBeD1.CheckedChanged, CBeD.CheckedChanged, CBeBE.CheckedChanged, CBeC1E.CheckedChanged, CBeCE.CheckedChanged, CBeD1E.CheckedChanged, CBeDE.CheckedChanged
+        categoriaiscr(sender, matrANN, matrPatPData)
+    End Sub
+
+    Private Sub btnCF_Click(sender As Object, e As EventArgs) Handles btnCF.Click
+        calcolacfiscr(Me, SEX)
+    End Sub
+
+    ' Surname and name keep their accents only when the name has diacritics.
+    Private Sub cog_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cog.KeyPress, Nom.KeyPress
+        sender.CharacterCasing = If(diacritico.Checked, CharacterCasing.Normal, CharacterCasing.Upper)
+    End Sub
+
+    ' Enter confirms the place typed.
+    Private Sub Locn_KeyDown(sender As Object, e As KeyEventArgs) Handles Locn.KeyDown, Locr.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            validaloca(Me, sender)
+        End If
+    End Sub
+
+    Private Sub Locn_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Locn.Validating, Locr.Validating
+        If sender.Text.Trim = "" Then
+            If sender Is Locn Then PROVN.SelectedIndex = 0
+            If sender Is Locr Then PROVR.SelectedIndex = 0 : Capr.Text = ""
+        ElseIf Not validaloca(Me, sender) Then
+            e.Cancel = True
+        End If
+    End Sub
+
+    ' SEX is what the save stores and the fiscal code is computed from.
+    Private Sub SESSO_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SESSO.SelectedIndexChanged
+        domanda = True
+        SEX = If(SESSO.SelectedItem = "UOMO", "M", If(SESSO.SelectedItem = "DONNA", "F", ""))
+    End Sub
+
+    Private Sub Codf_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Codf.Validating
+        If Not validacf(Me, SEX) Then e.Cancel = True
+    End Sub
+
+    ' Digits and Backspace only; the price also takes its decimal comma.
+    Private Sub Ntel1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Ntel1.KeyPress, Ntel2.KeyPress, Capr.KeyPress, capsped.KeyPress, nreg.KeyPress, txtdistanza.KeyPress, txtvelocita.KeyPress, cost11.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And Asc(e.KeyChar) <> 8 And Not (sender Is cost11 And e.KeyChar = ","c) Then e.Handled = True
+    End Sub
+
+    ''' <summary>Payment of the medical certificate: its pagoPA panel, IUV generation and detail (cmIdRich), for the school in cmCodautos.</summary>
+    Private Sub cmPagam_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmPagam.SelectedIndexChanged
+        domanda = True
+        panCertpagoPA.Visible = cmPagam.Text = "PAGOPA"
+    End Sub
+
+    Private Async Sub btnGenIUVmedico_Click(sender As Object, e As EventArgs) Handles btnGenIUVmedico.Click
+        Await generaiuvpratica(Me, cmIdRich.Text, codicecandidato.Text, "cmCodautos")
+    End Sub
+
+    Private Sub btnDettIUV_Click(sender As Object, e As EventArgs) Handles btnDettIUV.Click
+        dettagliopagopapratica(Me, cmIdRich.Text, "cmCodautos")
+    End Sub
+
+    ' Protocol panel: edit, cancel or confirm the protocol, state, dates and register, as in iscrPATCQC.
+    Private Sub btmModProt_Click(sender As Object, e As EventArgs) Handles btmModProt.Click
+        protocollopratica(Me, True)
+    End Sub
+
+    Private Sub btnAnnulla_Click(sender As Object, e As EventArgs) Handles btnAnnulla.Click
+        annullaprotpratica(Me)
+    End Sub
+
+    Private Sub BtmConfProt_Click(sender As Object, e As EventArgs) Handles BtmConfProt.Click
+        confermaprotpratica(Me, "DP")
+    End Sub
+
+    ' Recovery of personal data from a namesake already in the archive.
+    Private Sub BTMRECU_Click(sender As Object, e As EventArgs) Handles BTMRECU.Click
+        Dim sess As String = omonimipratica(Me)
+        If sess IsNot Nothing Then SEX = sess
+    End Sub
+
+    ' The places of issue follow the document's and the licence's number and date, as in iscrEsame.
+    Private Sub rildoc_Validated(sender As Object, e As EventArgs) Handles rildoc.Validated, tipdoc.Validated
+        ' Itipdoc holds the previous type, so a type left unchanged recalculates nothing.
+        If sender Is tipdoc AndAlso Itipdoc = tipdoc.SelectedIndex Then Exit Sub
+        Itipdoc = tipdoc.SelectedIndex
+        domanda = True
+        If Trim(Ndoc.Text) <> "" Then luogodoc.Text = calcololuogo(tipdoc.SelectedItem, Ndoc.Text, rildoc.MyDate.Text, luogodoc.Text)
+    End Sub
+
+    Private Sub emiss_Validated(sender As Object, e As EventArgs) Handles emiss.Validated, luogo.Validated
+        domanda = True
+        If npatposs.Text.Trim <> "" Then luogo.Text = calcololuogo2(npatposs.Text, emiss.MyDate.Text)
+    End Sub
+
+    Private Sub npatposs_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles npatposs.Validating
+        If npatposs.Text.Trim <> "" AndAlso npatposs.Text.Trim.Length < 9 Then
+            MsgBox("Attenzione. Il numero Patente digitato non è valido.")
+            e.Cancel = True
+        End If
+    End Sub
+
+    ' A changed choice marks the form as modified, as the typed fields do.
+    Private Sub scelta_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PROVN.SelectedIndexChanged, PROVR.SelectedIndexChanged, ProvSped.SelectedIndexChanged, codautos.SelectedIndexChanged, cmCodautos.SelectedIndexChanged, PRESTEC1.SelectedIndexChanged, PRESTEC2.SelectedIndexChanged, PRESTEC3.SelectedIndexChanged, PRESTEC4.SelectedIndexChanged, PRESTEC5.SelectedIndexChanged, PRESTEC6.SelectedIndexChanged, PRESTEC7.SelectedIndexChanged, PRESTEC8.SelectedIndexChanged
+        domanda = True
+    End Sub
+
+    ' On an empty protocol box the caret goes to the start, as in iscrPATCQC.
+    Private Sub propat_MouseClick(sender As Object, e As MouseEventArgs) Handles propat.MouseClick
+        If sender.text.trim = "" Then sender.Select(0, 0)
+    End Sub
+
+    Private Sub btnVediAnnot_Click(sender As Object, e As EventArgs) Handles btnVediAnnot.Click
+        Annoteadatt.ShowDialog()
+    End Sub
 End Class

@@ -86,7 +86,7 @@ Partial Public Class iscrdup
     Friend WithEvents cDia As System.Windows.Forms.Button
     Friend WithEvents Label76 As System.Windows.Forms.Label
     Friend WithEvents picDiacri As System.Windows.Forms.PictureBox
-    Friend WithEvents diacritico As System.Windows.Forms.CheckBox
+    Public WithEvents diacritico As System.Windows.Forms.CheckBox
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Label83 As System.Windows.Forms.Label
     Friend WithEvents oCml As MyTextBox

@@ -203,7 +203,7 @@ Partial Module modpagoPA
                                 Next i
                                 ' A status with no matching list item leaves the cell empty.
                                 If vpag <> "" Then
-                                    satispay.dgRich.Item("dgrichStato", iz).Value = vpag
+                                    satispay.dgRich.Item("dgrichstarich", iz).Value = vpag
                                 End If
 
                                 ' When the flag is absent from the whole response, every row

@@ -99,4 +99,31 @@ Partial Module modpagoPA
 
     End Function
 
+    ''' <summary>
+    ''' The pagoPA price list (tariffepagopa) behind the tariff lists of pagoPA and satispay: its
+    ''' tariff books go into cbTariffari after the prompt; the rows come back for the lists that follow.
+    ''' </summary>
+    Public Function tariffepagopa(cbTariffari As ComboBox) As BindingSource
+        Dim dt As New DataTable
+        Try
+            Using cn As New MySql.Data.MySqlClient.MySqlConnection(strMySqlConn)
+                cn.Open()
+                Using cmd As New MySql.Data.MySqlClient.MySqlCommand("select desctariffario, categoria, catalogo, codtarif, desctipprat, importi, codtipprat, tariffe from tariffepagopa order by desctariffario, categoria, catalogo, codtipprat", cn)
+                    Using rdr = cmd.ExecuteReader
+                        dt.Load(rdr)
+                    End Using
+                End Using
+            End Using
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore durante il caricamento delle tariffe pagoPA :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+        End Try
+        cbTariffari.Items.Clear()
+        cbTariffari.Items.Add("*** SELEZIONA IL TARIFFARIO ***")
+        For Each t In dt.AsEnumerable.Select(Function(r) r.Field(Of String)("desctariffario")).Distinct
+            cbTariffari.Items.Add(t)
+        Next
+        Return New BindingSource With {.DataSource = dt}
+    End Function
+
 End Module

@@ -33,9 +33,9 @@ Public Module modulo
     ' Credentials of the doctor on the ministry portal.
     Public userMedico As String = ""
     Public passMedico As String = ""
-    ' Transport authority of the school (tipTap: "TRENTO", "BOLZANO", "SICILIA" or empty) and its code.
-    Public tipTap As String = ""
-    Public codTap As String = ""
+    ' Tariff book of the school (tipTap: "NAZIONALE", "TRENTO", "BOLZANO" or "SICILIA") and its code (0, 1, 4, 6).
+    Public tipTap As String = "NAZIONALE"
+    Public codTap As String = "0"
     ' Access tokens of the payment (pagoToken) and documents (dcToken) services, per school, with
     ' their expiry.
     Public pagoToken(5) As String
@@ -364,7 +364,8 @@ Public Module modulo
     ''' <summary>
     ''' Fills the lists the enrolment forms share: schools (codautos, "****" first, the only school
     ''' preselected), birth states (STAEST and the supervised-driving staestT, staesta1-3; prompt first,
-    ''' row i+1 = frmmenu.Desteri row i), provinces (PROVN, PROVR, provnT, provna1-3); no sex chosen,
+    ''' row i+1 = frmmenu.Desteri row i), provinces (PROVN, PROVR, provnT, provna1-3; "***" first as in
+    ''' the designers, so item i+1 = frmmenu.Dprovince row i and SelectedIndex 0 = none); no sex chosen,
     ''' enrolment date today.
     ''' </summary>
     Public Sub listeiscr(frm As Form)
@@ -389,6 +390,7 @@ Public Module modulo
             Dim p As ComboBox = ctlis(frm, nome)
             If p Is Nothing Then Continue For
             p.Items.Clear()
+            p.Items.Add("***")
             For riga As Integer = 0 To frmmenu.Dprovince.RowCount - 1
                 If frmmenu.Dprovince.Item("sigla", riga).Value IsNot Nothing Then p.Items.Add(frmmenu.Dprovince.Item("sigla", riga).Value.ToString)
             Next
@@ -982,6 +984,23 @@ Public Module modulo
             MsgBox("Il codice fiscale inserito risulta valido ma non coincide con quello risultante dai dati inseriti, lo correggo ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then cf.Text = calcolato
         Return True
     End Function
+
+    ''' <summary>
+    ''' STAEST.Validating of iscrCorso and iscrCerMed, as in iscrAltro: a foreign state of birth
+    ''' excludes an Italian place or province of birth; Yes clears them, otherwise the state choice is undone.
+    ''' </summary>
+    Public Sub validastaest(frm As Form)
+        Dim STAEST As ComboBox = ctlis(frm, "STAEST"), PROVN As ComboBox = ctlis(frm, "PROVN"), Locn = ctlis(frm, "Locn")
+        If STAEST.SelectedIndex <= 0 OrElse (Locn.Text.Trim = "" AndAlso PROVN.SelectedIndex <= 0) Then Exit Sub
+        Dim cosa As String = If(Locn.Text.Trim <> "", "inserita una Località' Nascita Italiana", "selezionata Provincia Nascita Italiana")
+        If MsgBox("Attenzione. Risulta " & cosa & ". Si desidera cancellarla per selezionare uno Stato Estero ?", MsgBoxStyle.YesNoCancel) = MsgBoxResult.Yes Then
+            Locn.Text = "" : PROVN.SelectedIndex = 0
+            ctlis(frm, "Loce").Focus()
+        Else
+            STAEST.SelectedIndex = 0 : ctlis(frm, "Loce").Text = ""
+            ctlis(frm, "Codf").Focus()
+        End If
+    End Sub
 #End Region
 
 #Region "licence practices (issue 5)"
@@ -1221,9 +1240,9 @@ Public Module modulo
         base.Enabled = True
     End Sub
 
-    ''' <summary>Details of a form's pagoPA request, for the school chosen in its codautos.</summary>
-    Public Sub dettagliopagopapratica(f As Form, idRich As String)
-        Dim codautos As ComboBox = ctlis(f, "codautos")
+    ''' <summary>Details of a form's pagoPA request, for the school chosen in its codautos (or in the combo scuola).</summary>
+    Public Sub dettagliopagopapratica(f As Form, idRich As String, Optional scuola As String = "codautos")
+        Dim codautos As ComboBox = ctlis(f, scuola)
         If idRich.Trim = "" Then Exit Sub
         If codautos.SelectedIndex = 0 Then
             MsgBox("Selezionare il 'CODICE AUTOSCUOLA'")
@@ -1247,10 +1266,11 @@ Public Module modulo
 
     ''' <summary>
     ''' "GENERAZIONE E PAGAMENTO IUV" of the practice forms, as iscrGUIACC's btnGenIUV: the pagoPA
-    ''' request already linked (idRich) is read into satispay, which opens for candidate codcand.
+    ''' request already linked (idRich) is read into satispay, which opens for candidate codcand
+    ''' (school from the combo scuola, codautos unless given).
     ''' </summary>
-    Public Async Function generaiuvpratica(f As Form, idRich As String, codcand As String) As Task
-        Dim codautos As ComboBox = ctlis(f, "codautos"), attesa As Control = ctlis(f, "attesa"), base As Control = ctlis(f, "BASE")
+    Public Async Function generaiuvpratica(f As Form, idRich As String, codcand As String, Optional scuola As String = "codautos") As Task
+        Dim codautos As ComboBox = ctlis(f, scuola), attesa As Control = ctlis(f, "attesa"), base As Control = ctlis(f, "BASE")
         If codautos.SelectedIndex = 0 Then
             MsgBox("Selezionare il 'CODICE AUTOSCUOLA'", MsgBoxStyle.OkOnly)
             Return
@@ -1286,12 +1306,391 @@ Public Module modulo
 
     ''' <summary>
     ''' The state description and code combos mirror each other by index (sender is the one
-    ''' changed); the retry-payment button shows only for 'PAGAMENTO DA RIPETERE'.
+    ''' changed); the retry-payment button shows only for 'PAGAMENTO DA RIPETERE'. With cert, the
+    ''' medical-certificate section's cmStatorich, cmStatorichCod and cmRitPag.
     ''' </summary>
-    Public Sub statopratica(f As Form, sender As ComboBox)
-        Dim descr As ComboBox = ctlis(f, "statorichiesta"), cod As ComboBox = ctlis(f, "statorichiestacod")
+    Public Sub statopratica(f As Form, sender As ComboBox, Optional cert As Boolean = False)
+        Dim descr As ComboBox = ctlis(f, If(cert, "cmStatorich", "statorichiesta")), cod As ComboBox = ctlis(f, If(cert, "cmStatorichCod", "statorichiestacod"))
         If sender Is descr Then cod.SelectedIndex = descr.SelectedIndex Else descr.SelectedIndex = cod.SelectedIndex
-        ctlis(f, "RitPag").Visible = descr.Text = "PAGAMENTO DA RIPETERE"
+        ctlis(f, If(cert, "cmRitPag", "RitPag")).Visible = descr.Text = "PAGAMENTO DA RIPETERE"
+    End Sub
+
+    ''' <summary>
+    ''' The medical-certificate section of iscrEsame and iscrdup (school cmCodautos, state
+    ''' cmStatorich, payment cmPagam, request idRichiesta, protocol protmedico), as iscrCerMed's
+    ''' buttons: servizio "dettaglioRichiestaCertificatoMedico" (cmAggStato) reads the request's
+    ''' state into cmStatorich; "ritentaPagamento" (cmRitPag) regenerates its pagoPA payment, only
+    ''' in 'PAGAMENTO DA RIPETERE' with PAGOPA. Returns the state answered, "NO" when not done.
+    ''' </summary>
+    Public Function certificatopratica(f As Form, servizio As String) As String
+        Dim scuola As ComboBox = ctlis(f, "cmCodautos"), stato As ComboBox = ctlis(f, "cmStatorich"), attesa As Control = ctlis(f, "attesa")
+        Dim prot As String = ctlis(f, "protmedico").Text.Trim, idrich As String = ctlis(f, "idRichiesta").Text.Trim
+        If scuola.SelectedIndex <= 0 Then
+            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'.")
+            Return "NO"
+        End If
+        If idrich = "" And prot = "" Then
+            MsgBox("Impossibile effettuare l'AGGIORNAMENTO' della richiesta, 'Identificativo Richiesta' e 'Protocollo' mancanti.")
+            Return "NO"
+        End If
+        Dim corpo As String = If(prot <> "", "<dtt:protocollo>" & prot & "</dtt:protocollo>", "<dtt:idRichiesta>" & idrich & "</dtt:idRichiesta>")
+        If servizio = "ritentaPagamento" Then
+            If stato.Text <> "PAGAMENTO DA RIPETERE" Then
+                MsgBox("Il servizio di 'RITENTA PAGAMENTO' è accessibile solo se lo stato della richiesta è 'PAGAMENTO DA RIPETERE'.")
+                Return "NO"
+            End If
+            If ctlis(f, "cmPagam").Text <> "PAGOPA" Then
+                MsgBox("E' possibile ritentare il pagamento solo con la modalità di pagamento 'PAGOPA'.")
+                Return "NO"
+            End If
+            corpo = "<dtt:tipoPratica>CERTIFICATO</dtt:tipoPratica>" & vbLf & corpo
+        End If
+        attesa.BringToFront()
+        attesa.Visible = True
+        Application.DoEvents()
+        Dim risposta As String = inviows("/services/" & servizio, wsRichiesta(servizio & "Request", corpo),
+            frmmenu.dAutoscuole("usport", scuola.SelectedIndex - 1).Value.ToString, frmmenu.dAutoscuole("pasportdec", scuola.SelectedIndex - 1).Value.ToString)
+        attesa.Visible = False
+        If Not wsOk(risposta) Then Return "NO"
+        Dim nuovo As String = wsValore(risposta, "pren:stato")
+        If servizio = "ritentaPagamento" Then
+            msgeca.avviso.Text = "Pagamento ritentato: " & wsValore(risposta, "pren:descrizioneMessaggio")
+        Else
+            Dim i As Integer = stato.Items.IndexOf(nuovo)
+            If i < 0 Then i = CType(ctlis(f, "cmStatorichCod"), ComboBox).Items.IndexOf(nuovo)
+            If i >= 0 Then stato.SelectedIndex = i
+            msgeca.avviso.Text = "Stato del certificato medico: " & If(nuovo = "", "non indicato dal C.E.D.", nuovo)
+        End If
+        msgeca.ShowDialog()
+        Return nuovo
+    End Function
+
+    ''' <summary>
+    ''' A category box of iscrEsame, iscrRinnovo or iscrdup, coloured by family as in dettaglio
+    ''' (CBr requested lime, CBp held dark olive green, CBe to remove red; transparent when
+    ''' cleared). A held one (CBpX, Tag = its index in categorieiscr) also shows or hides its date
+    ''' and its five annotations, as in iscrCorso (ann Nothing where the form has none).
+    ''' </summary>
+    Public Sub categoriaiscr(cb As CheckBox, ann As List(Of List(Of ComboBox)), data As List(Of MiaData))
+        Dim colori As New Dictionary(Of String, Color) From {{"CBr", Color.Lime}, {"CBp", Color.DarkOliveGreen}, {"CBe", Color.Red}}
+        cb.BackColor = If(cb.Checked, colori(cb.Name.Substring(0, 3)), Color.Transparent)
+        If Not cb.Name.StartsWith("CBp") OrElse data.Count <= CInt(cb.Tag) Then Return
+        data(CInt(cb.Tag)).Visible = cb.Checked
+        If ann Is Nothing OrElse ann.Count <= CInt(cb.Tag) Then Return
+        For Each c In ann(CInt(cb.Tag))
+            If c IsNot Nothing Then c.Visible = cb.Checked
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' "Calcola codice fiscale" (btnCF) of iscrEsame, iscrRinnovo and iscrdup, as iscrCorso's: the
+    ''' cadastral code of the Italian birthplace (Locn, PROVN) from the cities archive, or of the
+    ''' foreign state (STAEST), goes in CODCODF; with surname, name, birth date and sex (sex) the
+    ''' fiscal code is computed into Codf.
+    ''' </summary>
+    Public Sub calcolacfiscr(frm As Form, sex As String)
+        Dim c = Function(nome As String) CObj(ctlis(frm, nome))
+        If c("PROVN").SelectedIndex > 0 AndAlso Trim(c("Locn").Text) <> "" Then
+            Try
+                Using cn As New OleDb.OleDbConnection(strconncitta)
+                    cn.Open()
+                    Dim cmd As New OleDb.OleDbCommand("SELECT cittaecod.comune, cittaecod.codf, province.sigla from cittaecod INNER JOIN province on cittaecod.codprov = province.codprov where cittaecod.comune = ? and province.sigla = ?", cn)
+                    cmd.Parameters.AddWithValue("@comune", Trim(c("Locn").Text))
+                    cmd.Parameters.AddWithValue("@sigla", CStr(c("PROVN").SelectedItem))
+                    Dim dati As New DataTable
+                    Using r = cmd.ExecuteReader : dati.Load(r) : End Using
+                    If dati.Rows.Count > 0 AndAlso Not IsDBNull(dati.Rows(0)("codf")) Then c("CODCODF").Text = dati.Rows(0)("codf").ToString
+                End Using
+            Catch ex As Exception
+                MessageBox.Show("Errore archivio 'CITTA' : " & vbLf & ex.Message)
+            End Try
+        ElseIf c("STAEST").SelectedIndex > 0 Then
+            c("CODCODF").Text = frmmenu.Desteri.Item("codf", c("STAEST").SelectedIndex - 1).Value.ToString
+        End If
+        Dim datn As String = CType(c("datn"), MiaData).MyDate.Text
+        If Trim(c("cog").Text) <> "" And Trim(c("Nom").Text) <> "" And datn <> "  /  /    " And sex <> "" And Trim(c("CODCODF").Text) <> "" Then
+            c("Codf").Text = CalcCF(c("cog").Text, c("Nom").Text, CDate(datn), sex, c("CODCODF").Text)
+            c("Codf").BackColor = Color.White
+        ElseIf Trim(c("CODCODF").Text) <> "" Then
+            MsgBox("Impossibile calcolare il codice fiscale. Alcuni dati non stati immessi o selezionati.")
+        Else
+            MsgBox("Impossibile calcolare il codice fiscale. Il 'COD. CATASTO' del luogo nascita risulta mancante.")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The fields of the protocol panel of a practice form with their summary labels
+    ''' ("field|label"), the panel's captions and the panel: iscrEsame's (PROTOCO), iscrRinnovo's
+    ''' (GroupProtRinn) or those of iscrPATCQC and iscrdup.
+    ''' </summary>
+    Private Function campiprotocollo(f As Form) As String()()
+        If ctlis(f, "PROTOCO") IsNot Nothing Then
+            Return {New String() {"PROTOCO|lprotoco", "statorichiesta|lstatorichiesta", "datemi|ldatemi", "scadins|lscadins", "emifr|lemifr", "scadfr|lscademi", "CodCan|lcodcan"},
+                    New String() {"Label36", "Label37", "Label146", "Label39", "Label41", "Label40", "Label38", "Label150"}, New String() {"GroupProint"}}
+        End If
+        If ctlis(f, "GroupProint") Is Nothing Then
+            Return {New String() {"propat|lpropat", "statorichiesta|lstatorichiesta", "datpatins|ldatpatins"},
+                    New String() {"Label36", "Label41", "Label153", "Label142", "Label136"}, New String() {"GroupProtRinn"}}
+        End If
+        Return {New String() {"propat|lpropat", "statorichiesta|lStatorichiesta", "datpatApp|ldatpatapp", "datpatins|ldatpatins", "datpatvar|lDatpatvar", "DatPatpre|ldatpatpre"},
+                New String() {"Label136", "Label141", "Label142", "Label143", "Label137", "Label140", "Label39", "Label41"}, New String() {"GroupProint"}}
+    End Function
+
+    ''' <summary>
+    ''' Protocol panel of iscrPATCQC, iscrdup, iscrEsame and iscrRinnovo. modifica = True
+    ''' (btmModProt) shows the protocol, state, dates and, with registro, the register fields for
+    ''' editing and locks the other tabs, groups and every button in BASE, so the protocol data can
+    ''' only be confirmed or cancelled (khaki colours); False puts the form back as btnAnnulla and
+    ''' BtmConfProt do.
+    ''' </summary>
+    Public Sub protocollopratica(f As Form, modifica As Boolean, Optional registro As Boolean = True)
+        Dim c = Function(nome As String) ctlis(f, nome)
+        Dim campi()() As String = campiprotocollo(f)
+        For Each n In campi(0).Select(Function(x) x.Split("|"c)(0)).Concat({"btnAnnulla"}).Concat(If(registro, {"datreg", "nreg"}, New String() {}))
+            c(n).Visible = modifica
+        Next
+        c("AggStato").Visible = Not modifica
+        For Each n In {"autoscuola", "AnaRes", "Groupdocum", "TabPage4", "TabPage2", "TabPage3", "tabPrivacy"}
+            If c(n) IsNot Nothing Then c(n).Enabled = Not modifica
+        Next
+        For Each b As Button In c("BASE").Controls.OfType(Of Button)()
+            b.Enabled = Not modifica
+        Next
+        c(campi(2)(0)).ForeColor = If(modifica, Color.Black, Color.Yellow)
+        c(campi(2)(0)).BackColor = If(modifica, Color.DarkKhaki, Color.Navy)
+        For Each n In campi(1)
+            c(n).ForeColor = If(modifica, Color.Black, Color.White)
+        Next
+        c("btmModProt").Visible = Not modifica
+        c("BtmConfProt").Visible = modifica
+        If modifica Then c(campi(0)(0).Split("|"c)(0)).Focus()
+    End Sub
+
+    ''' <summary>btnAnnulla of the protocol panel: each field is restored from its matching l-prefixed label, then the form is unlocked.</summary>
+    Public Sub annullaprotpratica(f As Form)
+        Dim c = Function(nome As String) ctlis(f, nome)
+        For Each n In campiprotocollo(f)(0).Concat({"datreg|ldatreg", "nreg|lnreg"})
+            Dim campo As Control = c(n.Split("|"c)(0)), l As String = c(n.Split("|"c)(1)).Text
+            If TypeOf campo Is MiaData Then
+                ' "  /  /    " is the empty text of the date mask, the "no date" value throughout.
+                CType(campo, MiaData).MyDate.Text = If(l.Trim <> "", l, "  /  /    ")
+            ElseIf TypeOf campo Is ComboBox Then
+                If l <> "" Then CType(campo, ComboBox).SelectedItem = l Else CType(campo, ComboBox).SelectedIndex = 0
+            Else
+                campo.Text = If(l.Trim <> "", l, "")
+            End If
+        Next
+        protocollopratica(f, False)
+    End Sub
+
+    ''' <summary>
+    ''' BtmConfProt of the protocol panel: register number and date must go together and the number
+    ''' must be free in the register (checkregistro, "INCARICHI" unless given); then the school is locked once a
+    ''' protocol exists, the labels follow the practice type (etichetta) and the form is unlocked.
+    ''' </summary>
+    Public Sub confermaprotpratica(f As Form, etichetta As String, Optional registro As String = "INCARICHI")
+        Dim propat As Control = ctlis(f, campiprotocollo(f)(0)(0).Split("|"c)(0)), nreg As Control = ctlis(f, "nreg"), datreg As MiaData = ctlis(f, "datreg"), codautos As ComboBox = ctlis(f, "codautos")
+        If Trim(propat.Text) <> "" Then
+            Dim Rgx As New System.Text.RegularExpressions.Regex("74[A-Z]{2}[0-9]{6}")
+            Dim Rgx1 As New System.Text.RegularExpressions.Regex("[0-9]{2}[A-Z]{2}[0-9]{6}") 'solo per patente
+            If Rgx.IsMatch(propat.Text) AndAlso Not Rgx1.IsMatch(propat.Text) Then
+                'solo maschera CQC e non maschera patente
+                MsgBox("Il protocollo digitato non è valido. Il formato accettato è di tipo '99AA999999'.")
+                propat.Focus()
+                Exit Sub
+            End If
+        End If
+        'controllo coerenza registro e data registro
+        If nreg.Text.Trim() <> "" And Val(nreg.Text) > 0 And datreg.MyDate.Text = "  /  /    " Then
+            MsgBox("Se digitato il 'Numero Registro', digitare la 'Data Iscrizione Registro'.")
+            datreg.Focus()
+            Exit Sub
+        End If
+        If (nreg.Text.Trim() = "" Or Val(nreg.Text) = 0) Then
+            If datreg.MyDate.Text <> "  /  /    " Then
+                MsgBox("Se il 'Numero Registro' non viene digitato, la 'Data Iscrizione Registro' deve restare vuota.")
+                datreg.Focus()
+                Exit Sub
+            End If
+            ' A zero or blank number is normalised to empty so it is stored as no register entry.
+            nreg.Text = ""
+        End If
+        'Controllo coerenza anno e numero iscrizione nel registro
+        If Not (Val(nreg.Text) > 0) OrElse checkregistro(registro, ctlis(f, "codicecandidato").Text, f, Year(datreg.MyDate.Text), nreg.Text) Then
+            ' The school code is unlocked while there is no protocol, locked once a protocol exists
+            ' and a real school is selected.
+            If Trim(propat.Text) = "" Then
+                codautos.Enabled = True
+            ElseIf codautos.SelectedIndex > 0 Then
+                codautos.Enabled = False
+            End If
+            If Val(nreg.Text) = 0 Then nreg.Text = ""
+            etichette(etichetta)
+            protocollopratica(f, False, False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' "Recupera da anagrafe" (BTMRECU) of the licence-practice forms: the namesakes of the typed
+    ''' surname and name are listed in frmOmoni; the one chosen (its cod_ana left in BTMRECU.Tag)
+    ''' fills personal data, residence and contacts, and, if the user agrees, photo and signature.
+    ''' Returns the chosen one's stored sex (for the form's SEX), Nothing when none is chosen.
+    ''' </summary>
+    Public Function omonimipratica(f As Form) As String
+        Dim c = Function(nome As String) ctlis(f, nome)
+        ' Reset first so a key left over from an earlier recovery cannot reload an old record.
+        c("BTMRECU").Tag = 0
+        If ricercaOmoni(c("cog").Text.Trim, c("Nom").Text.Trim) = "blocca" Then
+            MsgBox("Nessuna corrispondenza in archivio 'ANAGRAFE'")
+        Else
+            frmOmoni.ShowDialog(f)
+        End If
+        If CInt(c("BTMRECU").Tag) <= 0 Then Return Nothing
+        Dim sess As String = Nothing
+        Try
+            Using cn As New MySqlConnection(strMySqlConn)
+                cn.Open()
+                Dim dt As New DataTable
+                Using cmm As New MySqlCommand("select cogn,nom,datan,cittan,provn,cittadinanza,cittae,stat,statoesteso,sess,codfis,topo,indi,nciv,cittar,provr,capr,ubi1,tel1,ubi2,tel2,email, foto, firma from iscritti " &
+                    "LEFT JOIN interno on iscritti.cod_ana = interno.iscritti_cod_ana LEFT JOIN fotodb on iscritti.cod_ana = fotodb.iscritti_cod_ana " &
+                    "LEFT JOIN recapititel on iscritti.cod_ana = recapititel.iscritti_cod_ana WHERE iscritti.cod_ana = " & CInt(c("BTMRECU").Tag), cn)
+                    Using r = cmm.ExecuteReader : dt.Load(r) : End Using
+                End Using
+                ' The joins can return several rows (e.g. several phone rows); only the first is used.
+                If dt.Rows.Count > 0 Then
+                    Dim r0 As DataRow = dt.Rows(0)
+                    ' These fields are always overwritten, with "" when the column is NULL ...
+                    For Each n In {"cogn|cog", "nom|Nom", "codfis|Codf", "indi|Indr", "cittar|Locr", "capr|Capr", "provr|PROVR", "tel1|Ntel1", "tel2|Ntel2", "ubi1|Dtel1", "ubi2|Dtel2", "email|INDIEMAIL", "cittadinanza|Cittadi", "topo|Topr", "nciv|NCIVR"}
+                        c(n.Split("|"c)(1)).Text = r0(n.Split("|"c)(0)).ToString
+                    Next
+                    If r0("datan").ToString <> "" Then CType(c("datn"), MiaData).MyDate.Text = Format(r0("datan"), "dd/MM/yyyy")
+                    ' ... these only when the column holds a value, so empty ones keep what is typed.
+                    For Each n In {"provn|PROVN", "cittan|Locn", "statoesteso|STAEST", "cittae|Loce", "stat|SiglaEst"}
+                        If Not IsDBNullOrEmpty(r0(n.Split("|"c)(0)).ToString) Then c(n.Split("|"c)(1)).Text = r0(n.Split("|"c)(0)).ToString
+                    Next
+                    sess = r0("sess").ToString
+                    ' Values other than "M" and "F" leave SESSO unchanged.
+                    If sess = "M" Then CType(c("SESSO"), ComboBox).SelectedItem = "UOMO"
+                    If sess = "F" Then CType(c("SESSO"), ComboBox).SelectedItem = "DONNA"
+                    ' The stored photo and signature replace the current ones only if the user confirms.
+                    If Not IsDBNull(r0("foto")) Then c("Label49").Visible = False
+                    For Each img In {"foto|Label49|delfoto|FOTO", "firma|Label50|delfirma|FIRMA"}
+                        Dim p() As String = img.Split("|"c)
+                        If Not IsDBNull(r0(p(0))) AndAlso MessageBox.Show("Si vuole utilizzare la stessa '" & p(3) & "' della precedente iscrizione ?", "Ge.C.A. Future", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                            CType(c(p(0)), PictureBox).Image = GetImageFromByteArray(r0(p(0)))
+                            c(p(1)).Visible = False
+                            c(p(2)).Tag = "S"
+                        End If
+                    Next
+                End If
+            End Using
+        Catch ex As Exception
+            MessageBox.Show("Errore Ricerca 'ANAGRAFE' : " & vbLf & ex.Message)
+        End Try
+        Return sess
+    End Function
+
+    ''' <summary>
+    ''' "Acconti" of iscrRinnovo and iscrdup, as iscrEsame's: acconti opens on the candidate's
+    ''' deposits with the form's name, school, enrolment date and type (tipo) in its header.
+    ''' </summary>
+    Public Sub accontipratica(f As Form, tipo As ComboBox)
+        Dim codautos As ComboBox = ctlis(f, "codautos")
+        acconti.lnome.Text = ctlis(f, "Nom").Text
+        acconti.lcognome.Text = ctlis(f, "cog").Text
+        If codautos.SelectedIndex > 0 Then acconti.lcodaut.Text = codautos.SelectedItem
+        acconti.ldatareg.Text = CType(ctlis(f, "datiscr"), MiaData).MyDate.Text
+        If tipo.SelectedIndex > 0 Then acconti.ltipoiscr.Text = tipo.SelectedItem
+        acconti.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' "Saldo Punti Patente" (Button14) of iscrdup, iscrEsame and iscrRinnovo: the balance of the
+    ''' licence npatposs of tax code Codf read from the drivers' portal with the credentials of the
+    ''' school chosen in codautos; shown on Button14, the movements (one per date) in its tooltip.
+    ''' </summary>
+    Public Async Function saldopuntipratica(f As Form, ToolTip1 As ToolTip) As Task
+        Dim codautos As ComboBox = ctlis(f, "codautos"), Codf As Control = ctlis(f, "Codf"), npatposs As Control = ctlis(f, "npatposs")
+        Dim attesa As Control = ctlis(f, "attesa"), BASE As Control = ctlis(f, "BASE"), Button14 As Control = ctlis(f, "Button14")
+
+        ' Item 0 is the prompt entry, so item N maps to dAutoscuole row N-1.
+        If codautos.SelectedIndex = 0 Then
+            MsgBox("Selezionare l'Autoscuola con cui effettuare la connessione.")
+            codautos.Focus()
+            Return
+        End If
+
+        If (Codf.Text.Trim = "" Or npatposs.Text.Trim = "") Then
+
+            MsgBox("Per effettuare la verifica è necessario digitare 'Codice Fiscale' 'Numero Patente Posseduta'.")
+            If Codf.Text.Trim = "" Then
+                Codf.Focus()
+            ElseIf npatposs.Text.Trim = "" Then
+                npatposs.Focus()
+            End If
+            Return
+        End If
+        ' A trimmed licence number under 9 characters is rejected before any request.
+        If npatposs.Text.Trim.Length < 9 Then
+            MsgBox("Il 'Numero Patente' digitato non è corretto.")
+            npatposs.Focus()
+            Return
+        End If
+        attesa.BringToFront()
+        attesa.Visible = True
+        BASE.Enabled = False
+        Try
+
+
+            'sincronizza con patente a punti
+            Dim leggidatop As String = Await modConnPort.recuperasaldopunti("https://www.ilportaledellautomobilista.it/interrogazionipuntipatente/api/v1/puntipatente/cf/" + Codf.Text.Trim + "/" + npatposs.Text.Trim, frmmenu.dAutoscuole.Item("usport", codautos.SelectedIndex - 1).Value.ToString, frmmenu.dAutoscuole.Item("pasportdec", codautos.SelectedIndex - 1).Value.ToString)
+            If leggidatop <> "" Then
+                ' The JSON is wrapped in a "root" element so its fields can be read as child
+                ' elements.
+                Dim doc As XDocument = Newtonsoft.Json.JsonConvert.DeserializeXNode(leggidatop, "root")
+
+                doc.ToString()
+
+                ' Any code other than "200" shows the portal message and skips processing.
+                If doc.Root.Element("codice").Value <> "200" Then
+                    msgeca.avviso.Text = "Errore durante la ricerca del 'Saldo Punti' : " + vbLf + doc.Root.Element("messaggio").Value
+                    msgeca.ShowDialog()
+                Else
+                    'movimenti notifiche da eliminare per evitare doppiioni
+                    Dim queryduplicati = From j In doc.Root.Element("datiPatente").Elements("movPat") _
+                                                                       Group By Key = CStr(j.Element("dataAttribuzionePunteggio")) _
+                                                                       Into g = Group _
+                                        From d In g.Skip(1) _
+                                        Select d
+                    ' Removing from the query detaches the nodes from the document, so only the
+                    ' first movement for each date is kept; three movements on one date leave one.
+                    queryduplicati.Remove()
+
+                    leggipunti2(doc, Button14, ToolTip1)
+
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox("Errore durante l'elaborazione della richiesta." + ex.Message)
+        End Try
+        ' Runs after the Catch too, so the form is always re-enabled.
+        attesa.Visible = False
+        BASE.Enabled = True
+    End Function
+
+
+    ''' <summary>
+    ''' Shows the points balance read from the portal on Button14 and lists the movements (one per
+    ''' date) in its tooltip.
+    ''' </summary>
+    Public Sub leggipunti2(doc As XDocument, Button14 As Control, ToolTip1 As ToolTip)
+        Dim dati As XElement = doc.Root.Element("datiPatente")
+        Button14.Text = dati.Element("saldoPunti").Value
+        Dim elenco As String = "Saldo Punti Patente: " & Button14.Text
+        For Each mov As XElement In dati.Elements("movPat")
+            elenco &= vbLf & mov.Element("dataAttribuzionePunteggio").Value & "  " & mov.Element("punteggio").Value & "  " & mov.Element("descrizione").Value
+        Next
+        ToolTip1.SetToolTip(Button14, elenco)
     End Sub
 #End Region
 
@@ -1313,6 +1712,24 @@ Public Module modulo
     Public Function DecryptData(testo As String) As String
         Return testo
     End Function
+
+    ''' <summary>
+    ''' Opens a WhatsApp chat with the number (spaces dropped, +39 added when it has no prefix) and
+    ''' the text, as the archive's WhatsApp button does (the whatsapp: URI goes to the installed
+    ''' handler); a number that is not valid is refused.
+    ''' </summary>
+    Public Sub apriwhatsapp(tel As String, testo As String)
+        tel = tel.Replace(" ", "")
+        If tel = "" Or Not IsNumeric(tel) Or tel.Length < 7 Then
+            MsgBox("Per avviare WhatsApp è necessario che l'utente abbia registrato un numero valido.")
+            Exit Sub
+        End If
+        If tel.Substring(0, 1) <> "+" Then tel = "+39" & tel
+        Try
+            Process.Start("whatsapp://send?phone=" & tel & "&text=" & Uri.EscapeDataString(testo))
+        Catch ex As Exception
+        End Try
+    End Sub
 #End Region
 
 #Region "ministry web services and portal (issue 10)"

@@ -167,16 +167,7 @@ Partial Class newguide
     ''' button's Tag, checked and prefixed as the archive's own WhatsApp button does.
     ''' </summary>
     Private Sub btnWA_Click(sender As Object, e As EventArgs) Handles btnWA.Click
-        Dim tel As String = If(btnWA.Tag, "").ToString.Replace(" ", "")
-        If tel = "" Or Not IsNumeric(tel) Or tel.Length < 7 Then
-            MsgBox("Per avviare WhatsApp è necessario che l'utente abbia registrato un numero valido.")
-            Exit Sub
-        End If
-        If tel.Substring(0, 1) <> "+" Then tel = "+39" & tel
-        Try
-            Process.Start("whatsapp://send?phone=" & tel & "&text=" & Uri.EscapeDataString("Guida del " & txtdayguida.Text & " alle ore " & txtOraI.Text & " con l'istruttore " & cbIstruttori.Text & "."))
-        Catch ex As Exception
-        End Try
+        apriwhatsapp(If(btnWA.Tag, "").ToString, "Guida del " & txtdayguida.Text & " alle ore " & txtOraI.Text & " con l'istruttore " & cbIstruttori.Text & ".")
     End Sub
 
 End Class

@@ -216,7 +216,7 @@ Partial Class pagoPA
         End If
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click, btnBack.Click, Button2.Click
         ' The form can't be closed while the wait indicator is showing.
         If attesa.Visible = True Then
             MsgBox("Attendere l'esecuzione dell'operazione.")

@@ -20,27 +20,8 @@ Partial Class pagoPA
             cb.Items.AddRange(codautos.Items.Cast(Of Object).ToArray)
             cb.SelectedIndex = 0
         Next
-        Dim dt As New DataTable
-        Try
-            Using cn As New MySqlConnection(strMySqlConn)
-                cn.Open()
-                Using cmd As New MySqlCommand("select desctariffario, categoria, catalogo, codtarif, desctipprat, importi, codtipprat, tariffe from tariffepagopa order by desctariffario, categoria, catalogo, codtipprat", cn)
-                    Using rdr = cmd.ExecuteReader
-                        dt.Load(rdr)
-                    End Using
-                End Using
-            End Using
-        Catch ex As Exception
-            msgeca.avviso.Text = "Errore durante il caricamento delle tariffe pagoPA :" & vbLf & ex.Message
-            msgeca.ShowDialog()
-        End Try
-        tarifBs = New BindingSource With {.DataSource = dt}
+        tarifBs = tariffepagopa(cbTariffari)
         ptarif = -1
-        cbTariffari.Items.Clear()
-        cbTariffari.Items.Add("*** SELEZIONA IL TARIFFARIO ***")
-        For Each t In dt.AsEnumerable.Select(Function(r) r.Field(Of String)("desctariffario")).Distinct
-            cbTariffari.Items.Add(t)
-        Next
         cbTariffari.SelectedIndex = 0
     End Sub
 

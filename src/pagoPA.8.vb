@@ -110,7 +110,7 @@ Partial Class pagoPA
         Dim pagate = Leggi("select r.tariffario, r.codint, count(*) as n, sum(r.abb = 'S') as abb from iuvrich r join iuvcarrelli c on c.idcarrello = r.carrello_idcarrello " &
                            "where c.matri = @id and r.starich = 'P' group by r.tariffario, r.codint", codautos.SelectedItem)
         dgsaldo.Rows.Clear()
-        For Each t In CType(tarifBs.DataSource, DataTable).AsEnumerable.GroupBy(Function(r) CodiceTariffario(r("desctariffario").ToString) & "|" & r("codtipprat").ToString)
+        For Each t In Tributi()
             Dim chiave = t.Key.Split("|"c)
             Dim liberi = Await Saldo(npos, chiave(1), chiave(0))
             If liberi = "" Then Exit Sub
@@ -120,6 +120,25 @@ Partial Class pagoPA
         gbsaldo.BringToFront()
         gbsaldo.Visible = True
         Panel1.Enabled = False
+    End Sub
+
+    ''' <summary>The tributes of the price list, one group per "tariff book code|procedure code".</summary>
+    Private Function Tributi() As IEnumerable(Of IGrouping(Of String, DataRow))
+        Return CType(tarifBs.DataSource, DataTable).AsEnumerable.GroupBy(Function(r) CodiceTariffario(r("desctariffario").ToString) & "|" & r("codtipprat").ToString)
+    End Function
+
+    ''' <summary>"AGGIORNA CREDITI": the free credits on the portal (pPA) of each tribute of the price list, for the school picked.</summary>
+    Private Async Sub AggStato_Click(sender As Object, e As EventArgs) Handles AggStato.Click
+        If codautos3.SelectedIndex <= 0 Then
+            MsgBox("Selezionare il 'CODICE AUTOSCUOLA'.")
+            Exit Sub
+        End If
+        dgTipocrediti.Rows.Clear()
+        For Each t In Tributi()
+            Dim liberi = Await Saldo(codautos3.SelectedIndex - 1, t.Key.Split("|"c)(1), t.Key.Split("|"c)(0))
+            If liberi = "" Then Exit Sub
+            dgTipocrediti.Rows.Add(t.First()("codtarif").ToString & " - " & t.First()("desctipprat").ToString, "", liberi)
+        Next
     End Sub
 
     ''' <summary>Correspondences of the tribute picked: the same procedure code in every tariff book.</summary>

@@ -69,7 +69,7 @@ Partial Public Class resocon
         End If
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnChiudiDett.Click
         GroupTuttoOp.Visible = False
         base.Enabled = True
     End Sub
@@ -106,7 +106,7 @@ Partial Public Class resocon
     End Sub
 
 
-    Private Sub BtnAnteprima_Click(sender As Object, e As EventArgs)
+    Private Sub BtnAnteprima_Click(sender As Object, e As EventArgs) Handles BtnAnteprima.Click
         ' Resets the print selection before the preview renders the document.
         cosastampo = ""
         finestraanteprima.Document = documentodastampare

@@ -32,13 +32,13 @@ Partial Public Class resocon
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         PanDett.Visible = False
         base.Enabled = True
         ' Emptying the grid keeps the next summary from adding onto this one.
         dgProspetto.RowCount = 0
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         ' Nothing is summarised while the collected-total label is blank.
         If Not Ltotincasso.Text.Trim = "" Then
@@ -212,7 +212,7 @@ Partial Public Class resocon
 
         End If
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         cosastampo = "PROSPETTO"
 
@@ -225,7 +225,7 @@ Partial Public Class resocon
         End If
     End Sub
 
-    Private Sub Button1_Click_4(sender As Object, e As EventArgs)
+    Private Sub Button1_Click_4(sender As Object, e As EventArgs) Handles btnAnteProsp.Click
 
         cosastampo = "PROSPETTO"
         finestraanteprima.Document = documentodastampare

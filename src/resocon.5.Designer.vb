@@ -4,6 +4,15 @@
 Partial Class resocon
 
     Private components As System.ComponentModel.IContainer
+    ' Buttons of the VAT summary (Button1 opens it, Button2 prints, btnAnteProsp previews, Button3
+    ' closes), of the report preview and of the operator detail box: the handlers are in the first
+    ' commit, the controls were not.
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btnAnteProsp As System.Windows.Forms.Button
+    Friend WithEvents BtnAnteprima As System.Windows.Forms.Button
+    Friend WithEvents btnChiudiDett As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -534,6 +543,16 @@ Partial Class resocon
         Me.dgPtot.HeaderText = "TOTALE"
         Me.dgProspetto.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgPdescr, Me.dgPacc, Me.dgPgui, Me.dgPCassa, Me.dgPtot})
         Me.Bs = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Button1 = New System.Windows.Forms.Button() With {.Name = "Button1", .Text = "PROSPETTO IVA", .Location = New System.Drawing.Point(416, 252), .Size = New System.Drawing.Size(110, 32)}
+        Me.Panel1.Controls.Add(Me.Button1)
+        Me.BtnAnteprima = New System.Windows.Forms.Button() With {.Name = "BtnAnteprima", .Text = "ANTEPRIMA", .Location = New System.Drawing.Point(674, 1592), .Size = New System.Drawing.Size(110, 32)}
+        Me.base.Controls.Add(Me.BtnAnteprima)
+        Me.Button2 = New System.Windows.Forms.Button() With {.Name = "Button2", .Text = "STAMPA", .Location = New System.Drawing.Point(8, 274), .Size = New System.Drawing.Size(110, 24)}
+        Me.btnAnteProsp = New System.Windows.Forms.Button() With {.Name = "btnAnteProsp", .Text = "ANTEPRIMA", .Location = New System.Drawing.Point(124, 274), .Size = New System.Drawing.Size(110, 24)}
+        Me.Button3 = New System.Windows.Forms.Button() With {.Name = "Button3", .Text = "CHIUDI", .Location = New System.Drawing.Point(540, 274), .Size = New System.Drawing.Size(110, 24)}
+        Me.PanDett.Controls.AddRange(New System.Windows.Forms.Control() {Me.Button2, Me.btnAnteProsp, Me.Button3})
+        Me.btnChiudiDett = New System.Windows.Forms.Button() With {.Name = "btnChiudiDett", .Text = "CHIUDI", .Location = New System.Drawing.Point(580, 380), .Size = New System.Drawing.Size(110, 28)}
+        Me.GroupTuttoOp.Controls.Add(Me.btnChiudiDett)
         Me.dettaglitotali.AutoGenerateColumns = False
         Me.eleOpCancellato.Visible = False
         Me.elecancellato0.Visible = False
@@ -545,6 +564,8 @@ Partial Class resocon
         Me.base.Location = New System.Drawing.Point(0, 0)
         Me.base.Size = New System.Drawing.Size(1180, 700)
         Me.base.Name = "base"
+        ' The panels stand one under the other, taller than the window: they are reached by scrolling.
+        Me.base.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1180, 700)
         Me.Controls.Add(Me.base)
         Me.Name = "resocon"

@@ -338,7 +338,7 @@ Partial Class satispay
         'Button1
         '
         Me.Button1.Name = "Button1"
-        Me.Button1.Location = New System.Drawing.Point(8, 26)
+        Me.Button1.Location = New System.Drawing.Point(980, 630)
         Me.Button1.Size = New System.Drawing.Size(110, 32)
         Me.Button1.Text = "CHIUDI"
         Me.base.Controls.Add(Me.Button1)
@@ -372,7 +372,7 @@ Partial Class satispay
         Me.idcarrello.Name = "idcarrello"
         Me.idcarrello.Location = New System.Drawing.Point(124, 26)
         Me.idcarrello.Size = New System.Drawing.Size(130, 20)
-        Me.idcarrello.Text = "IDCARRELLO"
+        Me.idcarrello.Text = ""
         Me.idcarrello.Visible = False
         Me.base.Controls.Add(Me.idcarrello)
         '
@@ -382,14 +382,14 @@ Partial Class satispay
         'cbEleTrib
         '
         Me.cbEleTrib.Name = "cbEleTrib"
-        Me.cbEleTrib.Location = New System.Drawing.Point(260, 26)
-        Me.cbEleTrib.Size = New System.Drawing.Size(250, 22)
+        Me.cbEleTrib.Location = New System.Drawing.Point(140, 178)
+        Me.cbEleTrib.Size = New System.Drawing.Size(380, 22)
         Me.base.Controls.Add(Me.cbEleTrib)
         '
         'Label6
         '
         Me.Label6.Name = "Label6"
-        Me.Label6.Location = New System.Drawing.Point(516, 26)
+        Me.Label6.Location = New System.Drawing.Point(10, 180)
         Me.Label6.Size = New System.Drawing.Size(130, 20)
         Me.Label6.Text = "RICHIESTE"
         Me.base.Controls.Add(Me.Label6)
@@ -397,7 +397,7 @@ Partial Class satispay
         'btnFree
         '
         Me.btnFree.Name = "btnFree"
-        Me.btnFree.Location = New System.Drawing.Point(652, 26)
+        Me.btnFree.Location = New System.Drawing.Point(610, 134)
         Me.btnFree.Size = New System.Drawing.Size(110, 32)
         Me.btnFree.Text = "PAGAMENTO LIBERO"
         Me.base.Controls.Add(Me.btnFree)
@@ -494,8 +494,8 @@ Partial Class satispay
         'basefree
         '
         Me.basefree.Name = "basefree"
-        Me.basefree.Location = New System.Drawing.Point(164, 64)
-        Me.basefree.Size = New System.Drawing.Size(660, 300)
+        Me.basefree.Location = New System.Drawing.Point(0, 0)
+        Me.basefree.Size = New System.Drawing.Size(1110, 681)
         '
         'txtimpo
         '
@@ -764,8 +764,9 @@ Partial Class satispay
         'gbRicerca
         '
         Me.gbRicerca.Name = "gbRicerca"
-        Me.gbRicerca.Location = New System.Drawing.Point(8, 370)
-        Me.gbRicerca.Size = New System.Drawing.Size(700, 420)
+        Me.gbRicerca.Location = New System.Drawing.Point(8, 8)
+        Me.gbRicerca.Size = New System.Drawing.Size(1094, 640)
+        Me.gbRicerca.Visible = False
         Me.gbRicerca.Text = ""
         '
         'Button6
@@ -778,8 +779,9 @@ Partial Class satispay
         'gbTerzi
         '
         Me.gbTerzi.Name = "gbTerzi"
-        Me.gbTerzi.Location = New System.Drawing.Point(8, 796)
-        Me.gbTerzi.Size = New System.Drawing.Size(700, 420)
+        Me.gbTerzi.Location = New System.Drawing.Point(8, 8)
+        Me.gbTerzi.Size = New System.Drawing.Size(1094, 640)
+        Me.gbTerzi.Visible = False
         Me.gbTerzi.Text = ""
         '
         'Label37
@@ -940,7 +942,7 @@ Partial Class satispay
         'btnAvviso
         '
         Me.btnAvviso.Name = "btnAvviso"
-        Me.btnAvviso.Location = New System.Drawing.Point(576, 1222)
+        Me.btnAvviso.Location = New System.Drawing.Point(370, 134)
         Me.btnAvviso.Size = New System.Drawing.Size(110, 32)
         Me.btnAvviso.Text = "AVVISO"
         Me.base.Controls.Add(Me.btnAvviso)
@@ -1125,8 +1127,8 @@ Partial Class satispay
         'base
         '
         Me.base.Name = "base"
-        Me.base.Location = New System.Drawing.Point(8, 1260)
-        Me.base.Size = New System.Drawing.Size(660, 300)
+        Me.base.Location = New System.Drawing.Point(0, 0)
+        Me.base.Size = New System.Drawing.Size(1110, 681)
         '
         'BtmBackDettaglio
         '
@@ -1139,7 +1141,7 @@ Partial Class satispay
         'Label7
         '
         Me.Label7.Name = "Label7"
-        Me.Label7.Location = New System.Drawing.Point(674, 1260)
+        Me.Label7.Location = New System.Drawing.Point(10, 12)
         Me.Label7.Size = New System.Drawing.Size(130, 20)
         Me.Label7.Text = "AUTOSCUOLA"
         Me.base.Controls.Add(Me.Label7)
@@ -1147,7 +1149,7 @@ Partial Class satispay
         'codautos
         '
         Me.codautos.Name = "codautos"
-        Me.codautos.Location = New System.Drawing.Point(810, 1260)
+        Me.codautos.Location = New System.Drawing.Point(140, 10)
         Me.codautos.Size = New System.Drawing.Size(150, 22)
         Me.base.Controls.Add(Me.codautos)
         '
@@ -1166,7 +1168,7 @@ Partial Class satispay
         'rbIUVfree
         '
         Me.rbIUVfree.Name = "rbIUVfree"
-        Me.rbIUVfree.Location = New System.Drawing.Point(8, 1566)
+        Me.rbIUVfree.Location = New System.Drawing.Point(540, 40)
         Me.rbIUVfree.Size = New System.Drawing.Size(130, 22)
         Me.rbIUVfree.Text = "IUV LIBERO"
         Me.base.Controls.Add(Me.rbIUVfree)
@@ -1174,7 +1176,7 @@ Partial Class satispay
         'rbIUVabb
         '
         Me.rbIUVabb.Name = "rbIUVabb"
-        Me.rbIUVabb.Location = New System.Drawing.Point(144, 1566)
+        Me.rbIUVabb.Location = New System.Drawing.Point(680, 40)
         Me.rbIUVabb.Size = New System.Drawing.Size(130, 22)
         Me.rbIUVabb.Text = "IUV ABBINATO"
         Me.base.Controls.Add(Me.rbIUVabb)
@@ -1182,7 +1184,7 @@ Partial Class satispay
         'btnGenIUV
         '
         Me.btnGenIUV.Name = "btnGenIUV"
-        Me.btnGenIUV.Location = New System.Drawing.Point(280, 1566)
+        Me.btnGenIUV.Location = New System.Drawing.Point(10, 134)
         Me.btnGenIUV.Size = New System.Drawing.Size(110, 32)
         Me.btnGenIUV.Text = "GENERA IUV"
         Me.base.Controls.Add(Me.btnGenIUV)
@@ -1190,7 +1192,7 @@ Partial Class satispay
         'btnPaga
         '
         Me.btnPaga.Name = "btnPaga"
-        Me.btnPaga.Location = New System.Drawing.Point(396, 1566)
+        Me.btnPaga.Location = New System.Drawing.Point(130, 134)
         Me.btnPaga.Size = New System.Drawing.Size(110, 32)
         Me.btnPaga.Text = "PAGA CON SATISPAY"
         Me.base.Controls.Add(Me.btnPaga)
@@ -1198,8 +1200,8 @@ Partial Class satispay
         'gbSing
         '
         Me.gbSing.Name = "gbSing"
-        Me.gbSing.Location = New System.Drawing.Point(8, 1604)
-        Me.gbSing.Size = New System.Drawing.Size(700, 420)
+        Me.gbSing.Location = New System.Drawing.Point(10, 310)
+        Me.gbSing.Size = New System.Drawing.Size(1090, 360)
         Me.gbSing.Text = ""
         Me.gbSing.Visible = False
         Me.base.Controls.Add(Me.gbSing)
@@ -1207,7 +1209,7 @@ Partial Class satispay
         'btnAggRich
         '
         Me.btnAggRich.Name = "btnAggRich"
-        Me.btnAggRich.Location = New System.Drawing.Point(714, 1604)
+        Me.btnAggRich.Location = New System.Drawing.Point(250, 134)
         Me.btnAggRich.Size = New System.Drawing.Size(110, 32)
         Me.btnAggRich.Text = "AGGIORNA"
         Me.base.Controls.Add(Me.btnAggRich)
@@ -1335,7 +1337,7 @@ Partial Class satispay
         'Label2
         '
         Me.Label2.Name = "Label2"
-        Me.Label2.Location = New System.Drawing.Point(830, 1604)
+        Me.Label2.Location = New System.Drawing.Point(10, 42)
         Me.Label2.Size = New System.Drawing.Size(130, 20)
         Me.Label2.Text = "TRIBUTI"
         Me.base.Controls.Add(Me.Label2)
@@ -1343,21 +1345,21 @@ Partial Class satispay
         'cbTrib
         '
         Me.cbTrib.Name = "cbTrib"
-        Me.cbTrib.Location = New System.Drawing.Point(8, 2030)
-        Me.cbTrib.Size = New System.Drawing.Size(250, 22)
+        Me.cbTrib.Location = New System.Drawing.Point(140, 40)
+        Me.cbTrib.Size = New System.Drawing.Size(380, 22)
         Me.base.Controls.Add(Me.cbTrib)
         '
         'listPagati
         '
         Me.listPagati.Name = "listPagati"
-        Me.listPagati.Location = New System.Drawing.Point(264, 2030)
+        Me.listPagati.Location = New System.Drawing.Point(540, 178)
         Me.listPagati.Size = New System.Drawing.Size(200, 120)
         Me.base.Controls.Add(Me.listPagati)
         '
         'btnAbb
         '
         Me.btnAbb.Name = "btnAbb"
-        Me.btnAbb.Location = New System.Drawing.Point(470, 2030)
+        Me.btnAbb.Location = New System.Drawing.Point(490, 134)
         Me.btnAbb.Size = New System.Drawing.Size(110, 32)
         Me.btnAbb.Text = "ABBINA"
         Me.base.Controls.Add(Me.btnAbb)
@@ -1368,7 +1370,7 @@ Partial Class satispay
         'lidcarrello
         '
         Me.lidcarrello.Name = "lidcarrello"
-        Me.lidcarrello.Location = New System.Drawing.Point(586, 2030)
+        Me.lidcarrello.Location = New System.Drawing.Point(760, 178)
         Me.lidcarrello.Size = New System.Drawing.Size(150, 22)
         Me.base.Controls.Add(Me.lidcarrello)
         '

@@ -16,9 +16,69 @@ Partial Public Class satispay
         Else
             codautos.SelectedIndex = If(codautos.Items.Count = 2, 1, 0)
         End If
+        ' The free payment (basefree, opened from the menu) picks its school in codautos2.
+        codautos2.Items.Clear()
+        codautos2.Items.AddRange(codautos.Items.Cast(Of Object).ToArray)
+        codautos2.SelectedIndex = codautos.SelectedIndex
         If cbTrib.Items.Count > 0 AndAlso cbTrib.SelectedIndex < 0 Then cbTrib.SelectedIndex = 0
         rbIUVabb.Checked = Val(If(codautos.Tag, "0").ToString) > 0
         rbIUVfree.Checked = Not rbIUVabb.Checked
+        ' Birth province and state of the third-party payer: row i+1 is row i of the menu's lists.
+        For i As Integer = 0 To frmmenu.Dprovince.RowCount - 1
+            PROVN.Items.Add(Convert.ToString(frmmenu.Dprovince.Item("sigla", i).Value))
+        Next
+        For i As Integer = 0 To frmmenu.Desteri.RowCount - 1
+            STAEST.Items.Add(Convert.ToString(frmmenu.Desteri.Item("statoestero", i).Value))
+        Next
+        tarifBs = tariffepagopa(cbTariffari)
+        cbTariffari.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>"CALCOLA C.F.": the payer's fiscal code from the personal data and the cadastral code of the birthplace (foreign state, or town of the province PROVN).</summary>
+    Private Sub btnCF_Click(sender As Object, e As EventArgs) Handles btnCF.Click
+        Dim codcat As String = ""
+        If STAEST.SelectedIndex > 0 Then
+            codcat = frmmenu.Desteri.Item("codf", STAEST.SelectedIndex - 1).Value.ToString
+        ElseIf PROVN.SelectedIndex > 0 AndAlso Locn.Text.Trim <> "" Then
+            Using conn As New OleDb.OleDbConnection(strconncitta), cmd As New OleDb.OleDbCommand("SELECT cittaecod.codf from cittaecod INNER JOIN province on cittaecod.codprov = province.codprov where cittaecod.comune = ? and province.sigla = ?", conn)
+                cmd.Parameters.AddWithValue("?", Locn.Text.Trim)
+                cmd.Parameters.AddWithValue("?", PROVN.Text)
+                conn.Open()
+                codcat = Convert.ToString(cmd.ExecuteScalar)
+            End Using
+        End If
+        If cog.Text.Trim = "" OrElse Nom.Text.Trim = "" OrElse Not IsDate(datn.MyDate.Text) OrElse SESSO.SelectedIndex <= 0 OrElse codcat = "" Then
+            MsgBox("Indicare cognome, nome, sesso, data e luogo di nascita del pagatore.")
+        Else
+            Codf.Text = CalcCF(cog.Text, Nom.Text, CDate(datn.MyDate.Text), If(SESSO.Text = "DONNA", "F", "M"), codcat)
+        End If
+    End Sub
+
+    ''' <summary>Rows of the price list in the tariff book picked for the third-party payment.</summary>
+    Private Function Tariffe() As IEnumerable(Of DataRow)
+        Return CType(tarifBs.DataSource, DataTable).AsEnumerable.Where(Function(r) r("desctariffario").ToString = cbTariffari.Text)
+    End Function
+
+    Private Shared Sub Riempi(cb As ComboBox, primo As String, voci As IEnumerable(Of String))
+        cb.Items.Clear()
+        cb.Items.Add(primo)
+        cb.Items.AddRange(voci.ToArray)
+        cb.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>Third-party payment: tariff book → category → catalogue → tribute (cbTribTerzi, its procedure code in cbCodTrib at the same index).</summary>
+    Private Sub cbTariffari_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbTariffari.SelectedIndexChanged
+        Riempi(cbCategoria, "*** SELEZIONA LA CATEGORIA ***", Tariffe().Select(Function(r) r("categoria").ToString).Distinct)
+    End Sub
+
+    Private Sub cbCategoria_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbCategoria.SelectedIndexChanged
+        Riempi(cbCatal0, "*** SELEZIONA IL CATALOGO ***", Tariffe().Where(Function(r) r("categoria").ToString = cbCategoria.Text).Select(Function(r) r("catalogo").ToString).Distinct)
+    End Sub
+
+    Private Sub cbCatal0_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbCatal0.SelectedIndexChanged
+        Dim righe = Tariffe().Where(Function(r) r("categoria").ToString = cbCategoria.Text AndAlso r("catalogo").ToString = cbCatal0.Text).GroupBy(Function(r) r("codtipprat").ToString).Select(Function(g) g.First()).ToList
+        Riempi(cbCodTrib, "****", righe.Select(Function(r) r("codtipprat").ToString))
+        Riempi(cbTribTerzi, "*** SELEZIONA LA TARIFFA ***", righe.Select(Function(r) r("codtarif").ToString & " - " & r("desctipprat").ToString))
     End Sub
 
     ''' <summary>Tariff-book code of the header row that precedes tribute item n in cbTrib.</summary>
@@ -47,8 +107,18 @@ Partial Public Class satispay
             MsgBox("Selezionare il tributo da pagare.")
         Else
             btnGenIUV.Enabled = False
-            Await genereIUVESAMEAsyncPR(0, cbTrib.Items(n).ToString.Trim, cbCodTribSING.Items(n).ToString.Trim, codautos.SelectedIndex - 1,
-                                        If(rbIUVabb.Checked, "S", "N"), tariffario(n))
+            Dim causale = cbTrib.Items(n).ToString.Trim, codice = cbCodTribSING.Items(n).ToString.Trim, npos = codautos.SelectedIndex - 1
+            Dim abb = If(rbIUVabb.Checked, "S", "N")
+            ' A linked request takes its payer from the form that opened satispay, as each function reads it.
+            If abb = "S" AndAlso (TypeOf Owner Is iscrCerMed OrElse TypeOf Owner Is iscrPATCQC) Then
+                Await genereIUVSingoloAsyncCM(causale, codice, Owner, npos, abb, tariffario(n))
+            ElseIf abb = "S" AndAlso Not TypeOf Owner Is preGuida Then
+                Await genereIUVSingoloAsyncPR(causale, codice, Owner, npos, abb, tariffario(n))
+            Else
+                Dim candidati = If(TypeOf Owner Is preGuida, CType(Owner, preGuida).eleCandidati.Rows.Cast(Of DataGridViewRow).ToList, New List(Of DataGridViewRow))
+                Dim riga = candidati.FindIndex(Function(r) Convert.ToString(r.Cells("codcand").Value) = Convert.ToString(codautos.Tag))
+                Await genereIUVESAMEAsyncPR(Math.Max(riga, 0), causale, codice, npos, abb, tariffario(n))
+            End If
             btnGenIUV.Enabled = True
         End If
     End Sub
@@ -64,10 +134,11 @@ Partial Public Class satispay
 
     ''' <summary>
     ''' Third-party payment: checks the payer's data and generates the request with its notice
-    ''' (genereIUVSingoloTerzi); the tribute is the "CODE - description" item of cbTribTerzi.
+    ''' (genereIUVSingoloTerzi) for the tribute picked in cbTribTerzi.
     ''' </summary>
     Private Async Sub btnConCarr_Click(sender As Object, e As EventArgs) Handles btnConCarr.Click
-        If codautos.SelectedIndex <= 0 OrElse cbTribTerzi.SelectedIndex <= 0 Then
+        Dim scuola = If(base.Visible, codautos, codautos2)
+        If scuola.SelectedIndex <= 0 OrElse cbTribTerzi.SelectedIndex <= 0 Then
             MsgBox("Selezionare l'autoscuola e il tributo da pagare.")
             Exit Sub
         End If
@@ -76,10 +147,10 @@ Partial Public Class satispay
             Exit Sub
         End If
         Dim voce As String = cbTribTerzi.SelectedItem.ToString
-        Dim codice As String = voce.Split("-"c)(0).Trim
+        Dim codice As String = cbCodTrib.Items(cbTribTerzi.SelectedIndex).ToString
         Dim tariffa As String = If(cbTariffari.SelectedItem, "").ToString.ToUpper
         btnConCarr.Enabled = False
-        If Await genereIUVSingoloTerzi(voce, codice, codautos.SelectedIndex - 1, If(tariffa.Contains("BOLZANO"), "4", If(tariffa.Contains("TRENTO"), "1", If(tariffa.Contains("SICILIA"), "6", "0")))) = "OK" Then
+        If Await genereIUVSingoloTerzi(voce, codice, scuola.SelectedIndex - 1, If(tariffa.Contains("BOLZANO"), "4", If(tariffa.Contains("TRENTO"), "1", If(tariffa.Contains("SICILIA"), "6", "0")))) = "OK" Then
             btnStaAvv.Visible = True
         End If
         btnConCarr.Enabled = True
@@ -96,6 +167,47 @@ Partial Public Class satispay
 
     Private Sub BtmBackDettaglio_Click(sender As Object, e As EventArgs) Handles BtmBackDettaglio.Click
         gbSing.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' "AGGIORNA": the requests of the cart generated (recxpagare fills dgRich), its totals
+    ''' (AggiornaCarrelloSati) and their summaries in the satispay archive (recRichiestesati).
+    ''' </summary>
+    Private Async Sub btnAggRich_Click(sender As Object, e As EventArgs) Handles btnAggRich.Click
+        ' The single-request functions write the cart in lidcarrello, genereIUVESAMEAsyncPR in idcarrello.
+        Dim carrello = If(lidcarrello.Text.Trim <> "", lidcarrello.Text, idcarrello.Text).Trim
+        If codautos.SelectedIndex <= 0 OrElse carrello = "" Then
+            MsgBox("Generare prima lo IUV da pagare.")
+            Exit Sub
+        End If
+        If Await verificatoken(codautos.SelectedIndex - 1) = "KO" Then Exit Sub
+        dgRich.Rows.Clear()
+        Await recxpagare("", carrello, codautos.SelectedIndex - 1, "N")
+        AggiornaCarrelloSati(carrello, codautos.SelectedIndex - 1)
+        Await recRichiestesati(carrello, codautos.SelectedIndex - 1)
+    End Sub
+
+    ''' <summary>"PAGA CON SATISPAY": the cart to pay ("Pagamento Carrello") with its requests and totals brought up to date.</summary>
+    Private Sub btnPaga_Click(sender As Object, e As EventArgs) Handles btnPaga.Click
+        btnAggRich_Click(sender, e)
+        If idcarrello.Text.Trim <> "" OrElse lidcarrello.Text.Trim <> "" Then
+            gbCarrello.BringToFront()
+            gbCarrello.Visible = True
+        End If
+    End Sub
+
+    ''' <summary>A request of the cart: its detail and notices (recxpagare) in gbSing.</summary>
+    Private Async Sub dgRich_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgRich.CellClick
+        If e.RowIndex < 0 OrElse codautos.SelectedIndex <= 0 Then Exit Sub
+        If Await recxpagare(dgRich("dgRichIdR", e.RowIndex).Value.ToString, "", codautos.SelectedIndex - 1, "N") = "OK" Then
+            gbSing.BringToFront()
+            gbSing.Visible = True
+        End If
+    End Sub
+
+    ''' <summary>Notice of the request shown (recxpagare captions the button AVVISO for a request still to pay).</summary>
+    Private Async Sub btnStaAvv_Click(sender As Object, e As EventArgs) Handles btnStaAvv.Click
+        If btnStaAvv.Text = "AVVISO" AndAlso lIdRich.Text.Trim <> "" Then Await stampaavvisopag(codautos.SelectedIndex - 1, lIdRich.Text.Trim)
     End Sub
 
 End Class

@@ -61,23 +61,61 @@ Public Class Archivi2Tests
     End Sub
 
     <Fact>
+    Public Sub AggiornaRinnoviDalCed()
+        Dim prot = Inserisci("RinnovoPatente", "SINCRORIN", "SNCRIN70E12L219X")
+        Dim id = Candidato("SINCRORIN", "CV")
+        Sql("INSERT INTO rinnovi (iscritti_cod_ana, marcaoperativa, stato) VALUES (@p0,@p1,'')", id, prot)
+        Using w As New DialogWatcher()
+            Sincronizza(0).Dispose()
+        End Using
+        Dim r = Sql("SELECT stato, datamarca FROM rinnovi WHERE iscritti_cod_ana = @p0", id).Rows(0)
+        Assert.Equal("PF", r("stato"))
+        Assert.Equal(Today, CDate(r("datamarca")))
+    End Sub
+
+    <Fact>
     Public Sub RecuperaDuplicatiMancantiInArchivio()
         Dim prot = Inserisci("PrenotazioneDuplicato", "RECUPERATO", "RCPLCU70E12L219X")
         Sql("DELETE FROM duplicati WHERE protocollo = @p0", prot)   ' a protocol left by an earlier run of the stand-in
+        Dim f = Recupera(5)
+        Assert.Contains(f.eleRicerca.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("eleprotocollo").Value) = prot)
+        Dim d = Sql("SELECT i.cogn, d.stato FROM duplicati d JOIN iscritti i ON i.cod_ana = d.iscritti_cod_ana WHERE d.protocollo = @p0", prot).Rows(0)
+        Assert.Equal("RECUPERATO", d("cogn"))
+        Assert.Equal("IN", d("stato"))
+        f.Dispose()
+    End Sub
+
+    ''' <summary>Recovery of the requests of one kind (ListTipi 4 renewals, 5 duplicates, 6 CQC) sent today by TO0001.</summary>
+    Private Shared Function Recupera(scelta As Integer) As GarbeTo.sistArchivi
         Dim f As New GarbeTo.sistArchivi()
         f.Show()
-        f.ListTipi.SelectedIndex = 5
+        f.ListTipi.SelectedIndex = scelta
         f.codautos.SelectedItem = "TO0001"
         f.dalpatcqc.MyDate.Text = Today.ToString("dd/MM/yyyy")
         f.alpatcqc.MyDate.Text = Today.ToString("dd/MM/yyyy")
         Using w As New DialogWatcher()
             f.btnRecupera.PerformClick()
         End Using
-        Assert.Contains(f.eleRicerca.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("eleprotocollo").Value) = prot)
-        Dim d = Sql("SELECT i.cogn, d.stato FROM duplicati d JOIN iscritti i ON i.cod_ana = d.iscritti_cod_ana WHERE d.protocollo = @p0", prot).Rows(0)
-        Assert.Equal("RECUPERATO", d("cogn"))
-        Assert.Equal("IN", d("stato"))
-        f.Dispose()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub RecuperaRinnoviMancantiInArchivio()
+        Dim prot = Inserisci("RinnovoPatente", "RECRINNOVO", "RCPRIN70E12L219X", "<dtt:codOperatore>TO0001</dtt:codOperatore>")
+        Sql("DELETE FROM rinnovi WHERE marcaoperativa = @p0", prot)   ' a protocol left by an earlier run of the stand-in
+        Recupera(4).Dispose()
+        Dim d = Sql("SELECT i.cogn, r.stato FROM rinnovi r JOIN iscritti i ON i.cod_ana = r.iscritti_cod_ana WHERE r.marcaoperativa = @p0", prot).Rows(0)
+        Assert.Equal("RECRINNOVO", d("cogn"))
+        Assert.Equal("PF", d("stato"))
+    End Sub
+
+    <Fact>
+    Public Sub RecuperaPatentiCqcMancantiInArchivio()
+        Dim prot = Inserisci("PrenotazionePatentiCqc", "RECCQC", "RCPCQC70E12L219X")
+        Sql("DELETE FROM patenticqc WHERE protocollo = @p0", prot)
+        Recupera(6).Dispose()
+        Dim d = Sql("SELECT i.cogn FROM patenticqc p JOIN iscritti i ON i.cod_ana = p.iscritti_cod_ana WHERE p.protocollo = @p0", prot).Rows(0)
+        Assert.Equal("RECCQC", d("cogn"))
     End Sub
 
     <Fact>
@@ -120,4 +158,25 @@ Public Class Archivi2Tests
         Assert.Equal(New Date(anno, 5, 2), CDate(d("dataabi")))
         f.Close()
     End Sub
+    <Fact>
+    Public Sub ScadenzeAggiornateDalPortale()
+        Dim anno = Year(Now) + 5
+        Inserisci("PrenotazioneDuplicato", "SCADPORTALE", "TSTSPR80A01L219D", "<dtt:numeroPatente>TO7654322S</dtt:numeroPatente><dtt:categoria>B</dtt:categoria><dtt:dataRilascio>02/05/" & (anno - 10) & "</dtt:dataRilascio><dtt:dataScadenza>02/05/" & anno & "</dtt:dataScadenza>")
+        Sql("DELETE FROM dbpatenti WHERE codfis = 'TSTSPR80A01L219D'")
+        Sql("INSERT INTO dbpatenti (cogn, nom, codfis, npatposs, scadpat) VALUES ('SCADPORTALE','LUCA','TSTSPR80A01L219D','TO7654322S',@p0)", New Date(anno, 5, 2))
+        If Not GarbeTo.My.MyProject.Forms.frmmenu.Visible Then GarbeTo.My.MyProject.Forms.frmmenu.Show()   ' the provinces its Shown reads
+        Dim f As New GarbeTo.creascadenze()
+        Using w As New DialogWatcher(Function(x) TypeOf x Is GarbeTo.connessioneportalenew)
+            f.Show()
+            f.cmbTipodoc.SelectedItem = "PATENTE"
+            f.cmbAnno.SelectedItem = CStr(anno)
+            f.BtnAvvia.PerformClick()
+        End Using
+        Dim d = Sql("SELECT datan, tipo, dataabi FROM dbpatenti JOIN abidbpat ON dbpatenti_id = iddbpatenti WHERE codfis = 'TSTSPR80A01L219D'").Rows(0)
+        Assert.Equal(New Date(1970, 5, 12), CDate(d("datan")))
+        Assert.Equal("B", d("tipo"))
+        Assert.Equal(New Date(anno - 10, 5, 2), CDate(d("dataabi")))
+        f.Close()
+    End Sub
+
 End Class

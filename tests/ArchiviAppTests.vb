@@ -204,6 +204,65 @@ Public Class ArchiviAppTests
     End Sub
 
     <Fact>
+    Public Sub ServizioLettereModelliESpedizioni()
+        Dim f = Scadenze()
+        Dim autos = GarbeTo.My.MyProject.Forms.frmmenu.codseri.Text.Trim
+        Sql("DELETE FROM lettere.autoscu WHERE autos = @p0", autos)
+        Sql("DELETE s, fl FROM lettere.flussi fl LEFT JOIN lettere.spediz s ON s.flussi_idflussi = fl.idflussi WHERE fl.autos = @p0", autos)
+        Using w As New DialogWatcher
+            f.btnPanSP.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("non risulta abilitato"))
+        End Using
+        Assert.False(f.gbSpedizioni.Visible)
+        Sql("INSERT INTO lettere.accesso (usersped, passw) VALUES ('postino','segreta')")
+        Sql("INSERT INTO lettere.autoscu (idaccesso, autos, lettera) SELECT MAX(idaccesso), @p0, @p1 FROM lettere.accesso", autos, Text.Encoding.UTF8.GetBytes("{\rtf1 Vi aspettiamo in autoscuola.}"))
+        Sql("INSERT INTO lettere.flussi (nflusso, datainvio, autos) VALUES ('F77', '2026-01-05 14:07', @p0)", autos)
+        Sql("INSERT INTO lettere.spediz (flussi_idflussi, nlotto, dbpatenti_idDbPatenti, npatente, scadpat) SELECT MAX(idflussi), 'L9', (SELECT iddbpatenti FROM db1001.dbpatenti WHERE codfis = 'TSTSCA80A01L424A'), 'TS12345678A', @p0 FROM lettere.flussi", New Date(Year(Now) + 1, 3, 10))
+        f.btnPanSP.PerformClick()
+        Assert.True(f.gbSpedizioni.Visible)
+        Assert.Contains("Vi aspettiamo in autoscuola.", f.corpo2.Text)
+        Dim r = f.eleIscritti.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells("eleNome").Value.ToString = "UNO")
+        Assert.Equal("F77|L9|05/01/2026 14:07:00", r.Cells("spnflusso").Value & "|" & r.Cells("spnspedizione").Value & "|" & r.Cells("spdata").Value)
+        ApriDettaglio(f)
+        f.btnStorico.PerformClick()
+        Assert.True(f.gbStorico.Visible)
+        Assert.Equal("1|F77|L9", String.Join("|", f.dgStorico.Rows(0).Cells.Cast(Of DataGridViewCell)().Take(3).Select(Function(c) c.Value)))
+        f.btnCloseSp.PerformClick()
+        Assert.False(f.gbSpedizioni.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ServizioLettereModificaLetteraELogo()
+        Dim f = Scadenze()
+        Dim autos = GarbeTo.My.MyProject.Forms.frmmenu.codseri.Text.Trim
+        Sql("DELETE FROM lettere.autoscu WHERE autos = @p0", autos)
+        Sql("INSERT INTO lettere.accesso (usersped, passw) VALUES ('postino','segreta')")
+        Sql("INSERT INTO lettere.autoscu (idaccesso, autos) SELECT MAX(idaccesso), @p0 FROM lettere.accesso", autos)
+        f.btnPanSP.PerformClick()
+        f.btnCreaLettera.PerformClick()
+        Assert.True(f.gblettera.Visible)
+        f.corpo2.Text = "Testo sbagliato"
+        f.btnRpristina.PerformClick()
+        Assert.DoesNotContain("sbagliato", f.corpo2.Text)
+        f.corpo2.Text = "Rinnova la patente con noi."
+        f.btnSalvaPdf.PerformClick()
+        Assert.False(f.gblettera.Visible)
+        Dim logo = Path.GetTempFileName() & ".png"
+        Using b As New Bitmap(40, 20)
+            b.Save(logo, Imaging.ImageFormat.Png)
+        End Using
+        Using New DialogWatcher(ScegliFile(logo))
+            f.btnLogo.PerformClick()
+        End Using
+        f.btnConfLogo.PerformClick()
+        Dim r = Sql("SELECT lettera, logo FROM lettere.autoscu WHERE autos = @p0", autos).Rows(0)
+        Assert.Contains("Rinnova la patente con noi.", Text.Encoding.UTF8.GetString(CType(r("lettera"), Byte())))
+        Assert.Equal(New Size(40, 20), GarbeTo.modulo.GetImageFromByteArray(r("logo")).Size)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ArchivioPatentiRilasciatePerAnno()
         Dim anno = Year(Now) - 10
         Sql("DELETE rilasci, iscritti FROM iscritti JOIN rilasci ON iscritti_cod_ana = cod_ana WHERE codfis LIKE 'TSTARC%'")
@@ -219,6 +278,38 @@ Public Class ArchiviAppTests
         Assert.Equal(2, nomi())
         f.nascondiElaborati.Checked = True
         Assert.Equal(1, nomi())
+        f.Close()
+    End Sub
+
+    ''' <summary>Types the path in Mono's file dialog and presses its Open button, as the user picks a file.</summary>
+    Private Shared Function ScegliFile(percorso As String) As Func(Of Form, Boolean)
+        Return Function(d)
+                   If d.GetType().Name <> "DialogForm" Then Return False
+                   Dim priv = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                   Dim fd = d.GetType().GetField("owner", priv).GetValue(d)
+                   CType(GetType(FileDialog).GetField("fileNameComboBox", priv).GetValue(fd), ComboBox).Text = percorso
+                   CType(GetType(FileDialog).GetField("openSaveButton", priv).GetValue(fd), Button).PerformClick()
+                   Return True
+               End Function
+    End Function
+
+    <Fact>
+    Public Sub ArchivioPatentiDaFileDiTesto()
+        Dim elenco = Path.GetTempFileName()
+        File.WriteAllLines(elenco, {"TSTTXT80A01L424A", " TO1234567Z ", "ERRATO"})
+        Dim f As New GarbeTo.creaarchivio()
+        Using New DialogWatcher
+            f.Show()
+            Application.DoEvents()
+        End Using
+        Using w As New DialogWatcher(ScegliFile(elenco))
+            f.Button1.PerformClick()
+            Attendi(Function() w.Seen.Count > 0, 10)
+            Assert.Single(w.Seen)
+        End Using
+        Assert.Equal(elenco, f.txtSorgente.Text)
+        Assert.Equal(2, f.eleIscritti.RowCount)
+        Assert.Equal("TSTTXT80A01L424A|TO1234567Z", f.eleIscritti("elecodf", 0).Value & "|" & f.eleIscritti("elenpatente", 1).Value)
         f.Close()
     End Sub
 

@@ -35,14 +35,6 @@ Public Class CassaTests
         Return GarbeTo.My.Settings.urlpagopa.Replace("pagopa/", "")
     End Function
 
-    Private Shared Sub Attendi(condizione As Func(Of Boolean), Optional secondi As Integer = 20)
-        Dim fine = Now.AddSeconds(secondi)
-        While Not condizione() AndAlso Now < fine
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-    End Sub
-
     Private Shared Sub Invoca(f As Object, metodo As String, ParamArray args As Object())
         f.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(f, args)
     End Sub
@@ -213,9 +205,9 @@ Public Class CassaTests
         Assert.Equal("09876543210|IT60X0542811101000000123456|RF01", String.Join("|", Sql("SELECT piva, iban, regime FROM datifatt WHERE codautos = 'TO0001'").Rows(0).ItemArray))
     End Sub
 
-    <Fact>
-    Public Sub Resocon_DailyIncomeSumsTheReceiptsOfTheOperator()
-        Dim c = Scontrino("GUIDA PRATICA RESOCON")
+    ''' <summary>A cash sale issued today, then today's summary of school TO0001 elaborated with no message.</summary>
+    Private Shared Function ResocontoDiOggi(descrizione As String) As GarbeTo.resocon
+        Dim c = Scontrino(descrizione)
         Using w As New DialogWatcher
             c.btnSendAdE.PerformClick()
         End Using
@@ -228,11 +220,55 @@ Public Class CassaTests
             f.btmElabora.PerformClick()
             Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
         End Using
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Resocon_DailyIncomeSumsTheReceiptsOfTheOperator()
+        Dim f = ResocontoDiOggi("GUIDA PRATICA RESOCON")
         Dim riga = f.eleOperatori.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("elecodiceoperatore").Value.ToString = "1")
         Dim atteso = CDbl(Sql("SELECT SUM(d.qta * d.importo * IF(s.tiposco = 'A', -1, 1)) FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino " &
                               "WHERE DATE(s.dataoraade) = CURDATE() AND s.codaut = 'TO0001' AND s.operatore = 1 AND s.tippag = 'C'").Rows(0)(0))
         Assert.True(atteso >= 50)
         Assert.Equal(atteso, CDbl(riga.Cells("eleContanti").Value), 2)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Resocon_OperatorDetailAndVatSummaryOpenPrintAndClose()
+        Dim f = ResocontoDiOggi("GUIDA PRATICA PROSPETTO")
+        Using w As New DialogWatcher
+            Dim op = f.eleOperatori.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("elecodiceoperatore").Value.ToString = "1")
+            DoppioClic(f.eleOperatori, f.eleOperatori.Columns("elenomeoperatore").Index, op.Index)
+            Assert.True(f.GroupTuttoOp.Visible AndAlso Not f.base.Enabled)
+            f.btnChiudiDett.PerformClick()
+            f.Button1.PerformClick()
+            Assert.True(f.PanDett.Visible AndAlso Not f.base.Enabled AndAlso Not f.GroupTuttoOp.Visible)
+            Dim riga = f.dgProspetto.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("dgPdescr").Value.ToString = "22")
+            Assert.True(CDbl(riga.Cells("dgPCassa").Value) >= 50)
+            f.btnAnteProsp.PerformClick()
+            Assert.True(w.Seen.Count = 1, String.Join(" / ", w.Seen))
+        End Using
+        Dim anteprima As New Printing.PreviewPrintController()
+        f.documentodastampare.PrintController = anteprima
+        f.documentodastampare.Print()
+        Assert.Equal(1, anteprima.GetPreviewPageInfo().Length)
+        f.Button3.PerformClick()
+        Assert.True(Not f.PanDett.Visible AndAlso f.base.Enabled AndAlso f.dgProspetto.Rows.Count = 0)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_WhatsAppNeedsAValidNumber()
+        Dim f = Scontrino("GUIDA PRATICA WHATSAPP")
+        Using w As New DialogWatcher
+            f.btnSendAdE.PerformClick()
+            f.btnScontrino.PerformClick()
+            f.txttel.Text = "12 AB"
+            f.btnWA.PerformClick()
+            Attendi(Function() w.Seen.Count > 0, 5)
+            Assert.Contains("numero valido", String.Join(" ", w.Seen))
+        End Using
         f.Dispose()
     End Sub
 

@@ -50,8 +50,11 @@ Public Class Guide2Tests
     <Fact>
     Public Sub TeoriaEsitiDalPortale()
         Dim f = Seduta("BIANCHIESITI")
-        ' The candidate's outcome as the portal writes it (the stand-in has no exam of his).
-        f.eleCandidati("eleesitoori", 0).Value = "RESPINTO"
+        ' The examiner's outcome of his statino, as the ministry holds it.
+        Using wc As New Net.WebClient()
+            wc.Headers(Net.HttpRequestHeader.ContentType) = "application/x-www-form-urlencoded"
+            wc.UploadString(GarbeTo.My.Settings.urlministero & "_stub/esito", "esito=RESPINTO&marcaOperativa=" & f.eleCandidati("elestatino", 0).Value.ToString)
+        End Using
         Using w As New DialogWatcher(Function(d) TypeOf d Is GarbeTo.connessioneportalenew)
             f.btnEsitiAutomatici.PerformClick()
             Assert.DoesNotContain(w.Seen, Function(s) s.Contains("Errore") Or s.Contains("Impossibile"))

@@ -288,6 +288,17 @@ Public Class GuideTests
         End Using
         Assert.True(CBool(Sql("select presente from presenze where corsi_idcorso = @p0", idcorso).Rows(0)(0)))
 
+        ' One candidate's attendance: a read-only list of the course's lessons, the one above ticked present.
+        Dim singolo As Object = Nothing
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d Is GarbeTo.PRESENZECORSI Then singolo = CType(d, GarbeTo.PRESENZECORSI).PresenzeSingolo("prePres", 0).Value
+                                         Return False
+                                     End Function)
+            f.eleIscritti.CurrentCell = f.eleIscritti("iscrCognome", 0)
+            f.btnPresSingolo.PerformClick()
+        End Using
+        Assert.Equal(True, singolo)
+
         ' The list of participants drawn by Mostampe from this form.
         f.cmbStampe.SelectedItem = "ELENCO PARTECIPANTI"
         Dim pagine As New Printing.PreviewPrintController()

@@ -82,6 +82,9 @@ Public Class IscrizioniTests
         f.tipcqc.SelectedIndex = 1
         f.CBpC.Checked = True
         f.INDIEMAIL.Text = "anna@prova.it"
+        ' The province list starts with the blank "***": the first province of the menu's list is a choice like the others.
+        Dim prima = GarbeTo.My.MyProject.Forms.frmmenu.Dprovince("sigla", 0).Value.ToString
+        f.PROVN.SelectedItem = prima
         Using w As New DialogWatcher
             f.btmconf.PerformClick()
             Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
@@ -92,6 +95,7 @@ Public Class IscrizioniTests
         Assert.Equal("RR", r("rich"))
         Assert.Equal("F", r("sess"))
         Assert.Equal("C", r("categpat"))
+        Assert.Equal(prima, r("provn"))
         Assert.Equal(CInt(r("cod_ana")), GarbeTo.modulo.codicecandidatoricerca)
         Assert.Equal(1, Sql("SELECT * FROM abilitazioni WHERE iscritti_cod_ana=@p0 AND tipo='C'", r("cod_ana")).Rows.Count)
         Assert.Equal(1, Sql("SELECT * FROM logope WHERE idsoggetto=@p0 AND operazione='GA'", r("cod_ana")).Rows.Count)
@@ -145,6 +149,14 @@ Public Class IscrizioniTests
         f.Dispose()
     End Sub
 
+    ''' <summary>Answers Yes to a question box; other dialogs are closed by the watcher.</summary>
+    Private Shared Function RispondiSi(d As Form) As Boolean
+        Dim b = d.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = "Yes" OrElse x.Text.Replace("&", "") = "Sì")
+        If b Is Nothing Then Return False
+        b.PerformClick()
+        Return True
+    End Function
+
     ''' <summary>A stored price removed from the list (answering Yes to the question) is deleted by the save.</summary>
     <Fact>
     Public Sub ListinoTogliVoce()
@@ -153,13 +165,7 @@ Public Class IscrizioniTests
         Dim f = Apri(New GarbeTo.iscrAltro(), id)
         f.schede.SelectedTab = f.TabPage3
         f.dgPrezzi.CurrentCell = f.dgPrezzi(0, 0)
-        Dim si = Function(d As Form)
-                     Dim b = d.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = "Yes" OrElse x.Text.Replace("&", "") = "Sì")
-                     If b Is Nothing Then Return False
-                     b.PerformClick()
-                     Return True
-                 End Function
-        Using w As New DialogWatcher(si)
+        Using w As New DialogWatcher(AddressOf RispondiSi)
             f.btnEliPr.PerformClick()
             f.btmconf.PerformClick()
             Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
@@ -269,6 +275,92 @@ Public Class IscrizioniTests
         File.Delete(carta)
         Assert.Equal("Nessuna carta inserita nel lettore.", GarbeTo.ScanReadervb.Leggi(f))
         Environment.SetEnvironmentVariable("GARBETO_CARDFILE", Nothing)
+        f.Dispose()
+    End Sub
+
+    ''' <summary>Stampe over an enrolment form, as its Stampe button opens it, on the given document.</summary>
+    Private Shared Function Documenti(f As Form, documento As String) As GarbeTo.Stampe
+        GarbeTo.modulo.posizione2 = AppDomain.CurrentDomain.BaseDirectory
+        Dim s As New GarbeTo.Stampe()
+        s.Show(f)
+        s.EleDocumenti.SelectedItem = documento
+        Return s
+    End Function
+
+    ''' <summary>
+    ''' The PDF documents read the form's fields late-bound under the names of the other practices: the held
+    ''' categories as abiposs (tPatPoss of iscrAltro, abiPoss of iscrCerMed), the requested one as patrich (catr of iscrNaut).
+    ''' </summary>
+    <Fact>
+    Public Sub DocumentiConIDatiDellIscrizione()
+        Dim casi = {(Apri(New GarbeTo.iscrAltro()), "RICHIESTA PERMESSO INTERNAZIONE DI GUIDA", "\(Abilitazioni:\)[^(]*\(B\)"),
+                    (Apri(New GarbeTo.iscrCerMed()), "RICHIESTA PERMESSO INTERNAZIONE DI GUIDA", "\(Abilitazioni:\)[^(]*\(B\)"),
+                    (Apri(New GarbeTo.iscrNaut()), "DOMANDA X CAPITANERIA - 'MODULO UNICO'", "\(Patente:\)[^(]*\(CATEGORIA B\)")}
+        For Each c In casi
+            Dim f As Form = c.Item1
+            If TypeOf f Is GarbeTo.iscrNaut Then CType(f, GarbeTo.iscrNaut).catr.SelectedItem = "CATEGORIA B" Else CType(GarbeTo.modulo.ctlis(f, "CBpB"), CheckBox).Checked = True
+            Dim inizio = Now.AddSeconds(-1)
+            Dim s = Documenti(f, c.Item2)
+            Using w As New DialogWatcher()
+                s.StaDocPdf.PerformClick()
+            End Using
+            Dim pdf = New DirectoryInfo(Path.GetTempPath()).GetFiles("gec*.pdf").Where(Function(x) x.LastWriteTime >= inizio).OrderBy(Function(x) x.LastWriteTime).Last()
+            Assert.Matches(c.Item3, Text.Encoding.GetEncoding(1252).GetString(New iTextSharp.text.pdf.PdfReader(pdf.FullName).GetPageContent(1)))
+            s.Close()
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>The C.Q.C. certificate from a course asks for the course type (cmbCorsi, read late-bound) before printing.</summary>
+    <Fact>
+    Public Sub AttestatoCQCChiedeIlTipoCorso()
+        Dim f = Apri(New GarbeTo.iscrCorso())
+        f.TIPOISCR.SelectedItem = "CORSI C.Q.C."
+        Dim s = Documenti(f, "ATTESTATO CORSO C.Q.C.")
+        Using w As New DialogWatcher()
+            s.BtnStampanti.PerformClick()
+            Assert.Contains(w.Seen, Function(m) m.Contains("'TIPO CORSO'"))
+        End Using
+        s.Close()
+        f.Dispose()
+    End Sub
+
+    ''' <summary>pagoPA credit balance of the medical certificate (BOLLO) and of the supervised driving (7O), read from the portal's cassetto.</summary>
+    <Fact>
+    Public Sub CreditiPagoPA()
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Dim c = Apri(New GarbeTo.iscrCerMed()), g = Apri(New GarbeTo.iscrGUIACC())
+        For Each b In {c.BtnSalCred, g.Button8}
+            Using w As New DialogWatcher()
+                CType(GarbeTo.modulo.ctlis(b.FindForm(), "codautos"), ComboBox).SelectedItem = "TO0001"
+                Dim t = b.Parent
+                While Not TypeOf t Is TabPage
+                    t = t.Parent
+                End While
+                CType(t.Parent, TabControl).SelectedTab = t
+                b.PerformClick()
+                Dim fine = Now.AddSeconds(20)
+                While w.Seen.Count = 0 AndAlso Now < fine
+                    Application.DoEvents()
+                End While
+                Assert.Matches("I crediti pagoPA disponibile per :.*(N019 - IMPOSTA DI BOLLO|N003 - AUTORIZZAZIONE GUIDA ACCOMPAGNATA).*ammontano a \d+", w.Seen(0).Replace(vbLf, " "))
+            End Using
+        Next
+        c.Dispose()
+        g.Dispose()
+    End Sub
+
+    ''' <summary>A foreign state of birth on the medical certificate clears the Italian place of birth once the user agrees.</summary>
+    <Fact>
+    Public Sub StatoEsteroTogliePaeseItaliano()
+        Dim f = Apri(New GarbeTo.iscrCerMed())
+        f.Locn.Text = "TORINO"
+        f.STAEST.SelectedIndex = 1
+        Using w As New DialogWatcher(AddressOf RispondiSi)
+            f.GetType().GetMethod("STAEST_Validating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.STAEST, New ComponentModel.CancelEventArgs()})
+        End Using
+        Assert.Equal("", f.Locn.Text)
+        Assert.Equal(1, f.STAEST.SelectedIndex)
         f.Dispose()
     End Sub
 End Class

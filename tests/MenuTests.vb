@@ -93,6 +93,28 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub Highlight_OfAQuizSessionOpensTheSessionForItsOutcomes()
+        Sql("INSERT INTO sedute (desame, fascia, sede, tipo) VALUES (CURDATE(), 'AM', 'SEDE EVIDENZA', 'T')")
+        Dim id = CInt(Sql("SELECT MAX(idseduta) FROM sedute").Rows(0)(0))
+        Sql("INSERT INTO evidenze (idsorgente, tipologia, descrizione, dataattivazione) VALUES (@p0, 'ESAMIQUIZ', 'ARCHIVIARE ESITI ESAMI QUIZ', CURDATE())", id)
+        GarbeTo.modulo.caricaevidenze()
+        Dim riga = menu.eleEvidenze.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("eleidsorgente").Value) = id AndAlso r.Cells("eletipologia").Value.ToString = "ESAMIQUIZ").Index
+        menu.eleEvidenze.CurrentCell = menu.eleEvidenze.Item(0, riga)
+        Dim dett As New dettEvidenza(), sede = ""
+        dett.Show()
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d IsNot preTeoria Then Return False
+                                         sede = CType(d, preTeoria).sedeesame.Text
+                                         d.Dispose()
+                                         Return True
+                                     End Function)
+            dett.btnApri.PerformClick()
+        End Using
+        dett.Dispose()
+        Assert.Equal("SEDE EVIDENZA", sede)
+    End Sub
+
+    <Fact>
     Public Sub RenewalByProtocol_OpensTheRenewalOrSaysWhyNot()
         Sql("DELETE FROM rinnovi WHERE marcaoperativa = 'AAU1990001'")
         Sql("INSERT INTO iscritti (cogn, nom) VALUES ('ROSSI', 'MARIO')")

@@ -20,8 +20,17 @@ Public Class Pratiche2Tests
         Next
     End Sub
 
-    Private Shared Sub Clic(f As Form, handler As String)
-        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, EventArgs.Empty})
+    ''' <summary>Brings forward the tab that holds c, as the user does before using it.</summary>
+    Private Shared Sub MostraScheda(c As Control)
+        Dim scheda = c.Parent
+        While Not TypeOf scheda Is TabPage
+            scheda = scheda.Parent
+        End While
+        DirectCast(scheda.Parent, TabControl).SelectedTab = DirectCast(scheda, TabPage)
+    End Sub
+
+    Private Shared Sub Clic(f As Form, handler As String, Optional sender As Object = Nothing)
+        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {sender, EventArgs.Empty})
     End Sub
 
     ''' <summary>Sends a request to the ministry stand-in with the school's portal credentials; returns its protocol.</summary>
@@ -122,11 +131,7 @@ Public Class Pratiche2Tests
     Public Sub DuplicatoPannelliPagamentoEStato()
         Dim f As New GarbeTo.iscrdup()
         f.Show()
-        Dim scheda = f.panPagopa.Parent
-        While Not TypeOf scheda Is TabPage
-            scheda = scheda.Parent
-        End While
-        f.schede.SelectedTab = DirectCast(scheda, TabPage)
+        MostraScheda(f.panPagopa)
         f.TIPPAG.SelectedItem = "PAGOPA"
         Assert.True(f.panPagopa.Visible)
         Assert.False(f.Panrecucre.Visible)
@@ -154,5 +159,257 @@ Public Class Pratiche2Tests
             Clic(f, "MostraRegistri_Click")
         End Using
         Assert.Equal("Incarichi", tipo)
+    End Sub
+
+    <Fact>
+    Public Sub EsameERinnovoSaldoPuntiDalPortale()
+        For Each f As Form In {New GarbeTo.iscrEsame(), New GarbeTo.iscrRinnovo()}
+            f.Show()
+            CType(f.Controls.Find("codautos", True)(0), ComboBox).SelectedItem = "TO0001"
+            f.Controls.Find("Codf", True)(0).Text = "RSSMRA80A01L219X"
+            f.Controls.Find("npatposs", True)(0).Text = "TO1234567A"
+            Dim saldo = f.Controls.Find("Button14", True)(0)
+            Using w As New DialogWatcher
+                Clic(f, "Button14_Click")
+                Dim limite = Now.AddSeconds(20)
+                While saldo.Text = "?" AndAlso Now < limite
+                    Application.DoEvents()
+                End While
+                Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+            End Using
+            Assert.Equal("20", saldo.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoAccontiDelCandidato()
+        Dim f As New GarbeTo.iscrRinnovo()
+        f.Show()
+        f.cog.Text = "ACCONTO"
+        f.codautos.SelectedItem = "TO0001"
+        Dim intestazione As String = ""
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d Is GarbeTo.acconti Then intestazione = DirectCast(d, GarbeTo.acconti).lcognome.Text & "|" & DirectCast(d, GarbeTo.acconti).lcodaut.Text
+                                         Return False
+                                     End Function)
+            f.btnAcc.PerformClick()
+        End Using
+        Assert.Equal("ACCONTO|TO0001", intestazione)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoCertificatoStatoERitentaPagamento()
+        Dim prot = Invia("inserimentoPrimaFaseCertificatoMedico", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>CERTO</dtt:cognome><dtt:nome>LIA</dtt:nome><dtt:codiceFiscale>CRTLIA80A41L219X</dtt:codiceFiscale><dtt:tipologiaPagamento>NP</dtt:tipologiaPagamento>")
+        Dim f As New GarbeTo.iscrdup()
+        f.Show()
+        f.cmCodautos.SelectedItem = "TO0001"
+        f.protmedico.Text = prot
+        MostraScheda(f.cmPagam)
+        Using w As New DialogWatcher
+            Clic(f, "cmAggStato_Click", f.cmAggStato)
+            Assert.True(f.cmStatorich.Text = "PRIMA FASE", String.Join(" // ", w.Seen))
+            Assert.Equal("PF", f.cmStatorichCod.Text)
+            Clic(f, "cmAggStato_Click", f.cmRitPag)
+            Assert.Contains("PAGAMENTO DA RIPETERE", w.Seen(1))
+            f.cmStatorich.SelectedItem = "PAGAMENTO DA RIPETERE"
+            Assert.Equal("RP", f.cmStatorichCod.Text)
+            f.cmPagam.SelectedItem = "PAGOPA"
+            Assert.True(f.panCertpagoPA.Visible AndAlso f.cmRitPag.Visible)
+            Clic(f, "cmAggStato_Click", f.cmRitPag)
+            Assert.Contains("rigenerata", w.Seen(2))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoListinoAggiungeVoce()
+        Dim f As New GarbeTo.iscrRinnovo()
+        f.Show()
+        Dim righe = f.dgPrezzi.Rows.Count
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is GarbeTo.ConfPrezzi Then Return False
+                                         Dim c = DirectCast(d, GarbeTo.ConfPrezzi)
+                                         c.txtFree.Text = "BOLLO"
+                                         c.impo.Text = "16"
+                                         c.btnConf.PerformClick()
+                                         Return True
+                                     End Function)
+            Clic(f, "btnAddPr_Click", f.btnAddPr)
+        End Using
+        Assert.Equal(righe + 1, f.dgPrezzi.Rows.Count)
+        Assert.Equal("BOLLO", f.dgPrezzi.Item("dgDescr", righe).Value)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoApreAnnotazioniEPortale()
+        Dim f As New GarbeTo.iscrdup()
+        f.Show()
+        Dim aperti As New List(Of String)
+        Using w As New DialogWatcher(Function(d)
+                                         aperti.Add(d.GetType.Name)
+                                         Return False
+                                     End Function)
+            Clic(f, "btnVediAnnot_Click")
+            Clic(f, "Button3_Click")
+        End Using
+        Assert.Equal({"Annoteadatt", "Portale"}, aperti.Distinct())
+    End Sub
+
+    <Fact>
+    Public Sub EsameCategoriaPossedutaMostraAnnotazioni()
+        Dim f As New GarbeTo.iscrEsame()
+        f.Show()
+        MostraScheda(f.CBpB)
+        f.CBpB.Checked = True
+        Assert.True(f.ann1B.Visible AndAlso f.dataB.Visible)
+        Assert.Equal(Color.DarkOliveGreen, f.CBpB.BackColor)
+        Assert.Contains("B", f.tPatPoss.Text)
+        f.CBpB.Checked = False
+        Assert.False(f.ann1B.Visible)
+        Assert.Equal("", f.tPatPoss.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoNoteDelCandidato()
+        Dim f As New GarbeTo.iscrdup()
+        f.Show()
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is GarbeTo.VisNote Then Return False
+                                         DirectCast(d, GarbeTo.VisNote).txtNote.Text = "PORTARE FOTO"
+                                         DirectCast(d, GarbeTo.VisNote).btmConf.PerformClick()
+                                         Return True
+                                     End Function)
+            Clic(f, "btmNote_Click")
+        End Using
+        Assert.Equal("PORTARE FOTO", f.txtNote.Text)
+        Assert.Equal(Color.Chartreuse, f.btmNote.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoFotoDaScansione()
+        Dim f As New GarbeTo.iscrRinnovo()
+        f.Show()
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is GarbeTo.scansione Then Return False
+                                         Dim s = DirectCast(d, GarbeTo.scansione)
+                                         s.foto2.Image = New Bitmap(400, 480) : s.fotopresa.Text = "si"
+                                         s.btnconf.PerformClick()
+                                         Return True
+                                     End Function)
+            Clic(f, "foto_DoubleClick")
+        End Using
+        Assert.Equal(New Size(260, 315), f.foto.Image.Size)
+        Assert.Equal("S", f.delfoto.Tag)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoStampaDaStampe()
+        Dim f As New GarbeTo.iscrdup()
+        f.Show()
+        f.cog.Text = "STAMPATO"
+        Dim pagine As New Drawing.Printing.PreviewPrintController()
+        Dim elenco As New List(Of String)
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is GarbeTo.Stampe Then Return False
+                                         Dim s = DirectCast(d, GarbeTo.Stampe)
+                                         elenco.AddRange(s.EleDocumenti.Items.Cast(Of Object).Select(Function(x) x.ToString))
+                                         s.EleDocumenti.SelectedItem = "DATA E LUOGO DI NASCITA"
+                                         s.documentodastampare.PrintController = pagine
+                                         s.documentodastampare.Print()
+                                         s.Close()
+                                         Return True
+                                     End Function)
+            Clic(f, "btmStampe_Click")
+        End Using
+        Assert.Equal(1, pagine.GetPreviewPageInfo().Length)
+        Assert.Contains("PERMESSO PROVVISORIO QUALIFICAZIONE CQC", elenco)
+        Assert.DoesNotContain("FAC-SIMILE FOGLIO ROSA", elenco)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoCalcolaCodiceFiscale()
+        Dim f As New GarbeTo.iscrdup()
+        f.Show()
+        f.cog.Text = "ROSSI"
+        f.Nom.Text = "MARIO"
+        f.datn.MyDate.Text = "01/01/1980"
+        f.Locn.Text = "TORINO"
+        f.PROVN.SelectedItem = "TO"
+        Using w As New DialogWatcher
+            Clic(f, "btnCF_Click")
+            Assert.Contains("Alcuni dati", w.Seen.Single())
+            f.SESSO.SelectedItem = "UOMO"
+            Clic(f, "btnCF_Click")
+        End Using
+        Assert.Equal("L219", f.CODCODF.Text)
+        Assert.StartsWith("RSSMRA80A01L219", f.Codf.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ModificaProtocolloEAnnulla()
+        For Each f As Form In {New GarbeTo.iscrdup(), New GarbeTo.iscrEsame(), New GarbeTo.iscrRinnovo(), New GarbeTo.iscrPATCQC()}
+            f.Show()
+            Dim c = Function(nome As String) f.Controls.Find(nome, True)(0)
+            Dim prot = c(If(TypeOf f Is GarbeTo.iscrEsame, "PROTOCO", "propat"))
+            Dim numero = If(TypeOf f Is GarbeTo.iscrRinnovo, "TOU1123450", "75TO123450")
+            c("l" & prot.Name).Text = numero
+            prot.Text = numero
+            Clic(f, "btmModProt_Click")
+            Assert.False(c("TabPage2").Enabled)
+            Assert.Equal(Color.DarkKhaki, prot.Parent.BackColor)
+            prot.Text = "75TO999999"
+            c("nreg").Text = "5"
+            Using w As New DialogWatcher
+                Clic(f, "BtmConfProt_Click")
+                Assert.Contains("Data Iscrizione Registro", w.Seen.Single())
+            End Using
+            Clic(f, "btnAnnulla_Click")
+            Assert.Equal(numero, prot.Text)
+            Assert.Equal("", c("nreg").Text)
+            Assert.True(c("TabPage2").Enabled AndAlso c("btmback").Enabled)
+            Assert.Equal(Color.Navy, prot.Parent.BackColor)
+            Clic(f, "btmModProt_Click")
+            prot.Text = numero.Replace("1234", "9876")
+            Clic(f, "BtmConfProt_Click")
+            Assert.True(c("TabPage2").Enabled)
+            Assert.Equal(numero.Replace("1234", "9876"), prot.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoRecuperaOmonimoDallAnagrafe()
+        Dim cogn = "OMONIMO" & Now.Ticks Mod 100000000
+        Sql("INSERT INTO iscritti (cogn, nom, datan, codfis, sess, cittar) VALUES (@p0, 'IRMA', '1970-05-06', 'MNMRMI70E46L219X', 'F', 'TORINO')", cogn)
+        Dim f As New GarbeTo.iscrRinnovo()
+        f.Show()
+        f.cog.Text = cogn
+        f.Nom.Text = "IR"
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is GarbeTo.frmOmoni Then Return False
+                                         DirectCast(d, GarbeTo.frmOmoni).btmconf.PerformClick()
+                                         Return True
+                                     End Function)
+            Clic(f, "BTMRECU_Click")
+        End Using
+        Assert.Equal("IRMA", f.Nom.Text)
+        Assert.Equal("MNMRMI70E46L219X", f.Codf.Text)
+        Assert.Equal("06/05/1970", f.datn.MyDate.Text)
+        Assert.Equal("DONNA", f.SESSO.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoLuogoRilascioPatente()
+        Dim f As New GarbeTo.iscrRinnovo()
+        f.Show()
+        f.npatposs.Text = "TO1234567A"
+        f.emiss.MyDate.Text = "01/02/2010"
+        Clic(f, "emiss_Validated")
+        Assert.Equal("MCTC-TO", f.luogo.Text)
+        f.npatposs.Text = "TO12"
+        Dim e As New System.ComponentModel.CancelEventArgs
+        Using w As New DialogWatcher
+            f.GetType().GetMethod("npatposs_Validating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.npatposs, e})
+            Assert.Contains("non è valido", w.Seen.Single())
+        End Using
+        Assert.True(e.Cancel)
     End Sub
 End Class

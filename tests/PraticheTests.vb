@@ -122,6 +122,7 @@ Public Class PraticheTests
         Assert.Equal("ROSSI", visto.cog.Text)
         Assert.Equal("MARIA", visto.Nom.Text)
         Assert.Equal("75TO123456", visto.PROTOCO.Text)
+        Assert.Equal("TO", visto.prefprot.Text.Trim)
         Assert.Equal("10/06/2027", visto.scadins.MyDate.Text)
         Assert.False(visto.btmTrasm.Enabled)
         visto.Dispose()
@@ -307,6 +308,9 @@ Public Class PraticheTests
         GetType(GarbeTo.conteggi).GetMethod("lTRINNOVI_DoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.lTRINNOVI, EventArgs.Empty})
         Assert.True(f.GroupDettaglio.Visible)
         Assert.Equal(1, f.eleiscrittiDup.Rows(0).Cells("ncoldup").Value)
+        f.Button2.PerformClick()
+        Assert.False(f.GroupDettaglio.Visible)
+        Assert.True(f.base.Enabled)
         f.Dispose()
     End Sub
 

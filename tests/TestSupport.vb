@@ -27,6 +27,15 @@ Public Module TestSupport
         GarbeTo.modulo.livcooper = level
     End Sub
 
+    ''' <summary>Pumps the form messages until the condition holds (async handlers go on there), at most the given seconds.</summary>
+    Public Sub Attendi(condizione As Func(Of Boolean), Optional secondi As Integer = 20)
+        Dim fine = Now.AddSeconds(secondi)
+        While Not condizione() AndAlso Now < fine
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+    End Sub
+
     ''' <summary>Raises a grid's CellDoubleClick on the given cell, as a double-click of the user does.</summary>
     Public Sub DoppioClic(grid As DataGridView, colonna As Integer, riga As Integer)
         grid.CurrentCell = grid.Item(colonna, riga)

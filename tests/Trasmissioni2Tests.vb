@@ -14,11 +14,8 @@ Public Class Trasmissioni2Tests
         menu.Lutente.Text = "OPERATORE TEST"
     End Sub
 
-    ''' <summary>The duplicate and renewal forms shown here (default instances) are closed, so that others can open them as dialogs.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is GarbeTo.iscrdup OrElse TypeOf x Is GarbeTo.iscrRinnovo).ToList()
-            f.Close()
-        Next
+        TrasmissioniTests.ChiudiPratiche()
     End Sub
 
     ''' <summary>The exam practice form (default instance, as Trasmiss reads it) with a request sent to the stand-in.</summary>
@@ -136,30 +133,17 @@ Public Class Trasmissioni2Tests
         f.cog.Text = "SOSTITUTA"
         f.datn.MyDate.Text = "12/05/1990"
         f.npatposs.Text = "TO1112223S"
-        Dim prima = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").Length
+        Dim inizio = Now.AddSeconds(-1)
         Using w As New DialogWatcher()
             f.tipoiscr.SelectedItem = "DUPL. DETERIORAMENTO"
             Invia(f, "operaz7").Dispose()
         End Using
-        Dim pdf = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").OrderBy(Function(x) IO.File.GetLastWriteTime(x)).Last()
-        Assert.Equal(prima + 1, IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").Length)
-        Assert.Contains(f.propat.Text, IO.File.ReadAllText(pdf))
+        Assert.Contains("Protocollo " & f.propat.Text, TrasmissioniTests.PdfDa(inizio))
     End Sub
 
     <Fact>
     Public Sub RinnovoDatiMediciConLoginMedico()
-        Dim r = GarbeTo.My.MyProject.Forms.iscrRinnovo
-        If Not r.Visible Then r.Show()
-        If r.codautos.Items.Count = 0 Then r.codautos.Items.AddRange({"****", "TO0001"})
-        r.codautos.SelectedIndex = 1
-        r.cog.Text = "MEDICATO"
-        r.Nom.Text = "ELENA"
-        r.datn.MyDate.Text = "03/04/1960"
-        r.Codf.Text = "MDCLNE60D43L219W"
-        r.npatposs.Text = "TO7654321M"
-        r.TIPPAG.SelectedItem = "RECUPERO CREDITO"
-        r.propat.Text = ""
-        r.codicecandidato.Text = "0"
+        Dim r = TrasmissioniTests.Rinnovo("MEDICATO", "MDCLNE60D43L219W", "TO7654321M")
         GarbeTo.modulo.userMedico = ""
         ' the doctor types his credentials in the dialog the renewal opens
         Dim medico = Function(x As Form)
@@ -172,7 +156,7 @@ Public Class Trasmissioni2Tests
                      End Function
         Using w As New DialogWatcher(medico)
             Invia(r, "Oprinn1").Dispose()
-            Assert.StartsWith("CVA", r.propat.Text)
+            Assert.Matches("^[A-Z]{2}U1[0-9]{6}$", r.propat.Text)
             r.datvis.MyDate.Text = Now.ToShortDateString
             Invia(r, "Oprinn6").Dispose()
         End Using
@@ -206,5 +190,60 @@ Public Class Trasmissioni2Tests
         Assert.Equal("ELENCATO PIA", p("cognome"))
         Assert.Equal(2, CInt(p("turno")))
         c.Close()
+    End Sub
+
+    ''' <summary>The medical-certificate form (default instance) with a first phase sent, no payment.</summary>
+    Private Shared Function CertificatoInviato(cognome As String, codf As String) As GarbeTo.iscrCerMed
+        Dim c = TrasmissioniTests.Certificato(cognome, codf)
+        c.cmPagam.SelectedItem = "NESSUNO"
+        Invia(c, "opmed1").Dispose()
+        Assert.Equal("PRIMA FASE", c.statorichiesta.Text)
+        Return c
+    End Function
+
+    <Fact>
+    Public Sub CertificatoMedicoSecondaFaseFotoECancellazione()
+        Using w As New DialogWatcher()
+            Dim c = CertificatoInviato("SECONDO", "SCNPLA85B01L219T")
+            ' the second phase is the doctor's: with no visit date nothing is sent
+            GarbeTo.modulo.userMedico = "medico03"
+            GarbeTo.modulo.passMedico = "pwmedico"
+            c.datvis.MyDate.Text = "  /  /    "
+            Invia(c, "opmed5").Dispose()
+            Assert.Contains(w.Seen, Function(x) x.Contains("data della visita"))
+            c.datvis.MyDate.Text = Now.ToShortDateString
+            Invia(c, "opmed5").Dispose()
+            Assert.StartsWith("INVIATA SECONDA FASE CERTIFICATO MEDICO PER L'ISCRITTO SECONDO", UltimoLog())
+            Assert.StartsWith("CMA", c.propat.Text)
+            Assert.Equal("INSERITA", c.statorichiesta.Text)
+            Dim inizio = Now.AddSeconds(-1)
+            Invia(c, "stamcermed2").Dispose()
+            Assert.Contains("Protocollo " & c.propat.Text, TrasmissioniTests.PdfDa(inizio))
+            c.foto.Image = New Bitmap(260, 315)
+            c.firma.Image = New Bitmap(360, 72)
+            Invia(c, "opmed9").Dispose()
+            Assert.StartsWith("MODIFICATI FOTO E FIRMA CERTIFICATO MEDICO PER L'ISCRITTO SECONDO", UltimoLog())
+            Invia(c, "opmed10").Dispose()
+            Assert.StartsWith("CANCELLATO CERTIFICATO MEDICO PER L'ISCRITTO SECONDO", UltimoLog())
+            Assert.Equal("", c.idRichiesta.Text)
+        End Using
+        GarbeTo.modulo.userMedico = ""
+        GarbeTo.modulo.passMedico = ""
+    End Sub
+
+    <Fact>
+    Public Sub CertificatoMedicoStampe()
+        Using w As New DialogWatcher()
+            Dim c = CertificatoInviato("STAMPATO", "STMPLA85B01L219T")
+            Dim inizio = Now.AddSeconds(-1)
+            Invia(c, "stamcermed1").Dispose()
+            Assert.Contains("STAMPARICEVUTAPRIMAFASECERTIFICATOMEDICO", TrasmissioniTests.PdfDa(inizio))
+            Assert.Contains("idRichiesta: " & c.idRichiesta.Text, TrasmissioniTests.PdfDa(inizio))
+            ' the receipt needs the certificate's protocol
+            Invia(c, "stamcermed2").Dispose()
+            Assert.Contains(w.Seen, Function(x) x.Contains("Protocollo Certificato"))
+            Invia(c, "stamcermed3").Dispose()
+            Assert.Contains("STAMPATT2112", TrasmissioniTests.PdfDa(inizio))
+        End Using
     End Sub
 End Class

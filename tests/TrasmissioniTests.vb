@@ -7,6 +7,7 @@ Imports System.Reflection
 ''' (stubs/services/MinisteroStub.vb, setting urlministero).
 ''' </summary>
 Public Class TrasmissioniTests
+    Implements IDisposable
 
     Public Sub New()
         LoginAsOperator(3)
@@ -16,6 +17,22 @@ Public Class TrasmissioniTests
         Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
         GarbeTo.modulo.caricaautoscuole(menu)
         menu.Lutente.Text = "OPERATORE TEST"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ChiudiPratiche()
+    End Sub
+
+    ''' <summary>
+    ''' The practice forms shown by a test (default instances) are disposed (closing would validate a fiscal code left
+    ''' wrong and ask about it), so that others can open them as dialogs; the messages of the closing are handled at once (left for later, they end the next dialog as soon as it opens).
+    ''' </summary>
+    Friend Shared Sub ChiudiPratiche()
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is GarbeTo.iscrdup OrElse TypeOf x Is GarbeTo.iscrRinnovo OrElse TypeOf x Is GarbeTo.iscrCerMed OrElse TypeOf x Is GarbeTo.iscrEsame).ToList()
+            f.Dispose()
+        Next
+        Dim fine = Now.AddMilliseconds(300)
+        Attendi(Function() Now > fine)
     End Sub
 
     ''' <summary>The school's portal user and password as the archive holds them now.</summary>
@@ -76,15 +93,6 @@ Public Class TrasmissioniTests
             Assert.Contains(w.Seen, Function(s) s.Contains("Codice Fiscale"))
         End Using
         Assert.Equal("", f.PROTOCO.Text)
-    End Sub
-
-    ''' <summary>Pumps the form messages until cond holds (async handlers go on there), at most 20 s.</summary>
-    Private Shared Sub Attendi(cond As Func(Of Boolean))
-        Dim fine = Now.AddSeconds(20)
-        While Not cond() AndAlso Now < fine
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
     End Sub
 
     Private Shared Function Portale(azione As String, valore As String, pin As String) As GarbeTo.connessioneportalenew
@@ -155,33 +163,35 @@ Public Class TrasmissioniTests
         Dim f = Esame("GIALLI", "GLLLCU90E12L219Q")
         Using w As New DialogWatcher()
             Invia(f, "operaz1").Dispose()
-            Dim prima = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").Length
+            Dim inizio = Now.AddSeconds(-1)
             Invia(f, "stam2").Dispose()
-            Dim pdf = IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").OrderBy(Function(x) IO.File.GetLastWriteTime(x)).Last
-            Assert.True(IO.Directory.GetFiles(IO.Path.GetTempPath(), "GarbeTo_*.pdf").Length > prima, String.Join(";", w.Seen))
-            Dim testo = Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(pdf))
-            Assert.StartsWith("%PDF", testo)
-            Assert.Contains(f.PROTOCO.Text, testo)
+            Assert.Contains("Protocollo " & f.PROTOCO.Text, PdfDa(inizio))
         End Using
     End Sub
 
-    <Fact>
-    Public Sub RinnovoPrimaESecondaFase()
+    ''' <summary>The renewal form (default instance, as Trasmiss reads it) filled for a first phase.</summary>
+    Friend Shared Function Rinnovo(cognome As String, codf As String, npat As String) As GarbeTo.iscrRinnovo
         Dim r = GarbeTo.My.MyProject.Forms.iscrRinnovo
         If Not r.Visible Then r.Show()
         If r.codautos.Items.Count = 0 Then r.codautos.Items.AddRange({"****", "TO0001"})
         r.codautos.SelectedIndex = 1
-        r.cog.Text = "ROSA"
+        r.cog.Text = cognome
         r.Nom.Text = "ELENA"
         r.datn.MyDate.Text = "03/04/1960"
-        r.Codf.Text = "RSOLNE60D43L219W"
-        r.npatposs.Text = "TO1234567A"
+        r.Codf.Text = codf
+        r.npatposs.Text = npat
         r.TIPPAG.SelectedItem = "RECUPERO CREDITO"
         r.propat.Text = ""
         r.codicecandidato.Text = "0"
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub RinnovoPrimaESecondaFase()
+        Dim r = Rinnovo("ROSA", "RSOLNE60D43L219W", "TO1234567A")
         Using w As New DialogWatcher()
             Invia(r, "Oprinn1").Dispose()
-            Assert.StartsWith("CVA", r.propat.Text)
+            Assert.Matches("^[A-Z]{2}U1[0-9]{6}$", r.propat.Text)
             ' the second phase is the doctor's: with his credentials given, the CED activates the renewal
             GarbeTo.modulo.userMedico = "medico01"
             GarbeTo.modulo.passMedico = "pwmedico"
@@ -194,18 +204,25 @@ Public Class TrasmissioniTests
         GarbeTo.modulo.passMedico = ""
     End Sub
 
-    <Fact>
-    Public Sub CertificatoMedicoPrimaFaseESenzaPagamento()
+    ''' <summary>The medical-certificate form (default instance) filled for a first phase.</summary>
+    Friend Shared Function Certificato(cognome As String, codf As String) As GarbeTo.iscrCerMed
         Dim c = GarbeTo.My.MyProject.Forms.iscrCerMed
         If Not c.Visible Then c.Show()
         If c.codautos.Items.Count = 0 Then c.codautos.Items.AddRange({"****", "TO0001"})
         c.codautos.SelectedIndex = 1
-        c.cog.Text = "NERO"
+        c.cog.Text = cognome
         c.Nom.Text = "PAOLO"
         c.datn.MyDate.Text = "01/02/1985"
-        c.Codf.Text = "NREPLA85B01L219T"
+        c.Codf.Text = codf
         c.idRichiesta.Text = ""
+        c.propat.Text = ""
         c.codicecandidato.Text = "0"
+        Return c
+    End Function
+
+    <Fact>
+    Public Sub CertificatoMedicoPrimaFaseESenzaPagamento()
+        Dim c = Certificato("NERO", "NREPLA85B01L219T")
         Using w As New DialogWatcher()
             c.cmPagam.SelectedIndex = 0
             Invia(c, "opmed1")
@@ -318,6 +335,90 @@ Public Class TrasmissioniTests
             GarbeTo.modulo.tempattesa = attesa
             n.Dispose()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub RecuperaProtocolliVecchiDalPortale()
+        ' an exam request sent earlier, whose driving test was held in March 2019 (outcome registered)
+        Dim risp = GarbeTo.modulo.inviows("/services/inserimentoRichiestaEsame", GarbeTo.modulo.wsRichiesta("inserimentoRichiestaEsameRequest",
+            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>ANTICHI</dtt:cognome><dtt:nome>UGO</dtt:nome><dtt:codiceFiscale>NTCGUO70A01L219X</dtt:codiceFiscale><dtt:categoriaRichiesta>B</dtt:categoriaRichiesta>"), Utente(), Password())
+        Dim prot = GarbeTo.modulo.wsValore(risp, "pren:marcaOperativa")
+        Using wc As New Net.WebClient()
+            wc.UploadString(GarbeTo.My.Settings.urlministero & "_stub/esito", "marcaOperativa=" & prot & "&esito=IDONEO&dataEsame=15/03/2019")
+        End Using
+        Sql("DELETE FROM aprotocolli.recuperivecchi WHERE protocollo = @p0", prot)   ' a protocol left by an earlier run of the stand-in
+        Dim recuperato = Function() Sql("SELECT r.patente, r.esito, e.dataes, e.tipo FROM aprotocolli.recuperivecchi r JOIN aprotocolli.esamivecchi e ON e.idsed = r.esamivecchi_idsed WHERE r.protocollo = @p0", prot)
+        Dim n As New GarbeTo.NAVIGATOREnew
+        Using w As New DialogWatcher(Function(f) TypeOf f Is GarbeTo.connessioneportalenew)
+            n.Show()
+            n.BtnConnect.PerformClick()
+            Attendi(Function() n.EleSedute.RowCount > 0)
+            ' the button is hidden on the form (a maintenance tool): its handler is called as its click would
+            GetType(GarbeTo.NAVIGATOREnew).GetMethod("Button1_Click_4", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(n, {n.Button1, EventArgs.Empty})
+            Attendi(Function() recuperato().Rows.Count > 0)
+            Attendi(Function() recuperato().Rows.Count > 0)
+            ' the scan of the later weeks is stopped with the wait panel's stop button
+            n.attesa.Visible = True
+            n.attesa.BringToFront()
+            n.Button2.PerformClick()
+            Dim fine = Now.AddSeconds(1)
+            Attendi(Function() Now > fine)
+        End Using
+        n.Dispose()
+        Dim r = recuperato()
+        Assert.Equal(1, r.Rows.Count)
+        Assert.Equal("B", r.Rows(0)("patente"))
+        Assert.Equal("I", r.Rows(0)("esito"))
+        Assert.Equal(New Date(2019, 3, 15), CDate(r.Rows(0)("dataes")))
+        Assert.Equal("G", r.Rows(0)("tipo"))
+    End Sub
+
+    <Fact>
+    Public Sub CambioCodiceCandidatoDalPortale()
+        Dim risp = GarbeTo.modulo.inviows("/services/inserimentoRichiestaEsame", GarbeTo.modulo.wsRichiesta("inserimentoRichiestaEsameRequest",
+            "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>CAMBIATI</dtt:cognome><dtt:nome>EVA</dtt:nome><dtt:codiceFiscale>CMBVEA90A41L219C</dtt:codiceFiscale>"), Utente(), Password())
+        Dim prot = GarbeTo.modulo.wsValore(risp, "pren:marcaOperativa")
+        ' the menu's own instance, that the portal session reads
+        Dim m = GarbeTo.My.MyProject.Forms.menuonline
+        Using w As New DialogWatcher(Function(f) TypeOf f Is GarbeTo.connessioneportalenew)
+            m.Show()
+            m.btnCambio.PerformClick()
+            m.codautosCamb.SelectedIndex = 1
+            m.txtmarca.Text = prot
+            ' a fiscal code not of that request is refused by the portal
+            m.txtcodf.Text = "ALTRCF90A41L219C"
+            m.btnConfCambio.PerformClick()
+            Assert.Contains(w.Seen, Function(x) x.Contains("non corrisponde"))
+            m.txtcodf.Text = "CMBVEA90A41L219C"
+            m.btnConfCambio.PerformClick()
+        End Using
+        m.Close()
+        Dim nuovo = GarbeTo.modulo.wsValore(GarbeTo.modulo.inviows("/services/dettaglioRichiestaEsame", GarbeTo.modulo.wsRichiesta("dettaglioRichiestaEsameRequest", "<dtt:marcaOperativa>" & prot & "</dtt:marcaOperativa>"), Utente(), Password()), "pren:codiceStatino")
+        Assert.NotEqual(GarbeTo.modulo.wsValore(risp, "pren:codiceStatino"), nuovo)
+    End Sub
+
+    ''' <summary>Text of the PDFs (name pattern) saved in the temporary folder since inizio.</summary>
+    Friend Shared Function PdfDa(inizio As Date, Optional modello As String = "GarbeTo_*.pdf") As String
+        Return String.Concat(New IO.DirectoryInfo(IO.Path.GetTempPath()).GetFiles(modello).Where(Function(x) x.LastWriteTime >= inizio).
+            Select(Function(x) Text.Encoding.GetEncoding(1252).GetString(New iTextSharp.text.pdf.PdfReader(x.FullName).GetPageContent(1))))
+    End Function
+
+    <Fact>
+    Public Sub RinnovoStampaRicevutaEAllegato()
+        Dim r = Rinnovo("RICEVUTO", "RCVLNE60D43L219W", "TO1231231R")
+        GarbeTo.modulo.posizione2 = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        GarbeTo.modulo.userMedico = "medico01"
+        GarbeTo.modulo.passMedico = "pwmedico"
+        Using w As New DialogWatcher()
+            Invia(r, "Oprinn1").Dispose()
+            Dim inizio = Now.AddSeconds(-1)
+            Invia(r, "stamrinn1").Dispose()
+            Assert.Contains("Protocollo " & r.propat.Text, PdfDa(inizio))
+            Invia(r, "stamrinn2").Dispose()
+            Assert.Contains("ALLEGATO 1 - RINNOVO", PdfDa(inizio, "gec*.pdf"))
+        End Using
+        GarbeTo.modulo.userMedico = ""
+        GarbeTo.modulo.passMedico = ""
     End Sub
 
 End Class

@@ -3,7 +3,8 @@
 ' dell'Automobilista" (SSO login with PIN, requests, exam sessions and bookings), the password
 ' service (eai/sicurezza-ws-pass) and the ICAO photo check (verificafoto). What is sent is kept in
 ' memory, so later searches, details, bookings and prints answer from it. A pagoPA payment is never
-' made here: requests paid that way stay "DA PAGARE".
+' made here: requests paid that way stay "DA PAGARE". An exam's outcome is known only once a test
+' sets it with the stub-only POST /ministero/_stub/esito.
 Imports System.Xml
 Imports Newtonsoft.Json.Linq
 
@@ -36,6 +37,8 @@ Public Class MinisteroStub
                 Reply(ctx, CambioPassword(Body(ctx)), "text/xml")
             ElseIf percorso.StartsWith("verificafoto/") Then
                 Reply(ctx, VerificaFoto(Body(ctx)))
+            ElseIf percorso.StartsWith("_stub/esito") Then
+                Reply(ctx, RegistraEsito(Web.HttpUtility.ParseQueryString(Body(ctx))))
             Else
                 Portale(ctx, percorso)
             End If
@@ -117,12 +120,12 @@ Public Class MinisteroStub
         Return {tp}
     End Function
 
-    ''' <summary>A new protocol in the ministry's format: 98 exams, 75 duplicates/conversions, 74 CQC (2 digits, office, letter, 5 digits); renewals CVA+7 digits; certificates CMA+15 digits.</summary>
+    ''' <summary>A new protocol in the ministry's format: 98 exams, 75 duplicates/conversions, 74 CQC (2 digits, office, letter, 5 digits); renewals office+"U1"+6 digits; certificates CMA+15 digits.</summary>
     Private Shared Function NuovoProtocollo(tipo As String, ufficio As String) As String
         contatore += 1
         Dim uff As String = (New String(If(ufficio, "").ToUpper.Where(AddressOf Char.IsLetter).ToArray) & "TO").Substring(0, 2)
         Select Case tipo
-            Case "RinnovoPatente" : Return "CVA" & (1000000 + contatore).ToString("0000000")
+            Case "RinnovoPatente" : Return uff & "U1" & contatore.ToString("000000")
             Case "CertificatoMedico" : Return "CMA" & (contatore).ToString("000000000000000")
             Case "PrenotazioneDuplicato", "PrenotazioneConversione" : Return "75" & uff & "A" & contatore.ToString("00000")
             Case "PrenotazionePatentiCqc", "PrenotazioneCQC" : Return "74" & uff & "A" & contatore.ToString("00000")
@@ -173,7 +176,8 @@ Public Class MinisteroStub
 
         If op.StartsWith("ricerca") Then Return Ricerca(op, f)
 
-        If op.StartsWith("inserimento") Then
+        ' a second phase completes the first phase it names (same idRichiesta), as a change does
+        If op.StartsWith("inserimento") AndAlso Not (op.Contains("SecondaFase") AndAlso Trova(f) IsNot Nothing) Then
             Dim tipo = TipoDa(op)
             If Valore(f, "codiceFiscale").Length <> 16 Then Return Errore(op, "Il codice fiscale indicato non è valido.")
             If Valore(f, "cognome") = "" Or Valore(f, "nome") = "" Then Return Errore(op, "Cognome e nome sono obbligatori.")
@@ -219,7 +223,7 @@ Public Class MinisteroStub
             Return Busta("<pren:" & risposta & ">" & El("descrizioneMessaggio", "Richiesta di pagamento pagoPA rigenerata: in attesa di pagamento.") & Campi(rec) & "</pren:" & risposta & ">")
         ElseIf op.StartsWith("secondaFase") Then
             rec("stato") = "ATTIVO"
-        ElseIf op.StartsWith("modifica") Then
+        ElseIf op.StartsWith("modifica") OrElse op.StartsWith("inserimento") Then
             If op.Contains("SecondaFase") Then rec("stato") = "INSERITA"
             For Each kv In f
                 If kv.Key <> "marcaOperativa" AndAlso kv.Value <> "" Then rec(kv.Key) = kv.Value
@@ -239,11 +243,11 @@ Public Class MinisteroStub
     ''' <summary>Search services: the requests of the type, filtered by the criteria sent, 10 a page.</summary>
     Private Function Ricerca(op As String, f As Dictionary(Of String, String)) As String
         Dim tipo = TipoDa(op)
-        Dim elemento As String = "pren:dettaglioPrenotazione"
+        Dim elemento As String = "pren:dettaglioPrenotazione", elenco As String = ""
         Select Case op
             Case "ricercaRichiestaEsame" : elemento = "pren:elencoRichiesteEsame"
-            Case "ricercaGestioneRinnovo" : elemento = "pren:elencoRichiesteRinnovoPatente" : tipo = "RinnovoPatente"
-            Case "ricercaPrenotazionePatentiCqc" : elemento = "pren:prenotazionePatentiCqc"
+            Case "ricercaGestioneRinnovo" : elemento = "pren:elencoRichiesteRinnovoPatente" : tipo = "RinnovoPatente" : elenco = "elencoRichiesteRinnovo"
+            Case "ricercaPrenotazionePatentiCqc" : elemento = "pren:prenotazionePatentiCqc" : elenco = "elencoPrenotazionePatentiCqc"
             Case "ricercaPrenotazioneCQC" : elemento = "pren:prenotazioneCQC"
             Case "ricercaRichiestaCertificatoMedico" : elemento = "pren:richiestaCertificatoMedico"
         End Select
@@ -261,13 +265,33 @@ Public Class MinisteroStub
         If Valore(f, "statoPrenotazione") <> "" Then l = l.Where(Function(r) r("stato") = f("statoPrenotazione")).ToList
         If Valore(f, "dataVariazioneStatoDA") <> "" Then l = l.Where(Function(r) r("dataInserimento") >= f("dataVariazioneStatoDA")).ToList
         If Valore(f, "dataVariazioneStatoA") <> "" Then l = l.Where(Function(r) r("dataInserimento") <= f("dataVariazioneStatoA")).ToList
+        If Valore(f, "codiceStato") <> "" Then l = l.Where(Function(r) CodiceStato(r("stato")) = f("codiceStato")).ToList
+        If Valore(f, "dataDecorrenzaStatoDa") <> "" Then l = l.Where(Function(r) r("dataInserimento") >= f("dataDecorrenzaStatoDa")).ToList
+        If Valore(f, "dataDecorrenzaStatoA") <> "" Then l = l.Where(Function(r) r("dataInserimento") <= f("dataDecorrenzaStatoA")).ToList
         Dim pagina As Integer = Math.Max(1, CInt(Val(If(Valore(f, "numeroPagina"), "1"))))
-        Dim corpo As New StringBuilder("<pren:" & op & "Response>" & El("numeroRecordTotali", l.Count.ToString) & El("numeroRecordPagina", "10"))
-        For Each r In l.Skip((pagina - 1) * 10).Take(10)
-            corpo.Append("<" & elemento & ">" & Campi(r) & El("statoPrenotazione", r("stato")) & El("dataVariazioneStato", r("dataInserimento")) & "</" & elemento & ">")
+        Dim corpo As New StringBuilder("<pren:" & op & "Response>" & El("numeroRecordTotali", l.Count.ToString) & El("numeroTotaleRecord", l.Count.ToString) & El("numeroRecordPagina", "10") & If(elenco = "", "", "<pren:" & elenco & ">"))
+        ' the renewal search has no pages (ricRINN asks for none): it answers the whole list
+        For Each r In If(op = "ricercaGestioneRinnovo", l, l.Skip((pagina - 1) * 10).Take(10))
+            corpo.Append("<" & elemento & ">" & Campi(r) & El("statoPrenotazione", r("stato")) & El("dataVariazioneStato", r("dataInserimento")) & El("statoRichiestaRinnovo", r("stato")) & El("codiceStato", CodiceStato(r("stato"))) & El("dataDecorrenzaStato", r("dataInserimento")) & "</" & elemento & ">")
         Next
+        If elenco <> "" Then corpo.Append("</pren:" & elenco & ">")
         If l.Count = 0 Then corpo.Append(El("descrizioneMessaggio", "Nessuna richiesta corrisponde ai criteri di ricerca."))
         Return Busta(corpo.ToString & "</pren:" & op & "Response>")
+    End Function
+
+    ''' <summary>The one-letter code of a booking state (the CQC searches by state code): its initial, but for these.</summary>
+    Private Shared Function CodiceStato(stato As String) As String
+        Select Case stato
+            Case "DA PAGARE" : Return "P"
+            Case "RILASCIATA" : Return "Q"
+            Case "PAGATA NON PERFEZIONABILE" : Return "N"
+            Case "ANNULLATO AG-AU CON CREDITO" : Return "E"
+            Case "ANNULLATO UP CON CREDITO" : Return "F"
+            Case "BLOCCATA DA U.P" : Return "U"
+            Case "PAGAMENTO DA RIPETERE" : Return "S"
+            Case "BLOCCATO IRREVERSIBILE" : Return "L"
+        End Select
+        Return Left(stato, 1)
     End Function
 
     ''' <summary>Driving lessons of a candidate (marcaOperativa): insert, detail, cancel, certificate.</summary>
@@ -582,9 +606,63 @@ Public Class MinisteroStub
         If marca <> "" Then
             Dim b = prenotati.FirstOrDefault(Function(x) x("protocollo") = marca)
             If b Is Nothing Then Return Html("<div>Nessun esame trovato.</div>")
-            Return Html(Inp("dataEsame", b("data")) & Inp("esito", If(Date.ParseExact(b("data"), "dd/MM/yyyy", Nothing) < Today, "ESITO NON ANCORA REGISTRATO", "")))
+            Return Html(Inp("dataEsame", b("data")) & Inp("esito", If(b.ContainsKey("esito"), b("esito"), If(Date.ParseExact(b("data"), "dd/MM/yyyy", Nothing) < Today, "ESITO NON ANCORA REGISTRATO", ""))))
         End If
-        Return Html(Tabella("listTable", {"Sel", "Data", "Esaminatore", "Fascia", "Aula", "Sede"}, New List(Of String())))
+        ' the sessions held (bookings of a past date, with the outcomes registered) between the dates searched, one verbale per session and day
+        Dim pre = "sessioneEsameAbilitazioneEPView.sessioneEsameAbilitazioneEP"
+        Dim tenute = prenotati.Where(Function(b) Tenuta(b, c(pre & "From.theTipoProvaSessioneEsameAbilitazioneEP.codiceTipoProvaSedutaEsame"), Giorno(c(pre & "From.dataVerbaleEsameAbilitazione"), Date.MinValue), Giorno(c(pre & "To.dataVerbaleEsameAbilitazione"), Today))).ToList
+        Dim idv = c(pre & "From.selectRowId").Split("|"c)
+        If idv.Length < 3 Then
+            If tenute.Count = 0 Then Return Html("<div class=""messaggio"">La ricerca non ha prodotto risultati.</div>")
+            Return Html(Tabella("listTable", {"Sel.", "Data", "Esaminatore", "Fascia", "Aula", "Sede"}, tenute.Select(Function(b) b("seduta") & "|" & b("data") & "|" & c(pre & "From.theTipoProvaSessioneEsameAbilitazioneEP.codiceTipoProvaSedutaEsame")).Distinct.Select(Function(v)
+                Dim sed = sedute.FirstOrDefault(Function(x) x("id") = v.Split("|"c)(0))
+                Return New String() {"<input type=""radio"" value=""" & v & """/>", v.Split("|"c)(1), "00001 ESAMINATORE MCTC", If(sed Is Nothing, "M", sed("fo")), If(sed Is Nothing, "1", sed("aula")), "SEDE CENTRALE UFFICIO MOTORIZZAZIONE"}
+            End Function)))
+        End If
+        Dim l = tenute.Where(Function(b) b("seduta") = idv(0) AndAlso b("data") = idv(1)).ToList
+        If l.Count = 0 Then Return PaginaErrore("Il verbale indicato non esiste.")
+        Dim s = sedute.FirstOrDefault(Function(x) x("id") = l(0)("seduta"))
+        Dim tipo = If(s Is Nothing, idv(2), s("tipo"))
+        Dim d = "DettaglioSessioneEsameAbilitazioneEP_sessioneEsameAbilitazioneEPView_sessioneEsameAbilitazioneEPFrom_"
+        Dim w = Function(id As String, val As String) "<input id=""" & d & id & """ value=""" & Esc(val) & """/>"
+        Return Html(w("dataVerbaleEsameAbilitazione", l(0)("data")) & w("theTipoProvaSessioneEsameAbilitazioneEP_descrizioneTipoProva", If(tipo = "G", "GUIDA", If(tipo = "Q", "QUIZ", "CQC"))) &
+            w("theAbilitazioneEsaminatoreMCTCEP_descrizioneCompletaEsaminatore", "00001 ESAMINATORE MCTC") & w("theTipoProvaSessioneEsameAbilitazioneEP_descrizioneCompletaFasciaOrariaSessioneEsame", If(s Is Nothing OrElse s("fo") = "M", "MATTINA", "POMERIGGIO")) &
+            w("progressivoAula", If(s Is Nothing, "1", s("aula"))) & w("theLocalitaEsameAbilitazioneEP_descrizioneCompletaLocalitaEsame", "SEDE CENTRALE UFFICIO MOTORIZZAZIONE") &
+            Tabella("listSedutaEsameAbilitazioneEP", {"Nr.", "Marca Operativa", "Cognome", "Abilitazione", "Desc. Stato Pres."}, l.Select(Function(b, i)
+                Dim r = richieste.FirstOrDefault(Function(x) x("protocollo") = b("protocollo") OrElse x("codiceStatino") = b("protocollo"))
+                Return New String() {(i + 1).ToString, If(r Is Nothing, b("protocollo"), r("protocollo")), Valore(b, "cognome"), If(r Is Nothing, Valore(b, "patente"), Valore(r, "categoriaRichiesta")), If(Valore(b, "esito") = "", "NON REGISTRATO", b("esito"))}
+            End Function)))
+    End Function
+
+    ''' <summary>A booking whose exam was held (a past day, or an outcome registered) in the period, in a session of the type (or with no session).</summary>
+    Private Shared Function Tenuta(b As Dictionary(Of String, String), tipo As String, da As Date, a As Date) As Boolean
+        Dim g = Giorno(b("data"), Date.MaxValue)
+        Dim sed = sedute.FirstOrDefault(Function(x) x("id") = b("seduta"))
+        Return g >= da AndAlso g <= a AndAlso (g < Today OrElse Valore(b, "esito") <> "") AndAlso (sed Is Nothing OrElse tipo = "" OrElse sed("tipo") = tipo)
+    End Function
+
+    ''' <summary>A day written dd/MM/yyyy (as the program sends it), or the default.</summary>
+    Private Shared Function Giorno(testo As String, predefinito As Date) As Date
+        Dim g As Date
+        If Date.TryParseExact(If(testo, "").Trim, {"dd/MM/yyyy", "d/M/yyyy", "yyyy-MM-dd"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, g) Then Return g
+        Return predefinito
+    End Function
+
+    ''' <summary>
+    ''' Stub-only POST _stub/esito (marcaOperativa, esito IDONEO/RESPINTO/ASSENTE, dataEsame): the
+    ''' examiner's outcome of the statino's exam, on its booking, or on an exam held that day.
+    ''' </summary>
+    Private Shared Function RegistraEsito(f As Specialized.NameValueCollection) As String
+        Dim marca = If(f("marcaOperativa"), "").Trim
+        If marca = "" Then Return "{""errore"":""marcaOperativa mancante""}"
+        Dim b = prenotati.FirstOrDefault(Function(x) x("protocollo") = marca)
+        If b Is Nothing Then
+            b = New Dictionary(Of String, String) From {{"seduta", ""}, {"turno", "1"}, {"protocollo", marca}, {"data", Today.ToString("dd/MM/yyyy")}}
+            prenotati.Add(b)
+        End If
+        If If(f("dataEsame"), "") <> "" Then b("data") = f("dataEsame")
+        b("esito") = If(f("esito"), "").Trim.ToUpper
+        Return "{""marcaOperativa"":""" & marca & """,""esito"":""" & b("esito") & """}"
     End Function
 
     ''' <summary>The vehicle checks (RCA cover, last revision) with their captcha: the code shown is "1234".</summary>

@@ -1,0 +1,198 @@
+Imports System.Net
+
+''' <summary>
+''' Payments (issue 9): satispay's cart to pay and pagoPA's credits, driven through their own
+''' buttons against db1001, the satispay database and the pagoPA stand-ins.
+''' </summary>
+Public Class PagamentiTests
+
+    Public Sub New()
+        ' The payment functions' continuations come back to this thread, as on the program's UI thread.
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        LoginAsOperator(3)
+        Sql("UPDATE autoscuole SET usport = 'utente.portale', pasportdec = 'password' WHERE idautoscuole = (SELECT MIN(idautoscuole) FROM (SELECT idautoscuole FROM autoscuole) x)")
+        GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)
+        GetType(GarbeTo.frmmenu).GetMethod("caricadati", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(GarbeTo.My.MyProject.Forms.frmmenu, Nothing)
+        Dim base = Environment.GetEnvironmentVariable("STUB_BASE")
+        If base <> "" Then
+            GarbeTo.My.Settings.urlpagopasso = base & "pagopasso/"
+            GarbeTo.My.Settings.urlpagopa = base & "pagopa/"
+        End If
+    End Sub
+
+    Private Shared Sub Paga(idrich As String)
+        Using c As New WebClient()
+            c.Headers("Content-Type") = "application/json"
+            c.UploadString(GarbeTo.My.Settings.urlpagopa & "_stub/paga/" & idrich, "{}")
+        End Using
+    End Sub
+
+    ''' <summary>satispay opened as the enrolment forms open it (school 1, candidate codcand of the form chiamante), with the IUV of "PB" generated.</summary>
+    Private Shared Function IuvGenerato(w As DialogWatcher, Optional chiamante As Form = Nothing, Optional codcand As String = "0") As GarbeTo.satispay
+        GarbeTo.My.MyProject.Forms.satispay.Dispose()
+        Dim s = GarbeTo.My.MyProject.Forms.satispay
+        s.cbTrib.Items.AddRange({"*** TARIFFARIO NAZIONALE ***", "N001 - DIRITTI MOTORIZZAZIONE PATENTE"})
+        s.cbCodTribSING.Items.AddRange({"****", "PB"})
+        s.codautos.Tag = codcand
+        s.txtAutoscuola.Text = "1"
+        s.Show(chiamante)
+        Assert.Equal(codcand <> "0", s.rbIUVabb.Checked)
+        s.cbTrib.SelectedIndex = 1
+        s.btnGenIUV.PerformClick()
+        Attendi(Function() w.Seen.Count > 0)
+        Assert.Contains("Paga con Satispay", String.Join(" / ", w.Seen))
+        w.Seen.Clear()
+        Return s
+    End Function
+
+    <Fact>
+    Public Sub Satispay_ShowsTheCartToPayAndRefreshesItOncePaid()
+        Using w As New DialogWatcher
+            Dim s = IuvGenerato(w)
+            Dim carrello = s.idcarrello.Text
+            s.btnPaga.PerformClick()
+            Attendi(Function() s.dgRich.Rows.Count > 0 AndAlso s.residuo.Text <> "0,00")
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+            Assert.True(s.gbCarrello.Visible)
+            Assert.Equal("D", s.dgRich("dgrichstarich", 0).Value)
+            Assert.Equal(16D, Decimal.Parse(s.residuo.Text, Globalization.NumberStyles.Currency))
+            Attendi(Function() Sql("SELECT * FROM satispay.iuvrich WHERE carrello_idcarrello = @p0", carrello).Rows.Count > 0)
+            Assert.Equal("D|PB", String.Join("|", Sql("SELECT starich, codpra FROM satispay.iuvrich WHERE carrello_idcarrello = @p0", carrello).Rows(0).ItemArray))
+            Paga(s.dgRich("dgRichIdR", 0).Value.ToString)
+            s.btnAggRich.PerformClick()
+            Attendi(Function() s.residuo.Text = 0D.ToString("C"))
+            Assert.Equal(0D.ToString("C"), s.residuo.Text)
+            Assert.Equal(16D, Decimal.Parse(s.costo.Text, Globalization.NumberStyles.Currency))
+            s.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Satispay_LinkedIuvTakesThePayerOfTheEnrolmentForm()
+        Dim o As New GarbeTo.iscrGUIACC()
+        o.Show()
+        o.cog.Text = "ROSSI" : o.Nom.Text = "ANNA" : o.SESSO.SelectedItem = "DONNA"
+        o.datn.MyDate.Text = "01/02/2000" : o.Codf.Text = "RSSNNA00B41Z110X" : o.Loce.Text = "PARIGI"
+        Dim s As GarbeTo.satispay
+        Using w As New DialogWatcher
+            s = IuvGenerato(w, o, "77")
+        End Using
+        Assert.NotEqual("", s.lIdRich.Text)
+        Assert.Equal(s.lIdRich.Text, o.IdRichpa.Text)
+        s.Dispose()
+        o.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Satispay_RequestDetailPrintsTheNoticeOfAnUnpaidRequest()
+        Using w As New DialogWatcher
+            Dim s = IuvGenerato(w)
+            s.btnAggRich.PerformClick()
+            Attendi(Function() s.dgRich.Rows.Count > 0)
+            s.dgRich.CurrentCell = s.dgRich("dgRichIdR", 0)
+            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.dgRich, {New DataGridViewCellEventArgs(2, 0)})
+            Attendi(Function() s.gbSing.Visible)
+            Assert.Equal("DA PAGARE", s.lStatoRich.Text)
+            Assert.Equal(1, s.dgDettIUV.Rows.Count)
+            Assert.Equal("AVVISO", s.btnStaAvv.Text)
+            Dim inizio = Now
+            Dim avviso As Func(Of IO.FileInfo) = Function() New IO.DirectoryInfo(IO.Path.GetTempPath()).GetFiles("gec*.pdf").FirstOrDefault(Function(x) x.LastWriteTime >= inizio.AddSeconds(-1))
+            s.btnStaAvv.PerformClick()
+            Attendi(Function() avviso() IsNot Nothing)
+            Assert.StartsWith("%PDF", IO.File.ReadAllText(avviso().FullName))
+            s.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Satispay_ContoTerziFromThePriceListGeneratesTheNotice()
+        GarbeTo.My.MyProject.Forms.satispay.Dispose()
+        Dim s = GarbeTo.My.MyProject.Forms.satispay
+        s.base.Visible = False ' as the menu opens it for a free payment
+        s.basefree.Visible = True
+        s.Show()
+        s.btnTerzi.PerformClick()
+        s.cog.Text = "NERI" : s.Nom.Text = "PAOLA" : s.SESSO.SelectedItem = "DONNA"
+        s.datn.MyDate.Text = "12/07/1990" : s.Loce.Text = "PARIGI"
+        Using w As New DialogWatcher
+            s.btnCF.PerformClick()
+            Assert.Contains("luogo di nascita", String.Join(" / ", w.Seen))
+        End Using
+        s.STAEST.SelectedItem = "FRANCIA"
+        s.btnCF.PerformClick()
+        Assert.StartsWith("NREPLA90L52Z110", s.Codf.Text)
+        Assert.True(GarbeTo.modulo.ValidCF(s.Codf.Text))
+        s.cbTariffari.SelectedItem = "NAZIONALE"
+        s.cbCategoria.SelectedItem = "PATENTI"
+        s.cbCatal0.SelectedItem = "CONSEGUIMENTO"
+        s.cbTribTerzi.SelectedItem = "N001 - DIRITTI MOTORIZZAZIONE PATENTE"
+        s.dgCT.Rows.Clear()
+        Using w As New DialogWatcher
+            s.btnConCarr.PerformClick()
+            Attendi(Function() s.dgCT.Rows.Count > 0 OrElse w.Seen.Count > 0)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal(1, s.dgCT.Rows.Count)
+        Assert.Equal(16D, Decimal.Parse(s.dgCT("dgCTImpIUV", 0).Value.ToString, Globalization.NumberStyles.Currency))
+        s.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Satispay_RefreshWithoutAGeneratedIuvIsRefused()
+        GarbeTo.My.MyProject.Forms.satispay.Dispose()
+        Dim s = GarbeTo.My.MyProject.Forms.satispay
+        s.Show()
+        Using w As New DialogWatcher
+            s.btnPaga.PerformClick()
+            Assert.Contains("Generare prima lo IUV", String.Join(" / ", w.Seen))
+        End Using
+        Assert.False(s.gbCarrello.Visible)
+        s.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PagoPA_AggiornaCreditiShowsThePortalCreditsOfEachTribute()
+        Dim richiesta As String
+        Using w As New DialogWatcher
+            Dim s = IuvGenerato(w)
+            richiesta = s.lIdRich.Text
+            s.Dispose()
+        End Using
+        Paga(richiesta)
+        GarbeTo.My.MyProject.Forms.pagoPA.Dispose()
+        Dim f = GarbeTo.My.MyProject.Forms.pagoPA
+        f.Show()
+        Using w As New DialogWatcher
+            f.tabPag.SelectedTab = f.TabPage3
+            f.codautos3.SelectedIndex = 0
+            f.AggStato.PerformClick()
+            Assert.Contains("CODICE AUTOSCUOLA", String.Join(" / ", w.Seen))
+            w.Seen.Clear()
+            f.codautos3.SelectedItem = "TO0001"
+            f.AggStato.PerformClick()
+            Dim tributi = Sql("SELECT DISTINCT desctariffario, codtipprat FROM tariffepagopa").Rows.Count
+            Attendi(Function() f.dgTipocrediti.Rows.Count = tributi)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Dim patente = f.dgTipocrediti.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("creTipo").Value.ToString.StartsWith("N001"))
+        Assert.True(CInt(patente.Cells("crePA").Value) >= 1)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PagoPA_ExitButtonsOfTheTabsCloseTheFormUnlessWaiting()
+        GarbeTo.My.MyProject.Forms.pagoPA.Dispose()
+        Dim f = GarbeTo.My.MyProject.Forms.pagoPA
+        f.Show()
+        f.attesa.Visible = True
+        Using w As New DialogWatcher
+            f.btnBack.PerformClick()
+            Assert.Contains("Attendere", String.Join(" / ", w.Seen))
+        End Using
+        f.attesa.Visible = False
+        f.tabPag.SelectedTab = f.TabPage2
+        f.Button2.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
+End Class
