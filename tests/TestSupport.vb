@@ -103,6 +103,9 @@ Public NotInheritable Class DialogWatcher
     ''' <param name="keepOpen">Dialogs for which it returns True are left open (the test drives them).</param>
     Public Sub New(Optional keepOpen As Func(Of Form, Boolean) = Nothing)
         Sorveglia()
+        ' The messages of forms closed just before are handled first: under Mono they end the next dialog as soon as it opens.
+        Dim fine = Now.AddMilliseconds(200)
+        Attendi(Function() Now > fine)
         Me.keepOpen = keepOpen
         timer.Start()
     End Sub
