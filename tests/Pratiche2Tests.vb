@@ -29,20 +29,9 @@ Public Class Pratiche2Tests
         DirectCast(scheda.Parent, TabControl).SelectedTab = DirectCast(scheda, TabPage)
     End Sub
 
-    Private Shared Sub Clic(f As Form, handler As String, Optional sender As Object = Nothing)
-        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {sender, EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Sends a request to the ministry stand-in with the school's portal credentials; returns its protocol.</summary>
-    Private Shared Function Invia(servizio As String, corpo As String) As String
-        Dim s = Sql("SELECT usport, pasportdec FROM autoscuole WHERE codaut = 'TO0001'").Rows(0)
-        Dim risposta = GarbeTo.modulo.inviows("/services/" & servizio, GarbeTo.modulo.wsRichiesta(servizio & "Request", corpo), s("usport").ToString, s("pasportdec").ToString)
-        Return GarbeTo.modulo.wsValore(risposta, "pren:protocollo")
-    End Function
-
     <Fact>
     Public Sub EsameRitentaPagamento()
-        Dim prot = Invia("inserimentoRichiestaEsame", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:uffOperativo>TO</dtt:uffOperativo><dtt:cognome>RITENTA</dtt:cognome><dtt:nome>ANNA</dtt:nome>" &
+        Dim prot = PraticheTests.Inserisci("inserimentoRichiestaEsame", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:uffOperativo>TO</dtt:uffOperativo><dtt:cognome>RITENTA</dtt:cognome><dtt:nome>ANNA</dtt:nome>" &
                          "<dtt:codiceFiscale>RTNNNA90A41L219X</dtt:codiceFiscale><dtt:tipologiaPagamento>PA</dtt:tipologiaPagamento>")
         Dim f = GarbeTo.My.MyProject.Forms.iscrEsame
         f.Show()
@@ -51,19 +40,19 @@ Public Class Pratiche2Tests
         f.PROTOCO.Text = prot
         Using w As New DialogWatcher
             f.statorichiesta.SelectedIndex = 1
-            Clic(f, "RitPag_Click")
+            PraticheTests.Clic(f, "RitPag_Click")
             Assert.Contains("PAGAMENTO DA RIPETERE", w.Seen.Single())
             f.statorichiesta.SelectedItem = "PAGAMENTO DA RIPETERE"
-            Clic(f, "RitPag_Click")
+            PraticheTests.Clic(f, "RitPag_Click")
             Assert.Contains("rigenerata", w.Seen(1))
         End Using
     End Sub
 
     <Fact>
     Public Sub RinnovoRicercaCrediti()
-        Dim prot = Invia("inserimentoRinnovoPatente", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>CREDITO</dtt:cognome><dtt:nome>PIA</dtt:nome>" &
+        Dim prot = PraticheTests.Inserisci("inserimentoRinnovoPatente", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>CREDITO</dtt:cognome><dtt:nome>PIA</dtt:nome>" &
                          "<dtt:codiceFiscale>CRDPIA60A41L219X</dtt:codiceFiscale><dtt:tipologiaPagamento>PA</dtt:tipologiaPagamento>")
-        Invia("cancellazioneRinnovoPatente", "<dtt:protocollo>" & prot & "</dtt:protocollo>")
+        PraticheTests.Inserisci("cancellazioneRinnovoPatente", "<dtt:protocollo>" & prot & "</dtt:protocollo>")
         Dim r As New GarbeTo.iscrRinnovo()
         r.Show()
         r.codautos.SelectedIndex = 0
@@ -72,10 +61,10 @@ Public Class Pratiche2Tests
                                          If TypeOf d Is GarbeTo.dettcrediti Then protocolli.AddRange(DirectCast(d, GarbeTo.dettcrediti).eleCrediti.Rows.Cast(Of DataGridViewRow)().Select(Function(x) CStr(x.Cells("crprotocollo").Value)))
                                          Return False
                                      End Function)
-            Clic(r, "BtnRicCre_Click")
+            PraticheTests.Clic(r, "BtnRicCre_Click")
             Assert.Contains("CODICE AUTOSCUOLA", w.Seen.Single())
             r.codautos.SelectedItem = "TO0001"
-            Clic(r, "BtnRicCre_Click")
+            PraticheTests.Clic(r, "BtnRicCre_Click")
         End Using
         Assert.Contains(prot, protocolli)
         Assert.True(r.BASE.Enabled)
@@ -88,7 +77,7 @@ Public Class Pratiche2Tests
         f.codautos.SelectedItem = "TO0001"
         f.codicecandidato.Text = "77"
         Using w As New DialogWatcher
-            Clic(f, "btnGenIUV_Click")
+            PraticheTests.Clic(f, "btnGenIUV_Click")
             Dim limite = Now.AddSeconds(10)
             While w.Seen.Count = 0 AndAlso Now < limite
                 Application.DoEvents()
@@ -156,7 +145,7 @@ Public Class Pratiche2Tests
                                          If TypeOf d Is GarbeTo.VisRegistro Then tipo = DirectCast(d, GarbeTo.VisRegistro).tipo.Text
                                          Return False
                                      End Function)
-            Clic(f, "MostraRegistri_Click")
+            PraticheTests.Clic(f, "MostraRegistri_Click")
         End Using
         Assert.Equal("Incarichi", tipo)
     End Sub
@@ -170,7 +159,7 @@ Public Class Pratiche2Tests
             f.Controls.Find("npatposs", True)(0).Text = "TO1234567A"
             Dim saldo = f.Controls.Find("Button14", True)(0)
             Using w As New DialogWatcher
-                Clic(f, "Button14_Click")
+                PraticheTests.Clic(f, "Button14_Click")
                 Dim limite = Now.AddSeconds(20)
                 While saldo.Text = "?" AndAlso Now < limite
                     Application.DoEvents()
@@ -199,23 +188,23 @@ Public Class Pratiche2Tests
 
     <Fact>
     Public Sub DuplicatoCertificatoStatoERitentaPagamento()
-        Dim prot = Invia("inserimentoPrimaFaseCertificatoMedico", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>CERTO</dtt:cognome><dtt:nome>LIA</dtt:nome><dtt:codiceFiscale>CRTLIA80A41L219X</dtt:codiceFiscale><dtt:tipologiaPagamento>NP</dtt:tipologiaPagamento>")
+        Dim prot = PraticheTests.Inserisci("inserimentoPrimaFaseCertificatoMedico", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>CERTO</dtt:cognome><dtt:nome>LIA</dtt:nome><dtt:codiceFiscale>CRTLIA80A41L219X</dtt:codiceFiscale><dtt:tipologiaPagamento>NP</dtt:tipologiaPagamento>")
         Dim f As New GarbeTo.iscrdup()
         f.Show()
         f.cmCodautos.SelectedItem = "TO0001"
         f.protmedico.Text = prot
         MostraScheda(f.cmPagam)
         Using w As New DialogWatcher
-            Clic(f, "cmAggStato_Click", f.cmAggStato)
+            PraticheTests.Clic(f, "cmAggStato_Click", f.cmAggStato)
             Assert.True(f.cmStatorich.Text = "PRIMA FASE", String.Join(" // ", w.Seen))
             Assert.Equal("PF", f.cmStatorichCod.Text)
-            Clic(f, "cmAggStato_Click", f.cmRitPag)
+            PraticheTests.Clic(f, "cmAggStato_Click", f.cmRitPag)
             Assert.Contains("PAGAMENTO DA RIPETERE", w.Seen(1))
             f.cmStatorich.SelectedItem = "PAGAMENTO DA RIPETERE"
             Assert.Equal("RP", f.cmStatorichCod.Text)
             f.cmPagam.SelectedItem = "PAGOPA"
             Assert.True(f.panCertpagoPA.Visible AndAlso f.cmRitPag.Visible)
-            Clic(f, "cmAggStato_Click", f.cmRitPag)
+            PraticheTests.Clic(f, "cmAggStato_Click", f.cmRitPag)
             Assert.Contains("rigenerata", w.Seen(2))
         End Using
     End Sub
@@ -233,7 +222,7 @@ Public Class Pratiche2Tests
                                          c.btnConf.PerformClick()
                                          Return True
                                      End Function)
-            Clic(f, "btnAddPr_Click", f.btnAddPr)
+            PraticheTests.Clic(f, "btnAddPr_Click", f.btnAddPr)
         End Using
         Assert.Equal(righe + 1, f.dgPrezzi.Rows.Count)
         Assert.Equal("BOLLO", f.dgPrezzi.Item("dgDescr", righe).Value)
@@ -248,8 +237,8 @@ Public Class Pratiche2Tests
                                          aperti.Add(d.GetType.Name)
                                          Return False
                                      End Function)
-            Clic(f, "btnVediAnnot_Click")
-            Clic(f, "Button3_Click")
+            PraticheTests.Clic(f, "btnVediAnnot_Click")
+            PraticheTests.Clic(f, "Button3_Click")
         End Using
         Assert.Equal({"Annoteadatt", "Portale"}, aperti.Distinct())
     End Sub
@@ -278,7 +267,7 @@ Public Class Pratiche2Tests
                                          DirectCast(d, GarbeTo.VisNote).btmConf.PerformClick()
                                          Return True
                                      End Function)
-            Clic(f, "btmNote_Click")
+            PraticheTests.Clic(f, "btmNote_Click")
         End Using
         Assert.Equal("PORTARE FOTO", f.txtNote.Text)
         Assert.Equal(Color.Chartreuse, f.btmNote.BackColor)
@@ -295,7 +284,7 @@ Public Class Pratiche2Tests
                                          s.btnconf.PerformClick()
                                          Return True
                                      End Function)
-            Clic(f, "foto_DoubleClick")
+            PraticheTests.Clic(f, "foto_DoubleClick")
         End Using
         Assert.Equal(New Size(260, 315), f.foto.Image.Size)
         Assert.Equal("S", f.delfoto.Tag)
@@ -318,7 +307,7 @@ Public Class Pratiche2Tests
                                          s.Close()
                                          Return True
                                      End Function)
-            Clic(f, "btmStampe_Click")
+            PraticheTests.Clic(f, "btmStampe_Click")
         End Using
         Assert.Equal(1, pagine.GetPreviewPageInfo().Length)
         Assert.Contains("PERMESSO PROVVISORIO QUALIFICAZIONE CQC", elenco)
@@ -335,10 +324,10 @@ Public Class Pratiche2Tests
         f.Locn.Text = "TORINO"
         f.PROVN.SelectedItem = "TO"
         Using w As New DialogWatcher
-            Clic(f, "btnCF_Click")
+            PraticheTests.Clic(f, "btnCF_Click")
             Assert.Contains("Alcuni dati", w.Seen.Single())
             f.SESSO.SelectedItem = "UOMO"
-            Clic(f, "btnCF_Click")
+            PraticheTests.Clic(f, "btnCF_Click")
         End Using
         Assert.Equal("L219", f.CODCODF.Text)
         Assert.StartsWith("RSSMRA80A01L219", f.Codf.Text)
@@ -353,23 +342,23 @@ Public Class Pratiche2Tests
             Dim numero = If(TypeOf f Is GarbeTo.iscrRinnovo, "TOU1123450", "75TO123450")
             c("l" & prot.Name).Text = numero
             prot.Text = numero
-            Clic(f, "btmModProt_Click")
+            PraticheTests.Clic(f, "btmModProt_Click")
             Assert.False(c("TabPage2").Enabled)
             Assert.Equal(Color.DarkKhaki, prot.Parent.BackColor)
             prot.Text = "75TO999999"
             c("nreg").Text = "5"
             Using w As New DialogWatcher
-                Clic(f, "BtmConfProt_Click")
+                PraticheTests.Clic(f, "BtmConfProt_Click")
                 Assert.Contains("Data Iscrizione Registro", w.Seen.Single())
             End Using
-            Clic(f, "btnAnnulla_Click")
+            PraticheTests.Clic(f, "btnAnnulla_Click")
             Assert.Equal(numero, prot.Text)
             Assert.Equal("", c("nreg").Text)
             Assert.True(c("TabPage2").Enabled AndAlso c("btmback").Enabled)
             Assert.Equal(Color.Navy, prot.Parent.BackColor)
-            Clic(f, "btmModProt_Click")
+            PraticheTests.Clic(f, "btmModProt_Click")
             prot.Text = numero.Replace("1234", "9876")
-            Clic(f, "BtmConfProt_Click")
+            PraticheTests.Clic(f, "BtmConfProt_Click")
             Assert.True(c("TabPage2").Enabled)
             Assert.Equal(numero.Replace("1234", "9876"), prot.Text)
         Next
@@ -388,7 +377,7 @@ Public Class Pratiche2Tests
                                          DirectCast(d, GarbeTo.frmOmoni).btmconf.PerformClick()
                                          Return True
                                      End Function)
-            Clic(f, "BTMRECU_Click")
+            PraticheTests.Clic(f, "BTMRECU_Click")
         End Using
         Assert.Equal("IRMA", f.Nom.Text)
         Assert.Equal("MNMRMI70E46L219X", f.Codf.Text)
@@ -402,7 +391,7 @@ Public Class Pratiche2Tests
         f.Show()
         f.npatposs.Text = "TO1234567A"
         f.emiss.MyDate.Text = "01/02/2010"
-        Clic(f, "emiss_Validated")
+        PraticheTests.Clic(f, "emiss_Validated")
         Assert.Equal("MCTC-TO", f.luogo.Text)
         f.npatposs.Text = "TO12"
         Dim e As New System.ComponentModel.CancelEventArgs

@@ -29,12 +29,12 @@ Public Class PraticheTests
     End Sub
 
     ''' <summary>Runs a form's handler as its control's event does (the control may sit on a hidden tab).</summary>
-    Private Shared Sub Clic(f As Form, handler As String, Optional sender As Object = Nothing, Optional args As EventArgs = Nothing)
+    Friend Shared Sub Clic(f As Form, handler As String, Optional sender As Object = Nothing, Optional args As EventArgs = Nothing)
         f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {sender, If(args, EventArgs.Empty)})
     End Sub
 
     ''' <summary>Sends a request to the ministry stand-in with the school's portal credentials, as Trasmiss does; returns its protocol.</summary>
-    Private Shared Function Inserisci(servizio As String, corpo As String) As String
+    Friend Shared Function Inserisci(servizio As String, corpo As String) As String
         Dim s = Sql("SELECT usport, pasportdec FROM autoscuole WHERE codaut = 'TO0001'").Rows(0)
         Dim risposta = GarbeTo.modulo.inviows("/services/" & servizio, GarbeTo.modulo.wsRichiesta(servizio & "Request", corpo), s("usport").ToString, s("pasportdec").ToString)
         Return GarbeTo.modulo.wsValore(risposta, "pren:protocollo")

@@ -20,32 +20,10 @@ Public Class Trasmissioni2Tests
 
     ''' <summary>The exam practice form (default instance, as Trasmiss reads it) with a request sent to the stand-in.</summary>
     Private Shared Function EsameInviato(cognome As String, codf As String) As GarbeTo.iscrEsame
-        Dim f = GarbeTo.My.MyProject.Forms.iscrEsame
-        If Not f.Visible Then f.Show()
-        If f.codautos.Items.Count = 0 Then f.codautos.Items.AddRange({"****", "TO0001"})
-        f.codautos.SelectedIndex = 1
-        f.cog.Text = cognome
-        f.Nom.Text = "LUCA"
-        f.datn.MyDate.Text = "12/05/1990"
-        f.Codf.Text = codf
-        f.patrich.SelectedItem = "B "
-        f.TIPPAG.SelectedItem = "NESSUN PAGAMENTO"
-        f.cbEsaA.SelectedIndex = 0
-        f.cambio.SelectedIndex = 1
-        f.protmedico.Text = "CM123"
-        f.PROTOCO.Text = ""
-        f.codicecandidato.Text = "0"
-        Invia(f, "operaz1").Dispose()
+        Dim f = TrasmissioniTests.Esame(cognome, codf)
+        TrasmissioniTests.Invia(f, "operaz1").Dispose()
         Assert.StartsWith("98", f.PROTOCO.Text)
         Return f
-    End Function
-
-    Private Shared Function Invia(f As Form, operazione As String) As GarbeTo.Trasmiss
-        Dim t As New GarbeTo.Trasmiss()
-        t.Show(f)
-        CType(t.Controls.Find(operazione, True)(0), CheckBox).Checked = True
-        t.invio.PerformClick()
-        Return t
     End Function
 
     Private Shared Function UltimoLog() As String
@@ -57,7 +35,7 @@ Public Class Trasmissioni2Tests
         Using w As New DialogWatcher()
             Dim f = EsameInviato("MODIFICATO", "MDFLCU90E12L219K")
             f.Nom.Text = "MARCO"
-            Invia(f, "operaz2").Dispose()
+            TrasmissioniTests.Invia(f, "operaz2").Dispose()
             Assert.StartsWith("MODIFICATA RICHIESTA PER ESAME PROTOCOLLO N° " & f.PROTOCO.Text, UltimoLog())
             Dim u = Sql("SELECT usport, pasportdec FROM autoscuole WHERE idautoscuole = 1").Rows(0)
             Dim det = GarbeTo.modulo.inviows("/services/dettaglioRichiestaEsame", GarbeTo.modulo.wsRichiesta("dettaglioRichiestaEsameRequest", "<dtt:marcaOperativa>" & f.PROTOCO.Text & "</dtt:marcaOperativa>"), u(0).ToString, u(1).ToString)
@@ -70,7 +48,7 @@ Public Class Trasmissioni2Tests
         Using w As New DialogWatcher()
             Dim f = EsameInviato("VISTO", "VSTLCU90E12L219K")
             f.prefprot.Text = "TO"
-            Invia(f, "operaz4").Dispose()
+            TrasmissioniTests.Invia(f, "operaz4").Dispose()
             Assert.Contains(f.PROTOCO.Text, GarbeTo.My.MyProject.Forms.dettaglio.RichTextBox1.Text)
             Assert.Contains("VISTO", GarbeTo.My.MyProject.Forms.dettaglio.RichTextBox1.Text)
         End Using
@@ -85,7 +63,7 @@ Public Class Trasmissioni2Tests
             Dim id = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
             Sql("INSERT INTO statini (statino, iscritti_cod_ana, datains) VALUES (@p0, @p1, CURDATE())", prot, id)
             f.codicecandidato.Text = id.ToString
-            Invia(f, "operaz3").Dispose()
+            TrasmissioniTests.Invia(f, "operaz3").Dispose()
             Assert.StartsWith("CANCELLATA RICHIESTA PER ESAME PROTOCOLLO N° " & prot, UltimoLog())
             Assert.Equal("", f.PROTOCO.Text)
             Assert.Equal(0, Sql("SELECT 1 FROM statini WHERE iscritti_cod_ana = @p0", id).Rows.Count)
@@ -98,11 +76,11 @@ Public Class Trasmissioni2Tests
             Dim f = EsameInviato("FOTOGRAFATO", "FTGLCU90E12L219K")
             f.foto.Image = New Bitmap(260, 315)
             f.firma.Image = New Bitmap(360, 72)
-            Invia(f, "operaz5").Dispose()
+            TrasmissioniTests.Invia(f, "operaz5").Dispose()
             Assert.StartsWith("MODIFICA FOTO E FIRMA RICHIESTA PER ESAME PROTOCOLLO N° " & f.PROTOCO.Text, UltimoLog())
             ' without a signature nothing is sent
             f.firma.Image = Nothing
-            Invia(f, "operaz5").Dispose()
+            TrasmissioniTests.Invia(f, "operaz5").Dispose()
             Assert.Contains(w.Seen, Function(x) x.Contains("Firma non acquisita"))
         End Using
     End Sub
@@ -116,7 +94,7 @@ Public Class Trasmissioni2Tests
             f.provCia.SelectedIndex = 1
             f.siglaCia.Text = "12345"
             f.scad.MyDate.Text = "31/12/2030"
-            Invia(f, "operaz8").Dispose()
+            TrasmissioniTests.Invia(f, "operaz8").Dispose()
             Assert.StartsWith("INVIATI DATI C.I.A. RICHIESTA N° " & f.PROTOCO.Text, UltimoLog())
         End Using
     End Sub
@@ -136,7 +114,7 @@ Public Class Trasmissioni2Tests
         Dim inizio = Now.AddSeconds(-1)
         Using w As New DialogWatcher()
             f.tipoiscr.SelectedItem = "DUPL. DETERIORAMENTO"
-            Invia(f, "operaz7").Dispose()
+            TrasmissioniTests.Invia(f, "operaz7").Dispose()
         End Using
         Assert.Contains("Protocollo " & f.propat.Text, TrasmissioniTests.PdfDa(inizio))
     End Sub
@@ -155,10 +133,10 @@ Public Class Trasmissioni2Tests
                          Return True
                      End Function
         Using w As New DialogWatcher(medico)
-            Invia(r, "Oprinn1").Dispose()
+            TrasmissioniTests.Invia(r, "Oprinn1").Dispose()
             Assert.Matches("^[A-Z]{2}U1[0-9]{6}$", r.propat.Text)
             r.datvis.MyDate.Text = Now.ToShortDateString
-            Invia(r, "Oprinn6").Dispose()
+            TrasmissioniTests.Invia(r, "Oprinn6").Dispose()
         End Using
         Assert.Equal("medico02", GarbeTo.modulo.userMedico)
         Assert.StartsWith("MODIFICATI DATI MEDICI RINNOVO - PROTOCOLLO N° " & r.propat.Text, UltimoLog())
@@ -196,7 +174,7 @@ Public Class Trasmissioni2Tests
     Private Shared Function CertificatoInviato(cognome As String, codf As String) As GarbeTo.iscrCerMed
         Dim c = TrasmissioniTests.Certificato(cognome, codf)
         c.cmPagam.SelectedItem = "NESSUNO"
-        Invia(c, "opmed1").Dispose()
+        TrasmissioniTests.Invia(c, "opmed1").Dispose()
         Assert.Equal("PRIMA FASE", c.statorichiesta.Text)
         Return c
     End Function
@@ -209,21 +187,21 @@ Public Class Trasmissioni2Tests
             GarbeTo.modulo.userMedico = "medico03"
             GarbeTo.modulo.passMedico = "pwmedico"
             c.datvis.MyDate.Text = "  /  /    "
-            Invia(c, "opmed5").Dispose()
+            TrasmissioniTests.Invia(c, "opmed5").Dispose()
             Assert.Contains(w.Seen, Function(x) x.Contains("data della visita"))
             c.datvis.MyDate.Text = Now.ToShortDateString
-            Invia(c, "opmed5").Dispose()
+            TrasmissioniTests.Invia(c, "opmed5").Dispose()
             Assert.StartsWith("INVIATA SECONDA FASE CERTIFICATO MEDICO PER L'ISCRITTO SECONDO", UltimoLog())
             Assert.StartsWith("CMA", c.propat.Text)
             Assert.Equal("INSERITA", c.statorichiesta.Text)
             Dim inizio = Now.AddSeconds(-1)
-            Invia(c, "stamcermed2").Dispose()
+            TrasmissioniTests.Invia(c, "stamcermed2").Dispose()
             Assert.Contains("Protocollo " & c.propat.Text, TrasmissioniTests.PdfDa(inizio))
             c.foto.Image = New Bitmap(260, 315)
             c.firma.Image = New Bitmap(360, 72)
-            Invia(c, "opmed9").Dispose()
+            TrasmissioniTests.Invia(c, "opmed9").Dispose()
             Assert.StartsWith("MODIFICATI FOTO E FIRMA CERTIFICATO MEDICO PER L'ISCRITTO SECONDO", UltimoLog())
-            Invia(c, "opmed10").Dispose()
+            TrasmissioniTests.Invia(c, "opmed10").Dispose()
             Assert.StartsWith("CANCELLATO CERTIFICATO MEDICO PER L'ISCRITTO SECONDO", UltimoLog())
             Assert.Equal("", c.idRichiesta.Text)
         End Using
@@ -236,13 +214,13 @@ Public Class Trasmissioni2Tests
         Using w As New DialogWatcher()
             Dim c = CertificatoInviato("STAMPATO", "STMPLA85B01L219T")
             Dim inizio = Now.AddSeconds(-1)
-            Invia(c, "stamcermed1").Dispose()
+            TrasmissioniTests.Invia(c, "stamcermed1").Dispose()
             Assert.Contains("STAMPARICEVUTAPRIMAFASECERTIFICATOMEDICO", TrasmissioniTests.PdfDa(inizio))
             Assert.Contains("idRichiesta: " & c.idRichiesta.Text, TrasmissioniTests.PdfDa(inizio))
             ' the receipt needs the certificate's protocol
-            Invia(c, "stamcermed2").Dispose()
+            TrasmissioniTests.Invia(c, "stamcermed2").Dispose()
             Assert.Contains(w.Seen, Function(x) x.Contains("Protocollo Certificato"))
-            Invia(c, "stamcermed3").Dispose()
+            TrasmissioniTests.Invia(c, "stamcermed3").Dispose()
             Assert.Contains("STAMPATT2112", TrasmissioniTests.PdfDa(inizio))
         End Using
     End Sub

@@ -45,7 +45,7 @@ Public Class TrasmissioniTests
     End Function
 
     ''' <summary>The exam practice form (default instance, as Trasmiss reads it) filled for a new request.</summary>
-    Private Shared Function Esame(cognome As String, codf As String) As GarbeTo.iscrEsame
+    Friend Shared Function Esame(cognome As String, codf As String) As GarbeTo.iscrEsame
         Dim f = GarbeTo.My.MyProject.Forms.iscrEsame
         If Not f.Visible Then f.Show()
         If f.codautos.Items.Count = 0 Then f.codautos.Items.AddRange({"****", "TO0001"})
@@ -64,7 +64,7 @@ Public Class TrasmissioniTests
         Return f
     End Function
 
-    Private Shared Function Invia(f As Form, operazione As String) As GarbeTo.Trasmiss
+    Friend Shared Function Invia(f As Form, operazione As String) As GarbeTo.Trasmiss
         Dim t As New GarbeTo.Trasmiss()
         t.Show(f)
         CType(t.Controls.Find(operazione, True)(0), CheckBox).Checked = True
