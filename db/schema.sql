@@ -357,6 +357,11 @@ CREATE TABLE IF NOT EXISTS satispay.iuvrich (
   idrichiesta INT PRIMARY KEY, carrello_idcarrello INT, starich VARCHAR(1), ese VARCHAR(1), urg VARCHAR(1), cum VARCHAR(1), abb VARCHAR(1),
   codpra VARCHAR(10), descr VARCHAR(200), imprich DOUBLE
 );
+-- pagoPA notices paid with Satispay (satispay: free, cart and third-party payments; searches and receipts)
+CREATE TABLE IF NOT EXISTS satispay.pagamenti (
+  idpagamento VARCHAR(60) PRIMARY KEY, codautos VARCHAR(20), niuv VARCHAR(35), dominio VARCHAR(20), ente VARCHAR(150), causale VARCHAR(200),
+  impo DOUBLE, fee DOUBLE, imptot DOUBLE, datapag DATETIME, operid VARCHAR(60), esito VARCHAR(60), codfis VARCHAR(16)
+);
 USE db1001;
 
 -- == ministry transmissions (issue 10) ==

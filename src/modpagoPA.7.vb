@@ -225,6 +225,7 @@ Partial Module modpagoPA
                                             If curiv.ChildNodes.Item(im).Name = "auxDigit" Then
                                                 auxdigit = curiv.ChildNodes.Item(im).InnerText
                                             End If
+                                            If curiv.ChildNodes.Item(im).Name = "codiceEnteCreditore" Then satispay.dgRich.Item("dgrichEC", iz).Value = curiv.ChildNodes.Item(im).InnerText
                                             If curiv.ChildNodes.Item(im).Name = "codiceIUV" Then
                                                 iuv = curiv.ChildNodes.Item(im).InnerText
                                             End If
@@ -239,8 +240,10 @@ Partial Module modpagoPA
                                                         Exit For
                                                     End If
                                                 Next k
+                                                satispay.dgRich.Item("dgrichstaiuv", iz).Value = vstato
                                             End If
                                         Next im
+                                        satispay.dgRich.Item("dgRichniuv", iz).Value = auxdigit & iuv
 
                                     End If
                                 Next i

@@ -237,7 +237,7 @@ Public Module modulo
     End Function
 
     ''' <summary>Runs a query on the school's archive and returns its rows (values as parameters @p0, @p1, ...).</summary>
-    Private Function LeggiTabella(query As String, ParamArray valori As Object()) As DataTable
+    Public Function LeggiTabella(query As String, ParamArray valori As Object()) As DataTable
         Dim dt As New DataTable
         Using conn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand(query, conn)
             For i = 0 To valori.Length - 1

@@ -1076,7 +1076,7 @@ Partial Class satispay
         '
         'btnCercaTerzi
         '
-        Me.gbCercaTerzi.Controls.Add(Me.btnCercaTerzi)
+        Me.gbTerzi.Controls.Add(Me.btnCercaTerzi)
         '
         'Label50
         '

@@ -174,31 +174,28 @@ Partial Public Class satispay
     ''' (AggiornaCarrelloSati) and their summaries in the satispay archive (recRichiestesati).
     ''' </summary>
     Private Async Sub btnAggRich_Click(sender As Object, e As EventArgs) Handles btnAggRich.Click
+        Await AggiornaRichieste()
+    End Sub
+
+    Private Async Function AggiornaRichieste() As Task(Of Boolean)
         ' The single-request functions write the cart in lidcarrello, genereIUVESAMEAsyncPR in idcarrello.
         Dim carrello = If(lidcarrello.Text.Trim <> "", lidcarrello.Text, idcarrello.Text).Trim
         If codautos.SelectedIndex <= 0 OrElse carrello = "" Then
             MsgBox("Generare prima lo IUV da pagare.")
-            Exit Sub
+            Return False
         End If
-        If Await verificatoken(codautos.SelectedIndex - 1) = "KO" Then Exit Sub
+        If Await verificatoken(codautos.SelectedIndex - 1) = "KO" Then Return False
         dgRich.Rows.Clear()
         Await recxpagare("", carrello, codautos.SelectedIndex - 1, "N")
         AggiornaCarrelloSati(carrello, codautos.SelectedIndex - 1)
         Await recRichiestesati(carrello, codautos.SelectedIndex - 1)
-    End Sub
+        Return True
+    End Function
 
-    ''' <summary>"PAGA CON SATISPAY": the cart to pay ("Pagamento Carrello") with its requests and totals brought up to date.</summary>
-    Private Sub btnPaga_Click(sender As Object, e As EventArgs) Handles btnPaga.Click
-        btnAggRich_Click(sender, e)
-        If idcarrello.Text.Trim <> "" OrElse lidcarrello.Text.Trim <> "" Then
-            gbCarrello.BringToFront()
-            gbCarrello.Visible = True
-        End If
-    End Sub
-
-    ''' <summary>A request of the cart: its detail and notices (recxpagare) in gbSing.</summary>
+    ''' <summary>A request of the cart: its detail and notices (recxpagare) in gbSing; its Satispay receipt from the RICEVUTA column.</summary>
     Private Async Sub dgRich_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgRich.CellClick
         If e.RowIndex < 0 OrElse codautos.SelectedIndex <= 0 Then Exit Sub
+        If dgRich.Columns(e.ColumnIndex).Name = "dgrichSR" Then Ricevuta(Convert.ToString(dgRich("dgRichniuv", e.RowIndex).Value)) : Exit Sub
         If Await recxpagare(dgRich("dgRichIdR", e.RowIndex).Value.ToString, "", codautos.SelectedIndex - 1, "N") = "OK" Then
             gbSing.BringToFront()
             gbSing.Visible = True

@@ -27,6 +27,40 @@ Public Class PagamentiTests
         End Using
     End Sub
 
+    ''' <summary>The customer pays in the Satispay app the payment pending for a notice (stand-in's test call).</summary>
+    Private Shared Sub PagaSatispay(niuv As String)
+        Using c As New WebClient()
+            c.UploadString(GarbeTo.My.Settings.urlsatispay & "_stub/paga/" & niuv, "{}")
+        End Using
+    End Sub
+
+    ''' <summary>CONFERMA PAGAMENTO of the notice recovered, its QR shown, then paid in the app.</summary>
+    Private Shared Sub PagaConQr(s As GarbeTo.satispay)
+        s.btnPagfree.PerformClick()
+        Attendi(Function() s.gbcode.Visible)
+        Assert.NotNull(s.PictureBox1.Image)
+        Assert.Equal("IN ATTESA DEL PAGAMENTO SATISPAY", s.txtesitopagam.Text)
+        PagaSatispay(s.txtniuv.Text)
+        Attendi(Function() s.txtesitopagam.Text = "PAGAMENTO ESEGUITO")
+        Assert.False(s.gbcode.Visible)
+        Assert.Equal("PAGATO", s.txtstato.Text)
+    End Sub
+
+    ''' <summary>satispay with the IUV of "PB" generated and its cart (notice number and creditor) brought up to date.</summary>
+    Private Shared Function CarrelloAggiornato() As GarbeTo.satispay
+        Using w As New DialogWatcher
+            Dim s = IuvGenerato(w)
+            s.btnAggRich.PerformClick()
+            Attendi(Function() s.dgRich.Rows.Count > 0)
+            Return s
+        End Using
+    End Function
+
+    ''' <summary>Lines of the receipt or list last printed by satispay.</summary>
+    Private Shared Function Stampato(s As GarbeTo.satispay) As String
+        Return String.Join(" / ", CType(GetType(GarbeTo.satispay).GetField("righestampa", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s), List(Of String)))
+    End Function
+
     ''' <summary>satispay opened as the enrolment forms open it (school 1, candidate codcand of the form chiamante), with the IUV of "PB" generated.</summary>
     Private Shared Function IuvGenerato(w As DialogWatcher, Optional chiamante As Form = Nothing, Optional codcand As String = "0") As GarbeTo.satispay
         GarbeTo.My.MyProject.Forms.satispay.Dispose()
@@ -46,25 +80,91 @@ Public Class PagamentiTests
     End Function
 
     <Fact>
-    Public Sub Satispay_ShowsTheCartToPayAndRefreshesItOncePaid()
+    Public Sub Satispay_PaysTheCartWithTheQrAndRefreshesItOncePaid()
         Using w As New DialogWatcher
             Dim s = IuvGenerato(w)
             Dim carrello = s.idcarrello.Text
             s.btnPaga.PerformClick()
-            Attendi(Function() s.dgRich.Rows.Count > 0 AndAlso s.residuo.Text <> "0,00")
+            Attendi(Function() s.txtstato.Text <> "" OrElse w.Seen.Count > 0)
             Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
-            Assert.True(s.gbCarrello.Visible)
             Assert.Equal("D", s.dgRich("dgrichstarich", 0).Value)
             Assert.Equal(16D, Decimal.Parse(s.residuo.Text, Globalization.NumberStyles.Currency))
             Attendi(Function() Sql("SELECT * FROM satispay.iuvrich WHERE carrello_idcarrello = @p0", carrello).Rows.Count > 0)
             Assert.Equal("D|PB", String.Join("|", Sql("SELECT starich, codpra FROM satispay.iuvrich WHERE carrello_idcarrello = @p0", carrello).Rows(0).ItemArray))
-            Paga(s.dgRich("dgRichIdR", 0).Value.ToString)
-            s.btnAggRich.PerformClick()
+            ' the cart's notice to pay is recovered in the free payment panel
+            Assert.True(s.basefree.Visible)
+            Assert.Equal(s.dgRich("dgRichniuv", 0).Value, s.txtniuv.Text)
+            Assert.Equal("DA PAGARE|16,00|0,50|16,50", String.Join("|", s.txtstato.Text, s.txtimpo.Text, s.txtfee.Text, s.txtimptot.Text))
+            PagaConQr(s)
+            Assert.Equal("16,5|0,5|" & s.txtIdoperazione.Text, String.Join("|", Sql("SELECT imptot, fee, operid FROM satispay.pagamenti WHERE niuv = @p0", s.txtniuv.Text).Rows(0).ItemArray))
+            s.btnbackfree.PerformClick()
             Attendi(Function() s.residuo.Text = 0D.ToString("C"))
-            Assert.Equal(0D.ToString("C"), s.residuo.Text)
+            Assert.True(s.base.Visible)
             Assert.Equal(16D, Decimal.Parse(s.costo.Text, Globalization.NumberStyles.Currency))
             s.Dispose()
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Satispay_FreePaymentFromTheReaderIsReceiptedAndFound()
+        Dim s = CarrelloAggiornato()
+        Dim niuv = s.dgRich("dgRichniuv", 0).Value.ToString, ente = s.dgRich("dgrichEC", 0).Value.ToString
+        s.btnFree.PerformClick()
+        s.Button4.PerformClick()
+        s.txtbarcode.Text = "PAGOPA|002|" & niuv & "|" & ente & "|1600"
+        s.btnRecupera.PerformClick()
+        Attendi(Function() s.txtstato.Text <> "")
+        Assert.Equal(niuv & "|" & ente & "|DA PAGARE", String.Join("|", s.txtniuv.Text, s.txtcodEC.Text, s.txtstato.Text))
+        PagaConQr(s)
+        Dim pagine = 0
+        AddHandler s.documentodastampare.PrintPage, Sub(o, e) pagine += 1
+        Using w As New DialogWatcher
+            s.btnSRfree.PerformClick()
+            Attendi(Function() pagine > 0)
+        End Using
+        Assert.Contains("Numero avviso: " & niuv & " / ", Stampato(s))
+        Assert.Contains("Totale pagato: " & 16.5D.ToString("C"), Stampato(s))
+        ' the payment is found by its notice number (the search filters exclude each other)
+        s.btnCercaPag.PerformClick()
+        Assert.True(s.gbRicerca.Visible)
+        s.cbCausale.Checked = True
+        s.cbNiuv.Checked = True
+        Assert.False(s.cbCausale.Checked)
+        s.txtCampoRic.Text = niuv
+        s.Button5.PerformClick()
+        Assert.Equal(1, s.dgRisul.Rows.Count)
+        Assert.Equal("1|" & 16D.ToString("C") & "|" & 0.5D.ToString("C"), String.Join("|", s.risCount.Text, s.risImpo.Text, s.risFee.Text))
+        s.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Satispay_RecoverRefusesWrongNoticesAndAnnullaCancelsThePayment()
+        Dim s = CarrelloAggiornato()
+        Using w As New DialogWatcher
+            s.btnFree.PerformClick()
+            s.txtniuv.Text = "123"
+            s.txtcodEC.Text = "80008310229"
+            s.btnRecupera.PerformClick()
+            Assert.Contains("18 cifre", String.Join(" / ", w.Seen))
+            s.txtniuv.Text = "399999999999999999"
+            s.btnRecupera.PerformClick()
+            Attendi(Function() w.Seen.Count > 1)
+            Assert.Contains("Avviso di pagamento non trovato", w.Seen(1))
+            Assert.False(s.btnPagfree.Enabled)
+        End Using
+        s.txtniuv.Text = s.dgRich("dgRichniuv", 0).Value.ToString
+        s.btnRecupera.PerformClick()
+        Attendi(Function() s.txtstato.Text = "DA PAGARE")
+        s.btnPagfree.PerformClick()
+        Attendi(Function() s.gbcode.Visible)
+        s.btnBackQR.PerformClick()
+        Assert.False(s.gbcode.Visible)
+        Assert.Equal("PAGAMENTO ANNULLATO", s.txtesitopagam.Text)
+        ' the customer can no longer pay it: nothing is pending for the notice
+        Attendi(Function() False, 1)
+        Assert.Throws(Of WebException)(Sub() PagaSatispay(s.txtniuv.Text))
+        Assert.Equal(0, Sql("SELECT * FROM satispay.pagamenti WHERE niuv = @p0", s.txtniuv.Text).Rows.Count)
+        s.Dispose()
     End Sub
 
     <Fact>
@@ -134,6 +234,18 @@ Public Class PagamentiTests
         End Using
         Assert.Equal(1, s.dgCT.Rows.Count)
         Assert.Equal(16D, Decimal.Parse(s.dgCT("dgCTImpIUV", 0).Value.ToString, Globalization.NumberStyles.Currency))
+        ' CONFERMA PAGAMENTO pays it with Satispay in the payer's name, found then by the payer's fiscal code
+        s.Button3.PerformClick()
+        Attendi(Function() s.txtstato.Text <> "")
+        Assert.Equal(s.dgCT("dgCTniuv", 0).Value, s.txtniuv.Text)
+        PagaConQr(s)
+        s.btnTerzi.PerformClick()
+        s.btnCercaTerzi.PerformClick()
+        Assert.True(s.gbCercaTerzi.Visible)
+        s.codfiscerca.Text = s.Codf.Text
+        s.btnCerca.PerformClick()
+        Assert.Contains(s.txtniuv.Text, s.dgTer.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("dgTerIUV").Value.ToString))
+        Assert.All(s.dgTer.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(s.Codf.Text, r.Cells("dgTerCF").Value))
         s.Dispose()
     End Sub
 

@@ -8,7 +8,8 @@ Imports Newtonsoft.Json.Linq
 Public Class PagoPaStub
     Implements IStubHandler
 
-    Private ReadOnly richieste As New List(Of JObject)
+    ''' <summary>Shared with SatispayStub, which verifies and pays the notices of these requests.</summary>
+    Friend Shared ReadOnly richieste As New List(Of JObject)
     ''' <summary>Numbers carts and requests; seeded from the clock so a restarted stand-in does not reuse numbers a database kept.</summary>
     Private prossimo As Integer = CInt((Date.UtcNow - New Date(2020, 1, 1)).TotalSeconds)
 
