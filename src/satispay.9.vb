@@ -338,8 +338,17 @@ Partial Public Class satispay
         risUtile.Text = ""
     End Sub
 
+    ''' <summary>The receipt buttons of the found payments, of a request's notices and of the third-party notices.</summary>
     Private Sub dgRisul_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgRisul.CellContentClick
-        If e.RowIndex >= 0 AndAlso dgRisul.Columns(e.ColumnIndex).Name = "dgrisSR" Then Ricevuta(dgRisul("dgrisNiuv", e.RowIndex).Value.ToString)
+        If e.RowIndex >= 0 AndAlso dgRisul.Columns(e.ColumnIndex).Name = "dgrisSR" Then Ricevuta(Convert.ToString(dgRisul("dgrisNiuv", e.RowIndex).Value))
+    End Sub
+
+    Private Sub dgDettIUV_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgDettIUV.CellContentClick
+        If e.RowIndex >= 0 AndAlso dgDettIUV.Columns(e.ColumnIndex).Name = "dgDiuvStampa" Then Ricevuta(Convert.ToString(dgDettIUV("dgDiuvniuv", e.RowIndex).Value))
+    End Sub
+
+    Private Sub dgCT_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgCT.CellContentClick
+        If e.RowIndex >= 0 AndAlso dgCT.Columns(e.ColumnIndex).Name = "dgCTSR" Then Ricevuta(Convert.ToString(dgCT("dgCTniuv", e.RowIndex).Value))
     End Sub
 
     ''' <summary>Search of the third-party payments.</summary>
