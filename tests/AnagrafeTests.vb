@@ -327,7 +327,7 @@ Public Class AnagrafeTests
         owner.Show()
         Using w As New DialogWatcher
             Assert.False(GarbeTo.modulo.checkregistro("INCARICHI", 0, owner, Year(Now), n))
-            Assert.Contains(w.Seen, Function(s) s.Contains("OMONIMOANA"))
+            Assert.Contains("OMONIMOANA", GarbeTo.My.MyProject.Forms.msgeca.avviso.Text)
         End Using
         Assert.True(GarbeTo.modulo.checkregistro("INCARICHI", id, owner, Year(Now), n))
         Assert.True(GarbeTo.modulo.checkregistro("ESAME", 0, owner, Year(Now), n))
