@@ -3,8 +3,9 @@
 ''' payment panel (basefree/gbPagofree) recovers a notice by number and creditor or from the reader's
 ''' pagoPA code, pays it with Satispay (the QR the customer scans in gbcode, the timer t asking
 ''' through worker whether it is paid), saves it and prints its receipt; the cart and the
-''' third-party notices are paid through the same panel; searches of the payments made. Satispay is reached at My.Settings.urlsatispay with the
-''' satiPago.pagoSati model (request_type VERIFY or PAYMENT, amounts in euro cents).
+''' third-party notices are paid through the same panel; searches of the payments made. Satispay
+''' is reached at My.Settings.urlsatispay with the satiPago.pagoSati model (request_type VERIFY or
+''' PAYMENT, amounts in euro cents).
 ''' </summary>
 Partial Public Class satispay
 
