@@ -68,7 +68,16 @@ Public NotInheritable Class DialogWatcher
     Implements IDisposable
 
     Public ReadOnly Seen As New List(Of String)
-    Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 150}
+    ''' <summary>
+    ''' Looks for dialogs from its own thread: a dialog shown on another thread (an async handler's
+    ''' continuation) is handled there too, where the test thread's own timer would never tick.
+    ''' </summary>
+    Private timer As Threading.Timer
+    ''' <summary>
+    ''' Dialogs handed to their thread, with the time their handling ended (Date.MaxValue while it
+    ''' is pending): a form still shown well after that has been shown again (msgeca is reused).
+    ''' </summary>
+    Private ReadOnly gestiti As New Dictionary(Of Form, Date)
     Private ReadOnly keepOpen As Func(Of Form, Boolean)
 
     ''' <summary>
@@ -107,15 +116,34 @@ Public NotInheritable Class DialogWatcher
         Dim fine = Now.AddMilliseconds(200)
         Attendi(Function() Now > fine)
         Me.keepOpen = keepOpen
-        timer.Start()
+        timer = New Threading.Timer(AddressOf Controlla, Nothing, 0, 150)
     End Sub
 
-    Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-            If keepOpen IsNot Nothing AndAlso keepOpen(f) Then Continue For
+    Private Sub Controlla(stato As Object)
+        SyncLock gestiti
+            Try
+                For Each f In gestiti.Keys.Where(Function(x) x.IsDisposed OrElse Not x.Visible OrElse Now > gestiti(x).AddMilliseconds(500)).ToList()
+                    gestiti.Remove(f)
+                Next
+                For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not gestiti.ContainsKey(x)).ToList()
+                    gestiti(f) = Date.MaxValue
+                    f.BeginInvoke(New MethodInvoker(Sub() Gestisci(f)))
+                Next
+            Catch
+                ' the forms changed meanwhile: the next round looks again
+            End Try
+        End SyncLock
+    End Sub
+
+    ''' <summary>On the dialog's own thread: the test drives it, or what it says is kept and it is closed.</summary>
+    Private Sub Gestisci(f As Form)
+        If keepOpen Is Nothing OrElse Not keepOpen(f) Then
             Seen.Add(f.Text & "|" & MessageOf(f))
             f.Close()
-        Next
+        End If
+        SyncLock gestiti
+            gestiti(f) = Now
+        End SyncLock
     End Sub
 
     ''' <summary>The text of a dialog: msgeca's avviso, or the labels of a message box.</summary>
@@ -138,7 +166,6 @@ Public NotInheritable Class DialogWatcher
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        timer.Stop()
         timer.Dispose()
     End Sub
 End Class
