@@ -121,6 +121,7 @@ Public NotInheritable Class DialogWatcher
 
     Private Sub Controlla(stato As Object)
         SyncLock gestiti
+            If finito Then Exit Sub
             Try
                 For Each f In gestiti.Keys.Where(Function(x) x.IsDisposed OrElse Not x.Visible OrElse Now > gestiti(x).AddMilliseconds(500)).ToList()
                     gestiti.Remove(f)
@@ -137,6 +138,8 @@ Public NotInheritable Class DialogWatcher
 
     ''' <summary>On the dialog's own thread: the test drives it, or what it says is kept and it is closed.</summary>
     Private Sub Gestisci(f As Form)
+        ' A watcher already disposed leaves the dialog to the one that follows it.
+        If finito Then Exit Sub
         If keepOpen Is Nothing OrElse Not keepOpen(f) Then
             Seen.Add(f.Text & "|" & MessageOf(f))
             f.Close()
@@ -165,7 +168,12 @@ Public NotInheritable Class DialogWatcher
         Next
     End Function
 
+    Private finito As Boolean
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        SyncLock gestiti
+            finito = True
+        End SyncLock
         timer.Dispose()
     End Sub
 End Class
