@@ -67,17 +67,34 @@ End Module
 Public NotInheritable Class DialogWatcher
     Implements IDisposable
 
-    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly messaggi As New List(Of String)
+
     ''' <summary>
-    ''' Looks for dialogs from its own thread: a dialog shown on another thread (an async handler's
-    ''' continuation) is handled there too, where the test thread's own timer would never tick.
+    ''' What the dialogs said. A dialog still shown is handled first: under Mono a dialog can outlive
+    ''' its ShowDialog (a quit message left by a modal form disposed while shown ends the next modal
+    ''' loop at once), and the watcher's timer ticks only while this thread pumps.
     ''' </summary>
-    Private timer As Threading.Timer
-    ''' <summary>
-    ''' Dialogs handed to their thread, with the time their handling ended (Date.MaxValue while it
-    ''' is pending): a form still shown well after that has been shown again (msgeca is reused).
-    ''' </summary>
-    Private ReadOnly gestiti As New Dictionary(Of Form, Date)
+    Public ReadOnly Property Seen As List(Of String)
+        Get
+            Dim fine = Now.AddSeconds(2)
+            While keepOpen Is Nothing AndAlso Now < fine AndAlso ApertoUnDialogo()
+                Application.DoEvents()
+                Thread.Sleep(20)
+            End While
+            Return messaggi
+        End Get
+    End Property
+
+    Private Shared Function ApertoUnDialogo() As Boolean
+        Try
+            Return Application.OpenForms.Cast(Of Form)().Any(Function(x) x.Modal AndAlso x.Visible)
+        Catch
+            Return True
+        End Try
+    End Function
+    Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 150}
+    ''' <summary>Dialogs of other threads handed to their own thread, with the time (handed again a second later if still shown).</summary>
+    Private ReadOnly altrove As New Dictionary(Of Form, Date)
     Private ReadOnly keepOpen As Func(Of Form, Boolean)
 
     ''' <summary>
@@ -116,37 +133,34 @@ Public NotInheritable Class DialogWatcher
         Dim fine = Now.AddMilliseconds(200)
         Attendi(Function() Now > fine)
         Me.keepOpen = keepOpen
-        timer = New Threading.Timer(AddressOf Controlla, Nothing, 0, 150)
+        timer.Start()
     End Sub
 
-    Private Sub Controlla(stato As Object)
-        SyncLock gestiti
-            If finito Then Exit Sub
-            Try
-                For Each f In gestiti.Keys.Where(Function(x) x.IsDisposed OrElse Not x.Visible OrElse Now > gestiti(x).AddMilliseconds(500)).ToList()
-                    gestiti.Remove(f)
-                Next
-                For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not gestiti.ContainsKey(x)).ToList()
-                    gestiti(f) = Date.MaxValue
-                    f.BeginInvoke(New MethodInvoker(Sub() Gestisci(f)))
-                Next
-            Catch
-                ' the forms changed meanwhile: the next round looks again
-            End Try
-        End SyncLock
+    Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+            If Not f.InvokeRequired Then
+                Gestisci(f)
+            Else
+                ' shown by an async handler's continuation on another thread: handled there
+                SyncLock altrove
+                    If altrove.ContainsKey(f) AndAlso Now < altrove(f).AddSeconds(1) Then Continue For
+                    altrove(f) = Now
+                End SyncLock
+                f.BeginInvoke(New MethodInvoker(Sub() Gestisci(f)))
+            End If
+        Next
     End Sub
 
     ''' <summary>On the dialog's own thread: the test drives it, or what it says is kept and it is closed.</summary>
     Private Sub Gestisci(f As Form)
-        ' A watcher already disposed leaves the dialog to the one that follows it.
-        If finito Then Exit Sub
-        If keepOpen Is Nothing OrElse Not keepOpen(f) Then
-            Seen.Add(f.Text & "|" & MessageOf(f))
-            f.Close()
-        End If
-        SyncLock gestiti
-            gestiti(f) = Now
+        SyncLock altrove
+            altrove.Remove(f)
         End SyncLock
+        If Not f.Visible OrElse (keepOpen IsNot Nothing AndAlso keepOpen(f)) Then Exit Sub
+        SyncLock messaggi
+            messaggi.Add(f.Text & "|" & MessageOf(f))
+        End SyncLock
+        f.Close()
     End Sub
 
     ''' <summary>The text of a dialog: msgeca's avviso, or the labels of a message box.</summary>
@@ -168,12 +182,8 @@ Public NotInheritable Class DialogWatcher
         Next
     End Function
 
-    Private finito As Boolean
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        SyncLock gestiti
-            finito = True
-        End SyncLock
+        timer.Stop()
         timer.Dispose()
     End Sub
 End Class
