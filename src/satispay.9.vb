@@ -147,16 +147,15 @@ Partial Public Class satispay
     ''' <summary>Paid: the panel shows and saves it; cancelled: the wait ends. No answer this time: the next tick asks again.</summary>
     Private Sub worker_RunWorkerCompleted(sender As Object, e As ComponentModel.RunWorkerCompletedEventArgs) Handles worker.RunWorkerCompleted
         If stoppa OrElse e.Error IsNot Nothing Then Exit Sub
-        Dim stato = CType(e.Result, Newtonsoft.Json.Linq.JObject)
-        If stato("status").ToString = "ACCEPTED" OrElse stato("status").ToString = "CANCELED" Then
-            t.Stop()
-            gbcode.Visible = False
-            If stato("status").ToString = "ACCEPTED" Then
-                PagamentoEseguito(stato)
-            Else
-                txtesitopagam.Text = "PAGAMENTO ANNULLATO"
-                btnPagfree.Enabled = True
-            End If
+        Dim stato = CType(e.Result, Newtonsoft.Json.Linq.JObject), esito = stato("status").ToString
+        If esito <> "ACCEPTED" AndAlso esito <> "CANCELED" Then Exit Sub
+        t.Stop()
+        gbcode.Visible = False
+        If esito = "ACCEPTED" Then
+            PagamentoEseguito(stato)
+        Else
+            txtesitopagam.Text = "PAGAMENTO ANNULLATO"
+            btnPagfree.Enabled = True
         End If
     End Sub
 
@@ -192,9 +191,8 @@ Partial Public Class satispay
         btnSRfree.Visible = True
         btnnew.Visible = True
         Try
-            Using conn As New MySql.Data.MySqlClient.MySqlConnection(strMySqlConn)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(strMySqlConn), cmd As New MySql.Data.MySqlClient.MySqlCommand("INSERT INTO satispay.pagamenti (idpagamento, codautos, niuv, dominio, ente, causale, impo, fee, imptot, datapag, operid, esito, codfis) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12)", conn)
                 conn.Open()
-                Dim cmd As New MySql.Data.MySqlClient.MySqlCommand("INSERT INTO satispay.pagamenti (idpagamento, codautos, niuv, dominio, ente, causale, impo, fee, imptot, datapag, operid, esito, codfis) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12)", conn)
                 Dim valori As Object() = {p("id").ToString, codautos2.Text, txtniuv.Text.Trim, txtcodEC.Text.Trim, txtcreest.Text, txtcausale.Text, impo, fee, impo + fee, data, txtIdoperazione.Text, txtesitopagam.Text, pagatoreterzi}
                 For i = 0 To valori.Length - 1
                     cmd.Parameters.AddWithValue("@p" & i, valori(i))

@@ -60,8 +60,8 @@ Public Module TestSupport
 End Module
 
 ''' <summary>
-''' While it lives, closes every modal dialog shown on this thread (msgeca, MsgBox, a form opened
-''' with ShowDialog) and records "title|message" for each, in order. Use it around a call that
+''' While it lives, closes every modal dialog shown (msgeca, MsgBox, a form opened with
+''' ShowDialog; one of another thread on that thread) and records "title|message" for each, in order. Use it around a call that
 ''' opens dialogs: Using w As New DialogWatcher ... End Using, then look at w.Seen.
 ''' </summary>
 Public NotInheritable Class DialogWatcher
@@ -87,11 +87,17 @@ Public NotInheritable Class DialogWatcher
 
     Private Shared Function ApertoUnDialogo() As Boolean
         Try
-            Return Application.OpenForms.Cast(Of Form)().Any(Function(x) x.Modal AndAlso x.Visible)
+            Return Dialoghi().Count > 0
         Catch
             Return True
         End Try
     End Function
+
+    ''' <summary>The modal dialogs shown now, on any thread.</summary>
+    Private Shared Function Dialoghi() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+    End Function
+
     Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 150}
     ''' <summary>Dialogs of other threads handed to their own thread, with the time (handed again a second later if still shown).</summary>
     Private ReadOnly altrove As New Dictionary(Of Form, Date)
@@ -111,7 +117,7 @@ Public NotInheritable Class DialogWatcher
                                 Do
                                     Thread.Sleep(2000)
                                     Try
-                                        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                        For Each f In Dialoghi()
                                             If Not visti.ContainsKey(f) Then visti(f) = Now
                                             If (Now - visti(f)).TotalSeconds > 30 Then
                                                 Console.WriteLine("watchdog: closed " & f.Text & "|" & MessageOf(f))
@@ -129,7 +135,7 @@ Public NotInheritable Class DialogWatcher
     ''' <param name="keepOpen">Dialogs for which it returns True are left open (the test drives them).</param>
     Public Sub New(Optional keepOpen As Func(Of Form, Boolean) = Nothing)
         Sorveglia()
-        ' The messages of forms closed just before are handled first: under Mono they end the next dialog as soon as it opens.
+        ' The messages of forms closed just before are handled first.
         Dim fine = Now.AddMilliseconds(200)
         Attendi(Function() Now > fine)
         Me.keepOpen = keepOpen
@@ -137,7 +143,7 @@ Public NotInheritable Class DialogWatcher
     End Sub
 
     Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+        For Each f In Dialoghi()
             If Not f.InvokeRequired Then
                 Gestisci(f)
             Else
