@@ -117,7 +117,12 @@ Public NotInheritable Class DialogWatcher
                                 Do
                                     Thread.Sleep(2000)
                                     Try
-                                        For Each f In Dialoghi()
+                                        Dim aperti = Dialoghi()
+                                        ' a dialog shown again (msgeca, a default instance) counts from its new showing
+                                        For Each f In visti.Keys.Except(aperti).ToList()
+                                            visti.Remove(f)
+                                        Next
+                                        For Each f In aperti
                                             If Not visti.ContainsKey(f) Then visti(f) = Now
                                             If (Now - visti(f)).TotalSeconds > 30 Then
                                                 Console.WriteLine("watchdog: closed " & f.Text & "|" & MessageOf(f))
