@@ -291,6 +291,43 @@ Public Class PagamentiTests
         f.Dispose()
     End Sub
 
+    ''' <summary>The correspondences of a tribute (refused with none picked) and "SALDO COMPLETO", each closed by its own button.</summary>
+    <Fact>
+    Public Sub PagoPA_CorrespondencesAndFullBalanceOfTheTributes()
+        Dim richiesta As String
+        Using w As New DialogWatcher
+            Dim s = IuvGenerato(w)
+            richiesta = s.lIdRich.Text
+            s.Dispose()
+        End Using
+        Paga(richiesta)
+        GarbeTo.My.MyProject.Forms.pagoPA.Dispose()
+        Dim f = GarbeTo.My.MyProject.Forms.pagoPA
+        f.Show()
+        Using w As New DialogWatcher
+            f.Button3.PerformClick()
+            Assert.Contains("Selezionare la tariffa.", String.Join(" / ", w.Seen))
+            w.Seen.Clear()
+            f.codautos.SelectedItem = "TO0001"
+            f.cbTariffari.SelectedItem = "NAZIONALE"
+            f.cbCategoria.SelectedItem = "PATENTI"
+            f.cbCatal0.SelectedItem = "CONSEGUIMENTO"
+            f.cbTrib.SelectedIndex = 1
+            f.Button3.PerformClick()
+            Assert.True(f.gbCorrispondenze.Visible)
+            Assert.Equal(Sql("SELECT * FROM tariffepagopa WHERE codtipprat = @p0", f.txtCodTar.Text).Rows.Count, f.dgCorrisp.Rows.Count)
+            f.Button7.PerformClick()
+            f.Button8.PerformClick()
+            Attendi(Function() f.gbsaldo.Visible)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal(Sql("SELECT DISTINCT desctariffario, codtipprat FROM tariffepagopa").Rows.Count, f.dgsaldo.Rows.Count)
+        Assert.Contains(f.dgsaldo.Rows.Cast(Of DataGridViewRow), Function(r) CInt(r.Cells("dgSalLib").Value) >= 1)
+        f.Button9.PerformClick()
+        Assert.True(f.Panel1.Enabled)
+        f.Dispose()
+    End Sub
+
     <Fact>
     Public Sub PagoPA_ExitButtonsOfTheTabsCloseTheFormUnlessWaiting()
         GarbeTo.My.MyProject.Forms.pagoPA.Dispose()
