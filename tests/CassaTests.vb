@@ -371,11 +371,7 @@ Public Class CassaTests
         Dim f As New GarbeTo.pagoPA()
         Using w As New DialogWatcher
             f.Show()
-            f.codautos.SelectedItem = "TO0001"
-            f.cbTariffari.SelectedItem = "NAZIONALE"
-            f.cbCategoria.SelectedItem = "PATENTI"
-            f.cbCatal0.SelectedItem = "CONSEGUIMENTO"
-            f.cbTrib.SelectedIndex = 1
+            TributoPatente(f)
             f.btnAddCarr.PerformClick()
             f.txtEsamin.Text = "ROSSI MARIO"
             f.nUDqta.Value = 2
@@ -418,15 +414,20 @@ Public Class CassaTests
         Return True
     End Function
 
-    ''' <summary>A cart of one line confirmed on pagoPA "Crea Carrelli"; returns the cart number saved.</summary>
-    Private Function CarrelloConfermato(f As GarbeTo.pagoPA, w As DialogWatcher) As String
-        PortaleDellaScuola()
-        f.Show()
+    ''' <summary>On pagoPA "Crea Carrelli": school TO0001 and the first tribute of the national licence price list.</summary>
+    Friend Shared Sub TributoPatente(f As GarbeTo.pagoPA)
         f.codautos.SelectedItem = "TO0001"
         f.cbTariffari.SelectedItem = "NAZIONALE"
         f.cbCategoria.SelectedItem = "PATENTI"
         f.cbCatal0.SelectedItem = "CONSEGUIMENTO"
         f.cbTrib.SelectedIndex = 1
+    End Sub
+
+    ''' <summary>A cart of one line confirmed on pagoPA "Crea Carrelli"; returns the cart number saved.</summary>
+    Private Function CarrelloConfermato(f As GarbeTo.pagoPA, w As DialogWatcher) As String
+        PortaleDellaScuola()
+        f.Show()
+        TributoPatente(f)
         f.btnAddCarr.PerformClick()
         f.txtEsamin.Text = "VERDI ANNA"
         f.btnConfMiss.PerformClick()
