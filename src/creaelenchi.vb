@@ -27,23 +27,15 @@ Public Class creaelenchi
         caricadate()
     End Sub
 
+    ''' <summary>LeggiTabella, showing the error and returning an empty table when the query fails.</summary>
     Private Function esegui(sql As String, ParamArray valori As Object()) As DataTable
-        Dim dt As New DataTable
         Try
-            Using cn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand(sql, cn)
-                For i = 0 To valori.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, valori(i))
-                Next
-                cn.Open()
-                Using r = cmd.ExecuteReader()
-                    dt.Load(r)
-                End Using
-            End Using
+            Return LeggiTabella(sql, valori)
         Catch ex As Exception
             msgeca.avviso.Text = "Errore Connessione Archivi :" & vbLf & ex.Message
             msgeca.ShowDialog()
+            Return New DataTable
         End Try
-        Return dt
     End Function
 
     Private Sub caricadate()

@@ -19,28 +19,20 @@ Partial Class pagoPA
         If dgCarr.CurrentRow Is Nothing Then
             dgRich.DataSource = Nothing
         Else
-            dgRich.DataSource = Leggi("select idrichiesta, tariffario, ifnull(trib, codpra) as trib, starich, abb, strimpo, espag, descr from iuvrich where carrello_idcarrello = @id order by idrichiesta",
+            dgRich.DataSource = Leggi("select idrichiesta, tariffario, ifnull(trib, codpra) as trib, starich, abb, strimpo, espag, descr from iuvrich where carrello_idcarrello = @p0 order by idrichiesta",
                                       dgCarr("dgCarrN", dgCarr.CurrentRow.Index).Value)
         End If
     End Sub
 
+    ''' <summary>LeggiTabella, showing the error and returning an empty table when the query fails.</summary>
     Private Function Leggi(sql As String, ParamArray valori() As Object) As DataTable
-        Dim dt As New DataTable
         Try
-            Using cn As New MySqlConnection(strMySqlConn), cmd As New MySqlCommand(sql, cn)
-                For i = 0 To valori.Length - 1
-                    cmd.Parameters.AddWithValue(If(i = 0, "@id", "@p" & i), valori(i))
-                Next
-                cn.Open()
-                Using rdr = cmd.ExecuteReader
-                    dt.Load(rdr)
-                End Using
-            End Using
+            Return LeggiTabella(sql, valori)
         Catch ex As Exception
             msgeca.avviso.Text = "Errore durante la lettura dei dati :" & vbLf & ex.Message
             msgeca.ShowDialog()
+            Return New DataTable
         End Try
-        Return dt
     End Function
 
     ''' <summary>Refreshes the selected cart's requests and notices from the portal (renewing the token first).</summary>
@@ -88,7 +80,7 @@ Partial Class pagoPA
 
     Private Sub Ricevuta(idrich As String, estremi As String)
         Stampa("RICEVUTA DI PAGAMENTO pagoPA - RICHIESTA " & idrich & " - " & estremi,
-               Leggi("select r.idrichiesta, r.descr, p.niuv, p.dominio, p.impo, p.staiuvpa from iuvrich r join iuvpagam p on p.richiesta_idrichiesta = r.idrichiesta where r.idrichiesta = @id", idrich))
+               Leggi("select r.idrichiesta, r.descr, p.niuv, p.dominio, p.impo, p.staiuvpa from iuvrich r join iuvpagam p on p.richiesta_idrichiesta = r.idrichiesta where r.idrichiesta = @p0", idrich))
     End Sub
 
     ''' <summary>Notice and receipt of the request picked in the search results (the buttons show only for its state).</summary>
@@ -104,7 +96,7 @@ Partial Class pagoPA
         If dgCarr.CurrentRow Is Nothing Then Exit Sub
         Dim idcarr = dgCarr("dgCarrN", dgCarr.CurrentRow.Index).Value
         Stampa("RICHIESTE DEL CARRELLO N° " & idcarr.ToString,
-               Leggi("select r.idrichiesta, r.descr, p.niuv, p.dominio, p.impo, p.staiuvpa from iuvrich r left join iuvpagam p on p.richiesta_idrichiesta = r.idrichiesta where r.carrello_idcarrello = @id order by r.idrichiesta", idcarr))
+               Leggi("select r.idrichiesta, r.descr, p.niuv, p.dominio, p.impo, p.staiuvpa from iuvrich r left join iuvpagam p on p.richiesta_idrichiesta = r.idrichiesta where r.carrello_idcarrello = @p0 order by r.idrichiesta", idcarr))
     End Sub
 
     Private Sub Stampa(titolo As String, righe As DataTable)

@@ -27,13 +27,13 @@ Partial Class pagoPA
             Dim al = If(IsDate(iuvAl.MyDate.Text), CDate(iuvAl.MyDate.Text), Today)
             Dim stato = If(cbStatoRich.SelectedIndex > 0, cbStatoRich.SelectedItem.ToString.Substring(0, 1), "")
             Dim ric = Leggi("select r.carrello_idcarrello as idcarr, cast(r.idrichiesta as char) as idrich, c.cardata as datac, ifnull(r.trib, r.codpra) as trib, r.starich as stato, r.abb, r.urg, r.cum, r.ese, ifnull(r.pagatore, r.descr) as pagatore, ifnull(r.espag, '') as espag " &
-                            "from iuvrich r join iuvcarrelli c on c.idcarrello = r.carrello_idcarrello where c.matri = @id and " & filtro & " order by r.idrichiesta", codautos3.SelectedItem, dal, al, txtCampoRic.Text.Trim, stato)
+                            "from iuvrich r join iuvcarrelli c on c.idcarrello = r.carrello_idcarrello where c.matri = @p0 and " & filtro & " order by r.idrichiesta", codautos3.SelectedItem, dal, al, txtCampoRic.Text.Trim, stato)
             If ric.Rows.Count = 0 Then
                 MsgBox("Nessuna richiesta trovata.")
                 Exit Sub
             End If
             Dim iuv = Leggi("select p.niuv, p.impo, p.staiuvpa as stato, p.datapag as datapa, cast(p.richiesta_idrichiesta as char) as idrich from iuvpagam p join iuvrich r on r.idrichiesta = p.richiesta_idrichiesta " &
-                            "join iuvcarrelli c on c.idcarrello = r.carrello_idcarrello where c.matri = @id", codautos3.SelectedItem)
+                            "join iuvcarrelli c on c.idcarrello = r.carrello_idcarrello where c.matri = @p0", codautos3.SelectedItem)
             ' States are stored as the one-character code of the menu's state lists and shown by name.
             ric.Columns("stato").ReadOnly = False
             ric.Columns("stato").MaxLength = -1
@@ -108,7 +108,7 @@ Partial Class pagoPA
         End If
         Dim npos = codautos.SelectedIndex - 1
         Dim pagate = Leggi("select r.tariffario, r.codint, count(*) as n, sum(r.abb = 'S') as abb from iuvrich r join iuvcarrelli c on c.idcarrello = r.carrello_idcarrello " &
-                           "where c.matri = @id and r.starich = 'P' group by r.tariffario, r.codint", codautos.SelectedItem)
+                           "where c.matri = @p0 and r.starich = 'P' group by r.tariffario, r.codint", codautos.SelectedItem)
         dgsaldo.Rows.Clear()
         For Each t In Tributi()
             Dim chiave = t.Key.Split("|"c)
