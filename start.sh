@@ -10,4 +10,4 @@ bash .ci/printer.sh
 dotnet build stubs/services/StubServer.vbproj -nologo -v q
 dotnet build src/GarbeTo.vbproj -nologo -v q
 (mono stubs/services/bin/Debug/net48/StubServer.exe >/tmp/stubserver.log 2>&1 &)
-if [ -n "${DISPLAY:-}" ]; then mono src/bin/Debug/net48/GarbeTo.exe; else xvfb-run -a -s "-screen 0 1280x1024x24" mono src/bin/Debug/net48/GarbeTo.exe; fi
+if [ -n "${DISPLAY:-}" ]; then mono src/bin/Debug/net48/GarbeTo.exe; else xvfb-run -a -s "-screen 0 1920x1080x24" mono src/bin/Debug/net48/GarbeTo.exe; fi

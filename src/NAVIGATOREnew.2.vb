@@ -392,7 +392,7 @@ Partial Public Class NAVIGATOREnew
 
     Private Sub btnBack2_Click(sender As Object, e As EventArgs) Handles btnBack2.Click
         FrmRiepilogo.Visible = False
-        MyBase.Enabled = True
+        base.Enabled = True
     End Sub
 
     Private Sub codautos_SelectedIndexChanged(sender As Object, e As EventArgs) Handles codautos.SelectedIndexChanged
@@ -429,8 +429,8 @@ Partial Public Class NAVIGATOREnew
     End Sub
 
     Private Sub btnRiepilogo_Click(sender As Object, e As EventArgs) Handles btnRiepilogo.Click
-        ' The form stays disabled until btnBack2 hides the summary again.
-        MyBase.Enabled = False
+        ' The main panel stays disabled until btnBack2 hides the summary again.
+        base.Enabled = False
         FrmRiepilogo.BringToFront()
         FrmRiepilogo.Visible = True
     End Sub

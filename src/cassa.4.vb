@@ -196,7 +196,7 @@ Partial Public Class cassa
         CaricaDatiDettaglio()
         gbElenchi.BringToFront()
         gbElenchi.Visible = True
-        MyBase.Enabled = False
+        base.Enabled = False
         mostrato = True
     End Sub
 
@@ -238,8 +238,8 @@ Partial Public Class cassa
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles btnBackelen.Click
         caricaprecomp()
         gbElenchi.Visible = False
-        ' Re-enables the form disabled in btnOrEl_Click.
-        MyBase.Enabled = True
+        ' Re-enables the main panel disabled in btnOrEl_Click.
+        base.Enabled = True
     End Sub
 
     Private Sub btnModModello_Click(sender As Object, e As EventArgs) Handles btnModModello.Click
@@ -599,12 +599,12 @@ Partial Public Class cassa
         Label26.Visible = False
         gbdettfree.BringToFront()
         gbdettfree.Visible = True
-        MyBase.Enabled = False
+        base.Enabled = False
     End Sub
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         gbdettfree.Visible = False
-        MyBase.Enabled = True
+        base.Enabled = True
         elQta.Visible = True
         Label26.Visible = True
     End Sub

@@ -496,7 +496,7 @@ Partial Public Class conteggi
 
         contaconta()
 
-        MyBase.Enabled = False
+        base.Enabled = False
 
     End Sub
 

@@ -128,9 +128,9 @@ Partial Public Class guiobb
                 nomistrgui.Text = eleIstrut.Item("istrNome", eleistruttori.SelectedIndex - 1).Value.ToString
             End If
 
-            ' The form stays disabled while the edit panel is open; its closing path must
+            ' The main panel stays disabled while the edit panel is open; its closing path must
             ' re-enable it.
-            MyBase.Enabled = False
+            base.Enabled = False
             GroupGuide.Text = " Modifica Dati Guida "
             GroupGuide.BringToFront()
             GroupGuide.Visible = True
@@ -440,11 +440,11 @@ Partial Public Class guiobb
     End Sub
 
     ''' <summary>
-    ''' Closes the panel and re-enables the form that was disabled while the panel was open.
+    ''' Closes the panel and re-enables the main panel that was disabled while the panel was open.
     ''' </summary>
     Private Sub btnbackAtt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbackAtt.Click
         GroupStaatt.Visible = False
-        MyBase.Enabled = True
+        base.Enabled = True
     End Sub
 
     Private Sub btnStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStampa.Click
