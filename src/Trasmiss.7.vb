@@ -287,6 +287,89 @@ Partial Public Class Trasmiss
         Return stampa("stampaRicevutaCertificatoMedico", el("idRichiesta", iscrCerMed.idRichiesta.Text) & el("protocollo", prot) & el("cognome", cognome), u, p)
     End Function
 
+    ' ---- the medical-certificate section of the practice forms (iscrdup) ----
+    ''' <summary>
+    ''' One operation of the section (school cmCodautos, request idRichiesta, protocol protmedico, state
+    ''' cmStatorich, date cmdatid), as the CERTIFICATO operations of invio do for iscrCerMed: PF/MPF send or
+    ''' change the first phase (school's credentials), SF/MSF the second (doctor's), MFF the photo and signature
+    ''' (school while 'PRIMA FASE', doctor once 'INSERITA'), VCM shows the request, CCM cancels it (by id before
+    ''' the second phase, by protocol after), RCM prints the receipt of its state. "SI" when the section changed,
+    ''' "" when only shown or printed, "NO" when not done.
+    ''' </summary>
+    Friend Function certificatosezione(frm As Form, op As String) As String
+        Dim scuola As ComboBox = ctlis(frm, "cmCodautos"), stato As ComboBox = ctlis(frm, "cmStatorich")
+        Dim idrich As String = leggicampo(frm, "idRichiesta"), prot As String = leggicampo(frm, "protmedico")
+        If scuola.SelectedIndex <= 0 Then Return esito(manca("Selezionare il 'CODICE AUTOSCUOLA'."))
+        Dim u As String = frmmenu.dAutoscuole("usport", scuola.SelectedIndex - 1).Value.ToString, p As String = frmmenu.dAutoscuole("pasportdec", scuola.SelectedIndex - 1).Value.ToString
+        Dim chi As String = "CERTIFICATO MEDICO PER L'ISCRITTO " & leggicampo(frm, "cog") & " " & leggicampo(frm, "Nom"), risp As String
+        If op.EndsWith("PF") Or op.EndsWith("SF") Then
+            If op <> "PF" AndAlso idrich = "" Then Return esito(manca("Impossibile procedere, 'Identificativo Richiesta' mancante."))
+            If op = "MPF" AndAlso stato.Text <> "PRIMA FASE" Then Return esito(manca("E' possibile effettuare la modifica solo con stato richiesta 'PRIMA FASE'"))
+            If op = "MSF" AndAlso prot = "" Then Return esito(manca("Impossibile modificare la 'SECONDA FASE', 'Protocollo Certificato' mancante."))
+            If Not controllabase(frm) OrElse (op = "PF" AndAlso Not controllapagamRP(frm)) Then Return "NO"
+            If op.EndsWith("SF") AndAlso leggicampo(frm, "datvis") = "" Then Return esito(manca("Indicare la data della visita medica."))
+            If op.EndsWith("SF") AndAlso Not credenzialimedico(u, p) Then Return "NO"
+            Dim servizio As String = If(op.StartsWith("M"), "modifica", "inserimento") & If(op.EndsWith("PF"), "PrimaFase", "SecondaFase") & "CertificatoMedico"
+            risp = wsinvia("/services/" & servizio, servizio & "Request", el("idRichiesta", idrich) & datiPersona(frm) & el("categoria", leggicampo(frm, "patCerMed")) & datiVisita(frm) &
+                datiPagamento(If(op = "PF", leggicampo(frm, "cmPagam").Substring(0, 1), "N"), "") & datiFoto(frm), u, p)
+            If risp = "NO" Then Return "NO"
+            impostacampo(frm, "idRichiesta", wsValore(risp, "pren:idRichiesta"))
+            If op = "PF" Then impostacampo(frm, "cmdatid", Now.ToShortDateString)
+            If op.EndsWith("SF") Then impostacampo(frm, "protmedico", wsValore(risp, "pren:protocollo"))
+            statocertificato(frm, risp)
+            SALVALOG(CoOper, If(op.StartsWith("M"), "MODIFICATA ", "INVIATA ") & If(op.EndsWith("PF"), "PRIMA", "SECONDA") & " FASE " & chi, leggicampo(frm, "codicecandidato"), "WE")
+            Return "SI"
+        End If
+        If idrich = "" And (prot = "" Or op = "VCM") Then Return esito(manca("Impossibile procedere, 'Identificativo Richiesta'" & If(op = "VCM", "", " e 'Protocollo'") & " mancanti."))
+        If op = "VCM" Then Return If(visualizzaCED("CERTIFICATO", idrich, u, p, "", 0, scuola.SelectedItem, "", frm) = "NO", "NO", "")
+        ' The state on the C.E.D. decides who changes or cancels the request, and which receipt it has.
+        risp = wsinvia("/services/dettaglioRichiestaCertificatoMedico", "dettaglioRichiestaCertificatoMedicoRequest", If(idrich <> "", el("idRichiesta", idrich), el("protocollo", prot)), u, p)
+        If risp = "NO" Then Return "NO"
+        statocertificato(frm, risp)
+        Dim medico As Boolean = stato.Text = "INSERITA"
+        If op = "RCM" Then
+            If Not medico Then Return If(stampa("stampaRicevutaPrimaFaseCertificatoMedico", el("idRichiesta", idrich), u, p) = "NO", "NO", "")
+            If prot = "" Or leggicampo(frm, "cog") = "" Then Return esito(manca("Per stampare la ricevuta è necessario sia il 'Protocollo Certificato' che il cognome del soggetto."))
+            Return If(stampa("stampaRicevutaCertificatoMedico", el("idRichiesta", idrich) & el("protocollo", prot) & el("cognome", leggicampo(frm, "cog")), u, p) = "NO", "NO", "")
+        End If
+        If Not medico AndAlso stato.Text <> "PRIMA FASE" AndAlso Not (op = "CCM" AndAlso stato.Text = "PAGAMENTO DA RIPETERE") Then Return esito(manca("Lo stato della richiesta ('" & stato.Text & "') non permette l'operazione."))
+        If medico AndAlso Not credenzialimedico(u, p) Then Return "NO"
+        If op = "MFF" Then
+            If fotofirma("/services/modificaFotoFirmaCertificatoMedico", frm, If(idrich <> "", idrich, prot), u, p) = "NO" Then Return "NO"
+            SALVALOG(CoOper, "MODIFICATI FOTO E FIRMA " & chi, leggicampo(frm, "codicecandidato"), "WE")
+            Return "SI"
+        End If
+        If cancCM(u, p, If(medico, el("protocollo", prot), el("idRichiesta", idrich))) = "NO" Then Return "NO"
+        For Each c In {"idRichiesta", "protmedico"}
+            ctlis(frm, c).Text = ""
+        Next
+        CType(ctlis(frm, "cmdatid"), MiaData).MyDate.Text = "  /  /    "
+        stato.SelectedIndex = 0
+        scuola.Enabled = True
+        SALVALOG(CoOper, "CANCELLATO " & chi & If(medico, " PROTOCOLLO MEDICO " & prot, " ID RICH. " & idrich), leggicampo(frm, "codicecandidato"), "WE")
+        Return "SI"
+    End Function
+
+    ''' <summary>The state the C.E.D. answered, into the section's cmStatorich (by description or by code).</summary>
+    Private Shared Sub statocertificato(frm As Form, risp As String)
+        Dim stato As ComboBox = ctlis(frm, "cmStatorich"), nuovo As String = wsValore(risp, "pren:stato")
+        Dim i As Integer = stato.Items.IndexOf(nuovo)
+        If i < 0 Then i = CType(ctlis(frm, "cmStatorichCod"), ComboBox).Items.IndexOf(nuovo)
+        If i >= 0 Then stato.SelectedIndex = i
+    End Sub
+
+    ''' <summary>The doctor's credentials (asked once a session in LoginMedico) in place of the school's; False when none was given.</summary>
+    Private Function credenzialimedico(ByRef u As String, ByRef p As String) As Boolean
+        If Trim(userMedico) = "" Then LoginMedico.ShowDialog()
+        If Trim(userMedico) = "" Then Return manca("Le credenziali del medico nono state inserite, impossibile procedere.")
+        u = userMedico : p = passMedico
+        Return True
+    End Function
+
+    Private Shared Function esito(ok As Boolean) As String
+        Return If(ok, "SI", "NO")
+    End Function
+
     ' ---- prints ----
     ''' <summary>Asks a print service for the document and opens it; "SI" when opened.</summary>
     Private Function stampa(servizio As String, corpo As String, u As String, p As String) As String
@@ -319,9 +402,9 @@ Partial Public Class Trasmiss
 
     ''' <summary>
     ''' Shows a request as the CED holds it (dettaglio form). sSub is the request kind or id the
-    ''' caller read; "NO" when the CED answers with an error.
+    ''' caller read; "NO" when the CED answers with an error. Over proprietario when given (this window unseen).
     ''' </summary>
-    Private Function visualizzaCED(tipo As String, prot As String, u As String, p As String, sSub As String, idx As Integer, codaut As Object, uff As String) As String
+    Private Function visualizzaCED(tipo As String, prot As String, u As String, p As String, sSub As String, idx As Integer, codaut As Object, uff As String, Optional proprietario As Form = Nothing) As String
         Dim servizio As String = "dettaglioPrenotazioneDuplicato", corpo As String = el("marcaOperativa", prot)
         Select Case tipo
             Case "ESAME" : servizio = "ricercaRichiestaEsame" : corpo = el("codOperatore", codaut) & el("uffOperativo", uff) & el("marcaOperativaProtocolloRichiesta", prot) & el("numeroPagina", 1)
@@ -337,7 +420,7 @@ Partial Public Class Trasmiss
         dettaglio.RichTextBox1.Text = risp
         dettaglio.autosc.Text = If(codaut, "").ToString
         dettaglio.mctc.Text = uff
-        dettaglio.ShowDialog(Me)
+        dettaglio.ShowDialog(If(proprietario, Me))
         Return "SI"
     End Function
 

@@ -146,4 +146,46 @@ Partial Public Class iscrEsame
     Private Sub btnVediAnnot_Click(sender As Object, e As EventArgs) Handles btnVediAnnot.Click
         Annoteadatt.ShowDialog()
     End Sub
+
+    ' The annotations' choice is checked on Validating; a change does nothing more, as in iscrCorso.
+    Private Sub ann1AM_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ann1A.SelectedIndexChanged, ann1A1.SelectedIndexChanged, ann1A2.SelectedIndexChanged, ann1AM.SelectedIndexChanged, ann1B.SelectedIndexChanged, ann1B1.SelectedIndexChanged, ann1BE.SelectedIndexChanged, ann1C.SelectedIndexChanged, ann1C1.SelectedIndexChanged, ann1D.SelectedIndexChanged, ann1D1.SelectedIndexChanged, ann2A.SelectedIndexChanged, ann2A1.SelectedIndexChanged, ann2A2.SelectedIndexChanged, ann2AM.SelectedIndexChanged, ann2B.SelectedIndexChanged, ann2B1.SelectedIndexChanged, ann2BE.SelectedIndexChanged, ann2C.SelectedIndexChanged, ann2C1.SelectedIndexChanged, ann2D.SelectedIndexChanged, ann2D1.SelectedIndexChanged, ann3A.SelectedIndexChanged, ann3A1.SelectedIndexChanged, ann3A2.SelectedIndexChanged, ann3AM.SelectedIndexChanged, ann3B.SelectedIndexChanged, ann3B1.SelectedIndexChanged, ann3BE.SelectedIndexChanged, ann3C.SelectedIndexChanged, ann3C1.SelectedIndexChanged, ann3D.SelectedIndexChanged, ann3D1.SelectedIndexChanged, ann4A.SelectedIndexChanged, ann4A1.SelectedIndexChanged, ann4A2.SelectedIndexChanged, ann4AM.SelectedIndexChanged, ann4B.SelectedIndexChanged, ann4B1.SelectedIndexChanged, ann4BE.SelectedIndexChanged, ann4C.SelectedIndexChanged, ann4C1.SelectedIndexChanged, ann4D.SelectedIndexChanged, ann4D1.SelectedIndexChanged, ann5A.SelectedIndexChanged, ann5A1.SelectedIndexChanged, ann5A2.SelectedIndexChanged, ann5AM.SelectedIndexChanged, ann5B.SelectedIndexChanged, ann5B1.SelectedIndexChanged, ann5BE.SelectedIndexChanged, ann5C.SelectedIndexChanged, ann5C1.SelectedIndexChanged, ann5D.SelectedIndexChanged, ann5D1.SelectedIndexChanged
+    End Sub
+
+    ' These boxes check themselves (AutoCheck): the toggle that creascadenze's and frmRiepilogo's CBpAM_click
+    ' do on a click would undo the user's choice here. The first commit's handler of Abilitaz.Enter is empty (iscrGUIACC).
+    Private Sub CBpAM_click(sender As Object, e As EventArgs) Handles Abilitaz.Enter, CBpA.Click, CBpA1.Click, CBpA2.Click, CBpAM.Click, CBpB.Click, CBpB1.Click, CBpBE.Click, CBpC.Click, CBpC1.Click, CBpC1E.Click, CBpCE.Click, CBpD.Click, CBpD1.Click, CBpD1E.Click, CBpDE.Click
+    End Sub
+
+    ' No part of the program holds these jobs: the documents of a licence A without exams (btnLezione), the
+    ' approval date of an exam request's documents (btnAggRich: the C.E.D.'s exam search gives none).
+    Private Sub btnLezione_Click(sender As Object, e As EventArgs) Handles btnLezione.Click, btnAggRich.Click
+    End Sub
+
+    ' Leaving the birth date shows the age, as the Load does.
+    Private Sub cog_Validating(sender As Object, e As EventArgs) Handles SESSO.Validating, datn.Validating, Nom.Validating, cog.Validating
+        If sender Is datn AndAlso IsDate(datn.MyDate.Text) Then
+            eta = CalcolaEtascad(CDate(datn.MyDate.Text), Today)
+            txtEta.Text = eta
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Leaving the request's date gives its expiry (six months, as dettaglio's calcscadprot), leaving the
+    ''' learner's permit's issue date gives the permit's (twelve months, as dettaglio's dateefogliorosa). The
+    ''' other fields have nothing to check on leaving (their change is marked by campo_TextChanged).
+    ''' </summary>
+    Private Sub datemi_Validated(sender As Object, e As EventArgs) Handles datemi.Validated, emifr.Validated, datreg.Validated, scadfr.Validated, scadins.Validated, INDIEMAIL.Validated, Ntel1.Validated, Ntel2.Validated, idRichiesta.Validated, protmedico.Validated, newscad.Validating
+        If sender Is datemi AndAlso IsDate(datemi.MyDate.Text) Then scadins.MyDate.Text = Format(CDate(datemi.MyDate.Text).AddMonths(6), "dd/MM/yyyy")
+        If sender Is emifr AndAlso IsDate(emifr.MyDate.Text) Then scadfr.MyDate.Text = Format(CDate(emifr.MyDate.Text).AddMonths(12), "dd/MM/yyyy")
+    End Sub
+
+    ''' <summary>Credits left on the pagoPA portal for 'ESAME TEORIA CONSEGUIMENTO PATENTE', the tribute the button names.</summary>
+    Private Async Sub BtnSalCred_Click(sender As Object, e As EventArgs) Handles BtnSalCred.Click
+        Await saldocreditipratica(Me, "ESAME TEORIA CONSEGUIMENTO PATENTE")
+    End Sub
+
+    ' On any tab, the retry-payment button follows the request's state, as in iscrPATCQC.
+    Private Sub schede_SelectedIndexChanged(sender As Object, e As EventArgs) Handles schede.SelectedIndexChanged
+        RitPag.Visible = statorichiesta.Text = "PAGAMENTO DA RIPETERE"
+    End Sub
 End Class

@@ -64,10 +64,11 @@ Partial Public Class iscrRinnovo
         Dim ist As Integer = statorichiestacod.Items.IndexOf(campodb(r, "statorin"))
         If ist >= 0 AndAlso ist < statorichiesta.Items.Count Then statorichiesta.SelectedIndex = ist
         propat.Text = campodb(r, "marcaoperativa") : datpatins.MyDate.Text = datadb(r, "datamarca")
-        topoSped.Text = campodb(r, "rtopo") : indiSped.Text = campodb(r, "rindi") : ncivSped.Text = campodb(r, "rnciv") : LocSped.Text = campodb(r, "rlocalita") : CapSped.Text = campodb(r, "rcap")
-        If campodb(r, "rprov") <> "" Then ProvSped.Text = campodb(r, "rprov")
+        ' The choice first, as dettaglio gives it: checking it fills the address, which the stored one then replaces.
         Dim scelte() As RadioButton = {spedpat1, spedpat2, spedpat3}
         If campodb(r, "rscelta") <> "" Then scelte(CInt(campodb(r, "rscelta"))).Checked = True
+        topoSped.Text = campodb(r, "rtopo") : indiSped.Text = campodb(r, "rindi") : ncivSped.Text = campodb(r, "rnciv") : LocSped.Text = campodb(r, "rlocalita") : CapSped.Text = campodb(r, "rcap")
+        If campodb(r, "rprov") <> "" Then ProvSped.Text = campodb(r, "rprov")
         ' Categories held, with their dates and the abilitazioni ids the save updates.
         For Each a As DataRow In leggirighe("abilitazioni", codana).Rows
             Dim k As Integer = Array.IndexOf(categorie, campodb(a, "tipo"))

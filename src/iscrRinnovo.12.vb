@@ -82,7 +82,7 @@ Partial Public Class iscrRinnovo
     End Sub
 
     ' The places of issue follow the document's and the licence's number and date, as in iscrEsame.
-    Private Sub rildoc_Validated(sender As Object, e As EventArgs) Handles rildoc.Validated
+    Private Sub rildoc_Validated(sender As Object, e As EventArgs) Handles rildoc.Validated, tipdoc.Validated
         domanda = True
         If Trim(Ndoc.Text) <> "" Then luogodoc.Text = calcololuogo(tipdoc.SelectedItem, Ndoc.Text, rildoc.MyDate.Text, luogodoc.Text)
     End Sub
@@ -92,8 +92,10 @@ Partial Public Class iscrRinnovo
         If npatposs.Text.Trim <> "" Then luogo.Text = calcololuogo2(npatposs.Text, emiss.MyDate.Text)
     End Sub
 
-    Private Sub npatposs_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles npatposs.Validating
-        If npatposs.Text.Trim <> "" AndAlso npatposs.Text.Trim.Length < 9 Then
+    Private Sub npatposs_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles npatposs.Validating, Ndoc.Validating
+        ' The document's number is a licence number only for a driving licence, as in iscrCerMed.
+        If sender Is Ndoc AndAlso tipdoc.Text <> "PATENTE DI GUIDA" Then Exit Sub
+        If sender.Text.Trim <> "" AndAlso sender.Text.Trim.Length < 9 Then
             MsgBox("Attenzione. Il numero Patente digitato non è valido.")
             e.Cancel = True
         End If
@@ -124,5 +126,49 @@ Partial Public Class iscrRinnovo
 
     Private Async Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         Await saldopuntipratica(Me, ToolTip1)
+    End Sub
+
+    ' The first commit's handlers of these events are empty (iscrGUIACC's Abilitaz_Enter and PROVN_Validating).
+    Private Sub Groupdocum_Enter(sender As Object, e As EventArgs) Handles Groupdocum.Enter, PROVN.Validating
+    End Sub
+
+    ' Leaving the birth date shows the age, as iscrEsame does.
+    Private Sub cog_Validating(sender As Object, e As EventArgs) Handles SESSO.Validating, datn.Validating, Nom.Validating, cog.Validating
+        If sender Is datn AndAlso IsDate(datn.MyDate.Text) Then txtEta.Text = CalcolaEtascad(CDate(datn.MyDate.Text), Today)
+    End Sub
+
+    ' A driving licence given as document is also the licence held (its number is checked on leaving tipdoc).
+    Private Sub tipdoc_Validating(sender As Object, e As EventArgs) Handles tipdoc.Validating, scaddoc.Validated
+        patentedadocumento(Me, sender Is tipdoc)
+    End Sub
+
+    ' The price variation takes digits, Backspace and its decimal comma, as in iscrdup.
+    Private Sub cost11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cost11.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And Asc(e.KeyChar) <> 8 And e.KeyChar <> ","c Then e.Handled = True
+    End Sub
+
+    ''' <summary>Credits left on the pagoPA portal for the type of enrolment, the tribute the button names.</summary>
+    Private Async Sub BtnSalCred_Click(sender As Object, e As EventArgs) Handles BtnSalCred.Click
+        Await saldocreditipratica(Me, tipoiscr.Text)
+    End Sub
+
+    ' The school's price list of a renewal (tipoiscrn "CV", as the save stores it; no reason).
+    Private Sub btnImpPrezzi_Click(sender As Object, e As EventArgs) Handles btnImpPrezzi.Click
+        If listinopratica(Me, "CV", "", tipoiscr.Text) Then domanda = True : savevariaz = True
+    End Sub
+
+    ' On any tab, the retry-payment button follows the request's state, as in iscrPATCQC.
+    Private Sub schede_TabIndexChanged(sender As Object, e As EventArgs) Handles schede.TabIndexChanged
+        RitPag.Visible = statorichiesta.Text = "PAGAMENTO DA RIPETERE"
+    End Sub
+
+    Private Sub spedpat1_CheckedChanged(sender As Object, e As EventArgs) Handles spedpat1.CheckedChanged, spedpat2.CheckedChanged, spedpat3.CheckedChanged
+        domanda = True
+        spedizionepratica(Me)
+    End Sub
+
+    Private Sub tipoiscr_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tipoiscr.SelectedIndexChanged
+        domanda = True
+        labTitolo.Text = tipoiscr.Text
     End Sub
 End Class

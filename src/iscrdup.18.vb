@@ -84,17 +84,18 @@ Partial Public Class iscrdup
     End Sub
 
     ' Enter confirms the place typed.
-    Private Sub Locn_KeyDown(sender As Object, e As KeyEventArgs) Handles Locn.KeyDown, Locr.KeyDown
+    Private Sub Locn_KeyDown(sender As Object, e As KeyEventArgs) Handles Locn.KeyDown, Locr.KeyDown, LocSped.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             validaloca(Me, sender)
         End If
     End Sub
 
-    Private Sub Locn_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Locn.Validating, Locr.Validating
+    Private Sub Locn_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Locn.Validating, Locr.Validating, LocSped.Validating
         If sender.Text.Trim = "" Then
             If sender Is Locn Then PROVN.SelectedIndex = 0
             If sender Is Locr Then PROVR.SelectedIndex = 0 : Capr.Text = ""
+            If sender Is LocSped Then ProvSped.SelectedIndex = 0
         ElseIf Not validaloca(Me, sender) Then
             e.Cancel = True
         End If
@@ -162,15 +163,17 @@ Partial Public Class iscrdup
         If npatposs.Text.Trim <> "" Then luogo.Text = calcololuogo2(npatposs.Text, emiss.MyDate.Text)
     End Sub
 
-    Private Sub npatposs_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles npatposs.Validating
-        If npatposs.Text.Trim <> "" AndAlso npatposs.Text.Trim.Length < 9 Then
+    Private Sub npatposs_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles npatposs.Validating, Ndoc.Validating
+        ' The document's number is a licence number only for a driving licence, as in iscrCerMed.
+        If sender Is Ndoc AndAlso tipdoc.Text <> "PATENTE DI GUIDA" Then Exit Sub
+        If sender.Text.Trim <> "" AndAlso sender.Text.Trim.Length < 9 Then
             MsgBox("Attenzione. Il numero Patente digitato non è valido.")
             e.Cancel = True
         End If
     End Sub
 
     ' A changed choice marks the form as modified, as the typed fields do.
-    Private Sub scelta_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PROVN.SelectedIndexChanged, PROVR.SelectedIndexChanged, ProvSped.SelectedIndexChanged, codautos.SelectedIndexChanged, cmCodautos.SelectedIndexChanged, PRESTEC1.SelectedIndexChanged, PRESTEC2.SelectedIndexChanged, PRESTEC3.SelectedIndexChanged, PRESTEC4.SelectedIndexChanged, PRESTEC5.SelectedIndexChanged, PRESTEC6.SelectedIndexChanged, PRESTEC7.SelectedIndexChanged, PRESTEC8.SelectedIndexChanged
+    Private Sub scelta_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PROVN.SelectedIndexChanged, PROVR.SelectedIndexChanged, ProvSped.SelectedIndexChanged, cmbRiclass.SelectedIndexChanged, tipdoc.SelectedIndexChanged, codautos.SelectedIndexChanged, cmCodautos.SelectedIndexChanged, PRESTEC1.SelectedIndexChanged, PRESTEC2.SelectedIndexChanged, PRESTEC3.SelectedIndexChanged, PRESTEC4.SelectedIndexChanged, PRESTEC5.SelectedIndexChanged, PRESTEC6.SelectedIndexChanged, PRESTEC7.SelectedIndexChanged, PRESTEC8.SelectedIndexChanged
         domanda = True
     End Sub
 
@@ -181,5 +184,74 @@ Partial Public Class iscrdup
 
     Private Sub btnVediAnnot_Click(sender As Object, e As EventArgs) Handles btnVediAnnot.Click
         Annoteadatt.ShowDialog()
+    End Sub
+
+    ' Nothing to check on leaving these: the first commit's PROVN_Validating is empty (iscrGUIACC), the
+    ' age that cog_Validating works out elsewhere has no field here, the others have no check anywhere.
+    Private Sub cog_Validating(sender As Object, e As EventArgs) Handles cog.Validating, Nom.Validating, SESSO.Validating, datn.Validating, PROVN.Validating, INDIEMAIL.Validated, Ntel1.Validated, Ntel2.Validated, idRichiesta.Validated, protmedico.Validated, newscad.Validating, datvis.Validating, cmdatid.Validating, scad.Validating, scaddoc.Validating
+    End Sub
+
+    Private Sub tipoiscr_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tipoiscr.SelectedIndexChanged
+        domanda = True
+        labTitolo.Text = tipoiscr.Text
+    End Sub
+
+    ' A driving licence given as document is also the licence held (its number is checked on leaving tipdoc).
+    Private Sub tipdoc_Validating(sender As Object, e As EventArgs) Handles tipdoc.Validating, scaddoc.Validated
+        patentedadocumento(Me, sender Is tipdoc)
+    End Sub
+
+    Private Sub STAEST_SelectedIndexChanged(sender As Object, e As EventArgs) Handles STAEST.SelectedIndexChanged
+        domanda = True
+        statoesteroiscr(Me)
+    End Sub
+
+    Private Sub STAEST_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles STAEST.Validating
+        validastaest(Me)
+    End Sub
+
+    Private Sub spedpat1_CheckedChanged(sender As Object, e As EventArgs) Handles spedpat1.CheckedChanged, spedpat2.CheckedChanged, spedpat3.CheckedChanged
+        domanda = True
+        spedizionepratica(Me)
+    End Sub
+
+    ' Searches the request on the C.E.D. to take its protocol and dates into this form, as in iscrEsame.
+    Private Sub BtnRicProt_Click(sender As Object, e As EventArgs) Handles BtnRicProt.Click
+        visced.ShowDialog(Me)
+    End Sub
+
+    ''' <summary>Credits left on the pagoPA portal for the type of enrolment chosen, the tribute the button names.</summary>
+    Private Async Sub BtnSalCred_Click(sender As Object, e As EventArgs) Handles BtnSalCred.Click
+        Await saldocreditipratica(Me, tipoiscr.Text)
+    End Sub
+
+    ' The school's price list of a duplicate (rich "DP", as the save stores it) for its reason (the code of TIPOISCRSIGLE).
+    Private Sub btnImpPrezzi_Click(sender As Object, e As EventArgs) Handles btnImpPrezzi.Click
+        If tipoiscr.SelectedIndex <= 0 Then
+            MsgBox("Selezionare il 'TIPO ISCRIZIONE'.")
+        ElseIf listinopratica(Me, "DP", TIPOISCRSIGLE.Items(tipoiscr.SelectedIndex).ToString.Split("|"c)(0), tipoiscr.Text) Then
+            domanda = True : savevariaz = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The medical certificate's operations on the C.E.D. (first and second phase, their changes, photo,
+    ''' view, cancellation, receipt), through Trasmiss as iscrCerMed's are: the button's name after "btn".
+    ''' </summary>
+    Private Sub btnPF_Click(sender As Object, e As EventArgs) Handles btnPF.Click, btnSF.Click, btnMPF.Click, btnMSF.Click, btnMFF.Click, btnVCM.Click, btnCCM.Click, btnRCM.Click
+        If Trasmiss.certificatosezione(Me, CType(sender, Button).Name.Substring(3)) = "SI" Then domanda = True
+    End Sub
+
+    ' Each phase's button and its change's share one place: the request's state shows the one that applies.
+    Private Sub cmStatorich_Fasi(sender As Object, e As EventArgs) Handles cmStatorich.SelectedIndexChanged
+        Dim inviata As Boolean = cmStatorich.SelectedIndex > 0 AndAlso cmStatorich.Text <> "ANNULLATA"
+        Dim inserita As Boolean = cmStatorich.Text = "INSERITA" OrElse cmStatorich.Text = "SOSTITUITO"
+        btnPF.Visible = Not inviata : btnMPF.Visible = inviata
+        btnSF.Visible = Not inserita : btnMSF.Visible = inserita
+    End Sub
+
+    ' On any tab, the retry-payment button follows the request's state, as in iscrPATCQC.
+    Private Sub schede_SelectedIndexChanged(sender As Object, e As EventArgs) Handles schede.SelectedIndexChanged
+        RitPag.Visible = statorichiesta.Text = "PAGAMENTO DA RIPETERE"
     End Sub
 End Class

@@ -126,4 +126,57 @@ Partial Module modpagoPA
         Return New BindingSource With {.DataSource = dt}
     End Function
 
+    ''' <summary>Free credits (paid, not matched requests) of a tribute on the portal; "" after a message when the call fails.</summary>
+    Public Async Function saldotributo(npos As Integer, codice As String, tariffario As String) As Task(Of String)
+        If Await verificatoken(npos) = "KO" Then Return ""
+        Dim messaggio As String
+        Try
+            Using jp As New JsonPost(My.Settings.urlpagopa)
+                Dim risposta = jp.getDatapago("pagamenti/sh/v1/cassetto/saldo?codiceTipoPraticaMctc=" & codice & "&codiceTipoTariffario=" & tariffario, pagoToken(npos))
+                Dim xml As XmlDocument = JsonConvert.DeserializeXmlNode(risposta, "root")
+                If xml.GetElementsByTagName("codice").Item(0).InnerText = "OK" Then Return xml.GetElementsByTagName("risultato").Item(0).InnerText
+                messaggio = "La richiesta non è andata a buon fine." & vbLf & "'" & xml.GetElementsByTagName("descrizione").Item(0).InnerText & "'"
+            End Using
+        Catch ex As Exception
+            messaggio = "Errore durante l'invio della richiesta :" & ex.Message
+        End Try
+        msgeca.avviso.Text = messaggio
+        msgeca.ShowDialog()
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' "Crediti residui" (BtnSalCred) of the practice forms, asked of the portal as iscrCerMed (CX22/DX18)
+    ''' and iscrGUIACC (7O) do: the tribute the form names (its description, looked up in the pagoPA price
+    ''' list tariffepagopa of the school's tariff book tipTap) and the free credits held for it.
+    ''' </summary>
+    Public Async Function saldocreditipratica(f As Form, tributo As String) As Task
+        Dim codautos As ComboBox = ctlis(f, "codautos")
+        If codautos.SelectedIndex <= 0 Then
+            MsgBox("Selezionare il 'Codice Autoscuola'.", MsgBoxStyle.OkOnly)
+            Return
+        End If
+        If tributo.Trim = "" OrElse tributo.StartsWith("*") Then
+            MsgBox("Selezionare il 'Tipo Iscrizione'.", MsgBoxStyle.OkOnly)
+            Return
+        End If
+        Dim voce = LeggiTabella("select codtarif, desctipprat, codtipprat from tariffepagopa where desctariffario = @p0 and desctipprat like concat('%', @p1, '%') order by codtarif", tipTap, tributo.Trim)
+        If voce.Rows.Count = 0 Then
+            msgeca.avviso.Text = "Il tributo '" & tributo.Trim & "' non è presente nel listino pagoPA del tariffario " & tipTap & "."
+            msgeca.ShowDialog()
+            Return
+        End If
+        Dim attesa As Control = ctlis(f, "attesa"), base As Control = ctlis(f, "BASE")
+        base.Enabled = False
+        attesa.BringToFront()
+        attesa.Visible = True
+        Application.DoEvents()
+        Dim n As String = Await saldotributo(codautos.SelectedIndex - 1, voce.Rows(0)("codtipprat").ToString, codTap)
+        attesa.Visible = False
+        base.Enabled = True
+        If n = "" Then Return
+        msgeca.avviso.Text = "I crediti pagoPA disponibili per :" & vbLf & voce.Rows(0)("codtarif").ToString & " - " & voce.Rows(0)("desctipprat").ToString & vbLf & "ammontano a " & n & " ."
+        msgeca.ShowDialog()
+    End Function
+
 End Module

@@ -542,14 +542,14 @@ Public Module modulo
     End Sub
 
     ''' <summary>
-    ''' Looks up the place typed in sender (Locn birth, Locr residence, locnaN a companion's birth)
+    ''' Looks up the place typed in sender (Locn birth, Locr residence, LocSped delivery, locnaN a companion's birth)
     ''' in the cities database, by exact name and then by prefix. One match fills the field and its
-    ''' province (plus the cadastral code for Locn, the CAP for Locr); several open riccomuni; none
+    ''' province (plus the cadastral code for Locn, the CAP for Locr and LocSped); several open riccomuni; none
     ''' warns and returns False. Used by the enrolment forms' LOCN_Validaloca.
     ''' </summary>
     Public Function validaloca(frm As Form, sender As Control) As Boolean
         Dim nome As String = sender.Name
-        Dim prov As ComboBox = ctlis(frm, If(nome = "Locr", "PROVR", If(nome = "Locn", "PROVN", "provna" & nome.Substring(5))))
+        Dim prov As ComboBox = ctlis(frm, If(nome = "Locr", "PROVR", If(nome = "Locn", "PROVN", If(nome = "LocSped", "ProvSped", "provna" & nome.Substring(5)))))
         If nome = "Locn" Then
             Dim sta As ComboBox = ctlis(frm, "STAEST")
             If sta.SelectedIndex > 0 Then
@@ -589,7 +589,7 @@ Public Module modulo
             Return False
         End If
         If dt.Rows.Count > 1 Then
-            riccomuni.posizione.Text = If(nome = "Locn", "0", If(nome = "Locr", "1", nome))
+            riccomuni.posizione.Text = If(nome = "Locn", "0", If(nome = "Locr", "1", If(nome = "LocSped", "2", nome)))
             riccomuni.eleComuni.DataSource = dt
             riccomuni.ShowDialog(frm)
             Return prov.SelectedIndex > 0
@@ -597,7 +597,7 @@ Public Module modulo
         sender.Text = dt.Rows(0)("comune").ToString
         If Not IsDBNull(dt.Rows(0)("sigla")) Then prov.Text = dt.Rows(0)("sigla").ToString
         If nome = "Locn" And Not IsDBNull(dt.Rows(0)("codf")) Then ctlis(frm, "CODCODF").Text = dt.Rows(0)("codf").ToString
-        If nome = "Locr" And Not IsDBNull(dt.Rows(0)("cap")) Then ctlis(frm, "Capr").Text = dt.Rows(0)("cap").ToString
+        If (nome = "Locr" Or nome = "LocSped") And Not IsDBNull(dt.Rows(0)("cap")) Then ctlis(frm, If(nome = "Locr", "Capr", "CapSped")).Text = dt.Rows(0)("cap").ToString
         Return True
     End Function
 
@@ -838,6 +838,41 @@ Public Module modulo
         Return dt
     End Function
 
+    ''' <summary>
+    ''' "IMPOSTA PREZZI" of iscrCorso, iscrRinnovo and iscrdup, as iscrPATCQC's btnImpPrezzi: the school's
+    ''' price list for the kind of practice (tipo) and its reason (motivo) replaces, after confirmation,
+    ''' the rows of dgPrezzi (a stored row is queued in cmbcostrem for the save to delete). True when applied.
+    ''' </summary>
+    Public Function listinopratica(f As Form, tipo As String, motivo As String, descrizione As String) As Boolean
+        Dim codautos As ComboBox = ctlis(f, "codautos")
+        If codautos.SelectedIndex = 0 Then
+            MsgBox("Selezione il 'Codice Autoscuola.'")
+            Return False
+        End If
+        Dim dt As DataTable = impostaprezzi(codautos.SelectedItem, tipo, motivo)
+        If dt.Rows.Count = 0 Then
+            MsgBox("Non è stata trovata nessun 'Listino' in archivio per la tipologia di iscrizione richiesta.")
+            Return False
+        End If
+        If MsgBox("Si conferma di voler impostare i prezzi del listino per :" & vbLf & "'" & descrizione & "'", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then Return False
+        Dim dg As DataGridView = ctlis(f, "dgPrezzi"), togliere As ComboBox = ctlis(f, "cmbcostrem")
+        For Each r As DataGridViewRow In dg.Rows
+            If r.Cells("dgIdDett").Value IsNot Nothing Then togliere.Items.Add(r.Cells("dgIdDett").Value.ToString)
+        Next
+        dg.Rows.Clear()
+        For Each r As DataRow In dt.Rows
+            dg.Rows.Add()
+            With dg.Rows(dg.RowCount - 1)
+                .Cells("dgModi").Value = "S"
+                .Cells("dgDescr").Value = campodb(r, "descr")
+                If Not IsDBNull(r("importo")) Then .Cells("dgImp").Value = CDbl(r("importo").ToString).ToString("C")
+                .Cells("dgMulti").Value = campodb(r, "coddett")
+                If Not IsDBNull(r("escl")) Then .Cells("dgCompr").Value = r("escl").ToString
+            End With
+        Next
+        Return True
+    End Function
+
     ''' <summary>Rows of a query on one candidate (parameter @cod), for the candidate's lists.</summary>
     Public Function tabellacandidato(sql As String, cod As Integer) As DataTable
         Dim dt As New DataTable
@@ -985,6 +1020,14 @@ Public Module modulo
         Return True
     End Function
 
+    ''' <summary>The foreign state of birth fills its code (SiglaEst, CODCODF) while no Italian birth town is typed.</summary>
+    Public Sub statoesteroiscr(frm As Form)
+        Dim sta As ComboBox = ctlis(frm, "STAEST")
+        If ctlis(frm, "Locn").Text.Trim <> "" Then Return
+        ctlis(frm, "SiglaEst").Text = If(sta.SelectedIndex > 0, frmmenu.Desteri.Item("sigla", sta.SelectedIndex - 1).Value.ToString, "")
+        ctlis(frm, "CODCODF").Text = If(sta.SelectedIndex > 0, frmmenu.Desteri.Item("codf", sta.SelectedIndex - 1).Value.ToString, "")
+    End Sub
+
     ''' <summary>
     ''' STAEST.Validating of iscrCorso and iscrCerMed, as in iscrAltro: a foreign state of birth
     ''' excludes an Italian place or province of birth; Yes clears them, otherwise the state choice is undone.
@@ -1004,6 +1047,52 @@ Public Module modulo
 #End Region
 
 #Region "licence practices (issue 5)"
+
+    ''' <summary>
+    ''' A driving licence given as identity document (tipdoc "PATENTE DI GUIDA") is also the licence held,
+    ''' as in iscrCerMed and iscrPATCQC: its number, issue date, place and expiry go to npatposs, emiss,
+    ''' luogo and scad when npatposs is empty or holds the same number. With controlla (leaving tipdoc), a
+    ''' number not of 9 or 10 characters is refused first: a message, and Ndoc takes the focus.
+    ''' </summary>
+    Public Sub patentedadocumento(frm As Form, controlla As Boolean)
+        Dim ndoc As String = ctlis(frm, "Ndoc").Text.Trim, npat As Control = ctlis(frm, "npatposs")
+        If ctlis(frm, "tipdoc").Text <> "PATENTE DI GUIDA" OrElse ndoc = "" Then Return
+        If controlla AndAlso (ndoc.Length < 9 Or ndoc.Length > 10) Then
+            MsgBox("Attenzione. Il Numero Patente digitato non è valido.", MsgBoxStyle.OkOnly)
+            ctlis(frm, "Ndoc").Focus()
+            Return
+        End If
+        If npat.Text.Trim <> "" AndAlso npat.Text.Trim <> ndoc Then Return
+        npat.Text = ndoc
+        For Each c In {"rildoc|emiss", "luogodoc|luogo", "scaddoc|scad"}
+            mostrais(frm, c.Split("|"c)(1), valis(frm, c.Split("|"c)(0)))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The licence's delivery address of iscrRinnovo and iscrdup follows the choice checked, as in
+    ''' iscrPATCQC: spedpat1 the residence, spedpat2 the school's address (none chosen: left as it is),
+    ''' spedpat3 an address typed anew (the fields are emptied).
+    ''' </summary>
+    Public Sub spedizionepratica(frm As Form)
+        Dim campi() As String = {"LocSped", "ProvSped", "topoSped", "indiSped", "ncivSped", "CapSped"}
+        Dim valori() As String
+        Dim codautos As ComboBox = ctlis(frm, "codautos")
+        If CType(ctlis(frm, "spedpat1"), RadioButton).Checked Then
+            valori = {ctlis(frm, "Locr").Text, ctlis(frm, "PROVR").Text, ctlis(frm, "Topr").Text, ctlis(frm, "Indr").Text, ctlis(frm, "NCIVR").Text, ctlis(frm, "Capr").Text}
+        ElseIf CType(ctlis(frm, "spedpat2"), RadioButton).Checked AndAlso codautos.SelectedIndex > 0 Then
+            valori = {"localitar", "provr", "topor", "indir", "ncivr", "capr"}.Select(Function(c) frmmenu.dAutoscuole.Item(c, codautos.SelectedIndex - 1).Value.ToString).ToArray
+        ElseIf CType(ctlis(frm, "spedpat3"), RadioButton).Checked Then
+            valori = {"", "", "", "", "", ""}
+        Else
+            Return
+        End If
+        ' The province list takes its item by text, from its first entry ("none").
+        CType(ctlis(frm, "ProvSped"), ComboBox).SelectedIndex = 0
+        For i As Integer = 0 To campi.Length - 1
+            If valori(i) <> "" OrElse i <> 1 Then ctlis(frm, campi(i)).Text = valori(i)
+        Next
+    End Sub
 
     ''' <summary>
     ''' Checks of the licence-practice forms (iscrEsame, iscrRinnovo, iscrdup) before saving, as

@@ -68,32 +68,13 @@ Partial Class pagoPA
         Return If(nome = "TRENTO", "1", If(nome = "BOLZANO", "4", If(nome = "SICILIA", "6", If(nome = "NAZIONALE", "0", ""))))
     End Function
 
-    ''' <summary>Free credits (paid, not matched requests) of a tribute on the portal; "" after a message when the call fails.</summary>
-    Private Async Function Saldo(npos As Integer, codice As String, tariffario As String) As Task(Of String)
-        If Await verificatoken(npos) = "KO" Then Return ""
-        Dim messaggio As String
-        Try
-            Using jp As New JsonPost(My.Settings.urlpagopa)
-                Dim risposta = jp.getDatapago("pagamenti/sh/v1/cassetto/saldo?codiceTipoPraticaMctc=" & codice & "&codiceTipoTariffario=" & tariffario, pagoToken(npos))
-                Dim xml As XmlDocument = JsonConvert.DeserializeXmlNode(risposta, "root")
-                If xml.GetElementsByTagName("codice").Item(0).InnerText = "OK" Then Return xml.GetElementsByTagName("risultato").Item(0).InnerText
-                messaggio = "La richiesta non è andata a buon fine." & vbLf & "'" & xml.GetElementsByTagName("descrizione").Item(0).InnerText & "'"
-            End Using
-        Catch ex As Exception
-            messaggio = "Errore durante l'invio della richiesta :" & ex.Message
-        End Try
-        msgeca.avviso.Text = messaggio
-        msgeca.ShowDialog()
-        Return ""
-    End Function
-
     ''' <summary>Credits available for the tribute picked in "Crea Carrelli".</summary>
     Private Async Sub BtnSalCred_Click(sender As Object, e As EventArgs) Handles BtnSalCred.Click
         If codautos.SelectedIndex <= 0 Or cbTrib.SelectedIndex <= 0 Then
             MsgBox("Selezionare l'autoscuola e la tariffa.")
             Exit Sub
         End If
-        Dim n = Await Saldo(codautos.SelectedIndex - 1, cbCodTrib.Items(cbTrib.SelectedIndex).ToString, CodiceTariffario(cbTariffari.SelectedItem.ToString))
+        Dim n = Await saldotributo(codautos.SelectedIndex - 1, cbCodTrib.Items(cbTrib.SelectedIndex).ToString, CodiceTariffario(cbTariffari.SelectedItem.ToString))
         If n <> "" Then
             msgeca.avviso.Text = "Crediti disponibili per il tributo " & cbCodTrib.Items(cbTrib.SelectedIndex).ToString & " : " & n
             msgeca.ShowDialog()
@@ -112,7 +93,7 @@ Partial Class pagoPA
         dgsaldo.Rows.Clear()
         For Each t In Tributi()
             Dim chiave = t.Key.Split("|"c)
-            Dim liberi = Await Saldo(npos, chiave(1), chiave(0))
+            Dim liberi = Await saldotributo(npos, chiave(1), chiave(0))
             If liberi = "" Then Exit Sub
             Dim p = pagate.Select("tariffario = '" & chiave(0) & "' and codint = '" & chiave(1).Replace("'", "''") & "'")
             dgsaldo.Rows.Add(chiave(0), chiave(1), t.First()("desctipprat"), If(p.Length > 0, p(0)("n"), 0), If(p.Length > 0, p(0)("abb"), 0), liberi)
@@ -135,7 +116,7 @@ Partial Class pagoPA
         End If
         dgTipocrediti.Rows.Clear()
         For Each t In Tributi()
-            Dim liberi = Await Saldo(codautos3.SelectedIndex - 1, t.Key.Split("|"c)(1), t.Key.Split("|"c)(0))
+            Dim liberi = Await saldotributo(codautos3.SelectedIndex - 1, t.Key.Split("|"c)(1), t.Key.Split("|"c)(0))
             If liberi = "" Then Exit Sub
             dgTipocrediti.Rows.Add(t.First()("codtarif").ToString & " - " & t.First()("desctipprat").ToString, "", liberi)
         Next
