@@ -292,8 +292,9 @@ Partial Public Class creascadenze
         oPat.ShowDialog(Me)
         Dim risu As String = oPat.DATO
         ' The archive is reloaded after the portal dialog closes, so refreshed data shows for the
-        ' current year and type.
+        ' current year and type, then the month filter is applied again.
         caricaelaborati(cmbAnno.SelectedItem, cmbTipodoc.SelectedItem)
+        Button1_Click(btnFiltra, New System.EventArgs())
     End Sub
     ''' <summary>
     ''' Clears every detail field and every licence category before the portal refresh.

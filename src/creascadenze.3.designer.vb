@@ -277,14 +277,12 @@ Partial Class creascadenze
         Me.fraiscr.Controls.Add(Me.btnFiltra)
         Me.fraiscr.Controls.Add(Me.nessunaseduta)
         Me.fraiscr.Controls.Add(Me.cmbAnno)
-        Me.fraiscr.Controls.Add(Me.btnAnteprimaNO)
-        Me.fraiscr.Controls.Add(Me.btnstampaNO)
+        Me.fraiscr.Controls.Add(Me.panBase)
+        Me.fraiscr.Controls.Add(Me.gbSpedizioni)
         Me.fraiscr.Controls.Add(Me.Label1)
         Me.fraiscr.Controls.Add(Me.codicifiscali)
         Me.fraiscr.Controls.Add(Me.Label3)
         Me.fraiscr.Controls.Add(Me.Label4)
-        Me.fraiscr.Controls.Add(Me.Button4)
-        Me.fraiscr.Controls.Add(Me.Button3)
         Me.fraiscr.Controls.Add(Me.cmbTipodoc)
         '
         'Panel1
@@ -418,7 +416,6 @@ Partial Class creascadenze
         Me.panDettaglio.Controls.Add(Me.GroupBox2)
         Me.panDettaglio.Controls.Add(Me.btmconf)
         Me.panDettaglio.Controls.Add(Me.btmdel)
-        Me.panDettaglio.Controls.Add(Me.delfoto)
         Me.panDettaglio.Controls.Add(Me.btnStorico)
         Me.panDettaglio.Controls.Add(Me.btnDett)
         Me.panDettaglio.Visible = False
@@ -746,7 +743,7 @@ Partial Class creascadenze
         '
         'btnAnteprimaNO
         '
-        Me.btnAnteprimaNO.Location = New System.Drawing.Point(310, 655)
+        Me.btnAnteprimaNO.Location = New System.Drawing.Point(300, 5)
         Me.btnAnteprimaNO.Name = "btnAnteprimaNO"
         Me.btnAnteprimaNO.Size = New System.Drawing.Size(170, 34)
         Me.btnAnteprimaNO.TabIndex = 50
@@ -755,7 +752,7 @@ Partial Class creascadenze
         '
         'btnstampaNO
         '
-        Me.btnstampaNO.Location = New System.Drawing.Point(490, 655)
+        Me.btnstampaNO.Location = New System.Drawing.Point(480, 5)
         Me.btnstampaNO.Name = "btnstampaNO"
         Me.btnstampaNO.Size = New System.Drawing.Size(170, 34)
         Me.btnstampaNO.TabIndex = 51
@@ -852,7 +849,7 @@ Partial Class creascadenze
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(160, 655)
+        Me.Button4.Location = New System.Drawing.Point(150, 5)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(140, 34)
         Me.Button4.TabIndex = 62
@@ -985,10 +982,11 @@ Partial Class creascadenze
         Me.listCap.Name = "listCap"
         Me.listCap.Size = New System.Drawing.Size(150, 300)
         Me.listCap.TabIndex = 76
+        Me.listCap.Visible = False
         '
         'btnStato
         '
-        Me.btnStato.Location = New System.Drawing.Point(610, 590)
+        Me.btnStato.Location = New System.Drawing.Point(610, 12)
         Me.btnStato.Name = "btnStato"
         Me.btnStato.Size = New System.Drawing.Size(140, 36)
         Me.btnStato.TabIndex = 77
@@ -1046,7 +1044,7 @@ Partial Class creascadenze
         '
         'btnCrediti
         '
-        Me.btnCrediti.Location = New System.Drawing.Point(760, 590)
+        Me.btnCrediti.Location = New System.Drawing.Point(760, 12)
         Me.btnCrediti.Name = "btnCrediti"
         Me.btnCrediti.Size = New System.Drawing.Size(140, 36)
         Me.btnCrediti.TabIndex = 83
@@ -1063,7 +1061,7 @@ Partial Class creascadenze
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(10, 655)
+        Me.Button3.Location = New System.Drawing.Point(0, 5)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(140, 34)
         Me.Button3.TabIndex = 85
@@ -1329,9 +1327,9 @@ Partial Class creascadenze
         '
         'gbSpedizioni
         '
-        Me.gbSpedizioni.Location = New System.Drawing.Point(60, 40)
+        Me.gbSpedizioni.Location = New System.Drawing.Point(10, 646)
         Me.gbSpedizioni.Name = "gbSpedizioni"
-        Me.gbSpedizioni.Size = New System.Drawing.Size(1160, 680)
+        Me.gbSpedizioni.Size = New System.Drawing.Size(1240, 50)
         Me.gbSpedizioni.TabIndex = 116
         Me.gbSpedizioni.Text = "Servizio spedizione lettere"
         Me.gbSpedizioni.Controls.Add(Me.btnStato)
@@ -1339,14 +1337,15 @@ Partial Class creascadenze
         Me.gbSpedizioni.Controls.Add(Me.btnCreaLettera)
         Me.gbSpedizioni.Controls.Add(Me.BtnInvia)
         Me.gbSpedizioni.Controls.Add(Me.btnCloseSp)
-        Me.gbSpedizioni.Controls.Add(Me.panBase)
+        Me.gbSpedizioni.Controls.Add(Me.listCap)
+        Me.gbSpedizioni.Controls.Add(Me.rtRequest)
         Me.gbSpedizioni.Controls.Add(Me.btnLogo)
         Me.gbSpedizioni.Controls.Add(Me.btnSoglia)
         Me.gbSpedizioni.Visible = False
         '
         'btnCreaLettera
         '
-        Me.btnCreaLettera.Location = New System.Drawing.Point(10, 590)
+        Me.btnCreaLettera.Location = New System.Drawing.Point(10, 12)
         Me.btnCreaLettera.Name = "btnCreaLettera"
         Me.btnCreaLettera.Size = New System.Drawing.Size(140, 36)
         Me.btnCreaLettera.TabIndex = 117
@@ -1355,7 +1354,7 @@ Partial Class creascadenze
         '
         'BtnInvia
         '
-        Me.BtnInvia.Location = New System.Drawing.Point(160, 590)
+        Me.BtnInvia.Location = New System.Drawing.Point(160, 12)
         Me.BtnInvia.Name = "BtnInvia"
         Me.BtnInvia.Size = New System.Drawing.Size(140, 36)
         Me.BtnInvia.TabIndex = 118
@@ -1368,10 +1367,11 @@ Partial Class creascadenze
         Me.rtRequest.Name = "rtRequest"
         Me.rtRequest.Size = New System.Drawing.Size(600, 300)
         Me.rtRequest.TabIndex = 119
+        Me.rtRequest.Visible = False
         '
         'btnCloseSp
         '
-        Me.btnCloseSp.Location = New System.Drawing.Point(1010, 590)
+        Me.btnCloseSp.Location = New System.Drawing.Point(1010, 12)
         Me.btnCloseSp.Name = "btnCloseSp"
         Me.btnCloseSp.Size = New System.Drawing.Size(140, 36)
         Me.btnCloseSp.TabIndex = 120
@@ -1380,13 +1380,14 @@ Partial Class creascadenze
         '
         'panBase
         '
-        Me.panBase.Location = New System.Drawing.Point(10, 20)
+        Me.panBase.Location = New System.Drawing.Point(10, 650)
         Me.panBase.Name = "panBase"
-        Me.panBase.Size = New System.Drawing.Size(1140, 560)
+        Me.panBase.Size = New System.Drawing.Size(760, 44)
         Me.panBase.TabIndex = 121
-        Me.panBase.Controls.Add(Me.listCap)
-        Me.panBase.Controls.Add(Me.Label26)
-        Me.panBase.Controls.Add(Me.rtRequest)
+        Me.panBase.Controls.Add(Me.Button3)
+        Me.panBase.Controls.Add(Me.Button4)
+        Me.panBase.Controls.Add(Me.btnAnteprimaNO)
+        Me.panBase.Controls.Add(Me.btnstampaNO)
         '
         'btnPanSP
         '
@@ -1415,6 +1416,7 @@ Partial Class creascadenze
         Me.gblettera.Controls.Add(Me.btnAntPDF)
         Me.gblettera.Controls.Add(Me.btnSalvaPdf)
         Me.gblettera.Controls.Add(Me.btmAnnPdf)
+        Me.gblettera.Controls.Add(Me.delfoto)
         Me.gblettera.Controls.Add(Me.pict1)
         Me.gblettera.Visible = False
         '
@@ -1485,7 +1487,7 @@ Partial Class creascadenze
         '
         'btnLogo
         '
-        Me.btnLogo.Location = New System.Drawing.Point(310, 590)
+        Me.btnLogo.Location = New System.Drawing.Point(310, 12)
         Me.btnLogo.Name = "btnLogo"
         Me.btnLogo.Size = New System.Drawing.Size(140, 36)
         Me.btnLogo.TabIndex = 132
@@ -1540,7 +1542,7 @@ Partial Class creascadenze
         '
         'btnSoglia
         '
-        Me.btnSoglia.Location = New System.Drawing.Point(460, 590)
+        Me.btnSoglia.Location = New System.Drawing.Point(460, 12)
         Me.btnSoglia.Name = "btnSoglia"
         Me.btnSoglia.Size = New System.Drawing.Size(140, 36)
         Me.btnSoglia.TabIndex = 138
@@ -1549,13 +1551,13 @@ Partial Class creascadenze
         '
         'delfoto
         '
-        Me.delfoto.Location = New System.Drawing.Point(920, 535)
+        Me.delfoto.BackgroundImage = My.Resources.Resources.delfoto
+        Me.delfoto.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.delfoto.Location = New System.Drawing.Point(187, 95)
         Me.delfoto.Name = "delfoto"
-        Me.delfoto.Size = New System.Drawing.Size(140, 36)
+        Me.delfoto.Size = New System.Drawing.Size(23, 25)
         Me.delfoto.TabIndex = 139
-        Me.delfoto.Text = "Svuota"
         Me.delfoto.UseVisualStyleBackColor = True
-        Me.delfoto.Visible = False
         '
         'btnStorico
         '
@@ -1819,7 +1821,6 @@ Partial Class creascadenze
         Me.Controls.Add(Me.attesa)
         Me.Controls.Add(Me.gbDettaglio)
         Me.Controls.Add(Me.gbStorico)
-        Me.Controls.Add(Me.gbSpedizioni)
         Me.Controls.Add(Me.gblettera)
         Me.Controls.Add(Me.gbLogo)
         Me.Name = "creascadenze"

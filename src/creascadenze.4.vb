@@ -334,7 +334,7 @@ Partial Public Class creascadenze
 
     End Sub
 
-    Private Sub STAEST_SelectedIndexChanged(sender As Object, e As EventArgs) Handles STAEST.SelectedIndexChanged
+    Private Sub STAEST_SelectedIndexChanged(sender As Object, e As EventArgs) Handles STAEST.SelectedIndexChanged, SESSO.SelectedIndexChanged
 
     End Sub
 
@@ -633,6 +633,12 @@ Partial Public Class creascadenze
     End Sub
 
     Private Sub CBpC_CheckedChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub eleIscritti_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles eleIscritti.CellContentClick
+    End Sub
+
+    Private Sub btnSoglia_Click(sender As Object, e As EventArgs) Handles btnSoglia.Click
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click

@@ -261,6 +261,7 @@ Partial Public Class creascadenze
         ' The panel is swapped in only when the load ended with the flag set True.
         If Not btnPanSP.Tag = False Then
             gbSpedizioni.Visible = True
+            gbSpedizioni.BringToFront()
             panBase.Visible = False
         End If
     End Sub
@@ -354,9 +355,30 @@ Partial Public Class creascadenze
 
     ''' <summary>The letters already sent to the person of the detail panel (flussi and spediz of the service).</summary>
     Private Sub btnStorico_Click(sender As Object, e As EventArgs) Handles btnStorico.Click
+        Dim dt = leggiLettere("SELECT nflusso, nlotto, datainvio, npatente, scadpat FROM flussi JOIN spediz ON flussi.idflussi = spediz.flussi_idflussi WHERE flussi.autos = @autos AND spediz.dbpatenti_idDbPatenti = @id ORDER BY datainvio")
+        If dt Is Nothing Then Exit Sub
+        dgStorico.Rows.Clear()
+        For i = 0 To dt.Rows.Count - 1
+            dgStorico.Rows.Add(i + 1, dt.Rows(i)("nflusso"), dt.Rows(i)("nlotto"), dt.Rows(i)("datainvio"), dt.Rows(i)("npatente"), dt.Rows(i)("scadpat"))
+        Next
+        stNominativo.Text = cog.Text.Trim & " " & Nom.Text.Trim
+        gbStorico.Visible = True
+        gbStorico.BringToFront()
+    End Sub
+
+    ''' <summary>Chiudi of the history (Button5) and of the flow's detail (Button2) hides its own panel.</summary>
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click, Button2.Click
+        sender.Parent.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Rows of a query on the letter service's database for the school (@autos) and the person of the
+    ''' current row (@id); Nothing after showing the error.
+    ''' </summary>
+    Private Function leggiLettere(query As String) As DataTable
         Dim dt As New DataTable
         Try
-            Using cn As New MySqlConnection(connLettere()), cmd As New MySqlCommand("SELECT nflusso, nlotto, datainvio, npatente, scadpat FROM flussi JOIN spediz ON flussi.idflussi = spediz.flussi_idflussi WHERE flussi.autos = @autos AND spediz.dbpatenti_idDbPatenti = @id ORDER BY datainvio", cn)
+            Using cn As New MySqlConnection(connLettere()), cmd As New MySqlCommand(query, cn)
                 cmd.Parameters.AddWithValue("@autos", frmmenu.codseri.Text.Trim)
                 cmd.Parameters.AddWithValue("@id", CInt(eleIscritti.Item("codcand", eleIscritti.CurrentRow.Index).Value))
                 cn.Open()
@@ -367,19 +389,149 @@ Partial Public Class creascadenze
         Catch ex As Exception
             msgeca.avviso.Text = "Errore Connessione Archivi :" & vbLf & ex.Message
             msgeca.ShowDialog()
-            Exit Sub
+            Return Nothing
         End Try
-        dgStorico.Rows.Clear()
-        For i = 0 To dt.Rows.Count - 1
-            dgStorico.Rows.Add(i + 1, dt.Rows(i)("nflusso"), dt.Rows(i)("nlotto"), dt.Rows(i)("datainvio"), dt.Rows(i)("npatente"), dt.Rows(i)("scadpat"))
-        Next
-        stNominativo.Text = cog.Text.Trim & " " & Nom.Text.Trim
-        gbStorico.Visible = True
-        gbStorico.BringToFront()
+        Return dt
+    End Function
+
+    ''' <summary>Deletes the school's logo from the letters, once confirmed (as the enrolment forms' delfoto does with the photo).</summary>
+    Private Sub delfoto_Click(sender As Object, e As EventArgs) Handles delfoto.Click
+        If pict1.Image Is Nothing OrElse MsgBox("Si conferma di voler cancellare il logo ?", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then Exit Sub
+        If salvalettere("logo", Nothing) Then pict1.Image = Nothing
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        gbStorico.Visible = False
+    ''' <summary>
+    ''' Calls the postal service (setting urllettere) with the school's account of the service (user, and the
+    ''' MD5 of its password, that caricaspedizioni reads): a GET without json, else a POST of it. The service
+    ''' answers with a flow.
+    ''' </summary>
+    Private Function servizioLettere(percorso As String, Optional json As String = Nothing) As flusso
+        Using wc As New Net.WebClient
+            wc.Headers(Net.HttpRequestHeader.Authorization) = "Basic " & Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(ussped & ":" & CreateMD5(passsped)))
+            If json Is Nothing Then Return ParseFlusso(New IO.MemoryStream(wc.DownloadData(My.Settings.urllettere & percorso)))
+            wc.Headers(Net.HttpRequestHeader.ContentType) = "application/json"
+            Return ParseFlusso(New IO.MemoryStream(wc.UploadData(My.Settings.urllettere & percorso, System.Text.Encoding.UTF8.GetBytes(json))))
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Sends the letters of the rows selected in the list to the postal service as one flow: each receiver
+    ''' with the letter of the chosen kind (creamodello), greeted with its own name and date. The flow and its
+    ''' accepted letters are recorded in flussi and spediz, where caricaspedizioni and btnStorico read them;
+    ''' each row tells in elemessagi what became of its letter.
+    ''' </summary>
+    Private Sub BtnInvia_Click(sender As Object, e As EventArgs) Handles BtnInvia.Click
+        messag = ""
+        ' Both checks run and write the reason on each selected row that fails.
+        If eleIscritti.SelectedRows.Count = 0 Then
+            messag = "Selezionare nell'elenco i destinatari delle lettere."
+        ElseIf Not (verificadati() And verificadati2()) Then
+            messag = "Dati mancanti o non validi per alcuni destinatari: vedere la colonna dei messaggi."
+        End If
+        If messag <> "" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+            Exit Sub
+        End If
+        Dim righe As New Dictionary(Of String, DataGridViewRow), scadenze As New Dictionary(Of String, Date)
+        Dim destinatari As New List(Of receivers), lettere As New Dictionary(Of String, String)
+        For Each r As DataGridViewRow In eleIscritti.SelectedRows
+            Dim c = Function(col As String) Convert.ToString(r.Cells(col).Value).Trim
+            Dim gg = Function(col As String) If(IsDate(r.Cells(col).Value), Format(CDate(r.Cells(col).Value), "dd/MM/yyyy"), "")
+            Dim d As New receivers With {.import_key = c("codcand"), .receiver_surname = c("eleCognome"), .receiver_name = c("eleNome"), .receiver_dug = c("eletopo"),
+                .receiver_address1 = c("eleindi"), .receiver_housenumber = c("elenciv"), .receiver_zipcode = c("elecaprX"), .receiver_city = c("elecittax"),
+                .receiver_province = c("eleprovx"), .receiver_phone = c("eletel"), .receiver_fiscalcode = c("elecodf")}
+            ' The date the letter tells: the expiry of the licence, of the C.Q.C. of the chosen year, or the 16th/18th birthday.
+            Select Case cmbTipodoc.SelectedIndex
+                Case 0 : scadenze(d.import_key) = CDate(r.Cells("elescadenza").Value)
+                Case 1 : scadenze(d.import_key) = CDate(If(IsDate(r.Cells("elecqcm").Value) AndAlso Year(r.Cells("elecqcm").Value) = CInt(cmbAnno.SelectedItem), r.Cells("elecqcm").Value, r.Cells("elecqcp").Value))
+                Case Else : scadenze(d.import_key) = CDate(r.Cells("datanx").Value).AddYears(If(cmbTipodoc.SelectedIndex = 2, 16, 18))
+            End Select
+            ' The greeting of the preview (corpo1, caricaspedizioni) with the row's name and dates in place of the example's.
+            lettere(d.import_key) = Convert.ToBase64String(IO.File.ReadAllBytes(creamodello(False, corpo1.Text.Replace("MARIO ROSSI", d.receiver_surname & " " & d.receiver_name).
+                Replace("25/01/2021", Format(scadenze(d.import_key), "dd/MM/yyyy")).Replace("29/09/2021", gg("elecqcm")).Replace("15/08/2021", gg("elecqcp")))))
+            destinatari.Add(d)
+            righe(d.import_key) = r
+        Next
+        Dim fl As flusso
+        Try
+            fl = servizioLettere("flusso", Newtonsoft.Json.JsonConvert.SerializeObject(New With {.receivers = destinatari, .documents = lettere}))
+        Catch ex As Exception
+            msgeca.avviso.Text = "Errore di comunicazione con il servizio lettere :" & vbLf & ex.Message
+            msgeca.ShowDialog()
+            Exit Sub
+        End Try
+        Dim accettati = fl.lotti.Where(Function(l) Not String.IsNullOrEmpty(l.nlotto)).ToList
+        For Each l In fl.lotti
+            righe(l.import_key).Cells("elemessagi").Value = If(accettati.Contains(l), "Lettera accettata, spedizione " & l.nlotto, l.messaggio)
+        Next
+        ' The outcome told at the end (caricaspedizioni, below, uses messag for itself).
+        Dim risultato As String = fl.messaggio
+        If fl.esito = "OK" Then
+            risultato = "Flusso " & fl.nflusso & " inviato: lettere accettate " & accettati.Count & " su " & fl.lotti.Count & "."
+            Try
+                Using cn As New MySqlConnection(connLettere())
+                    cn.Open()
+                    Using tr = cn.BeginTransaction(), cmd As New MySqlCommand("INSERT INTO flussi (nflusso, datainvio, autos) VALUES (@nflusso, @datainvio, @autos)", cn, tr)
+                        cmd.Parameters.AddWithValue("@nflusso", fl.nflusso)
+                        cmd.Parameters.AddWithValue("@datainvio", fl.datainvio)
+                        cmd.Parameters.AddWithValue("@autos", frmmenu.codseri.Text.Trim)
+                        cmd.ExecuteNonQuery()
+                        Dim idflusso = cmd.LastInsertedId
+                        cmd.CommandText = "INSERT INTO spediz (flussi_idflussi, nlotto, dbpatenti_idDbPatenti, npatente, scadpat) VALUES (@idflusso, @nlotto, @id, @npatente, @scadpat)"
+                        For Each l In accettati
+                            cmd.Parameters.Clear()
+                            cmd.Parameters.AddWithValue("@idflusso", idflusso)
+                            cmd.Parameters.AddWithValue("@nlotto", l.nlotto)
+                            cmd.Parameters.AddWithValue("@id", CInt(l.import_key))
+                            cmd.Parameters.AddWithValue("@npatente", Convert.ToString(righe(l.import_key).Cells("elenpatente").Value).Trim)
+                            cmd.Parameters.AddWithValue("@scadpat", scadenze(l.import_key))
+                            cmd.ExecuteNonQuery()
+                        Next
+                        tr.Commit()
+                    End Using
+                End Using
+            Catch ex As Exception
+                risultato = "Lettere inviate con il flusso " & fl.nflusso & ", ma non registrate nell'archivio :" & vbLf & ex.Message
+            End Try
+            ' The flow and shipment numbers in the list.
+            caricaspedizioni()
+        End If
+        msgeca.avviso.Text = risultato
+        msgeca.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The flow of the last letter sent to the person of the detail panel, as the postal service tells it:
+    ''' number, date, state and its letters (gbDettaglio).
+    ''' </summary>
+    Private Sub btnDett_Click(sender As Object, e As EventArgs) Handles btnDett.Click
+        Dim dt = leggiLettere("SELECT flussi.nflusso, accesso.usersped, accesso.passw FROM flussi JOIN spediz ON flussi.idflussi = spediz.flussi_idflussi JOIN autoscu ON autoscu.autos = flussi.autos JOIN accesso ON accesso.idaccesso = autoscu.idaccesso WHERE flussi.autos = @autos AND spediz.dbpatenti_idDbPatenti = @id ORDER BY flussi.datainvio DESC LIMIT 1")
+        If dt Is Nothing Then Exit Sub
+        Dim fl As New flusso With {.messaggio = "Nessuna lettera risulta inviata a " & cog.Text.Trim & " " & Nom.Text.Trim & "."}
+        If dt.Rows.Count > 0 Then
+            ussped = dt.Rows(0)("usersped").ToString
+            passsped = dt.Rows(0)("passw").ToString
+            Try
+                fl = servizioLettere("flusso/" & Uri.EscapeDataString(dt.Rows(0)("nflusso").ToString))
+            Catch ex As Exception
+                fl.messaggio = "Errore di comunicazione con il servizio lettere :" & vbLf & ex.Message
+            End Try
+        End If
+        If fl.esito <> "OK" Then
+            msgeca.avviso.Text = fl.messaggio
+            msgeca.ShowDialog()
+            Exit Sub
+        End If
+        labnflusso.Text = fl.nflusso
+        labdataflusso.Text = Format(fl.datainvio, "dd/MM/yyyy HH:mm")
+        labstatoflusso.Text = fl.stato
+        dgFlusso.Rows.Clear()
+        For i = 0 To fl.lotti.Count - 1
+            dgFlusso.Rows.Add(i + 1, fl.lotti(i).nominativo, fl.lotti(i).indirizzo, fl.lotti(i).nlotto)
+        Next
+        gbDettaglio.Visible = True
+        gbDettaglio.BringToFront()
     End Sub
 
     ''' <summary>The central letter-service database (the one caricaspedizioni opens).</summary>

@@ -3,9 +3,9 @@ Partial Public Class creascadenze
     ''' <summary>
     ''' Builds the reminder letter as it will be printed (logo, greeting corpo1, the body of the
     ''' chosen kind and the closing corpo3) into a one-page PDF in the temporary folder; with
-    ''' anteprima the PDF is opened. Returns the PDF path.
+    ''' anteprima the PDF is opened; a greeting given (saluto) stands for corpo1's. Returns the PDF path.
     ''' </summary>
-    Private Function creamodello(anteprima As Boolean) As String
+    Private Function creamodello(anteprima As Boolean, Optional saluto As String = Nothing) As String
         Dim corpo As RichTextBox = corpoLettera()
         Dim nomefile As String = modulo.CreateTemporaryFile("gec")
         nomefile = nomefile.Substring(0, nomefile.Length - 4)
@@ -18,7 +18,7 @@ Partial Public Class creascadenze
                 y += 120
             End If
             Using f As New Font("Times New Roman", 11, FontStyle.Italic)
-                For Each testo As String In {corpo1.Text, corpo.Text, corpo3.Text}
+                For Each testo As String In {If(saluto, corpo1.Text), corpo.Text, corpo3.Text}
                     g.DrawString(testo, f, Brushes.Black, New RectangleF(60, y, 707, 1169 - y - 40))
                     y += g.MeasureString(testo, f, 707).Height + 20
                 Next

@@ -266,6 +266,17 @@ Namespace My
                 Me("urllicenze") = value
             End Set
         End Property
+
+        ' Postal service of the reminder letters (creascadenze)
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/lettere/")>
+        Public Property urllettere() As String
+            Get
+                Return CType(Me("urllettere"), String)
+            End Get
+            Set(value As String)
+                Me("urllettere") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
