@@ -77,7 +77,7 @@ Partial Public Class creaarchivio
         End If
     End Sub
 
-    Private Sub base_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
+    Private Sub base_Paint(sender As Object, e As PaintEventArgs) Handles base.Paint
 
     End Sub
 

@@ -187,4 +187,30 @@ Partial Public Class visced
         Next
     End Sub
 
+    ''' <summary>
+    ''' The school's office (pref) is the MCTC of the search, as sistArchivi sets it: only RM lets the user
+    ''' type its office (R and a digit); with no school chosen it is empty and locked.
+    ''' </summary>
+    Private Sub codautos_SelectedIndexChanged(sender As Object, e As EventArgs) Handles codautos.SelectedIndexChanged
+        Dim pref As String = If(codautos.SelectedIndex > 0, frmmenu.dAutoscuole.Item("pref", codautos.SelectedIndex - 1).Value.ToString, "")
+        prefprot.Mask = If(pref = "RM", "\R#", "")
+        If pref <> "RM" Then prefprot.Text = pref
+        prefprot.Enabled = (pref = "RM")
+    End Sub
+
+    ''' <summary>
+    ''' The state of a request, as the C.E.D. gives it (the hidden list of the search panel's states), is
+    ''' shown in the words of the visible list at the same place, as sistArchivi shows its states.
+    ''' </summary>
+    Private Sub eleRicerca_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles eleRicerca.CellFormatting
+        If e.RowIndex < 0 OrElse eleRicerca.Columns(e.ColumnIndex).Name <> "elestato" OrElse TIPOISCR.SelectedIndex < 1 Then Exit Sub
+        Dim codici() As ComboBox = {ricstatorichcod, ricstatorichpatcod, ricstatorichrinncod, ricstatorichpatcqccod, ricstatorichcqccardcod, ricstatorichCMcod}
+        Dim parole() As ComboBox = {ricstatorich, ricstatorichpat, ricstatorichrinn, ricstatorichpatcqc, ricstatorichcqccard, ricstatorichCM}
+        Dim i As Integer = codici(TIPOISCR.SelectedIndex - 1).Items.IndexOf(e.Value)
+        If i > 0 Then e.Value = parole(TIPOISCR.SelectedIndex - 1).Items(i)
+    End Sub
+
+    Private Sub eleRicerca_CellContentClick(sender As Object, e As EventArgs) Handles eleRicerca.CellContentClick, ricpatentecqccard.TextChanged
+    End Sub
+
 End Class
