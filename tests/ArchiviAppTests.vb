@@ -227,6 +227,9 @@ Public Class ArchiviAppTests
         f.btnStorico.PerformClick()
         Assert.True(f.gbStorico.Visible)
         Assert.Equal("1|F77|L9", String.Join("|", f.dgStorico.Rows(0).Cells.Cast(Of DataGridViewCell)().Take(3).Select(Function(c) c.Value)))
+        ' The history and the person's panel are closed before the letter panel (under the list) is.
+        f.Button5.PerformClick()
+        f.Button1.PerformClick()
         f.btnCloseSp.PerformClick()
         Assert.False(f.gbSpedizioni.Visible)
         f.Close()
