@@ -193,8 +193,8 @@ Partial Public Class resocon
                         If Not saltaop Then
                             e.Graphics.DrawString("Operatore " & eleOperatori _
                                                           ("elenomeoperatore", pu).Value.ToString & " - Tot. Incassato " & CDbl(eleOperatori _
-                                                          ("eletotali", pu).Value.ToString).ToString("C") & " (Cont. " & CDbl(eleOperatori _
-                                                          ("elecontanti", pu).Value.ToString).ToString("C") & " - Elett. " & CDbl(eleOperatori _
+                                                          ("eleTotali", pu).Value.ToString).ToString("C") & " (Cont. " & CDbl(eleOperatori _
+                                                          ("eleContanti", pu).Value.ToString).ToString("C") & " - Elett. " & CDbl(eleOperatori _
                                                           ("eleElettronico", pu).Value.ToString).ToString("C") & ")", fontcontenuto3, Brushes.Black, 30, startrigo)
                         End If
 
@@ -284,12 +284,12 @@ Partial Public Class resocon
                                             e.Graphics.DrawString(documento.ToString, fontcontenuto, Brushes.Black, 30, startrigo)
                                         End If
 
-                                        ' Filters by operator and school. The codes go into the
-                                        ' expression without quotes, so they are compared as
-                                        ' numbers.
+                                        ' Filters by operator and school. The operator code goes
+                                        ' in without quotes and is compared as a number; the school
+                                        ' code is quoted, as in operat4_SelectionChanged.
                                         Bs.Filter = ""
                                         filtrobs = "codiceoperatore = " & eleOperatori _
-                                                        ("elecodiceoperatore", pu).Value.ToString & " and autoscuola = " & operat0.Tag
+                                                        ("elecodiceoperatore", pu).Value.ToString & " and autoscuola = '" & operat0.Tag & "'"
                                         Bs.Filter = filtrobs
 
                                         ' The headings and detail rows are drawn only when the

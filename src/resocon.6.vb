@@ -69,6 +69,8 @@ Partial Public Class resocon
             totale += contanti + elettronico
         Next
         Ltotincasso.Text = totale.ToString("C")
+        ' The detail of the operator already selected in operat0 (its selection does not change).
+        operat4_SelectionChanged(operat0, EventArgs.Empty)
     End Sub
 
 End Class
