@@ -85,7 +85,7 @@ Partial Public Class arubafattura
         End If
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click, btnAddMod.Click
         ' Any row count other than zero counts as True here, so an empty template list does
         ' nothing.
         If Me.eleModelliFattura.RowCount Then

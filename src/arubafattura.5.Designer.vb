@@ -5,6 +5,8 @@ Partial Class arubafattura
     Private Sub InitializeComponentPart3()
         Me.MyTextBox1 = New MyTextBox()
         Me.Label24 = New System.Windows.Forms.Label()
+        ' The template list's binding (BtnModelli_Click sets its DataSource).
+        Me.bs = New System.Windows.Forms.BindingSource(Me.components)
         '
         'Label53
         '
@@ -100,7 +102,8 @@ Partial Class arubafattura
         '
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Location = New System.Drawing.Point(8, 26)
-        Me.Panel3.Size = New System.Drawing.Size(660, 300)
+        Me.Panel3.Size = New System.Drawing.Size(660, 64)
+        Me.Panel3.ForeColor = System.Drawing.Color.White
         Me.GroupElenco.Controls.Add(Me.Panel3)
         '
         'btnAddMod
@@ -114,7 +117,7 @@ Partial Class arubafattura
         'eleModelliFattura
         '
         Me.eleModelliFattura.Name = "eleModelliFattura"
-        Me.eleModelliFattura.Location = New System.Drawing.Point(8, 332)
+        Me.eleModelliFattura.Location = New System.Drawing.Point(8, 96)
         Me.eleModelliFattura.Size = New System.Drawing.Size(640, 220)
         Me.eleModelliFattura.AllowUserToAddRows = False
         Me.eleModelliFattura.RowHeadersVisible = False
