@@ -243,8 +243,6 @@ Partial Public Class arubafattura
         misure = New SizeF
         misure = e.Graphics.MeasureString("CERTIFICATO MEDICO", fontArial7)
 
-        MsgBox(misure.Width)
-
         Dim ripassata As Boolean = False
         Dim altezzatesto, rigapartenza As Integer
         altezzatesto = 0

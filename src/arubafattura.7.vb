@@ -185,6 +185,29 @@ Partial Public Class arubafattura
     End Sub
 
     ''' <summary>
+    ''' Each page: the header (stampatestata), then the lines from below its gray band (which ends
+    ''' at 395); stampadettagli asks for another page while lines are left.
+    ''' </summary>
+    Private Sub documentodastampare_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage
+        stampatestata(e)
+        rigoY = 400
+        stampadettagli(e)
+    End Sub
+
+    ''' <summary>A changed price marks the form as changed, as the price of the enrolment forms does (cost11).</summary>
+    Private Sub costo1_TextChanged(sender As Object, e As EventArgs) Handles costo1.TextChanged
+        domanda = True
+    End Sub
+
+    Private Sub descr_KeyPress(sender As Object, e As KeyPressEventArgs) Handles descr.KeyPress
+    End Sub
+
+    ''' <summary>The hidden list of XML tags follows the type list (as the lists of datifisc do).</summary>
+    Private Sub tipdocrif_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tipdocrif.SelectedIndexChanged
+        tipdocrifsigle.SelectedIndex = tipdocrif.SelectedIndex
+    End Sub
+
+    ''' <summary>
     ''' "Conferma": saves the document on screen into the tables the load reads (efatture, destinatari,
     ''' causali, edettaglifatt, riferfatt, datisdi), rewriting its lines and linked documents; a new
     ''' document gets state N (non inviato).
