@@ -157,4 +157,122 @@ Public Class Fatture2Tests
         f.Dispose()
     End Sub
 
+    ''' <summary>The pages printed by the button, its print dialog answered OK (the print runs on a preview controller).</summary>
+    Private Shared Function Pagine(documento As Printing.PrintDocument, pulsante As Button) As Printing.PreviewPageInfo()
+        Dim anteprima As New Printing.PreviewPrintController()
+        documento.PrintController = anteprima
+        Using w As New DialogWatcher(Function(d)
+                                         Dim ok = d.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
+                                         If d.Text <> "Print" OrElse ok Is Nothing Then Return False
+                                         ok.PerformClick()
+                                         Return True
+                                     End Function)
+            pulsante.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Return anteprima.GetPreviewPageInfo()
+    End Function
+
+    ''' <summary>newfatturaz's search panel opened by the button and run on TO0001 over the period, with no message.</summary>
+    Private Shared Function Ricerca(pulsante As Func(Of GarbeTo.newfatturaz, Button), dal As String, al As String) As GarbeTo.newfatturaz
+        Dim f As New GarbeTo.newfatturaz()
+        Using w As New DialogWatcher
+            f.Show()
+            pulsante(f).PerformClick()
+            f.codautosRic.SelectedItem = "TO0001"
+            f.DATAINIZIO.MyDate.Text = dal
+            f.DATAFINE.MyDate.Text = al
+            f.btmTrasm.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.True(f.PanDett.Visible)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Resocon_ShowsTheOperatorsDetailAndPrintsTheReport()
+        Dim cognome = "RESOCON" & Guid.NewGuid.ToString("N").Substring(0, 8).ToUpper
+        Sql("INSERT INTO iscritti (cogn, nom) VALUES (@p0, 'ANNA')", cognome)
+        Dim ana = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, datiscr) VALUES (@p0, 'TO0001', 'IN', '2024-01-10')", ana)
+        Sql("INSERT INTO guide (iscritti_cod_ana, data_guida, operatori_idoperatori, soldi) VALUES (@p0, '2003-04-05', 1, 35)", ana)
+        Dim f As New GarbeTo.resocon()
+        Using w As New DialogWatcher
+            f.Show()
+            f.codautos.SelectedItem = "TO0001"
+            f.btmElabora.PerformClick()
+            Assert.Contains("data da elaborare", String.Join(" ", w.Seen))
+            f.dataelabora.MyDate.Text = "05/04/2003"
+            f.btmElabora.PerformClick()
+        End Using
+        ' The detail of the operator selected in operat0 (operator 1, the only one).
+        Assert.Equal("1", f.operat0.CurrentRow.Cells("elecodiceoperatore0").Value.ToString)
+        Assert.Contains(f.dettaglio.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("eleiscritto4").Value.ToString = cognome & " ANNA")
+        Assert.True(f.btnStampa.Visible AndAlso f.btnStampa.Enabled AndAlso f.base.Enabled)
+        Assert.Equal(1, Pagine(f.documentodastampare, f.btnStampa).Length)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Arubafattura_AddsTheLinesOfATemplateChosenFromTheList()
+        Dim nome = "MODELLO " & Guid.NewGuid.ToString("N").Substring(0, 8).ToUpper
+        Sql("INSERT INTO modelli (nome) VALUES (@p0)", nome)
+        Dim idm = CInt(Sql("SELECT MAX(idmod) FROM modelli").Rows(0)(0))
+        Sql("INSERT INTO dettmod (modelli_idmod, descr, importo, qta, iva, ivaperc) VALUES (@p0, 'ISCRIZIONE', 100, 1, '22', 22), (@p0, 'GUIDE', 40, 3, '22', 22)", idm)
+        Dim f As New GarbeTo.arubafattura()
+        f.codricercafattura.Text = Fattura("TD01", Now.ToString("yyyy-MM-dd"), "CORSO TEORICO", 100).ToString
+        Using w As New DialogWatcher
+            f.Show()
+            f.btnmodelli.PerformClick()
+            Assert.True(f.GroupElenco.Visible AndAlso Not f.base.Enabled, String.Join(" / ", w.Seen))
+            f.eleModelliFattura.CurrentCell = f.eleModelliFattura.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("elenomemodello").Value.ToString = nome).Cells("elenomemodello")
+            Assert.True(f.btnAddMod.Visible AndAlso f.btnAddMod.Enabled AndAlso f.btnAddMod.Parent.Enabled AndAlso f.GroupElenco.Enabled)
+            f.btnAddMod.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.True(Not f.GroupElenco.Visible AndAlso f.base.Enabled)
+        Assert.Equal("CORSO TEORICO|GUIDE|ISCRIZIONE", String.Join("|", f.elefatture.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("eledescrizione").Value)))
+        Assert.Equal((390.4).ToString("C"), f.totFatt.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Arubafattura_PrintsTheHeaderAndTheLinesOfTheInvoice()
+        Dim f As New GarbeTo.arubafattura()
+        f.codricercafattura.Text = Fattura("TD01", Now.ToString("yyyy-MM-dd"), "CORSO TEORICO", 100).ToString
+        f.Show()
+        Dim pagina As New Drawing.Bitmap(Pagine(f.documentodastampare, f.BtnStampanti).Single.Image)
+        ' Dark pixels in a band: the school's name (y 40) and the first line, drawn below the header's gray band (y 400).
+        Dim scuro = Function(y0 As Integer) Enumerable.Range(y0, 12).Any(Function(y) Enumerable.Range(30, 300).Any(Function(x) pagina.GetPixel(x, y).GetBrightness < 0.5))
+        Assert.True(scuro(40) AndAlso scuro(400))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Newfatturaz_ListsTheSentInvoicesOfThePeriod()
+        Sql("DELETE d, e FROM efatture e LEFT JOIN edettaglifatt d ON d.efatt_idfatt = e.idfatt WHERE e.data = '2003-04-05'")
+        Fattura("TD01", "2003-04-05", "CORSO", 100)
+        Fattura("TD04", "2003-04-05", "STORNO", 20)
+        Dim f = Ricerca(Function(x) x.btnFattInv, "05/04/2003", "05/04/2003")
+        Assert.Equal({"11|05/04/2003  ROSSI MARIO|" & (100.0).ToString("C") & "|" & (122.0).ToString("C"), "11|05/04/2003  ROSSI MARIO|" & (-20.0).ToString("C") & "|" & (-24.4).ToString("C")},
+                     f.dgProspetto.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells("dgPCodIVA").Value, r.Cells("dgPdescr").Value, r.Cells("dgPIMP").Value, r.Cells("dgPTotale").Value)))
+        Assert.Equal((97.6).ToString("C"), f.labTotale.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Newfatturaz_ListsTheReceivedInvoicesOfThePeriodFromTheService()
+        Dim conto = "CONTO" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Sql("UPDATE datifatt SET faptu = @p0 WHERE codautos = 'TO0001'", conto)
+        Using c As New Net.WebClient()
+            For Each d In {"""numero"":""55"",""dataConsegna"":""2003-04-05"",""nomeFile"":""IT09999999999_00055.xml""", """numero"":""56"",""dataConsegna"":""2003-05-06"",""nomeFile"":""IT09999999999_00056.xml"""}
+                c.Headers("Content-Type") = "application/json"
+                c.UploadString(GarbeTo.My.Settings.urlfatturapertutti & "_stub/documenti", "{""account"":""" & conto & """,""ciclo"":""A"",""esercizio"":""2003"",""tipo"":""TD01"",""stato"":""RICEVUTA""," & d & "}")
+            Next
+        End Using
+        Dim f = Ricerca(Function(x) x.btnFattRicev, "01/04/2003", "30/04/2003")
+        Assert.Equal("55|05/04/2003  TD01  IT09999999999_00055.xml", String.Join("|", f.dgProspetto.Rows.Cast(Of DataGridViewRow).Single.Cells.Cast(Of DataGridViewCell).Take(2).Select(Function(c) c.Value)))
+        f.Dispose()
+    End Sub
+
 End Class
