@@ -163,8 +163,8 @@ Partial Class newguide
     End Sub
 
     ''' <summary>
-    ''' The candidate's WhatsApp notice of the lesson: the number the archive picker left in the
-    ''' button's Tag, checked and prefixed as the archive's own WhatsApp button does.
+    ''' The candidate's WhatsApp notice of the lesson: the number of the lesson's or the picked candidate
+    ''' in the button's Tag, checked and prefixed as the archive's own WhatsApp button does.
     ''' </summary>
     Private Sub btnWA_Click(sender As Object, e As EventArgs) Handles btnWA.Click
         apriwhatsapp(If(btnWA.Tag, "").ToString, "Guida del " & txtdayguida.Text & " alle ore " & txtOraI.Text & " con l'istruttore " & cbIstruttori.Text & ".")

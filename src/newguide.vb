@@ -80,9 +80,10 @@ Partial Class newguide
         Try
             Using conn As New MySqlConnection(strMySqlConn)
                 conn.Open()
-                Dim cmd As New MySqlCommand("select candguide.*, dayguide.dataguida, iscritti.cogn, iscritti.nom from candguide " &
+                Dim cmd As New MySqlCommand("select candguide.*, dayguide.dataguida, iscritti.cogn, iscritti.nom, recapititel.tel1 from candguide " &
                     "inner join dayguide on dayguide.iddayguide = candguide.dayguide_iddayguide " &
                     "left join iscritti on iscritti.cod_ana = candguide.iscritti_cod_ana " &
+                    "left join recapititel on recapititel.iscritti_cod_ana = candguide.iscritti_cod_ana " &
                     "where dayguide.istruttore_idistruttore = @istr and dayguide.dataguida between @dal and @al", conn)
                 cmd.Parameters.AddWithValue("@istr", idIstruttore())
                 cmd.Parameters.AddWithValue("@dal", lunedi)
@@ -106,6 +107,7 @@ Partial Class newguide
                     g.Rows(s).Cells(9).Value = r("note").ToString
                     g.Rows(s).Cells(10).Value = r("stato").ToString
                     g.Rows(s).Cells(11).Value = r("luogo").ToString
+                    g.Rows(s).Tag = r("tel1").ToString
                 Next
             End Using
         Catch ex As Exception
@@ -166,6 +168,7 @@ Partial Class newguide
         cbStatoGuida.SelectedIndex = Math.Max(0, cbStatoGuida.Items.IndexOf(If(r.Cells(10).Value, "").ToString))
         txtNote.Text = If(r.Cells(9).Value, "").ToString
         txtLocguida.Text = If(r.Cells(11).Value, "").ToString
+        btnWA.Tag = If(r.Tag, "")
         foto.Image = Nothing
         gDelBtn.Visible = (txtidguida.Text <> "")
         btnAccetta.Visible = (cbStatoGuida.Text = "RICHIESTA")
@@ -372,19 +375,13 @@ Partial Class newguide
 
     Private Sub stPiano_Click(sender As Object, e As EventArgs) Handles stPiano.Click, antStPiano.Click, stSelez.Click, antStSelez.Click
         soloSelezione = (sender Is stSelez Or sender Is antStSelez)
+        ' Set before the print and kept: Mono sends the job with the orientation it reads after EndPrint.
+        documentodastampare.DefaultPageSettings.Landscape = True
         If sender Is antStPiano Or sender Is antStSelez Then
             anteprima.ShowDialog()
         ElseIf finestrastampa.ShowDialog() = DialogResult.OK Then
             documentodastampare.Print()
         End If
-    End Sub
-
-    Private Sub documentodastampare_BeginPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.BeginPrint
-        documentodastampare.DefaultPageSettings.Landscape = True
-    End Sub
-
-    Private Sub documentodastampare_EndPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.EndPrint
-        documentodastampare.DefaultPageSettings.Landscape = False
     End Sub
 
     Private Sub documentodastampare_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage

@@ -63,20 +63,36 @@ Public Class Guide2Tests
         f.Dispose()
     End Sub
 
-    <Fact>
-    Public Sub PlannerWhatsAppSenzaNumeroValido()
+    ''' <summary>The planner on a test instructor's week: one lesson on Monday per candidate (slots 1, 2, ...), each "surname|phone".</summary>
+    Private Shared Function Planner(ParamArray candidati As String()) As GarbeTo.newguide
         LoginAsOperator()
+        Sql("insert into istruttori (cognome, nome) select 'AAWHATSAPP', 'LUCA' from dual where not exists (select 1 from istruttori where cognome = 'AAWHATSAPP')")
+        Dim istr = Sql("select idIstruttori from istruttori where cognome = 'AAWHATSAPP'").Rows(0)(0)
+        Sql("delete candguide, dayguide from dayguide left join candguide on dayguide_iddayguide = iddayguide where istruttore_idistruttore = @p0", istr)
+        Dim giorno = Sql("insert into dayguide (dataguida, durata, orainizio, istruttore_idistruttore) values (@p0, 60, '08:00', @p1); select last_insert_id()", Today.AddDays(1 - Weekday(Today, FirstDayOfWeek.Monday)), istr).Rows(0)(0)
+        For i = 0 To candidati.Length - 1
+            Dim c = candidati(i).Split("|"c)
+            Dim cod = Sql("insert into iscritti (cogn, nom) values (@p0, 'MARIO'); select last_insert_id()", c(0)).Rows(0)(0)
+            If c(1) <> "" Then Sql("insert into recapititel (iscritti_cod_ana, tel1) values (@p0, @p1)", cod, c(1))
+            Sql("insert into candguide (dayguide_iddayguide, iscritti_cod_ana, sequenza) values (@p0, @p1, @p2)", giorno, cod, i + 1)
+        Next
         Dim f As New GarbeTo.newguide()
         f.Show()
-        f.gbGuida.Visible = True
-        f.btnWA.Tag = "12 34"
+        f.cbIstruttori.SelectedItem = "AAWHATSAPP LUCA"
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub PlannerWhatsAppAlCandidatoDellaGuida()
+        Dim f = Planner("CONTELEFONO|333 123 4567", "SENZATELEFONO|")
         Using w As New DialogWatcher()
-            f.btnWA.PerformClick()
-            Assert.Contains(w.Seen, Function(s) s.Contains("numero valido"))
-            w.Seen.Clear()
-            f.btnWA.Tag = "333 123 4567"
+            ' The lesson of the candidate with a phone, then the one of the candidate without.
+            DoppioClic(f.dgluncand, 0, 1)
             f.btnWA.PerformClick()
             Assert.Empty(w.Seen)
+            DoppioClic(f.dgluncand, 0, 2)
+            f.btnWA.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("numero valido"))
         End Using
         f.Dispose()
     End Sub
@@ -133,6 +149,66 @@ Public Class Guide2Tests
         End Using
         ' No licence issued on the portal for this statino: nothing is noted on the row.
         Assert.Equal("", f.eleCandidati("elestatino", 0).ToolTipText)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub SedutaRiapertaDopoLaChiusuraConLaX()
+        Scuole()
+        For Each tipo In {"G", "T"}
+            Dim sed = Sql("insert into sedute (desame, fascia, tipo, codautos) values ('2026-03-12', 'AM', @p0, 'TO0001'); select last_insert_id()", tipo).Rows(0)(0)
+            For Each c In {"PRIMORIAP", "SECONDORIAP"}
+                Dim cod = Sql("insert into iscritti (cogn, nom, datan, sess) values (@p0, 'MARIO', '1990-05-04', 'M'); select last_insert_id()", c & tipo).Rows(0)(0)
+                Sql("insert into interno (iscritti_cod_ana, codautos, tipoiscrn, patrich) values (@p0, 'TO0001', 'IN', 'B')", cod)
+                Dim st = Sql("insert into statini (statino, iscritti_cod_ana, datains) values (@p0, @p0, curdate()); select last_insert_id()", cod).Rows(0)(0)
+                Sql("insert into esacand (sedute_idseduta, iscritti_cod_ana, statini_idstatino) values (@p0, @p1, @p2)", sed, cod, st)
+            Next
+            ' The session's highlight, opened from the menu's list with APRI SEDUTA.
+            Sql("insert into evidenze (idsorgente, tipologia, descrizione, dataattivazione) values (@p0, @p1, 'SEDUTA', curdate())", sed, If(tipo = "G", "ESAMIGUIDA", "ESAMIQUIZ"))
+            GarbeTo.modulo.caricaevidenze()
+            Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
+            menu.eleEvidenze.CurrentCell = menu.eleEvidenze.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("eleidsorgente").Value.ToString = sed.ToString).Cells(0)
+            Dim d As New GarbeTo.dettEvidenza()
+            d.Show()
+            Dim righe As New List(Of Integer)
+            ' Each opening is closed as the window's X closes it.
+            Using w As New DialogWatcher(Function(f)
+                                             If TypeOf f Is GarbeTo.preGuida Then righe.Add(CType(f, GarbeTo.preGuida).eleCandidati.RowCount)
+                                             If TypeOf f Is GarbeTo.preTeoria Then righe.Add(CType(f, GarbeTo.preTeoria).eleCandidati.RowCount)
+                                             Return False
+                                         End Function)
+                d.btnApri.PerformClick()
+                d.btnApri.PerformClick()
+            End Using
+            Assert.Equal({2, 2}, righe)
+            d.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>A print that keeps its pages and the orientation of the document when the print ends, where Mono reads it to send the job.</summary>
+    Private Class StampaRegistrata
+        Inherits Drawing.Printing.PreviewPrintController
+        Public Orizzontale As Boolean
+        Public Overrides Sub OnEndPrint(document As Drawing.Printing.PrintDocument, e As Drawing.Printing.PrintEventArgs)
+            Orizzontale = document.DefaultPageSettings.Landscape
+            MyBase.OnEndPrint(document, e)
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub PlannerStampaOrizzontale()
+        Dim f = Planner("PIANOORIZZ|")
+        Dim stampa As New StampaRegistrata()
+        f.documentodastampare.PrintController = stampa
+        Using w As New DialogWatcher(Function(d)
+                                         If Not d.Text.StartsWith("Print") Then Return False
+                                         d.DialogResult = DialogResult.OK
+                                         Return True
+                                     End Function)
+            f.stPiano.PerformClick()
+        End Using
+        Assert.Single(stampa.GetPreviewPageInfo())
+        Assert.True(stampa.Orizzontale)
         f.Dispose()
     End Sub
 
