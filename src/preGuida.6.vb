@@ -285,6 +285,11 @@ Partial Public Class preGuida
         MyBase.Dispose()
     End Sub
 
+    ' Closed with the window's X it ends as its buttons end it, so the next opening starts from a new form.
+    Private Sub preGuida_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dispose()
+    End Sub
+
     ' ---- outcomes and licences issued (groupEsito): one candidate at a time ----
     Private rigoEsito As Integer
 

@@ -219,4 +219,9 @@ Partial Public Class preTeoria
         Next
     End Sub
 
+    ' Closed with the window's X it ends as its buttons end it, so the next opening starts from a new form.
+    Private Sub preTeoria_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dispose()
+    End Sub
+
 End Class
