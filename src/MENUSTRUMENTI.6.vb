@@ -3,13 +3,18 @@ Imports MySql.Data.MySqlClient
 Partial Public Class MENUSTRUMENTI
 
     ''' <summary>
-    ''' Draws the page of the layout chosen in listStampe: the lists of practices (PRATICHE), the
+    ''' Draws the page of the layout chosen in listStampe: the requests of TT1561 forms (moduli1561) and
+    ''' of the booklets' validation (libGuide), the lists of practices (PRATICHE), the
     ''' candidates to book for theory "T" or driving "G" (PRATICHE2), the certified lessons
     ''' (staguiobb) and the medical visits (staVISITE). The school is the one chosen in codautos
     ''' (item n = row n-1 of dAutoscuole).
     ''' </summary>
     Private Sub documentodastampare_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage
         Select Case listStampe.SelectedIndex
+            Case 0
+                moduli1561(e, codautos.SelectedIndex - 1, Val(nMod1561.Text), indGiac.Checked, Val(nMod1561GIAC.Text))
+            Case 1
+                libGuide(e, codautos.SelectedIndex - 1, Val(Nlibretti.Text), cmbTipoLibretto.Text)
             Case 2, 7, 8, 10
                 PRATICHE(e, codautos.SelectedIndex - 1)
             Case 5

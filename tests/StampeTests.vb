@@ -162,4 +162,40 @@ Public Class StampeTests
         f.Dispose()
     End Sub
 
+    ''' <summary>Dark pixels of a page the print drew.</summary>
+    Private Shared Function Inchiostro(pagina As Image) As Integer
+        Dim b As New Bitmap(pagina)
+        Dim n = 0
+        For i = 0 To b.Width - 1 Step 2
+            For j = 0 To b.Height - 1 Step 2
+                If b.GetPixel(i, j).GetBrightness() < 0.5 Then n += 1
+            Next
+        Next
+        Return n
+    End Function
+
+    <Fact>
+    Public Sub StrumentiRichiestaModuliEVidimazioneLibretti()
+        LoginAsOperator()
+        GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)
+        Dim f As New GarbeTo.MENUSTRUMENTI()
+        f.Show()
+        For Each voce In {0, 1}
+            f.listStampe.SelectedIndex = voce
+            f.codautos.SelectedIndex = 1
+            Using w As New DialogWatcher()
+                f.BtnAnteprima.PerformClick()
+                Assert.Contains(w.Seen, Function(s) s.Contains("Indicare la quantità"))
+            End Using
+            If voce = 0 Then f.nMod1561.Text = "25" Else f.Nlibretti.Text = "4"
+            Dim pagine As New PreviewPrintController()
+            f.documentodastampare.PrintController = pagine
+            Using w As New DialogWatcher(AddressOf Conferma)
+                f.btnStampa.PerformClick()
+            End Using
+            Assert.True(Inchiostro(pagine.GetPreviewPageInfo()(0).Image) > 100)
+        Next
+        f.Close()
+    End Sub
+
 End Class
