@@ -29,7 +29,12 @@ Public Class ScanReadervb
         lblStato.Text = Leggi(Owner)
         Refresh()
         Threading.Thread.Sleep(600)
-        Close()
+        ' Closed from its modal loop (under Mono a Close inside Shown is lost), and disposed so that
+        ' the next press reads the card with a new reader (Shown comes once per form).
+        BeginInvoke(New MethodInvoker(Sub()
+                                          Close()
+                                          Dispose()
+                                      End Sub))
     End Sub
 
     ''' <summary>Reads the card and fills cog, Nom, Codf, datn, SESSO, Locn, PROVN of the form; returns the outcome.</summary>
