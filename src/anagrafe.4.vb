@@ -276,11 +276,13 @@ Partial Public Class anagrafe
         sigla = sigla.Substring(sigla.IndexOf("'") + 1, 2)
         Dim frm As Form = formiscrizione(sigla)
         If frm Is Nothing Then Exit Sub
-        ' The form's own type list (TIPOISCR or tipoiscr) is set to the chosen type.
-        Dim indice As Integer = Array.IndexOf({"EG", "AD", "PI", "PP", "RP", "CQ", "CA", "PC", "CC"}, sigla)
-        If indice >= 0 Then CType(ctlis(frm, "TIPOISCR"), ComboBox).SelectedIndex = {0, 1, 2, 3, 0, 1, 2, 0, 1}(indice)
-        If sigla = "E|" Then CType(ctlis(frm, "tipoiscr"), ComboBox).SelectedIndex = 6
+        ' The form's own type list (TIPOISCR or tipoiscr) is set to the chosen type once the form's
+        ' Load has put its lists on their first item.
+        Dim indice As Integer = Array.IndexOf({"EG", "AD", "PI", "PP", "RP", "CQ", "CA", "PC", "CC", "E|"}, sigla)
+        Dim scegli As EventHandler = Sub() CType(ctlis(frm, "TIPOISCR"), ComboBox).SelectedIndex = {0, 1, 2, 3, 0, 1, 2, 0, 1, 6}(indice)
+        If indice >= 0 Then AddHandler frm.Load, scegli
         apriiscrizione(frm, "0")
+        RemoveHandler frm.Load, scegli
     End Sub
 
     ''' <summary>
