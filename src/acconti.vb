@@ -197,8 +197,9 @@ Partial Public Class acconti
         Next
         codautos.SelectedItem = lcodaut.Text
         If codautos.SelectedIndex < 0 Then codautos.SelectedIndex = If(codautos.Items.Count = 2, 1, 0)
+        ' BtnPdf_Click drops the character after the end marker "fineannullamento": a space stands there.
         rtTesta.Text = "<html><body style='font-family:monospace'><center><b>xxdenominazionexx</b><br>xxindirizzoxx<br>xxcapcittaprovxx<br>xxtelefonoxx-xxindirizzoemailxx<br>xxpartitaivaxx<br><br>" &
-            "DOCUMENTO&nbsp;COMMERCIALE<br>di&nbsp;vendita&nbsp;o&nbsp;prestazione<br>annullamentoscontrinoxxxnumeroedatariferimentoxxx<br>fineannullamento</center><table width='100%'>"
+            "DOCUMENTO&nbsp;COMMERCIALE<br>di&nbsp;vendita&nbsp;o&nbsp;prestazione<br>annullamentoscontrinoxxxnumeroedatariferimentoxxx<br>fineannullamento </center><table width='100%'>"
         rtBody.Text = "<tr><td>xxdettagliosingoloxx</td><td>xxivaxx</td><td align=right>xximportodettaglioxx</td></tr><tr><td colspan=3>xxqtaxx-xximportosingoloxx</td></tr>" &
             "<tr><td colspan=2><b>TOTALE COMPLESSIVO</b></td><td align=right><b>xxtotalecomplessivoxx</b></td></tr><tr><td colspan=2>di cui IVA</td><td align=right>xximportoivaxx</td></tr>" &
             "<tr><td colspan=2>Pagamento xxpagamentoxx</td><td align=right>xximportopagamentoxx</td></tr><tr><td colspan=2>Importo pagato</td><td align=right>xximportopagatoxx</td></tr></table>"
