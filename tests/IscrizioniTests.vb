@@ -258,22 +258,30 @@ Public Class IscrizioniTests
         Assert.Equal(1, Sql("SELECT * FROM statini WHERE iscritti_cod_ana=@p0", r("cod_ana")).Rows.Count)
     End Sub
 
-    ''' <summary>The card reader fills the personal data from the card; with no card it says so.</summary>
+    ''' <summary>The card reader, pressed twice on one form: with no card it says so and closes; then it fills the personal data from the card.</summary>
     <Fact>
     Public Sub LetturaCartaSanitaria()
         Dim carta = Path.GetTempFileName()
-        File.WriteAllLines(carta, {"COGNOME=Verdi", "NOME=Paolo", "CODICEFISCALE=vrdpla70a01l219x", "DATANASCITA=01/01/1970", "SESSO=M", "LUOGONASCITA=Torino", "PROVINCIA=TO"})
+        File.Delete(carta)
         Environment.SetEnvironmentVariable("GARBETO_CARDFILE", carta)
         Dim f = Apri(New GarbeTo.iscrCorso())
         Using w As New DialogWatcher(Function(d) TypeOf d Is GarbeTo.ScanReadervb)
+            Dim inizio = Now
+            ' The reader the button shows (the default instance).
+            Dim lettore = GarbeTo.My.MyProject.Forms.ScanReadervb
             f.btnTS.PerformClick()
+            Assert.Equal("Nessuna carta inserita nel lettore.", lettore.lblStato.Text)
+            Assert.Equal("", f.cog.Text)
+            File.WriteAllLines(carta, {"COGNOME=Verdi", "NOME=Paolo", "CODICEFISCALE=vrdpla70a01l219x", "DATANASCITA=01/01/1970", "SESSO=M", "LUOGONASCITA=Torino", "PROVINCIA=TO"})
+            f.btnTS.PerformClick()
+            ' The reader closed itself both times.
+            Assert.True((Now - inizio).TotalSeconds < 10)
         End Using
         Assert.Equal("VERDI", f.cog.Text)
         Assert.Equal("VRDPLA70A01L219X", f.Codf.Text)
         Assert.Equal("01/01/1970", f.datn.MyDate.Text)
         Assert.Equal("UOMO", f.SESSO.SelectedItem)
         File.Delete(carta)
-        Assert.Equal("Nessuna carta inserita nel lettore.", GarbeTo.ScanReadervb.Leggi(f))
         Environment.SetEnvironmentVariable("GARBETO_CARDFILE", Nothing)
         f.Dispose()
     End Sub
@@ -361,6 +369,54 @@ Public Class IscrizioniTests
         End Using
         Assert.Equal("", f.Locn.Text)
         Assert.Equal(1, f.STAEST.SelectedIndex)
+        f.Dispose()
+    End Sub
+
+    ''' <summary>A new enrolment from the register's list of types opens its form on the type chosen.</summary>
+    <Fact>
+    Public Sub NuovaIscrizioneSulTipoScelto()
+        Dim a As New GarbeTo.anagrafe()
+        a.PanIscriz.Visible = True
+        a.Show()
+        Dim tipi As New List(Of String)
+        Using w As New DialogWatcher(Function(d)
+                                         If d.Owner IsNot a Then Return False
+                                         tipi.Add(GarbeTo.modulo.ctlis(d, "TIPOISCR").Text)
+                                         d.Close()
+                                         d.Dispose()
+                                         Return True
+                                     End Function)
+            For Each tipo In {"C.Q.C. CARD", "CONVERSIONI PATENTE"}
+                a.cmbTipi.SelectedItem = tipo
+                a.btmadd.PerformClick()
+            Next
+        End Using
+        Assert.Equal({"CQC CARD - STRANIERI", "CONVERSIONE ESTERA"}, tipi)
+        a.Dispose()
+    End Sub
+
+    ''' <summary>The receipt of a deposit, printed from the deposits the enrolment form opens.</summary>
+    <Fact>
+    Public Sub RicevutaDellAcconto()
+        Dim id = Candidato("RICEVUTAACC", "AD")
+        Sql("INSERT INTO contab (iscritti_cod_ana, data_acconto, acconto) VALUES (@p0, CURDATE(), 75)", id)
+        Dim f = Apri(New GarbeTo.iscrAltro(), id)
+        Dim ricevuta As List(Of String) = Nothing, premuto = False
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d IsNot GarbeTo.acconti OrElse ricevuta IsNot Nothing Then Return False
+                                         Dim a = CType(d, GarbeTo.acconti)
+                                         ' The print button is pressed from the deposits' own window; its print dialog is closed by the watcher.
+                                         If Not premuto Then a.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                 a.BtnPdf.PerformClick()
+                                                                                                 ricevuta = a.wb1.RigheTesto()
+                                                                                             End Sub))
+                                         premuto = True
+                                         Return True
+                                     End Function)
+            f.btnAcc.PerformClick()
+        End Using
+        Assert.Equal("di vendita o prestazione", ricevuta(ricevuta.IndexOf("DOCUMENTO COMMERCIALE") + 1))
+        Assert.DoesNotContain(ricevuta, Function(r) r.Contains("center") Or r.Contains("annullamento"))
         f.Dispose()
     End Sub
 End Class
