@@ -268,6 +268,6 @@ Partial Public Class iscrCorso
 
     ''' <summary>Deletes, after confirmation, the course's (elipag) or the exam's (elipages) pagoPA request.</summary>
     Private Sub elipag_Click(sender As Object, e As EventArgs) Handles elipag.Click, elipages.Click
-        eliminapagopapratica(Me, If(sender Is elipag, idRichPA, IdRichpaes).Text, "0")
+        eliminapagopapratica(Me, If(sender Is elipag, idRichPA, IdRichpaes).Text, If(sender Is elipag, "0", "21"))
     End Sub
 End Class

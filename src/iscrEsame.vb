@@ -126,7 +126,7 @@ Partial Public Class iscrEsame
     Friend WithEvents panPagopa As Panel
     Friend WithEvents Label95 As Label
     Friend WithEvents Label96 As Label
-    Friend WithEvents idRichPA As MyTextBox
+    Public WithEvents idRichPA As MyTextBox
     Friend WithEvents dettPA As Button
     Friend WithEvents pagopa As MyTextBox
     Friend WithEvents btnGenIUV As Button
@@ -136,7 +136,7 @@ Partial Public Class iscrEsame
     Friend WithEvents Label103 As Label
     Friend WithEvents Label101 As Label
     Friend WithEvents Button9 As Button
-    Friend WithEvents IdRichpaes As MyTextBox
+    Public WithEvents IdRichpaes As MyTextBox
     Friend WithEvents dettPAes As Button
     Friend WithEvents pagopaes As MyTextBox
     Friend WithEvents Label55 As Label

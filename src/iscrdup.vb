@@ -46,7 +46,7 @@ Partial Public Class iscrdup
     Friend WithEvents btnGenIUVmedico As System.Windows.Forms.Button
     Friend WithEvents panPagopa As System.Windows.Forms.Panel
     Friend WithEvents Label96 As System.Windows.Forms.Label
-    Friend WithEvents idRichPA As MyTextBox
+    Public WithEvents idRichPA As MyTextBox
     Friend WithEvents Button12 As System.Windows.Forms.Button
     Friend WithEvents pagopa As MyTextBox
     Friend WithEvents btnGenIUV As System.Windows.Forms.Button
