@@ -450,25 +450,33 @@ Partial Class satispay
         '
         'Label10
         '
+        Me.Label10.Name = "Label10"
+        Me.Label10.Text = "CODICE ENTE CREDITORE"
         '
         'Label9
         '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.ForeColor = System.Drawing.Color.White
         Me.Label9.Name = "Label9"
-        Me.Label9.Location = New System.Drawing.Point(768, 26)
-        Me.Label9.Size = New System.Drawing.Size(130, 20)
-        Me.Label9.Text = "LABEL9"
+        Me.Label9.Location = New System.Drawing.Point(120, 72)
+        Me.Label9.Text = "NUMERO AVVISO"
         '
         'txtcodEC
         '
+        Me.txtcodEC.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtcodEC.Name = "txtcodEC"
-        Me.txtcodEC.Location = New System.Drawing.Point(904, 26)
-        Me.txtcodEC.Size = New System.Drawing.Size(150, 22)
+        Me.txtcodEC.Location = New System.Drawing.Point(376, 93)
+        Me.txtcodEC.Size = New System.Drawing.Size(230, 26)
+        Me.txtcodEC.TabIndex = 2
         '
         'txtniuv
         '
+        Me.txtniuv.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtniuv.Name = "txtniuv"
-        Me.txtniuv.Location = New System.Drawing.Point(8, 64)
-        Me.txtniuv.Size = New System.Drawing.Size(150, 22)
+        Me.txtniuv.Location = New System.Drawing.Point(124, 93)
+        Me.txtniuv.Size = New System.Drawing.Size(230, 26)
+        Me.txtniuv.TabIndex = 1
         '
         'txtdataop
         '
@@ -942,10 +950,14 @@ Partial Class satispay
         'btnAvviso
         '
         Me.btnAvviso.Name = "btnAvviso"
-        Me.btnAvviso.Location = New System.Drawing.Point(370, 134)
-        Me.btnAvviso.Size = New System.Drawing.Size(110, 32)
+        Me.btnAvviso.Location = New System.Drawing.Point(762, 414)
+        Me.btnAvviso.Size = New System.Drawing.Size(215, 40)
         Me.btnAvviso.Text = "AVVISO"
-        Me.base.Controls.Add(Me.btnAvviso)
+        Me.btnAvviso.BackColor = System.Drawing.SystemColors.ScrollBar
+        Me.btnAvviso.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnAvviso.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAvviso.Visible = False
+        Me.gbTerzi.Controls.Add(Me.btnAvviso)
         '
         'printterzi
         '
