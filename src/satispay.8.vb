@@ -150,9 +150,8 @@ Partial Public Class satispay
         Dim codice As String = cbCodTrib.Items(cbTribTerzi.SelectedIndex).ToString
         Dim tariffa As String = If(cbTariffari.SelectedItem, "").ToString.ToUpper
         btnConCarr.Enabled = False
-        If Await genereIUVSingoloTerzi(voce, codice, scuola.SelectedIndex - 1, If(tariffa.Contains("BOLZANO"), "4", If(tariffa.Contains("TRENTO"), "1", If(tariffa.Contains("SICILIA"), "6", "0")))) = "OK" Then
-            btnStaAvv.Visible = True
-        End If
+        ' genereIUVSingoloTerzi shows the notice's button (btnAvviso) once the notice is written.
+        Await genereIUVSingoloTerzi(voce, codice, scuola.SelectedIndex - 1, If(tariffa.Contains("BOLZANO"), "4", If(tariffa.Contains("TRENTO"), "1", If(tariffa.Contains("SICILIA"), "6", "0"))))
         btnConCarr.Enabled = True
     End Sub
 
@@ -205,6 +204,38 @@ Partial Public Class satispay
     ''' <summary>Notice of the request shown (recxpagare captions the button AVVISO for a request still to pay).</summary>
     Private Async Sub btnStaAvv_Click(sender As Object, e As EventArgs) Handles btnStaAvv.Click
         If btnStaAvv.Text = "AVVISO" AndAlso lIdRich.Text.Trim <> "" Then Await stampaavvisopag(codautos.SelectedIndex - 1, lIdRich.Text.Trim)
+    End Sub
+
+    ''' <summary>"CHIUDI": the window ends as the program's dialogs end, so the next opening (whose caller fills the lists anew) starts from a new one.</summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' "ABBINA": the IUV to generate switches between linked to the candidate (in the user's name) and
+    ''' free (rbIUV_CheckedChanged keeps it free with no candidate), shown as recxpagare shows a request's matching.
+    ''' </summary>
+    Private Sub btnAbb_Click(sender As Object, e As EventArgs) Handles btnAbb.Click
+        If rbIUVabb.Checked Then rbIUVfree.Checked = True Else rbIUVabb.Checked = True
+        Dim abbinato = rbIUVabb.Checked
+        ToolTip1.SetToolTip(btnAbb, If(abbinato, "Rimuove l'abbinamento manuale per libero utilizzo", "Imposta l'abbinamento manuale per utilizzo a nome dell'utente."))
+        btnAbb.BackgroundImage = If(abbinato, My.Resources.iconaconnessioneAS, My.Resources.iconaconnAS)
+        iuvAbb.Visible = abbinato
+    End Sub
+
+    ''' <summary>The tariff book of a request by name, as pagoPA's grids show it; the other grids of the form have no tariff column.</summary>
+    Private Sub dgRich_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgRich.CellFormatting, dgCT.CellFormatting, dgDettIUV.CellFormatting, dgTer.CellFormatting
+        Dim n = Array.IndexOf({"0", "1", "4", "6"}, TryCast(e.Value, String))
+        If CType(sender, DataGridView).Columns(e.ColumnIndex).Name = "dgRichTar" AndAlso n >= 0 Then e.Value = {"NAZIONALE", "TRENTO", "BOLZANO", "SICILIA"}(n)
+    End Sub
+
+    ''' <summary>
+    ''' Events the form gives no job, empty as the first commit's own: the panels' Paint and groups' Enter, the label,
+    ''' the tribute list's DrawItem (ComboBoxWrap draws its items), the print's start and end (one page, no counters),
+    ''' the clicks of the grids whose buttons answer CellContentClick (dgRich's receipt answers its CellClick).
+    ''' </summary>
+    Private Sub base_Paint(sender As Object, e As EventArgs) Handles base.Paint, attesa.Enter, gbCarrello.Enter, Label51.Click, cbTrib.DrawItem, documentodastampare.BeginPrint, documentodastampare.EndPrint,
+            dgRich.CellContentClick, dgCT.CellClick, dgDettIUV.CellClick, dgTer.CellClick
     End Sub
 
 End Class
