@@ -271,6 +271,7 @@ Partial Module modpagoPA
                                             Dim cstato As String = ""
                                             Dim codenti As String = ""
                                             Dim caux As String = ""
+                                            Dim cdatapag As String = ""
                                             Dim nimporto As Double = 0.0
                                             For j = 0 To nIuv.ChildNodes.Count - 1
                                                 If nIuv.ChildNodes.Item(j).Name = "codiceIUV" Then
@@ -285,6 +286,7 @@ Partial Module modpagoPA
                                                 If nIuv.ChildNodes.Item(j).Name = "importo" Then
                                                     nimporto = CDbl(nIuv.ChildNodes.Item(j).InnerText.Replace(".", ","))
                                                 End If
+                                                If nIuv.ChildNodes.Item(j).Name = "dataPagamento" Then cdatapag = nIuv.ChildNodes.Item(j).InnerText
                                                 If nIuv.ChildNodes.Item(j).Name = "statoIuv" Then
                                                     For i As Integer = 0 To frmmenu.cbstatoiuv.Items.Count - 1
                                                         ' The cbstatoiuv items use the same layout of
@@ -320,6 +322,14 @@ Partial Module modpagoPA
                                                 cmdUpdate.Parameters("@impo").Value = nimporto
                                                 cmdUpdate.Parameters("@dominio").Value = codenti
                                                 cmdUpdate.ExecuteNonQuery()
+                                                ' A paid notice keeps the payment date the portal gives (the search by payment date reads it).
+                                                If cdatapag <> "" Then
+                                                    cmdUpdate.CommandText = "UPDATE iuvpagam SET datapag = ? WHERE niuv = ?"
+                                                    cmdUpdate.Parameters.Clear()
+                                                    cmdUpdate.Parameters.AddWithValue("@datapag", CDate(cdatapag))
+                                                    cmdUpdate.Parameters.AddWithValue("@niuv", caux & cIuv)
+                                                    cmdUpdate.ExecuteNonQuery()
+                                                End If
                                             End If
                                         End If
                                     Next

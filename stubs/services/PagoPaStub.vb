@@ -2,7 +2,8 @@
 ' satispay and the enrolment forms reach through My.Settings.urlpagopa with the Bearer id_token of
 ' PagoPaSsoStub: spontaneous requests (inserimentospontaneosync and its conto-terzi variant with
 ' the notice PDF), search by cart or request, cancellation, credit balance and notice PDF.
-' A request stays "DA PAGARE" until a test pays it with the stub-only POST /pagopa/_stub/paga/<id>.
+' A request stays "DA PAGARE" until a test pays it with the stub-only POST /pagopa/_stub/paga/<id>
+' (its notices then PAGATO, with their dataPagamento).
 Imports Newtonsoft.Json.Linq
 
 Public Class PagoPaStub
@@ -62,6 +63,7 @@ Public Class PagoPaStub
                 r("estremoPagamento") = "PAG-" & r("idRichiesta").ToString
                 For Each iuv As JObject In r("listaIuv")
                     iuv("statoIuv") = "PAGATO"
+                    iuv("dataPagamento") = Date.Now.ToString("yyyy-MM-ddTHH:mm:ss")
                 Next
                 Reply(ctx, "{""ok"":true}")
                 Return
