@@ -206,11 +206,7 @@ Public Class PagamentiTests
 
     <Fact>
     Public Sub Satispay_ContoTerziFromThePriceListGeneratesTheNotice()
-        GarbeTo.My.MyProject.Forms.satispay.Dispose()
-        Dim s = GarbeTo.My.MyProject.Forms.satispay
-        s.base.Visible = False ' as the menu opens it for a free payment
-        s.basefree.Visible = True
-        s.Show()
+        Dim s = PagamentoLibero()
         s.btnTerzi.PerformClick()
         s.cog.Text = "NERI" : s.Nom.Text = "PAOLA" : s.SESSO.SelectedItem = "DONNA"
         s.datn.MyDate.Text = "12/07/1990" : s.Loce.Text = "PARIGI"
@@ -222,16 +218,7 @@ Public Class PagamentiTests
         s.btnCF.PerformClick()
         Assert.StartsWith("NREPLA90L52Z110", s.Codf.Text)
         Assert.True(GarbeTo.modulo.ValidCF(s.Codf.Text))
-        s.cbTariffari.SelectedItem = "NAZIONALE"
-        s.cbCategoria.SelectedItem = "PATENTI"
-        s.cbCatal0.SelectedItem = "CONSEGUIMENTO"
-        s.cbTribTerzi.SelectedItem = "N001 - DIRITTI MOTORIZZAZIONE PATENTE"
-        s.dgCT.Rows.Clear()
-        Using w As New DialogWatcher
-            s.btnConCarr.PerformClick()
-            Attendi(Function() s.dgCT.Rows.Count > 0 OrElse w.Seen.Count > 0)
-            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
-        End Using
+        GeneraIuvTerzi(s)
         Assert.Equal(1, s.dgCT.Rows.Count)
         Assert.Equal(16D, Decimal.Parse(s.dgCT("dgCTImpIUV", 0).Value.ToString, Globalization.NumberStyles.Currency))
         ' CONFERMA PAGAMENTO pays it with Satispay in the payer's name, found then by the payer's fiscal code
@@ -335,6 +322,206 @@ Public Class PagamentiTests
         f.tabPag.SelectedTab = f.TabPage2
         f.Button2.PerformClick()
         Assert.True(f.IsDisposed)
+    End Sub
+
+    ''' <summary>satispay as the menu opens it for a free payment (its cart panel hidden).</summary>
+    Private Shared Function PagamentoLibero() As GarbeTo.satispay
+        GarbeTo.My.MyProject.Forms.satispay.Dispose()
+        Dim s = GarbeTo.My.MyProject.Forms.satispay
+        s.base.Visible = False
+        s.basefree.Visible = True
+        s.Show()
+        Return s
+    End Function
+
+    ''' <summary>The third-party panel's IUV of the national licence tariff generated, with no message.</summary>
+    Private Shared Sub GeneraIuvTerzi(s As GarbeTo.satispay)
+        s.cbTariffari.SelectedItem = "NAZIONALE"
+        s.cbCategoria.SelectedItem = "PATENTI"
+        s.cbCatal0.SelectedItem = "CONSEGUIMENTO"
+        s.cbTribTerzi.SelectedItem = "N001 - DIRITTI MOTORIZZAZIONE PATENTE"
+        s.dgCT.Rows.Clear()
+        Using w As New DialogWatcher
+            s.btnConCarr.PerformClick()
+            Attendi(Function() s.dgCT.Rows.Count > 0 OrElse w.Seen.Count > 0)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+    End Sub
+
+    ''' <summary>Answers Yes to a confirmation (the other dialogs are closed and recorded).</summary>
+    Private Shared Function Conferma(d As Form) As Boolean
+        Dim si = d.Controls.OfType(Of Button).FirstOrDefault(Function(b) {"Yes", "Sì", "Si"}.Contains(b.Text.Replace("&", "")))
+        If si IsNot Nothing Then si.PerformClick()
+        Return si IsNot Nothing
+    End Function
+
+    ''' <summary>The id of a request generated for school 1 by satispay (its window closed), paid on the portal when asked.</summary>
+    Private Shared Function Richiesta(Optional pagata As Boolean = False) As String
+        Using w As New DialogWatcher
+            Dim s = IuvGenerato(w)
+            s.Dispose()
+            If pagata Then Paga(s.lIdRich.Text)
+            Return s.lIdRich.Text
+        End Using
+    End Function
+
+    ''' <summary>True when the control and all its parents are shown and enabled, so that a user can click it.</summary>
+    Private Shared Function Cliccabile(c As Control) As Boolean
+        While c IsNot Nothing
+            If Not c.Visible OrElse Not c.Enabled Then Return False
+            c = c.Parent
+        End While
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub Satispay_ThirdPartyBornInItalyGetsItsNoticeFromTheFreePayment()
+        Dim s = PagamentoLibero()
+        s.btnTerzi.PerformClick()
+        s.cog.Text = "VERDI" : s.Nom.Text = "MARCO" : s.SESSO.SelectedItem = "UOMO"
+        s.datn.MyDate.Text = "03/04/1985" : s.PROVN.SelectedItem = "MI" : s.Locn.Text = "TORINO"
+        Using w As New DialogWatcher
+            s.btnCF.PerformClick()
+            Assert.Contains("luogo di nascita", String.Join(" / ", w.Seen))
+        End Using
+        s.PROVN.SelectedItem = "TO"
+        s.btnCF.PerformClick()
+        Assert.Equal("VRDMRC85D03L219", s.Codf.Text.Substring(0, 15))
+        Assert.False(s.btnAvviso.Visible)
+        GeneraIuvTerzi(s)
+        Assert.Equal(18, s.dgCT("dgCTniuv", 0).Value.ToString.Length)
+        ' the notice written is opened from the panel the user is on
+        Assert.True(Cliccabile(s.btnAvviso))
+        Assert.StartsWith("%PDF", IO.File.ReadAllText(s.btnAvviso.Tag.ToString))
+        s.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Satispay_FreePaymentFieldsSitInTheirPlacesWithTheirCaptions()
+        Dim s = PagamentoLibero()
+        Dim campi = s.gbPagofree.Controls.Cast(Of Control).Where(Function(c) c.Visible).ToList
+        For Each c In campi
+            Assert.True(s.gbPagofree.ClientRectangle.Contains(c.Bounds), c.Name & " esce dal pannello")
+            Assert.DoesNotContain(campi, Function(x) x IsNot c AndAlso x.Bounds.IntersectsWith(c.Bounds))
+        Next
+        For Each casella In {s.txtniuv, s.txtcodEC}
+            Assert.Contains(campi, Function(x) TypeOf x Is Label AndAlso x.Text <> "" AndAlso Math.Abs(x.Left - casella.Left) <= 8 AndAlso x.Bottom <= casella.Top AndAlso x.Bottom >= casella.Top - 10)
+        Next
+        Assert.True(s.txtniuv.TabIndex < s.txtcodEC.TabIndex AndAlso s.txtcodEC.TabIndex < s.txtimpo.TabIndex)
+        s.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub IscrEsame_DeletesItsUnpaidRequestAndKeepsAPaidOne()
+        Dim libera = Richiesta(), pagata = Richiesta(True)
+        Dim f As New GarbeTo.iscrEsame()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.schede.SelectedTab = f.schede.TabPages.Cast(Of TabPage).First(Function(t) t.Contains(f.panPagopa))
+        f.TIPPAG.SelectedItem = "PAGOPA"
+        Assert.True(Cliccabile(f.Button11) AndAlso Cliccabile(f.Button9))
+        f.idRichPA.Text = libera
+        f.IdRichpaes.Text = pagata
+        Using w As New DialogWatcher(AddressOf Conferma)
+            f.Button11.PerformClick()
+            Attendi(Function() f.idRichPA.Text = "" OrElse w.Seen.Count > 0)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+            f.Button9.PerformClick()
+            Attendi(Function() w.Seen.Count > 0)
+            Assert.Contains("risulta con stato 'PAGATA'", String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal("", f.idRichPA.Text)
+        Assert.Equal(pagata, f.IdRichpaes.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PagoPA_PaidRequestIsFoundByItsPaymentDate()
+        Dim carrello As String, richiesta As String
+        Using w As New DialogWatcher
+            Dim s = IuvGenerato(w)
+            carrello = s.idcarrello.Text
+            richiesta = s.lIdRich.Text
+            s.Dispose()
+        End Using
+        GarbeTo.modpagoPA.salvacarrello(Today, "TO0001", carrello) ' kept as pagoPA's Crea Carrelli keeps its carts
+        Paga(richiesta)
+        GarbeTo.My.MyProject.Forms.pagoPA.Dispose()
+        Dim f = GarbeTo.My.MyProject.Forms.pagoPA
+        f.Show()
+        f.tabPag.SelectedTab = f.TabPage2
+        f.codautos2.SelectedItem = "TO0001"
+        f.dgCarr.CurrentCell = f.dgCarr.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("dgCarrN").Value.ToString = carrello).Cells("dgCarrN")
+        f.btnAggRich.PerformClick()
+        Attendi(Function() f.dgRich.Rows.Count > 0 AndAlso f.dgRich.Rows(0).Cells("dgrichStato").Value.ToString = "P")
+        f.tabPag.SelectedTab = f.TabPage3
+        f.codautos3.SelectedItem = "TO0001"
+        f.cbDataIuv.Checked = True
+        Using w As New DialogWatcher
+            f.btnCaricaCarrelli.PerformClick()
+            Assert.Contains("Digitare le date", String.Join(" / ", w.Seen))
+            f.iuvDal.MyDate.Text = Today.ToString("dd/MM/yyyy")
+            f.iuvAl.MyDate.Text = Today.ToString("dd/MM/yyyy")
+            w.Seen.Clear()
+            f.btnCaricaCarrelli.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Contains(f.dgRisult.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("dgrIdrich").Value.ToString = richiesta)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Satispay_AbbinaSwitchesTheIuvBetweenLinkedAndFree()
+        GarbeTo.My.MyProject.Forms.satispay.Dispose()
+        Dim s = GarbeTo.My.MyProject.Forms.satispay
+        s.codautos.Tag = "77"
+        s.Show()
+        Assert.True(s.rbIUVabb.Checked)
+        s.btnAbb.PerformClick()
+        Assert.True(s.rbIUVfree.Checked)
+        Assert.False(s.iuvAbb.Visible)
+        Assert.StartsWith("Imposta l'abbinamento", s.ToolTip1.GetToolTip(s.btnAbb))
+        s.btnAbb.PerformClick()
+        Assert.True(s.rbIUVabb.Checked)
+        Assert.True(s.iuvAbb.Visible)
+        ' with no candidate the IUV stays free
+        s.codautos.Tag = "0"
+        s.btnAbb.PerformClick()
+        s.btnAbb.PerformClick()
+        Assert.True(s.rbIUVfree.Checked)
+        s.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub IscrGUIACC_PaymentWindowClosedWithChiudiOpensAnewNextTime()
+        Dim f As New GarbeTo.iscrGUIACC()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.schede.SelectedTab = f.schede.TabPages.Cast(Of TabPage).First(Function(t) t.Contains(f.panPagopa))
+        Assert.True(Cliccabile(f.btnGenIUV))
+        Dim aperte As New List(Of GarbeTo.satispay), tributi As New List(Of Integer)
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d IsNot GarbeTo.satispay OrElse aperte.Contains(d) Then Return False
+                                         Dim s = CType(d, GarbeTo.satispay)
+                                         aperte.Add(s)
+                                         tributi.Add(s.cbTrib.Items.Count)
+                                         Assert.True(Cliccabile(s.Button1))
+                                         s.Button1.PerformClick()
+                                         Return True
+                                     End Function)
+            f.btnGenIUV.PerformClick()
+            Attendi(Function() aperte.Count = 1 OrElse w.Seen.Count > 0)
+            Assert.True(aperte.Count = 1, String.Join(" / ", w.Seen))
+            Attendi(Function() Not aperte(0).Visible)
+            Assert.True(Cliccabile(f.btnGenIUV), "the enrolment form is left disabled")
+            f.btnGenIUV.PerformClick()
+            Attendi(Function() aperte.Count = 2 OrElse w.Seen.Count > 0)
+            Assert.True(aperte.Count = 2, String.Join(" / ", w.Seen))
+        End Using
+        Assert.True(aperte(0).IsDisposed)
+        Assert.NotSame(aperte(0), aperte(1))
+        Assert.Equal({1, 1}, tributi)
+        f.Dispose()
     End Sub
 
 End Class
