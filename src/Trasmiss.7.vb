@@ -14,6 +14,11 @@ Partial Public Class Trasmiss
         formchiamante = Owner
         arresta = False
         rispostaced.Text = ""
+        ' Only the caller's groups are shown: renewal, certificate, or the exam/licence ones.
+        Dim rinnovo As Boolean = formchiamante.azione.Text = "RINNOVO", certificato As Boolean = formchiamante.azione.Text = "CERTIFICATO"
+        GroupRinnovo.Visible = rinnovo : StampRinnovi.Visible = rinnovo
+        GroupCertMed.Visible = certificato : GroupStampCerMed.Visible = certificato
+        GroupInterno.Visible = Not (rinnovo Or certificato) : stampe.Visible = Not (rinnovo Or certificato)
         If formchiamante.azione.Text = "RINNOVO" Or formchiamante.azione.Text = "CERTIFICATO" Then
             sistemaattivita(formchiamante.azione.Text)
         Else
