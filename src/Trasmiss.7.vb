@@ -340,6 +340,8 @@ Partial Public Class Trasmiss
         If risp = "NO" Then Return "NO"
         dettaglio.vAzione.Text = tipo
         dettaglio.RichTextBox1.Text = risp
+        ' an exam's detail takes its date from the field, as from visced's row
+        If tipo = "ESAME" Then dettaglio.emissione.Text = wsValore(risp, "pren:dataInserimento")
         dettaglio.autosc.Text = If(codaut, "").ToString
         dettaglio.mctc.Text = uff
         dettaglio.ShowDialog(Me)

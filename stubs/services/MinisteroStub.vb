@@ -272,11 +272,19 @@ Public Class MinisteroStub
         Dim corpo As New StringBuilder("<pren:" & op & "Response>" & El("numeroRecordTotali", l.Count.ToString) & El("numeroTotaleRecord", l.Count.ToString) & El("numeroRecordPagina", "10") & If(elenco = "", "", "<pren:" & elenco & ">"))
         ' the renewal search has no pages (ricRINN asks for none): it answers the whole list
         For Each r In If(op = "ricercaGestioneRinnovo", l, l.Skip((pagina - 1) * 10).Take(10))
-            corpo.Append("<" & elemento & ">" & Campi(r) & El("statoPrenotazione", r("stato")) & El("dataVariazioneStato", r("dataInserimento")) & El("statoRichiestaRinnovo", r("stato")) & El("codiceStato", CodiceStato(r("stato"))) & El("dataDecorrenzaStato", r("dataInserimento")) & "</" & elemento & ">")
+            corpo.Append("<" & elemento & ">" & Campi(r) & Abilitazioni(r) & El("statoRichiesta", r("stato").Replace(" ", "_")) & El("statoPrenotazione", r("stato")) & El("dataVariazioneStato", r("dataInserimento")) & El("statoRichiestaRinnovo", r("stato")) & El("codiceStato", CodiceStato(r("stato"))) & El("dataDecorrenzaStato", r("dataInserimento")) & "</" & elemento & ">")
         Next
         If elenco <> "" Then corpo.Append("</pren:" & elenco & ">")
         If l.Count = 0 Then corpo.Append(El("descrizioneMessaggio", "Nessuna richiesta corrisponde ai criteri di ricerca."))
         Return Busta(corpo.ToString & "</pren:" & op & "Response>")
+    End Function
+
+    ''' <summary>The requested category of a request as its detail gives it: datiAbilitazione, with annotation 78 for an automatic gearbox.</summary>
+    Private Shared Function Abilitazioni(r As Dictionary(Of String, String)) As String
+        Dim cat = Valore(r, "categoriaRichiesta").Trim
+        If cat = "" Then Return ""
+        Return "<pren:datiAbilitazione><pren:categoria" & cat & ">" & If(Valore(r, "cambioAutomatico") = "AUTOMATICO", "<pren:elencoAnnotazioni>" & El("annotazione", "78") & "</pren:elencoAnnotazioni>", "") &
+            El("indicatoreAbilitazione", "RICHIESTA") & "</pren:categoria" & cat & "></pren:datiAbilitazione>"
     End Function
 
     ''' <summary>The one-letter code of a booking state (the CQC searches by state code): its initial, but for these.</summary>
