@@ -252,8 +252,9 @@ Public Class MinisteroStub
             Case "ricercaRichiestaCertificatoMedico" : elemento = "pren:richiestaCertificatoMedico"
         End Select
         Dim l = richieste.Where(Function(r) r("tipo") = tipo OrElse (tipo = "PrenotazioneDuplicato" AndAlso r("tipo") = "PrenotazioneConversione")).ToList
-        For Each k In {"marcaOperativaProtocolloRichiesta", "marcaOperativa", "protocollo", "idRichiesta", "numeroPatente", "cognome", "stato"}
-            Dim v = Valore(f, k)
+        For Each k In {"marcaOperativaProtocolloRichiesta", "marcaOperativa", "protocollo", "idRichiesta", "numeroPatente", "codiceFiscale", "cognome", "stato"}
+            ' a state is sent as its code (DA_PAGARE for "DA PAGARE"), as statoRichiesta gives it
+            Dim v = If(k = "stato", Valore(f, k).Replace("_", " "), Valore(f, k))
             If v <> "" Then
                 Dim campo = If(k.StartsWith("marcaOperativa"), "protocollo", k)
                 l = l.Where(Function(r) Valore(r, campo).StartsWith(v, StringComparison.OrdinalIgnoreCase)).ToList
