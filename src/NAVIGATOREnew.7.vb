@@ -317,6 +317,8 @@ Partial Public Class NAVIGATOREnew
     ''' session's booking page: NEW books, EDIT changes, SOSTITUISCI replaces the selected one.
     ''' </summary>
     Private Async Function prenotacandidato(url As String, modo As String) As Task(Of Boolean)
+        ' btmconf_Click reloads the detail on cosa = "ok": a refusal must not find the "ok" of an earlier page
+        cosa = ""
         Dim campi As New List(Of String) From {
             "sel=" & Uri.EscapeDataString(EleSedute("codiceseduta", EleSedute.CurrentRow.Index).Value.ToString),
             "operazione=" & modo,
