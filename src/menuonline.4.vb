@@ -112,13 +112,19 @@ Partial Public Class menuonline
     End Sub
 
     ''' <summary>
-    ''' The search of GroupRIcercaPatente (its caption says which): licence check or points
-    ''' balance by licence number, or the anomalies of a request by protocol, through the portal.
+    ''' The search of GroupRIcercaPatente (its caption says which): licence check by licence number or
+    ''' the anomalies of a request by protocol, through the portal, or the points balance (saldopuntipratica).
     ''' </summary>
-    Private Sub btnCercaPatente_Click(sender As Object, e As EventArgs) Handles btnCercaPatente.Click
+    Private Async Sub btnCercaPatente_Click(sender As Object, e As EventArgs) Handles btnCercaPatente.Click
         If codautos.SelectedIndex < 1 Then
             MsgBox("Selezionare il 'Codice Autoscuola' con cui effettuare la connessione.")
             codautos.Focus()
+            Exit Sub
+        End If
+        If InStr(GroupRIcercaPatente.Text, "Saldo") > 0 Then
+            Await saldopuntipratica(Me, Nothing)
+            ' the panel stays open over the disabled base
+            base.Enabled = False
             Exit Sub
         End If
         Dim anomalia As Boolean = InStr(GroupRIcercaPatente.Text, "Anomalia") > 0

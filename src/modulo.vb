@@ -1605,12 +1605,13 @@ Public Module modulo
     End Sub
 
     ''' <summary>
-    ''' "Saldo Punti Patente" (Button14) of iscrdup, iscrEsame and iscrRinnovo: the balance of the
-    ''' licence npatposs of tax code Codf read from the drivers' portal with the credentials of the
-    ''' school chosen in codautos; shown on Button14, the movements (one per date) in its tooltip.
+    ''' "Saldo Punti Patente" (Button14) of iscrdup, iscrEsame and iscrRinnovo, and menuonline's points
+    ''' panel: the balance of the licence npatposs of tax code Codf read from the drivers' portal with the
+    ''' credentials of the school chosen in codautos; shown by leggipunti2.
     ''' </summary>
     Public Async Function saldopuntipratica(f As Form, ToolTip1 As ToolTip) As Task
-        Dim codautos As ComboBox = ctlis(f, "codautos"), Codf As Control = ctlis(f, "Codf"), npatposs As Control = ctlis(f, "npatposs")
+        ' menuonline's points panel names its fields TXTCODFISC and txtnpatente
+        Dim codautos As ComboBox = ctlis(f, "codautos"), Codf As Control = If(ctlis(f, "Codf"), ctlis(f, "TXTCODFISC")), npatposs As Control = If(ctlis(f, "npatposs"), ctlis(f, "txtnpatente"))
         Dim attesa As Control = ctlis(f, "attesa"), BASE As Control = ctlis(f, "BASE"), Button14 As Control = ctlis(f, "Button14")
 
         ' Item 0 is the prompt entry, so item N maps to dAutoscuole row N-1.
@@ -1681,15 +1682,21 @@ Public Module modulo
 
     ''' <summary>
     ''' Shows the points balance read from the portal on Button14 and lists the movements (one per
-    ''' date) in its tooltip.
+    ''' date) in its tooltip; with no Button14, balance and movements in a message.
     ''' </summary>
     Public Sub leggipunti2(doc As XDocument, Button14 As Control, ToolTip1 As ToolTip)
         Dim dati As XElement = doc.Root.Element("datiPatente")
-        Button14.Text = dati.Element("saldoPunti").Value
-        Dim elenco As String = "Saldo Punti Patente: " & Button14.Text
+        Dim elenco As String = "Saldo Punti Patente: " & dati.Element("saldoPunti").Value
         For Each mov As XElement In dati.Elements("movPat")
             elenco &= vbLf & mov.Element("dataAttribuzionePunteggio").Value & "  " & mov.Element("punteggio").Value & "  " & mov.Element("descrizione").Value
         Next
+        ' a form with no balance button (menuonline) shows the balance in a message
+        If Button14 Is Nothing Then
+            msgeca.avviso.Text = elenco
+            msgeca.ShowDialog()
+            Return
+        End If
+        Button14.Text = dati.Element("saldoPunti").Value
         ToolTip1.SetToolTip(Button14, elenco)
     End Sub
 #End Region
