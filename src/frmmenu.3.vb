@@ -15,10 +15,12 @@ Partial Public Class frmmenu
         posizione2 = posizione
         codseri.Text = My.Settings.codseri
         versprogr.Text = Application.ProductVersion
-        Dim tipi = {"IN|PATENTE - INTERNO", "PR|PATENTE - PRIVATISTA", "RE|CONFERMA VALIDITA'", "D||DUPL. DETERIORAMENTO", "L||DUPL. RICLASSIFICAZIONE",
+        ' Position I of a code is the index iscrEsame gives its TIPOISCR (prompt, INTERNO, PRIVATISTA,
+        ' REVISIONE); frmRiepilogo and MENUSTRUMENTI show the type's text, as the practice forms name it.
+        Dim tipi = {"**|*** SELEZIONARE ***", "IN|INTERNO", "PR|PRIVATISTA", "RE|REVISIONE", "D||DUPL. DETERIORAMENTO", "L||DUPL. RICLASSIFICAZIONE",
             "S||DUPL. SMARRIMENTO", "R||RINNOVO DOCUMENTO", "Y||RINNOVO PATENTE E CQC", "E||CONVERSIONE ESTERA", "M||CONVERSIONE MILITARE",
-            "CV|CONVERSIONE", "GA|GUIDA ACCOMPAGNATA", "PC|PATENTE CQC - ITALIANI", "CC|CQC CARD - STRANIERI", "CM|CERTIFICATO MEDICO",
-            "PN|PATENTI NAUTICHE", "RP|RECUPERO PUNTI", "CQ|CORSI C.Q.C.", "CA|CORSI A.D.R.", "EG|ESERCITAZIONE GUIDA", "AD|ARCHIVIO DATI",
+            "CV|CONFERMA VALIDITA'", "GA|GUIDA ACCOMPAGNATA", "PC|PATENTE CQC - ITALIANI", "CC|CQC CARD - STRANIERI", "CM|CERTIFICATO MEDICO",
+            "PN|PATENTI NAUTICHE", "RP|RECUPERO PUNTI", "CQ|CORSO C.Q.C.", "CA|CORSO A.D.R.", "EG|ESERCITAZIONE GUIDA", "AD|ARCHIVIO DATI",
             "PI|PERMESSO INTERNAZIONALE", "PP|PERMESSO PROVV. DI GUIDA"}
         TIPOISCR.Items.Clear()
         tipoiscrsigle.Items.Clear()
