@@ -457,7 +457,7 @@ Partial Public Class conteggi
         eleiscrittiDup.Visible = False
 
         ' The filter is built as a DataView expression on Bs, not as SQL.
-        Bs.Filter = "tipoiscrn = '" & "IN".ToUpper & "' and (patrich IS NULL OR trim(patrich=''))"
+        Bs.Filter = "tipoiscrn = '" & "IN".ToUpper & "' and (patrich IS NULL OR TRIM(patrich) = '')"
         ' Rows are ordered by register number, and by date within the same number.
         Bs.Sort = "nreg, datareg"
 

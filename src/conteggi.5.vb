@@ -86,6 +86,8 @@ Partial Public Class conteggi
             c.ReadOnly = False
         Next
         Bs = gruppo(dt, "tipoiscrn in ('IN','PR','RE')")
+        ' the exam detail (lTR_DoubleClick) filters Bs in eleIscritti
+        eleIscritti.DataSource = Bs
         bsDUp = gruppo(dt, "tipoiscrn in ('D|','L|','S|','R|','Y|','E|','M|')")
         bsRin = gruppo(dt, "tipoiscrn = 'CV'")
         bsCQC = gruppo(dt, "tipoiscrn in ('PC','CC')")
