@@ -23,9 +23,9 @@ Public Class VisRegistro
 
     Private Sub anno_SelectedIndexChanged(sender As Object, e As EventArgs) Handles anno.SelectedIndexChanged
         Try
-            eleRegistro.DataSource = tabellacandidato("select interno.nreg as N_REG, interno.datareg as DATA_REG, iscritti.cogn as COGNOME, iscritti.nom as NOME, " &
-                "interno.tipoiscrn as TIPO, interno.codautos as AUTOSC from interno inner join iscritti on iscritti.cod_ana = interno.iscritti_cod_ana " &
-                "where " & condizioneregistro(registro) & " and interno.nreg > 0 and year(interno.datareg) = @cod order by interno.nreg", CInt(anno.SelectedItem))
+            eleRegistro.DataSource = tabellacandidato("select reg.nreg as N_REG, reg.datareg as DATA_REG, iscritti.cogn as COGNOME, iscritti.nom as NOME, " &
+                "interno.tipoiscrn as TIPO, interno.codautos as AUTOSC from " & tabelleregistro(registro) & " " &
+                "where " & condizioneregistro(registro) & " and reg.nreg > 0 and year(reg.datareg) = @cod order by reg.nreg + 0", CInt(anno.SelectedItem))
         Catch ex As Exception
             msgeca.avviso.Text = "Errore caricamento registro :" & vbLf & ex.Message
             msgeca.ShowDialog()

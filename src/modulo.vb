@@ -764,6 +764,15 @@ Public Module modulo
     End Function
 
     ''' <summary>
+    ''' The tables of registry tipo: interno, iscritti and, as reg, the one with the registry number
+    ''' and date (nreg, datareg): statini for the exams, where the exam practices write them, interno
+    ''' for the others.
+    ''' </summary>
+    Friend Function tabelleregistro(tipo As String) As String
+        Return "interno inner join iscritti on iscritti.cod_ana = interno.iscritti_cod_ana inner join " & If(tipo.ToUpper = "ESAME", "statini", "interno") & " reg on reg.iscritti_cod_ana = interno.iscritti_cod_ana"
+    End Function
+
+    ''' <summary>
     ''' True when registry number n of year anno (registry tipo) is free or already the candidate's
     ''' own (cod). Otherwise the holder is shown and the caller's nreg field gets the focus.
     ''' </summary>
@@ -771,8 +780,8 @@ Public Module modulo
         Dim chi As String = ""
         Using conn As New MySqlConnection(strMySqlConn)
             conn.Open()
-            Using cmd As New MySqlCommand("select iscritti.cogn, iscritti.nom from interno inner join iscritti on iscritti.cod_ana = interno.iscritti_cod_ana " &
-                                          "where " & condizioneregistro(tipo) & " and interno.nreg = @n and year(interno.datareg) = @anno and interno.iscritti_cod_ana <> @cod", conn)
+            Using cmd As New MySqlCommand("select iscritti.cogn, iscritti.nom from " & tabelleregistro(tipo) & " " &
+                                          "where " & condizioneregistro(tipo) & " and reg.nreg = @n and year(reg.datareg) = @anno and interno.iscritti_cod_ana <> @cod", conn)
                 cmd.Parameters.AddWithValue("@n", CInt(Val(n)))
                 cmd.Parameters.AddWithValue("@anno", CInt(Val(anno)))
                 cmd.Parameters.AddWithValue("@cod", CInt(Val(cod)))
