@@ -355,7 +355,7 @@ Public Class ArchiviAppTests
         f.btnElabora.PerformClick()
         f.btnElabora.PerformClick()
         Assert.Equal(1, f.eleCandidati.RowCount)
-        Assert.Equal("PATENTE - INTERNO|TO1234567|02/03/2026", f.eleCandidati("elerichiesta", 0).Value & "|" & f.eleCandidati("elestatino", 0).Value & "|" & f.eleCandidati("eledatino", 0).Value)
+        Assert.Equal("INTERNO|TO1234567|02/03/2026", f.eleCandidati("elerichiesta", 0).Value & "|" & f.eleCandidati("elestatino", 0).Value & "|" & f.eleCandidati("eledatino", 0).Value)
         Dim pagine As New PreviewPrintController()
         f.documentodastampare.PrintController = pagine
         f.documentodastampare.Print()
