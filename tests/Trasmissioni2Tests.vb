@@ -49,8 +49,14 @@ Public Class Trasmissioni2Tests
             Dim f = EsameInviato("VISTO", "VSTLCU90E12L219K")
             f.prefprot.Text = "TO"
             TrasmissioniTests.Invia(f, "operaz4").Dispose()
-            Assert.Contains(f.PROTOCO.Text, GarbeTo.My.MyProject.Forms.dettaglio.RichTextBox1.Text)
-            Assert.Contains("VISTO", GarbeTo.My.MyProject.Forms.dettaglio.RichTextBox1.Text)
+            Dim d = GarbeTo.My.MyProject.Forms.dettaglio
+            Assert.Equal(f.PROTOCO.Text, d.protoco.Text)
+            Assert.Equal("VISTO", d.cog.Text)
+            ' the date, state, category and gearbox of the request as the C.E.D. gives them
+            Assert.Equal(Today.ToString("dd/MM/yyyy"), d.emissione.Text)
+            Assert.Equal("INSERITA", d.statorichiesta.Text)
+            Assert.True(d.CBrB.Checked)
+            Assert.Equal("MECCANICO", d.cambio.Text)
         End Using
     End Sub
 
@@ -223,5 +229,111 @@ Public Class Trasmissioni2Tests
             TrasmissioniTests.Invia(c, "stamcermed3").Dispose()
             Assert.Contains("STAMPATT2112", TrasmissioniTests.PdfDa(inizio))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub RinnovoECertificatoMostranoLeLoroOperazioni()
+        Dim r = TrasmissioniTests.Rinnovo("GRUPPI", "GRPLNE60D43L219W", "TO7777777G")
+        Dim t As New GarbeTo.Trasmiss()
+        t.Show(r)
+        Assert.True(t.GroupRinnovo.Visible AndAlso t.StampRinnovi.Visible)
+        Assert.False(t.GroupInterno.Visible OrElse t.stampe.Visible OrElse t.GroupCertMed.Visible)
+        Using w As New DialogWatcher()
+            ' nothing ticked: nothing is sent
+            t.invio.PerformClick()
+            Assert.Contains(w.Seen, Function(x) x.Contains("Non è stata selezionata nessuna"))
+            Assert.True(t.Oprinn1.Visible AndAlso t.Oprinn1.Enabled)
+            t.Oprinn1.Checked = True
+            t.invio.PerformClick()
+        End Using
+        t.Dispose()
+        Assert.Matches("^[A-Z]{2}U1[0-9]{6}$", r.propat.Text)
+        Dim c = TrasmissioniTests.Certificato("GRUPPI", "GRPPLA85B01L219T")
+        t = New GarbeTo.Trasmiss()
+        t.Show(c)
+        Assert.True(t.GroupCertMed.Visible AndAlso t.GroupStampCerMed.Visible AndAlso t.opmed1.Enabled)
+        Assert.False(t.GroupInterno.Visible OrElse t.GroupRinnovo.Visible)
+        t.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub VisCedCercaPerStatoECodiceFiscale()
+        PraticheTests.Inserisci("inserimentoRichiestaEsame", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:uffOperativo>TO</dtt:uffOperativo><dtt:cognome>DAPAGARE</dtt:cognome><dtt:nome>ANNA</dtt:nome>" &
+            "<dtt:codiceFiscale>DPGNNA90A41L219X</dtt:codiceFiscale><dtt:tipologiaPagamento>PA</dtt:tipologiaPagamento>")
+        ' the menu's own instance, that the search fills
+        Dim v = GarbeTo.My.MyProject.Forms.visced
+        v.Show()
+        v.codautos.SelectedItem = "TO0001"
+        v.TIPOISCR.SelectedIndex = 1
+        v.prefprot.Text = "TO"
+        v.ESAM1.Checked = False
+        v.ESAM3.Checked = True
+        v.riccodfisc.Text = "DPGNNA90A41L219X"
+        v.ESAM4.Checked = True
+        v.dalesami.MyDate.Text = Today.AddDays(-3).ToString("dd/MM/yyyy")
+        v.alesami.MyDate.Text = Today.ToString("dd/MM/yyyy")
+        Dim righe = Function() v.eleRicerca.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("elecognome").Value & "|" & r.Cells("elestato").Value).ToList()
+        Using w As New DialogWatcher()
+            v.btmTrasm.PerformClick()
+            Assert.Contains("Stato della Richiesta", w.Seen.Single())
+            v.ricstatorich.SelectedItem = "DA PAGARE"
+            v.btmTrasm.PerformClick()
+            Assert.True(w.Seen.Count = 1, String.Join(" // ", w.Seen))
+            Assert.NotEmpty(righe())
+            Assert.All(righe(), Sub(r) Assert.Equal("DAPAGARE|DA PAGARE", r))
+            ' by fiscal code alone: that candidate's requests only
+            v.ESAM4.Checked = False
+            v.btmTrasm.PerformClick()
+            Assert.True(w.Seen.Count = 1, String.Join(" // ", w.Seen))
+            Assert.NotEmpty(righe())
+            Assert.All(righe(), Sub(r) Assert.StartsWith("DAPAGARE|", r))
+        End Using
+        v.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrenotazioneRifiutataLasciaApertoIlPannello()
+        Dim n As New GarbeTo.NAVIGATOREnew
+        Using w As New DialogWatcher(Function(f) TypeOf f Is GarbeTo.connessioneportalenew)
+            n.Show()
+            n.BtnConnect.PerformClick()
+            Attendi(Function() n.EleSedute.RowCount > 0)
+            DoppioClic(n.EleSedute, 1, 0)
+            Attendi(Function() n.Dettaglio.Visible)
+            n.btmadd.PerformClick()
+            n.CodCand.Text = "ZZZ9"
+            n.inicog.Text = "ZZ"
+            n.btmconf.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("CODICE CANDIDATO"))
+            ' a code the portal does not know is refused: the booking panel stays open
+            n.CodCand.Text = "ZZZZ9X"
+            n.btmconf.PerformClick()
+            Attendi(Function() w.Seen.Any(Function(s) s.Contains("non risulta presente")))
+            Dim fine = Now.AddSeconds(1)
+            Attendi(Function() Now > fine)
+            Assert.Contains(w.Seen, Function(s) s.Contains("non risulta presente"))
+            Assert.True(n.GroupCandidato.Visible AndAlso n.btmconf.Enabled)
+        End Using
+        n.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ServiziOnLineSaldoPuntiPatente()
+        Dim m As New GarbeTo.menuonline()
+        m.Show()
+        m.Button8.PerformClick()
+        Assert.True(m.btnCercaPatente.Visible AndAlso m.btnCercaPatente.Enabled)
+        m.codautos.SelectedItem = "TO0001"
+        m.txtnpatente.Text = "TO2223334P"
+        Using w As New DialogWatcher()
+            m.btnCercaPatente.PerformClick()
+            Assert.Contains("Codice Fiscale", w.Seen.Single())
+            m.TXTCODFISC.Text = "PNTLCU80A01L219X"
+            m.btnCercaPatente.PerformClick()
+            Attendi(Function() w.Seen.Count > 1)
+            Assert.Contains("Saldo Punti Patente: 20", w.Seen(1))
+        End Using
+        Assert.True(m.GroupRIcercaPatente.Visible)
+        m.Dispose()
     End Sub
 End Class
