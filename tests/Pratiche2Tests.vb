@@ -401,4 +401,142 @@ Public Class Pratiche2Tests
         End Using
         Assert.True(e.Cancel)
     End Sub
+
+    ''' <summary>A new exam enrolment typed on iscrEsame, the fields its save requires filled.</summary>
+    Private Shared Sub CompilaEsame(f As GarbeTo.iscrEsame, cognome As String)
+        f.codautos.SelectedItem = "TO0001"
+        If f.TIPOISCR.SelectedIndex < 1 Then f.TIPOISCR.SelectedItem = "INTERNO"
+        f.SESSO.SelectedItem = "DONNA"
+        f.cog.Text = cognome
+        f.Nom.Text = "GIULIA"
+        f.datn.MyDate.Text = "03/02/2005"
+        f.patrich.SelectedItem = "B "
+        f.privCb1ok.Checked = True
+        f.privCb2no.Checked = True
+    End Sub
+
+    <Fact>
+    Public Sub EsameRiapertoMantieneTipoIscrizione()
+        Sql("UPDATE iscritti SET cogn = 'PRIVATISTAPRIMA' WHERE cogn = 'PRIVATISTARIAPERTO'")
+        Dim f As New GarbeTo.iscrEsame()
+        f.Show()
+        f.TIPOISCR.SelectedItem = "PRIVATISTA"
+        CompilaEsame(f, "PRIVATISTARIAPERTO")
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim id = GarbeTo.modulo.codicecandidatoricerca
+        ' opened again from the archive and saved again
+        Dim g As New GarbeTo.iscrEsame()
+        g.codicecandidato.Text = id.ToString
+        Using w As New DialogWatcher
+            g.Show()
+            Assert.Equal("PRIVATISTA", g.TIPOISCR.SelectedItem)
+            g.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Assert.Equal("PR", Sql("SELECT tipoiscrn FROM interno WHERE iscritti_cod_ana = @p0", id).Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub ConteggiDettaglioRiconseguimenti()
+        Sql("DELETE interno FROM interno JOIN iscritti ON iscritti.cod_ana = interno.iscritti_cod_ana WHERE cogn = 'RICONSEGUE'")
+        Sql("INSERT INTO iscritti (cogn, nom) VALUES ('RICONSEGUE','PIA')")
+        Dim id = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, datiscr) VALUES (@p0,'TO0001','IN','2033-07-10')", id)
+        Dim f As New GarbeTo.conteggi()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.dataini.MyDate.Text = "01/07/2033"
+        f.datafin.MyDate.Text = "31/07/2033"
+        PraticheTests.Clic(f, "Button1_Click")
+        Assert.StartsWith("1", f.lTR.Text)
+        ' the user double-clicks the re-licensing count
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.lTR, {EventArgs.Empty})
+        Assert.True(f.GroupDettaglio.Visible)
+        Assert.Equal(1, f.eleIscritti.Rows.Count)
+        Assert.Equal("RICONSEGUE", f.eleIscritti.Rows(0).Cells("eleCognome").Value)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RegistroEsamiElencaENonRipeteIlNumero()
+        Sql("UPDATE statini SET nreg = '0' WHERE nreg = '9871'")
+        Dim f As New GarbeTo.iscrEsame()
+        f.Show()
+        CompilaEsame(f, "REGISTRATO")
+        f.nreg.Text = "9871"
+        f.datreg.MyDate.Text = Today.ToString("dd/MM/yyyy")
+        Using w As New DialogWatcher
+            f.btmconf.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Dim g As New GarbeTo.iscrEsame()
+        g.Show()
+        MostraScheda(g.MostraRegistri)
+        Assert.True(g.MostraRegistri.Visible AndAlso g.MostraRegistri.Enabled)
+        Dim righe As New List(Of String)
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is GarbeTo.VisRegistro Then Return False
+                                         If righe.Count = 0 Then righe.AddRange(DirectCast(d, GarbeTo.VisRegistro).eleRegistro.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("N_REG").Value.ToString & " " & r.Cells("COGNOME").Value.ToString))
+                                         d.BeginInvoke(New Action(AddressOf d.Close))
+                                         Return True
+                                     End Function)
+            g.MostraRegistri.PerformClick()
+        End Using
+        Assert.Contains("9871 REGISTRATO", righe)
+        ' the same number in the same year is refused to another candidate
+        CompilaEsame(g, "REGISTRATODUE")
+        g.nreg.Text = "9871"
+        g.datreg.MyDate.Text = Today.ToString("dd/MM/yyyy")
+        Using w As New DialogWatcher
+            g.btmconf.PerformClick()
+            Assert.Contains("risulta già assegnato a REGISTRATO GIULIA", w.Seen.Single())
+        End Using
+        Assert.Equal(0, Sql("SELECT 1 FROM iscritti WHERE cogn = 'REGISTRATODUE'").Rows.Count)
+        g.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AcquisizioneDaVisCedSalvaEChiude()
+        Sql("UPDATE iscritti SET cogn = 'ACQUISITOPRIMA' WHERE cogn = 'ACQUISITO'")
+        Dim prot = PraticheTests.Inserisci("inserimentoRichiestaEsame", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:uffOperativo>TO</dtt:uffOperativo><dtt:cognome>ACQUISITO</dtt:cognome><dtt:nome>GIULIA</dtt:nome>" &
+            "<dtt:codiceFiscale>CQSGLI05B43L219C</dtt:codiceFiscale><dtt:categoriaRichiesta>B</dtt:categoriaRichiesta><dtt:tipologiaPagamento>NP</dtt:tipologiaPagamento>")
+        Dim v = GarbeTo.My.MyProject.Forms.visced
+        v.Show()
+        v.codautos.SelectedItem = "TO0001"
+        v.TIPOISCR.SelectedIndex = 1
+        v.prefprot.Text = "TO"
+        v.ESAM1.Checked = True
+        v.ricprot.Text = prot
+        v.btmTrasm.PerformClick()
+        Assert.Equal(1, v.eleRicerca.RowCount)
+        ' in the detail the user acquires the request, completes the enrolment and saves it
+        Dim passi As New HashSet(Of Form), acquisisci As Boolean = False
+        Using w As New DialogWatcher(Function(d)
+                                         Dim det = TryCast(d, GarbeTo.dettaglio), esa = TryCast(d, GarbeTo.iscrEsame)
+                                         If det Is Nothing AndAlso esa Is Nothing Then Return False
+                                         If Not passi.Add(d) Then Return True
+                                         If det IsNot Nothing Then
+                                             acquisisci = det.BtnAcquisisci.Visible AndAlso det.BtnAcquisisci.Enabled
+                                             det.BeginInvoke(New Action(AddressOf det.BtnAcquisisci.PerformClick))
+                                         Else
+                                             esa.BeginInvoke(New Action(Sub()
+                                                                            CompilaEsame(esa, esa.cog.Text)
+                                                                            esa.btmconf.PerformClick()
+                                                                        End Sub))
+                                         End If
+                                         Return True
+                                     End Function)
+            DoppioClic(v.eleRicerca, 2, 0)
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Assert.True(acquisisci)
+        Assert.Equal(2, passi.Count)
+        Assert.True(v.Enabled)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(x) TypeOf x Is GarbeTo.dettaglio OrElse TypeOf x Is GarbeTo.iscrEsame)
+        Assert.Equal(1, Sql("SELECT 1 FROM iscritti JOIN statini ON statini.iscritti_cod_ana = cod_ana WHERE cogn = 'ACQUISITO' AND statino = @p0", prot).Rows.Count)
+        v.Dispose()
+    End Sub
 End Class
