@@ -764,6 +764,15 @@ Public Module modulo
     End Function
 
     ''' <summary>
+    ''' The tables of registry tipo: interno, iscritti and, as reg, the one with the registry number
+    ''' and date (nreg, datareg): statini for the exams, where the exam practices write them, interno
+    ''' for the others.
+    ''' </summary>
+    Friend Function tabelleregistro(tipo As String) As String
+        Return "interno inner join iscritti on iscritti.cod_ana = interno.iscritti_cod_ana inner join " & If(tipo.ToUpper = "ESAME", "statini", "interno") & " reg on reg.iscritti_cod_ana = interno.iscritti_cod_ana"
+    End Function
+
+    ''' <summary>
     ''' True when registry number n of year anno (registry tipo) is free or already the candidate's
     ''' own (cod). Otherwise the holder is shown and the caller's nreg field gets the focus.
     ''' </summary>
@@ -771,8 +780,8 @@ Public Module modulo
         Dim chi As String = ""
         Using conn As New MySqlConnection(strMySqlConn)
             conn.Open()
-            Using cmd As New MySqlCommand("select iscritti.cogn, iscritti.nom from interno inner join iscritti on iscritti.cod_ana = interno.iscritti_cod_ana " &
-                                          "where " & condizioneregistro(tipo) & " and interno.nreg = @n and year(interno.datareg) = @anno and interno.iscritti_cod_ana <> @cod", conn)
+            Using cmd As New MySqlCommand("select iscritti.cogn, iscritti.nom from " & tabelleregistro(tipo) & " " &
+                                          "where " & condizioneregistro(tipo) & " and reg.nreg = @n and year(reg.datareg) = @anno and interno.iscritti_cod_ana <> @cod", conn)
                 cmd.Parameters.AddWithValue("@n", CInt(Val(n)))
                 cmd.Parameters.AddWithValue("@anno", CInt(Val(anno)))
                 cmd.Parameters.AddWithValue("@cod", CInt(Val(cod)))
@@ -1694,12 +1703,13 @@ Public Module modulo
     End Sub
 
     ''' <summary>
-    ''' "Saldo Punti Patente" (Button14) of iscrdup, iscrEsame and iscrRinnovo: the balance of the
-    ''' licence npatposs of tax code Codf read from the drivers' portal with the credentials of the
-    ''' school chosen in codautos; shown on Button14, the movements (one per date) in its tooltip.
+    ''' "Saldo Punti Patente" (Button14) of iscrdup, iscrEsame and iscrRinnovo, and menuonline's points
+    ''' panel: the balance of the licence npatposs of tax code Codf read from the drivers' portal with the
+    ''' credentials of the school chosen in codautos; shown by leggipunti2.
     ''' </summary>
     Public Async Function saldopuntipratica(f As Form, ToolTip1 As ToolTip) As Task
-        Dim codautos As ComboBox = ctlis(f, "codautos"), Codf As Control = ctlis(f, "Codf"), npatposs As Control = ctlis(f, "npatposs")
+        ' menuonline's points panel names its fields TXTCODFISC and txtnpatente
+        Dim codautos As ComboBox = ctlis(f, "codautos"), Codf As Control = If(ctlis(f, "Codf"), ctlis(f, "TXTCODFISC")), npatposs As Control = If(ctlis(f, "npatposs"), ctlis(f, "txtnpatente"))
         Dim attesa As Control = ctlis(f, "attesa"), BASE As Control = ctlis(f, "BASE"), Button14 As Control = ctlis(f, "Button14")
 
         ' Item 0 is the prompt entry, so item N maps to dAutoscuole row N-1.
@@ -1770,15 +1780,21 @@ Public Module modulo
 
     ''' <summary>
     ''' Shows the points balance read from the portal on Button14 and lists the movements (one per
-    ''' date) in its tooltip.
+    ''' date) in its tooltip; with no Button14, balance and movements in a message.
     ''' </summary>
     Public Sub leggipunti2(doc As XDocument, Button14 As Control, ToolTip1 As ToolTip)
         Dim dati As XElement = doc.Root.Element("datiPatente")
-        Button14.Text = dati.Element("saldoPunti").Value
-        Dim elenco As String = "Saldo Punti Patente: " & Button14.Text
+        Dim elenco As String = "Saldo Punti Patente: " & dati.Element("saldoPunti").Value
         For Each mov As XElement In dati.Elements("movPat")
             elenco &= vbLf & mov.Element("dataAttribuzionePunteggio").Value & "  " & mov.Element("punteggio").Value & "  " & mov.Element("descrizione").Value
         Next
+        ' a form with no balance button (menuonline) shows the balance in a message
+        If Button14 Is Nothing Then
+            msgeca.avviso.Text = elenco
+            msgeca.ShowDialog()
+            Return
+        End If
+        Button14.Text = dati.Element("saldoPunti").Value
         ToolTip1.SetToolTip(Button14, elenco)
     End Sub
 #End Region
