@@ -177,7 +177,8 @@ Partial Public Class cassa
                                 sqlCmd.Parameters("@scontrino_idscontrino").Value = CInt(txtidscontrino.Text)
                                 sqlCmd.Parameters("@qta").Value = CInt(dgDett.Item("dgqtaDett", iriga).Value.ToString())
                                 sqlCmd.Parameters("@descr").Value = (dgDett.Item("dgDescrDett", iriga).Value.ToString())
-                                sqlCmd.Parameters("@importo").Value = CDec(dgDett.Item("dgImpDett", iriga).Value.ToString())
+                                ' The line's amount (quantity × price), as the archive's totals sum it.
+                                sqlCmd.Parameters("@importo").Value = CDec(dgDett.Item("dgTotDett", iriga).Value.ToString())
                                 sqlCmd.Parameters("@iva").Value = dgDett.Item("dgIvaDett", iriga).Value.ToString()
                                 ' Line discounts are always saved as zero.
                                 sqlCmd.Parameters("@sconto").Value = 0.0

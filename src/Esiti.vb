@@ -17,6 +17,28 @@ Public Class Esiti
         Public Property descrizione As String
     End Class
 
+    ''' <summary>
+    ''' The sale document sent to the tax agency (tipoOperazione "V"), or the void ("A") of the one
+    ''' whose progressive number is progressivoCollegato; pagamento is "PC" cash or "PE" electronic.
+    ''' The agency answers with an Esito.
+    ''' </summary>
+    Public Class Documento
+        Public Property tipoOperazione As String
+        Public Property progressivoCollegato As String
+        Public Property pagamento As String
+        <JsonConverter(GetType(StringDecimalConverter))> Public Property ammontareComplessivo As Decimal
+        Public Property elementiContabili As New List(Of ElementoContabile)
+    End Class
+
+    ''' <summary>One line of a Documento: aliquotaIVA is the rate ("22") or the nature ("N4").</summary>
+    Public Class ElementoContabile
+        <JsonConverter(GetType(StringDecimalConverter))> Public Property quantita As Decimal
+        Public Property descrizioneProdotto As String
+        <JsonConverter(GetType(StringDecimalConverter))> Public Property prezzoUnitario As Decimal
+        Public Property aliquotaIVA As String
+        <JsonConverter(GetType(StringDecimalConverter))> Public Property totale As Decimal
+    End Class
+
     Public Class DocumDett
         Public Property idtrx As String
         Public Property numeroProgressivo As String

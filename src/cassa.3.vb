@@ -472,7 +472,8 @@ Partial Public Class cassa
                     dgDett("dgqtaDett", dgDett.RowCount - 1).Value = dt.Rows(i).Item("qta").ToString
                 End If
                 If Not IsDBNull(dt.Rows(i).Item("importo")) Then
-                    dgDett("dgImpDett", dgDett.RowCount - 1).Value = CDbl(dt.Rows(i).Item("importo").ToString).ToString("C")
+                    ' importo is the line's amount: the price is that over the quantity.
+                    dgDett("dgImpDett", dgDett.RowCount - 1).Value = (CDbl(dt.Rows(i).Item("importo").ToString) / CDbl(dt.Rows(i).Item("qta").ToString)).ToString("C")
                 End If
                 If Not IsDBNull(dt.Rows(i).Item("iva")) Then
                     dgDett("dgIvaDett", dgDett.RowCount - 1).Value = dt.Rows(i).Item("iva").ToString

@@ -1,4 +1,8 @@
 Imports MySql.Data.MySqlClient
+Imports System.Net
+Imports System.Net.Http
+Imports HtmlAgilityPack
+Imports Newtonsoft.Json
 
 Partial Public Class cassa
     Inherits System.Windows.Forms.Form
@@ -14,8 +18,9 @@ Partial Public Class cassa
         bs = New BindingSource
         bsall = New BindingSource
         ' cmbIva/elIva show the rate; cmbIvacod/elIvacod hold, at the same index, the code
-        ' printed on the receipt (a rate, or the exemption code and its description).
-        Dim aliquote() As String = {"", "22 %", "10 %", "5 %", "4 %", "N1 Escluse ex art. 15", "N2 Non soggette", "N3 Non imponibili", "N4 Esenti"}
+        ' printed on the receipt (a rate, or the exemption code and its description). Item 0 is
+        ' the blank choice, two characters long: the lists' loops read the first two of each item.
+        Dim aliquote() As String = {"  ", "22 %", "10 %", "5 %", "4 %", "N1 Escluse ex art. 15", "N2 Non soggette", "N3 Non imponibili", "N4 Esenti"}
         Dim codici() As String = {"", "22", "10", "5", "4", "N1 Escluse ex art. 15", "N2 Non soggette", "N3 Non imponibili", "N4 Esenti"}
         cmbIva.Items.Clear() : elIva.Items.Clear() : cmbIvacod.Items.Clear() : elIvacod.Items.Clear()
         cmbIva.Items.AddRange(aliquote) : elIva.Items.AddRange(aliquote)
@@ -25,7 +30,12 @@ Partial Public Class cassa
         cmbPagam.SelectedIndex = 0
         cmbIva.SelectedIndex = 0
         elIva.SelectedIndex = 0
-        dgAllelenchi.DataSource = bsall
+        ' Only the designer's columns are shown, in rows high enough for their font (Mono draws
+        ' no text in a row lower than that).
+        For Each g In {dgSelEle, dgSelDett, eleModelli, eledettagli, eledettfree, dgRic}
+            g.AutoGenerateColumns = False
+        Next
+        dgSelEle.RowTemplate.Height = 22 : dgSelDett.RowTemplate.Height = 22
         caricadatifatt()
         cbAutArc.Items.Clear()
         cbAutArc.Items.AddRange(codautos.Items.Cast(Of Object).ToArray)
@@ -36,6 +46,8 @@ Partial Public Class cassa
         autresocon.Items.AddRange(codautos.Items.Cast(Of Object).ToArray)
         If codautos.Items.Count = 2 Then codautos.SelectedIndex = 1
         If messag = "" Then caricaprecomp()
+        ' Bound once bsall holds the lines: Mono's grid makes no columns for a source filled later.
+        dgAllelenchi.DataSource = bsall
         If messag = "" Then caricadettfree()
         txtQta.Text = "1"
         timpo.Text = CDbl("0").ToString("C")
@@ -140,11 +152,8 @@ Partial Public Class cassa
         End If
     End Sub
 
-    ''' <summary>
-    ''' Issues the sale document: checks school, payment and lines, then saves it in the local
-    ''' archive (salvadati). The transmission to the tax agency is not in the program's code.
-    ''' </summary>
-    Private Sub btnSendAdE_Click(sender As Object, e As EventArgs) Handles btnSendAdE.Click
+    ''' <summary>Issues the sale document: checks school, payment and lines, then sends it (inviaade).</summary>
+    Private Async Sub btnSendAdE_Click(sender As Object, e As EventArgs) Handles btnSendAdE.Click
         If txtIdade.Text <> "" Then
             MsgBox("Il documento risulta già emesso.")
             Exit Sub
@@ -153,37 +162,161 @@ Partial Public Class cassa
             MsgBox("Selezionare autoscuola, modalità di pagamento e inserire almeno un dettaglio.")
             Exit Sub
         End If
-        If txttiposco.Text = "" Then txttiposco.Text = "VENDITA"
-        txtmodpagam.Text = cmbPagam.SelectedItem.ToString
-        txtDataade.Text = Now.ToString("dd/MM/yyyy HH:mm:ss")
-        txtImpo.Text = labTotale.Text
-        txtstatus.Text = "INVIATO"
-        salvadati("AGGIUNGI")
-        ' The archive id is the document's progressive number, stored with the second save.
-        txtIdade.Text = txtidscontrino.Text
-        salvadati("AGGIORNA")
-        rbContanti.Enabled = False
-        rbElettronico.Enabled = False
-        codautos.Enabled = False
+        Await inviaade("V", "")
     End Sub
 
     ''' <summary>
-    ''' Voids the issued sale on screen: a new "ANNULLO" document with the same lines refers to it
-    ''' (riferimento/datariferim), and saving it marks the sale as voided (status A).
+    ''' Voids the issued sale on screen: a document of the same lines, "ANNULLO", that refers to it
+    ''' (riferimento/datariferim) is sent, and saving it marks the sale as voided (status A).
     ''' </summary>
-    Private Sub btnAnnullo_Click(sender As Object, e As EventArgs) Handles btnAnnullo.Click
+    Private Async Sub btnAnnullo_Click(sender As Object, e As EventArgs) Handles btnAnnullo.Click
         If txtIdade.Text = "" OrElse txttiposco.Text = "ANNULLO" OrElse txtstatus.Text = "ANNULLATO" Then
             MsgBox("Richiamare dall'archivio un documento di vendita emesso.")
             Exit Sub
         End If
         If MsgBox("Si conferma l'annullamento del documento N° " & txtIdade.Text & " ?", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then Exit Sub
-        txtriferim.Text = txtIdade.Text
-        txtdatarif.Text = txtDataade.Text
-        txttiposco.Text = "ANNULLO"
-        txtIdade.Text = ""
-        txtidscontrino.Text = ""
-        btnSendAdE_Click(sender, e)
+        Await inviaade("A", txtIdade.Text)
     End Sub
+
+    ''' <summary>
+    ''' Sends the document on screen to the tax agency: a sale (tipo "V") or the void ("A") of the
+    ''' sale riferimento. On the agency's Esito its transaction id and progressive number are shown
+    ''' and the document is saved as sent (salvadati); a refusal shows the agency's errors and
+    ''' saves nothing.
+    ''' </summary>
+    Private Async Function inviaade(tipo As String, riferimento As String) As Task
+        Dim documento As New Esiti.Documento With {.tipoOperazione = tipo, .progressivoCollegato = riferimento,
+            .pagamento = If(cmbPagam.SelectedItem.ToString = "CONTANTI", "PC", "PE"), .ammontareComplessivo = CDec(labTotale.Text)}
+        For i As Integer = 0 To dgDett.Rows.Count - 1
+            documento.elementiContabili.Add(New Esiti.ElementoContabile With {.quantita = CDec(dgDett("dgqtaDett", i).Value), .descrizioneProdotto = dgDett("dgDescrDett", i).Value.ToString,
+                .prezzoUnitario = CDec(dgDett("dgImpDett", i).Value), .aliquotaIVA = dgDett("dgIvaDett", i).Value.ToString.Trim, .totale = CDec(dgDett("dgTotDett", i).Value)})
+        Next
+        Dim risposta = Await chiamaade(Function(cli) cli.PostAsync(My.Settings.urlade & "ser/api/documenti/v1/doc/documenti/?v=" & unixTime(),
+            New StringContent(JsonConvert.SerializeObject(documento), System.Text.Encoding.UTF8, "application/json")))
+        Dim esito As Esiti.Esito = Nothing
+        If risposta IsNot Nothing Then esito = JsonConvert.DeserializeObject(Of Esiti.Esito)(risposta)
+        If esito IsNot Nothing AndAlso Not esito.esito Then
+            messag = "Il 'Documento Commerciale' non è stato accettato dall'AdE :" & String.Concat(esito.errori.Select(Function(x) vbLf & x.codice & " - " & x.descrizione))
+        End If
+        If messag <> "" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+            Exit Function
+        End If
+        If tipo = "A" Then
+            txtriferim.Text = riferimento
+            txtdatarif.Text = txtDataade.Text
+            txttiposco.Text = "ANNULLO"
+            txtidscontrino.Text = ""
+        End If
+        If txttiposco.Text = "" Then txttiposco.Text = "VENDITA"
+        txtmodpagam.Text = cmbPagam.SelectedItem.ToString
+        txtIdgeca.Text = esito.idtrx
+        txtIdade.Text = esito.progressivo
+        txtDataade.Text = Now.ToString("dd/MM/yyyy HH:mm:ss")
+        txtImpo.Text = labTotale.Text
+        txtstatus.Text = "INVIATO"
+        salvadati("AGGIUNGI")
+        rbContanti.Enabled = False
+        rbElettronico.Enabled = False
+        codautos.Enabled = False
+    End Function
+
+    ''' <summary>Asks the tax agency the state of the sent document on screen and saves it.</summary>
+    Private Async Sub AggStato_Click(sender As Object, e As EventArgs) Handles AggStato.Click
+        If txtIdade.Text = "" Then
+            MsgBox("Il documento non risulta ancora emesso.")
+            Exit Sub
+        End If
+        Dim risposta = Await chiamaade(Function(cli) cli.GetAsync(My.Settings.urlade & "ser/api/documenti/v1/doc/documenti/?numeroProgressivo=" &
+            Uri.EscapeDataString(txtIdade.Text) & "&page=1&pages=0&perPage=100&start=1&v=" & unixTime()))
+        If risposta IsNot Nothing Then
+            Dim documento = JsonConvert.DeserializeObject(Of Esiti.Documresult)(risposta).elencoRisultati.FirstOrDefault
+            If documento Is Nothing Then
+                messag = "Il documento N° " & txtIdade.Text & " non risulta nel 'Cassetto Fiscale'."
+            Else
+                txtstatus.Text = If(documento.annulli = "A", "ANNULLATO", "INVIATO")
+                salvadati("AGGIORNA")
+                messag = "Stato del documento N° " & txtIdade.Text & " : " & txtstatus.Text
+            End If
+        End If
+        msgeca.avviso.Text = messag
+        msgeca.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Behind the wait panel, signs in to the tax agency's portal for the school on screen (its
+    ''' data in gridAutos, as for the searches of BtnSendRic_Click), chooses its VAT number and
+    ''' makes the request given. Returns the answer's text, or Nothing with the reason in messag.
+    ''' </summary>
+    Private Async Function chiamaade(richiesta As Func(Of HttpClient, Task(Of HttpResponseMessage))) As Task(Of String)
+        messag = ""
+        Dim a As Integer = -1
+        For i As Integer = 0 To gridAutos.RowCount - 1
+            If gridAutos("codautos", i).Value.ToString = codautos.SelectedItem.ToString Then a = i
+        Next
+        Dim dato = Function(c As String) gridAutos(c, a).Value.ToString.Trim
+        If a < 0 OrElse dato("statodc") = "" Then
+            messag = "Utente non abilitato ad utilizzare questo servizio. Rivolgersi al servizio assistenza WelteVo."
+        ElseIf {"tipazdc", "cfazdc", "cfdc", "passdc", "pindc", "tiputdc"}.Any(Function(c) dato(c) = "") Then
+            messag = "Alcuni dati necessari alla connessione con il 'Cassetto Fiscale' risultano mancanti. Se autorizzati ad utilizzare il servizio è possibile impostarli cliccando sul pulsante 'Impostazioni AdE' in basso o da 'Dati Autoscuola' in 'Impostazioni Ge.C.A."
+        End If
+        If messag <> "" Then Return Nothing
+        Dim testo As String = Nothing
+        Dim modulo = Function(corpo As String) New StringContent(corpo, System.Text.Encoding.UTF8, "application/x-www-form-urlencoded")
+        msgattesa.Text = "Scambio dati in corso ..."
+        attesa.BringToFront()
+        attesa.Visible = True
+        base.Enabled = False
+        Try
+            Using cli As New HttpClient(New HttpClientHandler())
+                Dim url As String = My.Settings.urlade
+                Await cli.GetAsync(url & "portale/web/guest")
+                Dim pagina As New HtmlDocument
+                pagina.LoadHtml(Await (Await cli.PostAsync(url & "portale/home?p_p_id=58&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_pos=3&p_p_col_count=4&_58_struts_action=%2Flogin%2Flogin",
+                    modulo("_58_login=" & dato("cfdc") & "&_58_password=" & DecryptData(dato("passdc")) & "&_58_pin=" & DecryptData(dato("pindc"))))).Content.ReadAsStringAsync())
+                If pagina.GetElementbyId("utente") Is Nothing OrElse Not pagina.GetElementbyId("utente").InnerText.Contains(dato("cfdc")) Then
+                    messag = "Impossibile procedere con l'operazione di invio." & vbLf & "I dati di accesso ai servizi dell'AdE per l'autoscuola selezionata non sono validi. Verificare e riprovare."
+                    Return Nothing
+                End If
+                Dim auth = getBetween(pagina.DocumentNode.OuterHtml, "Liferay.authToken = '", "';")
+                Await cli.GetAsync(url & "dp/api?v=" & unixTime())
+                ' "Me stesso" (tiputdc 1) names the VAT number when the user has more than one; a
+                ' delegate (2) acts for the school's.
+                Dim scelta = "incarichiAction", corpo = "sceltaincarico=" & dato("piva") & "-FOL&tipoincaricante=incDiretto"
+                If dato("tiputdc") = "1" Then
+                    pagina.LoadHtml(Await cli.GetStringAsync(url & "portale/scelta-utenza-lavoro"))
+                    Dim opzioni = pagina.DocumentNode.SelectNodes("//select[@id='sceltapiva']/option[@value!='']")
+                    scelta = "meStessoAction"
+                    corpo = "tipoutenza=Me stesso" & If(opzioni IsNot Nothing AndAlso opzioni.Count > 1, "&sceltapiva=" & dato("piva"), "")
+                End If
+                pagina.LoadHtml(Await (Await cli.PostAsync(url & "portale/scelta-utenza-lavoro?p_auth=" & auth & "&p_p_id=SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_count=1&_SceltaUtenzaLavoro_WAR_SceltaUtenzaLavoroportlet_javax.portlet.action=" & scelta,
+                    modulo(corpo))).Content.ReadAsStringAsync())
+                Dim utenza = If(pagina.DocumentNode.SelectSingleNode("//p[@class='piva_utenza_lavoro']"), pagina.GetElementbyId("per-conto"))
+                If utenza Is Nothing OrElse Not utenza.InnerText.Contains(dato("piva")) Then
+                    messag = "Impossibile procedere con l'operazione di invio." & vbLf & "Il soggetto incaricato impostato (" & dato("cfdc") & "), non è autorizzato ad operare sul sito dell'AdE per l'autoscuola selezionata."
+                    Return Nothing
+                End If
+                Dim adesione = Await cli.GetAsync(url & "ser/api/fatture/v1/ul/me/adesione/stato/")
+                If adesione.StatusCode <> HttpStatusCode.OK AndAlso adesione.StatusCode <> HttpStatusCode.NotFound Then
+                    messag = "Errore durante l'accesso al servizio 'Fatture e Corrispettivi' : " & vbLf & adesione.ReasonPhrase
+                    Return Nothing
+                End If
+                Dim risposta = Await richiesta(cli)
+                testo = Await risposta.Content.ReadAsStringAsync()
+                If Not risposta.IsSuccessStatusCode Then
+                    messag = "Errore durante lo scambio dati con il 'Cassetto Fiscale' : " & vbLf & risposta.ReasonPhrase
+                    testo = Nothing
+                End If
+            End Using
+        Catch ex As Exception
+            messag = "Errore durante la connessione al 'Cassetto Fiscale' :" & vbLf & ex.Message
+        Finally
+            attesa.Visible = False
+            base.Enabled = True
+        End Try
+        Return testo
+    End Function
 
     ''' <summary>The issued document's reference by WhatsApp to the number in txttel.</summary>
     Private Sub btnWA_Click(sender As Object, e As EventArgs) Handles btnWA.Click

@@ -115,7 +115,7 @@ Partial Class cassa
         Me.attesa = New System.Windows.Forms.GroupBox()
         Me.msgattesa = New System.Windows.Forms.Label()
         Me.rtBody = New System.Windows.Forms.RichTextBox()
-        Me.wb1 = New System.Windows.Forms.WebBrowser()
+        Me.wb1 = New WebBrowserStampa()
         Me.rtTesta = New System.Windows.Forms.RichTextBox()
         Me.rtFinale = New System.Windows.Forms.RichTextBox()
         Me.rtEsenzione = New System.Windows.Forms.RichTextBox()

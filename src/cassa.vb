@@ -79,7 +79,7 @@ Partial Public Class cassa
     Friend WithEvents btnScontrino As Button
     Friend WithEvents txtmodpagam As TextBox
     Friend WithEvents rtBody As RichTextBox
-    Friend WithEvents wb1 As WebBrowser
+    Friend WithEvents wb1 As WebBrowserStampa
     Friend WithEvents rtTesta As RichTextBox
     Friend WithEvents rtFinale As RichTextBox
     Friend WithEvents rtEsenzione As RichTextBox

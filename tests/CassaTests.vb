@@ -29,6 +29,8 @@ Public Class CassaTests
         Sql("DELETE FROM datifatt WHERE codautos = 'TO0001'")
         Sql("INSERT INTO datifatt (codautos, denom, indi, localita, cap, prov, piva, regime, chiavefatt, faptu, cfdc, passdc, pindc, statodc, tipazdc, cfazdc, tiputdc) " &
             "VALUES ('TO0001','AUTOSCUOLA PROVA','VIA ROMA 1','TORINO','10100','TO','01234567890','RF01','chiave-prova','acc-prova','RSSMRA80A01L219X','segreta','12345','S','1','01234567890','1')")
+        ' The school's user on the tax agency's portal, who works "Me stesso" on the school's VAT number.
+        Posta(GarbeTo.My.Settings.urlade & "_stub/utenti", "{""cf"":""RSSMRA80A01L219X"",""piva"":""01234567890""}")
     End Sub
 
     Private Shared Function Base() As String
@@ -47,13 +49,13 @@ Public Class CassaTests
     End Function
 
     ''' <summary>The cash desk with one line of 2 × 25,00 at 22%, paid in cash, as a user composes it.</summary>
-    Private Shared Function Scontrino(descrizione As String) As GarbeTo.cassa
+    Private Shared Function Scontrino(descrizione As String, Optional qta As String = "2", Optional prezzo As String = "25") As GarbeTo.cassa
         Dim f As New GarbeTo.cassa()
         f.Show()
         f.codautos.SelectedItem = "TO0001"
         f.txtDescr.Text = descrizione
-        f.txtQta.Text = "2"
-        f.timpo.Text = "25"
+        f.txtQta.Text = qta
+        f.timpo.Text = prezzo
         f.cmbIva.SelectedIndex = 1
         f.btnSend.PerformClick()
         f.rbContanti.Checked = True
@@ -68,11 +70,11 @@ Public Class CassaTests
         Assert.Equal(50.0, CDbl(f.labTotale.Text))
         Assert.Equal("CONTANTI", f.cmbPagam.SelectedItem)
         Using w As New DialogWatcher
-            f.btnSendAdE.PerformClick()
+            Emetti(f, w)
         End Using
         Dim r = Sql("SELECT s.codaut, s.tippag, s.tiposco, s.operatore, d.qta, d.importo, d.iva FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino WHERE d.descr = @p0", descrizione)
         Assert.Equal(1, r.Rows.Count)
-        Assert.Equal("TO0001|C|V|1|2|25.00|22", String.Join("|", r.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+        Assert.Equal("TO0001|C|V|1|2|50.00|22", String.Join("|", r.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
         f.Dispose()
     End Sub
 
@@ -112,7 +114,7 @@ Public Class CassaTests
     Public Sub Cassa_EmailsTheReceiptAndFindsItInTheArchive()
         Dim f = Scontrino("GUIDA PRATICA MAIL")
         Using w As New DialogWatcher
-            f.btnSendAdE.PerformClick()
+            Emetti(f, w)
             f.btnScontrino.PerformClick()
             f.txtemail.Text = "allievo@prova.it"
             f.btnEmail.PerformClick()
@@ -129,6 +131,7 @@ Public Class CassaTests
         f.alArc.MyDate.Text = Now.ToString("dd/MM/yyyy")
         f.cbAutArc.SelectedItem = "TO0001"
         f.Button4.PerformClick()
+        Assert.True(f.dgRic.Visible)
         Assert.Contains(f.dgRic.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("ricScIdscontrino").Value.ToString = f.txtidscontrino.Text)
         f.Dispose()
     End Sub
@@ -164,6 +167,7 @@ Public Class CassaTests
             Attendi(Function() f.dgRic.Rows.Count > 0 OrElse w.Seen.Count > 0)
             Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
         End Using
+        Assert.True(f.dgRic.Visible)
         Assert.Contains(f.dgRic.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells("ricsconsco").Value.ToString = "0001-0042")
         f.Dispose()
     End Sub
@@ -209,7 +213,7 @@ Public Class CassaTests
     Private Shared Function ResocontoDiOggi(descrizione As String) As GarbeTo.resocon
         Dim c = Scontrino(descrizione)
         Using w As New DialogWatcher
-            c.btnSendAdE.PerformClick()
+            Emetti(c, w)
         End Using
         c.Dispose()
         Dim f As New GarbeTo.resocon()
@@ -262,7 +266,7 @@ Public Class CassaTests
     Public Sub Cassa_WhatsAppNeedsAValidNumber()
         Dim f = Scontrino("GUIDA PRATICA WHATSAPP")
         Using w As New DialogWatcher
-            f.btnSendAdE.PerformClick()
+            Emetti(f, w)
             f.btnScontrino.PerformClick()
             f.txttel.Text = "12 AB"
             f.btnWA.PerformClick()
@@ -511,6 +515,204 @@ Public Class CassaTests
             f.BtnSalCred.PerformClick()
             Attendi(Function() w.Seen.Count > 0)
             Assert.Matches("Crediti disponibili per il tributo \S+ : [1-9]", String.Join(" / ", w.Seen))
+        End Using
+        f.Dispose()
+    End Sub
+
+    ''' <summary>Sends the document on screen to the tax agency as the user does, and waits for its outcome.</summary>
+    Private Shared Sub Emetti(f As GarbeTo.cassa, w As DialogWatcher)
+        Assert.True(f.btnSendAdE.Visible AndAlso f.btnSendAdE.Enabled)
+        f.btnSendAdE.PerformClick()
+        Attendi(Function() f.txtIdade.Text <> "" OrElse w.Seen.Count > 0)
+    End Sub
+
+    ''' <summary>
+    ''' The cash desk with a receipt of three lines at two VAT rates (1 × 120,00 and 2 × 42,25 at
+    ''' 22%, 1 × 16,00 at 10%: € 220,50), filled from a saved list by a double-click on it, paid in cash.
+    ''' </summary>
+    Private Shared Function TreRighe() As GarbeTo.cassa
+        Dim nome = "ZCASS PACCHETTO " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Sql("INSERT INTO scontrini.precomp (nome, dbname) VALUES (@p0, '1001')", nome)
+        Dim id = Sql("SELECT idprecomp FROM scontrini.precomp WHERE nome = @p0", nome).Rows(0)(0)
+        Sql("INSERT INTO scontrini.dettprecom (precomp_idprecomp, qta, descr, importo, iva, sconto) VALUES (@p0, 1, 'LEZIONE TEORIA', 120, '22', 0), " &
+            "(@p0, 2, 'GUIDA PRATICA', 42.25, '22', 0), (@p0, 1, 'VISITA MEDICA', 16, '10', 0)", id)
+        Dim f As New GarbeTo.cassa()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        Dim riga = f.dgSelEle.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("dgSelElenome").Value.ToString = nome)
+        Using w As New DialogWatcher(AddressOf RispondiSi)
+            Assert.True(f.dgSelEle.Visible AndAlso f.dgSelEle.Enabled)
+            DoppioClic(f.dgSelEle, f.dgSelElenome.Index, riga.Index)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        f.rbContanti.Checked = True
+        Return f
+    End Function
+
+    ''' <summary>The lines of the receipt on screen: description, quantity, price, VAT code and total.</summary>
+    Private Shared Function Righe(f As GarbeTo.cassa) As String
+        Return String.Join(" / ", f.dgDett.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", {"dgDescrDett", "dgqtaDett", "dgImpDett", "dgIvaScoDett", "dgTotDett"}.Select(Function(c) r.Cells(c).Value.ToString))))
+    End Function
+
+    Private Shared ReadOnly TreRigheAttese As String = String.Join(" / ", {"GUIDA PRATICA|2|" & 42.25.ToString("C") & "|22|" & 84.5.ToString("C"),
+        "LEZIONE TEORIA|1|" & 120.0.ToString("C") & "|22|" & 120.0.ToString("C"), "VISITA MEDICA|1|" & 16.0.ToString("C") & "|10|" & 16.0.ToString("C")})
+
+    <Fact>
+    Public Sub Cassa_SavedListFillsTheReceiptWithAllItsLines()
+        Dim f = TreRighe()
+        Assert.Equal(TreRigheAttese, Righe(f))
+        Assert.Equal(220.5.ToString("C"), f.labTotale.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_PickedFreeItemBringsItsVatRate()
+        Dim descrizione = "CERTIFICATO " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Sql("INSERT INTO scontrini.dettfree (descr, importo, iva, dbname) VALUES (@p0, 35.5, '10', '1001')", descrizione)
+        Dim f As New GarbeTo.cassa()
+        f.Show()
+        Dim riga = f.dgSelDett.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("dgseldettdescr").Value.ToString = descrizione)
+        DoppioClic(f.dgSelDett, f.dgseldettdescr.Index, riga.Index)
+        Assert.Equal(descrizione & "|" & 35.5.ToString("C") & "|10 %", f.txtDescr.Text & "|" & f.timpo.Text & "|" & f.cmbIva.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_SendsTheDocumentToTheAgencyAndKeepsItsAnswer()
+        Dim f = TreRighe()
+        Using w As New DialogWatcher
+            Emetti(f, w)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.StartsWith("DCW", f.txtIdade.Text)
+        Assert.Equal("INVIATO", f.txtstatus.Text)
+        Dim r = Sql("SELECT idtrx, prograde, status, tiposco FROM scontrini.scontrino WHERE idscontrino = @p0", f.txtidscontrino.Text)
+        Assert.Equal(f.txtIdgeca.Text & "|" & f.txtIdade.Text & "|I|V", String.Join("|", r.Rows(0).ItemArray))
+        Assert.Equal(32, f.txtIdgeca.Text.Length)
+        Using w As New DialogWatcher
+            Assert.True(f.AggStato.Visible AndAlso f.AggStato.Enabled)
+            f.AggStato.PerformClick()
+            Attendi(Function() w.Seen.Count > 0)
+            Assert.Contains("Stato del documento N° " & f.txtIdade.Text & " : INVIATO", String.Join(" / ", w.Seen))
+        End Using
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_DocumentRefusedByTheAgencyShowsItsErrorsAndIsNotSaved()
+        ' 3 × 10,005: the line's total (30,02) is not its quantity times its price as shown (10,01).
+        Dim descrizione = "RIFIUTATO " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim f = Scontrino(descrizione, "3", "10,005")
+        Using w As New DialogWatcher
+            Emetti(f, w)
+            Assert.Contains("non è stato accettato dall'AdE", String.Join(" / ", w.Seen))
+            Assert.Contains("DC005", String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal("||", f.txtIdade.Text & "|" & f.txtstatus.Text & "|" & f.txtIdgeca.Text)
+        Assert.Equal(0, Sql("SELECT * FROM scontrini.dettscontrino WHERE descr = @p0", descrizione).Rows.Count)
+        f.Dispose()
+    End Sub
+
+    ''' <summary>Today's receipts of school TO0001 searched in the local archive, as the user does.</summary>
+    Private Shared Sub Archivio(f As GarbeTo.cassa)
+        f.Button9.PerformClick()
+        f.dalArc.MyDate.Text = Now.ToString("dd/MM/yyyy")
+        f.alArc.MyDate.Text = Now.ToString("dd/MM/yyyy")
+        f.cbAutArc.SelectedItem = "TO0001"
+        Assert.True(f.Button4.Visible AndAlso f.Button4.Enabled AndAlso f.cbAutArc.Visible)
+        f.Button4.PerformClick()
+        Assert.True(f.dgRic.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_ArchiveListsTheReceiptAtItsTotalAndPrintsTheList()
+        Dim f = TreRighe()
+        Using w As New DialogWatcher
+            Emetti(f, w)
+            Archivio(f)
+            Dim riga = f.dgRic.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("ricScIdscontrino").Value.ToString = f.txtidscontrino.Text)
+            Assert.Equal(220.5, CDbl(riga.Cells("RicScoTotale").Value))
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+            Assert.True(f.Button8.Visible AndAlso f.Button8.Enabled)
+            f.Button8.PerformClick()
+            Attendi(Function() w.Seen.Count > 0, 5)
+            Assert.Single(w.Seen)
+        End Using
+        ' The list that the printer gets: one page.
+        f.documentodastampare.PrintController = New Printing.PreviewPrintController()
+        f.documentodastampare.Print()
+        Assert.Single(CType(f.documentodastampare.PrintController, Printing.PreviewPrintController).GetPreviewPageInfo())
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_ReloadsAnArchivedReceiptWholeAndVoidsIt()
+        Dim f = TreRighe()
+        Using w As New DialogWatcher(AddressOf RispondiSi)
+            Emetti(f, w)
+            Dim vendita = f.txtIdade.Text
+            Dim id = f.txtidscontrino.Text
+            f.btnNew.PerformClick()
+            Assert.Equal(0, f.dgDett.Rows.Count)
+            Archivio(f)
+            Dim riga = f.dgRic.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("ricScIdscontrino").Value.ToString = id)
+            DoppioClic(f.dgRic, f.ricsconsco.Index, riga.Index)
+            Assert.Equal(TreRigheAttese, Righe(f))
+            Assert.Equal(vendita & "|" & 220.5.ToString("C"), f.txtIdade.Text & "|" & f.labTotale.Text)
+            Assert.True(f.btnAnnullo.Visible AndAlso f.btnAnnullo.Enabled AndAlso Not f.gbRicerca.Visible)
+            f.btnAnnullo.PerformClick()
+            Attendi(Function() f.txtIdade.Text <> vendita)
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+            Assert.Equal("ANNULLO|INVIATO|" & vendita, f.txttiposco.Text & "|" & f.txtstatus.Text & "|" & f.txtriferim.Text)
+            Assert.Equal("A", Sql("SELECT status FROM scontrini.scontrino WHERE idscontrino = @p0", id).Rows(0)(0))
+            Assert.Equal("A|" & vendita, String.Join("|", Sql("SELECT tiposco, riferimento FROM scontrini.scontrino WHERE idscontrino = @p0", f.txtidscontrino.Text).Rows(0).ItemArray))
+        End Using
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_PrintsTheIssuedReceipt()
+        Dim f = TreRighe()
+        Using w As New DialogWatcher
+            Emetti(f, w)
+            f.btnScontrino.PerformClick()
+            Assert.True(f.btnPrint.Visible AndAlso f.btnPrint.Enabled)
+            f.btnPrint.PerformClick()
+            Attendi(Function() w.Seen.Count > 0, 5)
+            Assert.Single(w.Seen)
+        End Using
+        Dim ricevuta = String.Join(" ", f.wb1.RigheTesto())
+        For Each atteso In {"LEZIONE TEORIA", "GUIDA PRATICA", "VISITA MEDICA", "qta 2 - prz 42,25", "220,50", "DOCUMENTO N. " & f.txtIdade.Text}
+            Assert.Contains(atteso, ricevuta)
+        Next
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cassa_ShowsTheReceiptAndItsListsReadably()
+        Sql("INSERT INTO scontrini.dettfree (descr, importo, iva, dbname) VALUES ('DIRITTI DI SEGRETERIA', 10, '22', '1001')")
+        Dim f = TreRighe()
+        Dim visibili = Function(g As DataGridView) String.Join(",", g.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.DataPropertyName))
+        Assert.Equal("nome", visibili(f.dgSelEle))
+        Assert.Equal("descr,importo,iva", visibili(f.dgSelDett))
+        ' The lines of the receipt are not hidden: no blank box lies over them, nothing covers them.
+        Assert.False(f.wb1.Visible)
+        Dim centro = f.dgDett.PointToScreen(New Point(f.dgDett.Width \ 2, f.dgDett.Height \ 2))
+        Dim sopra As Control = f
+        While sopra.GetChildAtPoint(sopra.PointToClient(centro), GetChildAtPointSkip.Invisible) IsNot Nothing
+            sopra = sopra.GetChildAtPoint(sopra.PointToClient(centro), GetChildAtPointSkip.Invisible)
+        End While
+        Assert.True(sopra Is f.dgDett, sopra.Name & " " & sopra.GetType.Name & " " & If(sopra.Parent Is Nothing, "", sopra.Parent.Name))
+        ' The free item the list opens on (its row selected) is drawn on the screen.
+        Attendi(Function() False, 1)
+        Dim cella = f.dgSelDett.GetCellDisplayRectangle(f.dgseldettdescr.Index, f.dgSelDett.CurrentCell.RowIndex, False)
+        Assert.True(cella.Width > 10 AndAlso cella.Height > 10, cella.ToString)
+        Using b As New Bitmap(cella.Width, cella.Height), g = Graphics.FromImage(b)
+            g.CopyFromScreen(f.dgSelDett.PointToScreen(cella.Location), Point.Empty, cella.Size)
+            cella.Location = Point.Empty
+            Dim fondo = b.GetPixel(cella.Right - 3, cella.Bottom - 3)
+            Dim scritti = Enumerable.Range(cella.Left + 1, cella.Width - 2).Sum(Function(x) Enumerable.Range(cella.Top + 1, cella.Height - 2).Count(Function(y) b.GetPixel(x, y) <> fondo))
+            Assert.True(scritti > 20, "pixels of text: " & scritti)
         End Using
         f.Dispose()
     End Sub
