@@ -30,8 +30,8 @@ Partial Public Class cassa
         cmbPagam.SelectedIndex = 0
         cmbIva.SelectedIndex = 0
         elIva.SelectedIndex = 0
-        ' Only the designer's columns are shown, in rows high enough for their font (Mono draws
-        ' no text in a row lower than that).
+        ' Only the designer's columns are shown, in rows high enough for their font (Mono leaves
+        ' the selected row blank when it is lower).
         For Each g In {dgSelEle, dgSelDett, eleModelli, eledettagli, eledettfree, dgRic}
             g.AutoGenerateColumns = False
         Next
