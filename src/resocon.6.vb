@@ -30,7 +30,7 @@ Partial Public Class resocon
         Try
             Using cn As New MySqlConnection(strMySqlConn)
                 cn.Open()
-                Using cmd As New MySqlCommand("select s.codaut, s.operatore, s.tiposco, s.tippag, d.iva, sum(d.qta * d.importo) as importo from scontrini.scontrino s " &
+                Using cmd As New MySqlCommand("select s.codaut, s.operatore, s.tiposco, s.tippag, d.iva, sum(d.importo) as importo from scontrini.scontrino s " &
                         "inner join scontrini.dettscontrino d on d.scontrino_idscontrino = s.idscontrino where s.cassa = 1 and date(s.dataoraade) = @giorno " &
                         "and (@scuola = '****' or s.codaut = @scuola) group by s.idscontrino, d.iva", cn)
                     cmd.Parameters.AddWithValue("@giorno", giorno.ToString("yyyy-MM-dd"))

@@ -231,7 +231,7 @@ Public Class CassaTests
     Public Sub Resocon_DailyIncomeSumsTheReceiptsOfTheOperator()
         Dim f = ResocontoDiOggi("GUIDA PRATICA RESOCON")
         Dim riga = f.eleOperatori.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("elecodiceoperatore").Value.ToString = "1")
-        Dim atteso = CDbl(Sql("SELECT SUM(d.qta * d.importo * IF(s.tiposco = 'A', -1, 1)) FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino " &
+        Dim atteso = CDbl(Sql("SELECT SUM(d.importo * IF(s.tiposco = 'A', -1, 1)) FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino " &
                               "WHERE DATE(s.dataoraade) = CURDATE() AND s.codaut = 'TO0001' AND s.operatore = 1 AND s.tippag = 'C'").Rows(0)(0))
         Assert.True(atteso >= 50)
         Assert.Equal(atteso, CDbl(riga.Cells("eleContanti").Value), 2)

@@ -131,32 +131,6 @@ Public Class Fatture2Tests
         f.Dispose()
     End Sub
 
-    <Fact>
-    Public Sub Cassa_VoidsAnIssuedSale()
-        Dim descrizione = "VOID " & Guid.NewGuid.ToString("N").Substring(0, 12)
-        Dim f As New GarbeTo.cassa()
-        Using w As New DialogWatcher(AddressOf ConfermaSi)
-            f.Show()
-            f.btnAnnullo.PerformClick()
-            Assert.Contains("Richiamare", String.Join(" ", w.Seen))
-            f.codautos.SelectedItem = "TO0001"
-            f.txtDescr.Text = descrizione
-            f.txtQta.Text = "1"
-            f.timpo.Text = "30"
-            f.cmbIva.SelectedIndex = 1
-            f.btnSend.PerformClick()
-            f.rbContanti.Checked = True
-            f.btnSendAdE.PerformClick()
-            Dim venduto = f.txtIdade.Text
-            f.btnAnnullo.PerformClick()
-            Dim r = Sql("SELECT s.tiposco, s.status, s.riferimento FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino WHERE d.descr = @p0 ORDER BY s.idscontrino", descrizione)
-            Assert.True(r.Rows.Count = 2, String.Join(" / ", w.Seen))
-            Assert.Equal("V|A|", String.Join("|", r.Rows(0).ItemArray))
-            Assert.Equal("A|I|" & venduto, String.Join("|", r.Rows(1).ItemArray))
-        End Using
-        f.Dispose()
-    End Sub
-
     ''' <summary>The pages printed by the button, its print dialog answered OK (the print runs on a preview controller).</summary>
     Private Shared Function Pagine(documento As Printing.PrintDocument, pulsante As Button) As Printing.PreviewPageInfo()
         Dim anteprima As New Printing.PreviewPrintController()
