@@ -23,7 +23,7 @@ Partial Public Class newfatturaz
             Dim dt = leggi("select efatture.idfatt, efatture.tipodoc, efatture.numero, efatture.bis, efatture.data, destinatari.intestatario, edettaglifatt.iva, edettaglifatt.ivaperc, " &
                 "edettaglifatt.unitario, edettaglifatt.qta, edettaglifatt.sconto, aliquoteiva.descriz from efatture join edettaglifatt on edettaglifatt.efatt_idfatt = efatture.idfatt " &
                 "left join aliquoteiva on aliquoteiva.siglaiva = edettaglifatt.iva left join destinatari on destinatari.efatt_idfatt = efatture.idfatt " &
-                "where efatture.data between @p0 and @p1 and (@p2 = 'TUTTE' or efatture.codautos = @p2) order by efatture.data, efatture.numero",
+                "where efatture.data between @p0 and @p1 and (@p2 = 'TUTTE' or efatture.codautos = @p2) order by efatture.data, efatture.numero, efatture.idfatt",
                 CDate(DATAINIZIO.MyDate.Text).Date, CDate(DATAFINE.MyDate.Text).Date, If(codautosRic.SelectedItem, "TUTTE").ToString)
             Dim n = Function(v As Object) If(IsDBNull(v), 0, CDbl(v))
             ' The VAT is reckoned per rate within each row of the result (a VAT code, or a document).
