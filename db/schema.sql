@@ -137,7 +137,7 @@ CREATE TABLE IF NOT EXISTS duplicati (
   provcorso VARCHAR(4), tipocorso VARCHAR(4), cmodulo VARCHAR(20), cdecreto VARCHAR(20), dcomun DATE NULL, diniz DATE NULL
 );
 CREATE TABLE IF NOT EXISTS patentiCQC (
-  idpatcqc INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT NOT NULL UNIQUE,
+  idpatentiCQC INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT NOT NULL UNIQUE,
   protprec VARCHAR(20), protpat VARCHAR(20), provcorso VARCHAR(4), autcorso VARCHAR(20), tipocorso VARCHAR(4), tipocqc VARCHAR(4),
   ncqccard VARCHAR(20), c1 TINYINT(1), c1e TINYINT(1), d1 TINYINT(1), d1e TINYINT(1), c TINYINT(1), ce TINYINT(1), d TINYINT(1), de TINYINT(1),
   datains DATE NULL, datapre DATE NULL, datavar DATE NULL, dataapp DATE NULL, stato VARCHAR(40), protocollo VARCHAR(20),
@@ -158,6 +158,9 @@ CREATE TABLE IF NOT EXISTS richesami (
 CREATE TABLE IF NOT EXISTS pagamesami (
   idpagamesame INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT NOT NULL UNIQUE, allpagopa VARCHAR(60)
 );
+-- payment mode and payment id of the exam fee, saved by the automatic booking (NAVIGATOREnew salvapagamento)
+ALTER TABLE pagamesami ADD COLUMN IF NOT EXISTS modpagam VARCHAR(10), ADD COLUMN IF NOT EXISTS idpagamento VARCHAR(60);
+ALTER TABLE richesami ADD COLUMN IF NOT EXISTS modpagam VARCHAR(10), ADD COLUMN IF NOT EXISTS idpagamento VARCHAR(60);
 -- protocols of the requests sent on line, kept on the central server (visced "recupera gli attuali")
 CREATE DATABASE IF NOT EXISTS aprotocolli CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS aprotocolli.recuperi (
@@ -249,6 +252,9 @@ CREATE TABLE IF NOT EXISTS presenze (
 );
 
 -- == prints (issue 7) ==
+-- the candidate's summary card (frmRiepilogo): CQC type and expiries (people, goods) of the issued licence, expiry of the renewed licence
+ALTER TABLE rilasci ADD COLUMN IF NOT EXISTS tipocqc VARCHAR(4), ADD COLUMN IF NOT EXISTS scadpers DATE NULL, ADD COLUMN IF NOT EXISTS scadmerc DATE NULL;
+ALTER TABLE rinnovi ADD COLUMN IF NOT EXISTS scadpatente DATE NULL;
 
 -- == cash desk and e-invoicing (issue 8) ==
 -- paid lessons and exams per operator and day, read by resocon.trovaguide
