@@ -5,6 +5,7 @@ Partial Class creascadenze
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
+            If disposing AndAlso Me.Modal AndAlso Me.Visible Then Me.Close()
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

@@ -1,6 +1,19 @@
 Partial Class iscrGUIACC
     Inherits System.Windows.Forms.Form
 
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso Me.Modal AndAlso Me.Visible Then Me.Close()
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     'NOTE: THE FOLLOWING PROCEDURE IS REQUIRED BY THE WINDOWS FORM DESIGNER
     'IT CAN BE MODIFIED USING THE WINDOWS FORM DESIGNER.  
     'DO NOT MODIFY IT USING THE CODE EDITOR.

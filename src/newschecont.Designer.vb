@@ -4,6 +4,7 @@ Partial Class newschecont
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
+            If disposing AndAlso Me.Modal AndAlso Me.Visible Then Me.Close()
             If disposing AndAlso components IsNot Nothing Then components.Dispose()
         Finally
             MyBase.Dispose(disposing)

@@ -6,6 +6,7 @@ Partial Class preTeoria
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
+            If disposing AndAlso Me.Modal AndAlso Me.Visible Then Me.Close()
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

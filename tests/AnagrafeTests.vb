@@ -358,4 +358,25 @@ Public Class AnagrafeTests
         End Using
         f.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub SceltaDalRegistroRidaIlCorsoUsabile()
+        Dim id = Candidato("CORSOANA", "CM")
+        Dim c = GarbeTo.My.MyProject.Forms.GeCorsi
+        c.Show()
+        c.codautos.SelectedItem = "TO0001"
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d IsNot GarbeTo.anagrafe Then Return False
+                                         Dim a = CType(d, GarbeTo.anagrafe)
+                                         ' the user types the surname, waits for the list and chooses
+                                         If a.cogno.Text = "" Then a.cogno.Text = "CORSOANA" & Giro
+                                         If Righe(a.eleIscritti) = 1 AndAlso a.BtnSeleziona.Visible AndAlso a.BtnSeleziona.Enabled Then a.BtnSeleziona.PerformClick()
+                                         Return True
+                                     End Function)
+            c.btnAddCand.PerformClick()
+        End Using
+        Assert.True(c.Enabled)
+        Assert.Equal(id, CInt(c.eleIscritti("iscrcodana", c.eleIscritti.RowCount - 1).Value))
+        c.Close()
+    End Sub
 End Class

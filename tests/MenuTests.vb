@@ -206,4 +206,23 @@ Public Class MenuTests
         Assert.Equal("centoventitré", GarbeTo.modulo.NumToLet(123))
         Assert.Equal(17, GarbeTo.modulo.CalcolaEtascad(#6/15/2000#, #6/14/2018#))
     End Sub
+
+    <Fact>
+    Public Sub RegisterPicker_BackGivesTheMenusBack()
+        Dim contab = MyProject.Forms.menucontab
+        contab.Show()
+        Dim usabile As Boolean
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d IsNot anagrafe Then Return False
+                                         Dim b = CType(d, anagrafe).btmback
+                                         usabile = b.Visible AndAlso b.Enabled
+                                         b.PerformClick()
+                                         Return True
+                                     End Function)
+            contab.btnAcconti.PerformClick()
+        End Using
+        Assert.True(usabile)
+        Assert.True(contab.Enabled AndAlso menu.Enabled)
+        contab.Hide()
+    End Sub
 End Class
