@@ -379,4 +379,40 @@ Public Class AnagrafeTests
         Assert.Equal(id, CInt(c.eleIscritti("iscrcodana", c.eleIscritti.RowCount - 1).Value))
         c.Close()
     End Sub
+
+    <Fact>
+    Public Sub GuideCertificateDalRegistroModificaUnaGuida()
+        Dim id = Candidato("GUIOBBANA", "IN")
+        Sql("INSERT INTO guiobb (iscritti_cod_ana, progr, tipo, datag, orain, orafi, targa, uffi, cognome, nome) VALUES (@p0,'1','B','2026-03-10','10:00','11:00','AB123CD','011','BIANCHI','LUCA')", id)
+        Dim f = Registro("GUIOBBANA")
+        f.BtnSeleziona.Visible = True
+        f.BtnSeleziona.Tag = "guideobb"
+        Dim passi As String = Nothing
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d IsNot GarbeTo.guiobb Then Return False
+                                         Dim g = CType(d, GarbeTo.guiobb)
+                                         If passi Is Nothing Then
+                                             passi = ""
+                                             g.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 g.eleGuide.CurrentCell = g.eleGuide("eledata", 4)
+                                                                                 g.btnMod.PerformClick()
+                                                                                 passi = g.GroupGuide.Visible & " " & (g.btnConfOsp.Visible AndAlso g.btnConfOsp.Enabled)
+                                                                                 g.targagui.Text = "CD456EF"
+                                                                                 g.btnConfOsp.PerformClick()
+                                                                                 passi &= " " & g.GroupGuide.Visible & " " & g.base.Enabled
+                                                                                 g.BtnEsci.PerformClick()
+                                                                                 ' a form left disabled ends here, for the assertions to say so
+                                                                                 If Not g.IsDisposed Then g.Enabled = True : g.Close()
+                                                                             End Sub))
+                                         End If
+                                         Return True
+                                     End Function)
+            f.BtnSeleziona.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal("True True False True", passi)
+        Assert.Equal("CD456EF", Sql("SELECT targa FROM guiobb WHERE iscritti_cod_ana = @p0", id).Rows(0)(0))
+        Assert.True(f.Enabled)
+        f.Dispose()
+    End Sub
 End Class

@@ -225,4 +225,34 @@ Public Class MenuTests
         Assert.True(contab.Enabled AndAlso menu.Enabled)
         contab.Hide()
     End Sub
+
+    <Fact>
+    Public Sub Navigator_SummaryPanelClosesByItsButton()
+        Dim esami = MyProject.Forms.gestesame
+        esami.Show()
+        Dim passi As String = Nothing
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d IsNot NAVIGATOREnew Then Return False
+                                         Dim n = CType(d, NAVIGATOREnew)
+                                         If passi Is Nothing Then
+                                             passi = ""
+                                             n.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 n.btnAutomatico.PerformClick()
+                                                                                 n.btnRiepilogo.PerformClick()
+                                                                                 passi = n.FrmRiepilogo.Visible & " " & (n.btnBack2.Visible AndAlso n.btnBack2.Enabled)
+                                                                                 n.btnBack2.PerformClick()
+                                                                                 passi &= " " & n.FrmRiepilogo.Visible & " " & n.base.Enabled
+                                                                                 ' a form left disabled ends here, for the assertions to say so
+                                                                                 n.Enabled = True
+                                                                                 n.Close()
+                                                                             End Sub))
+                                         End If
+                                         Return True
+                                     End Function)
+            esami.btnNavigatore.PerformClick()
+        End Using
+        Assert.Equal("True True False True", passi)
+        Assert.True(esami.Enabled)
+        esami.Hide()
+    End Sub
 End Class
