@@ -383,7 +383,7 @@ Public Class AnagrafeTests
     <Fact>
     Public Sub GuideCertificateDalRegistroModificaUnaGuida()
         Dim id = Candidato("GUIOBBANA", "IN")
-        Sql("INSERT INTO guiobb (iscritti_cod_ana, progr, tipo, datag, orain, orafi, targa, uffi, cognome, nome) VALUES (@p0,'1','B','2026-03-10','10:00','11:00','AB123CD','011','BIANCHI','LUCA')", id)
+        Sql("INSERT INTO guiobb (iscritti_cod_ana, progr, tipo, datag, orain, orafi, targa, uffi, cognome, nome) VALUES (@p0,'1','B','2031-05-06','10:00','11:00','AB123CD','011',@p1,'ANNA')", id, "GUIOBBANA" & Giro)
         Dim f = Registro("GUIOBBANA")
         f.BtnSeleziona.Visible = True
         f.BtnSeleziona.Tag = "guideobb"
