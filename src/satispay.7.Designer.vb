@@ -2,6 +2,15 @@
 ' and layout of the controls that Part2/4/5 set up, and those nothing sets up, from the captions and the code.
 Partial Class satispay
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso Me.Modal AndAlso Me.Visible Then Me.Close()
+            If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
