@@ -375,13 +375,19 @@ Partial Class newguide
 
     Private Sub stPiano_Click(sender As Object, e As EventArgs) Handles stPiano.Click, antStPiano.Click, stSelez.Click, antStSelez.Click
         soloSelezione = (sender Is stSelez Or sender Is antStSelez)
-        ' Set before the print and kept: Mono sends the job with the orientation it reads after EndPrint.
-        documentodastampare.DefaultPageSettings.Landscape = True
         If sender Is antStPiano Or sender Is antStSelez Then
             anteprima.ShowDialog()
         ElseIf finestrastampa.ShowDialog() = DialogResult.OK Then
             documentodastampare.Print()
         End If
+    End Sub
+
+    Private Sub documentodastampare_BeginPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.BeginPrint
+        documentodastampare.DefaultPageSettings.Landscape = True
+    End Sub
+
+    ' The orientation is kept after the print: Mono sends the job with the one it reads after EndPrint.
+    Private Sub documentodastampare_EndPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles documentodastampare.EndPrint
     End Sub
 
     Private Sub documentodastampare_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage
