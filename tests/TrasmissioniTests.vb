@@ -88,11 +88,24 @@ Public Class TrasmissioniTests
     <Fact>
     Public Sub RichiestaConCodiceFiscaleErratoNonParte()
         Dim f = Esame("NERI", "SBAGLIATO")
-        Using w As New DialogWatcher()
-            Invia(f, "operaz1")
+        f.TIPOISCR.SelectedIndex = 1
+        ' Trasmiss opened by the form's button, as the user does: its refusal ends it inside its ShowDialog.
+        Dim aperto = False
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is GarbeTo.Trasmiss Then Return False
+                                         If Not aperto Then
+                                             aperto = True
+                                             CType(d.Controls.Find("operaz1", True)(0), CheckBox).Checked = True
+                                             d.BeginInvoke(New MethodInvoker(AddressOf CType(d, GarbeTo.Trasmiss).invio.PerformClick))
+                                         End If
+                                         Return True
+                                     End Function)
+            f.btmTrasm.PerformClick()
             Assert.Contains(w.Seen, Function(s) s.Contains("Codice Fiscale"))
         End Using
+        Assert.True(aperto)
         Assert.Equal("", f.PROTOCO.Text)
+        Assert.True(f.Enabled AndAlso f.CanFocus, "the practice form is left disabled")
     End Sub
 
     Private Shared Function Portale(azione As String, valore As String, pin As String) As GarbeTo.connessioneportalenew
