@@ -267,9 +267,11 @@ Public Class Trasmissioni2Tests
         v.TIPOISCR.SelectedIndex = 1
         v.prefprot.Text = "TO"
         v.ESAM1.Checked = False
+        v.ESAM2.Checked = False
         v.ESAM3.Checked = True
         v.riccodfisc.Text = "DPGNNA90A41L219X"
         v.ESAM4.Checked = True
+        v.ricstatorich.SelectedIndex = 0
         v.dalesami.MyDate.Text = Today.AddDays(-3).ToString("dd/MM/yyyy")
         v.alesami.MyDate.Text = Today.ToString("dd/MM/yyyy")
         Dim righe = Function() v.eleRicerca.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("elecognome").Value & "|" & r.Cells("elestato").Value).ToList()
