@@ -204,7 +204,9 @@ Public Class GuideTests
         Using w As New DialogWatcher(Function(d)
                                          If Not d.Text.StartsWith("Salva File Teorie") Then Return False
                                          ' Mono's save dialog: the combo with the proposed name takes the path, then Save.
-                                         d.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("Salva_File_")).Text = destinazione
+                                         Dim nome = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Text.StartsWith("Salva_File_"))
+                                         If nome Is Nothing Then Return True ' not laid out yet: the next tick
+                                         nome.Text = destinazione
                                          d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
                                          Return True
                                      End Function)
