@@ -198,9 +198,7 @@ Partial Public Class iscrCerMed
 
     Private Sub STAEST_SelectedIndexChanged(sender As Object, e As EventArgs) Handles STAEST.SelectedIndexChanged
         domanda = True
-        If Locn.Text.Trim <> "" Then Exit Sub
-        SiglaEst.Text = If(STAEST.SelectedIndex > 0, frmmenu.Desteri.Item("sigla", STAEST.SelectedIndex - 1).Value.ToString, "")
-        CODCODF.Text = If(STAEST.SelectedIndex > 0, frmmenu.Desteri.Item("codf", STAEST.SelectedIndex - 1).Value.ToString, "")
+        statoesteroiscr(Me)
     End Sub
 
     Private Sub STAEST_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles STAEST.Validating

@@ -112,9 +112,7 @@ Partial Public Class iscrCorso
 
     Private Sub STAEST_SelectedIndexChanged(sender As Object, e As EventArgs) Handles STAEST.SelectedIndexChanged
         domanda = True
-        If Locn.Text.Trim <> "" Then Exit Sub
-        SiglaEst.Text = If(STAEST.SelectedIndex > 0, frmmenu.Desteri.Item("sigla", STAEST.SelectedIndex - 1).Value.ToString, "")
-        CODCODF.Text = If(STAEST.SelectedIndex > 0, frmmenu.Desteri.Item("codf", STAEST.SelectedIndex - 1).Value.ToString, "")
+        statoesteroiscr(Me)
     End Sub
 
     ''' <summary>Shows the panel of the enrolment type: points recovery, C.Q.C. course or A.D.R. course.</summary>
