@@ -4,7 +4,7 @@
 set -e
 cd "$(dirname "$0")"
 export MONO_IOMAP=all LANG=it_IT.UTF-8 DOTNET_CLI_UI_LANGUAGE=en
-command -v mono >/dev/null && command -v mysqld_safe >/dev/null && command -v cupsd >/dev/null || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth mariadb-server cups-daemon cups-client; }
+command -v mono >/dev/null && command -v mysqld_safe >/dev/null && command -v cupsd >/dev/null && fc-list | grep -q Liberation || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth mariadb-server cups-daemon cups-client fonts-liberation; }
 bash db/start.sh
 bash .ci/printer.sh
 dotnet build stubs/services/StubServer.vbproj -nologo -v q
