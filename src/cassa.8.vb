@@ -30,12 +30,12 @@ Partial Public Class cassa
         cmbPagam.SelectedIndex = 0
         cmbIva.SelectedIndex = 0
         elIva.SelectedIndex = 0
-        ' Only the designer's columns are shown, in rows high enough for their font (Mono leaves
-        ' the selected row blank when it is lower).
+        ' Only the designer's columns are shown, in rows high enough for their font (Mono draws
+        ' no text in a cell lower than its line; the first row, under hidden headers, has a top border).
         For Each g In {dgSelEle, dgSelDett, eleModelli, eledettagli, eledettfree, dgRic}
             g.AutoGenerateColumns = False
         Next
-        dgSelEle.RowTemplate.Height = 22 : dgSelDett.RowTemplate.Height = 22
+        dgSelEle.RowTemplate.Height = 23 : dgSelDett.RowTemplate.Height = 23
         caricadatifatt()
         cbAutArc.Items.Clear()
         cbAutArc.Items.AddRange(codautos.Items.Cast(Of Object).ToArray)
