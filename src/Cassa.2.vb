@@ -392,7 +392,7 @@ Partial Public Class cassa
         For rigadettor As Integer = 0 To dgDett.Rows.Count - 1
             moduloriga = rtBody.Text
             impobruttoriga = dgDett.Item("dgImpDett", rigadettor).Value.ToString.Replace("€", "").Replace(" ", "")
-            impototriga = dgDett.Item("dgTotDett", rigadettor).Value.ToString
+            impototriga = dgDett.Item("dgTotDett", rigadettor).Value.ToString.Replace("€", "").Replace(" ", "")
             aliquota = dgDett.Item("dgIvaScoDett", rigadettor).Value.ToString
             ' This keeps only the first three characters, the same code prefix used for the
             ' exemption blocks. Two-character numeric rates pass through unchanged.
@@ -403,7 +403,6 @@ Partial Public Class cassa
             DescrRiga = WrapTextEmail(DescrRiga, 20)
             moduloriga = moduloriga.Replace("xxdettagliosingoloxx", DescrRiga)
             moduloriga = moduloriga.Replace("xxivaxx", aliquota)
-            moduloriga = moduloriga.Replace("xximportodettaglioxx", impobruttoriga)
             ' The quantity and unit price placeholder is matched as one token, hyphen included.
             moduloriga = moduloriga.Replace("xxqtaxx-xximportosingoloxx", "qta " & dgDett.Item("dgqtaDett", rigadettor).Value.ToString() & " - prz " & impobruttoriga)
             moduloriga = moduloriga.Replace("xximportodettaglioxx", impototriga)

@@ -93,7 +93,7 @@ Partial Public Class cassa
         For i As Integer = 0 To dgDett.Rows.Count - 1
             newBody = rtBody.Text
             impBody = dgDett("dgImpDett", i).Value.ToString.Replace("€", "").Replace(" ", "")
-            totBody = dgDett("dgTotDett", i).Value.ToString
+            totBody = dgDett("dgTotDett", i).Value.ToString.Replace("€", "").Replace(" ", "")
             ivaBody = dgDett("dgIvaScoDett", i).Value.ToString
             ' Codes longer than three characters are cut to their short code. Codes of three
             ' characters or fewer print unchanged.
@@ -104,7 +104,6 @@ Partial Public Class cassa
             newtes = WrapTextEmail(newtes, 20)
             newBody = newBody.Replace("xxdettagliosingoloxx", newtes)
             newBody = newBody.Replace("xxivaxx", ivaBody)
-            newBody = newBody.Replace("xximportodettaglioxx", impBody)
             newBody = newBody.Replace("xxqtaxx-xximportosingoloxx", "qta " & dgDett("dgqtaDett", i).Value.ToString & " - prz " & impBody)
             newBody = newBody.Replace("xximportodettaglioxx", totBody)
             newEsen += newBody

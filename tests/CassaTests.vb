@@ -124,6 +124,10 @@ Public Class CassaTests
         Using c As New WebClient()
             Dim posta = c.DownloadString(Base() & "smtp/messages")
             Assert.Contains("allievo@prova.it", posta)
+            ' The mail's line of 2 × 25,00 reads its amount, 50,00.
+            Dim dati = Newtonsoft.Json.Linq.JArray.Parse(posta).Last()("data").ToString
+            Dim corpo = Text.Encoding.UTF8.GetString(Convert.FromBase64String(dati.Substring(dati.IndexOf(vbLf & vbLf))))
+            Assert.Contains("qta 2 - prz 25,00</td><td>22</td><td align=""right"">50,00</td>", corpo)
         End Using
         f.Button1.PerformClick()
         f.Button9.PerformClick()
@@ -682,7 +686,7 @@ Public Class CassaTests
             Assert.Single(w.Seen)
         End Using
         Dim ricevuta = String.Join(" ", f.wb1.RigheTesto())
-        For Each atteso In {"LEZIONE TEORIA", "GUIDA PRATICA", "VISITA MEDICA", "qta 2 - prz 42,25", "220,50", "DOCUMENTO N. " & f.txtIdade.Text}
+        For Each atteso In {"LEZIONE TEORIA", "GUIDA PRATICA", "VISITA MEDICA", "qta 2 - prz 42,25  22  84,50", "220,50", "DOCUMENTO N. " & f.txtIdade.Text}
             Assert.Contains(atteso, ricevuta)
         Next
         f.Dispose()
