@@ -177,34 +177,34 @@ Partial Class resocon
         'labTotali
         '
         Me.labTotali.Name = "labTotali"
-        Me.labTotali.Location = New System.Drawing.Point(654, 26)
+        Me.labTotali.Location = New System.Drawing.Point(925, 270)
         Me.labTotali.Size = New System.Drawing.Size(130, 20)
         Me.labTotali.Text = ""
-        Me.GroupTuttoOp.Controls.Add(Me.labTotali)
+        Me.Panel2.Controls.Add(Me.labTotali)
         '
         'labTotGui
         '
         Me.labTotGui.Name = "labTotGui"
-        Me.labTotGui.Location = New System.Drawing.Point(790, 26)
+        Me.labTotGui.Location = New System.Drawing.Point(415, 270)
         Me.labTotGui.Size = New System.Drawing.Size(130, 20)
         Me.labTotGui.Text = ""
-        Me.GroupTuttoOp.Controls.Add(Me.labTotGui)
+        Me.Panel2.Controls.Add(Me.labTotGui)
         '
         'labTotAcc
         '
         Me.labTotAcc.Name = "labTotAcc"
-        Me.labTotAcc.Location = New System.Drawing.Point(8, 252)
+        Me.labTotAcc.Location = New System.Drawing.Point(158, 270)
         Me.labTotAcc.Size = New System.Drawing.Size(130, 20)
         Me.labTotAcc.Text = ""
-        Me.GroupTuttoOp.Controls.Add(Me.labTotAcc)
+        Me.Panel2.Controls.Add(Me.labTotAcc)
         '
         'labTotCassa
         '
         Me.labTotCassa.Name = "labTotCassa"
-        Me.labTotCassa.Location = New System.Drawing.Point(144, 252)
+        Me.labTotCassa.Location = New System.Drawing.Point(670, 270)
         Me.labTotCassa.Size = New System.Drawing.Size(130, 20)
         Me.labTotCassa.Text = ""
-        Me.GroupTuttoOp.Controls.Add(Me.labTotCassa)
+        Me.Panel2.Controls.Add(Me.labTotCassa)
         '
         'base
         '
@@ -280,14 +280,14 @@ Partial Class resocon
         '
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Location = New System.Drawing.Point(8, 1250)
-        Me.Panel2.Size = New System.Drawing.Size(660, 300)
+        Me.Panel2.Size = New System.Drawing.Size(1150, 300)
         Me.base.Controls.Add(Me.Panel2)
         '
         'operat0
         '
         Me.operat0.Name = "operat0"
         Me.operat0.Location = New System.Drawing.Point(8, 26)
-        Me.operat0.Size = New System.Drawing.Size(640, 220)
+        Me.operat0.Size = New System.Drawing.Size(1130, 220)
         Me.operat0.AllowUserToAddRows = False
         Me.operat0.RowHeadersVisible = False
         Me.operat0.ReadOnly = True
@@ -372,34 +372,34 @@ Partial Class resocon
         'labTot
         '
         Me.labTot.Name = "labTot"
-        Me.labTot.Location = New System.Drawing.Point(144, 252)
+        Me.labTot.Location = New System.Drawing.Point(925, 250)
         Me.labTot.Size = New System.Drawing.Size(130, 20)
-        Me.labTot.Text = ""
-        Me.PanDett.Controls.Add(Me.labTot)
+        Me.labTot.Text = "TOT. AUTOSCUOLA"
+        Me.Panel2.Controls.Add(Me.labTot)
         '
         'labCassa
         '
         Me.labCassa.Name = "labCassa"
-        Me.labCassa.Location = New System.Drawing.Point(280, 252)
+        Me.labCassa.Location = New System.Drawing.Point(670, 250)
         Me.labCassa.Size = New System.Drawing.Size(130, 20)
-        Me.labCassa.Text = ""
-        Me.PanDett.Controls.Add(Me.labCassa)
+        Me.labCassa.Text = "TOT. SCONTRINI"
+        Me.Panel2.Controls.Add(Me.labCassa)
         '
         'labGuide
         '
         Me.labGuide.Name = "labGuide"
-        Me.labGuide.Location = New System.Drawing.Point(416, 252)
+        Me.labGuide.Location = New System.Drawing.Point(415, 250)
         Me.labGuide.Size = New System.Drawing.Size(130, 20)
-        Me.labGuide.Text = ""
-        Me.PanDett.Controls.Add(Me.labGuide)
+        Me.labGuide.Text = "TOT. GUIDE"
+        Me.Panel2.Controls.Add(Me.labGuide)
         '
         'labAcc
         '
         Me.labAcc.Name = "labAcc"
-        Me.labAcc.Location = New System.Drawing.Point(552, 252)
+        Me.labAcc.Location = New System.Drawing.Point(158, 250)
         Me.labAcc.Size = New System.Drawing.Size(130, 20)
-        Me.labAcc.Text = ""
-        Me.PanDett.Controls.Add(Me.labAcc)
+        Me.labAcc.Text = "TOT. ACCONTI"
+        Me.Panel2.Controls.Add(Me.labAcc)
         '
         'panScontrini
         '
@@ -489,6 +489,12 @@ Partial Class resocon
         Me.eletotale0.Name = "eletotale0"
         Me.eletotale0.HeaderText = "TOTALE"
         Me.operat0.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.elecodiceoperatore0, Me.elenomeoperatore0, Me.elecancellato0, Me.eletotacconti0, Me.eletotacconties0, Me.eletotaccontiAN0, Me.eletotguide0, Me.eletotguidees0, Me.eletotguideAN0, Me.elesco0, Me.elescoes0, Me.elescoAN0, Me.eletotaleC0, Me.eletotaleE0, Me.eletotale0})
+        ' The operator 150 wide and three columns of 85 for each kind (deposits, lessons, cash, totals):
+        ' the school's totals below it stand at the start of their kind, where operat0_Scroll moves them from.
+        For Each c As System.Windows.Forms.DataGridViewColumn In Me.operat0.Columns
+            c.Width = 85
+        Next
+        Me.elenomeoperatore0.Width = 150
         '
         'dettaglitotali columns
         '

@@ -5,10 +5,9 @@ Partial Public Class resocon
 
     ''' <summary>
     ''' Daily elaboration: for the date and school chosen (all with "****") collects the paid
-    ''' lessons and exams of each operator (trovaguide) and the receipts of the cash desk
-    ''' (scontrini, voids subtracted) into dtRisultato, then the totals per operator (cash and
-    ''' electronic) and the overall total. Payments on account have no table in the program's SQL
-    ''' and stay at zero.
+    ''' lessons and exams of each operator (trovaguide), the receipts of the cash desk
+    ''' (scontrini, voids subtracted) and the payments on account (contab) into dtRisultato, then
+    ''' the totals per operator (cash and electronic), the school's totals and the overall total.
     ''' </summary>
     Private Sub btmElabora_Click(sender As Object, e As EventArgs) Handles btmElabora.Click
         If Not IsDate(dataelabora.MyDate.Text) Then
@@ -43,9 +42,21 @@ Partial Public Class resocon
                         End While
                     End Using
                 End Using
+                Using cmd As New MySqlCommand("select interno.codautos, interno.datiscr, interno.tipoiscrn, iscritti.cogn, iscritti.nom, contab.operatori_idoperatori, contab.acconto from contab " &
+                        "inner join iscritti on iscritti.cod_ana = contab.iscritti_cod_ana inner join interno on interno.iscritti_cod_ana = contab.iscritti_cod_ana " &
+                        "where contab.data_acconto = @giorno and (@scuola = '****' or interno.codautos = @scuola)", cn)
+                    cmd.Parameters.AddWithValue("@giorno", giorno.ToString("yyyy-MM-dd"))
+                    cmd.Parameters.AddWithValue("@scuola", scuola)
+                    Using rdr = cmd.ExecuteReader
+                        While rdr.Read
+                            dtRisultato.Rows.Add(rdr("codautos"), rdr("cogn"), rdr("nom"), rdr("datiscr"), rdr("tipoiscrn"),
+                                                 rdr("acconto").ToString, giorno, "ACCONTI", rdr("operatori_idoperatori").ToString, "", "C")
+                        End While
+                    End Using
+                End Using
             End Using
         Catch ex As Exception
-            msgeca.avviso.Text = "Errore durante l'elaborazione degli incassi di cassa :" & vbLf & ex.Message
+            msgeca.avviso.Text = "Errore durante l'elaborazione degli incassi di cassa e degli acconti :" & vbLf & ex.Message
             msgeca.ShowDialog()
         End Try
         Bs.DataSource = dtRisultato
@@ -60,6 +71,7 @@ Partial Public Class resocon
             eleOperatori("eleContanti", i).Value = contanti
             eleOperatori("eleElettronico", i).Value = elettronico
             eleOperatori("eleTotali", i).Value = contanti + elettronico
+            operat0("eletotacconti0", i).Value = somma(Function(r) r("tipologia").ToString = "ACCONTI")
             operat0("eletotguide0", i).Value = somma(Function(r) r("tipologia").ToString = "GUIDE")
             operat0("elesco0", i).Value = somma(Function(r) r("tipologia").ToString = "CASSA" AndAlso r("tipoiscrizione").ToString = "VENDITA")
             operat0("elescoAN0", i).Value = somma(Function(r) r("tipoiscrizione").ToString = "ANNULLO")
@@ -69,6 +81,12 @@ Partial Public Class resocon
             totale += contanti + elettronico
         Next
         Ltotincasso.Text = totale.ToString("C")
+        ' The school's row of the print: the operators' deposits, lessons and receipts, and their total.
+        Dim totcol = Function(col As String) operat0.Rows.Cast(Of DataGridViewRow).Sum(Function(r) CDbl(r.Cells(col).Value))
+        labTotAcc.Text = totcol("eletotacconti0").ToString("C")
+        labTotGui.Text = totcol("eletotguide0").ToString("C")
+        labTotCassa.Text = (totcol("elesco0") + totcol("elescoAN0")).ToString("C")
+        labTotali.Text = Ltotincasso.Text
         ' The detail of the operator already selected in operat0 (its selection does not change).
         operat4_SelectionChanged(operat0, EventArgs.Empty)
     End Sub

@@ -227,14 +227,40 @@ Public Class CassaTests
         Return f
     End Function
 
+    ''' <summary>
+    ''' A deposit of a candidate of TO0001 taken today through the deposits form, then today's summary: the
+    ''' operator's cash is his receipts, deposits (and lessons), and the school's row of the print adds up.
+    ''' </summary>
     <Fact>
-    Public Sub Resocon_DailyIncomeSumsTheReceiptsOfTheOperator()
+    Public Sub Resocon_DailyIncomeSumsTheReceiptsAndDepositsOfTheOperator()
+        Sql("INSERT INTO iscritti (cogn, nom) VALUES ('RESOCONACCONTO','MARIO')")
+        GarbeTo.modulo.codicecandidatoricerca = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, datiscr) VALUES (@p0,'TO0001','IN',CURDATE())", GarbeTo.modulo.codicecandidatoricerca)
+        Dim a As New GarbeTo.acconti()
+        a.lcodaut.Text = "TO0001"
+        a.Show()
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d IsNot GarbeTo.firstAcco Then Return False
+                                         CType(d, GarbeTo.firstAcco).timpo.Text = "95"
+                                         CType(d, GarbeTo.firstAcco).btnConf.PerformClick()
+                                         Return True
+                                     End Function)
+            a.btnAdd.PerformClick()
+        End Using
+        a.Dispose()
         Dim f = ResocontoDiOggi("GUIDA PRATICA RESOCON")
         Dim riga = f.eleOperatori.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("elecodiceoperatore").Value.ToString = "1")
         Dim atteso = CDbl(Sql("SELECT SUM(d.importo * IF(s.tiposco = 'A', -1, 1)) FROM scontrini.scontrino s JOIN scontrini.dettscontrino d ON d.scontrino_idscontrino = s.idscontrino " &
                               "WHERE DATE(s.dataoraade) = CURDATE() AND s.codaut = 'TO0001' AND s.operatore = 1 AND s.tippag = 'C'").Rows(0)(0))
-        Assert.True(atteso >= 50)
-        Assert.Equal(atteso, CDbl(riga.Cells("eleContanti").Value), 2)
+        Dim acconti = CDbl(Sql("SELECT SUM(c.acconto) FROM contab c JOIN interno i ON i.iscritti_cod_ana = c.iscritti_cod_ana " &
+                               "WHERE c.data_acconto = CURDATE() AND i.codautos = 'TO0001' AND c.operatori_idoperatori = 1").Rows(0)(0))
+        Assert.True(atteso >= 50 AndAlso acconti >= 95)
+        Assert.Equal(atteso + acconti + CDbl(f.operat0("eletotguide0", riga.Index).Value), CDbl(riga.Cells("eleContanti").Value), 2)
+        Assert.Equal(acconti, CDbl(f.operat0("eletotacconti0", riga.Index).Value), 2)
+        ' The school's row: TOT. ACCONTI + TOT. GUIDE + TOT. SCONTRINI = TOT. AUTOSCUOLA = the day's income.
+        Dim scuola = {f.labTotAcc, f.labTotGui, f.labTotCassa}.Select(Function(l) CDbl(l.Text.Replace("€", ""))).ToArray
+        Assert.True(scuola(0) >= acconti AndAlso f.labTotali.Text = f.Ltotincasso.Text, String.Join(" | ", {f.labTotAcc.Text, f.labTotGui.Text, f.labTotCassa.Text, f.labTotali.Text}))
+        Assert.Equal(CDbl(f.Ltotincasso.Text.Replace("€", "")), scuola.Sum(), 2)
         f.Dispose()
     End Sub
 
