@@ -41,16 +41,13 @@ Partial Public Class resocon
                                                  rdr("operatore").ToString, rdr("iva").ToString, rdr("tippag").ToString)
                         End While
                     End Using
-                End Using
-                Using cmd As New MySqlCommand("select interno.codautos, interno.datiscr, interno.tipoiscrn, iscritti.cogn, iscritti.nom, contab.operatori_idoperatori, contab.acconto from contab " &
+                    ' The day's deposits of the school's candidates (contab), with the same parameters.
+                    cmd.CommandText = "select interno.codautos, interno.datiscr, interno.tipoiscrn, iscritti.cogn, iscritti.nom, contab.operatori_idoperatori, contab.acconto from contab " &
                         "inner join iscritti on iscritti.cod_ana = contab.iscritti_cod_ana inner join interno on interno.iscritti_cod_ana = contab.iscritti_cod_ana " &
-                        "where contab.data_acconto = @giorno and (@scuola = '****' or interno.codautos = @scuola)", cn)
-                    cmd.Parameters.AddWithValue("@giorno", giorno.ToString("yyyy-MM-dd"))
-                    cmd.Parameters.AddWithValue("@scuola", scuola)
+                        "where contab.data_acconto = @giorno and (@scuola = '****' or interno.codautos = @scuola)"
                     Using rdr = cmd.ExecuteReader
                         While rdr.Read
-                            dtRisultato.Rows.Add(rdr("codautos"), rdr("cogn"), rdr("nom"), rdr("datiscr"), rdr("tipoiscrn"),
-                                                 rdr("acconto").ToString, giorno, "ACCONTI", rdr("operatori_idoperatori").ToString, "", "C")
+                            dtRisultato.Rows.Add(rdr("codautos"), rdr("cogn"), rdr("nom"), rdr("datiscr"), rdr("tipoiscrn"), rdr("acconto").ToString, giorno, "ACCONTI", rdr("operatori_idoperatori").ToString, "", "C")
                         End While
                     End Using
                 End Using
