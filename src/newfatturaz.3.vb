@@ -159,6 +159,7 @@ Partial Public Class newfatturaz
         arubafattura.labchiamante.Text = "newfatturaz"
         arubafattura.codricercafattura.Text = If(sender Is btmedit, elefatture("codfatt", elefatture.CurrentRow.Index).Value.ToString, "0")
         arubafattura.ShowDialog()
+        arubafattura.Dispose()
         CaricaDatiGriglia(elefatture, 0, 0)
     End Sub
 

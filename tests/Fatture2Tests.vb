@@ -84,6 +84,28 @@ Public Class Fatture2Tests
     End Sub
 
     <Fact>
+    Public Sub Newfatturaz_OpensEachInvoiceInAFreshEditor()
+        Dim a = Fattura("TD01", Now.ToString("yyyy-MM-dd"), "CORSO TEORICO", 100)
+        Dim b = Fattura("TD01", Now.ToString("yyyy-MM-dd"), "ESAME TEORIA", 50)
+        Dim f = GarbeTo.My.MyProject.Forms.newfatturaz
+        Dim aperti As New List(Of String)
+        Using w As New DialogWatcher(Function(d)
+                                         Dim e = TryCast(d, GarbeTo.arubafattura)
+                                         If e IsNot Nothing Then aperti.Add(String.Join("|", e.elefatture.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("eledescrizione").Value)) & "|" & e.totFatt.Text)
+                                         Return False
+                                     End Function)
+            f.Show()
+            For Each id In {a, b}
+                f.elefatture.CurrentCell = f.elefatture.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("codfatt").Value.ToString = id.ToString).Cells("elenfb")
+                f.btmedit.PerformClick()
+            Next
+            f.btmadd.PerformClick()
+        End Using
+        Assert.Equal({"CORSO TEORICO|" & (122.0).ToString("C"), "ESAME TEORIA|" & (61.0).ToString("C"), "|"}, aperti)
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Arubafattura_LinksAnEarlierInvoice()
         Sql("UPDATE efatture SET numero = 4321 WHERE idfatt = @p0", Fattura("TD01", "2002-05-06", "CORSO", 100))
         Dim f As New GarbeTo.arubafattura()
