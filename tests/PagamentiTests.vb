@@ -396,17 +396,34 @@ Public Class PagamentiTests
         s.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' Where a control draws: a caption, the line of its text, its font's height from its top (the box Windows
+    ''' gives an AutoSize label, where Mono draws the letters too in a box 3 px taller); another control, its box.
+    ''' </summary>
+    Private Shared Function Disegno(c As Control) As Rectangle
+        Dim l = TryCast(c, Label)
+        If l Is Nothing OrElse Not l.AutoSize Then Return c.Bounds
+        Return New Rectangle(l.Location, New Size(l.Width, Math.Min(l.Height, l.Font.Height)))
+    End Function
+
+    ''' <summary>The shown controls of a panel, each inside it and none over another; each box of the list has its caption just above it.</summary>
+    Private Shared Function AlloroPosto(pannello As Control, ParamArray caselle As Control()) As List(Of Control)
+        Dim campi = pannello.Controls.Cast(Of Control).Where(Function(c) c.Visible).ToList
+        For Each c In campi
+            Assert.True(pannello.ClientRectangle.Contains(Disegno(c)), c.Name & " " & Disegno(c).ToString & " esce dal pannello")
+            Dim sopra = campi.Find(Function(x) x IsNot c AndAlso Disegno(x).IntersectsWith(Disegno(c)))
+            Assert.True(sopra Is Nothing, c.Name & " " & Disegno(c).ToString & " incontra " & If(sopra Is Nothing, "", sopra.Name & " " & Disegno(sopra).ToString))
+        Next
+        For Each casella In caselle
+            Assert.True(campi.Exists(Function(x) TypeOf x Is Label AndAlso x.Text <> "" AndAlso Math.Abs(x.Left - casella.Left) <= 8 AndAlso Disegno(x).Bottom <= casella.Top AndAlso Disegno(x).Bottom >= casella.Top - 10), casella.Name & " senza didascalia")
+        Next
+        Return campi
+    End Function
+
     <Fact>
     Public Sub Satispay_FreePaymentFieldsSitInTheirPlacesWithTheirCaptions()
         Dim s = PagamentoLibero()
-        Dim campi = s.gbPagofree.Controls.Cast(Of Control).Where(Function(c) c.Visible).ToList
-        For Each c In campi
-            Assert.True(s.gbPagofree.ClientRectangle.Contains(c.Bounds), c.Name & " esce dal pannello")
-            Assert.DoesNotContain(campi, Function(x) x IsNot c AndAlso x.Bounds.IntersectsWith(c.Bounds))
-        Next
-        For Each casella In {s.txtniuv, s.txtcodEC}
-            Assert.Contains(campi, Function(x) TypeOf x Is Label AndAlso x.Text <> "" AndAlso Math.Abs(x.Left - casella.Left) <= 8 AndAlso x.Bottom <= casella.Top AndAlso x.Bottom >= casella.Top - 10)
-        Next
+        AlloroPosto(s.gbPagofree, s.txtniuv, s.txtcodEC)
         Assert.True(s.txtniuv.TabIndex < s.txtcodEC.TabIndex AndAlso s.txtcodEC.TabIndex < s.txtimpo.TabIndex)
         s.Dispose()
     End Sub
