@@ -796,8 +796,8 @@ Partial Class satispay
         'gbTerzi
         '
         Me.gbTerzi.Name = "gbTerzi"
-        Me.gbTerzi.Location = New System.Drawing.Point(8, 8)
-        Me.gbTerzi.Size = New System.Drawing.Size(1094, 640)
+        Me.gbTerzi.Location = New System.Drawing.Point(8, 0)
+        Me.gbTerzi.Size = New System.Drawing.Size(1094, 678)
         Me.gbTerzi.Visible = False
         Me.gbTerzi.Text = ""
         '
@@ -871,15 +871,13 @@ Partial Class satispay
         '
         'cbCategoria
         '
+        Me.cbCategoria.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbCategoria.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cbCategoria.Location = New System.Drawing.Point(290, 252)
         Me.gbTerzi.Controls.Add(Me.cbCategoria)
         '
         'Label44
         '
-        Me.Label44.Name = "Label44"
-        Me.Label44.Location = New System.Drawing.Point(8, 26)
-        Me.Label44.Size = New System.Drawing.Size(130, 20)
-        Me.Label44.Text = ""
-        Me.gbTerzi.Controls.Add(Me.Label44)
         '
         'Label45
         '
@@ -895,25 +893,24 @@ Partial Class satispay
         '
         'Button10
         '
-        Me.Button10.Name = "Button10"
-        Me.Button10.Location = New System.Drawing.Point(144, 26)
-        Me.Button10.Size = New System.Drawing.Size(110, 32)
-        Me.Button10.Text = "CHIUDI"
-        Me.gbTerzi.Controls.Add(Me.Button10)
         '
         'Label53
         '
+        Me.Label53.AutoSize = True
+        Me.Label53.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label53.ForeColor = System.Drawing.Color.White
         Me.Label53.Name = "Label53"
-        Me.Label53.Location = New System.Drawing.Point(260, 26)
-        Me.Label53.Size = New System.Drawing.Size(130, 20)
-        Me.Label53.Text = ""
+        Me.Label53.Location = New System.Drawing.Point(26, 231)
+        Me.Label53.Text = "TARIFFARIO"
         Me.gbTerzi.Controls.Add(Me.Label53)
         '
         'cbTariffari
         '
+        Me.cbTariffari.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbTariffari.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbTariffari.Name = "cbTariffari"
-        Me.cbTariffari.Location = New System.Drawing.Point(396, 26)
-        Me.cbTariffari.Size = New System.Drawing.Size(150, 22)
+        Me.cbTariffari.Location = New System.Drawing.Point(26, 252)
+        Me.cbTariffari.Size = New System.Drawing.Size(248, 27)
         Me.gbTerzi.Controls.Add(Me.cbTariffari)
         '
         'cbTotale
@@ -1000,21 +997,9 @@ Partial Class satispay
         '
         'dgTariffe
         '
-        Me.dgTariffe.Name = "dgTariffe"
-        Me.dgTariffe.Location = New System.Drawing.Point(8, 64)
-        Me.dgTariffe.Size = New System.Drawing.Size(640, 220)
-        Me.dgTariffe.AllowUserToAddRows = False
-        Me.dgTariffe.RowHeadersVisible = False
-        Me.dgTariffe.ReadOnly = True
-        Me.gbTerzi.Controls.Add(Me.dgTariffe)
         '
         'Label43
         '
-        Me.Label43.Name = "Label43"
-        Me.Label43.Location = New System.Drawing.Point(654, 64)
-        Me.Label43.Size = New System.Drawing.Size(130, 20)
-        Me.Label43.Text = ""
-        Me.gbTerzi.Controls.Add(Me.Label43)
         '
         'txtbarcode
         '
@@ -1026,62 +1011,49 @@ Partial Class satispay
         'Button7
         '
         Me.Button7.Name = "Button7"
-        Me.Button7.Location = New System.Drawing.Point(790, 64)
-        Me.Button7.Size = New System.Drawing.Size(110, 32)
+        Me.Button7.Location = New System.Drawing.Point(26, 593)
+        Me.Button7.Size = New System.Drawing.Size(89, 77)
         Me.Button7.Text = "CHIUDI"
+        Me.Button7.BackColor = System.Drawing.SystemColors.ScrollBar
+        Me.Button7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button7.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbTerzi.Controls.Add(Me.Button7)
         '
         'btnCF
         '
         Me.btnCF.Name = "btnCF"
-        Me.btnCF.Location = New System.Drawing.Point(8, 290)
-        Me.btnCF.Size = New System.Drawing.Size(110, 32)
+        Me.btnCF.Location = New System.Drawing.Point(818, 223)
+        Me.btnCF.Size = New System.Drawing.Size(213, 30)
         Me.btnCF.Text = "CALCOLA C.F."
+        Me.btnCF.BackColor = System.Drawing.SystemColors.ScrollBar
+        Me.btnCF.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnCF.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbTerzi.Controls.Add(Me.btnCF)
         '
         'CODCODF
         '
-        Me.CODCODF.Name = "CODCODF"
-        Me.CODCODF.Location = New System.Drawing.Point(124, 290)
-        Me.CODCODF.Size = New System.Drawing.Size(130, 20)
-        Me.CODCODF.Text = ""
-        Me.gbTerzi.Controls.Add(Me.CODCODF)
         '
         'Label42
         '
-        Me.Label42.Name = "Label42"
-        Me.Label42.Location = New System.Drawing.Point(260, 290)
-        Me.Label42.Size = New System.Drawing.Size(130, 20)
-        Me.Label42.Text = ""
-        Me.gbTerzi.Controls.Add(Me.Label42)
         '
         'Label48
         '
-        Me.Label48.Name = "Label48"
-        Me.Label48.Location = New System.Drawing.Point(396, 290)
-        Me.Label48.Size = New System.Drawing.Size(130, 20)
-        Me.Label48.Text = "AUTOSCUOLA"
-        Me.gbTerzi.Controls.Add(Me.Label48)
         '
         'codautos4
         '
-        Me.codautos4.Name = "codautos4"
-        Me.codautos4.Location = New System.Drawing.Point(532, 290)
-        Me.codautos4.Size = New System.Drawing.Size(150, 22)
-        Me.gbTerzi.Controls.Add(Me.codautos4)
         '
         'Panel3
         '
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Location = New System.Drawing.Point(8, 328)
-        Me.Panel3.Size = New System.Drawing.Size(660, 300)
+        Me.Panel3.Location = New System.Drawing.Point(26, 410)
+        Me.Panel3.Size = New System.Drawing.Size(716, 175)
         Me.gbTerzi.Controls.Add(Me.Panel3)
         '
         'dgCT
         '
         Me.dgCT.Name = "dgCT"
-        Me.dgCT.Location = New System.Drawing.Point(8, 26)
-        Me.dgCT.Size = New System.Drawing.Size(640, 220)
+        Me.dgCT.Location = New System.Drawing.Point(0, 0)
+        Me.dgCT.Size = New System.Drawing.Size(716, 175)
         Me.dgCT.AllowUserToAddRows = False
         Me.dgCT.RowHeadersVisible = False
         Me.dgCT.ReadOnly = True
@@ -1089,11 +1061,6 @@ Partial Class satispay
         '
         'Label49
         '
-        Me.Label49.Name = "Label49"
-        Me.Label49.Location = New System.Drawing.Point(674, 328)
-        Me.Label49.Size = New System.Drawing.Size(130, 20)
-        Me.Label49.Text = ""
-        Me.gbTerzi.Controls.Add(Me.Label49)
         '
         'btnCercaTerzi
         '
@@ -1101,17 +1068,20 @@ Partial Class satispay
         '
         'Label50
         '
+        Me.Label50.AutoSize = True
+        Me.Label50.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label50.ForeColor = System.Drawing.Color.White
         Me.Label50.Name = "Label50"
-        Me.Label50.Location = New System.Drawing.Point(810, 328)
-        Me.Label50.Size = New System.Drawing.Size(130, 20)
-        Me.Label50.Text = ""
+        Me.Label50.Location = New System.Drawing.Point(505, 172)
+        Me.Label50.Text = "LOC. ESTERA NASCITA"
         Me.gbTerzi.Controls.Add(Me.Label50)
         '
         'Loce
         '
+        Me.Loce.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Loce.Name = "Loce"
-        Me.Loce.Location = New System.Drawing.Point(8, 634)
-        Me.Loce.Size = New System.Drawing.Size(150, 22)
+        Me.Loce.Location = New System.Drawing.Point(510, 193)
+        Me.Loce.Size = New System.Drawing.Size(236, 26)
         Me.gbTerzi.Controls.Add(Me.Loce)
         '
         'Button3
@@ -1398,81 +1368,81 @@ Partial Class satispay
         'dgDettIUV columns
         '
         Me.dgDiuvniuv.Name = "dgDiuvniuv"
-        Me.dgDiuvniuv.HeaderText = "dgDiuvniuv"
+        Me.dgDiuvniuv.HeaderText = "Codice IUV"
         Me.dgDiuvEC.Name = "dgDiuvEC"
-        Me.dgDiuvEC.HeaderText = "dgDiuvEC"
+        Me.dgDiuvEC.HeaderText = "Codice Ente"
         Me.dgDiuvDest.Name = "dgDiuvDest"
-        Me.dgDiuvDest.HeaderText = "dgDiuvDest"
+        Me.dgDiuvDest.HeaderText = "Ente Creditore"
         Me.dgDiuvStPA.Name = "dgDiuvStPA"
-        Me.dgDiuvStPA.HeaderText = "dgDiuvStPA"
+        Me.dgDiuvStPA.HeaderText = "Stato IUV Ministero"
         Me.dgDiuvimp.Name = "dgDiuvimp"
-        Me.dgDiuvimp.HeaderText = "dgDiuvimp"
+        Me.dgDiuvimp.HeaderText = "Importo"
         Me.dgDiuvfee.Name = "dgDiuvfee"
-        Me.dgDiuvfee.HeaderText = "dgDiuvfee"
+        Me.dgDiuvfee.HeaderText = "Costo Commiss."
         Me.dgDiuvimptot.Name = "dgDiuvimptot"
-        Me.dgDiuvimptot.HeaderText = "dgDiuvimptot"
+        Me.dgDiuvimptot.HeaderText = "Totale Pagato"
         Me.dgDiuvidIuv.Name = "dgDiuvidIuv"
-        Me.dgDiuvidIuv.HeaderText = "dgDiuvidIuv"
+        Me.dgDiuvidIuv.HeaderText = "id iuv"
         Me.dgDiuvData.Name = "dgDiuvData"
-        Me.dgDiuvData.HeaderText = "dgDiuvData"
+        Me.dgDiuvData.HeaderText = "Data Pagam."
         Me.dgDiuvOpID.Name = "dgDiuvOpID"
-        Me.dgDiuvOpID.HeaderText = "dgDiuvOpID"
+        Me.dgDiuvOpID.HeaderText = "Identificativo di Pagamento"
         Me.dgDiuvStampa.Name = "dgDiuvStampa"
-        Me.dgDiuvStampa.HeaderText = "dgDiuvStampa"
+        Me.dgDiuvStampa.HeaderText = "RICEVUTA"
         Me.dgDiuvEsito.Name = "dgDiuvEsito"
-        Me.dgDiuvEsito.HeaderText = "dgDiuvEsito"
+        Me.dgDiuvEsito.HeaderText = "Esito Pagamento"
         Me.dgDettIUV.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgDiuvniuv, Me.dgDiuvEC, Me.dgDiuvDest, Me.dgDiuvStPA, Me.dgDiuvimp, Me.dgDiuvfee, Me.dgDiuvimptot, Me.dgDiuvidIuv, Me.dgDiuvData, Me.dgDiuvOpID, Me.dgDiuvStampa, Me.dgDiuvEsito})
         '
         'dgCT columns
         '
         Me.dgCTniuv.Name = "dgCTniuv"
-        Me.dgCTniuv.HeaderText = "dgCTniuv"
+        Me.dgCTniuv.HeaderText = "Codice IUV"
         Me.dgCTCE.Name = "dgCTCE"
-        Me.dgCTCE.HeaderText = "dgCTCE"
+        Me.dgCTCE.HeaderText = "Codice Ente"
         Me.dgCTstato.Name = "dgCTstato"
-        Me.dgCTstato.HeaderText = "dgCTstato"
+        Me.dgCTstato.HeaderText = "Stato IUV"
         Me.dgCTentecre.Name = "dgCTentecre"
-        Me.dgCTentecre.HeaderText = "dgCTentecre"
+        Me.dgCTentecre.HeaderText = "Ente Creditore"
         Me.dgCTImpIUV.Name = "dgCTImpIUV"
-        Me.dgCTImpIUV.HeaderText = "dgCTImpIUV"
+        Me.dgCTImpIUV.HeaderText = "Importo IUV"
         Me.dgCTfee.Name = "dgCTfee"
-        Me.dgCTfee.HeaderText = "dgCTfee"
+        Me.dgCTfee.HeaderText = "Costo Commiss."
         Me.dgCTimptot.Name = "dgCTimptot"
-        Me.dgCTimptot.HeaderText = "dgCTimptot"
+        Me.dgCTimptot.HeaderText = "Totale Pagato"
         Me.dgCTdatap.Name = "dgCTdatap"
-        Me.dgCTdatap.HeaderText = "dgCTdatap"
+        Me.dgCTdatap.HeaderText = "Data Pagamento"
         Me.dgCTidoperaz.Name = "dgCTidoperaz"
-        Me.dgCTidoperaz.HeaderText = "dgCTidoperaz"
+        Me.dgCTidoperaz.HeaderText = "Identificativo di Pagamento"
         Me.dgCTSR.Name = "dgCTSR"
-        Me.dgCTSR.HeaderText = "dgCTSR"
+        Me.dgCTSR.HeaderText = "RICEVUTA"
         Me.dgCTesitopag.Name = "dgCTesitopag"
-        Me.dgCTesitopag.HeaderText = "dgCTesitopag"
+        Me.dgCTesitopag.HeaderText = "Esito Pagamento"
         Me.dgCTcausale.Name = "dgCTcausale"
-        Me.dgCTcausale.HeaderText = "dgCTcausale"
+        Me.dgCTcausale.HeaderText = "Causale"
         Me.dgCT.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgCTniuv, Me.dgCTCE, Me.dgCTstato, Me.dgCTentecre, Me.dgCTImpIUV, Me.dgCTfee, Me.dgCTimptot, Me.dgCTdatap, Me.dgCTidoperaz, Me.dgCTSR, Me.dgCTesitopag, Me.dgCTcausale})
         '
         'dgRisul columns
         '
         Me.dgrisEnteEst.Name = "dgrisEnteEst"
-        Me.dgrisEnteEst.HeaderText = "dgrisEnteEst"
+        Me.dgrisEnteEst.HeaderText = "Ente Creditore"
         Me.dgrisNiuv.Name = "dgrisNiuv"
-        Me.dgrisNiuv.HeaderText = "dgrisNiuv"
+        Me.dgrisNiuv.HeaderText = "Codice IUV"
         Me.dgrisCausale.Name = "dgrisCausale"
-        Me.dgrisCausale.HeaderText = "dgrisCausale"
+        Me.dgrisCausale.HeaderText = "Causale"
         Me.dgrisImpo.Name = "dgrisImpo"
-        Me.dgrisImpo.HeaderText = "dgrisImpo"
+        Me.dgrisImpo.HeaderText = "Importo"
         Me.dgrisFee.Name = "dgrisFee"
-        Me.dgrisFee.HeaderText = "dgrisFee"
+        Me.dgrisFee.HeaderText = "Costo Commiss."
         Me.dgrisIdpagam.Name = "dgrisIdpagam"
-        Me.dgrisIdpagam.HeaderText = "dgrisIdpagam"
+        Me.dgrisIdpagam.HeaderText = "Identificativo di Pagamento"
         Me.dgrisEC.Name = "dgrisEC"
-        Me.dgrisEC.HeaderText = "dgrisEC"
+        Me.dgrisEC.HeaderText = "Codice Ente"
         Me.dgrisImpTot.Name = "dgrisImpTot"
-        Me.dgrisImpTot.HeaderText = "dgrisImpTot"
+        Me.dgrisImpTot.HeaderText = "Totale Pagato"
         Me.dgrisdatap.Name = "dgrisdatap"
-        Me.dgrisdatap.HeaderText = "dgrisdatap"
+        Me.dgrisdatap.HeaderText = "Data Pagamento"
         Me.dgrisSR.Name = "dgrisSR"
-        Me.dgrisSR.HeaderText = "dgrisSR"
+        Me.dgrisSR.HeaderText = "RICEVUTA"
         Me.dgRisul.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgrisEnteEst, Me.dgrisNiuv, Me.dgrisCausale, Me.dgrisImpo, Me.dgrisFee, Me.dgrisIdpagam, Me.dgrisEC, Me.dgrisImpTot, Me.dgrisdatap, Me.dgrisSR})
     End Sub
 

@@ -421,10 +421,18 @@ Public Class PagamentiTests
     End Function
 
     <Fact>
-    Public Sub Satispay_FreePaymentFieldsSitInTheirPlacesWithTheirCaptions()
+    Public Sub Satispay_FreePaymentAndThirdPartyFieldsSitInTheirPlacesWithTheirCaptions()
         Dim s = PagamentoLibero()
         AlloroPosto(s.gbPagofree, s.txtniuv, s.txtcodEC)
         Assert.True(s.txtniuv.TabIndex < s.txtcodEC.TabIndex AndAlso s.txtcodEC.TabIndex < s.txtimpo.TabIndex)
+        ' CONTO TERZI: the payer's data and the tariff lists by their captions, one CHIUDI, which closes the panel
+        s.btnTerzi.PerformClick()
+        Dim terzi = AlloroPosto(s.gbTerzi, s.cog, s.Loce, s.Codf, s.cbTariffari, s.cbCategoria, s.cbCatal0, s.cbTribTerzi)
+        For Each griglia In {s.dgCT, s.dgDettIUV, s.dgRisul}
+            Assert.DoesNotContain(griglia.Columns.Cast(Of DataGridViewColumn), Function(c) c.HeaderText = c.Name)
+        Next
+        CType(Assert.Single(terzi, Function(c) c.Text = "CHIUDI"), Button).PerformClick()
+        Assert.False(s.gbTerzi.Visible)
         s.Dispose()
     End Sub
 
