@@ -557,15 +557,15 @@ Partial Class satispay
         'Panel4
         '
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Location = New System.Drawing.Point(8, 26)
-        Me.Panel4.Size = New System.Drawing.Size(660, 300)
+        Me.Panel4.Location = New System.Drawing.Point(8, 192)
+        Me.Panel4.Size = New System.Drawing.Size(1078, 330)
         Me.gbRicerca.Controls.Add(Me.Panel4)
         '
         'dgRisul
         '
         Me.dgRisul.Name = "dgRisul"
-        Me.dgRisul.Location = New System.Drawing.Point(8, 26)
-        Me.dgRisul.Size = New System.Drawing.Size(640, 220)
+        Me.dgRisul.Location = New System.Drawing.Point(0, 0)
+        Me.dgRisul.Size = New System.Drawing.Size(1078, 330)
         Me.dgRisul.AllowUserToAddRows = False
         Me.dgRisul.RowHeadersVisible = False
         Me.dgRisul.ReadOnly = True
@@ -574,15 +574,15 @@ Partial Class satispay
         'risUtile
         '
         Me.risUtile.Name = "risUtile"
-        Me.risUtile.Location = New System.Drawing.Point(674, 26)
+        Me.risUtile.Location = New System.Drawing.Point(600, 567)
         Me.risUtile.Size = New System.Drawing.Size(130, 20)
-        Me.risUtile.Text = "RISUTILE"
+        Me.risUtile.Text = ""
         Me.gbRicerca.Controls.Add(Me.risUtile)
         '
         'Label22
         '
         Me.Label22.Name = "Label22"
-        Me.Label22.Location = New System.Drawing.Point(810, 26)
+        Me.Label22.Location = New System.Drawing.Point(600, 545)
         Me.Label22.Size = New System.Drawing.Size(130, 20)
         Me.Label22.Text = "UTILE"
         Me.gbRicerca.Controls.Add(Me.Label22)
@@ -590,23 +590,23 @@ Partial Class satispay
         'risFee
         '
         Me.risFee.Name = "risFee"
-        Me.risFee.Location = New System.Drawing.Point(8, 332)
+        Me.risFee.Location = New System.Drawing.Point(430, 567)
         Me.risFee.Size = New System.Drawing.Size(130, 20)
-        Me.risFee.Text = "RISFEE"
+        Me.risFee.Text = ""
         Me.gbRicerca.Controls.Add(Me.risFee)
         '
         'Label28
         '
         Me.Label28.Name = "Label28"
-        Me.Label28.Location = New System.Drawing.Point(144, 332)
-        Me.Label28.Size = New System.Drawing.Size(130, 20)
+        Me.Label28.Location = New System.Drawing.Point(430, 545)
+        Me.Label28.Size = New System.Drawing.Size(150, 20)
         Me.Label28.Text = "COMMISSIONI"
         Me.gbRicerca.Controls.Add(Me.Label28)
         '
         'Label34
         '
         Me.Label34.Name = "Label34"
-        Me.Label34.Location = New System.Drawing.Point(280, 332)
+        Me.Label34.Location = New System.Drawing.Point(260, 545)
         Me.Label34.Size = New System.Drawing.Size(130, 20)
         Me.Label34.Text = "IMPORTO"
         Me.gbRicerca.Controls.Add(Me.Label34)
@@ -614,25 +614,25 @@ Partial Class satispay
         'Label35
         '
         Me.Label35.Name = "Label35"
-        Me.Label35.Location = New System.Drawing.Point(416, 332)
-        Me.Label35.Size = New System.Drawing.Size(130, 20)
+        Me.Label35.Location = New System.Drawing.Point(90, 545)
+        Me.Label35.Size = New System.Drawing.Size(150, 20)
         Me.Label35.Text = "N. PAGAMENTI"
         Me.gbRicerca.Controls.Add(Me.Label35)
         '
         'risImpo
         '
         Me.risImpo.Name = "risImpo"
-        Me.risImpo.Location = New System.Drawing.Point(552, 332)
+        Me.risImpo.Location = New System.Drawing.Point(260, 567)
         Me.risImpo.Size = New System.Drawing.Size(130, 20)
-        Me.risImpo.Text = "RISIMPO"
+        Me.risImpo.Text = ""
         Me.gbRicerca.Controls.Add(Me.risImpo)
         '
         'risCount
         '
         Me.risCount.Name = "risCount"
-        Me.risCount.Location = New System.Drawing.Point(688, 332)
+        Me.risCount.Location = New System.Drawing.Point(90, 567)
         Me.risCount.Size = New System.Drawing.Size(130, 20)
-        Me.risCount.Text = "RISCOUNT"
+        Me.risCount.Text = ""
         Me.gbRicerca.Controls.Add(Me.risCount)
         '
         'Button12
@@ -642,94 +642,78 @@ Partial Class satispay
         'Panel6
         '
         Me.Panel6.Name = "Panel6"
-        Me.Panel6.Location = New System.Drawing.Point(8, 358)
-        Me.Panel6.Size = New System.Drawing.Size(660, 300)
+        Me.Panel6.Location = New System.Drawing.Point(8, 24)
+        Me.Panel6.Size = New System.Drawing.Size(940, 160)
         Me.gbRicerca.Controls.Add(Me.Panel6)
         '
         'imgCaus
         '
-        Me.imgCaus.Name = "imgCaus"
-        Me.imgCaus.Location = New System.Drawing.Point(8, 26)
-        Me.imgCaus.Size = New System.Drawing.Size(200, 200)
-        Me.Panel6.Controls.Add(Me.imgCaus)
         '
         'cbCausale
         '
         Me.cbCausale.Name = "cbCausale"
-        Me.cbCausale.Location = New System.Drawing.Point(214, 26)
-        Me.cbCausale.Size = New System.Drawing.Size(150, 22)
+        Me.cbCausale.Location = New System.Drawing.Point(170, 12)
+        Me.cbCausale.Size = New System.Drawing.Size(200, 24)
         Me.cbCausale.Text = "CAUSALE"
         Me.Panel6.Controls.Add(Me.cbCausale)
         '
         'Button5
         '
-        Me.Panel6.Controls.Add(Me.Button5)
+        Me.Button5.ForeColor = System.Drawing.Color.Black
+        Me.gbRicerca.Controls.Add(Me.Button5)
         '
         'imgIdpag
         '
-        Me.imgIdpag.Name = "imgIdpag"
-        Me.imgIdpag.Location = New System.Drawing.Point(370, 26)
-        Me.imgIdpag.Size = New System.Drawing.Size(200, 200)
-        Me.Panel6.Controls.Add(Me.imgIdpag)
         '
         'Label20
         '
         Me.Label20.Name = "Label20"
-        Me.Label20.Location = New System.Drawing.Point(576, 26)
+        Me.Label20.Location = New System.Drawing.Point(10, 10)
         Me.Label20.Size = New System.Drawing.Size(130, 20)
-        Me.Label20.Text = "ID PAGAMENTO"
+        Me.Label20.Text = "COD. AUTOSC."
         Me.Panel6.Controls.Add(Me.Label20)
         '
         'cbIdPagam
         '
         Me.cbIdPagam.Name = "cbIdPagam"
-        Me.cbIdPagam.Location = New System.Drawing.Point(712, 26)
-        Me.cbIdPagam.Size = New System.Drawing.Size(150, 22)
-        Me.cbIdPagam.Text = "IDPAGAM"
+        Me.cbIdPagam.Location = New System.Drawing.Point(170, 46)
+        Me.cbIdPagam.Size = New System.Drawing.Size(200, 24)
+        Me.cbIdPagam.Text = "ID PAGAMENTO"
         Me.Panel6.Controls.Add(Me.cbIdPagam)
         '
         'codautos3
         '
         Me.codautos3.Name = "codautos3"
-        Me.codautos3.Location = New System.Drawing.Point(8, 232)
-        Me.codautos3.Size = New System.Drawing.Size(150, 22)
+        Me.codautos3.Location = New System.Drawing.Point(10, 32)
+        Me.codautos3.Size = New System.Drawing.Size(120, 27)
         Me.Panel6.Controls.Add(Me.codautos3)
         '
         'imgDataRic
         '
-        Me.imgDataRic.Name = "imgDataRic"
-        Me.imgDataRic.Location = New System.Drawing.Point(164, 232)
-        Me.imgDataRic.Size = New System.Drawing.Size(200, 200)
-        Me.Panel6.Controls.Add(Me.imgDataRic)
         '
         'cbDataPag
         '
         Me.cbDataPag.Name = "cbDataPag"
-        Me.cbDataPag.Location = New System.Drawing.Point(370, 232)
-        Me.cbDataPag.Size = New System.Drawing.Size(150, 22)
-        Me.cbDataPag.Text = "DATAPAG"
+        Me.cbDataPag.Location = New System.Drawing.Point(170, 120)
+        Me.cbDataPag.Size = New System.Drawing.Size(200, 24)
+        Me.cbDataPag.Text = "DATA PAGAMENTO"
         Me.Panel6.Controls.Add(Me.cbDataPag)
         '
         'Label33
         '
-        Me.Label33.Name = "Label33"
-        Me.Label33.Location = New System.Drawing.Point(526, 232)
-        Me.Label33.Size = New System.Drawing.Size(130, 20)
-        Me.Label33.Text = "DATA PAGAMENTO"
-        Me.Panel6.Controls.Add(Me.Label33)
         '
         'Label24
         '
         Me.Label24.Name = "Label24"
-        Me.Label24.Location = New System.Drawing.Point(662, 232)
-        Me.Label24.Size = New System.Drawing.Size(130, 20)
-        Me.Label24.Text = "CAUSALE"
+        Me.Label24.Location = New System.Drawing.Point(400, 24)
+        Me.Label24.Size = New System.Drawing.Size(200, 20)
+        Me.Label24.Text = "VALORE DA CERCARE"
         Me.Panel6.Controls.Add(Me.Label24)
         '
         'Label29
         '
         Me.Label29.Name = "Label29"
-        Me.Label29.Location = New System.Drawing.Point(798, 232)
+        Me.Label29.Location = New System.Drawing.Point(400, 100)
         Me.Label29.Size = New System.Drawing.Size(130, 20)
         Me.Label29.Text = "DAL"
         Me.Panel6.Controls.Add(Me.Label29)
@@ -737,7 +721,7 @@ Partial Class satispay
         'Label32
         '
         Me.Label32.Name = "Label32"
-        Me.Label32.Location = New System.Drawing.Point(8, 438)
+        Me.Label32.Location = New System.Drawing.Point(540, 100)
         Me.Label32.Size = New System.Drawing.Size(130, 20)
         Me.Label32.Text = "AL"
         Me.Panel6.Controls.Add(Me.Label32)
@@ -745,37 +729,35 @@ Partial Class satispay
         'iuvAl
         '
         Me.iuvAl.Name = "iuvAl"
-        Me.iuvAl.Location = New System.Drawing.Point(144, 438)
-        Me.iuvAl.Size = New System.Drawing.Size(130, 24)
+        Me.iuvAl.Location = New System.Drawing.Point(540, 122)
+        Me.iuvAl.Size = New System.Drawing.Size(120, 28)
+        Me.iuvAl.ForeColor = System.Drawing.Color.Black
         Me.Panel6.Controls.Add(Me.iuvAl)
         '
         'txtCampoRic
         '
         Me.txtCampoRic.Name = "txtCampoRic"
-        Me.txtCampoRic.Location = New System.Drawing.Point(280, 438)
-        Me.txtCampoRic.Size = New System.Drawing.Size(150, 22)
+        Me.txtCampoRic.Location = New System.Drawing.Point(400, 46)
+        Me.txtCampoRic.Size = New System.Drawing.Size(260, 26)
         Me.Panel6.Controls.Add(Me.txtCampoRic)
         '
         'iuvDal
         '
         Me.iuvDal.Name = "iuvDal"
-        Me.iuvDal.Location = New System.Drawing.Point(436, 438)
-        Me.iuvDal.Size = New System.Drawing.Size(130, 24)
+        Me.iuvDal.Location = New System.Drawing.Point(400, 122)
+        Me.iuvDal.Size = New System.Drawing.Size(120, 28)
+        Me.iuvDal.ForeColor = System.Drawing.Color.Black
         Me.Panel6.Controls.Add(Me.iuvDal)
         '
         'imgNiuv
         '
-        Me.imgNiuv.Name = "imgNiuv"
-        Me.imgNiuv.Location = New System.Drawing.Point(572, 438)
-        Me.imgNiuv.Size = New System.Drawing.Size(200, 200)
-        Me.Panel6.Controls.Add(Me.imgNiuv)
         '
         'cbNiuv
         '
         Me.cbNiuv.Name = "cbNiuv"
-        Me.cbNiuv.Location = New System.Drawing.Point(778, 438)
-        Me.cbNiuv.Size = New System.Drawing.Size(150, 22)
-        Me.cbNiuv.Text = "NIUV"
+        Me.cbNiuv.Location = New System.Drawing.Point(170, 80)
+        Me.cbNiuv.Size = New System.Drawing.Size(200, 24)
+        Me.cbNiuv.Text = "CODICE IUV"
         Me.Panel6.Controls.Add(Me.cbNiuv)
         '
         'gbRicerca
@@ -785,10 +767,11 @@ Partial Class satispay
         Me.gbRicerca.Size = New System.Drawing.Size(1094, 640)
         Me.gbRicerca.Visible = False
         Me.gbRicerca.Text = ""
+        Me.gbRicerca.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.gbRicerca.ForeColor = System.Drawing.Color.White
         '
         'Button6
         '
-        Me.Panel6.Controls.Add(Me.Button6)
         '
         'btnTerzi
         '

@@ -406,11 +406,14 @@ Public Class PagamentiTests
         Return New Rectangle(l.Location, New Size(l.Width, Math.Min(l.Height, l.Font.Height)))
     End Function
 
-    ''' <summary>The shown controls of a panel, each inside it and none over another; each box of the list has its caption just above it.</summary>
+    ''' <summary>The shown controls of a panel, each inside it and none over another, its words readable on their ground; each box of the list has its caption just above it.</summary>
     Private Shared Function AlloroPosto(pannello As Control, ParamArray caselle As Control()) As List(Of Control)
         Dim campi = pannello.Controls.Cast(Of Control).Where(Function(c) c.Visible).ToList
+        Dim luce = Function(k As Color) 0.299 * k.R + 0.587 * k.G + 0.114 * k.B
         For Each c In campi
             Assert.True(pannello.ClientRectangle.Contains(Disegno(c)), c.Name & " " & Disegno(c).ToString & " esce dal pannello")
+            Dim scritta = If(TryCast(c, GarbeTo.MiaData)?.MyDate, c)
+            If c.Text.Trim(" "c, "/"c) <> "" OrElse TypeOf scritta Is TextBoxBase Then Assert.True(Math.Abs(luce(scritta.ForeColor) - luce(scritta.BackColor)) > 100, c.Name & " non si legge")
             Dim sopra = campi.Find(Function(x) x IsNot c AndAlso Disegno(x).IntersectsWith(Disegno(c)))
             Assert.True(sopra Is Nothing, c.Name & " " & Disegno(c).ToString & " incontra " & If(sopra Is Nothing, "", sopra.Name & " " & Disegno(sopra).ToString))
         Next
@@ -421,7 +424,7 @@ Public Class PagamentiTests
     End Function
 
     <Fact>
-    Public Sub Satispay_FreePaymentAndThirdPartyFieldsSitInTheirPlacesWithTheirCaptions()
+    Public Sub Satispay_FreePaymentThirdPartyAndSearchFieldsSitInTheirPlacesWithTheirCaptions()
         Dim s = PagamentoLibero()
         AlloroPosto(s.gbPagofree, s.txtniuv, s.txtcodEC)
         Assert.True(s.txtniuv.TabIndex < s.txtcodEC.TabIndex AndAlso s.txtcodEC.TabIndex < s.txtimpo.TabIndex)
@@ -433,6 +436,15 @@ Public Class PagamentiTests
         Next
         CType(Assert.Single(terzi, Function(c) c.Text = "CHIUDI"), Button).PerformClick()
         Assert.False(s.gbTerzi.Visible)
+        ' the payments' search: the school, the filters and the dates by their captions, the grid, the totals under theirs, CERCA and the exit
+        Assert.True(Cliccabile(s.btnCercaPag))
+        s.btnCercaPag.PerformClick()
+        AlloroPosto(s.gbRicerca, s.risCount, s.risImpo, s.risFee, s.risUtile)
+        AlloroPosto(s.Panel6, s.codautos3, s.txtCampoRic, s.iuvDal, s.iuvAl)
+        AlloroPosto(s.Panel4)
+        Assert.True({s.cbCausale, s.cbIdPagam, s.cbNiuv, s.cbDataPag, s.Button5, s.Button12}.All(AddressOf Cliccabile))
+        s.Button12.PerformClick()
+        Assert.False(s.gbRicerca.Visible)
         s.Dispose()
     End Sub
 
