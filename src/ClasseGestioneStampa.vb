@@ -232,6 +232,7 @@ Public Class ClasseGestioneStampa
         ' Print raises BeginPrint, which runs SbrPreparaNuovaStampa again. The drawing pass
         ' therefore restarts at row 0 and page 1, keeping the total set by the counting pass
         ' above.
+        PrintDocument.PrintController = New StandardPrintController
         PrintDocument.Print()
     End Sub
     ''' <summary>
@@ -246,6 +247,7 @@ Public Class ClasseGestioneStampa
             MioTotalePagineDaStampare = 0
             SbrPreparaNuovaStampa()
             SbrEsecuzioneStampa(Nothing, Nothing)
+            PrintDocument.PrintController = New StandardPrintController
             PrintPreviewDialog.ShowDialog()
         End If
 

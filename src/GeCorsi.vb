@@ -398,6 +398,7 @@ Public Class GeCorsi
         If sender Is btnAnteprima Then
             anteprima.ShowDialog()
         Else
+            documentodastampare.PrintController = New Printing.StandardPrintController
             documentodastampare.Print()
         End If
     End Sub

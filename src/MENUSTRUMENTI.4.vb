@@ -680,6 +680,7 @@ Partial Public Class MENUSTRUMENTI
             ' the document's own settings would be used.
             documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare
+            documentodastampare.PrintController = New Printing.StandardPrintController
             finestrastampa.Document.Print()
 
         End If

@@ -185,6 +185,7 @@ Partial Public Class MENUSTRUMENTI
             Me.documentodastampare.PrinterSettings = Me.finestrastampa.PrinterSettings
             Me.finestrastampa.Document = Me.documentodastampare  'MODIFICA 2.2
 
+            Me.documentodastampare.PrintController = New Printing.StandardPrintController
             Me.finestrastampa.Document.Print()
         End If
     End Sub

@@ -32,6 +32,7 @@ Partial Public Class MENUSTRUMENTI
         If finestrastampa.ShowDialog() = Windows.Forms.DialogResult.OK Then
             documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare
+            documentodastampare.PrintController = New Printing.StandardPrintController
             finestrastampa.Document.Print()
         End If
     End Sub

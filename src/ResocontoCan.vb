@@ -229,6 +229,7 @@ Partial Public Class resocon
             ' document would print to its own default printer.
             documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare
+            documentodastampare.PrintController = New Printing.StandardPrintController
             finestrastampa.Document.Print()
         End If
     End Sub

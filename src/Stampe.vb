@@ -76,6 +76,7 @@ Partial Public Class Stampe
           ' The document takes the printer chosen in the dialog before Print runs.
           documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
           finestrastampa.Document = documentodastampare
+          documentodastampare.PrintController = New Printing.StandardPrintController
           finestrastampa.Document.Print()
         End If   
       End If

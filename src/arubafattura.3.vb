@@ -107,6 +107,7 @@ Partial Public Class arubafattura
                 documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
                 finestrastampa.AllowSelection = True
                 finestrastampa.AllowSomePages = True
+                documentodastampare.PrintController = New StandardPrintController
                 finestrastampa.Document.Print()
             End If
         End If

@@ -362,6 +362,7 @@ Partial Public Class conteggi
             ' print goes to the printer picked in the dialog and not the default one.
             documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare
+            documentodastampare.PrintController = New StandardPrintController
             finestrastampa.Document.Print()
         End If
 

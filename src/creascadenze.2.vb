@@ -412,6 +412,7 @@ Partial Public Class creascadenze
         If finestrastampa.ShowDialog() = Windows.Forms.DialogResult.OK Then
             documentodastampare2.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare2
+            documentodastampare2.PrintController = New Printing.StandardPrintController
             finestrastampa.Document.Print()
         End If
 

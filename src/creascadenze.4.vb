@@ -653,6 +653,7 @@ Partial Public Class creascadenze
             ' printed.
             documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare
+            documentodastampare.PrintController = New Printing.StandardPrintController
             finestrastampa.Document.Print()
         End If
     End Sub

@@ -129,6 +129,7 @@ Partial Public Class frmRiepilogo
             ' options the user just chose.
             documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare
+            documentodastampare.PrintController = New Printing.StandardPrintController
             finestrastampa.Document.Print()
 
         End If

@@ -502,6 +502,7 @@ Partial Public Class newfatturaz
             finestrastampa.AllowSelection = True
             finestrastampa.AllowSomePages = True
             finestrastampa.Document = documentodastampare
+            documentodastampare.PrintController = New StandardPrintController
             finestrastampa.Document.Print()
         End If
 

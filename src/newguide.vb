@@ -378,6 +378,7 @@ Partial Class newguide
         If sender Is antStPiano Or sender Is antStSelez Then
             anteprima.ShowDialog()
         ElseIf finestrastampa.ShowDialog() = DialogResult.OK Then
+            documentodastampare.PrintController = New Printing.StandardPrintController
             documentodastampare.Print()
         End If
     End Sub

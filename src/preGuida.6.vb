@@ -364,6 +364,7 @@ Partial Public Class preGuida
             anteprima.Document = documentodastampare
             anteprima.ShowDialog()
         ElseIf finestrastampa.ShowDialog() = DialogResult.OK Then
+            documentodastampare.PrintController = New Printing.StandardPrintController
             documentodastampare.Print()
         End If
     End Sub

@@ -221,6 +221,7 @@ Partial Public Class resocon
             ' document's default printer would be used.
             documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare
+            documentodastampare.PrintController = New Printing.StandardPrintController
             finestrastampa.Document.Print()
         End If
     End Sub

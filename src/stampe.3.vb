@@ -401,9 +401,6 @@ Partial Public Class Stampe
             finestraanteprima.Document = documentodastampare
             finestraanteprima.WindowState = FormWindowState.Maximized
             finestraanteprima.ShowDialog()
-            ' Mono's preview leaves its own controller on the document, so a print after a preview
-            ' would go to the preview again: the document gets back a printing controller.
-            documentodastampare.PrintController = New StandardPrintController()
 
         End If
     End Sub

@@ -133,7 +133,7 @@ Partial Public Class visced
     Private Sub btnStampa_Click(sender As Object, e As EventArgs) Handles btnStampa.Click
         If eleRicerca.RowCount = 0 Then Exit Sub
         finestrastampa.Document = documentodastampare
-        If finestrastampa.ShowDialog() = DialogResult.OK Then documentodastampare.Print()
+        If finestrastampa.ShowDialog() = DialogResult.OK Then documentodastampare.PrintController = New StandardPrintController : documentodastampare.Print()
     End Sub
 
     Private Sub BtnAnteprima_Click(sender As Object, e As EventArgs) Handles BtnAnteprima.Click
