@@ -131,10 +131,10 @@ Public Class Fatture2Tests
         f.Dispose()
     End Sub
 
-    ''' <summary>The pages printed by the button, its print dialog answered OK (the print runs on a preview controller).</summary>
+    ''' <summary>The pages printed by the button, its print dialog answered OK (the print runs on a preview controller, set as the print begins).</summary>
     Private Shared Function Pagine(documento As Printing.PrintDocument, pulsante As Button) As Printing.PreviewPageInfo()
         Dim anteprima As New Printing.PreviewPrintController()
-        documento.PrintController = anteprima
+        AddHandler documento.BeginPrint, Sub() documento.PrintController = anteprima
         Using w As New DialogWatcher(Function(d)
                                          Dim ok = d.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
                                          If d.Text <> "Print" OrElse ok Is Nothing Then Return False

@@ -199,7 +199,7 @@ Public Class Guide2Tests
     Public Sub PlannerStampaOrizzontale()
         Dim f = Planner("PIANOORIZZ|")
         Dim stampa As New StampaRegistrata()
-        f.documentodastampare.PrintController = stampa
+        AddHandler f.documentodastampare.BeginPrint, Sub() f.documentodastampare.PrintController = stampa
         Using w As New DialogWatcher(Function(d)
                                          If Not d.Text.StartsWith("Print") Then Return False
                                          d.DialogResult = DialogResult.OK

@@ -109,6 +109,52 @@ Public Class GuideTests
         f.Close()
     End Sub
 
+    ''' <summary>The jobs CUPS has completed, once its queue is empty (at most 30 seconds).</summary>
+    Private Shared Function LavoriStampati() As Integer
+        Dim lpstat = Function(opzioni As String)
+                         Using p = Process.Start(New ProcessStartInfo("lpstat", opzioni) With {.RedirectStandardOutput = True, .UseShellExecute = False})
+                             Return p.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Length
+                         End Using
+                     End Function
+        Attendi(Function() lpstat("-o") = 0, 30)
+        Return lpstat("-W completed -o")
+    End Function
+
+    <Fact>
+    Public Sub PlannerAnteprimaStampaEAnteprima()
+        LoginAsOperator()
+        Istruttore()
+        Dim f As New GarbeTo.newguide()
+        f.Show()
+        f.cbIstruttori.SelectedItem = "AAPLANNER LUCA"
+        Dim pagine As Integer
+        AddHandler f.documentodastampare.PrintPage, Sub() pagine += 1
+        Dim prima = LavoriStampati()
+        ' The preview is closed once it has drawn its page; the print dialog answers OK.
+        Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d Is PrintPreviewDialog Then
+                                             If pagine > 0 Then d.Close()
+                                             Return True
+                                         End If
+                                         Dim ok = d.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
+                                         If d.Text <> "Print" OrElse ok Is Nothing Then Return False
+                                         ok.PerformClick()
+                                         Return True
+                                     End Function)
+            ' ANTEPRIMA PIANO GUIDE, then STAMPA PIANO GUIDE: the print reaches the printer.
+            f.antStPiano.PerformClick()
+            f.stPiano.PerformClick()
+            Assert.Equal(prima + 1, LavoriStampati())
+            ' A preview after the print draws its page and sends nothing to the printer.
+            pagine = 0
+            f.antStPiano.PerformClick()
+            Assert.True(pagine > 0)
+            Assert.Equal(prima + 1, LavoriStampati())
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub GuideCertificateAggiuntaConLimiteGiornaliero()
         Scuole()

@@ -53,7 +53,8 @@ Public Class StampeTests
     Public Sub StampaDichiarazioneDellIscritto()
         Dim s = Apri(Iscrizione(), "DATA E LUOGO DI NASCITA")
         Dim pagine As New PreviewPrintController()
-        s.documentodastampare.PrintController = pagine
+        ' The form gives the document a printer's controller before Print: the pages are kept by one set as the print begins.
+        AddHandler s.documentodastampare.BeginPrint, Sub() s.documentodastampare.PrintController = pagine
         Using w As New DialogWatcher(AddressOf Conferma)
             s.BtnStampanti.PerformClick()
         End Using
@@ -189,7 +190,7 @@ Public Class StampeTests
             End Using
             If voce = 0 Then f.nMod1561.Text = "25" Else f.Nlibretti.Text = "4"
             Dim pagine As New PreviewPrintController()
-            f.documentodastampare.PrintController = pagine
+            AddHandler f.documentodastampare.BeginPrint, Sub() f.documentodastampare.PrintController = pagine
             Using w As New DialogWatcher(AddressOf Conferma)
                 f.btnStampa.PerformClick()
             End Using
