@@ -203,7 +203,7 @@ Partial Class NAVIGATOREnew
     Friend WithEvents LSostituzione As System.Windows.Forms.Label
     Friend WithEvents btnManuale As System.Windows.Forms.Button
     Friend WithEvents finestrastampa As System.Windows.Forms.PrintDialog
-    Friend WithEvents anteprima As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents anteprima As PrintPreviewDialogStampa
     Friend WithEvents lSedeEsame As System.Windows.Forms.Label
     Friend WithEvents lDataEsame As System.Windows.Forms.Label
     Friend WithEvents lFasciaesame As System.Windows.Forms.Label

@@ -226,7 +226,7 @@ Partial Public Class NAVIGATOREnew
         Me.newpagam = New System.Windows.Forms.ComboBox()
         Me.cbTipoEsameCQCcod = New System.Windows.Forms.ComboBox()
         Me.finestrastampa = New System.Windows.Forms.PrintDialog()
-        Me.anteprima = New System.Windows.Forms.PrintPreviewDialog()
+        Me.anteprima = New PrintPreviewDialogStampa()
         Me.labSecondi2 = New System.Windows.Forms.Label()
         Me.labTimer2 = New System.Windows.Forms.Label()
         Me.FrmRiepilogo = New System.Windows.Forms.GroupBox()

@@ -127,7 +127,7 @@ Partial Class PRESENZECORSI
         Me.documentodastampare = New System.Drawing.Printing.PrintDocument()
         Me.impostapagina = New System.Windows.Forms.PageSetupDialog()
         Me.finestrastampa = New System.Windows.Forms.PrintDialog()
-        Me.finestraanteprima = New System.Windows.Forms.PrintPreviewDialog()
+        Me.finestraanteprima = New PrintPreviewDialogStampa()
         Me.PresenzeSingolo = New System.Windows.Forms.DataGridView()
         Me.lezIdlezione = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.presCollettivo = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -49,7 +49,7 @@ Partial Public Class PRESENZECORSI
     Friend WithEvents documentodastampare As System.Drawing.Printing.PrintDocument
     Friend WithEvents impostapagina As System.Windows.Forms.PageSetupDialog
     Friend WithEvents finestrastampa As System.Windows.Forms.PrintDialog
-    Friend WithEvents finestraanteprima As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents finestraanteprima As PrintPreviewDialogStampa
     Friend WithEvents BtnAss As System.Windows.Forms.Button
     Friend WithEvents btnPres As System.Windows.Forms.Button
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn

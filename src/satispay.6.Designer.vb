@@ -61,7 +61,7 @@ Partial Class satispay
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents documentodastampare As System.Drawing.Printing.PrintDocument
-    Friend WithEvents anteprima As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents anteprima As PrintPreviewDialogStampa
     Friend WithEvents dgtercausale As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents dgTerIUV As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents dgTerdominio As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -215,7 +215,7 @@ Partial Class satispay
         Me.Label55 = New System.Windows.Forms.Label()
         Me.Label56 = New System.Windows.Forms.Label()
         Me.documentodastampare = New System.Drawing.Printing.PrintDocument()
-        Me.anteprima = New System.Windows.Forms.PrintPreviewDialog()
+        Me.anteprima = New PrintPreviewDialogStampa()
         Me.dgtercausale = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.dgTerIUV = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.dgTerdominio = New System.Windows.Forms.DataGridViewTextBoxColumn()

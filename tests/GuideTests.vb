@@ -316,16 +316,31 @@ Public Class GuideTests
         Assert.Equal(1, Sql("select * from candidati where corsi_idcorso = @p0 and iscritti_cod_ana = @p1", idcorso, cod).Rows.Count)
         Assert.Equal("RPB", Sql("select tipocorso from corsi where idcorso = @p0", idcorso).Rows(0)(0))
 
-        ' The lesson's attendance: the student marked present.
+        ' The lesson's attendance: the student marked present, the register printed from STAMPA's
+        ' preview by its toolbar's print button (a click on it), the preview shut by its Close.
         f.eleCalendario.CurrentCell = f.eleCalendario(1, 0)
-        Dim avviato As Boolean = False, finito As Boolean = False
+        Dim avviato As Boolean = False, finito As Boolean = False, stampato As Boolean = False
+        Dim prima = LavoriStampati()
         Using w As New DialogWatcher(Function(d)
+                                         If TypeOf d Is PrintPreviewDialog AndAlso Not stampato Then
+                                             stampato = True
+                                             d.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 Dim barra = d.Controls.OfType(Of ToolBar)().First()
+                                                                                 Dim clic As New MouseEventArgs(MouseButtons.Left, 1, barra.Buttons(0).Rectangle.X + 5, barra.Buttons(0).Rectangle.Y + 5, 0)
+                                                                                 For Each m In {"OnMouseDown", "OnMouseUp"}
+                                                                                     GetType(Control).GetMethod(m, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(barra, {clic})
+                                                                                 Next
+                                                                                 barra.Controls.OfType(Of Button)().First(Function(b) b.Text = "Close").PerformClick()
+                                                                             End Sub))
+                                         End If
+                                         If TypeOf d Is PrintPreviewDialog Then Return True
                                          If Not TypeOf d Is GarbeTo.PRESENZECORSI Then Return False
                                          Dim p = CType(d, GarbeTo.PRESENZECORSI)
                                          If Not avviato Then
                                              avviato = True
                                              p.BeginInvoke(New MethodInvoker(Sub()
                                                                                  p.btnPres.PerformClick()
+                                                                                 p.BtnStampa.PerformClick()
                                                                                  p.Button2.PerformClick()
                                                                                  finito = True
                                                                              End Sub))
@@ -335,6 +350,7 @@ Public Class GuideTests
             f.btnPresenze.PerformClick()
         End Using
         Assert.True(CBool(Sql("select presente from presenze where corsi_idcorso = @p0", idcorso).Rows(0)(0)))
+        Assert.Equal(prima + 1, LavoriStampati())
 
         ' One candidate's attendance: a read-only list of the course's lessons, the one above ticked present.
         Dim singolo As Object = Nothing
