@@ -516,15 +516,20 @@ Partial Public Class NAVIGATOREnew
     End Sub
 
     ' ---- prints ----
-    Private righestampa As New List(Of String)
+    Private righestampa As New List(Of String), righelista As New List(Of String)
 
     ''' <summary>Previews lines of text on docAllprenotati.</summary>
     Private Sub stampalista(titolo As String, righe As IEnumerable(Of String))
-        righestampa = New List(Of String) From {titolo, ""}
-        righestampa.AddRange(righe)
+        righelista = New List(Of String) From {titolo, ""}
+        righelista.AddRange(righe)
         anteprima.Document = docAllprenotati
         anteprima.WindowState = FormWindowState.Maximized
         anteprima.ShowDialog()
+    End Sub
+
+    ' Each print of the list (the preview, then its print button) starts from its first line.
+    Private Sub docAllprenotati_BeginPrint(sender As Object, e As Printing.PrintEventArgs) Handles docAllprenotati.BeginPrint
+        righestampa = New List(Of String)(righelista)
     End Sub
 
     Private Sub docAllprenotati_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles docAllprenotati.PrintPage
