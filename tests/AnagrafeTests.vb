@@ -20,7 +20,7 @@ Public Class AnagrafeTests
     ''' <summary>A candidate as the enrolment forms store it; returns cod_ana.</summary>
     Private Shared Function Candidato(cognome As String, tipo As String, Optional corrente As Boolean = True) As Integer
         cognome &= Giro
-        Sql("INSERT INTO iscritti (cogn, nom, datan, sess, codfis) VALUES (@p0,'MARIO','1991-03-05','M','XXXMRA91C05L219X')", cognome)
+        Sql("INSERT INTO iscritti (cogn, nom, datan, sess, codfis) VALUES (@p0,'MARIO','1991-03-05','M','XXXMRA91C05L219P')", cognome)
         Dim id = CInt(Sql("SELECT MAX(cod_ana) FROM iscritti").Rows(0)(0))
         Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, datiscr, patrich) VALUES (@p0,'TO0001',@p1,CURDATE(),'B')", id, tipo)
         Sql("INSERT INTO recapititel (iscritti_cod_ana, tel1, email) VALUES (@p0,'3479876543','mario@prova.it')", id)
