@@ -57,14 +57,34 @@ Partial Public Class MENUSTRUMENTI
     ''' <summary>
     ''' Fills a row of eleCandidati for each candidate of btnElabora.Tag: school, name, request (the
     ''' enrolment type as the menu lists it), licence requested and the last exam sheet (statino) with
-    ''' its dates. A candidate already in the list is not added twice.
+    ''' its dates. A candidate already in the list is not added twice. Lists 7, 8 and 10 have no
+    ''' picker: their list is the search of cercaelenco in the chosen school and period.
     ''' </summary>
     Private Sub btnElabora_Click(sender As Object, e As EventArgs) Handles btnElabora.Click
+        Dim ricerca As Boolean = listStampe.SelectedIndex = 7 Or listStampe.SelectedIndex = 8 Or listStampe.SelectedIndex = 10
+        If ricerca Then
+            If codautos.SelectedIndex = 0 Then
+                MsgBox("Selezionare il 'Cod. Autoscuola'.")
+                codautos.Focus()
+                Exit Sub
+            End If
+            If Not IsDate(scadDal.MyDate.Text) Or Not IsDate(scadAl.MyDate.Text) Then
+                MsgBox("Digitare le date del periodo da elaborare.")
+                scadDal.Focus()
+                Exit Sub
+            End If
+            eleCandidati.RowCount = 0
+        End If
         messag = ""
         Try
+            If ricerca Then
+                For Each riga As DataRow In cercaelenco().Rows
+                    aggiungicandidato(riga)
+                Next
+            End If
             Using cn As New MySqlConnection(strMySqlConn)
                 cn.Open()
-                For Each voce As String In btnElabora.Tag.ToString.Split(","c)
+                For Each voce As String In If(ricerca, New String() {}, btnElabora.Tag.ToString.Split(","c))
                     If voce.Length < 3 Then Continue For
                     Dim cod As Integer = CInt(Val(voce.Substring(2)))
                     If eleCandidati.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells("codcand").Value) = cod.ToString) Then Continue For
@@ -78,19 +98,7 @@ Partial Public Class MENUSTRUMENTI
                         End Using
                     End Using
                     If dt.Rows.Count = 0 Then Continue For
-                    Dim riga = dt.Rows(0)
-                    Dim n = eleCandidati.Rows.Add()
-                    Dim tipo As Integer = frmmenu.tipoiscrsigle.Items.IndexOf(riga("tipoiscrn").ToString)
-                    eleCandidati("codcand", n).Value = riga("cod_ana").ToString
-                    eleCandidati("elecodcand", n).Value = riga("cod_ana").ToString
-                    eleCandidati("elecodautos", n).Value = riga("codautos").ToString
-                    eleCandidati("elecognome", n).Value = riga("cogn").ToString
-                    eleCandidati("elenome", n).Value = riga("nom").ToString
-                    eleCandidati("elerichiesta", n).Value = If(tipo >= 0, frmmenu.TIPOISCR.Items(tipo).ToString, riga("tipoiscrn").ToString)
-                    eleCandidati("elepat", n).Value = riga("patrich").ToString
-                    eleCandidati("elestatino", n).Value = riga("statino").ToString
-                    If Not IsDBNull(riga("datains")) Then eleCandidati("eledatino", n).Value = CDate(riga("datains")).ToShortDateString
-                    If Not IsDBNull(riga("datscad")) Then eleCandidati("elescadenza", n).Value = CDate(riga("datscad")).ToShortDateString
+                    aggiungicandidato(dt.Rows(0))
                 Next
             End Using
         Catch ex As Exception
@@ -104,6 +112,58 @@ Partial Public Class MENUSTRUMENTI
             msgeca.ShowDialog()
         End If
     End Sub
+
+    ''' <summary>
+    ''' Adds a row of eleCandidati from riga: school, name, request (the enrolment type as the menu
+    ''' lists it, also the reason of list 10), licence requested, the protocol (statino) with its
+    ''' dates and, where riga has them, the CQC expiries of goods (scadm) and persons (scadp).
+    ''' </summary>
+    Private Sub aggiungicandidato(riga As DataRow)
+        Dim n = eleCandidati.Rows.Add()
+        Dim tipo As Integer = frmmenu.tipoiscrsigle.Items.IndexOf(riga("tipoiscrn").ToString)
+        eleCandidati("codcand", n).Value = riga("cod_ana").ToString
+        eleCandidati("elecodcand", n).Value = riga("cod_ana").ToString
+        eleCandidati("elecodautos", n).Value = riga("codautos").ToString
+        eleCandidati("elecognome", n).Value = riga("cogn").ToString
+        eleCandidati("elenome", n).Value = riga("nom").ToString
+        eleCandidati("elerichiesta", n).Value = If(tipo >= 0, frmmenu.TIPOISCR.Items(tipo).ToString, riga("tipoiscrn").ToString)
+        eleCandidati("elepat", n).Value = riga("patrich").ToString
+        eleCandidati("elestatino", n).Value = riga("statino").ToString
+        If Not IsDBNull(riga("datains")) Then eleCandidati("eledatino", n).Value = CDate(riga("datains")).ToShortDateString
+        If Not IsDBNull(riga("datscad")) Then eleCandidati("elescadenza", n).Value = CDate(riga("datscad")).ToShortDateString
+        If Not riga.Table.Columns.Contains("scadm") Then Exit Sub
+        eleCandidati("elemotivo", n).Value = eleCandidati("elerichiesta", n).Value
+        If Not IsDBNull(riga("scadm")) Then eleCandidati("elescadm", n).Value = CDate(riga("scadm")).ToShortDateString
+        If Not IsDBNull(riga("scadp")) Then eleCandidati("elescadp", n).Value = CDate(riga("scadp")).ToShortDateString
+    End Sub
+
+    ''' <summary>
+    ''' The rows of list 7, 8 or 10 for the school of codautos (@p0) in the period scadDal-scadAl
+    ''' (@p1, @p2), read where the practices keep them: 7, the exam sheets (statini) issued in the
+    ''' period with no register number (statini.nreg, where the exam practices write it); 8, the
+    ''' practices protocolled in the period (duplicati, patentiCQC, rinnovi: the protocol conteggi
+    ''' reads) with no register number (interno.nreg, conteggi's N° REGISTRO); 10, the CQC expiries
+    ''' of goods or persons (daticqc) in the period of the candidates whose practice has no protocol yet.
+    ''' </summary>
+    Private Function cercaelenco() As DataTable
+        Dim protocollo As String = "coalesce(duplicati.protocollo, patentiCQC.protocollo, rinnovi.marcaoperativa)"
+        Dim dataprot As String = "coalesce(duplicati.datains, patentiCQC.datains, rinnovi.datamarca)"
+        Dim pratiche As String = "FROM iscritti INNER JOIN interno ON interno.iscritti_cod_ana = iscritti.cod_ana LEFT JOIN duplicati ON duplicati.iscritti_cod_ana = iscritti.cod_ana " &
+                                 "LEFT JOIN patentiCQC ON patentiCQC.iscritti_cod_ana = iscritti.cod_ana LEFT JOIN rinnovi ON rinnovi.iscritti_cod_ana = iscritti.cod_ana "
+        Dim sql As String = "SELECT iscritti.cod_ana, interno.codautos, cogn, nom, interno.tipoiscrn, interno.patrich, "
+        Select Case listStampe.SelectedIndex
+            Case 7
+                sql &= "statini.statino, statini.datains, statini.datscad FROM iscritti INNER JOIN interno ON interno.iscritti_cod_ana = iscritti.cod_ana " &
+                       "INNER JOIN statini ON statini.iscritti_cod_ana = iscritti.cod_ana WHERE statini.statino <> '' AND ifnull(statini.nreg, 0) = 0 AND statini.datains BETWEEN @p1 AND @p2"
+            Case 8
+                sql &= protocollo & " AS statino, " & dataprot & " AS datains, NULL AS datscad " & pratiche &
+                       "WHERE " & protocollo & " <> '' AND ifnull(interno.nreg, 0) = 0 AND " & dataprot & " BETWEEN @p1 AND @p2"
+            Case 10
+                sql &= "NULL AS statino, NULL AS datains, NULL AS datscad, daticqc.scadm, daticqc.scadp " & pratiche & "INNER JOIN daticqc ON daticqc.iscritti_cod_ana = iscritti.cod_ana " &
+                       "WHERE (daticqc.scadm BETWEEN @p1 AND @p2 OR daticqc.scadp BETWEEN @p1 AND @p2) AND ifnull(" & protocollo & ", '') = ''"
+        End Select
+        Return LeggiTabella(sql & " AND interno.codautos = @p0 ORDER BY cogn, nom", codautos.SelectedItem.ToString, CDate(scadDal.MyDate.Text), CDate(scadAl.MyDate.Text))
+    End Function
 
     Private Sub btmdel_Click(sender As Object, e As EventArgs) Handles btmdel.Click
         If eleCandidati.CurrentRow Is Nothing Then Exit Sub

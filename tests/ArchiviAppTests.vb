@@ -367,6 +367,35 @@ Public Class ArchiviAppTests
     End Sub
 
     <Fact>
+    Public Sub StrumentiSenzaRegistroEScadenzeCQCDaProtocollare()
+        Sql("DELETE iscritti, interno, statini, duplicati, daticqc FROM iscritti JOIN interno ON interno.iscritti_cod_ana = cod_ana LEFT JOIN statini ON statini.iscritti_cod_ana = cod_ana " &
+            "LEFT JOIN duplicati ON duplicati.iscritti_cod_ana = cod_ana LEFT JOIN daticqc ON daticqc.iscritti_cod_ana = cod_ana WHERE codfis LIKE 'TSTSRG80A01L424_'")
+        For Each c In {"ESAME|IN|A", "DUPLICATO|D||B", "CQC|AD|C"}
+            Sql("INSERT INTO iscritti (cogn, nom, codfis) VALUES (@p0, 'SENZAREGISTRO', @p1)", c.Split("|"c)(0), "TSTSRG80A01L424" & c.Last)
+            Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, nreg) SELECT cod_ana, 'TO0001', @p0, 0 FROM iscritti WHERE codfis = @p1", c.Substring(c.IndexOf("|") + 1, 2), "TSTSRG80A01L424" & c.Last)
+        Next
+        ' Two exam sheets of the period: the one with register number 15 is not listed.
+        Sql("INSERT INTO statini (iscritti_cod_ana, statino, datains, nreg) SELECT cod_ana, v.s, '2041-02-10', v.n FROM iscritti, (SELECT 'ZSBST7' s, NULL n UNION SELECT 'ZSBST8', '15') v WHERE codfis = 'TSTSRG80A01L424A'")
+        Sql("INSERT INTO duplicati (iscritti_cod_ana, protocollo, datains) SELECT cod_ana, 'ZSBDU1', '2041-02-11' FROM iscritti WHERE codfis = 'TSTSRG80A01L424B'")
+        Sql("INSERT INTO daticqc (iscritti_cod_ana, tipocqc, scadm) SELECT cod_ana, 'M ', '2041-02-12' FROM iscritti WHERE codfis = 'TSTSRG80A01L424C'")
+        For Each voce In {"7|ESAME|INTERNO|ZSBST7|10/02/2041||", "8|DUPLICATO|DUPL. DETERIORAMENTO|ZSBDU1|11/02/2041||", "10|CQC|ARCHIVIO DATI|||ARCHIVIO DATI|12/02/2041"}
+            Dim f As New GarbeTo.MENUSTRUMENTI()
+            f.Show()
+            f.listStampe.SelectedIndex = CInt(voce.Split("|"c)(0))
+            f.codautos.SelectedItem = "TO0001"
+            f.scadDal.MyDate.Text = "10/02/2041"
+            f.scadAl.MyDate.Text = "12/02/2041"
+            Using w As New DialogWatcher
+                f.btnElabora.PerformClick()
+                Assert.Empty(w.Seen)
+            End Using
+            Assert.Equal(1, f.eleCandidati.RowCount)
+            Assert.Equal(voce.Substring(voce.IndexOf("|") + 1), String.Join("|", {"elecognome", "elerichiesta", "elestatino", "eledatino", "elemotivo", "elescadm"}.Select(Function(c) f.eleCandidati(c, 0).Value)))
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub StrumentiPresenzeEdEsitiEsaminatori()
         Sql("DELETE esacand, sedute FROM sedute LEFT JOIN esacand ON sedute_idseduta = idseduta WHERE esaminat = 'ESAMINATORE PROVA'")
         Sql("INSERT INTO sedute (desame, tipo, esaminat) VALUES ('1999-06-01', 'G', 'ESAMINATORE PROVA')")
