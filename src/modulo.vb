@@ -1983,8 +1983,8 @@ Public Module modulo
 
     ''' <summary>
     ''' Reads a replies of the driving-lesson services for guiobb: INSERISCI and CANCELLA report
-    ''' the outcome, VISUALIZZA fills guiobb.eleguideced with the lessons the CED holds, STAMPA
-    ''' opens the certificate.
+    ''' the outcome, VISUALIZZA fills guiobb.eleguideced with the lessons the CED holds and shows
+    ''' its panel GroupCed, STAMPA opens the certificate.
     ''' </summary>
     Public Function LeggiWsGO(risposta As String, sModo As String, sRisposta As String, sTag As String) As String
         If Not wsOk(risposta) Then Return "NO"
@@ -1995,12 +1995,17 @@ Public Module modulo
         If sModo = "VISUALIZZA" Then
             Dim doc As New Xml.XmlDocument
             doc.LoadXml(risposta)
+            ' The 12 rows of eleGuide, by module and progressivoOra: A in rows 0-3, B in 4-7,
+            ' C in 8-11. The import copies them into eleGuide row by row.
             guiobb.eleguideced.Rows.Clear()
+            guiobb.eleguideced.Rows.Add(12)
             For Each n As Xml.XmlNode In doc.GetElementsByTagName("pren:Esercitazioni")
-                Dim r As Integer = guiobb.eleguideced.Rows.Add()
+                Dim tipo As String = LeggiNodo(n, "pren:tipoEsercitazione")
+                Dim r As Integer = CInt(Val(LeggiNodo(n, "pren:progressivoOra"))) - 1 + If(tipo = "B", 4, If(tipo = "C", 8, 0))
                 Dim inizio As String = LeggiNodo(n, "pren:oraInizioEsercitazione")
                 Dim durata As Integer = CInt(Val(LeggiNodo(n, "pren:durataEsercitazione")))
-                guiobb.eleguideced("eletterac", r).Value = LeggiNodo(n, "pren:tipoEsercitazione")
+                guiobb.eleguideced("elemoduloc", r).Value = New Bitmap(If(tipo = "A", My.Resources.notturna, If(tipo = "B", My.Resources.extraurbana, My.Resources.AUTOSTRADA)))
+                guiobb.eleguideced("eletterac", r).Value = tipo
                 guiobb.eleguideced("eleprogrc", r).Value = LeggiNodo(n, "pren:progressivoOra")
                 guiobb.eleguideced("eleupc", r).Value = LeggiNodo(n, "pren:codUffAutoscuola")
                 guiobb.eleguideced("elecodautc", r).Value = LeggiNodo(n, "pren:codAutoscuolaAgenzia")
@@ -2012,6 +2017,13 @@ Public Module modulo
                 guiobb.eleguideced("elecognomec", r).Value = LeggiNodo(n, "pren:cognomeIstruttore")
                 guiobb.eleguideced("elenomec", r).Value = LeggiNodo(n, "pren:nomeIstruttore")
             Next
+            guiobb.lCedNominativo.Text = guiobb.lcognome.Text & " " & guiobb.lnome.Text
+            guiobb.lCedStatino.Text = guiobb.lstatino.Text
+            guiobb.lCedNreg.Text = guiobb.lnreg.Text
+            ' The panel keeps the form disabled until its close or import gives it back.
+            guiobb.base.Enabled = False
+            guiobb.GroupCed.BringToFront()
+            guiobb.GroupCed.Visible = True
             Return "OK"
         End If
         Dim msg As String = wsValore(risposta, "pren:descrizioneMessaggio")

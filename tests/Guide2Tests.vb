@@ -212,4 +212,44 @@ Public Class Guide2Tests
         f.Dispose()
     End Sub
 
+    ''' <summary>Answers Yes to guiobb's confirmations (delete a lesson, import the ministry's); the other dialogs are closed by the watcher.</summary>
+    Private Shared Function SiAlleConferme(d As Form) As Boolean
+        Dim testo = DialogWatcher.MessageOf(d)
+        If d.Controls.Find("avviso", True).Length = 0 AndAlso (testo.Contains("Si conferma") Or testo.Contains("procedere")) Then d.DialogResult = DialogResult.Yes
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub GuideCertificateDelCedNelleRigheDeiModuli()
+        Scuole()
+        Dim altro = Environment.GetEnvironmentVariable("GARBETO_URLMINISTERO")
+        If Not String.IsNullOrEmpty(altro) Then GarbeTo.My.Settings.urlministero = altro
+        Dim cod As Integer = CInt(Sql("insert into iscritti (cogn, nom, datan, sess) values ('ZSDGUIC', 'ANNA', '1990-05-04', 'F'); select last_insert_id()").Rows(0)(0))
+        Sql("insert into interno (iscritti_cod_ana, codautos, tipoiscrn, patrich) values (@p0, 'TO0001', 'IN', 'B')", cod)
+        Sql("insert into statini (statino, iscritti_cod_ana, datains, nreg, marchetta) values (@p0, @p1, curdate(), 12, 'M123')", "26GOC" & (cod Mod 100000).ToString("00000"), cod)
+        Sql("insert into guiobb (iscritti_cod_ana, progr, tipo, datag, orain, orafi, targa, uffi, cognome, nome) values (@p0,'1','B','2026-03-10','10:00','11:00','AB123CD','TO',@p1,'LUCA'), (@p0,'1','C','2026-03-11','10:00','11:00','AB123CD','TO',@p1,'LUCA')", cod, "BIANCHI")
+        GarbeTo.modulo.codicecandidatoricerca = cod
+        GarbeTo.My.MyProject.Forms.guiobb = Nothing
+        Dim f = GarbeTo.My.MyProject.Forms.guiobb
+        f.Show()
+        Using w As New DialogWatcher(AddressOf SiAlleConferme)
+            ' B 1 and C 1 sent to the ministry; then C 1 deleted here, and the ministry's record shown.
+            f.btninviaguide.PerformClick()
+            f.eleGuide.CurrentCell = f.eleGuide("eledata", 8)
+            f.btmdel.PerformClick()
+            Assert.Equal("0|60|0", f.totA.Text & "|" & f.totB.Text & "|" & f.totC.Text)
+            f.btnvisguiobb.PerformClick()
+            Assert.True(f.GroupCed.Visible AndAlso Not f.base.Enabled)
+            Assert.Equal("ZSDGUIC ANNA|" & f.lstatino.Text & "|12", f.lCedNominativo.Text & "|" & f.lCedStatino.Text & "|" & f.lCedNreg.Text)
+            Assert.Equal("B|C", f.eleguideced("eletterac", 4).Value & "|" & f.eleguideced("eletterac", 8).Value)
+            f.btnrecupera.PerformClick()
+            Assert.True(w.Seen.Count = 3, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal("0|60|60", f.totA.Text & "|" & f.totB.Text & "|" & f.totC.Text)
+        Assert.True(f.base.Enabled AndAlso Not f.GroupCed.Visible)
+        Assert.Equal(2, Sql("select * from guiobb where iscritti_cod_ana = @p0", cod).Rows.Count)
+        f.Close()
+        GarbeTo.modulo.codicecandidatoricerca = 0
+    End Sub
+
 End Class
