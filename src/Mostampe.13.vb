@@ -43,6 +43,7 @@ Partial Module Mostampe
         Dim spaziosuper = 25
         ' Example: a printable width of 827 gives 827 - 50 = 777.
         Dim mywidth As Integer = e.PageSettings.PrintableArea.Width - (spaziofor + spaziorid)
+        If e.PageSettings.PrintableArea.Width = 0 Then mywidth = e.PageBounds.Width - (spaziofor + spaziorid) ' Mono gives no printable area: the page's width
         Dim urettangolo As New Rectangle(spaziorid, spaziosuper, mywidth, 30)
         Dim strpnt As New StringFormat With {
             .Alignment = StringAlignment.Near,

@@ -295,6 +295,7 @@ Partial Public Class creascadenze
         ' from the 7.5 top offset. A height of 1129 gives (1169 - 1129) / 2 = 20, then 20 / 3.7796
         ' ≈ 5.29, so labels start at about 2.21.
         margini = (1169 - e.PageSettings.PrintableArea.Height) / 2
+        If e.PageSettings.PrintableArea.Height = 0 Then margini = (1169 - e.PageBounds.Height) / 2 ' Mono gives no printable area: the page's height
         margini = margini / 3.77957517575025
 
         rigom = 7.5 - margini
