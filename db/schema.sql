@@ -31,8 +31,8 @@ CREATE TABLE IF NOT EXISTS logope (
   idlogope INT AUTO_INCREMENT PRIMARY KEY,
   dataora TIMESTAMP DEFAULT CURRENT_TIMESTAMP, operatore VARCHAR(60), azione TEXT, idoperatore INT, idsoggetto INT, operazione VARCHAR(4)
 );
-INSERT IGNORE INTO autoscuole (idautoscuole, codaut, denom, toponimo, indi, ncivico, cap, citta, prov, pref, tel, email, iva, uffcomp, usport, pasportdec, pinportdec, rappresentante, scadenza, vers)
-  VALUES (1, 'TO0001', 'AUTOSCUOLA PROVA', 'VIA', 'ROMA', '1', '10100', 'TORINO', 'TO', '011', '5550000', 'info@autoscuola.test', '01234567890', 'TORINO', 'utenteportale', 'passportale', '1234', 'MARIO ROSSI', '2099-12-31', '1.0.0.0');
+INSERT IGNORE INTO autoscuole (idautoscuole, codaut, denom, denom2, toponimo, indi, ncivico, cap, citta, prov, pref, tel, email, iva, uffcomp, usport, pasportdec, pinportdec, rappresentante, scadenza, vers)
+  VALUES (1, 'TO0001', 'AUTOSCUOLA PROVA', '', 'VIA', 'ROMA', '1', '10100', 'TORINO', 'TO', '011', '5550000', 'info@autoscuola.test', '01234567890', 'TORINO', 'utenteportale', 'passportale', '1234', 'MARIO ROSSI', '2099-12-31', '1.0.0.0');
 INSERT IGNORE INTO operatori (idoperatori, nominativo, livello, codpin, cancellato) VALUES (1, 'AMMINISTRATORE', 3, '1234', 0);
 
 
