@@ -145,6 +145,7 @@ Partial Public Class visced
     Private Sub documentodastampare_BeginPrint(sender As Object, e As PrintEventArgs) Handles documentodastampare.BeginPrint
         elementi = 0
         numeropagina = 0
+        numeropagine = Math.Ceiling(eleRicerca.RowCount / 36)
     End Sub
 
     Private Sub backCand_Click(sender As Object, e As EventArgs) Handles backCand.Click

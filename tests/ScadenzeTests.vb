@@ -41,6 +41,13 @@ Public Class ScadenzeTests
         Return f
     End Function
 
+    ''' <summary>Answers OK in the print dialog; other dialogs are closed by the watcher.</summary>
+    Private Shared Function Stampa(d As Form) As Boolean
+        If Not d.Text.StartsWith("Print") Then Return False
+        d.DialogResult = DialogResult.OK
+        Return True
+    End Function
+
     Private Shared Function Riga(f As GarbeTo.creascadenze, nome As String) As DataGridViewRow
         Return f.eleIscritti.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Visible AndAlso r.Cells("eleNome").Value.ToString = nome)
     End Function
@@ -157,10 +164,8 @@ Public Class ScadenzeTests
         v.Dispose()
     End Sub
 
-    <Fact>
-    Public Sub VisCedStatoDellaRichiestaInParole()
-        Dim prot = PraticheTests.Inserisci("inserimentoRinnovoPatente", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>STATOVIS</dtt:cognome><dtt:nome>ELIO</dtt:nome><dtt:codiceFiscale>STTLEI60A01L219X</dtt:codiceFiscale>")
-        PraticheTests.Inserisci("secondaFaseRinnovoPatente", "<dtt:protocollo>" & prot & "</dtt:protocollo>")
+    ''' <summary>visced as the menu opens it, with the school's renewal request of that protocol searched.</summary>
+    Private Shared Function RinnovoCercato(prot As String) As GarbeTo.visced
         Dim v = GarbeTo.My.MyProject.Forms.visced
         v.Show()
         v.codautos.SelectedItem = "TO0001"
@@ -170,8 +175,33 @@ Public Class ScadenzeTests
         Using w As New DialogWatcher
             v.btmTrasm.PerformClick()
         End Using
+        Return v
+    End Function
+
+    <Fact>
+    Public Sub VisCedStatoDellaRichiestaInParole()
+        Dim prot = PraticheTests.Inserisci("inserimentoRinnovoPatente", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>STATOVIS</dtt:cognome><dtt:nome>ELIO</dtt:nome><dtt:codiceFiscale>STTLEI60A01L219X</dtt:codiceFiscale>")
+        PraticheTests.Inserisci("secondaFaseRinnovoPatente", "<dtt:protocollo>" & prot & "</dtt:protocollo>")
+        Dim v = RinnovoCercato(prot)
         Dim stato = v.eleRicerca("elestato", 0)
         Assert.Equal("ATTIVO|STATO ATTIVO (SECONDA FASE MEDICA INVIATA)", stato.Value & "|" & stato.FormattedValue)
+        v.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub VisCedStampaIlNumeroDellePagine()
+        Dim prot = PraticheTests.Inserisci("inserimentoRinnovoPatente", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:cognome>PAGINEVIS</dtt:cognome><dtt:nome>ELIO</dtt:nome><dtt:codiceFiscale>PGNLEI60A01L219X</dtt:codiceFiscale>")
+        Dim v = RinnovoCercato(prot)
+        ' The footer's "Pagina x di y", as the page draws it.
+        Dim piede = ""
+        Dim campo = Function(nome As String) GetType(GarbeTo.visced).GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(v)
+        Dim leggi As Printing.PrintPageEventHandler = Sub() piede = campo("numeropagina") & " di " & campo("numeropagine")
+        AddHandler v.documentodastampare.PrintPage, leggi
+        Using w As New DialogWatcher(AddressOf Stampa)
+            v.btnStampa.PerformClick()
+        End Using
+        RemoveHandler v.documentodastampare.PrintPage, leggi
+        Assert.Equal("1 di 1", piede)
         v.Hide()
     End Sub
 End Class
