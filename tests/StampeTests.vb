@@ -199,4 +199,98 @@ Public Class StampeTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub CertificatoMedicoConLeRigheDiTitolo()
+        Dim c As New GarbeTo.iscrCerMed()
+        c.cog.Text = "ZCMROSSI"
+        c.Nom.Text = "ANNA"
+        Dim s = Apri(c, "CERTIFICATO MEDICO PER RILASCIO O DUPLICATO PATENTE")
+        Dim pagine As New PreviewPrintController()
+        AddHandler s.documentodastampare.BeginPrint, Sub() s.documentodastampare.PrintController = pagine
+        Using w As New DialogWatcher(AddressOf Conferma)
+            s.BtnStampanti.PerformClick()
+        End Using
+        Dim pagina = pagine.GetPreviewPageInfo()(0).Image
+        ' The heading row (CERTIFICATO MEDICO per ...) lies above the photo box, which starts at y 100.
+        Using testata = New Bitmap(pagina).Clone(New Rectangle(0, 0, pagina.Width, pagina.Height * 90 \ 1169), Imaging.PixelFormat.Format32bppArgb)
+            Assert.True(Inchiostro(testata) > 100)
+        End Using
+        s.Close()
+        c.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AttestatoEsercitazioniGuidaConLaScuola()
+        LoginAsOperator()
+        GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)
+        Dim id = CInt(Sql("INSERT INTO iscritti (cogn, nom, datan, sess, cittan, provn) VALUES ('ZSEATT','MARIO','1990-05-10','M','TORINO','TO'); SELECT LAST_INSERT_ID()").Rows(0)(0))
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, nreg, datareg) VALUES (@p0,'TO0001','IN',1,CURDATE())", id)
+        GarbeTo.modulo.codicecandidatoricerca = id
+        ' guiobb opened from the register as its guide button does (modal): the certificate chosen and printed.
+        Dim g As New GarbeTo.guiobb()
+        Dim pagine As New PreviewPrintController()
+        AddHandler g.documentodastampare.BeginPrint, Sub() g.documentodastampare.PrintController = pagine
+        Dim avviato = False
+        Using w As New DialogWatcher(Function(d)
+                                         If d IsNot g Then Return Conferma(d)
+                                         If Not avviato Then
+                                             avviato = True
+                                             g.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 Try
+                                                                                     g.btnStaAtt.PerformClick()
+                                                                                     g.btnStamAtt.PerformClick()
+                                                                                 Finally
+                                                                                     g.Close()
+                                                                                 End Try
+                                                                             End Sub))
+                                         End If
+                                         Return True
+                                     End Function)
+            g.ShowDialog()
+            Assert.Empty(w.Seen)
+        End Using
+        GarbeTo.modulo.codicecandidatoricerca = 0
+        Assert.True(Inchiostro(Assert.Single(pagine.GetPreviewPageInfo()).Image) > 100)
+        g.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub FileTeorieDalModelloDelProgramma()
+        LoginAsOperator()
+        Dim id = CInt(Sql("INSERT INTO iscritti (cogn, nom, datan, sess) VALUES ('ZSETEORIA','ANNA','1990-05-10','F'); SELECT LAST_INSERT_ID()").Rows(0)(0))
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, patrich) VALUES (@p0,'TO0001','IN','B')", id)
+        Sql("INSERT INTO statini (statino, iscritti_cod_ana, datains, marchetta) VALUES (@p0,@p1,CURDATE(),@p2)", "26ZSE" & id, id, "ZSEM" & id)
+        Sql("INSERT INTO patentiposs (iscritti_cod_ana, npatposs) VALUES (@p0,@p1)", id, "ZT" & id)
+        ' The school's prefix CT shows FILE TEORIE; the program's folder holds the template.
+        Sql("UPDATE autoscuole SET pref = 'CT' WHERE codaut = 'TO0001'")
+        GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)
+        Sql("UPDATE autoscuole SET pref = '011' WHERE codaut = 'TO0001'")
+        GarbeTo.modulo.posizione2 = Cartella
+        Dim f As New GarbeTo.preTeoria()
+        f.Show()
+        GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)
+        f.dEsame.MyDate.Text = "02/02/2026"
+        f.tprot.Text = "ZT" & id
+        f.eleCandidati("elelingua", 0).Value = "EN"
+        f.eleCandidati("eleaudio", 0).Value = "SI"
+        Dim destinazione = Path.Combine(Path.GetTempPath(), "teorie" & id & ".xlsx")
+        Using w As New DialogWatcher(Function(d)
+                                         If Not d.Text.StartsWith("Salva File Teorie") Then Return False
+                                         Dim nome = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Text.StartsWith("Salva_File_"))
+                                         If nome Is Nothing Then Return True
+                                         nome.Text = destinazione
+                                         d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                                         Return True
+                                     End Function)
+            f.BtnSiracusa.PerformClick()
+            Attendi(Function() File.Exists(destinazione))
+            Assert.Empty(w.Seen)
+        End Using
+        Using p As New OfficeOpenXml.ExcelPackage(New FileInfo(destinazione))
+            Dim ws = p.Workbook.Worksheets("Sheet1")
+            Assert.Equal("ZSEM" & id & "|ZSET|en|si", ws.Cells(1, 1).Text & "|" & ws.Cells(1, 2).Text & "|" & ws.Cells(1, 3).Text & "|" & ws.Cells(1, 4).Text)
+        End Using
+        f.Close()
+    End Sub
+
 End Class
