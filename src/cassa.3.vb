@@ -251,7 +251,7 @@ Partial Public Class cassa
             qry += " DATE(scontrini.scontrino.dataoraade) = '" & Format(CDate(dDataini.ToShortDateString), "yyyy-MM-dd") & "'"
 
         ElseIf sNumero <> "" Then
-            qry += " DATE(scontrini.scontrino.dataoraade) between '" & Format(CDate(dDataini.ToShortDateString), "yyyy-MM-dd") & "' and '" & Format(CDate(dDatafine.ToShortDateString), "yyyy-MM-dd") & "'"
+            qry += " scontrini.scontrino.prograde =@prograde"
         End If
 
         qry += " and scontrini.scontrino.cassa =1 "
@@ -268,6 +268,7 @@ Partial Public Class cassa
                 If sCodaut <> "****" Then
                     cmdMain.Parameters.AddWithValue("@codaut", sCodaut)
                 End If
+                cmdMain.Parameters.AddWithValue("@prograde", sNumero)
                 Using rdr = cmdMain.ExecuteReader
                     dt.Load(rdr)
                 End Using

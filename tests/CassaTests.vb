@@ -747,4 +747,21 @@ Public Class CassaTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Cassa_ArchiveFindsTheReceiptByItsNumber()
+        Dim f = TreRighe()
+        Using w As New DialogWatcher
+            Emetti(f, w)
+            f.Button9.PerformClick()
+            f.txtndocArc.Text = f.txtIdade.Text
+            For Each scuola In {"TO0001", "****"}
+                f.cbAutArc.SelectedItem = scuola
+                f.Button4.PerformClick()
+                Assert.Equal(f.txtidscontrino.Text, String.Join(",", f.dgRic.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ricScIdscontrino").Value)))
+            Next
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        f.Dispose()
+    End Sub
+
 End Class
