@@ -181,14 +181,14 @@ Partial Public Class conteggi
 
     Private Sub lTconv_DoubleClick(sender As Object, e As EventArgs) Handles lTconv.DoubleClick
         cmbTipoConv.SelectedIndex = 0
-        PanSelDup.Visible = True
+        PanselConv.Visible = True
         cmbTipoDup.Visible = False : cmbTipoConv.Visible = True : cmbTipoRinn.Visible = False
         dettagliogruppo(bsDUp, "tipoiscrn in ('E|','M|')", "CONVERSIONI", sender.Text, True)
     End Sub
 
     Private Sub lTRINNOVI_DoubleClick(sender As Object, e As EventArgs) Handles lTRINNOVI.DoubleClick
         cmbTipoRinn.SelectedIndex = 0
-        PanSelDup.Visible = True
+        PanselRinn.Visible = True
         cmbTipoDup.Visible = False : cmbTipoConv.Visible = False : cmbTipoRinn.Visible = True
         dettagliogruppo(bsRin, "", "RINNOVI", sender.Text, True)
     End Sub
@@ -225,6 +225,7 @@ Partial Public Class conteggi
     ' Closes the detail and gives back the totals panel that the drill-down disabled.
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         GroupDettaglio.Visible = False
+        PanSelDup.Visible = False : PanselConv.Visible = False : PanselRinn.Visible = False
         base.Enabled = True
     End Sub
 End Class

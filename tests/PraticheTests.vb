@@ -288,6 +288,17 @@ Public Class PraticheTests
         f.Dispose()
     End Sub
 
+    ''' <summary>conteggi of school TO0001 elaborated (ELABORA) for a period, as the user does.</summary>
+    Private Shared Function Conteggi(dal As String, al As String) As GarbeTo.conteggi
+        Dim f As New GarbeTo.conteggi()
+        f.Show()
+        f.codautos.SelectedItem = "TO0001"
+        f.dataini.MyDate.Text = dal
+        f.datafin.MyDate.Text = al
+        Clic(f, "Button1_Click")
+        Return f
+    End Function
+
     <Fact>
     Public Sub ConteggiElaboraEDettaglio()
         Sql("DELETE interno FROM interno JOIN iscritti ON iscritti.cod_ana = interno.iscritti_cod_ana WHERE cogn LIKE 'CONTA%'")
@@ -295,12 +306,7 @@ Public Class PraticheTests
         Dim b = Candidato("CONTA2", "PR", "B", "2031-03-10")
         Sql("INSERT INTO statini (statino, iscritti_cod_ana) VALUES ('75TO700001',@p0),('75TO700002',@p0)", a)
         Dim c = Candidato("CONTA3", "CV", , "2031-03-11")
-        Dim f As New GarbeTo.conteggi()
-        f.Show()
-        f.codautos.SelectedItem = "TO0001"
-        f.dataini.MyDate.Text = "01/03/2031"
-        f.datafin.MyDate.Text = "31/03/2031"
-        Clic(f, "Button1_Click")
+        Dim f = Conteggi("01/03/2031", "31/03/2031")
         Assert.Equal("1(1)", f.lBI.Text)
         Assert.Equal("1", f.lBP.Text)
         Assert.StartsWith("2", f.lTB.Text)
@@ -476,6 +482,25 @@ Public Class PraticheTests
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal("PC", t.Rows(0)("tipoiscrn"))
         Assert.True(CBool(t.Rows(0)("c")))
+    End Sub
+
+    <Fact>
+    Public Sub ConteggiRestringeConversioniERinnovi()
+        Sql("DELETE interno FROM interno JOIN iscritti ON iscritti.cod_ana = interno.iscritti_cod_ana WHERE cogn LIKE 'RESTRINGE%'")
+        Candidato("RESTRINGE1", "E|", , "2034-04-10")
+        Candidato("RESTRINGE2", "M|", , "2034-04-10")
+        Sql("INSERT INTO rinnovi (iscritti_cod_ana, stato) VALUES (@p0,'PF')", Candidato("RESTRINGE3", "CV", , "2034-04-11"))
+        Sql("INSERT INTO rinnovi (iscritti_cod_ana, stato) VALUES (@p0,'NR')", Candidato("RESTRINGE4", "CV", , "2034-04-11"))
+        Dim f = Conteggi("01/04/2034", "30/04/2034")
+        ' the user double-clicks each total and picks the last choice of its combo
+        For Each l In {New With {.totale = f.lTconv, .scelta = f.cmbTipoConv, .atteso = "RESTRINGE2"}, New With {.totale = f.lTRINNOVI, .scelta = f.cmbTipoRinn, .atteso = "RESTRINGE4"}}
+            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(l.totale, {EventArgs.Empty})
+            Assert.True(l.scelta.Visible AndAlso l.scelta.Enabled)
+            l.scelta.SelectedIndex = l.scelta.Items.Count - 1
+            Assert.Equal(l.atteso, String.Join(",", f.eleiscrittiDup.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("elecognomedup").Value)))
+            f.Button2.PerformClick()
+        Next
+        f.Dispose()
     End Sub
 
 End Class
