@@ -33,7 +33,7 @@ Partial Public Class arubafattura
             AliIva.SelectedIndex = 0
             modIva.SelectedIndex = 0
             costo1.Text = ""
-            AliIva.SelectedIndex = 0
+            SCONTO.Text = ""
 
             ' The row id kept in the label tells the later save which detail line is being
             ' changed.

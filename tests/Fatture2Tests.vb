@@ -271,4 +271,26 @@ Public Class Fatture2Tests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Arubafattura_EditedLineWithoutDiscountGetsNoneFromTheLineBefore()
+        Dim f As New GarbeTo.arubafattura()
+        f.codricercafattura.Text = Fattura("TD01", Now.ToString("yyyy-MM-dd"), "CORSO TEORICO", 100).ToString
+        f.Show()
+        f.btnAddDEtt.PerformClick()
+        f.descr.Text = "ESAME TEORIA"
+        f.costo1.Text = "50"
+        f.SCONTO.Text = "10"
+        f.AliIva.SelectedItem = "IVA 22%"
+        f.btmconfdett.PerformClick()
+        f.elefatture.CurrentCell = f.elefatture.Item("eledescrizione", 1)
+        f.btnModdett.PerformClick()
+        f.btnAnnDett.PerformClick()
+        f.elefatture.CurrentCell = f.elefatture.Item("eledescrizione", 0)
+        f.btnModdett.PerformClick()
+        Assert.Equal("", f.SCONTO.Text)
+        f.btmconfdett.PerformClick()
+        Assert.Equal((122 + 54.9).ToString("C"), f.totFatt.Text)
+        f.Dispose()
+    End Sub
+
 End Class
