@@ -539,4 +539,40 @@ Public Class Pratiche2Tests
         Assert.Equal(1, Sql("SELECT 1 FROM iscritti JOIN statini ON statini.iscritti_cod_ana = cod_ana WHERE cogn = 'ACQUISITO' AND statino = @p0", prot).Rows.Count)
         v.Dispose()
     End Sub
+    <Fact>
+    Public Sub RinnovoECqcRiapertiCambianoEToglionoIPrezzi()
+        For Each f As Form In {New GarbeTo.iscrRinnovo(), New GarbeTo.iscrPATCQC()}
+            Dim c = Function(nome As String) f.Controls.Find(nome, True)(0)
+            Dim tipo = If(TypeOf f Is GarbeTo.iscrRinnovo, "CV", "PC")
+            Dim id = CInt(Sql("INSERT INTO iscritti (cogn, nom, datan, sess, codfis) VALUES ('PREZZIRIAPERTI', @p0, '1970-05-12', 'M', 'XXXLCU70E12L219X'); SELECT last_insert_id()", tipo).Rows(0)(0))
+            Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn, datiscr, priv1, priv2) VALUES (@p0, 'TO0001', @p1, curdate(), 'SI', 'NO')", id, tipo)
+            Sql("INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo) VALUES (@p0, 'ISCRIZIONE', 'TL', 200), (@p0, 'BOLLO', 'TL', 16)", id)
+            c("codicecandidato").Text = id.ToString
+            f.Show()
+            Dim dg = CType(c("dgPrezzi"), DataGridView)
+            Assert.Equal(2, dg.Rows.Count)
+            MostraScheda(dg)
+            ' the first price changed to 111, the second deleted, then saved
+            dg.CurrentCell = dg.Item("dgDescr", 0)
+            Using w As New DialogWatcher(Function(d)
+                                             If Not TypeOf d Is GarbeTo.ConfPrezzi Then Return False
+                                             Dim p = DirectCast(d, GarbeTo.ConfPrezzi)
+                                             p.impo.Text = "111"
+                                             p.btnConf.PerformClick()
+                                             Return True
+                                         End Function)
+                CType(c("btnModPr"), Button).PerformClick()
+            End Using
+            dg.CurrentCell = dg.Item("dgDescr", 1)
+            Using w As New DialogWatcher(Function(d)
+                                             If d.Controls.Find("avviso", True).Length = 0 Then d.DialogResult = DialogResult.Yes
+                                             Return False
+                                         End Function)
+                CType(c("btnDelPr"), Button).PerformClick()
+                CType(c("btmconf"), Button).PerformClick()
+                Assert.Contains("eliminare", w.Seen.Single())
+            End Using
+            Assert.Equal("ISCRIZIONE 111", String.Join(",", Sql("SELECT descr, importo FROM newprezzi WHERE iscritti_cod_ana = @p0", id).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & CInt(r(1)))))
+        Next
+    End Sub
 End Class
