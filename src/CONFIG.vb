@@ -28,9 +28,15 @@ Public Class CONFIG
     End Sub
 
     Private Sub btmconf_Click(sender As Object, e As EventArgs) Handles btmconf.Click
-        Me.Validate()
-        gridAutoscuole.EndEdit()
-        gridOperatori.EndEdit()
+        ' Mono doesn't implement Validate: each grid's cell edit, then its current row's edit, is ended here so
+        ' that the Update writes it; the blank rows a click into the grid's last row adds are dropped.
+        For Each g As DataGridView In {gridAutoscuole, gridOperatori}
+            g.EndEdit()
+            BindingContext(g.DataSource).EndCurrentEdit()
+            For Each r As DataRow In CType(g.DataSource, DataTable).Select("", "", DataViewRowState.Added)
+                If r.ItemArray.All(Function(v) IsDBNull(v)) Then r.Delete()
+            Next
+        Next
         Try
             Dim operatoriCambiati = datiOperatori.GetChanges() IsNot Nothing
             adAutoscuole.Update(datiAutoscuole)

@@ -150,6 +150,36 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub Config_SavesAnEditOfTheSchoolAndNoBlankOne()
+        Dim scuole = Sql("SELECT * FROM autoscuole").Rows.Count
+        Dim volta = 0
+        menu.BtmConfig.Enabled = True
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is CONFIG Then Return False
+                                         Dim g = CType(d, CONFIG).gridAutoscuole
+                                         volta += 1
+                                         If volta = 1 Then
+                                             ' the school's tel typed in its cell, then Salva
+                                             g.CurrentCell = g.Item("tel", 0)
+                                             g.BeginEdit(True)
+                                             g.EditingControl.Text = "011ZSF999"
+                                         Else
+                                             ' opened again: a click into the grid's empty last row, then Salva
+                                             g.CurrentCell = g.Item("tel", g.NewRowIndex)
+                                         End If
+                                         CType(d, CONFIG).btmconf.PerformClick()
+                                         Return True
+                                     End Function)
+            menu.BtmConfig.PerformClick()
+            menu.BtmConfig.PerformClick()
+        End Using
+        Assert.Equal("011ZSF999", Sql("SELECT tel FROM autoscuole WHERE codaut = 'TO0001'").Rows(0)(0))
+        Assert.Equal(scuole, Sql("SELECT * FROM autoscuole").Rows.Count)
+        Sql("UPDATE autoscuole SET tel = '5550000' WHERE codaut = 'TO0001'")
+        GarbeTo.modulo.caricaautoscuole(menu)
+    End Sub
+
+    <Fact>
     Public Sub ConfigIni_SavesTheConnectionSettings()
         Dim dlg = MyProject.Forms.configini
         dlg.Show()
