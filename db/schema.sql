@@ -212,7 +212,8 @@ CREATE TABLE IF NOT EXISTS esacand (
   idesacand INT AUTO_INCREMENT PRIMARY KEY,
   sedute_idseduta INT, iscritti_cod_ana INT, statini_idstatino INT, esito CHAR(1),
   aula INT DEFAULT 1, turno INT DEFAULT 1, lingua VARCHAR(10), audio VARCHAR(10),
-  KEY (sedute_idseduta), KEY (iscritti_cod_ana)
+  KEY (sedute_idseduta), KEY (iscritti_cod_ana),
+  FOREIGN KEY (sedute_idseduta) REFERENCES sedute (idseduta) ON DELETE CASCADE
 );
 -- driving-exam fee of a candidate (preGuida groupBollettino): payment mode, pagoPA request, IUV
 ALTER TABLE esacand ADD COLUMN IF NOT EXISTS modpagam VARCHAR(10), ADD COLUMN IF NOT EXISTS idrichiesta VARCHAR(40), ADD COLUMN IF NOT EXISTS estpag VARCHAR(60);

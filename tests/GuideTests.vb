@@ -274,6 +274,7 @@ Public Class GuideTests
             g.Button5.PerformClick()
         End Using
         Assert.Equal(0, Sql("select * from sedute where idseduta = @p0", idsed).Rows.Count)
+        Assert.Equal(0, Sql("select * from esacand where sedute_idseduta = @p0", idsed).Rows.Count)
     End Sub
 
     <Fact>
