@@ -85,18 +85,7 @@ Partial Public Class iscrRinnovo
             If campodb(pt.Rows(i), "velocita") <> "" Then txtvelocita.Text = campodb(pt.Rows(i), "velocita")
             If campodb(pt.Rows(i), "distanza") <> "" Then txtdistanza.Text = campodb(pt.Rows(i), "distanza")
         Next
-        ' The practice's prices (newprezzi), as the other enrolment forms show them: the "EV" variation in
-        ' cost11/moti11/txtidvariaz, the others in dgPrezzi with their id in dgIdDett, which the save updates or deletes.
-        For Each p As DataRow In leggirighe("newprezzi", codana).Rows
-            If campodb(p, "coddett") = "EV" Then
-                cost11.Text = CDbl(p("importo")).ToString("C") : moti11.Text = campodb(p, "descr") : txtidvariaz.Text = p("idnewprezzi").ToString
-                Continue For
-            End If
-            Dim i As Integer = dgPrezzi.Rows.Add()
-            dgPrezzi.Item("dgDescr", i).Value = If(IsDBNull(p("descr")), Nothing, p("descr")) : dgPrezzi.Item("dgImp", i).Value = If(IsDBNull(p("importo")), Nothing, p("importo"))
-            dgPrezzi.Item("dgMulti", i).Value = If(IsDBNull(p("coddett")), Nothing, p("coddett")) : dgPrezzi.Item("dgCompr", i).Value = If(IsDBNull(p("escl")), Nothing, p("escl"))
-            dgPrezzi.Item("dgIdDett", i).Value = p("idnewprezzi")
-        Next
+        mostraprezzi(Me, leggirighe("newprezzi", codana)) ' the practice's prices, as the other enrolment forms show them
     End Sub
 
 

@@ -458,6 +458,15 @@ Public Module modulo
                 If ctlis(frm, f.Split("|"c)(1)) IsNot Nothing Then ctlis(frm, f.Split("|"c)(1)).Visible = False
             End If
         Next
+        mostraprezzi(frm, pr)
+        Return d
+    End Function
+
+    ''' <summary>
+    ''' Shows a practice's prices (its newprezzi rows pr) on an enrolment form: the "EV" variation in
+    ''' cost11/moti11/txtidvariaz, the others in dgPrezzi with their id in dgIdDett, which the save updates or deletes.
+    ''' </summary>
+    Public Sub mostraprezzi(frm As Form, pr As DataTable)
         Dim dg As DataGridView = ctlis(frm, "dgPrezzi")
         For Each r As DataRow In pr.Rows
             If r("coddett").ToString = "EV" Then
@@ -473,8 +482,7 @@ Public Module modulo
                 dg.Item("dgIdDett", i).Value = r("idnewprezzi")
             End If
         Next
-        Return d
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Writes, under cmd's open transaction, the personal data the enrolment forms share: iscritti
