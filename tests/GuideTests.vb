@@ -215,7 +215,7 @@ Public Class GuideTests
     End Sub
 
     <Fact>
-    Public Sub EsameTeoriaSedutaEsitiFileExcelECancellazione()
+    Public Sub EsameTeoriaSedutaEsitiECancellazione()
         Scuole()
         Dim cod = Candidato("GIALLITEO", "GO" & Environment.TickCount Mod 100000)
         Dim npat = Sql("select npatposs from patentiposs where iscritti_cod_ana = @p0", cod).Rows(0)(0).ToString
@@ -232,37 +232,12 @@ Public Class GuideTests
         Assert.Equal("2027-02-02", CDate(Sql("select scadfrosa from statini where iscritti_cod_ana = @p0", cod).Rows(0)(0)).ToString("yyyy-MM-dd"))
         f.Close()
 
-        ' The saved session loads again, and its candidates go to the exam office's spreadsheet.
+        ' The saved session loads again (its candidates' exam office file: StampeTests.FileTeorieDalModelloDelProgramma).
         Dim g As New GarbeTo.preTeoria()
         g.codidseduta.Text = idsed.ToString
         g.Show()
         Assert.Equal("GIALLITEO", g.eleCandidati("elecognome", 0).Value)
         Assert.Equal("IDONEO", g.eleCandidati("eleesito", 0).Value)
-        Dim cartella = IO.Path.Combine(IO.Path.GetTempPath(), "guide-xlsx")
-        IO.Directory.CreateDirectory(cartella)
-        Using p As New OfficeOpenXml.ExcelPackage()
-            p.Workbook.Worksheets.Add("Sheet1")
-            p.SaveAs(New IO.FileInfo(IO.Path.Combine(cartella, "base.xlsx")))
-        End Using
-        GarbeTo.modulo.posizione2 = cartella
-        Dim destinazione = IO.Path.Combine(cartella, "teorie.xlsx")
-        If IO.File.Exists(destinazione) Then IO.File.Delete(destinazione)
-        Using w As New DialogWatcher(Function(d)
-                                         If Not d.Text.StartsWith("Salva File Teorie") Then Return False
-                                         ' Mono's save dialog: the combo with the proposed name takes the path, then Save.
-                                         Dim nome = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Text.StartsWith("Salva_File_"))
-                                         If nome Is Nothing Then Return True ' not laid out yet: the next tick
-                                         nome.Text = destinazione
-                                         d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-                                         Return True
-                                     End Function)
-            Evento(g, "Timer1_Tick", g.Timer1, EventArgs.Empty)
-            Assert.DoesNotContain(w.Seen, Function(x) x.Contains("Errore"))
-        End Using
-        Using p As New OfficeOpenXml.ExcelPackage(New IO.FileInfo(destinazione))
-            Dim ws = p.Workbook.Worksheets("Sheet1")
-            Assert.Equal("M123|GIAL|it|n", ws.Cells(1, 1).Text & "|" & ws.Cells(1, 2).Text & "|" & ws.Cells(1, 3).Text & "|" & ws.Cells(1, 4).Text)
-        End Using
         ' Deleting the session: no other passed session is left, the foglio-rosa dates stay.
         GarbeTo.modulo.livcooper = 1
         Using w As New DialogWatcher()
