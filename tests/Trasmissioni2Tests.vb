@@ -338,4 +338,22 @@ Public Class Trasmissioni2Tests
         Assert.True(m.GroupRIcercaPatente.Visible)
         m.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub VisCedCercaDuplicatoPerProtocollo()
+        Dim prot = PraticheTests.Inserisci("inserimentoPrenotazioneDuplicato", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:uffOperativo>TO</dtt:uffOperativo><dtt:cognome>PROTODUP</dtt:cognome><dtt:nome>ANNA</dtt:nome>" &
+            "<dtt:codiceFiscale>PRTNNA90A41L219X</dtt:codiceFiscale><dtt:motivoRichiesta>SMARRIMENTO</dtt:motivoRichiesta>")
+        Dim v = GarbeTo.My.MyProject.Forms.visced
+        v.Show()
+        v.codautos.SelectedItem = "TO0001"
+        v.TIPOISCR.SelectedIndex = 2
+        v.prefprot.Text = "TO"
+        v.ricprotpat.Text = prot
+        Using w As New DialogWatcher()
+            v.btmTrasm.PerformClick()
+            Assert.True(w.Seen.Count = 0, String.Join(" // ", w.Seen))
+        End Using
+        Assert.Equal(prot, v.eleRicerca.Rows.Cast(Of DataGridViewRow)().Single().Cells("eleprotocollo").Value)
+        v.Close()
+    End Sub
 End Class

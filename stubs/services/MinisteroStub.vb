@@ -120,17 +120,17 @@ Public Class MinisteroStub
         Return {tp}
     End Function
 
-    ''' <summary>A new protocol in the ministry's format: 98 exams, 75 duplicates/conversions, 74 CQC (2 digits, office, letter, 5 digits); renewals office+"U1"+6 digits; certificates CMA+15 digits.</summary>
+    ''' <summary>A new protocol in the ministry's format: 98 exams, 75 duplicates/conversions, 74 CQC (2 digits, office, 6 digits); renewals office+"U1"+6 digits; certificates CMA+15 digits.</summary>
     Private Shared Function NuovoProtocollo(tipo As String, ufficio As String) As String
         contatore += 1
         Dim uff As String = (New String(If(ufficio, "").ToUpper.Where(AddressOf Char.IsLetter).ToArray) & "TO").Substring(0, 2)
         Select Case tipo
             Case "RinnovoPatente" : Return uff & "U1" & contatore.ToString("000000")
             Case "CertificatoMedico" : Return "CMA" & (contatore).ToString("000000000000000")
-            Case "PrenotazioneDuplicato", "PrenotazioneConversione" : Return "75" & uff & "A" & contatore.ToString("00000")
-            Case "PrenotazionePatentiCqc", "PrenotazioneCQC" : Return "74" & uff & "A" & contatore.ToString("00000")
+            Case "PrenotazioneDuplicato", "PrenotazioneConversione" : Return "75" & uff & contatore.ToString("000000")
+            Case "PrenotazionePatentiCqc", "PrenotazioneCQC" : Return "74" & uff & contatore.ToString("000000")
         End Select
-        Return "98" & uff & "A" & contatore.ToString("00000")
+        Return "98" & uff & contatore.ToString("000000")
     End Function
 
     ''' <summary>A new candidate code (statino) in the format letter, alphanumeric, two letters, digit, letter.</summary>
