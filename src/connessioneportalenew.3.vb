@@ -310,10 +310,10 @@ Partial Public Class connessioneportalenew
         Return verificaemissione("PC", VALORE.Text)
     End Function
 
-    ''' <summary>Whether a licence (number in VALORE) is in the CED's archive.</summary>
+    ''' <summary>Whether a licence (number in VALORE, or its holder's fiscal code: 16 characters) is in the CED's archive.</summary>
     Private Async Function verificaesistenzapatente() As Task
         msgattesa.Text = "Verifica Patente " & VALORE.Text
-        Dim pag = Await InviaGetRequest(url("RichiestaPatenti/patente/Read_verifica.action?numeroPatente=" & Uri.EscapeDataString(VALORE.Text.Trim)), "Verifica Patente")
+        Dim pag = Await InviaGetRequest(url("RichiestaPatenti/patente/Read_verifica.action?" & If(VALORE.Text.Trim.Length = 16, "codiceFiscale=", "numeroPatente=") & Uri.EscapeDataString(VALORE.Text.Trim)), "Verifica Patente")
         If Not paginaok(pag) Then Exit Function
         cosa = If(valcampo("numeroPatente") = "", "NONESISTE", "ESISTE")
     End Function

@@ -112,7 +112,7 @@ Partial Public Class menuonline
     End Sub
 
     ''' <summary>
-    ''' The search of GroupRIcercaPatente (its caption says which): licence check by licence number or
+    ''' The search of GroupRIcercaPatente (its caption says which): licence check by licence number or holder's fiscal code, or
     ''' the anomalies of a request by protocol, through the portal, or the points balance (saldopuntipratica).
     ''' </summary>
     Private Async Sub btnCercaPatente_Click(sender As Object, e As EventArgs) Handles btnCercaPatente.Click
@@ -143,6 +143,8 @@ Partial Public Class menuonline
         conn.VALORE.Text = chiave
         conn.ShowDialog(Me)
         If Not anomalia AndAlso conn.DATO <> "" Then
+            ' a fiscal code (16 characters) is sent as such: the licence is its holder's
+            If chiave.Length = 16 Then chiave = "del codice fiscale " & chiave
             msgeca.avviso.Text = If(conn.DATO = "ESISTE", "La patente " & chiave & " risulta presente nell'archivio del C.E.D.", "La patente " & chiave & " non risulta presente nell'archivio del C.E.D.")
             msgeca.ShowDialog()
         End If

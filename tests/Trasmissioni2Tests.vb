@@ -340,6 +340,24 @@ Public Class Trasmissioni2Tests
     End Sub
 
     <Fact>
+    Public Sub ServiziOnLineTrovaPatentePerCodiceFiscale()
+        PraticheTests.Inserisci("inserimentoPrenotazioneDuplicato", "<dtt:cognome>TROVATA</dtt:cognome><dtt:nome>SARA</dtt:nome><dtt:codiceFiscale>TRVSRA80A41L219B</dtt:codiceFiscale><dtt:numeroPatente>TO5556667T</dtt:numeroPatente>")
+        Dim m As New GarbeTo.menuonline()
+        m.Show()
+        m.Button6.PerformClick()
+        m.codautos.SelectedItem = "TO0001"
+        Using w As New DialogWatcher(Function(f) TypeOf f Is GarbeTo.connessioneportalenew)
+            m.btnCercaPatente.PerformClick()
+            Assert.Contains("codice fiscale", w.Seen.Single())
+            m.TXTCODFISC.Text = "TRVSRA80A41L219B"
+            m.btnCercaPatente.PerformClick()
+            Attendi(Function() w.Seen.Count > 1)
+            Assert.Equal("La patente del codice fiscale TRVSRA80A41L219B risulta presente nell'archivio del C.E.D.", w.Seen(1).Split("|"c).Last())
+        End Using
+        m.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub VisCedCercaDuplicatoPerProtocollo()
         Dim prot = PraticheTests.Inserisci("inserimentoPrenotazioneDuplicato", "<dtt:codOperatore>TO0001</dtt:codOperatore><dtt:uffOperativo>TO</dtt:uffOperativo><dtt:cognome>PROTODUP</dtt:cognome><dtt:nome>ANNA</dtt:nome>" &
             "<dtt:codiceFiscale>PRTNNA90A41L219X</dtt:codiceFiscale><dtt:motivoRichiesta>SMARRIMENTO</dtt:motivoRichiesta>")
