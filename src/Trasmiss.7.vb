@@ -53,13 +53,15 @@ Partial Public Class Trasmiss
         Return "<dtt:" & nome & ">" & System.Security.SecurityElement.Escape(If(valore, "").ToString.Trim) & "</dtt:" & nome & ">" & vbLf
     End Function
 
-    ''' <summary>The school, office and person of a practice form as dtt: elements.</summary>
+    ''' <summary>The school, office and person of a practice form as dtt: elements; the sex as the ministry's letter (UOMO M, DONNA F).</summary>
     Private Function datiPersona(frm As Object) As String
         Dim s As String = el("codOperatore", frm.codautos.SelectedItem) & el("uffOperativo", leggicampo(frm, "prefprot"))
         For Each c In {"cognome|cog", "nome|Nom", "sesso|SESSO", "dataNascita|datn", "comuneNascita|Locn", "provinciaNascita|PROVN", "localitaEsteraNascita|Loce",
                        "statoEsteroNascita|SiglaEst", "codiceFiscale|Codf", "cittadinanza|Cittadi", "comuneResidenza|Locr", "provinciaResidenza|PROVR",
                        "capResidenza|Capr", "toponimoResidenza|Topr", "indirizzoResidenza|Indr", "civicoResidenza|NCIVR", "numeroPatente|npatposs"}
-            s &= el(c.Split("|"c)(0), leggicampo(frm, c.Split("|"c)(1)))
+            Dim v As String = leggicampo(frm, c.Split("|"c)(1))
+            If c = "sesso|SESSO" Then v = If(v = "UOMO", "M", If(v = "DONNA", "F", ""))
+            s &= el(c.Split("|"c)(0), v)
         Next
         Return s
     End Function
@@ -128,10 +130,10 @@ Partial Public Class Trasmiss
         Return If(risp = "NO", "NO", "SI")
     End Function
 
-    ' ---- duplicates and conversions (iscrdup) ----
+    ' ---- duplicates and conversions (iscrdup): the reason as the ministry's code, after the "D|" of TIPOISCRSIGLE (parallel to tipoiscr) ----
     Private Function richiestadup(servizio As String, vpagam As String, u As String, p As String, causale As String) As String
         Dim risp = wsinvia("/services/" & servizio, servizio & "Request",
-            el("marcaOperativa", iscrdup.propat.Text) & datiPersona(iscrdup) & el("motivoRichiesta", leggicampo(iscrdup, "tipoiscr")) & datiVisita(iscrdup) & datiPagamento(vpagam, causale) & datiFoto(iscrdup), u, p)
+            el("marcaOperativa", iscrdup.propat.Text) & datiPersona(iscrdup) & el("motivoRichiesta", Mid(iscrdup.TIPOISCRSIGLE.Items(iscrdup.tipoiscr.SelectedIndex).ToString, 3)) & datiVisita(iscrdup) & datiPagamento(vpagam, causale) & datiFoto(iscrdup), u, p)
         Return salvaprotocollo(risp, iscrdup, "propat", If(servizio.StartsWith("inserimento"), "datpatins", ""), "pren:marcaOperativa")
     End Function
 

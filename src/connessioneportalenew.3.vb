@@ -141,7 +141,10 @@ Partial Public Class connessioneportalenew
     ''' <summary>Fills the person's fields of formdariempirePORT from the last page read.</summary>
     Private Sub riempiPersona()
         For k = 0 To campiPersona.GetLength(0) - 1
-            impostacampo(formdariempirePORT, campiPersona(k, 1), valcampo(campiPersona(k, 0)))
+            Dim v As String = valcampo(campiPersona(k, 0))
+            ' the ministry's sex is its letter (M/F), the forms' SESSO lists UOMO/DONNA
+            If campiPersona(k, 1) = "SESSO" Then v = If(v = "M", "UOMO", If(v = "F", "DONNA", v))
+            impostacampo(formdariempirePORT, campiPersona(k, 1), v)
         Next
     End Sub
 

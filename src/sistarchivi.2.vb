@@ -465,8 +465,6 @@ Partial Public Class sistArchivi
                         Return "FINE"
                     End If
 
-                    codrisposta = leggiWsRisposta(SoapResult, "PATENTECQC", "ELENCO", 0)
-
                     If arresta Then
                         Return "FINE"
                     End If

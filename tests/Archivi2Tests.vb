@@ -86,7 +86,7 @@ Public Class Archivi2Tests
     End Sub
 
     ''' <summary>Recovery of the requests of one kind (ListTipi 4 renewals, 5 duplicates, 6 CQC) sent today by TO0001.</summary>
-    Private Shared Function Recupera(scelta As Integer) As GarbeTo.sistArchivi
+    Friend Shared Function Recupera(scelta As Integer) As GarbeTo.sistArchivi
         Dim f As New GarbeTo.sistArchivi()
         f.Show()
         f.ListTipi.SelectedIndex = scelta

@@ -434,4 +434,57 @@ Public Class TrasmissioniTests
         GarbeTo.modulo.passMedico = ""
     End Sub
 
+    ''' <summary>The sex of the candidate that sistArchivi's recovery (ListTipi scelta) saves for the request prot, in one row.</summary>
+    Private Shared Function SessoRecuperato(scelta As Integer, tabella As String, campo As String, prot As String) As String
+        Archivi2Tests.Recupera(scelta).Dispose()
+        Return Sql("SELECT i.sess FROM " & tabella & " r JOIN iscritti i ON i.cod_ana = r.iscritti_cod_ana WHERE r." & campo & " = @p0", prot).Rows.Cast(Of DataRow)().Single()(0).ToString
+    End Function
+
+    <Fact>
+    Public Sub RinnovoInviatoRecuperatoInArchivio()
+        Dim r = Rinnovo("RECUPUOMO", "RCPGLI60D03L219W", "TO4445556U")
+        r.SESSO.SelectedItem = "UOMO"
+        Using w As New DialogWatcher()
+            Invia(r, "Oprinn1").Dispose()
+        End Using
+        Assert.Equal("M", SessoRecuperato(4, "rinnovi", "marcaoperativa", r.propat.Text))
+    End Sub
+
+    <Fact>
+    Public Sub DuplicatoInviatoRecuperatoInArchivio()
+        Dim d = GarbeTo.My.MyProject.Forms.iscrdup
+        If Not d.Visible Then d.Show()
+        d.codautos.SelectedItem = "TO0001"
+        d.cog.Text = "RECUPDONNA" : d.Nom.Text = "ADELE" : d.datn.MyDate.Text = "03/04/1970" : d.Codf.Text = "RCPDLA70D43L219W"
+        d.SESSO.SelectedItem = "DONNA"
+        d.tipoiscr.SelectedItem = "DUPL. SMARRIMENTO"
+        d.TIPPAG.SelectedItem = "NESSUN PAGAMENTO"
+        d.protmedico.Text = "CM1"
+        d.propat.Text = ""
+        Using w As New DialogWatcher()
+            Invia(d, "operaz1").Dispose()
+        End Using
+        Assert.Equal("F", SessoRecuperato(5, "duplicati", "protocollo", d.propat.Text))
+        Assert.Equal("S|", Sql("SELECT tipoiscrn FROM interno JOIN duplicati USING (iscritti_cod_ana) WHERE protocollo = @p0", d.propat.Text).Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub PatenteCqcInviataRecuperataInArchivio()
+        Dim q = GarbeTo.My.MyProject.Forms.iscrPATCQC
+        Using w As New DialogWatcher()
+            If Not q.Visible Then q.Show()
+        End Using
+        q.codautos.SelectedItem = "TO0001"
+        q.cog.Text = "RECUPCQC" : q.Nom.Text = "DARIO" : q.datn.MyDate.Text = "03/02/1980" : q.Codf.Text = "RCPDRA80B03L219W"
+        q.SESSO.SelectedItem = "UOMO"
+        q.npatposs.Text = "TO4445558C"
+        q.AbiC.Checked = True
+        q.TIPPAG.SelectedItem = "NESSUN PAGAMENTO"
+        q.propat.Text = ""
+        Using w As New DialogWatcher()
+            Invia(q, "operaz1").Dispose()
+        End Using
+        q.Dispose()
+        Assert.Equal("M", SessoRecuperato(6, "patenticqc", "protocollo", q.propat.Text))
+    End Sub
 End Class

@@ -73,11 +73,11 @@ Public Class MinisteroStub
         Return "<pren:" & nome & ">" & SecurityEsc(valore) & "</pren:" & nome & ">"
     End Function
 
-    ''' <summary>All fields of a record as pren: elements.</summary>
+    ''' <summary>All fields of a record as pren: elements, as the ministry answers: none for a field left empty, and its marca operativa is its protocol (not the empty one a new request sends).</summary>
     Private Shared Function Campi(r As Dictionary(Of String, String)) As String
         Dim s As New StringBuilder
         For Each kv In r
-            s.Append(El(kv.Key, kv.Value))
+            If kv.Key <> "marcaOperativa" AndAlso kv.Value <> "" Then s.Append(El(kv.Key, kv.Value))
         Next
         s.Append(El("marcaOperativa", r("protocollo")))
         Return s.ToString
