@@ -141,7 +141,10 @@ Partial Public Class connessioneportalenew
     ''' <summary>Fills the person's fields of formdariempirePORT from the last page read.</summary>
     Private Sub riempiPersona()
         For k = 0 To campiPersona.GetLength(0) - 1
-            impostacampo(formdariempirePORT, campiPersona(k, 1), valcampo(campiPersona(k, 0)))
+            Dim v As String = valcampo(campiPersona(k, 0))
+            ' the ministry's sex is its letter (M/F), the forms' SESSO lists UOMO/DONNA
+            If campiPersona(k, 1) = "SESSO" Then v = If(v = "M", "UOMO", If(v = "F", "DONNA", v))
+            impostacampo(formdariempirePORT, campiPersona(k, 1), v)
         Next
     End Sub
 
@@ -310,10 +313,10 @@ Partial Public Class connessioneportalenew
         Return verificaemissione("PC", VALORE.Text)
     End Function
 
-    ''' <summary>Whether a licence (number in VALORE) is in the CED's archive.</summary>
+    ''' <summary>Whether a licence (number in VALORE, or its holder's fiscal code: 16 characters) is in the CED's archive.</summary>
     Private Async Function verificaesistenzapatente() As Task
         msgattesa.Text = "Verifica Patente " & VALORE.Text
-        Dim pag = Await InviaGetRequest(url("RichiestaPatenti/patente/Read_verifica.action?numeroPatente=" & Uri.EscapeDataString(VALORE.Text.Trim)), "Verifica Patente")
+        Dim pag = Await InviaGetRequest(url("RichiestaPatenti/patente/Read_verifica.action?" & If(VALORE.Text.Trim.Length = 16, "codiceFiscale=", "numeroPatente=") & Uri.EscapeDataString(VALORE.Text.Trim)), "Verifica Patente")
         If Not paginaok(pag) Then Exit Function
         cosa = If(valcampo("numeroPatente") = "", "NONESISTE", "ESISTE")
     End Function
