@@ -2007,6 +2007,7 @@ Public Module modulo
             ' C in 8-11. The import copies them into eleGuide row by row.
             guiobb.eleguideced.Rows.Clear()
             guiobb.eleguideced.Rows.Add(12)
+            Dim minuti(2) As Integer ' the minutes of each module, under the panel's A, B and C
             For Each n As Xml.XmlNode In doc.GetElementsByTagName("pren:Esercitazioni")
                 Dim tipo As String = LeggiNodo(n, "pren:tipoEsercitazione")
                 Dim r As Integer = CInt(Val(LeggiNodo(n, "pren:progressivoOra"))) - 1 + If(tipo = "B", 4, If(tipo = "C", 8, 0))
@@ -2021,6 +2022,7 @@ Public Module modulo
                 guiobb.eleguideced("eledatac", r).Value = Format(CDate(LeggiNodo(n, "pren:dataEsercitazione")), "dd/MM/yyyy")
                 guiobb.eleguideced("eleorainic", r).Value = inizio
                 guiobb.eleguideced("eleduratac", r).Value = durata
+                minuti(r \ 4) += durata
                 If IsDate(inizio) Then guiobb.eleguideced("eleorafinec", r).Value = Format(CDate(inizio).AddMinutes(durata), "HH:mm")
                 guiobb.eleguideced("elecognomec", r).Value = LeggiNodo(n, "pren:cognomeIstruttore")
                 guiobb.eleguideced("elenomec", r).Value = LeggiNodo(n, "pren:nomeIstruttore")
@@ -2028,6 +2030,7 @@ Public Module modulo
             guiobb.lCedNominativo.Text = guiobb.lcognome.Text & " " & guiobb.lnome.Text
             guiobb.lCedStatino.Text = guiobb.lstatino.Text
             guiobb.lCedNreg.Text = guiobb.lnreg.Text
+            guiobb.minutiA.Text = minuti(0) : guiobb.minutiB.Text = minuti(1) : guiobb.minutiC.Text = minuti(2)
             ' The panel keeps the form disabled until its close or import gives it back.
             guiobb.base.Enabled = False
             guiobb.GroupCed.BringToFront()

@@ -241,7 +241,7 @@ Public Class Guide2Tests
             f.btnvisguiobb.PerformClick()
             Assert.True(f.GroupCed.Visible AndAlso Not f.base.Enabled)
             Assert.Equal("ZSDGUIC ANNA|" & f.lstatino.Text & "|12", f.lCedNominativo.Text & "|" & f.lCedStatino.Text & "|" & f.lCedNreg.Text)
-            Assert.Equal("B|C", f.eleguideced("eletterac", 4).Value & "|" & f.eleguideced("eletterac", 8).Value)
+            Assert.Equal("B|C|0|60|60", f.eleguideced("eletterac", 4).Value & "|" & f.eleguideced("eletterac", 8).Value & "|" & f.minutiA.Text & "|" & f.minutiB.Text & "|" & f.minutiC.Text)
             f.btnrecupera.PerformClick()
             Assert.True(w.Seen.Count = 3, String.Join(" / ", w.Seen))
         End Using
