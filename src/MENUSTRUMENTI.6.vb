@@ -81,10 +81,11 @@ Partial Public Class MENUSTRUMENTI
                 For Each riga As DataRow In cercaelenco().Rows
                     aggiungicandidato(riga)
                 Next
+                Exit Try
             End If
             Using cn As New MySqlConnection(strMySqlConn)
                 cn.Open()
-                For Each voce As String In If(ricerca, New String() {}, btnElabora.Tag.ToString.Split(","c))
+                For Each voce As String In btnElabora.Tag.ToString.Split(","c)
                     If voce.Length < 3 Then Continue For
                     Dim cod As Integer = CInt(Val(voce.Substring(2)))
                     If eleCandidati.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells("codcand").Value) = cod.ToString) Then Continue For
