@@ -29,12 +29,13 @@ Public Class CONFIG
 
     Private Sub btmconf_Click(sender As Object, e As EventArgs) Handles btmconf.Click
         ' Mono doesn't implement Validate: each grid's cell edit, then its current row's edit, is ended here so
-        ' that the Update writes it; the blank rows a click into the grid's last row adds are dropped.
+        ' that the Update writes it; the blank rows a click into the grid's last row adds are dropped, and so is
+        ' one whose cell was opened there with nothing typed (the editor gives "").
         For Each g As DataGridView In {gridAutoscuole, gridOperatori}
             g.EndEdit()
             BindingContext(g.DataSource).EndCurrentEdit()
             For Each r As DataRow In CType(g.DataSource, DataTable).Select("", "", DataViewRowState.Added)
-                If r.ItemArray.All(Function(v) IsDBNull(v)) Then r.Delete()
+                If r.ItemArray.All(Function(v) IsDBNull(v) OrElse v.Equals("")) Then r.Delete()
             Next
         Next
         Try
@@ -48,6 +49,12 @@ Public Class CONFIG
             msgeca.avviso.Text = "Errore durante il salvataggio delle impostazioni :" & vbLf & ex.Message
             msgeca.ShowDialog()
         End Try
+    End Sub
+
+    ' Close only hides the default instance frmmenu opens: under Mono a grid clicked into its empty last row keeps
+    ' that state and, bound again at the next opening, shows the last school or operator as its empty row.
+    Private Sub CONFIG_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Dispose()
     End Sub
 
     Private Sub btmback_Click(sender As Object, e As EventArgs) Handles btmback.Click

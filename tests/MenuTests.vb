@@ -152,7 +152,7 @@ Public Class MenuTests
     <Fact>
     Public Sub Config_SavesAnEditOfTheSchoolAndNoBlankOne()
         Dim scuole = Sql("SELECT * FROM autoscuole").Rows.Count
-        Dim volta = 0
+        Dim volta = 0, mostrata = False
         menu.BtmConfig.Enabled = True
         Using w As New DialogWatcher(Function(d)
                                          If Not TypeOf d Is CONFIG Then Return False
@@ -163,20 +163,50 @@ Public Class MenuTests
                                              g.CurrentCell = g.Item("tel", 0)
                                              g.BeginEdit(True)
                                              g.EditingControl.Text = "011ZSF999"
-                                         Else
+                                         ElseIf volta = 2 Then
                                              ' opened again: a click into the grid's empty last row, then Salva
                                              g.CurrentCell = g.Item("tel", g.NewRowIndex)
+                                         Else
+                                             ' opened once more: the school shows, with its new tel
+                                             mostrata = Not g.Rows(0).IsNewRow AndAlso g.Item("tel", 0).FormattedValue.ToString = "011ZSF999"
+                                             CType(d, CONFIG).btmback.PerformClick()
+                                             Return True
                                          End If
                                          CType(d, CONFIG).btmconf.PerformClick()
                                          Return True
                                      End Function)
             menu.BtmConfig.PerformClick()
             menu.BtmConfig.PerformClick()
+            menu.BtmConfig.PerformClick()
         End Using
+        Assert.True(mostrata)
         Assert.Equal("011ZSF999", Sql("SELECT tel FROM autoscuole WHERE codaut = 'TO0001'").Rows(0)(0))
         Assert.Equal(scuole, Sql("SELECT * FROM autoscuole").Rows.Count)
         Sql("UPDATE autoscuole SET tel = '5550000' WHERE codaut = 'TO0001'")
         GarbeTo.modulo.caricaautoscuole(menu)
+    End Sub
+
+    <Fact>
+    Public Sub Config_AnEmptyCellOpenedInTheNewRowSavesNothing()
+        Dim scuole = Sql("SELECT * FROM autoscuole").Rows.Count, operatori = Sql("SELECT * FROM operatori").Rows.Count
+        Dim aperto = False
+        menu.BtmConfig.Enabled = True
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is CONFIG OrElse aperto Then Return False
+                                         aperto = True
+                                         ' F2 in the empty last row of each grid, nothing typed, then Salva
+                                         For Each g In {CType(d, CONFIG).gridAutoscuole, CType(d, CONFIG).gridOperatori}
+                                             g.CurrentCell = g.Item(1, g.NewRowIndex)
+                                             g.BeginEdit(True)
+                                         Next
+                                         CType(d, CONFIG).btmconf.PerformClick()
+                                         Return True
+                                     End Function)
+            menu.BtmConfig.PerformClick()
+            Assert.Empty(w.Seen)
+        End Using
+        Assert.Equal(scuole, Sql("SELECT * FROM autoscuole").Rows.Count)
+        Assert.Equal(operatori, Sql("SELECT * FROM operatori").Rows.Count)
     End Sub
 
     <Fact>
