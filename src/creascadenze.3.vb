@@ -283,8 +283,9 @@ Partial Public Class creascadenze
         On Error Resume Next
         Dim G4 As Graphics = e.Graphics
 
-        ' Label coordinates are in millimetres from here on. Font sizes stay in points.
-        G4.PageUnit = GraphicsUnit.Millimeter
+        ' Label coordinates are in millimetres. Each label's box is drawn in the page's unit, a
+        ' hundredth of an inch (mm / 0.254): Mono's libgdiplus draws no text under PageUnit = Millimeter.
+        Dim centesimi = Function(r As Rectangle) New RectangleF(r.X / 0.254, r.Y / 0.254, r.Width / 0.254, r.Height / 0.254)
         Dim fonte16 As New Font("Courier New", 10)
         Dim fonte8 As New Font("Courier New", 10)
         Dim linea1 As New Pen(Color.Black, 0.5)
@@ -341,11 +342,11 @@ Partial Public Class creascadenze
             ' CInt rounds rigom to whole millimetres, so each label line is placed at the nearest
             ' millimetre.
             mycoord = New Rectangle(lato, CInt(rigom), 60, 10)
-            e.Graphics.DrawString(nomesospeso, fonte8, Brushes.Black, mycoord, mystringformat)
+            e.Graphics.DrawString(nomesospeso, fonte8, Brushes.Black, centesimi(mycoord), mystringformat)
             mycoord = New Rectangle(lato, CInt(rigom + 10), 60, 10)
-            e.Graphics.DrawString(numerosospeso, fonte8, Brushes.Black, mycoord, mystringformat)
+            e.Graphics.DrawString(numerosospeso, fonte8, Brushes.Black, centesimi(mycoord), mystringformat)
             mycoord = New Rectangle(lato, CInt(rigom + 20), 60, 10)
-            e.Graphics.DrawString(infoosped, fonte8, Brushes.Black, mycoord, mystringformat)
+            e.Graphics.DrawString(infoosped, fonte8, Brushes.Black, centesimi(mycoord), mystringformat)
 
             ' After the third column the label row moves down 36, 10 for each of the three lines
             ' plus spacing.

@@ -154,6 +154,21 @@ Public Class ScadenzeTests
     End Sub
 
     <Fact>
+    Public Sub EtichetteStampateConIlTesto()
+        Dim f = Elenco(4, ("ETICHETTA", 9, "3"))
+        Dim pagine As New Printing.PreviewPrintController()
+        AddHandler f.documentodastampare.BeginPrint, Sub() f.documentodastampare.PrintController = pagine
+        Raggiungibile(f.Button4)
+        Using w As New DialogWatcher(AddressOf Stampa)
+            f.Button4.PerformClick()
+        End Using
+        ' The first label's three lines: 60 mm wide from 8 mm down, in hundredths of an inch.
+        Dim pagina As New Bitmap(pagine.GetPreviewPageInfo()(0).Image)
+        Assert.True(Enumerable.Range(0, 236).Any(Function(x) Enumerable.Range(31, 118).Any(Function(y) pagina.GetPixel(x, y).GetBrightness < 0.5)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub VisCedUfficioDellAutoscuolaScelta()
         Dim v As New GarbeTo.visced()
         v.Show()
