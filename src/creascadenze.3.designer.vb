@@ -748,7 +748,7 @@ Partial Class creascadenze
         Me.btnAnteprimaNO.Name = "btnAnteprimaNO"
         Me.btnAnteprimaNO.Size = New System.Drawing.Size(170, 34)
         Me.btnAnteprimaNO.TabIndex = 50
-        Me.btnAnteprimaNO.Text = "Anteprima etichette"
+        Me.btnAnteprimaNO.Text = "Anteprima"
         Me.btnAnteprimaNO.UseVisualStyleBackColor = True
         '
         'btnstampaNO
@@ -757,7 +757,7 @@ Partial Class creascadenze
         Me.btnstampaNO.Name = "btnstampaNO"
         Me.btnstampaNO.Size = New System.Drawing.Size(170, 34)
         Me.btnstampaNO.TabIndex = 51
-        Me.btnstampaNO.Text = "Stampa etichette"
+        Me.btnstampaNO.Text = "Stampa"
         Me.btnstampaNO.UseVisualStyleBackColor = True
         '
         'documentodastampare2
@@ -854,7 +854,7 @@ Partial Class creascadenze
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(140, 34)
         Me.Button4.TabIndex = 62
-        Me.Button4.Text = "Stampa"
+        Me.Button4.Text = "Stampa etichette"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Label12
@@ -1066,7 +1066,7 @@ Partial Class creascadenze
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(140, 34)
         Me.Button3.TabIndex = 85
-        Me.Button3.Text = "Anteprima"
+        Me.Button3.Text = "Anteprima etichette"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'corpo18
