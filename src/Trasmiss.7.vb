@@ -112,7 +112,8 @@ Partial Public Class Trasmiss
 
     Private Function modesamepromed(u As String, p As String) As String
         Dim risp = wsinvia("/services/modificaRichiestaEsame", "modificaRichiestaEsameRequest",
-            el("marcaOperativa", iscrEsame.PROTOCO.Text) & datiPersona(iscrEsame) & el("categoriaRichiesta", iscrEsame.patrich.SelectedItem) & datiVisita(iscrEsame), u, p)
+            el("marcaOperativa", iscrEsame.PROTOCO.Text) & datiPersona(iscrEsame) & el("categoriaRichiesta", iscrEsame.patrich.SelectedItem) & datiVisita(iscrEsame) &
+            If(iscrEsame.provCia.SelectedIndex > 0, el("provinciaCIA", iscrEsame.provCia.SelectedItem), "") & If(iscrEsame.siglaCia.Text.Trim <> "", el("codiceCIA", iscrEsame.siglaCia.Text), ""), u, p)
         Return salvaprotocollo(risp, iscrEsame, "PROTOCO", "", "pren:marcaOperativa")
     End Function
 
@@ -402,9 +403,9 @@ Partial Public Class Trasmiss
         Return stampa("stampaFacsimile", el("tipoPratica", tipo) & el("marcaOperativa", prot) & el("formato", sModo), u, p)
     End Function
 
-    ''' <summary>The pink sheet ("STAMPAFR") or its reprint ("RISTAMPA") of an exam request.</summary>
+    ''' <summary>The pink sheet ("STAMPAFR") or its reprint ("RISTAMPA") of an exam request; "OK" when opened, "NO" when not, as invio reads it.</summary>
     Private Function stampafr(sModo As String, codcan As String, u As String, p As String, prot As String, codaut As Object, uff As String) As String
-        Return stampa(If(sModo = "RISTAMPA", "ristampaFoglioRosa", "stampaFoglioRosa"), el("codOperatore", codaut) & el("uffOperativo", uff) & el("marcaOperativa", prot) & el("codiceStatino", codcan), u, p)
+        Return If(stampa(If(sModo = "RISTAMPA", "ristampaFoglioRosa", "stampaFoglioRosa"), el("codOperatore", codaut) & el("uffOperativo", uff) & el("marcaOperativa", prot) & el("codiceStatino", codcan), u, p) = "SI", "OK", "NO")
     End Function
 
     ''' <summary>

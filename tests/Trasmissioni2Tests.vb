@@ -102,6 +102,28 @@ Public Class Trasmissioni2Tests
             f.scad.MyDate.Text = "31/12/2030"
             TrasmissioniTests.Invia(f, "operaz8").Dispose()
             Assert.StartsWith("INVIATI DATI C.I.A. RICHIESTA N° " & f.PROTOCO.Text, UltimoLog())
+            ' a privatista's C.I.A. data go with the modification of the request, and the C.E.D. keeps them
+            f.TIPOISCR.SelectedItem = "PRIVATISTA"
+            TrasmissioniTests.Invia(f, "operaz8").Dispose()
+            Dim u = Sql("SELECT usport, pasportdec FROM autoscuole WHERE idautoscuole = 1").Rows(0)
+            Dim det = GarbeTo.modulo.inviows("/services/dettaglioRichiestaEsame", GarbeTo.modulo.wsRichiesta("dettaglioRichiestaEsameRequest", "<dtt:marcaOperativa>" & f.PROTOCO.Text & "</dtt:marcaOperativa>"), u(0).ToString, u(1).ToString)
+            Assert.Equal(f.provCia.SelectedItem.ToString, GarbeTo.modulo.wsValore(det, "pren:provinciaCIA"))
+            Assert.Equal("12345", GarbeTo.modulo.wsValore(det, "pren:codiceCIA"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StampaFoglioRosa()
+        Using w As New DialogWatcher()
+            Dim f = EsameInviato("ROSATO", "RSTLCU90E12L219K")
+            f.prefprot.Text = "TO"
+            Dim inizio = Now
+            TrasmissioniTests.Invia(f, "stam3").Dispose()
+            ' one click, one document: the pink sheet, not its reprint
+            Dim stampati = TrasmissioniTests.PdfDa(inizio)
+            Assert.Contains("STAMPAFOGLIOROSA", stampati)
+            Assert.DoesNotContain("RISTAMPAFOGLIOROSA", stampati)
+            Assert.StartsWith("STAMPATO FOGLIO ROSA PROTOCOLLO N° " & f.PROTOCO.Text, UltimoLog())
         End Using
     End Sub
 
