@@ -355,7 +355,7 @@ Partial Class MENUSTRUMENTI
         Me.groupTT1561.Controls.Add(Me.btnElabora)
         Me.groupTT1561.Controls.Add(Me.Panguiobb)
         Me.groupTT1561.Controls.Add(Me.PanVISITE)
-        Me.groupTT1561.Controls.Add(Me.panEmiss)
+        Me.panElencoPratiche.Controls.Add(Me.panEmiss)
         Me.groupTT1561.Controls.Add(Me.panEsamin)
         '
         'listStampe
