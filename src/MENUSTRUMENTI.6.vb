@@ -29,6 +29,7 @@ Partial Public Class MENUSTRUMENTI
     End Sub
 
     Private Sub btnStampa_Click(sender As Object, e As EventArgs) Handles btnStampa.Click
+        If listStampe.SelectedIndex = 2 Or listStampe.SelectedIndex = 5 Or listStampe.SelectedIndex = 6 Or listStampe.SelectedIndex = 7 Then numeropagine = Math.Ceiling(eleCandidati.RowCount / 30)
         If finestrastampa.ShowDialog() = Windows.Forms.DialogResult.OK Then
             documentodastampare.PrinterSettings = finestrastampa.PrinterSettings
             finestrastampa.Document = documentodastampare

@@ -359,10 +359,18 @@ Public Class ArchiviAppTests
         f.btnElabora.PerformClick()
         Assert.Equal(1, f.eleCandidati.RowCount)
         Assert.Equal("INTERNO|TO1234567|02/03/2026", f.eleCandidati("elerichiesta", 0).Value & "|" & f.eleCandidati("elestatino", 0).Value & "|" & f.eleCandidati("eledatino", 0).Value)
-        Dim pagine As New PreviewPrintController()
-        f.documentodastampare.PrintController = pagine
-        f.documentodastampare.Print()
-        Assert.Equal(1, pagine.GetPreviewPageInfo().Length)
+        ' STAMPA: each page's footer "Pagina x di y", as the page draws it.
+        Dim piede = ""
+        Dim campo = Function(nome As String) GetType(GarbeTo.MENUSTRUMENTI).GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+        AddHandler f.documentodastampare.PrintPage, Sub() piede &= campo("numeropagina") & " di " & campo("numeropagine")
+        Using w As New DialogWatcher(Function(d)
+                                         If Not d.Text.StartsWith("Print") Then Return False
+                                         d.DialogResult = DialogResult.OK
+                                         Return True
+                                     End Function)
+            f.btnStampa.PerformClick()
+        End Using
+        Assert.Equal("1 di 1", piede)
         f.Close()
     End Sub
 
