@@ -68,6 +68,9 @@ Partial Public Class preTeoria
                 releaseObject(myWS)
                 Cursor = DefaultCursor
                 Timer1.Stop()
+            Else
+                Cursor = DefaultCursor
+                Timer1.Stop()
             End If
         Catch ex As Exception
             Cursor = DefaultCursor

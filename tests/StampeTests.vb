@@ -274,14 +274,23 @@ Public Class StampeTests
         f.eleCandidati("elelingua", 0).Value = "EN"
         f.eleCandidati("eleaudio", 0).Value = "SI"
         Dim destinazione = Path.Combine(Path.GetTempPath(), "teorie" & id & ".xlsx")
+        ' The first save dialog is cancelled, the next one saved.
+        Dim dialoghi As New List(Of Form)
         Using w As New DialogWatcher(Function(d)
                                          If Not d.Text.StartsWith("Salva File Teorie") Then Return False
                                          Dim nome = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Text.StartsWith("Salva_File_"))
-                                         If nome Is Nothing Then Return True
+                                         If nome Is Nothing OrElse dialoghi.Contains(d) Then Return True
+                                         dialoghi.Add(d)
                                          nome.Text = destinazione
-                                         d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                                         d.Controls.OfType(Of Button)().First(Function(b) b.Text = If(dialoghi.Count = 1, "Cancel", "Save")).PerformClick()
                                          Return True
                                      End Function)
+            f.BtnSiracusa.PerformClick()
+            ' Cancel ends the export: no dialog again, no file.
+            Attendi(Function() dialoghi.Count = 1)
+            Attendi(Function() dialoghi.Count > 1, 2)
+            Assert.Single(dialoghi)
+            Assert.False(File.Exists(destinazione))
             f.BtnSiracusa.PerformClick()
             Attendi(Function() File.Exists(destinazione))
             Assert.Empty(w.Seen)
