@@ -1113,6 +1113,8 @@ Partial Public Class sistArchivi
                     ' Commit only after the last insert has succeeded. Nothing for this request is
                     ' kept before this point.
                     OleDbTranx.Commit()
+                    eleRicerca.Item("elesitorecupero", nrigoele).Value = "Richiesta salvata in archivio Ge.C.A."
+                    eleRicerca.Item("elerec", nrigoele).Value = 1
                 Catch ex As Exception
                     messag = "Errore durante il salvataggio della richiesta :" & vbLf & ex.Message
                     ' Errors from Rollback are swallowed so that messag keeps the original failure

@@ -202,9 +202,15 @@ Public Class TrasmissioniTests
     <Fact>
     Public Sub RinnovoPrimaESecondaFase()
         Dim r = Rinnovo("ROSA", "RSOLNE60D43L219W", "TO1234567A")
+        r.TIPPAG.SelectedItem = "PAGOPA"
         Using w As New DialogWatcher()
             Invia(r, "Oprinn1").Dispose()
             Assert.Matches("^[A-Z]{2}U1[0-9]{6}$", r.propat.Text)
+            ' paid with pagoPA too, the first phase is done: Trasmiss offers its cancellation, not a second one
+            Using t As New GarbeTo.Trasmiss()
+                t.Show(r)
+                Assert.Equal("PRIMA FASE RINNOVO COMPLETATA|False|True", r.statorichiesta.Text & "|" & t.Oprinn1.Enabled & "|" & t.Oprinn9.Enabled)
+            End Using
             ' the second phase is the doctor's: with his credentials given, the CED activates the renewal
             GarbeTo.modulo.userMedico = "medico01"
             GarbeTo.modulo.passMedico = "pwmedico"
@@ -434,9 +440,12 @@ Public Class TrasmissioniTests
         GarbeTo.modulo.passMedico = ""
     End Sub
 
-    ''' <summary>The sex of the candidate that sistArchivi's recovery (ListTipi scelta) saves for the request prot, in one row.</summary>
+    ''' <summary>The sex of the candidate that sistArchivi's recovery (ListTipi scelta) saves for the request prot, in one row; the request's grid row reads as saved, its box ticked.</summary>
     Private Shared Function SessoRecuperato(scelta As Integer, tabella As String, campo As String, prot As String) As String
-        Archivi2Tests.Recupera(scelta).Dispose()
+        Using f = Archivi2Tests.Recupera(scelta)
+            Dim riga = f.eleRicerca.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("eleprotocollo").Value) = prot)
+            Assert.Equal("Richiesta salvata in archivio Ge.C.A.|1", riga.Cells("elesitorecupero").Value & "|" & riga.Cells("elerec").Value)
+        End Using
         Return Sql("SELECT i.sess FROM " & tabella & " r JOIN iscritti i ON i.cod_ana = r.iscritti_cod_ana WHERE r." & campo & " = @p0", prot).Rows.Cast(Of DataRow)().Single()(0).ToString
     End Function
 

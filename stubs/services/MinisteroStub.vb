@@ -3,7 +3,7 @@
 ' dell'Automobilista" (SSO login with PIN, requests, exam sessions and bookings), the password
 ' service (eai/sicurezza-ws-pass) and the ICAO photo check (verificafoto). What is sent is kept in
 ' memory, so later searches, details, bookings and prints answer from it. A pagoPA payment is never
-' made here: requests paid that way stay "DA PAGARE". An exam's outcome is known only once a test
+' made here: requests paid that way stay "DA PAGARE", a renewal's first phase excepted. An exam's outcome is known only once a test
 ' sets it with the stub-only POST /ministero/_stub/esito.
 Imports System.Xml
 Imports Newtonsoft.Json.Linq
@@ -192,7 +192,7 @@ Public Class MinisteroStub
             r("codiceStatino") = If(tipo = "RichiestaEsame", CodiceStatino(), "")
             r("dataInserimento") = Oggi()
             r("codiceOperatore") = Valore(f, "codOperatore")
-            r("stato") = If(Valore(f, "tipologiaPagamento") = "PA" OrElse Valore(f, "tipologiaPagamento") = "P", "DA PAGARE", If(tipo = "RinnovoPatente", "PRIMA FASE RINNOVO COMPLETATA", If(tipo = "CertificatoMedico", If(op.Contains("PrimaFase"), "PRIMA FASE", "INSERITA"), "INSERITA")))
+            r("stato") = If(tipo = "RinnovoPatente", "PRIMA FASE RINNOVO COMPLETATA", If(Valore(f, "tipologiaPagamento") = "PA" OrElse Valore(f, "tipologiaPagamento") = "P", "DA PAGARE", If(tipo = "CertificatoMedico", If(op.Contains("PrimaFase"), "PRIMA FASE", "INSERITA"), "INSERITA")))
             richieste.Add(r)
             Return Busta("<pren:" & risposta & ">" & El("descrizioneMessaggio", "Richiesta inserita correttamente con protocollo " & r("protocollo") & ".") & Campi(r) & "</pren:" & risposta & ">")
         End If
