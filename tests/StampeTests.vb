@@ -274,6 +274,7 @@ Public Class StampeTests
         f.eleCandidati("elelingua", 0).Value = "EN"
         f.eleCandidati("eleaudio", 0).Value = "SI"
         Dim destinazione = Path.Combine(Path.GetTempPath(), "teorie" & id & ".xlsx")
+        File.Delete(destinazione)
         ' The first save dialog is cancelled, the next one saved.
         Dim dialoghi As New List(Of Form)
         Using w As New DialogWatcher(Function(d)
