@@ -363,11 +363,7 @@ Public Class ArchiviAppTests
         Dim piede = ""
         Dim campo = Function(nome As String) GetType(GarbeTo.MENUSTRUMENTI).GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
         AddHandler f.documentodastampare.PrintPage, Sub() piede &= campo("numeropagina") & " di " & campo("numeropagine")
-        Using w As New DialogWatcher(Function(d)
-                                         If Not d.Text.StartsWith("Print") Then Return False
-                                         d.DialogResult = DialogResult.OK
-                                         Return True
-                                     End Function)
+        Using w As New DialogWatcher(AddressOf ScadenzeTests.Stampa)
             f.btnStampa.PerformClick()
         End Using
         Assert.Equal("1 di 1", piede)

@@ -200,11 +200,7 @@ Public Class Guide2Tests
         Dim f = Planner("PIANOORIZZ|")
         Dim stampa As New StampaRegistrata()
         AddHandler f.documentodastampare.BeginPrint, Sub() f.documentodastampare.PrintController = stampa
-        Using w As New DialogWatcher(Function(d)
-                                         If Not d.Text.StartsWith("Print") Then Return False
-                                         d.DialogResult = DialogResult.OK
-                                         Return True
-                                     End Function)
+        Using w As New DialogWatcher(AddressOf ScadenzeTests.Stampa)
             f.stPiano.PerformClick()
         End Using
         Assert.Single(stampa.GetPreviewPageInfo())

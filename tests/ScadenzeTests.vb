@@ -42,7 +42,7 @@ Public Class ScadenzeTests
     End Function
 
     ''' <summary>Answers OK in the print dialog; other dialogs are closed by the watcher.</summary>
-    Private Shared Function Stampa(d As Form) As Boolean
+    Friend Shared Function Stampa(d As Form) As Boolean
         If Not d.Text.StartsWith("Print") Then Return False
         d.DialogResult = DialogResult.OK
         Return True
