@@ -164,10 +164,11 @@ Public Class Guide2Tests
                 Sql("insert into esacand (sedute_idseduta, iscritti_cod_ana, statini_idstatino) values (@p0, @p1, @p2)", sed, cod, st)
             Next
             ' The session's highlight, opened from the menu's list with APRI SEDUTA.
-            Sql("insert into evidenze (idsorgente, tipologia, descrizione, dataattivazione) values (@p0, @p1, 'SEDUTA', curdate())", sed, If(tipo = "G", "ESAMIGUIDA", "ESAMIQUIZ"))
+            Dim tipologia = If(tipo = "G", "ESAMIGUIDA", "ESAMIQUIZ")
+            Sql("insert into evidenze (idsorgente, tipologia, descrizione, dataattivazione) values (@p0, @p1, 'SEDUTA', curdate())", sed, tipologia)
             GarbeTo.modulo.caricaevidenze()
             Dim menu = GarbeTo.My.MyProject.Forms.frmmenu
-            menu.eleEvidenze.CurrentCell = menu.eleEvidenze.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("eleidsorgente").Value.ToString = sed.ToString).Cells(0)
+            menu.eleEvidenze.CurrentCell = menu.eleEvidenze.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("eleidsorgente").Value.ToString = sed.ToString AndAlso r.Cells("eletipologia").Value.ToString = tipologia).Cells(0)
             Dim d As New GarbeTo.dettEvidenza()
             d.Show()
             Dim righe As New List(Of Integer)

@@ -275,15 +275,15 @@ Public Class StampeTests
         f.eleCandidati("eleaudio", 0).Value = "SI"
         Dim destinazione = Path.Combine(Path.GetTempPath(), "teorie" & id & ".xlsx")
         File.Delete(destinazione)
-        ' The first save dialog is cancelled, the next one saved.
+        ' The first save dialog is cancelled, the next one saved (clicked again while it is still shown).
         Dim dialoghi As New List(Of Form)
         Using w As New DialogWatcher(Function(d)
                                          If Not d.Text.StartsWith("Salva File Teorie") Then Return False
-                                         Dim nome = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Text.StartsWith("Salva_File_"))
-                                         If nome Is Nothing OrElse dialoghi.Contains(d) Then Return True
-                                         dialoghi.Add(d)
+                                         Dim nome = d.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Text.StartsWith("Salva_File_") OrElse c.Text = destinazione)
+                                         If nome Is Nothing Then Return True
+                                         If Not dialoghi.Contains(d) Then dialoghi.Add(d)
                                          nome.Text = destinazione
-                                         d.Controls.OfType(Of Button)().First(Function(b) b.Text = If(dialoghi.Count = 1, "Cancel", "Save")).PerformClick()
+                                         d.Controls.OfType(Of Button)().First(Function(b) b.Text = If(dialoghi.IndexOf(d) = 0, "Cancel", "Save")).PerformClick()
                                          Return True
                                      End Function)
             f.BtnSiracusa.PerformClick()
