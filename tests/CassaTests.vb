@@ -10,9 +10,6 @@ Public Class CassaTests
     Private ReadOnly menu As GarbeTo.frmmenu
 
     Public Sub New()
-        ' As on the program's UI thread, the payment functions' continuations come back to this
-        ' thread (Esegui pumps its messages), where the forms' default instances live.
-        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         LoginAsOperator(3)
         menu = GarbeTo.My.MyProject.Forms.frmmenu
         GarbeTo.modulo.caricaautoscuole(menu)

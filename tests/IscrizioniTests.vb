@@ -336,7 +336,6 @@ Public Class IscrizioniTests
     ''' <summary>pagoPA credit balance of the medical certificate (BOLLO) and of the supervised driving (7O), read from the portal's cassetto.</summary>
     <Fact>
     Public Sub CreditiPagoPA()
-        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim c = Apri(New GarbeTo.iscrCerMed()), g = Apri(New GarbeTo.iscrGUIACC())
         For Each b In {c.BtnSalCred, g.Button8}
             Using w As New DialogWatcher()

@@ -7,8 +7,6 @@ Imports System.Net
 Public Class PagamentiTests
 
     Public Sub New()
-        ' The payment functions' continuations come back to this thread, as on the program's UI thread.
-        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         LoginAsOperator(3)
         Sql("UPDATE autoscuole SET usport = 'utente.portale', pasportdec = 'password' WHERE idautoscuole = (SELECT MIN(idautoscuole) FROM (SELECT idautoscuole FROM autoscuole) x)")
         GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)

@@ -18,6 +18,9 @@ Public Module TestSupport
 
     ''' <summary>The state after the menu's start and a login of operator 1 at the given level.</summary>
     Public Sub LoginAsOperator(Optional level As Integer = 3)
+        ' As on the menu's UI thread (Application.Run), the handlers' continuations come back to this thread
+        ' (a test pumps its messages), where the forms' default instances live.
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         GarbeTo.modulo.codserver = "localhost"
         GarbeTo.modulo.usserver = "garbeto"
         GarbeTo.modulo.paserver = "garbeto"
@@ -127,7 +130,7 @@ Public NotInheritable Class DialogWatcher
                                             If (Now - visti(f)).TotalSeconds > 30 Then
                                                 Console.WriteLine("watchdog: closed " & f.Text & "|" & MessageOf(f))
                                                 visti.Remove(f)
-                                                f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
+                                                f.BeginInvoke(New MethodInvoker(Sub() Chiudi(f)))
                                             End If
                                         Next
                                     Catch
@@ -171,7 +174,16 @@ Public NotInheritable Class DialogWatcher
         SyncLock messaggi
             messaggi.Add(f.Text & "|" & MessageOf(f))
         End SyncLock
+        Chiudi(f)
+    End Sub
+
+    ''' <summary>
+    ''' Closes a modal dialog. Mono ignores Close while another modal form is the active window, so a
+    ''' dialog still shown after it is ended as its Cancel ends it; else the run would wait for ever.
+    ''' </summary>
+    Private Shared Sub Chiudi(f As Form)
         f.Close()
+        If f.Visible Then f.DialogResult = DialogResult.Cancel
     End Sub
 
     ''' <summary>The text of a dialog: msgeca's avviso, or the labels of a message box.</summary>
