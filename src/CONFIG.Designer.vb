@@ -51,6 +51,7 @@ Partial Class CONFIG
         '
         'gridAutoscuole
         '
+        Me.gridAutoscuole.AllowUserToAddRows = False
         Me.gridAutoscuole.Location = New System.Drawing.Point(5, 5)
         Me.gridAutoscuole.Name = "gridAutoscuole"
         Me.gridAutoscuole.Size = New System.Drawing.Size(860, 450)
@@ -58,6 +59,7 @@ Partial Class CONFIG
         '
         'gridOperatori
         '
+        Me.gridOperatori.AllowUserToAddRows = False
         Me.gridOperatori.Location = New System.Drawing.Point(5, 5)
         Me.gridOperatori.Name = "gridOperatori"
         Me.gridOperatori.Size = New System.Drawing.Size(860, 450)

@@ -19,6 +19,10 @@ Public Class CONFIG
             datiOperatori = New DataTable
             adAutoscuole.Fill(datiAutoscuole)
             adOperatori.Fill(datiOperatori)
+            ' Mono's grid fails when it commits its own new row of a bound table after two rows: each table gets one
+            ' blank row instead, to type a new school or operator into
+            datiAutoscuole.Rows.Add()
+            datiOperatori.Rows.Add()
             gridAutoscuole.DataSource = datiAutoscuole
             gridOperatori.DataSource = datiOperatori
         Catch ex As Exception
@@ -29,8 +33,8 @@ Public Class CONFIG
 
     Private Sub btmconf_Click(sender As Object, e As EventArgs) Handles btmconf.Click
         ' Mono doesn't implement Validate: each grid's cell edit, then its current row's edit, is ended here so
-        ' that the Update writes it; the blank rows a click into the grid's last row adds are dropped, and so is
-        ' one whose cell was opened there with nothing typed (the editor gives "").
+        ' that the Update writes it; the blank row left with nothing typed in it is dropped, and so is one whose
+        ' cell was opened with nothing typed (the editor gives "").
         For Each g As DataGridView In {gridAutoscuole, gridOperatori}
             g.EndEdit()
             BindingContext(g.DataSource).EndCurrentEdit()

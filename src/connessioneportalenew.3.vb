@@ -195,6 +195,8 @@ Partial Public Class connessioneportalenew
         msgattesa.Text = "Invio Dati C.I.A. in corso ...."
         Dim campi = campiPatenteA()
         campi.Add(campo("scadenzaCia", iscrEsame.scad.MyDate.Text))
+        campi.Add(campo("provinciaCIA", iscrEsame.provCia.SelectedItem))
+        campi.Add(campo("codiceCIA", iscrEsame.siglaCia.Text))
         Dim pag = Await InviaPostRequest(url("RichiestaPatenti/richiestaEsame/AddCia_execute.action"), campi, "Dati C.I.A.")
         If Not paginaok(pag) Then Exit Function
         SALVALOG(CoOper, "INVIATI DATI C.I.A. RICHIESTA N° " & iscrEsame.PROTOCO.Text & " PER L'ISCRITTO " & iscrEsame.cog.Text & " " & iscrEsame.Nom.Text, iscrEsame.codicecandidato.Text, "WE")

@@ -137,15 +137,48 @@ Public Class MenuTests
 
     <Fact>
     Public Sub Config_SavesTheOperatorsAndAsksForANewLogin()
-        Dim cfg = MyProject.Forms.CONFIG
-        cfg.Show()
-        Dim ops = CType(cfg.gridOperatori.DataSource, DataTable)
-        ops.Rows.Add(Nothing, "SEGRETERIA", 1, "5555", DBNull.Value, 0)
-        cfg.btmconf.PerformClick()
-        Assert.Equal(99999, GarbeTo.modulo.CoOper)
+        ' the grid already holds two operators
+        Sql("INSERT INTO operatori (nominativo, livello, codpin) VALUES ('ZQA PRIMO', 1, '5511')")
+        Dim aperti As New List(Of Form), mostrati = 0
+        Dim scrivi = Sub(g As DataGridView, colonna As String, testo As String)
+                         g.CurrentCell = g.Item(colonna, g.RowCount - 1)
+                         g.BeginEdit(True)
+                         g.EditingControl.Text = testo
+                     End Sub
+        menu.BtmConfig.Enabled = True
+        Using w As New DialogWatcher(Function(d)
+                                         If Not TypeOf d Is CONFIG Then Return False
+                                         If aperti.Contains(d) Then Return True
+                                         aperti.Add(d)
+                                         Dim cfg = CType(d, CONFIG), g = cfg.gridOperatori
+                                         If aperti.Count < 3 Then
+                                             ' the new operator typed into the grid's last row, then Salva (after this tick, so that the
+                                             ' watcher handles its message), and INDIETRO if it stays open; the first time his P.I.N. is too long
+                                             scrivi(g, "nominativo", "SEGRETERIA")
+                                             scrivi(g, "livello", "1")
+                                             scrivi(g, "codpin", If(aperti.Count = 1, New String("5"c, 21), "5555"))
+                                             cfg.BeginInvoke(New MethodInvoker(Sub()
+                                                                                  cfg.btmconf.PerformClick()
+                                                                                  If cfg.Visible Then cfg.btmback.PerformClick()
+                                                                              End Sub))
+                                         Else
+                                             mostrati = g.Rows.Cast(Of DataGridViewRow).Count(Function(r) {"ZQA PRIMO", "SEGRETERIA"}.Contains(r.Cells("nominativo").Value.ToString))
+                                             cfg.btmback.PerformClick()
+                                         End If
+                                         Return True
+                                     End Function)
+            menu.BtmConfig.PerformClick()
+            Assert.Contains("Errore durante il salvataggio delle impostazioni", w.Seen.Single())
+            Assert.Empty(Sql("SELECT * FROM operatori WHERE nominativo = 'SEGRETERIA'").Rows)
+            menu.BtmConfig.PerformClick()
+            Assert.Equal(99999, GarbeTo.modulo.CoOper)
+            menu.BtmConfig.Enabled = True
+            menu.BtmConfig.PerformClick()
+        End Using
+        Assert.Equal(2, mostrati)
         Assert.Equal(1, Sql("SELECT * FROM operatori WHERE nominativo = 'SEGRETERIA'").Rows.Count)
         Assert.True(menu.doperatori.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells("nominativo").Value.ToString = "SEGRETERIA"))
-        Sql("DELETE FROM operatori WHERE nominativo = 'SEGRETERIA'")
+        Sql("DELETE FROM operatori WHERE nominativo IN ('SEGRETERIA', 'ZQA PRIMO')")
         GarbeTo.modulo.caricaautoscuole(menu)
     End Sub
 
@@ -165,7 +198,7 @@ Public Class MenuTests
                                              g.EditingControl.Text = "011ZSF999"
                                          ElseIf volta = 2 Then
                                              ' opened again: a click into the grid's empty last row, then Salva
-                                             g.CurrentCell = g.Item("tel", g.NewRowIndex)
+                                             g.CurrentCell = g.Item("tel", g.RowCount - 1)
                                          Else
                                              ' opened once more: the school shows, with its new tel
                                              mostrata = Not g.Rows(0).IsNewRow AndAlso g.Item("tel", 0).FormattedValue.ToString = "011ZSF999"
@@ -194,9 +227,9 @@ Public Class MenuTests
         Using w As New DialogWatcher(Function(d)
                                          If Not TypeOf d Is CONFIG OrElse aperto Then Return False
                                          aperto = True
-                                         ' F2 in the empty last row of each grid, nothing typed, then Salva
+                                         ' F2 in the blank last row of each grid, nothing typed, then Salva
                                          For Each g In {CType(d, CONFIG).gridAutoscuole, CType(d, CONFIG).gridOperatori}
-                                             g.CurrentCell = g.Item(1, g.NewRowIndex)
+                                             g.CurrentCell = g.Item(1, g.RowCount - 1)
                                              g.BeginEdit(True)
                                          Next
                                          CType(d, CONFIG).btmconf.PerformClick()

@@ -100,15 +100,21 @@ Public Class Trasmissioni2Tests
             f.provCia.SelectedIndex = 1
             f.siglaCia.Text = "12345"
             f.scad.MyDate.Text = "31/12/2030"
+            Dim u = Sql("SELECT usport, pasportdec FROM autoscuole WHERE idautoscuole = 1").Rows(0)
+            ' the C.E.D. keeps the province and the code, whichever way they were sent
+            Dim tenuti = Sub(codice As String)
+                             Dim det = GarbeTo.modulo.inviows("/services/dettaglioRichiestaEsame", GarbeTo.modulo.wsRichiesta("dettaglioRichiestaEsameRequest", "<dtt:marcaOperativa>" & f.PROTOCO.Text & "</dtt:marcaOperativa>"), u(0).ToString, u(1).ToString)
+                             Assert.Equal(f.provCia.SelectedItem.ToString, GarbeTo.modulo.wsValore(det, "pren:provinciaCIA"))
+                             Assert.Equal(codice, GarbeTo.modulo.wsValore(det, "pren:codiceCIA"))
+                         End Sub
             TrasmissioniTests.Invia(f, "operaz8").Dispose()
             Assert.StartsWith("INVIATI DATI C.I.A. RICHIESTA N° " & f.PROTOCO.Text, UltimoLog())
-            ' a privatista's C.I.A. data go with the modification of the request, and the C.E.D. keeps them
+            tenuti("12345")
+            ' a privatista's C.I.A. data go with the modification of the request
             f.TIPOISCR.SelectedItem = "PRIVATISTA"
+            f.siglaCia.Text = "67890"
             TrasmissioniTests.Invia(f, "operaz8").Dispose()
-            Dim u = Sql("SELECT usport, pasportdec FROM autoscuole WHERE idautoscuole = 1").Rows(0)
-            Dim det = GarbeTo.modulo.inviows("/services/dettaglioRichiestaEsame", GarbeTo.modulo.wsRichiesta("dettaglioRichiestaEsameRequest", "<dtt:marcaOperativa>" & f.PROTOCO.Text & "</dtt:marcaOperativa>"), u(0).ToString, u(1).ToString)
-            Assert.Equal(f.provCia.SelectedItem.ToString, GarbeTo.modulo.wsValore(det, "pren:provinciaCIA"))
-            Assert.Equal("12345", GarbeTo.modulo.wsValore(det, "pren:codiceCIA"))
+            tenuti("67890")
         End Using
     End Sub
 

@@ -497,7 +497,9 @@ Public Class MinisteroStub
         If p.StartsWith("richiestaEsame/AddCia_execute") Or p.StartsWith("richiestaEsame/CambioCodice_execute") Then
             If trovata Is Nothing Then Return PaginaErrore("La richiesta " & chiave & " non è presente in archivio.")
             If p.Contains("AddCia") Then
-                trovata("scadenzaCia") = c("scadenzaCia")
+                For Each k In {"scadenzaCia", "provinciaCIA", "codiceCIA"}
+                    trovata(k) = c(k)
+                Next
                 Return PaginaRecord(trovata, "")
             End If
             If Not Valore(trovata, "codiceFiscale").Equals(c("codiceFiscale"), StringComparison.OrdinalIgnoreCase) Then Return PaginaErrore("Il codice fiscale non corrisponde alla richiesta indicata.")
