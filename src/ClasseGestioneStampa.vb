@@ -194,9 +194,9 @@ Public Class ClasseGestioneStampa
         MioRettangoloPerIntestazione.Width = MioRettangoloDiPagina.Width
 
         If Not IsNothing(MiaImmaginePerIntestazione) Then
-            ' Compared with an absolute Y, not a height. With page top 40 and header 35, YIniziale
-            ' is 75, so only an image taller than 75 moves the data area down.
-            YIniziale = Math.Max(MioRettangoloPerImmagineIntestazione.Height, YIniziale)
+            ' The image bottom is compared with YIniziale, so an image reaching below the header
+            ' moves the data area down.
+            YIniziale = Math.Max(MioRettangoloPerImmagineIntestazione.Bottom, YIniziale)
             ' With an image, the header starts to its right and narrows by the image width.
             XIniziale += MioRettangoloPerImmagineIntestazione.Width
 
@@ -375,6 +375,7 @@ Public Class ClasseGestioneStampa
                 Y = MioRettangoloDiStampaDati.Top - 10 + CInt(MioSpessoreBordoDellaIntestazione)
 
                 If Not AntiprimaDiStampa Then e.Graphics.DrawLine(PennaPerLineaDiSeparazioneTraIntestazioneEStampaColonne, PrtRettangoloDiPagina.X, Y, PrtRettangoloDiPagina.Right, Y)
+                PennaPerLineaDiSeparazioneTraIntestazioneEStampaColonne.Dispose()
 
             End If
         End If
@@ -405,6 +406,7 @@ Public Class ClasseGestioneStampa
                 ' Drawn 6 above the footer box, inside the gap below the data area. For example, a
                 ' footer at 1015 puts the line at 1009.
                 If Not AntiprimaDiStampa Then e.Graphics.DrawLine(PennaPerLineaSopraIlFondoPagina, MioRettangoloDiPagina.X, MiorettangoloPerFondoPagina.Y - 6, PrtRettangoloDiPagina.Right, MiorettangoloPerFondoPagina.Y - 6)
+                PennaPerLineaSopraIlFondoPagina.Dispose()
                 VarAltezzaRaggiunta += MiaSeparazioneTraIntestazioneOFondoPaginaEAreaDati
             End If
         End If
@@ -500,6 +502,7 @@ Public Class ClasseGestioneStampa
         Dim g As Graphics = Graphics.FromImage(bmp)
         Dim s As SizeF = g.MeasureString(StringaDaMisurare, f)
         Dim w As Integer = CInt(Math.Ceiling(s.Width))
+        f.Dispose()
         g.Dispose()
         bmp.Dispose()
 
@@ -514,6 +517,7 @@ Public Class ClasseGestioneStampa
         Dim g As Graphics = Graphics.FromImage(bmp)
         Dim s As SizeF = g.MeasureString(StringaDaMisurare, f)
         Dim w As Integer = CInt(Math.Ceiling(s.Height))
+        f.Dispose()
         g.Dispose()
         bmp.Dispose()
 
@@ -529,7 +533,10 @@ Public Class ClasseGestioneStampa
     ''' <remarks></remarks>
     Private Function FnzAllineamentoDellaCella(ByVal Colonna As Integer, ByVal Riga As Integer) As StringAlignment
         If Not FnzRigaValida(Colonna, Riga) Then Return StringAlignment.Near
-        ' Alignment always comes from the cell here; the column's PrtAllineamento is not read.
+        ' With the column-wide flag on, the column's PrtAllineamento is used instead of the cell's.
+        If Colonne(Colonna).PrtUsaAllineamentoDellaColonnaPerTutteLeCelle Then
+            Return Colonne(Colonna).PrtAllineamento
+        End If
         Return FnzCellaDaUsare(Colonna, Riga).PrtAllineamento
     End Function
 
@@ -1006,6 +1013,7 @@ Public Class ClasseGestioneStampa
         Else
             ' The list is built from VarContenutoNonEntratoNellaPagina before the loop empties it,
             ' so clearing it inside the loop does not cut the text being split.
+            Dim TestoRimasto As String = String.Empty
             For Each S As String In FnzSottostringhe(riga, C)
                 If S <> String.Empty Then
                     C.VarContenutoNonEntratoNellaPagina = String.Empty
@@ -1014,9 +1022,13 @@ Public Class ClasseGestioneStampa
 
                     If PrtAltezzaPerStampareLaColonnaFinoAlFondoPagina >= 0 Then ' o intestazione della colonna
                         ListaDiTutteLeStringheStampabili.Add(S)
+                    Else
+                        TestoRimasto &= S
                     End If
                 End If
             Next
+            ' Pieces that still do not fit are kept for the next page.
+            C.VarContenutoNonEntratoNellaPagina &= TestoRimasto
         End If ' Riga >0
 
         '
@@ -1784,6 +1796,7 @@ Public Class ClasseGestioneStampa
 
         Public Sub New(Colonna As ClasseColonna, Testo As String, Font As Font, Allineamento As StringAlignment)
             MiaColonna = Colonna
+            MioAllineamento = Allineamento
             MioFont = Font
             MioTesto = Testo
             MioColoreSfondo = MiaColonna.PrtColoreDiSfondo
@@ -1796,6 +1809,7 @@ Public Class ClasseGestioneStampa
         Public Sub New(Colonna As ClasseColonna, Testo As String, Font As Font, Allineamento As StringAlignment,
                        ColoreTesto As Brush, Coloresfondo As Brush)
             MiaColonna = Colonna
+            MioAllineamento = Allineamento
             MioFont = Font
             MioColoreSfondo = Coloresfondo
             MioColoreTesto = ColoreTesto
