@@ -140,9 +140,9 @@ Partial Public Class MENUSTRUMENTI
                     ' FormattedValue is the text as shown in the grid. Every "DUPL. " in it is
                     ' removed, so duplicates print under the plain request type.
                     e.Graphics.DrawString(Replace(eleCandidati.Item("elerichiesta", k).FormattedValue.ToString, "DUPL. ", ""), fnt9, Brushes.Black, 488, yPAT)
-                    If Not IsNothing(eleCandidati.Item("eledatino", k).Value) Then
-                        ' If eledatino does not parse as a date, this whole statement is skipped.
-                        ' The protocol number then prints nowhere.
+                    If IsDate(eleCandidati.Item("eledatino", k).Value) Then
+                        ' Only a date that parses is appended. Otherwise the Else branch prints
+                        ' the protocol number alone.
                         e.Graphics.DrawString(eleCandidati.Item("elestatino", k).Value.ToString & " del " & CDate(eleCandidati.Item("eledatino", k).Value.ToString).ToShortDateString, fnt9, Brushes.Black, 638, yPAT)
                     Else
                         e.Graphics.DrawString(eleCandidati.Item("elestatino", k).Value.ToString, fnt9, Brushes.Black, 638, yPAT)
@@ -207,6 +207,16 @@ Partial Public Class MENUSTRUMENTI
         fnt12bius = Nothing
         fnt13b = Nothing
         fnt13bus = Nothing
+        fnt9i.Dispose()
+        fnt11i.Dispose()
+        fnt28b.Dispose()
+        fnt30b.Dispose()
+        fnt11.Dispose()
+        fnt11b.Dispose()
+        fnt12b.Dispose()
+        fnt12.Dispose()
+        pen.Dispose()
+        domandaFormat.Dispose()
 
         ' e is a reference, so HasMorePages is already set on the caller's object. This returns
         ' that same instance.
@@ -369,6 +379,16 @@ Partial Public Class MENUSTRUMENTI
         fnt12bius = Nothing
         fnt13b = Nothing
         fnt13bus = Nothing
+        fnt9i.Dispose()
+        fnt11i.Dispose()
+        fnt28b.Dispose()
+        fnt30b.Dispose()
+        fnt11.Dispose()
+        fnt11b.Dispose()
+        fnt12b.Dispose()
+        fnt12.Dispose()
+        pen.Dispose()
+        domandaFormat.Dispose()
 
         Return e
 
