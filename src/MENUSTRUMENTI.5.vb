@@ -73,9 +73,9 @@ Partial Public Class MENUSTRUMENTI
             Exit Sub
         End If
 
-        ' Only a start date after the end date is rejected. The same day for both bounds is a
-        ' one-day search.
-        If CDate(visdatini.MyDate.Text).ToOADate > CDate(visdatfin.MyDate.Text).ToOADate Then
+        ' A date that cannot be converted, or a start date after the end date, is rejected. The
+        ' same day for both bounds is a one-day search.
+        If Not IsDate(visdatini.MyDate.Text) OrElse Not IsDate(visdatfin.MyDate.Text) OrElse CDate(visdatini.MyDate.Text).ToOADate > CDate(visdatfin.MyDate.Text).ToOADate Then
             MsgBox("Le date digitate non sono valide.")
             visdatini.Focus()
             Exit Sub
@@ -243,7 +243,7 @@ Partial Public Class MENUSTRUMENTI
             Exit Sub
         End If
 
-        If CDate(dalEsamin.MyDate.Text).ToOADate > CDate(alEsamin.MyDate.Text).ToOADate Then
+        If Not IsDate(dalEsamin.MyDate.Text) OrElse Not IsDate(alEsamin.MyDate.Text) OrElse CDate(dalEsamin.MyDate.Text).ToOADate > CDate(alEsamin.MyDate.Text).ToOADate Then
             MsgBox("Le date digitate non sono valide.")
             dalEsamin.Focus()
             Exit Sub
