@@ -49,9 +49,9 @@ Partial Module Mostampe
         rect = New Rectangle(30, 80, 740, 20)
         sf.Alignment = StringAlignment.Far
         sf.LineAlignment = StringAlignment.Near
-        ' Row 0 and lower get the generic two-line heading with no office name. The letterhead
-        ' above has already read that row anyway.
-        If posCodAutos > 0 Then
+        ' A negative row (no school chosen) gets the generic two-line heading with no office name;
+        ' the letterhead above is then left blank as well.
+        If posCodAutos >= 0 Then
             ' Exact, case-sensitive match. Only "GO" gets the three-line regional address; every
             ' other value gets the provincial heading plus the office from "uffcomp".
             If frmmenu.dAutoscuole("pref", posCodAutos).Value.ToString = "GO" Then
@@ -123,6 +123,15 @@ Partial Module Mostampe
 
         ' Releases fonts before returning. The Graphics belongs to the print event and is not
         ' disposed here.
+        fontNormalItalic.Dispose()
+        fontNormalItalicB.Dispose()
+        fontOggettoB.Dispose()
+        fontCarrozzeriaB.Dispose()
+        fontSoggetto.Dispose()
+        fontintestaB.Dispose()
+        fontintesta.Dispose()
+        myPen.Dispose()
+        sf.Dispose()
         fontNumero.Dispose()
         fontNormal.Dispose()
         fontPiccolo.Dispose()
@@ -189,8 +198,8 @@ Partial Module Mostampe
         rect = New Rectangle(30, 80, 740, 20)
         sf.Alignment = StringAlignment.Far
         sf.LineAlignment = StringAlignment.Near
-        ' Row 0 and lower get the generic heading with no office name.
-        If posCodAutos > 0 Then
+        ' A negative row gets the generic heading with no office name.
+        If posCodAutos >= 0 Then
             ' Exact, case-sensitive match. Only "GO" gets the regional address.
             If frmmenu.dAutoscuole("pref", posCodAutos).Value.ToString = "GO" Then
                 e.Graphics.DrawString("Alla Regione Autonoma Friuli Venezia Guilia", fontIntestazione, Brushes.Black, rect, sf)
@@ -248,6 +257,15 @@ Partial Module Mostampe
         e.Graphics.DrawString("___________________________________", fontSoggetto, Brushes.Black, 490, 1000)
         e.Graphics.DrawString("Il Titolare o Legale Rappresentante", fontSoggetto, Brushes.Black, 520, 920)
 
+        fontNormalItalic.Dispose()
+        fontNormalItalicB.Dispose()
+        fontOggettoB.Dispose()
+        fontCarrozzeriaB.Dispose()
+        fontSoggetto.Dispose()
+        fontintestaB.Dispose()
+        fontintesta.Dispose()
+        myPen.Dispose()
+        sf.Dispose()
         fontNumero.Dispose()
         fontNormal.Dispose()
         fontPiccolo.Dispose()
