@@ -56,9 +56,9 @@ Partial Module Mostampe
         rf6 = New Rectangle(30, 80, 740, 20)
         srf.Alignment = StringAlignment.Far
         srf.LineAlignment = StringAlignment.Near
-        ' Only rows above 0 get the named office line; row 0 gets the two generic heading lines
-        ' with no office name.
-        If i > 0 Then
+        ' Only real rows (0 and above) get the named office line; with no row the two generic
+        ' heading lines print with no office name.
+        If i >= 0 Then
             ' Schools with province GO address the regional office instead of the provincial one.
             If frmmenu.dAutoscuole.Item("pref", i).Value.ToString = "GO" Then
                 e.Graphics.DrawString("Alla Regione Autonoma Friuli Venezia Guilia", myf6, Brushes.Black, rf6, srf)
@@ -243,6 +243,14 @@ Partial Module Mostampe
         myf9.Dispose()
         myf10.Dispose()
         myf11.Dispose()
+        myf2I.Dispose()
+        myf3I.Dispose()
+        myfBar.Dispose()
+        myf2B.Dispose()
+        myf2.Dispose()
+        myf7.Dispose()
+        myf8.Dispose()
+        myp.Dispose()
 
 
 
