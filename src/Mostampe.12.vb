@@ -91,9 +91,9 @@ Partial Module Mostampe
         End If
 
         e.Graphics.DrawString("Il/La sottoscritto/a ", printFont12gra, Brushes.Black, 35, 300)
-        ' A foreign birth (STAEST above 0) uses the underline template without the "Prov. ( )"
+        ' A foreign birth (staestT above 0) uses the underline template without the "Prov. ( )"
         ' slot. An Italian birth keeps the slot.
-        If iscrGUIACC.STAEST.SelectedIndex > 0 Then
+        If iscrGUIACC.staestT.SelectedIndex > 0 Then
             e.Graphics.DrawString("nato/a a ____________________________________________________________________________________ il ____________", printFont12gra, Brushes.Black, 35, 330)
         Else
             e.Graphics.DrawString("nato/a a _______________________________________________________________________ Prov. ( _____ ) il ____________", printFont12gra, Brushes.Black, 35, 330)
@@ -323,6 +323,15 @@ Partial Module Mostampe
         printFont13under.Dispose()
         printFontTit.Dispose()
         printFontTit2.Dispose()
+        printFont10.Dispose()
+        printFont11.Dispose()
+        printFont18.Dispose()
+        printFont22.Dispose()
+        printFont12.Dispose()
+        printFont13bold.Dispose()
+        printFontcross.Dispose()
+        pens.Dispose()
+        strFormat.Dispose()
 
         printFont9su = Nothing
         printFont10su = Nothing
