@@ -153,6 +153,7 @@ Partial Module Mostampe
         e.Graphics.DrawString("documento di riconoscimento __________________________________ N° _______________________ rilasciato il  __________", oFont10, Brushes.Black, 25, 420)
         e.Graphics.DrawString("rilasciato da  ______________________________________________________    ha statura di MT _______ e peso di KG _____", oFont10, Brushes.Black, 25, 445)
         ' From here the section dividers use a 2-wide pen.
+        mypen.Dispose()
         mypen = New Pen(Color.Black, 2)
         e.Graphics.DrawLine(mypen, 25, 463, 776, 463)
         e.Graphics.DrawString("Non presenta sintomi che la rilevino fare abuso di bevande alcoliche od essere in stato di dipendenza da sostanze psicotrope o che comunque", oFontNormal11, Brushes.Black, 25, 465)
@@ -236,6 +237,11 @@ Partial Module Mostampe
 
         ' The certificate always fits on one page, so no further page is requested.
         e.HasMorePages = False
+
+        For Each oFnt As Font In New Font() {oFontSmall, oFontSmallBold, oFontNormal11, oFont11, oFont9bi, oFont9c, ofontdic, oFonttito2, oFonttito4, oFonttito3, oFont10, oFont13ns, oFont13, oFont12b, oFont12, oFont11b}
+            oFnt.Dispose()
+        Next
+        mypen.Dispose()
 
         Return e
     End Function
