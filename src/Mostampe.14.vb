@@ -132,7 +132,7 @@ Partial Module Mostampe
         e.Graphics.DrawString("SI   NO", carsi, Brushes.Black, 710, 465)
         e.Graphics.DrawLine(p, 30, 496, 775, 496)
         widthnoval = e.Graphics.MeasureString("Se SI, indicare quali ", carafr)
-        e.Graphics.DrawLine(Pens.Black, CSng(widthnoval.Width + 35), 478, 695, 478)
+        e.Graphics.DrawLine(Pens.Black, CSng(widthnoval.Width + 35), 488, 695, 488)
 
         e.Graphics.DrawString("Sussitono TURBE PSICHICHE e/o PATOLOGIE PSICHICHE", carafr, Brushes.Black, 35, 500)
         e.Graphics.DrawString("Se SI, indicare quali e in quale periodo ne ha sofferto ", carafr, Brushes.Black, 35, 515)
@@ -218,6 +218,11 @@ Partial Module Mostampe
         e.Graphics.DrawString("Data ____________________                                                   Firma del dichiarante _________________________________________", carafr, Brushes.Black, 35, 1005)
         e.Graphics.DrawString("Manifesto OPPOSIZIONE/CONSENSO all'invio telematico dei dati relativi alla presente prestazione ai sensi del D.M. 31/07/2015 art.3, cm.2, lett. b.", car8, Brushes.Black, 35, 1035)
         e.Graphics.DrawString("Data ____________________                                                   Firma del dichiarante _________________________________________", carafr, Brushes.Black, 35, 1080)
+
+        carafr.Dispose() : car9.Dispose() : car8.Dispose() : car8bold.Dispose()
+        car17b.Dispose() : car17.Dispose() : car17bu.Dispose() : car10bold.Dispose()
+        car10boldun.Dispose() : car11boldun.Dispose() : car11.Dispose() : carsi.Dispose()
+        p.Dispose()
 
         ' The form always fits on one page, so printing ends after this call.
         e.HasMorePages = False
