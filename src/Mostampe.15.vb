@@ -186,7 +186,7 @@ Partial Module Mostampe
         e.Graphics.DrawString("Sitema NEUROLOGICO", myfontPic12, Brushes.Black, 35, 520)
         Dim oSize6 As New SizeF
         oSize6 = e.Graphics.MeasureString("Se SI, specificare diagnosi ", myfontPic12)
-        e.Graphics.DrawLine(Pens.Black, oSize6.Width + 35, 538, 695, 538)
+        e.Graphics.DrawLine(Pens.Black, oSize6.Width + 35, 548, 695, 548)
         e.Graphics.DrawString("Se SI, specificare diagnosi ", myfontPic12, Brushes.Black, 35, 535)
         e.Graphics.DrawString("SI    NO", myfont16, Brushes.Black, 705, 525)
         e.Graphics.DrawLine(Pens.Black, 30, 556, 775, 556)
@@ -199,7 +199,7 @@ Partial Module Mostampe
         e.Graphics.DrawString("In terapia con PSICOFARMACI", myfontPic12, Brushes.Black, 35, 600)
         Dim oSize7 As New SizeF
         oSize7 = e.Graphics.MeasureString("Se SI, specificare farmaci e dosi ", myfontPic12)
-        e.Graphics.DrawLine(Pens.Black, oSize7.Width + 35, 618, 695, 618)
+        e.Graphics.DrawLine(Pens.Black, oSize7.Width + 35, 628, 695, 628)
         e.Graphics.DrawString("Se SI, specificare farmaci e dosi ", myfontPic12, Brushes.Black, 35, 615)
         e.Graphics.DrawString("SI    NO", myfont16, Brushes.Black, 705, 605)
         e.Graphics.DrawLine(Pens.Black, 30, 636, 775, 636)
@@ -250,6 +250,10 @@ Partial Module Mostampe
         e.Graphics.DrawString("e numero regionale se medico di assistenza primaria)", myfontPic, Brushes.Black, 35, 990)
         ' The form always fits on one page, so printing never asks for a second page.
         e.HasMorePages = False
+        myfontPic.Dispose() : myfontPic10.Dispose() : myfontPic12.Dispose() : myfont12B.Dispose()
+        myfont18.Dispose() : myfont18SottoL.Dispose() : myfont14B.Dispose() : myfont14BSottoL.Dispose()
+        myfont14.Dispose() : myfont16.Dispose() : myfont18B.Dispose() : myfont13.Dispose()
+        My_Pen.Dispose()
         Return e
     End Function
 
