@@ -140,6 +140,9 @@ Partial Module Mostampe
 
         ' The form is always a single page, so printing ends after this call.
         e.HasMorePages = False
+        Corpo_3.Dispose() : Corpo_8.Dispose() : Corpo_9.Dispose() : Corpo_9b.Dispose() : Corpo_12b.Dispose()
+        f15b.Dispose() : f15bu.Dispose() : f10b.Dispose() : f10bu.Dispose() : f10.Dispose() : f13.Dispose() : f12.Dispose() : f11b.Dispose()
+        pen50.Dispose()
         Return e
     End Function
 
