@@ -53,6 +53,7 @@ Partial Module Mostampe
             Dim myCode3Of9Extended As Image = Code128(formcall.propat.Text, "A")
 
             e.Graphics.DrawImage(myCode3Of9Extended, 280, 24)
+            myCode3Of9Extended.Dispose()
         End If
         e.Graphics.DrawRectangle(drawpenrett, secondrect)
 
@@ -418,6 +419,21 @@ Partial Module Mostampe
 
         ' The report always fits on one page, so printing stops after this page.
         e.HasMorePages = False
+
+        sng9.Dispose()
+        sng8.Dispose()
+        sng7.Dispose()
+        sng9b.Dispose()
+        protocol.Dispose()
+        prot.Dispose()
+        sig12BU.Dispose()
+        sng10b.Dispose()
+        sng10behu.Dispose()
+        sng11behu.Dispose()
+        sng10.Dispose()
+        sng13.Dispose()
+        sng8b.Dispose()
+        drawpenrett.Dispose()
 
 
         Return e
