@@ -39,6 +39,7 @@ Partial Module Mostampe
         If (formcall.propat.text.trim) <> "" Then
             Dim bc As Image = Code128(formcall.propat.Text, "A")
             e.Graphics.DrawImage(bc, 70, 65)
+            bc.Dispose()
         End If
 
         ' The band spans the full page width, so the title is centred on the paper rather than
@@ -270,6 +271,10 @@ Partial Module Mostampe
         ' This page always reports that more pages follow. Stopping the print job is left to the
         ' caller.
         e.HasMorePages = True
+        FontBase.Dispose() : FontBase8.Dispose() : FontBase7.Dispose() : fontb.Dispose()
+        fonttitolo.Dispose() : fonttitolo2.Dispose() : fonttitolo3.Dispose() : fontrid.Dispose()
+        fontunderline.Dispose() : fonttitolo4.Dispose() : fontridp.Dispose() : FontCaratteri.Dispose()
+        PenTitolo.Dispose()
         Return e
     End Function
 
