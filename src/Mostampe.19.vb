@@ -398,6 +398,10 @@ Partial Module Mostampe
 		' The certificate is always a single page.
 		e.HasMorePages = False
 
+		fo.Dispose() : fi.Dispose() : f5.Dispose() : fn.Dispose() : fo1.Dispose() : fp1.Dispose()
+		f3.Dispose() : f4.Dispose() : f6.Dispose() : f7.Dispose() : f15.Dispose() : f16.Dispose()
+		mypen1.Dispose() : strFormat.Dispose()
+
 	End Function
 
 
