@@ -332,6 +332,14 @@ Partial Module Mostampe
         CarTestoC.Dispose()
         CarTestoF.Dispose()
         CarTestoE.Dispose()
+        CarTestoN.Dispose()
+        CarTestoB.Dispose()
+        Car9I.Dispose()
+        Car11I.Dispose()
+        CarTestoA3.Dispose()
+        CarTestoA4.Dispose()
+        Pen.Dispose()
+        sf.Dispose()
 
         CarPiccolo = Nothing
         CarMedio = Nothing
