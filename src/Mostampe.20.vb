@@ -131,7 +131,8 @@ Partial Module Mostampe
         ' underscores drawn by the line above.
         e.Graphics.DrawString(formcall.AbiPoss.Text, bold10, Brushes.Black, 480, 638)
         e.Graphics.DrawString("con le seguenti indicazioni :", font1, Brushes.Black, 35, 660)
-        ' Also starts at x 480, at the same height as the label row.
+        ' Also starts at x 480, at the height of the abilitazioni label row (640): AbiPossR holds the
+        ' same categories on the forms that have it, not the indicazioni of the row at 660.
         e.Graphics.DrawString(formcall.AbiPossR.Text, bold, Brushes.Black, 480, 640)
 
         myrectangle1 = New Rectangle(40, 680, 15, 15)
@@ -163,6 +164,11 @@ Partial Module Mostampe
         ' Signature rule from x 500 to 730, 80 units below the "FIRMA DEL MEDICO" caption at y
         ' 920.
         e.Graphics.DrawLine(Pens.Black, 500, 1000, 730, 1000)
+
+        font1.Dispose() : redFont.Dispose() : font2.Dispose() : bold.Dispose()
+        H1.Dispose() : normal15.Dispose() : bold15.Dispose() : bold10.Dispose()
+        normal10.Dispose() : bold11.Dispose() : normal7.Dispose() : normal13.Dispose()
+        GreenPen.Dispose()
 
         ' The form fits on one page, so this ends the print job; PrintPage is not raised again.
         e.HasMorePages = False
