@@ -265,6 +265,16 @@ Partial Module Mostampe
         ct.Dispose()
         cu.Dispose()
         cv.Dispose()
+        cg.Dispose()
+        ch.Dispose()
+        cl.Dispose()
+        cm.Dispose()
+        cn.Dispose()
+        co.Dispose()
+        cr.Dispose()
+        cs.Dispose()
+        cw.Dispose()
+        cy.Dispose()
 
         c9 = Nothing
         cf = Nothing
@@ -349,6 +359,11 @@ Partial Module Mostampe
             e.Graphics.DrawString(cocc, CU, Brushes.Black, 310, 336)
         End If
 
+
+        CC.Dispose()
+        CU.Dispose()
+        CV.Dispose()
+        im.Dispose()
 
         Return e
 
