@@ -162,6 +162,9 @@ Partial Module Mostampe
         ' at 1169 fits.
         e.Graphics.DrawString("(se minore di 16 anni il tutore) ", courier10, Brushes.Black, 330, 1115)
 
+        For Each d As IDisposable In New IDisposable() {courier12, courier6, courier14, courier8, courier8b, bold10p5, courier11b, courier11bu, courier13b, courier10, courier8i, courier16, courier14bui, Penna, courier12bi}
+            d.Dispose()
+        Next
         ' The notice always fits on one page, so no further PrintPage call is requested.
         e.HasMorePages = False
         Return e
