@@ -154,6 +154,11 @@ Partial Module Mostampe
         Font10b.Dispose()
         Font13b.Dispose()
         Font13bu.Dispose()
+        Font11.Dispose()
+        Font11b.Dispose()
+        Font16b.Dispose()
+        pen.Dispose()
+        sf.Dispose()
         Font = Nothing
         Font8 = Nothing
         Font9 = Nothing
