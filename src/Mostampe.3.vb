@@ -192,10 +192,10 @@ Partial Module Mostampe
 
         End If
         If sTipoCorso = "RRP" Or sTipoCorso = "RRM" Or sTipoCorso = "RMI" Or sTipoCorso = "RMF" Or sTipoCorso = "RPI" Or sTipoCorso = "RPF" Then
-            If sTipoCorso = "RRM" Or sTipoCorso = "RMI" Then
+            If sTipoCorso = "RRM" Or sTipoCorso = "RMI" Or sTipoCorso = "RMF" Then
                 ct = "che il CORSO per la Formazione PERIODICA 'C.Q.C. - COSE' N° "
             End If
-            If sTipoCorso = "RRP" Or sTipoCorso = "RPI" Then
+            If sTipoCorso = "RRP" Or sTipoCorso = "RPI" Or sTipoCorso = "RPF" Then
                 ct = "che il CORSO per la Formazione PERIODICA 'C.Q.C. - PERSONE' N° "
             End If
             e.Graphics.DrawString(ct, f3, Brushes.Black, 30, 600)
@@ -226,7 +226,7 @@ Partial Module Mostampe
             ' Layout runs left to right. The number starts 20 past the opening sentence, and "
             ' iniziato in data" starts after the number's width. Example: an opening 300 wide and
             ' a number 80 wide put the label at x 400.
-            siz1 = e.Graphics.MeasureString(GarbeTo.GeCorsi.ncorso.Text & "/" & GarbeTo.GeCorsi.AnnCorso.Text & " - " & GarbeTo.GeCorsi.codautos.SelectedItem & ",", f4b)  'siz is this label's size
+            siz1 = e.Graphics.MeasureString(GarbeTo.GeCorsi.ncorso.Text & "/" & GarbeTo.GeCorsi.AnnCorso.Text & "-" & GarbeTo.GeCorsi.codautos.SelectedItem & ",", f4b)  'siz is this label's size
             e.Graphics.DrawString(GarbeTo.GeCorsi.ncorso.Text & "/" & GarbeTo.GeCorsi.AnnCorso.Text & "-" & GarbeTo.GeCorsi.codautos.SelectedItem & ",", f4b, Brushes.Black, sizmm.Width + 20, 600)
             Dim siz2 As New SizeF
             siz2 = e.Graphics.MeasureString(" iniziato in data ", f3)
@@ -307,6 +307,14 @@ Partial Module Mostampe
         f8.Dispose()
         f9.Dispose()
         f7b.Dispose()
+        f4i.Dispose()
+        f5i.Dispose()
+        f0b.Dispose()
+        f0.Dispose()
+        f3.Dispose()
+        f4b.Dispose()
+        nPen.Dispose()
+        format1.Dispose()
         fe = Nothing
         f = Nothing
         f5 = Nothing
