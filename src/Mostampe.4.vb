@@ -64,10 +64,10 @@ Partial Module Mostampe
                 If frmmenu.dAutoscuole("pref", idauto).Value.ToString = "FG" Then
                     e.Graphics.DrawString("BARI", o2, Brushes.Black, Pagine2, format)
 
-                    Pagine2 = New Rectangle(30, 160, 740, 20)
+                    Pagine2 = New Rectangle(30, 80, 740, 20)
                     e.Graphics.DrawString("ALLA DIREZ. GENERALE TERRIT. SUD DI", m2, Brushes.Black, Pagine2, format)
 
-                    Pagine2 = New Rectangle(30, 178, 740, 20)
+                    Pagine2 = New Rectangle(30, 98, 740, 20)
                     e.Graphics.DrawString("BARI", o2, Brushes.Black, Pagine2, format)
                 Else
                     e.Graphics.DrawString(frmmenu.dAutoscuole("uffcomp", idauto).Value.ToString, o2, Brushes.Black, Pagine2, format)
@@ -152,7 +152,7 @@ Partial Module Mostampe
             ' Hidden rows are skipped without moving y, so they leave no gap in the table.
             If GeCorsi.eleIscritti.Rows(c).Visible = True Then
 
-                e.Graphics.DrawString(GeCorsi.eleIscritti("iscrNum", c).Value.ToString.PadLeft(2 - Len(GeCorsi.eleIscritti("iscrNum", c).Value.ToString), " "c), h, Brushes.Black, 40, dimensione)
+                e.Graphics.DrawString(GeCorsi.eleIscritti("iscrNum", c).Value.ToString.PadLeft(2, " "c), h, Brushes.Black, 40, dimensione)
 
                 e.Graphics.DrawString(GeCorsi.eleIscritti("iscrCognome", c).Value.ToString.Trim, h, Brushes.Black, 60, dimensione)
 
@@ -200,10 +200,10 @@ Partial Module Mostampe
 
 
                 If Not IsNothing(GeCorsi.eleIscritti("iscrnreg", c).Value) Then
-                    e.Graphics.DrawString(GeCorsi.eleIscritti("iscrnreg", c).Value.ToString.PadLeft(8 - Len(GeCorsi.eleIscritti("iscrnreg", c).Value.ToString), " "c), h, Brushes.Black, 720, dimensione)
+                    e.Graphics.DrawString(GeCorsi.eleIscritti("iscrnreg", c).Value.ToString.PadLeft(Math.Max(0, 8 - Len(GeCorsi.eleIscritti("iscrnreg", c).Value.ToString)), " "c), h, Brushes.Black, 720, dimensione)
                 End If
 
-                If c = GeCorsi.eleIscritti.Rows.GetRowCount(DataGridViewElementStates.Visible) Then
+                If c > GeCorsi.eleIscritti.Rows.GetLastRow(DataGridViewElementStates.Visible) Then
                     Exit For
                 End If
 
@@ -239,6 +239,15 @@ Partial Module Mostampe
         o2.Dispose()
         p2.Dispose()
         q2.Dispose()
+        h2.Dispose()
+        i.Dispose()
+        i2.Dispose()
+        l.Dispose()
+        o.Dispose()
+        p.Dispose()
+        r.Dispose()
+        n2.Dispose()
+        s.Dispose()
         f = Nothing
         g = Nothing
         h = Nothing
