@@ -215,6 +215,14 @@ Partial Module Mostampe
         font12.Dispose()
         font13.Dispose()
         font13u.Dispose()
+        font11.Dispose()
+        font11Bold.Dispose()
+        fontES.Dispose()
+        fontI.Dispose()
+        font28.Dispose()
+        font30.Dispose()
+        contornoV.Dispose()
+        sf.Dispose()
 
         fontX = Nothing
         fontG = Nothing
