@@ -93,7 +93,7 @@ Partial Module Mostampe
         e.Graphics.DrawString("ARGOMENTO ", fontc, Brushes.Black, 40 + nCorrXdx, 150)
         MiaA4 = e.Graphics.MeasureString("ARGOMENTO ", fontc)
         e.Graphics.DrawLine(PenRect, 60 + MiaA4.Width, 162, nSecondoSpace, 162)
-        e.Graphics.DrawLine(PenRect, 60 + MiaA4.Width + nCorrXdx, 162, nCorrXdx + nSecondoSpace, 162)
+        e.Graphics.DrawLine(PenRect, 40 + MiaA4.Width + nCorrXdx, 162, nCorrXdx + nSecondoSpace, 162)
 
         Dim NLarghezzaDataOraCognomeNome As Integer = nSecondoSpace - 20
         ' Height is 25 for the header plus 25 per row. With 30 rows the box runs from y=170 to
@@ -191,6 +191,19 @@ Partial Module Mostampe
         fontarialbolditalic12.Dispose()
         fontArialBIU12.Dispose()
         fontt1.Dispose()
+        font9Corsi.Dispose()
+        font11corsi.Dispose()
+        fontc2.Dispose()
+        fontBold8.Dispose()
+        fontBold9.Dispose()
+        fontBold28.Dispose()
+        fontBold30.Dispose()
+        font11.Dispose()
+        fontArialBold11.Dispose()
+        fontArialBold12.Dispose()
+        font13.Dispose()
+        PenRect.Dispose()
+        format.Dispose()
 
         font7pt = Nothing
         font8pt = Nothing
@@ -322,6 +335,19 @@ Partial Module Mostampe
         fontarialbolditalic12.Dispose()
         fontArialBIU12.Dispose()
         fontt1.Dispose()
+        font9Corsi.Dispose()
+        font11corsi.Dispose()
+        fontc2.Dispose()
+        fontBold8.Dispose()
+        fontBold9.Dispose()
+        fontBold28.Dispose()
+        fontBold30.Dispose()
+        font11.Dispose()
+        fontArialBold11.Dispose()
+        fontArialBold12.Dispose()
+        font13.Dispose()
+        PenRect.Dispose()
+        format.Dispose()
 
         font7pt = Nothing
         font8pt = Nothing
@@ -473,6 +499,19 @@ Partial Module Mostampe
         fontarialbolditalic12.Dispose()
         fontArialBIU12.Dispose()
         fontt1.Dispose()
+        font9Corsi.Dispose()
+        font11corsi.Dispose()
+        fontc2.Dispose()
+        fontBold8.Dispose()
+        fontBold9.Dispose()
+        fontBold28.Dispose()
+        fontBold30.Dispose()
+        font11.Dispose()
+        fontArialBold11.Dispose()
+        fontArialBold12.Dispose()
+        font13.Dispose()
+        PenRect.Dispose()
+        format.Dispose()
 
         font7pt = Nothing
         font8pt = Nothing
