@@ -88,6 +88,9 @@ Partial Module Mostampe
         nomefont2grassb.Dispose() : nomefont6b.Dispose() : nomefont5b2.Dispose()
         nomefont = Nothing : nomefont2 = Nothing : nomefont4 = Nothing : nomefont9 = Nothing : nomefont4b2 = Nothing
         nomefont2grassb = Nothing : nomefont6b = Nothing : nomefont5b2 = Nothing
+        nomefont3.Dispose() : nomefont3i.Dispose() : nomefont28.Dispose() : nomefont3b.Dispose() : nomefont4b.Dispose() : nomefont3b2.Dispose()
+        nomefont4b2_1.Dispose() : nomefont5.Dispose() : nomefont5b.Dispose() : nomefont6.Dispose() : nomefont3b2_1.Dispose() : nomefont23.Dispose()
+        CellSelPen2.Dispose() : Write.Dispose()
 
         Return e
     End Function
@@ -267,6 +270,9 @@ Partial Module Mostampe
         nomefont2grassb.Dispose() : nomefont6b.Dispose() : nomefont5b2.Dispose()
         nomefont = Nothing : nomefont2 = Nothing : nomefont4 = Nothing : nomefont9 = Nothing : nomefont4b2 = Nothing
         nomefont2grassb = Nothing : nomefont6b = Nothing : nomefont5b2 = Nothing
+        nomefont3.Dispose() : nomefont3i.Dispose() : nomefont28.Dispose() : nomefont3b.Dispose() : nomefont4b.Dispose() : nomefont3b2.Dispose()
+        nomefont4b2_1.Dispose() : nomefont5.Dispose() : nomefont5b.Dispose() : nomefont6.Dispose() : nomefont3b2_1.Dispose() : nomefont23.Dispose()
+        CellSelPen.Dispose()
 
         Return e
     End Function
@@ -340,7 +346,7 @@ Partial Module Mostampe
 
         ' disegna tabella
         Dim cellRect As Rectangle
-        cellRect = New Rectangle(20, 350, 750, 535)
+        cellRect = New Rectangle(20, 350, 750, 555)
         e.Graphics.DrawRectangle(CellSelPen2, cellRect)
         e.Graphics.DrawLine(CellSelPen2, 20, 400, 770, 400) '  1 oriz
         e.Graphics.DrawString("DATA", nomefont3b, Brushes.Black, 25, 360)
@@ -379,7 +385,7 @@ Partial Module Mostampe
                     e.Graphics.DrawString(GeCorsi.eleCalendario.Item("lezdatalezione", i).Value.ToString, nomefont2, Brushes.Black, 25, scoordy)
                 ElseIf sDataTest <> GeCorsi.eleCalendario.Item("lezdatalezione", i).Value.ToString Then
                     e.Graphics.DrawString(GeCorsi.eleCalendario.Item("lezdatalezione", i).Value.ToString, nomefont2, Brushes.Black, 25, scoordy)
-                    e.Graphics.DrawLine(CellSelPen2, 20, scoordy - 25, 179, scoordy - 25) '  5 oriz
+                    e.Graphics.DrawLine(CellSelPen2, 20, scoordy - 5, 179, scoordy - 5) '  5 oriz
                 End If
                 e.Graphics.DrawString(GeCorsi.eleCalendario.Item("lezorainizio", i).Value.ToString, nomefont4, Brushes.Black, 189, scoordy)
                 e.Graphics.DrawString(GeCorsi.eleCalendario.Item("lezdurata", i).Value.ToString, nomefont4, Brushes.Black, 244, scoordy)
