@@ -270,7 +270,7 @@ Partial Module Mostampe
                         e.Graphics.DrawString("M + P", fintest, Brushes.Black, 657, iriga)
                     End If
                 End If
-                e.Graphics.DrawString(GeCorsi.eleIscritti("iscrnreg", iCounter).Value.ToString.PadLeft(8 - Len(GeCorsi.eleIscritti("iscrnreg", iCounter).Value.ToString), " "), fintest, Brushes.Black, 720, iriga)
+                e.Graphics.DrawString(GeCorsi.eleIscritti("iscrnreg", iCounter).Value.ToString.PadLeft(Math.Max(0, 8 - Len(GeCorsi.eleIscritti("iscrnreg", iCounter).Value.ToString)), " "), fintest, Brushes.Black, 720, iriga)
 
                 iriga = iriga + 20
                 ' After the step of 20, the line at iriga - 5 falls just below the row that was
@@ -292,6 +292,27 @@ Partial Module Mostampe
 
         ' The document is always a single page, and no further PrintPage call follows.
         e.HasMorePages = False
+
+        fstampante.Dispose()
+        fiscriz.Dispose()
+        fnote.Dispose()
+        fMerchi.Dispose()
+        fintest.Dispose()
+        fintest12.Dispose()
+        fintestNB.Dispose()
+        fintDin.Dispose()
+        fintFIR.Dispose()
+        fintFIR1.Dispose()
+        fcarta.Dispose()
+        fcarta10.Dispose()
+        fcarta2.Dispose()
+        fbollo.Dispose()
+        futente.Dispose()
+        futente1.Dispose()
+        fintfatt.Dispose()
+        fintfatt0.Dispose()
+        penna.Dispose()
+        strF.Dispose()
     End Function
 
 End Module
