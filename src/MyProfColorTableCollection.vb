@@ -1506,7 +1506,7 @@ Public Class MyProfColorTableCollection
                 If UseSystemColors Then
                     Return MyBase.ButtonCheckedGradientBegin
                 End If
-                Return Color.FromArgb(0, 0, 0)
+                Return Color.FromArgb(196, 225, 255)
             End Get
         End Property
         Public Overrides ReadOnly Property ButtonCheckedGradientEnd() As System.Drawing.Color
@@ -1514,7 +1514,7 @@ Public Class MyProfColorTableCollection
                 If UseSystemColors Then
                     Return MyBase.ButtonCheckedGradientEnd
                 End If
-                Return Color.FromArgb(0, 0, 0)
+                Return Color.FromArgb(196, 225, 255)
             End Get
         End Property
         Public Overrides ReadOnly Property ButtonCheckedGradientMiddle() As System.Drawing.Color
@@ -1522,7 +1522,7 @@ Public Class MyProfColorTableCollection
                 If UseSystemColors Then
                     Return MyBase.ButtonCheckedGradientMiddle
                 End If
-                Return Color.FromArgb(0, 0, 0)
+                Return Color.FromArgb(196, 225, 255)
             End Get
         End Property
         Public Overrides ReadOnly Property ButtonCheckedHighlight() As System.Drawing.Color
