@@ -43,6 +43,7 @@ Public Class MyTextBox
         ' Typing can never make the text longer than MaxLength, so selecting that many characters
         ' from the start highlights everything the user typed.
         Me.SelectionLength = Me.MaxLength
+        MyBase.OnGotFocus(e)
     End Sub
 
     ''' <summary>
@@ -50,5 +51,6 @@ Public Class MyTextBox
     ''' </summary>
     Protected Overrides Sub OnLostFocus(ByVal e As EventArgs)
         Me.BackColor = LostFocusColor
+        MyBase.OnLostFocus(e)
     End Sub
 End Class
