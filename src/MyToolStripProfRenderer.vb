@@ -62,10 +62,10 @@ Public Class MyToolStripProfRenderer
 
         If mnuItemCurrent.Enabled Then
 
-            ' Disabled items get no background at all. On the menu bar, Selected is tested
-            ' before Pressed, so an item that is both gets the selected look.
+            ' Disabled items get no background at all. On the menu bar, an item that is both
+            ' Selected and Pressed gets the pressed look.
             If mnuItemCurrent.IsOnDropDown = False Then ' menu bar item
-                If mnuItemCurrent.Selected Then
+                If mnuItemCurrent.Selected AndAlso Not mnuItemCurrent.Pressed Then
 
                     FillBlendGradientRectangle(e.Graphics, rectItem,
                          ColorTable.ButtonSelectedGradientBegin, ColorTable.ButtonSelectedGradientMiddle,
@@ -249,8 +249,10 @@ Public Class MyToolStripProfRenderer
 
                 DrawRoundBorder(e.Graphics, rectBorder, ColorTable.ButtonPressedGradientMiddle)
 
-                e.Graphics.DrawLine(New Pen(ColorTable.ButtonPressedGradientMiddle),
-                   x_dd_button, rectBorder.Y, x_dd_button, rectBorder.Bottom)
+                Using dividerPen As New Pen(ColorTable.ButtonPressedGradientMiddle)
+                    e.Graphics.DrawLine(dividerPen,
+                       x_dd_button, rectBorder.Y, x_dd_button, rectBorder.Bottom)
+                End Using
             End If
 
             If splitBtn.ButtonPressed Then
@@ -326,8 +328,8 @@ Public Class MyToolStripProfRenderer
         ' Draw lines to fill in sides
         g.DrawLine(drawPen, x + HALF_RADIUS, y, right - HALF_RADIUS, y)
         g.DrawLine(drawPen, x + HALF_RADIUS, bottom, right - HALF_RADIUS, bottom)
-        g.DrawLine(drawPen, x, HALF_RADIUS, x, bottom - HALF_RADIUS)
-        g.DrawLine(drawPen, right, HALF_RADIUS, right, bottom - HALF_RADIUS)
+        g.DrawLine(drawPen, x, y + HALF_RADIUS, x, bottom - HALF_RADIUS)
+        g.DrawLine(drawPen, right, y + HALF_RADIUS, right, bottom - HALF_RADIUS)
 
         drawPen.Dispose()
         ' This leaves the Graphics at SmoothingMode.Default, whatever it was before the call.
