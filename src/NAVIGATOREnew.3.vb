@@ -6,6 +6,7 @@ Imports System.Reactive.Linq
 Imports MySql.Data.MySqlClient
 Imports HtmlAgilityPack
 Imports System.Drawing.Printing
+Imports System.Globalization
 
 Partial Public Class NAVIGATOREnew
     Inherits System.Windows.Forms.Form
@@ -35,6 +36,7 @@ Partial Public Class NAVIGATOREnew
 
     Dim mostrato As Boolean
     Dim htmlElencoprenotati As HtmlNode
+    Private righestampate As Integer
     Private Bs As New BindingSource
     Private filtrobs As String
     Private totbs As Integer
@@ -52,7 +54,7 @@ Partial Public Class NAVIGATOREnew
                 ' Builds a BindingSource filter in DataColumn expression syntax. Date literals go
                 ' inside # in M/dd/yyyy form whatever the UI culture is, so the format string must
                 ' stay fixed.
-                filtrobs = "postiliberi > 0 and CandPossAut > 0 and " & String.Format("LimitePren >= #{0:M/dd/yyyy}#", Now)
+                filtrobs = "postiliberi > 0 and CandPossAut > 0 and " & String.Format(CultureInfo.InvariantCulture, "LimitePren >= #{0:M/dd/yyyy}#", Now)
             End If
         End If
         If TipoEsame.SelectedItem = "CQC" Then
@@ -64,7 +66,7 @@ Partial Public Class NAVIGATOREnew
         If TipoEsame.SelectedItem = "GUIDA" Then
             If cNascNonPren.Checked Then
                 ' GUIDA does not check CandPossAut.
-                filtrobs = "postiliberi > 0  and " & String.Format("LimitePren >= #{0:M/dd/yyyy}#", Now)
+                filtrobs = "postiliberi > 0  and " & String.Format(CultureInfo.InvariantCulture, "LimitePren >= #{0:M/dd/yyyy}#", Now)
             End If
         End If
         ' This is the text of the empty date mask. A date clause is added only once something has
@@ -73,18 +75,18 @@ Partial Public Class NAVIGATOREnew
             If Not filtrobs = "" Then
                 ' The non-empty check must come before the empty check. In the other order, a
                 ' clause that started the filter would then be appended to itself a second time.
-                filtrobs &= " and " & String.Format("DataSes >= #{0:M/dd/yyyy}#", DateValue(filtroIni.MyDate.Text))
+                filtrobs &= " and " & String.Format(CultureInfo.InvariantCulture, "DataSes >= #{0:M/dd/yyyy}#", DateValue(filtroIni.MyDate.Text))
             End If
             If filtrobs = "" Then
-                filtrobs = String.Format("DataSes >= #{0:M/dd/yyyy}#", DateValue(filtroIni.MyDate.Text))
+                filtrobs = String.Format(CultureInfo.InvariantCulture, "DataSes >= #{0:M/dd/yyyy}#", DateValue(filtroIni.MyDate.Text))
             End If
         End If
         If Not filtroFin.MyDate.Text = "  /  /    " Then
             If Not filtrobs = "" Then
-                filtrobs &= " and " & String.Format("DataSes <= #{0:M/dd/yyyy}#", DateValue(filtroFin.MyDate.Text))
+                filtrobs &= " and " & String.Format(CultureInfo.InvariantCulture, "DataSes <= #{0:M/dd/yyyy}#", DateValue(filtroFin.MyDate.Text))
             End If
             If filtrobs = "" Then
-                filtrobs = String.Format("DataSes <= #{0:M/dd/yyyy}#", DateValue(filtroFin.MyDate.Text))
+                filtrobs = String.Format(CultureInfo.InvariantCulture, "DataSes <= #{0:M/dd/yyyy}#", DateValue(filtroFin.MyDate.Text))
             End If
         End If
         ' Index 0 means no time-slot filter. Only MATT. and POM. map to FO values M and P.
@@ -425,17 +427,27 @@ Partial Public Class NAVIGATOREnew
 
             Dim tx = SchemaTurni("sStampa", e.RowIndex)
             If CInt(SchemaTurni("sTotPr", e.RowIndex).Value.ToString) = 0 Then
-                image = New Bitmap(My.Resources.printB)
+                image = My.Resources.printB
                 e.Graphics.DrawImage(image, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
+                image.Dispose()
             Else
-                defImage = New Bitmap(My.Resources.printC)
+                defImage = My.Resources.printC
                 e.Graphics.DrawImage(defImage, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
+                defImage.Dispose()
             End If
             e.Handled = True
         End If
     End Sub
 
+    Private Sub doclistaprenotati_BeginPrint(sender As Object, e As PrintEventArgs) Handles doclistaprenotati.BeginPrint
+        righestampate = 0
+    End Sub
+
     Private Sub doclistaprenotati_PrintPage(sender As Object, e As PrintPageEventArgs) Handles doclistaprenotati.PrintPage
+        ' With no list loaded, the page is left blank.
+        If IsNothing(htmlElencoprenotati) Then
+            Exit Sub
+        End If
         Dim printFont As New Font("Times New Roman", 9)
         Dim printFontNormal As New Font("Times New Roman", 11)
         Dim printFontSmall As New Font("Times New Roman", 8, FontStyle.Bold)
@@ -443,10 +455,6 @@ Partial Public Class NAVIGATOREnew
         Dim printFontNormalB As New Font("Times New Roman", 12, FontStyle.Bold)
 
         Dim pen As New Pen(Color.Black, 0.5)
-        ' With no list loaded, the page is left blank.
-        If IsNothing(htmlElencoprenotati) Then
-            Exit Sub
-        End If
         e.Graphics.DrawString("ELENCO AUTOSCUOLE CON CANDIDATI IN PRENOTAZIONE NEL TURNO " & SchemaTurni("sTurno", SchemaTurni.CurrentRow.Index).Value.ToString, printFontTitle, Brushes.Black, 30, 40)
         Dim datiriga As String = ""
         Dim enteins As String = ""
@@ -455,6 +463,7 @@ Partial Public Class NAVIGATOREnew
         Dim conta As Integer = 0
         Dim conta1 As Integer = 0
         Dim cont As Integer
+        Dim trovate As Integer = 0
         Dim th = htmlElencoprenotati.SelectNodes("//table[@id='listPrenotazioneCandidatoEP']//th")
         ' A path starting with // searches the whole loaded document, not only the subtree under
         ' htmlElencoprenotati.
@@ -494,6 +503,7 @@ Partial Public Class NAVIGATOREnew
             ' Only rows whose TURNO text equals the selected shift exactly are printed. The cell
             ' text is not trimmed, so surrounding whitespace stops a match.
             If nturno = SchemaTurni("sTurno", SchemaTurni.CurrentRow.Index).Value.ToString Then
+                trovate += 1
                 If enteins = "A" Then
                     enteins = "AUTOSCUOLA"
                 End If
@@ -501,17 +511,31 @@ Partial Public Class NAVIGATOREnew
                 If enteins = "U" Then
                     enteins = "UFFICIO PROVINCIALE"
                 End If
-                e.Graphics.DrawString("Nr." & nr, printFontNormal, Brushes.Black, 30, 120 + conta1)
-                ' conta is never changed, so this text always starts at x 70.
-                e.Graphics.DrawString("Cod. Autosc. " & datiriga & " Inserim. effettuato da " & enteins, printFontNormal, Brushes.Black, 70 + conta, 120 + conta1)
-                conta1 += 25
+                ' Rows printed on earlier pages are skipped. A row that would reach the footer
+                ' moves to the next page.
+                If trovate > righestampate Then
+                    If 120 + conta1 > 1000 - 25 Then
+                        Exit For
+                    End If
+                    e.Graphics.DrawString("Nr." & nr, printFontNormal, Brushes.Black, 30, 120 + conta1)
+                    ' conta is never changed, so this text always starts at x 70.
+                    e.Graphics.DrawString("Cod. Autosc. " & datiriga & " Inserim. effettuato da " & enteins, printFontNormal, Brushes.Black, 70 + conta, 120 + conta1)
+                    conta1 += 25
+                    righestampate = trovate
+                End If
             End If
         Next
 
         e.Graphics.DrawString("Stampa del " & Now(), printFont, Brushes.Black, 500, 1000)
-        ' Everything is drawn on a single page. Each row is 25 units lower, starting at y 120, so
+        ' Rows that do not fit above the footer continue on the next page. Each row is 25 units lower, starting at y 120, so
         ' the 20th matching row lands at y 595.
-        e.HasMorePages = False
+        e.HasMorePages = trovate > righestampate
+        printFont.Dispose()
+        printFontNormal.Dispose()
+        printFontSmall.Dispose()
+        printFontTitle.Dispose()
+        printFontNormalB.Dispose()
+        pen.Dispose()
     End Sub
 
 
