@@ -221,7 +221,7 @@ utente:
                 If esito = "ripeti" Then i = i - 1 Else btnStop.Text = "RIAVVIA" 'procedi 
 
                 ' These outcomes end the whole run instead of moving on to the next candidate.
-                If esito = "stoppa" Or esito = "impossibile" Or esito = "errorepagina" Or esito = "nonesiste" Or esito = "errore2" Or esito = "errore" Then GoTo fine Else
+                If esito = "stoppa" Or esito = "impossibile" Or esito = "errorepagina" Or esito = "nonesiste" Or esito = "errore2" Or esito = "errore" Or esito = "login" Then GoTo fine Else
 
                 If continuaprocedura = False Then GoTo fine Else
 
@@ -250,7 +250,7 @@ fine:
             btnStop.Enabled = True
             btnStop.Text = "RIAVVIA"
         Catch ex As Exception
-
+            MsgBox(Me.labNominativo.Text & vbCrLf & ex.Message)
         End Try
 
         gbNewAutom.Enabled = True
