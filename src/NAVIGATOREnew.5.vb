@@ -161,19 +161,20 @@ Partial Public Class NAVIGATOREnew
                                     commgeca.ExecuteNonQuery()
                                     OleDbTran.Commit()
                                 Catch ex As Exception
-                                    ' A failed rollback is ignored. The outer handler also ignores
-                                    ' connection errors, so the portal replacement still counts as
-                                    ' done even if the local data was not updated.
+                                    ' A failed rollback is ignored. The user is told the local data
+                                    ' was not updated, while the portal replacement still counts as
+                                    ' done.
                                     Try
                                         OleDbTran.Rollback()
                                     Catch
                                     End Try
+                                    MsgBox("Sostituzione eseguita sul portale, ma i dati locali non sono stati aggiornati: " & ex.Message)
                                 End Try
                                 commgeca.Dispose()
                                 OleDbTran.Dispose()
                             End Using
                         Catch ex As Exception
-
+                            MsgBox("Sostituzione eseguita sul portale, ma i dati locali non sono stati aggiornati: " & ex.Message)
                         End Try
                     End If
                 End If
