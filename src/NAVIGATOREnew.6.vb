@@ -108,6 +108,7 @@ Partial Public Class NAVIGATOREnew
             End If
             ' The grid holds only the current week's candidates, because everything below inserts
             ' whatever rows it holds.
+            drecuperi.DataSource = Nothing
             drecuperi.RowCount = 0
             ' These session fields are overwritten by every session of the week, so the header row
             ' inserted at the end of the week carries the last session's values.
@@ -193,8 +194,8 @@ Partial Public Class NAVIGATOREnew
                                         End If
                                         If colonne(av).InnerText.Trim.ToUpper = "DESC. STATO PRES." Then
                                             ' Only the first character of the attendance state is
-                                            ' kept, and an empty cell makes Substring throw.
-                                            veescr = iags.InnerText.Substring(0, 1)
+                                            ' kept, and an empty cell gives an empty value.
+                                            veescr = Strings.Left(iags.InnerText, 1)
                                         End If
                                     End If
                                     av = av + 1
@@ -338,9 +339,11 @@ Partial Public Class NAVIGATOREnew
                     End Using
                     drecuperi.DataSource = datat
                 Catch exee As Exception
+                    MsgBox("Errore" & exee.Message)
                 End Try
             End Using
         Catch ee As Exception
+            MsgBox("Errore" & ee.Message)
         End Try
         datat.Dispose()
         Dim lapag As String = My.Settings.urlministero & "RichiestaPatenti"
