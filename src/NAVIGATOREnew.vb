@@ -16,6 +16,7 @@ Partial Public Class NAVIGATOREnew
             desame = lDataEsame.Text
             Dim dtcand As New DataTable
             Dim Selettagand As String = ""
+            messagArch = ""
             Try
                 Using sqlConn As New MySqlConnection(strMySqlConn)
                     sqlConn.Open()
@@ -171,6 +172,7 @@ Partial Public Class NAVIGATOREnew
     ''' </summary>
     Private Sub CANCELLACANDIDATI()
         Dim cancnomin As String = ""
+        messagArch = ""
         Try
             Using sqlConn As New MySqlConnection(strMySqlConn)
                 sqlConn.Open()
@@ -180,8 +182,8 @@ Partial Public Class NAVIGATOREnew
                 commgeca.Transaction = OleDbTran
                 Try
                     Dim transationOK As Integer = 0
-                    ' A missing current row in EleDateAut throws here. That lands in the silent
-                    ' handler, so nothing is deleted.
+                    ' A missing current row in EleDateAut throws here. That lands in the handler
+                    ' below, so nothing is deleted.
                     Dim iddatemodificata As Integer = CInt(EleDateAut("iddateesame", EleDateAut.CurrentRow.Index).Value)
                     For p = 0 To EleNominativi.RowCount - 1
                         If Not IsNothing(EleNominativi("OkCand", p).Value) Then
@@ -191,7 +193,7 @@ Partial Public Class NAVIGATOREnew
                         End If
                     Next
                     ' Every delete runs inside one transaction. Any error skips the Commit and is
-                    ' swallowed silently, and the lists below are reloaded in either case.
+                    ' shown to the user, and the lists below are reloaded in either case.
                     If transationOK = EleNominativi.RowCount Then
                         cancnomin = "DELETE from dateesame where iddateesame = @iddateesame"
                         commgeca.CommandText = cancnomin
@@ -213,12 +215,18 @@ Partial Public Class NAVIGATOREnew
                     End If
                     OleDbTran.Commit()
                 Catch ex As Exception
+                    messagArch = "Errore durante la cancellazione dei candidati :" & vbLf & ex.Message
                 End Try
                 commgeca.Dispose()
                 OleDbTran.Dispose()
             End Using
         Catch ex As Exception
+            messagArch = "Errore Connessione Archivi :" & vbLf & ex.Message
         End Try
+        If messagArch <> "" Then
+            msgeca.avviso.Text = messagArch
+            msgeca.ShowDialog()
+        End If
         ' The list is reloaded even after a failed delete, so the grids show what is actually
         ' stored.
         mostrato = False
@@ -228,8 +236,8 @@ Partial Public Class NAVIGATOREnew
 
     ''' <summary>
     ''' Loads the pre-registered candidates of one exam date into EleNominativi. IDSED is an
-    ''' Integer, so the concatenated filter can only contain digits. On any error the grid keeps its
-    ''' previous data source.
+    ''' Integer, so the concatenated filter can only contain digits. On any error the grid is
+    ''' cleared and the error is shown.
     ''' </summary>
     Private Sub caricanominativi(ByVal IDSED As Integer)
         Dim Selettagtree As String = "SELECT cognome,codice, idprecandidati, lingua, audio, turno from precandidati where dateesame_iddateesame = " & IDSED
@@ -245,12 +253,19 @@ Partial Public Class NAVIGATOREnew
                     End Using
                     EleNominativi.DataSource = dtcand
                 Catch ex As Exception
+                    messagArch = "Errore durante il caricamento dei candidati :" & vbLf & ex.Message
                 End Try
                 commgeca.Dispose()
             End Using
         Catch ex As Exception
+            messagArch = "Errore Connessione Archivi :" & vbLf & ex.Message
         End Try
         dtcand.Dispose()
+        If messagArch <> "" Then
+            EleNominativi.DataSource = Nothing
+            msgeca.avviso.Text = messagArch
+            msgeca.ShowDialog()
+        End If
     End Sub
 
     ''' <summary>
