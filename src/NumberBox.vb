@@ -186,12 +186,23 @@ Public Class NumberBox
             If Not ValidateNumber(value) Then
                 Throw New ArgumentException(String.Format("'{0}' is not a valid value for NullableValue.", value))
             End If
-            ' The field is not assigned here: DisplayNumber writes Text and OnTextChanged parses
-            ' it back into _nullableValue and _value. The flag tells OnTextChanged to raise the
-            ' value events even if parsing gives the old number.
+            ' DisplayNumber writes Text and OnTextChanged parses it back into _nullableValue and
+            ' _value. The flag tells OnTextChanged to raise the value events even if parsing gives
+            ' the old number. Only when the text stays the same is the field assigned here.
             If Not _nullableValue.Equals(value) Then
                 nullableValueSet = True
                 DisplayNumber(value, Not Me.Focused)
+                If nullableValueSet Then
+                    ' The text did not change, so OnTextChanged did not run. Store the value here.
+                    nullableValueSet = False
+                    Dim oldValue As Decimal = _value
+                    _nullableValue = value
+                    _value = value.GetValueOrDefault
+                    OnNullableValueChanged(EventArgs.Empty)
+                    If _value <> oldValue Then
+                        OnValueChanged(EventArgs.Empty)
+                    End If
+                End If
             End If
         End Set
     End Property
@@ -591,7 +602,7 @@ Public Class NumberBox
         If validates Then
             Dim allowedChars As String = "1234567890" & colFormatInfo.CurrencyGroupSeparator & colFormatInfo.CurrencyDecimalSeparator
             Dim pattern As String = GetCurrencyPattern(number)
-            Dim patternSymbolCount As Integer = pattern.IndexOf(currencySymbol)
+            Dim patternSymbolCount As Integer = pattern.IndexOf("$"c)
             Dim patternSymbolCountTotal As Integer = pattern.IndexOf("n"c)
             Dim textSymbolCount As Integer = text.IndexOf(currencySymbol)
             ' The position of the first digit or separator marks where the number starts in the
