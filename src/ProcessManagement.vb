@@ -43,18 +43,26 @@ Public Class ProcessManagement
         Dim oP As Process
         Dim bOK As Boolean = True
         Dim aP() As Process = Process.GetProcessesByName(name)
+        Dim lAsked As New List(Of Integer)
 
         While (aP.Length > 0 And bOK)
-            oP = aP(0)
+            oP = aP.FirstOrDefault(Function(p) Not lAsked.Contains(p.Id))
             Try
-                oP.CloseMainWindow()
-                oP.Close()
+                If oP Is Nothing Then
+                    bOK = False
+                Else
+                    lAsked.Add(oP.Id)
+                    oP.CloseMainWindow()
+                    ' Up to five seconds for the process to exit before the list is read again.
+                    oP.WaitForExit(5000)
+                    oP.Close()
+                End If
             Catch ex As Exception
                 bOK = False
             End Try
             ' The list is queried again each pass because the array is a snapshot. The loop stops
-            ' on the first exception, and the result is True only when no process with the name is
-            ' left.
+            ' on the first exception or once every remaining process has been asked to close, and
+            ' the result is True only when no process with the name is left.
             aP = Process.GetProcessesByName(name)
         End While
 
@@ -70,6 +78,7 @@ Public Class ProcessManagement
             oP = aP(0)
             Try
                 oP.Kill()
+                oP.WaitForExit()
             Catch ex As Exception
                 bOK = False
             End Try
