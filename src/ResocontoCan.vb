@@ -41,14 +41,14 @@ Partial Public Class resocon
         ' Index 0 is the "****" entry. With several schools it stays selected. With exactly one
         ' school that school (index 1) is selected directly. With no schools the list holds only
         ' "****", so index 1 does not exist.
-        If codautos.Items.Count > 2 Then
+        If codautos.Items.Count <> 2 Then
 
             codautos.SelectedIndex = 0
         Else
             codautos.SelectedIndex = 1
         End If
 
-        If codautos2.Items.Count > 2 Then
+        If codautos2.Items.Count <> 2 Then
 
             codautos2.SelectedIndex = 0
         Else
@@ -477,6 +477,13 @@ Partial Public Class resocon
 
         ' More pages are never requested, so every row is drawn on this single page.
         e.HasMorePages = False
+
+        fontdafe.Dispose() : fontdaf8.Dispose() : fontdaf10ITALIC.Dispose() : fontdaf44.Dispose()
+        fontdaf42.Dispose() : fontdaf32.Dispose() : fontdaf30.Dispose() : fonttit.Dispose()
+        fontint.Dispose() : f2.Dispose() : FONTSO0.Dispose() : FontAN0.Dispose()
+        font14.Dispose() : font12.Dispose() : font12b.Dispose() : fontft.Dispose()
+        fontrag.Dispose() : fonttemp.Dispose() : fonttitbox.Dispose() : fontin2.Dispose() : fontin3.Dispose()
+        black.Dispose() : b.Dispose() : SV.Dispose()
     End Function
 
 End Class
