@@ -150,7 +150,7 @@ Partial Public Class Stampe
         If EleDocumenti.SelectedItem.ToString = "MODELLO TT2112 FORMATO A3" Then
             ' codautos entries are offset by one from the dAutoscuole rows. "FG" selects the FG
             ' template and passes True.
-            If frmmenu.dAutoscuole("pref", formCallante.codautos.SelectedIndex - 1).Value.ToString = "FG" Then
+            If formCallante.codautos.SelectedIndex > 0 AndAlso frmmenu.dAutoscuole("pref", formCallante.codautos.SelectedIndex - 1).Value.ToString = "FG" Then
                 tt2112pdfA3FR(posizione2 & "\pdf\TT2112A3FRFG.pdf", True, "VUOTO", formCallante)
             Else
                 tt2112pdfA3FR(posizione2 & "\pdf\TT2112A3FR.pdf", False, "VUOTO", formCallante)
