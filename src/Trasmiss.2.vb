@@ -125,7 +125,7 @@ Partial Public Class Trasmiss
                 msgeca.avviso.Text = messag
                 msgeca.ShowDialog()
                 base.Enabled = True
-                attesa.Visible = False
+                attesa2.Visible = False
                 Exit Sub
 
             End If
