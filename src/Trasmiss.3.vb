@@ -11,6 +11,7 @@ Partial Public Class Trasmiss
         ' Document does not throw, and the flags keep whatever values they last had.
         On Error Resume Next
         cosa = ""
+        messag = ""
         attesa2.BringToFront()
         msgattesa.Text = "Apertura Home Page di Login In corso ....."
         attesa2.Visible = True
@@ -47,12 +48,14 @@ Partial Public Class Trasmiss
                 If arresta Then
                     Return ""
                 End If
-                ' TROVX1 is set only when the login button is found. Error jumps leave it False,
-                ' which sends them to the failure path at ESCI.
+                ' An error in the test below still enters the Then block, so TROVX1 is set only
+                ' when the name reads back as the login button. Otherwise it stays False and the scan goes on.
                 If htmlEle.Name = "action:Login_executeLogin" Then
-                    cosa = "login"
-                    TROVX1 = True
-                    GoTo ESCI
+                    TROVX1 = (htmlEle.Name = "action:Login_executeLogin")
+                    If TROVX1 Then
+                        cosa = "login"
+                        GoTo ESCI
+                    End If
                 ElseIf InStr(htmlEle.GetAttribute("classname").ToString, "errore-desc") Or
                     InStr(htmlEle.GetAttribute("classname").ToString, "errori") Then
                     messag = htmlEle.OuterText
