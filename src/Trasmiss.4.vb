@@ -187,6 +187,7 @@ Partial Public Class Trasmiss
                         connettiPortalenew.ShowDialog(Me)
 
                         Dim ddato As String = connettiPortalenew.DATO
+                        connettiPortalenew.Dispose()
 
                     End If
 
@@ -956,7 +957,7 @@ Partial Public Class Trasmiss
                         ' Only a ten-character protocol starting with "98" can be looked up as an
                         ' exam request. PATENTE needs the prefix "75", and PATENTECQC and CQCCARD
                         ' need "74".
-                        If iscrEsame.PROTOCO.Text.Length <> 10 Or (iscrEsame.PROTOCO.Text.ToString.Substring(0, 2) <> "98") Then
+                        If iscrEsame.PROTOCO.Text.Length <> 10 OrElse (iscrEsame.PROTOCO.Text.ToString.Substring(0, 2) <> "98") Then
                             MsgBox("Il protocollo di questo iscritto non è valido per visualizzarne la richiesta.")
                             Exit Sub
                         End If
@@ -1198,8 +1199,12 @@ Partial Public Class Trasmiss
                             Exit Sub
                         End If
                     End If
-                    Dim vincipal As String = "MODIFICA FOTO E FIRMA RICHIESTA PER " & iscrdup.tipoiscr.SelectedItem & " PROTOCOLLO N° " & iscrdup.propat.Text & " PER L'ISCRITTO " & iscrdup.cog.Text & " " & iscrdup.Nom.Text
-                    SALVALOG(CoOper, vincipal, iscrdup.codicecandidato.Text, "WP")
+                    If InStr(iscrdup.tipoiscr.SelectedItem, "DUPL") Or iscrdup.tipoiscr.SelectedItem = "RINNOVO DOCUMENTO" Or InStr(iscrdup.tipoiscr.SelectedItem, "CONVERSIONE") Then
+                        Dim vincipal As String = "MODIFICA FOTO E FIRMA RICHIESTA PER " & iscrdup.tipoiscr.SelectedItem & " PROTOCOLLO N° " & iscrdup.propat.Text & " PER L'ISCRITTO " & iscrdup.cog.Text & " " & iscrdup.Nom.Text
+                        SALVALOG(CoOper, vincipal, iscrdup.codicecandidato.Text, "WP")
+                    Else
+                        attesa.Visible = False
+                    End If
 
                 End If
                 If formchiamante.azione.Text = "PATENTECQC" Then
@@ -2065,6 +2070,9 @@ Partial Public Class Trasmiss
                         End If
 
                         VRET = modfotofirmaCM("MFF", userMedico, passMedico)
+                    Else
+                        MsgBox("Lo 'Stato' di questa richiesta non consente la modifica di 'FOTO e FIRMA'.")
+                        VRET = "NO"
                     End If
                     If VRET = "NO" Then
 
@@ -2135,8 +2143,8 @@ Partial Public Class Trasmiss
 
                     End If
 
-                    ' Only "NO" skips the log line.
-                    If VRET = "NO" Then
+                    ' Only "OK" writes the log line.
+                    If VRET <> "OK" Then
                         attesa.Visible = False
                     Else
                         Dim vincipal As String = "CANCELLATO CERTIFICATO MEDICO PER L'ISCRITTO " & iscrCerMed.cog.Text & " " & iscrCerMed.Nom.Text & vmsgann
