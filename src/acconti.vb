@@ -119,10 +119,10 @@ Partial Public Class acconti
             ' 81.967, which rounds to 81.97, so the VAT is 18.03.
             Ivav = CDbl(Me.cmbIvacod.Items(Me.cmbIva.SelectedIndex)) / 100
             Ivav = Ivav + 1
-            ' This uses the raw timpo text through implicit conversion, not the stripped importo.
-            Ivav2 = Me.timpo.Text / Ivav
+            ' This uses the stripped importo text, converted to a number.
+            Ivav2 = CDbl(importo) / Ivav
             Ivav2 = Math.Round(Ivav2, 2, MidpointRounding.AwayFromZero)
-            Ivav2 = Me.timpo.Text - Ivav2
+            Ivav2 = CDbl(importo) - Ivav2
         Else
             ' With an exemption, Ivav2 stays 0, so the VAT placeholder prints 0.
             prefissoIVA = Me.cmbIvacod.Items(Me.cmbIva.SelectedIndex).ToString.Substring(0, 3)
