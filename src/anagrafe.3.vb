@@ -112,10 +112,10 @@ Partial Public Class anagrafe
                 conn.Open()
                 commgeca.Connection = conn
                 commgeca = conn.CreateCommand()
-                commgeca.Transaction = OleDbTran
                 ' Every selected row runs inside this one transaction and is committed only after
                 ' the whole loop, so one failing row undoes the moves already made for the others.
                 OleDbTran = conn.BeginTransaction()
+                commgeca.Transaction = OleDbTran
                 Try
                     For i As Integer = 0 To eleIscritti.SelectedRows.Count - 1
                         ' Each row's direction comes from its own idiscritnew cell, not from
