@@ -60,6 +60,8 @@ Partial Public Class arubafattura
                 ' codes in the same order. When the caller shows TUTTE, the first code is kept.
                 If newfatturaz.codautos.SelectedItem <> "TUTTE" Then
                     codautos.SelectedIndex = newfatturaz.codautos.SelectedIndex
+                Else
+                    codautos.SelectedIndex = 0
                 End If
                 coddest.Text = "0000000"
             Else
