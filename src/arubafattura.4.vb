@@ -247,7 +247,7 @@ Partial Public Class arubafattura
     Private Sub AliIva_LostFocus(sender As Object, e As EventArgs) Handles AliIva.LostFocus
         ' Repeats the rate check when focus leaves. With a zero rate, modIva also goes back to its
         ' first entry, so no choice remains from an earlier rate.
-        If AliIva.SelectedIndex <> 0 Then
+        If AliIva.SelectedIndex > 0 Then
             If CDbl(gridIVA.Item("ivapercentuale", AliIva.SelectedIndex - 1).Value.ToString) > 0 Then
                 modIva.Enabled = True
             Else
@@ -286,7 +286,7 @@ Partial Public Class arubafattura
         If sender.name = "costo1" Then
             ' A minus sign is accepted only in costo1 and only with the caret at the start.
             If key = 45 Then
-                If sender.SelectionStart <> 0 Or sender.Text.IndexOf("-") > 0 Then
+                If sender.SelectionStart <> 0 Or sender.Text.IndexOf("-") > 0 Or (sender.Text.StartsWith("-") And sender.SelectionLength = 0) Then
                     key = 0
                 End If
             Else
