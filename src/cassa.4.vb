@@ -332,7 +332,7 @@ Partial Public Class cassa
         For c As Integer = 0 To elIva.Items.Count - 1
             ' The stored iva value is compared with the first two characters of each combo item,
             ' trimmed, the same two characters that btnElconf_Click saves.
-            If eledettagli("eledettiva", eledettagli.CurrentRow.Index).Value.ToString = elIva.Items(c).ToString.Substring(0, 2).Trim Then
+            If eledettagli("eledettiva", eledettagli.CurrentRow.Index).Value.ToString.Trim = elIva.Items(c).ToString.Substring(0, 2).Trim Then
                 elIva.SelectedIndex = c
                 Exit For
             End If
@@ -356,7 +356,7 @@ Partial Public Class cassa
             Exit Sub
         End If
         ' A zero amount is rejected for both template lines and free items.
-        If CDbl(elImp.Text) = 0 Then
+        If Not IsNumeric(elImp.Text) OrElse CDbl(elImp.Text) = 0 Then
             MsgBox("Digitare l'importo")
             elImp.Focus()
             Exit Sub
