@@ -178,7 +178,7 @@ Partial Public Class cassa
 
     Private Sub btnCambPassDC_Click_1(sender As Object, e As EventArgs) Handles btnCambPassDC.Click
         ' Whatever is chosen here is overridden below, where index 0 is selected.
-        If autosDC.Items.Count > 2 Then autosDC.SelectedIndex = 0 Else autosDC.SelectedIndex = 1
+        If autosDC.Items.Count > 2 Then autosDC.SelectedIndex = 0 Else autosDC.SelectedIndex = autosDC.Items.Count - 1
         btnSendPass.Visible = True
         btnDatiFisc.Visible = True
         gbPIN.Visible = False
@@ -296,8 +296,10 @@ Partial Public Class cassa
                 End Using
             End Using
         Catch ex As Exception
-            ' A load error is only stored in messag here and is not shown by this method.
+            ' A load error is stored in messag and shown to the user.
             messag = "Errore Caricamento Dati Autoscuole :" & vbLf & ex.Message
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
         End Try
         Cmd.Dispose()
         temp.Dispose()
