@@ -81,17 +81,18 @@ Partial Public Class cassa
                     elementi = i + 1
                     Exit For
                 Else
-                    e.Graphics.DrawLine(pen, 25, rigo - 2, 675, rigo)
+                    e.Graphics.DrawLine(pen, 25, rigo - 2, 675, rigo - 2)
                     elementi = i + 1
                 End If
             Next
+            centro.Dispose()
 
         End If
 
         If sTipo = "GARBETO" Then
             ' With index 0 or no selection, the title carries no school code.
             If cbAutArc.SelectedIndex > 0 Then
-                e.Graphics.DrawString("DOCUMENTI TROVATI IN ARCHIVIO GE.C.A., AUTOSCUOLA CODICE " & autosR.SelectedItem.ToString, carattere, Brushes.Black, 25, 100)
+                e.Graphics.DrawString("DOCUMENTI TROVATI IN ARCHIVIO GE.C.A., AUTOSCUOLA CODICE " & cbAutArc.SelectedItem.ToString, carattere, Brushes.Black, 25, 100)
             Else
                 e.Graphics.DrawString("DOCUMENTI TROVATI IN ARCHIVIO GE.C.A.", carattere, Brushes.Black, 25, 100)
             End If
@@ -154,10 +155,11 @@ Partial Public Class cassa
                     elementi = i + 1
                     Exit For
                 Else
-                    e.Graphics.DrawLine(pen, 25, rigo - 2, 665, rigo)
+                    e.Graphics.DrawLine(pen, 25, rigo - 2, 665, rigo - 2)
                     elementi = i + 1
                 End If
             Next
+            centro.Dispose()
 
         End If
         numeropagina = numeropagina + 1
@@ -169,6 +171,14 @@ Partial Public Class cassa
         Else
             e.HasMorePages = True
         End If
+        carattere.Dispose()
+        caratterepic.Dispose()
+        carattereg.Dispose()
+        caratterep.Dispose()
+        caratterem.Dispose()
+        caratterebi.Dispose()
+        caratterebig.Dispose()
+        pen.Dispose()
 
     End Function
 
