@@ -38,7 +38,7 @@ Partial Public Class cassa
             ric = New Esiti.Documresult
             If autosR.SelectedIndex = 0 Then
                 MsgBox("Selezionare l'autoscuola con cui operare.")
-                autresocon.Focus()
+                autosR.Focus()
                 Exit Sub
             End If
             ' Search rule: exactly one of receipt number, single date or date range must be filled
@@ -192,8 +192,8 @@ Partial Public Class cassa
                     Using request
                         Dim loginCredentials = New List(Of String)()
                         loginCredentials.Add("_58_login=" & gridAutos("cfdc", indaut).Value.ToString.Trim)
-                        loginCredentials.Add("_58_password=" & DecryptData(gridAutos("passdc", indaut).Value.ToString.Trim))
-                        loginCredentials.Add("_58_pin=" & DecryptData(gridAutos("pindc", indaut).Value.ToString.Trim))
+                        loginCredentials.Add("_58_password=" & WebUtility.UrlEncode(DecryptData(gridAutos("passdc", indaut).Value.ToString.Trim)))
+                        loginCredentials.Add("_58_pin=" & WebUtility.UrlEncode(DecryptData(gridAutos("pindc", indaut).Value.ToString.Trim)))
                         ' The body is the three fields joined with "&" and sent as an url-encoded
                         ' form, using the fiscal code and the decrypted password and PIN.
                         request.Content = New StringContent(String.Join("&", loginCredentials))
@@ -588,8 +588,8 @@ insleggi:
                     Using request
                         Dim loginCredentials = New List(Of String)()
                         loginCredentials.Add("_58_login=" & gridAutos("cfdc", indaut).Value.ToString.Trim)
-                        loginCredentials.Add("_58_password=" & DecryptData(gridAutos("passdc", indaut).Value.ToString.Trim))
-                        loginCredentials.Add("_58_pin=" & DecryptData(gridAutos("pindc", indaut).Value.ToString.Trim))
+                        loginCredentials.Add("_58_password=" & WebUtility.UrlEncode(DecryptData(gridAutos("passdc", indaut).Value.ToString.Trim)))
+                        loginCredentials.Add("_58_pin=" & WebUtility.UrlEncode(DecryptData(gridAutos("pindc", indaut).Value.ToString.Trim)))
                         request.Content = New StringContent(String.Join("&", loginCredentials))
                         request.Content.Headers.ContentType = MediaTypeHeaderValue.Parse("application/x-www-form-urlencoded")
                         response = Await httpClient.SendAsync(request)
@@ -756,8 +756,8 @@ insResoconto:
                             End Try
                         Else
                             messag = "Errore durante l'operazione di 'scelta utenza' per i servizi AdE :" & vbLf & response.ReasonPhrase
-                            ' On a failed profile choice, this skips the service and token steps
-                            ' and goes straight to the daily report request.
+                            ' On a failed profile choice, this skips the service, token and
+                            ' daily report steps.
                             GoTo errogiornaliera
                         End If
                         '******************************************
@@ -798,6 +798,7 @@ insResoconto:
                         ' imposto data di ricerca e effettuo richiesta
 errogiornaliera:
                         '*******************************************
+                        If messag = "" Then
                         Dim REPORT_URL As String = My.Settings.urlade & "cons/cons-services/rs/corrispettivi/dc/dettaglio/" & ricsing2.MyDate.Text.Replace("/", "") & "IT" & gridAutos("piva", indaut).Value.ToString & "?v=" & unixTime()
                         Dim request3 As HttpRequestMessage = New HttpRequestMessage(HttpMethod.[Get], REPORT_URL)
                         Using request3
@@ -847,6 +848,7 @@ errogiornaliera:
                             End If
                         Else
                             messag = "Errore durante la ricerca dei dettagli del giorno : " & vbLf & response.ReasonPhrase
+                        End If
                         End If
                     End If
                 End Using
