@@ -404,8 +404,8 @@ Partial Public Class creaarchivio
             svuotatutto()
             strRis = messag
         Else
-            svuotatutto()
             codicifiscali.Items.Add(Codf.Text)
+            svuotatutto()
             Application.DoEvents()
             strRis = "OK"
         End If
@@ -508,6 +508,9 @@ Partial Public Class creaarchivio
         dtb.Dispose()
         cmdM.Dispose()
         Me.Cursor = Cursors.Default
+        If messag <> "" Then
+            MsgBox(messag)
+        End If
     End Sub
 
 
