@@ -41,7 +41,7 @@ Partial Public Class creascadenze
                     ' not by their names, so the Add calls must stay in the same order as the
                     ' columns here.
                     stringa = "UPDATE DBPATENTI SET cogn=?,nom=?,datan=?,cittan=?,provn=?,cittae=?,stat=?,statoesteso=?,sess=?,codfis=?,indi=?,cittar=?,capr=?,provr=?,"
-                    stringa &= "cittadinanza=?,topo=?, nciv=?, npatposs=?,emisspat=?,scadpat=?,tipocqc=?,scadm=?, scadp=?,lastUpdate=?   where idDbpatenti =" & nCodIscritto
+                    stringa &= "cittadinanza=COALESCE(?,cittadinanza),topo=?, nciv=?, npatposs=?,emisspat=?,scadpat=?,tipocqc=?,scadm=?, scadp=?,lastUpdate=?   where idDbpatenti =" & nCodIscritto
 
                     commgeca.CommandText = stringa
 
