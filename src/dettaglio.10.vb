@@ -58,6 +58,7 @@ Partial Public Class dettaglio
                 ' A file already under the limit is still re-saved once, at quality 100.
                 scansione.saveThumbnailJpeg(quality, outBmp, 400, 480, imageFilename)
             End If
+            outBmp.Dispose()
             img2 = Nothing
             formdaaprire.filefoto.Text = imageFilename
             formdaaprire.Label49.Visible = False
