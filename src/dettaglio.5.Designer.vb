@@ -103,6 +103,7 @@ Partial Class dettaglio
         Me.ann3C.LostFocusColor = System.Drawing.Color.White
         Me.ann3C.MaxLength = 15
         Me.ann3C.Name = "ann3C"
+        Me.ann3C.ReadOnly = True
         Me.ann3C.Size = New System.Drawing.Size(49, 22)
         Me.ann3C.TabIndex = 76
         Me.ann3C.Tag = "7"
