@@ -236,9 +236,9 @@ Partial Public Class dettaglio
                 For i As Integer = 0 To xN.ChildNodes.Count - 1
                     ' "pren:categoria" is 14 characters. A child named "pren:categoriaB" is
                     ' matched against checkboxes by the suffix "B", compared with the checkbox
-                    ' name minus its first three characters. A child name shorter than 14
-                    ' characters makes Substring throw.
-                    If xN.ChildNodes.Item(i).Name.Substring(0, 14) = "pren:categoria" Then
+                    ' name minus its first three characters. A child name that does not start
+                    ' with "pren:categoria" is skipped.
+                    If xN.ChildNodes.Item(i).Name.StartsWith("pren:categoria", StringComparison.Ordinal) Then
                         For t As Integer = 0 To vmatrPatR.Count - 1
                             If vmatrPatR(t).Name.Substring(3) = xN.ChildNodes.Item(i).Name.Substring(14) Then
                                 For z As Integer = 0 To xN.ChildNodes.Item(i).ChildNodes.Count - 1
