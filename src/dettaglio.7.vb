@@ -259,30 +259,30 @@ Partial Public Class dettaglio
         End If
 
         ' This searches the whole document, not one parent, and takes the first pren:provincia in
-        ' document order. That can be the one inside pren:datiCorso. The same applies to
+        ' document order that is not a child of pren:datiCorso. The same applies to
         ' pren:comune, pren:toponimo, pren:indirizzo, pren:civico and pren:cap below.
-        If doc.GetElementsByTagName("pren:provincia").Count > 0 Then
-            provspedD.Text = doc.GetElementsByTagName("pren:provincia").Item(0).InnerText
+        If primoFuoriCorso(doc, "pren:provincia") IsNot Nothing Then
+            provspedD.Text = primoFuoriCorso(doc, "pren:provincia").InnerText
         End If
 
-        If doc.GetElementsByTagName("pren:comune").Count > 0 Then
-            LocSpedD.Text = doc.GetElementsByTagName("pren:comune").Item(0).InnerText
+        If primoFuoriCorso(doc, "pren:comune") IsNot Nothing Then
+            LocSpedD.Text = primoFuoriCorso(doc, "pren:comune").InnerText
         End If
 
-        If doc.GetElementsByTagName("pren:toponimo").Count > 0 Then
-            topospedD.Text = doc.GetElementsByTagName("pren:toponimo").Item(0).InnerText
+        If primoFuoriCorso(doc, "pren:toponimo") IsNot Nothing Then
+            topospedD.Text = primoFuoriCorso(doc, "pren:toponimo").InnerText
         End If
 
-        If doc.GetElementsByTagName("pren:indirizzo").Count > 0 Then
-            indispedD.Text = doc.GetElementsByTagName("pren:indirizzo").Item(0).InnerText
+        If primoFuoriCorso(doc, "pren:indirizzo") IsNot Nothing Then
+            indispedD.Text = primoFuoriCorso(doc, "pren:indirizzo").InnerText
         End If
 
-        If doc.GetElementsByTagName("pren:civico").Count > 0 Then
-            ncivspedD.Text = doc.GetElementsByTagName("pren:civico").Item(0).InnerText
+        If primoFuoriCorso(doc, "pren:civico") IsNot Nothing Then
+            ncivspedD.Text = primoFuoriCorso(doc, "pren:civico").InnerText
         End If
 
-        If doc.GetElementsByTagName("pren:cap").Count > 0 Then
-            capspedD.Text = doc.GetElementsByTagName("pren:cap").Item(0).InnerText
+        If primoFuoriCorso(doc, "pren:cap") IsNot Nothing Then
+            capspedD.Text = primoFuoriCorso(doc, "pren:cap").InnerText
         End If
 
         If doc.GetElementsByTagName("pren:dataVisitaMedica").Count > 0 Then
@@ -419,4 +419,11 @@ Partial Public Class dettaglio
         End If
 
     End Sub
+
+    Private Function primoFuoriCorso(ByVal doc As XmlDocument, ByVal nome As String) As XmlNode
+        For Each n As XmlNode In doc.GetElementsByTagName(nome)
+            If n.ParentNode Is Nothing OrElse n.ParentNode.Name <> "pren:datiCorso" Then Return n
+        Next
+        Return Nothing
+    End Function
 End Class
