@@ -187,12 +187,12 @@ Partial Public Class dettaglio
         End If
         'luogo Visita
         If Xmla.GetElementsByTagName("pren:luogoVisita").Count > 0 Then
-            For i = 0 To Xmla.GetElementsByTagName("pren:luogoVisita").Count - 1
-                If Xmla.GetElementsByTagName("pren:luogoVisita").Item(i).Name = "pren:provincia" Then
-                    provv.Text = Xmla.GetElementsByTagName("pren:luogoVisita").Item(i).InnerText
+            For i = 0 To Xmla.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Count - 1
+                If Xmla.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Item(i).Name = "pren:provincia" Then
+                    provv.Text = Xmla.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Item(i).InnerText
                 End If
-                If Xmla.GetElementsByTagName("pren:luogoVisita").Item(i).Name = "pren:comune" Then
-                    locv.Text = Xmla.GetElementsByTagName("pren:luogoVisita").Item(i).InnerText
+                If Xmla.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Item(i).Name = "pren:comune" Then
+                    locv.Text = Xmla.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Item(i).InnerText
                 End If
             Next
 
@@ -245,7 +245,7 @@ Partial Public Class dettaglio
                     ' "pren:categoria" is 14 characters, so what follows is the category code:
                     ' "pren:categoriaD1E" gives "D1E", which is compared with the checkbox name
                     ' after its three-character prefix.
-                    If entry.ChildNodes.Item(utile).Name.Substring(0, 14) = "pren:categoria" Then 'di pren:categoria ne prendo altri 2 caratteri
+                    If entry.ChildNodes.Item(utile).Name.StartsWith("pren:categoria") Then 'di pren:categoria ne prendo altri 2 caratteri
                         'DATI CATEGORIE
                         For i As Integer = 0 To vmatrPatR.Count - 1
                             If vmatrPatR(i).Name.Substring(3) = entry.ChildNodes.Item(utile).Name.Substring(14) Then
