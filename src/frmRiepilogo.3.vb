@@ -36,6 +36,7 @@ Partial Public Class frmRiepilogo
         Dim incguid As Integer = 0
         Dim totesami As Integer = 0
         Dim ingresso As Integer = 0
+        Dim incesg As Integer = 0
         Dim greg As Integer
 
         Dim ri As DataTable
@@ -677,7 +678,7 @@ Partial Public Class frmRiepilogo
                             If ri.Rows(ip)("coddett").ToString = "PP" Then
                                 costoesameg = CDbl(ri.Rows(ip)("importo").ToString)
                                 If Not IsDBNull(ri.Rows(ip)("escl")) Then
-                                    costoesameg = CInt(ri.Rows(ip)("escl").ToString)
+                                    incesg = CInt(ri.Rows(ip)("escl").ToString)
                                 End If
 
                             End If
@@ -720,7 +721,7 @@ Partial Public Class frmRiepilogo
                                     statorichiestacod.Text = rf.Rows(0)("stato").ToString
                                 End If
 
-                                If rf.Rows(0)("nreg") <> 0 Then
+                                If Not IsDBNull(rf.Rows(0)("nreg")) AndAlso rf.Rows(0)("nreg") <> 0 Then
                                     nreg.Text = rf.Rows(0)("nreg").ToString
 
                                 End If
@@ -867,11 +868,11 @@ Partial Public Class frmRiepilogo
                             For am = 0 To ri.Rows.Count - 1
                                 ' At most eight rows are visited.
                                 If am > 7 Then Exit For
-                                If ri.Rows(0)("prescrizione").ToString.Trim <> "" Then
+                                If ri.Rows(am)("prescrizione").ToString.Trim <> "" Then
                                     ' Takes two characters starting at index 3. A prescription
                                     ' shorter than five characters makes Substring throw, so messa
                                     ' is set and the totals are skipped.
-                                    PRESTECNICHE.Text = ri.Rows(0)("prescrizione").ToString.Substring(3, 2)
+                                    PRESTECNICHE.Text = ri.Rows(am)("prescrizione").ToString.Substring(3, 2)
                                 End If
                             Next
                             ' When no prescription text was found, the box shows NESSUNA.
@@ -1090,7 +1091,7 @@ Partial Public Class frmRiepilogo
                             If Not IsDBNull(ri.Rows(0)("stato")) Then
 
                                 Dim df2 As Integer
-                                For df2 = 0 To statorichiestacod.Items.Count - 1
+                                For df2 = 0 To statorichiestacqccod.Items.Count - 1
                                     ' Only the first character of each code item is compared with
                                     ' stato, and the first match wins.
                                     If Mid(statorichiestacqccod.Items(df2), 1, 1) = ri.Rows(0)("stato").ToString Then statorichiestacqccod.SelectedIndex = df2 : Exit For
@@ -1196,12 +1197,13 @@ Partial Public Class frmRiepilogo
             If totPTeoria > greg Then
                 saldoiscrizione += costoesamet * (totPTeoria - greg)
             End If
-            ' Only driving exams beyond totesami are charged, each at costoesameg.
-            If totPGuide > totesami Then
-                saldoiscrizione += costoesameg * (totPGuide - totesami)
+            ' Only driving exams beyond the count included by the PP row are charged, each at
+            ' costoesameg.
+            If totPGuide > incesg Then
+                saldoiscrizione += costoesameg * (totPGuide - incesg)
             End If
             If (totPTeoria + totPGuide) > totesami Then
-                saldoiscrizione += costoesame * (totPTeoria + totPGuide - greg)
+                saldoiscrizione += costoesame * (totPTeoria + totPGuide - totesami)
             End If
 
             TOTCOSTIISCR.Text = saldoiscrizione.ToString("c")
