@@ -25,7 +25,7 @@ Partial Public Class guiobb
                 mysqlconn.Open()
                 objCommand.Connection = mysqlconn
                 Try
-                    objCommand.CommandText = "select idistruttori, cognome, nome, istruttori.targa, car.descrizione from istruttori left join car on car.targa = istruttori.targa  WHERE cancella= '0' order by cognome & nome"
+                    objCommand.CommandText = "select idistruttori, cognome, nome, istruttori.targa, car.descrizione from istruttori left join car on car.targa = istruttori.targa  WHERE cancella= '0' order by cognome, nome"
                     Using reader As MySqlDataReader = objCommand.ExecuteReader
                         dats.Load(reader)
                         ' The grid keeps this table. dats is reassigned for the next queries, and
@@ -410,6 +410,8 @@ Partial Public Class guiobb
                     Targa.Text = eleIstrut("istrTarga", eleistruttori.SelectedIndex - 1).Value
                     If (Not IsDBNull(eleIstrut("istrDescrizione", eleistruttori.SelectedIndex - 1).Value)) Then
                         ldescrveicolo.Text = eleIstrut("istrDescrizione", eleistruttori.SelectedIndex - 1).Value.ToString
+                    Else
+                        ldescrveicolo.Text = ""
                     End If
                 Else
                     ' If the instructor has no plate, both fields are cleared. This keeps a
