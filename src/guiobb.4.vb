@@ -99,6 +99,7 @@ Partial Public Class guiobb
         If Modgui.Items.Count = 1 Then
             MsgBox("Impossibile aggiungere altre guide certificate. Il totale previsto è di 2 ore per ogni modulo suddivise in un massimo di 4 guide.")
             base.Enabled = True
+            Exit Sub
         End If
 
         'verifica-----------------------------------------------------------------------------------------------------
