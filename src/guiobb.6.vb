@@ -260,12 +260,15 @@ Partial Public Class guiobb
             Dim bitma1 As New Bitmap(eleGuide.Width, eleGuide.Height)
             eleGuide.DrawToBitmap(bitma1, New Rectangle(0, 0, eleGuide.Width, eleGuide.Height))
             e.Graphics.DrawImage(bitma1, 80, 190)
+            bitma1.Dispose()
 
             eleGuide.RowsDefaultCellStyle.SelectionBackColor = colorbackswgui
             eleGuide.RowsDefaultCellStyle.SelectionForeColor = colorforeswgui
 
 
             e.Graphics.DrawString("* Le guide in elenco sono registrate nell'archivio di Ge.C.A. e potrebbero non coincidere con quelle inviate al C.E.D., o potrebbero non essere state ancora inviate. ", fontstampa1, Brushes.Black, 80, 550)
+            fontstampa1.Dispose()
+            matita.Dispose()
 
             ' Exit Sub stops the later scelta checks from running once a branch has drawn.
             Exit Sub
@@ -297,6 +300,9 @@ Partial Public Class guiobb
 
             eleguideced.RowsDefaultCellStyle.SelectionBackColor = colorbackswgui
             eleguideced.RowsDefaultCellStyle.SelectionForeColor = colorforeswgui
+            bitma2.Dispose()
+            fontstampa1.Dispose()
+            matita.Dispose()
 
             Exit Sub
 
@@ -431,6 +437,18 @@ Partial Public Class guiobb
             ' The certificate always fits on one page.
             e.HasMorePages = False
 
+            fontstampa1.Dispose()
+            fontstampa2.Dispose()
+            fontstatistica.Dispose()
+            fontstampa3.Dispose()
+            fontstampasmall.Dispose()
+            fontestremis.Dispose()
+            fontstampasmallGr.Dispose()
+            fontstampalegBDsmall.Dispose()
+            fontstampalegBD.Dispose()
+            fontstampaGr.Dispose()
+            matita.Dispose()
+
         End If
 
     End Sub
@@ -464,10 +482,15 @@ Partial Public Class guiobb
     End Sub
 
     ''' <summary>
-    ''' This sends the same request as the C.E.D. branch of btnStamAtt_Click, without that branch's
-    ''' checks on school code, credentials, surname and statino.
+    ''' This sends the same request as the C.E.D. branch of btnStamAtt_Click. Of that branch's
+    ''' checks it keeps only the archive check on the school code.
     ''' </summary>
     Private Sub btnattestato_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnattestato.Click
+
+        If autoscuolaindex = 99 Then
+            MsgBox("Il 'Codice Autoscuola' associato a questo iscritto non è presente nell'archivio di Ge.C.A.")
+            Exit Sub
+        End If
 
         Dim dati As String = ""
         Dim inpost As String = ""
