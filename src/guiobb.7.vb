@@ -301,9 +301,9 @@ aggiorna:
     End Sub
 
     Private Sub datagui_Validated(sender As Object, e As System.EventArgs) Handles datagui.Validated
-        ' "  /  /    " is the date mask with nothing typed in. Otherwise the weekday name is shown
-        ' in upper case, in the current culture's language.
-        If datagui.MyDate.Text = "  /  /    " Then
+        ' "  /  /    " is the date mask with nothing typed in. Otherwise, for a valid date, the weekday
+        ' name is shown in upper case, in the current culture's language.
+        If datagui.MyDate.Text = "  /  /    " OrElse Not IsDate(datagui.MyDate.Text) Then
             labgiorno.Text = ""
         Else
             labgiorno.Text = "(" & UCase(CType(datagui.MyDate.Text, Date).ToString("dddd")) & ")"
