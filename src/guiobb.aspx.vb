@@ -199,9 +199,9 @@ Partial Public Class guiobb
 
                         ' A lesson counts as overlapping if it starts inside the existing one,
                         ' ends inside it, or covers it. With an existing lesson from 10:00 to
-                        ' 11:00, a new one from 11:00 to 12:00 is flagged because co <= rof holds.
+                        ' 11:00, a new one from 11:00 to 12:00 is not flagged because co < rof fails.
                         ' A new one from 09:00 to 10:00 is not flagged because cof > ro fails.
-                        If (co >= ro And co <= rof) _
+                        If (co >= ro And co < rof) _
                         Or (co <= ro And cof > ro And cof <= rof) _
                         Or (co < ro And cof > rof) Then
                             ' Any answer other than Yes, including Cancel, stops the save and
@@ -244,8 +244,8 @@ Partial Public Class guiobb
                       & " orain is not null and orafi is not null and cognome is not null and nome is not null and datag Is Not null And datag = @datag" _
                                   & " and iscritti_cod_ana <> @codcand"
                 ' This finds other candidates' lessons that start within [co, cof), or that start
-                ' before co and end within (co, cof].
-                querySelectCoincidenze &= " and (orain >= @co and orain < @cof or orain < @co and orafi > @co and orafi <= @cof) order by iscritti_cod_ana"
+                ' before co and end after co.
+                querySelectCoincidenze &= " and (orain >= @co and orain < @cof or orain < @co and orafi > @co) order by iscritti_cod_ana"
 
                 commgeca.Connection = cngeca
                 commgeca.CommandText = querySelectCoincidenze
@@ -273,7 +273,7 @@ Partial Public Class guiobb
                         For k As Integer = 0 To dttguida.Rows.Count - 1
                             If dttguida.Rows(k)("cognome").ToString = Trim(cogistrgui.Text) And _
                                 dttguida.Rows(k)("nome").ToString = Trim(nomistrgui.Text) _
-                                And dttguida.Rows(k)("targa").ToString = targagui.Text Then
+                                And dttguida.Rows(k)("targa").ToString = Trim(targagui.Text) Then
                                 vavviso = "L'istruttore " & dttguida.Rows(k)("cognome").ToString & " " & dttguida.Rows(k)("nome").ToString _
                                                     & ", il " & datagui.MyDate.Text _
                                            & " dalle " & Format(CDate(dttguida.Rows(k)("orain").ToString), "HH:mm") & " alle " & Format(CDate(dttguida.Rows(k)("orafi").ToString), "HH:mm") _
@@ -285,7 +285,7 @@ Partial Public Class guiobb
                             Else
                                 'quando non individuo una stessa coincidenza di istruttore cerco 
                                 'coincidenza di veicolo assegnato ad altro istruttore sempre nello stesso periodo
-                                If dttguida.Rows(k)("targa").ToString = targagui.Text Then
+                                If dttguida.Rows(k)("targa").ToString = Trim(targagui.Text) Then
                                     vitrov = True
                                     vavviso = "Il veicolo targato " & dttguida.Rows(k)("targa").ToString _
                                             & ", il " & datagui.MyDate.Text _
