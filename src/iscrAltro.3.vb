@@ -160,8 +160,8 @@ Partial Public Class iscrAltro
         If alternat Then
             ' "0" is set for Locn and "1" for Locr. After the list dialog, the province combo
             ' having a selection is the only sign that a place was chosen.
-            If sender.name = "Locn" Then riccomuni.posizione.Text = "0"
-            If sender.name = "Locr" Then riccomuni.posizione.Text = "1"
+            If sender.name = "Locn" Then riccomuni.posizione.Text = "0" : PROVN.SelectedIndex = 0
+            If sender.name = "Locr" Then riccomuni.posizione.Text = "1" : PROVR.SelectedIndex = 0
             riccomuni.eleComuni.DataSource = TabCitta
             riccomuni.ShowDialog(Me)
             If sender.name = "Locn" Then
