@@ -71,7 +71,7 @@ Public Function controlli()
     Private Sub cog_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SESSO.Validating, datn.Validating, Nom.Validating, cog.Validating
         Dim data2 As Date
         ' Age is worked out only when the date field is the sender and holds a date.
-        If sender.Equals(datn) And Not datn.MyDate.Text = "  /  /    " Then
+        If sender.Equals(datn) And Not datn.MyDate.Text = "  /  /    " AndAlso IsDate(datn.MyDate.Text) Then
             data2 = datn.MyDate.Text
             data2 = DateAdd("d", 1, data2)
             eta = CalcolaEtascad(datn.MyDate.Text, Now.ToShortDateString)
@@ -128,7 +128,9 @@ Public Function controlli()
                 Ndoc.Focus()
                 Exit Sub
             End If
-            npatposs.Text = Ndoc.Text
+            If npatposs.Text.Trim = "" Or Trim(Ndoc.Text) = Trim(npatposs.Text) Then
+                npatposs.Text = Ndoc.Text
+            End If
         End If
     End Sub
     Private Sub statopatCod_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles statorichiestacod.SelectedIndexChanged
