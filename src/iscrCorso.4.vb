@@ -351,13 +351,15 @@ Partial Public Class iscrCorso
 
                         If Not IsDBNull(DT.Rows(0)("foto")) Then
                             ' The photo-missing label is hidden as soon as a stored photo exists,
-                            ' even if the user declines to reuse it.
+                            ' and shown again if the user declines to reuse it and no photo is loaded.
                             Label49.Visible = False
                             If MessageBox.Show("Si vuole utilizzare la stessa 'FOTO' della precedente iscrizione ?", "Ge.C.A. Future", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                                 Label49.Visible = False
                                 foto.Image = modulo.GetImageFromByteArray(DT.Rows(0)("foto"))
                                 delfoto.Tag = "S"
 
+                            Else
+                                Label49.Visible = foto.Image Is Nothing
                             End If
 
                         End If
