@@ -168,10 +168,12 @@ Partial Public Class iscrEsame
             If scelta2Trovata Then
                 If sender.name = "Locn" Then
                     riccomuni.posizione.Text = "0"
+                    PROVN.SelectedIndex = 0
 
                 End If
                 If sender.name = "Locr" Then
                     riccomuni.posizione.Text = "1"
+                    PROVR.SelectedIndex = 0
                 End If
                 riccomuni.eleComuni.DataSource = dt
                 riccomuni.ShowDialog(Me)
