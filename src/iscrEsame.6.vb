@@ -653,7 +653,7 @@ Partial Public Class iscrEsame
                                     commgeca.ExecuteNonQuery()
                                 End If
                             Else
-                                If cost11.Text <> "" Then
+                                If cost11.Text.Trim <> "" Then
 
 
                                     Query1 = "INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo, escl) VALUES (?,?,?,?,?) on duplicate key update importo=importo, escl=escl "
