@@ -89,7 +89,7 @@ Partial Public Class iscrGUIACC
     ''' the date is not blank.
     ''' </summary>
     Private Sub cog_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cog.Validating, Nom.Validating, datn.Validating, SESSO.Validating
-        If sender.Equals(datn) And datn.MyDate.Text <> "  /  /    " Then
+        If sender.Equals(datn) And datn.MyDate.Text <> "  /  /    " And IsDate(datn.MyDate.Text) Then
             Dim datadinasata = CDate(datn.MyDate.Text)
             datadinasata = DateAdd("d", 1, datadinasata)
             eta = CalcolaEtascad(datn.MyDate.Text, Now.ToShortDateString)
@@ -489,6 +489,8 @@ Partial Public Class iscrGUIACC
                                 Label49.Visible = False
                                 foto.Image = GetImageFromByteArray(mydatatable.Rows(0)("foto"))
                                 delfoto.Tag = "S"
+                            Else
+                                Label49.Visible = foto.Image Is Nothing
                             End If
                         End If
 
