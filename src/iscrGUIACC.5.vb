@@ -44,13 +44,20 @@ Partial Public Class iscrGUIACC
     Private Sub timpo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cost11.LostFocus
         sender.backcolor = Color.White
         If sender.text.trim <> "" Then
-            ' A zero amount empties the field instead of showing a zero currency value.
-            If CDbl(sender.text) = 0 Then
+            Dim valore As Double
+            Try
+                valore = CDbl(sender.text)
+            Catch ex As InvalidCastException
+                valore = 0
+            End Try
+            ' A zero amount, or text that is not a number, empties the field instead of showing a
+            ' zero currency value.
+            If valore = 0 Then
                 sender.text = ""
             Else
                 ' Formats with the current culture's currency format; GotFocus converts it back
                 ' with CDbl for editing.
-                sender.text = CDbl(sender.text).ToString("C")
+                sender.text = valore.ToString("C")
             End If
         End If
     End Sub
@@ -153,7 +160,7 @@ Partial Public Class iscrGUIACC
                 ' copied.
                 If rildoc.MyDate.Text <> "  /  /    " Then Me.emiss.MyDate.Text = Me.rildoc.MyDate.Text
                 If luogodoc.Text.Trim <> "" Then Me.luogo.Text = Me.luogodoc.Text
-                If Me.scaddoc.MyDate.Text <> "" Then Me.scad.MyDate.Text = Me.scaddoc.MyDate.Text
+                If Me.scaddoc.MyDate.Text <> "  /  /    " Then Me.scad.MyDate.Text = Me.scaddoc.MyDate.Text
             End If
         End If
     End Sub
@@ -172,7 +179,7 @@ Partial Public Class iscrGUIACC
                 Me.npatposs.Text = Ndoc.Text
                 If rildoc.MyDate.Text <> "  /  /    " Then Me.emiss.MyDate.Text = Me.rildoc.MyDate.Text
                 If luogodoc.Text.Trim <> "" Then Me.luogo.Text = Me.luogodoc.Text
-                If Me.scaddoc.MyDate.Text <> "" Then Me.scad.MyDate.Text = Me.scaddoc.MyDate.Text
+                If Me.scaddoc.MyDate.Text <> "  /  /    " Then Me.scad.MyDate.Text = Me.scaddoc.MyDate.Text
             End If
         End If
         ' The place is recomputed even when the number check fails.
@@ -188,7 +195,7 @@ Partial Public Class iscrGUIACC
                 Me.npatposs.Text = Ndoc.Text
                 If rildoc.MyDate.Text <> "  /  /    " Then Me.emiss.MyDate.Text = Me.rildoc.MyDate.Text
                 If luogodoc.Text.Trim <> "" Then Me.luogo.Text = Me.luogodoc.Text
-                If Me.scaddoc.MyDate.Text <> "" Then Me.scad.MyDate.Text = Me.scaddoc.MyDate.Text
+                If Me.scaddoc.MyDate.Text <> "  /  /    " Then Me.scad.MyDate.Text = Me.scaddoc.MyDate.Text
             End If
         End If
     End Sub
@@ -222,7 +229,7 @@ Partial Public Class iscrGUIACC
                 Me.npatposs.Text = Ndoc.Text
                 If rildoc.MyDate.Text <> "  /  /    " Then Me.emiss.MyDate.Text = Me.rildoc.MyDate.Text
                 If luogodoc.Text.Trim <> "" Then Me.luogo.Text = Me.luogodoc.Text
-                If Me.scaddoc.MyDate.Text <> "" Then Me.scad.MyDate.Text = Me.scaddoc.MyDate.Text
+                If Me.scaddoc.MyDate.Text <> "  /  /    " Then Me.scad.MyDate.Text = Me.scaddoc.MyDate.Text
             End If
         End If
     End Sub
