@@ -60,7 +60,7 @@ Partial Public Class iscrNaut
     ''' event and is filled in.
     ''' </summary>
     Private Sub cog_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SESSO.Validating, datn.Validating, Nom.Validating, cog.Validating
-        If sender.Equals(datn) And datn.MyDate.Text <> "  /  /    " Then
+        If sender.Equals(datn) And datn.MyDate.Text <> "  /  /    " AndAlso IsDate(datn.MyDate.Text) Then
             Dim date1 As Date
             date1 = CDate(datn.MyDate.Text)
             date1 = DateAdd("d", 1, date1)
@@ -100,9 +100,11 @@ Partial Public Class iscrNaut
                         Using dr As OleDbDataReader = cmd.ExecuteReader()
                             rs.Load(dr)
                         End Using
-                        ' With no match or a null code, CODCODF keeps whatever it held before.
+                        ' With no match or a null code, CODCODF is cleared.
                         If rs.Rows.Count > 0 AndAlso Not IsDBNull(rs.Rows(0)("codf")) Then
                             CODCODF.Text = rs.Rows(0)("codf").ToString
+                        Else
+                            CODCODF.Text = ""
                         End If
                         cmd.Dispose()
                         rs.Dispose()
@@ -246,7 +248,6 @@ Partial Public Class iscrNaut
                         ' The photo and signature are copied only if the user confirms. The delete
                         ' button's Tag is set to "S" when an image is taken over.
                         If Not IsDBNull(rs.Rows(0)("foto")) Then
-                            Label49.Visible = False
                             If MessageBox.Show("Si vuole utilizzare la stessa 'FOTO' della precedente iscrizione ?", "Ge.C.A. Future", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                                 Label49.Visible = False
                                 foto.Image = GetImageFromByteArray(CType(rs.Rows(0)("foto"), Byte()))
