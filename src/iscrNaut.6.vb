@@ -45,7 +45,7 @@ Partial Public Class iscrNaut
         sender.backcolor = Color.White
         If sender.text.trim <> "" Then
             ' A zero amount clears the field rather than showing a formatted zero.
-            If CDbl(sender.text) = 0 Then
+            If Not IsNumeric(sender.text) OrElse CDbl(sender.text) = 0 Then
                 sender.text = ""
             Else
                 sender.text = CDbl(sender.text).ToString("C")
