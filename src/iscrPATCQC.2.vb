@@ -466,7 +466,7 @@ Partial Public Class iscrPATCQC
                 End If
             Else
                 ' controlla la congruenza
-                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And SEX <> "" And CODCODF.Text <> "" Then
+                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And IsDate(datn.MyDate.Text) And SEX <> "" And CODCODF.Text <> "" Then
                     codicef = CalcCF(cog.Text, Nom.Text, CDate(datn.MyDate.Text), SEX, CODCODF.Text)
                     'Controlla se nome congruente con dati inseriti
                     If Len(Trim(codicef)) = 16 And codicef <> Codf.Text Then
