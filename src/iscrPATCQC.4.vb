@@ -871,7 +871,7 @@ Partial Public Class iscrPATCQC
                         Else
                             commgeca.Parameters("@d1").Value = False
                         End If
-                        If AbiC1E.Checked Then
+                        If AbiD1E.Checked Then
                             commgeca.Parameters("@d1e").Value = True
                         Else
                             commgeca.Parameters("@d1e").Value = False
