@@ -279,7 +279,7 @@ Partial Public Class iscrPATCQC
 
     End Sub
 
-    Private Sub schede_TabIndexChanged(sender As Object, e As EventArgs) Handles schede.TabIndexChanged
+    Private Sub schede_TabIndexChanged(sender As Object, e As EventArgs) Handles schede.SelectedIndexChanged
         If statorichiesta.SelectedItem <> "PAGAMENTO DA RIPETERE" Then
             RitPag.Visible = False
         Else
