@@ -78,8 +78,8 @@ Partial Public Class iscrPATCQC
         End If
         If motirich.SelectedIndex = 0 Then
             MsgBox("Selezione il 'Motivo Della Richiesta'.")
-            schede.SelectedTab = TabPage1
-            codautos.Focus()
+            schede.SelectedTab = TabPage2
+            motirich.Focus()
             Exit Sub
         End If
         'selezione dal listino
@@ -227,9 +227,11 @@ Partial Public Class iscrPATCQC
     Private Sub timpo_LostFocus(sender As Object, e As EventArgs) Handles cost11.LostFocus
         sender.backcolor = Color.White
         If sender.text.trim <> "" Then
-            ' A zero amount empties the box; any other value is rewritten as currency, so "12,5"
-            ' shows as 12.50 in the current culture's format.
-            If CDbl(sender.text) = 0 Then
+            ' A zero amount or text that is not a number empties the box; any other value is
+            ' rewritten as currency, so "12,5" shows as 12.50 in the current culture's format.
+            If Not IsNumeric(sender.text) Then
+                sender.text = ""
+            ElseIf CDbl(sender.text) = 0 Then
                 sender.text = ""
             Else
                 sender.text = CDbl(sender.text).ToString("C")
