@@ -202,12 +202,15 @@ Partial Public Class iscrRinnovo
                 ' posizione tells riccomuni which group to fill: 0 is birth, 1 is residence, 2 is
                 ' shipping.
                 riccomuni.posizione.Text = "0"
+                PROVN.SelectedIndex = 0
             End If
             If sender.name = "Locr" Then
                 riccomuni.posizione.Text = "1"
+                PROVR.SelectedIndex = 0
             End If
             If sender.name = "LocSped" Then
                 riccomuni.posizione.Text = "2"
+                ProvSped.SelectedIndex = 0
             End If
             riccomuni.eleComuni.DataSource = dt
             riccomuni.ShowDialog(Me)
@@ -434,7 +437,7 @@ Partial Public Class iscrRinnovo
             Else
                 ' The code is recomputed only when every input CalcCF needs is present. "  /  /
                 ' " is how the empty date mask reads, and SEX is "" while SESSO is at index 0.
-                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And SEX <> "" And CODCODF.Text <> "" Then
+                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And IsDate(datn.MyDate.Text) And SEX <> "" And CODCODF.Text <> "" Then
                     Dim codiff As String = CalcCF(cog.Text, Nom.Text, CDate(datn.MyDate.Text), SEX, CODCODF.Text)
                     If Len(Trim(codiff)) = 16 And codiff <> Codf.Text Then
                         If MsgBox("Il codice fiscale inserito risulta valido ma non coincide con quello risultante dai dati inseriti, lo correggo ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
