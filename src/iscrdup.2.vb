@@ -378,7 +378,7 @@ Partial Public Class iscrdup
                         End If
                         If Not IsDBNull(mytable.Rows(0)("mctc")) Then
                             prefprot.Text = mytable.Rows(0)("mctc").ToString
-                        ElseIf frmmenu.dAutoscuole.Item("pref", codautos.SelectedIndex - 1).Value.ToString = "RM" Then
+                        ElseIf codautos.SelectedIndex > 0 AndAlso frmmenu.dAutoscuole.Item("pref", codautos.SelectedIndex - 1).Value.ToString = "RM" Then
                             prefprot.Enabled = True
                         End If
                         If Not IsDBNull(mytable.Rows(0)("datains")) Then
