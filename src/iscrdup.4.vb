@@ -1082,7 +1082,7 @@ Partial Public Class iscrdup
                     ' mctc is stored only when the trimmed prefix is exactly two characters long;
                     ' any other length stores NULL.
                     If prefprot.Text.Trim.Length = 2 Then
-                        commgeca.Parameters("@mctc").Value = prefprot.Text
+                        commgeca.Parameters("@mctc").Value = prefprot.Text.Trim
                     Else
                         commgeca.Parameters("@mctc").Value = DBNull.Value
                     End If
@@ -1131,7 +1131,7 @@ Partial Public Class iscrdup
                         End If
                         ' Only the first character of the selected course type is stored; index 0
                         ' stores NULL.
-                        If tipcorso.SelectedIndex = 0 Then
+                        If tipcorso.SelectedIndex <= 0 Then
                             commgeca.Parameters("@tipocorso").Value = DBNull.Value
                         Else
                             commgeca.Parameters("@tipocorso").Value = tipcorso.SelectedItem.ToString.Substring(0, 1)
