@@ -202,7 +202,7 @@ fineattesa2:
                 codautos2.Items.Add(frmmenu.dAutoscuole.Item("codaut", k).Value.ToString)
             End If
         Next
-        If codautos2.Items.Count > 2 Then
+        If codautos2.Items.Count <> 2 Then
             codautos2.SelectedIndex = 0
         Else
             codautos2.SelectedIndex = 1
@@ -273,7 +273,7 @@ fineattesa2:
                 MsgBox("L'utilizzo del carattere '&' non è consentito.")
                 Exit Sub
             End If
-            If AscW(newpassw.Text.Substring(k, 1)) > 64 And AscW(newpassw.Text.Substring(k, 1)) < 91 Then lettera = True
+            If (AscW(newpassw.Text.Substring(k, 1)) > 64 And AscW(newpassw.Text.Substring(k, 1)) < 91) Or (AscW(newpassw.Text.Substring(k, 1)) > 96 And AscW(newpassw.Text.Substring(k, 1)) < 123) Then lettera = True
             If AscW(newpassw.Text.Substring(k, 1)) > 47 And AscW(newpassw.Text.Substring(k, 1)) < 58 Then numero = True
             If AscW(newpassw.Text.Substring(k, 1)) > 32 And AscW(newpassw.Text.Substring(k, 1)) < 48 Or
                AscW(newpassw.Text.Substring(k, 1)) > 57 And AscW(newpassw.Text.Substring(k, 1)) < 65 Or
