@@ -284,7 +284,7 @@ Partial Public Class menuonline
         Next
         ' With more than one school, the placeholder stays selected so the user must pick one.
         ' With exactly one school (Count = 2), it is preselected.
-        If CodautosStaRin.Items.Count > 2 Then
+        If CodautosStaRin.Items.Count <> 2 Then
             CodautosStaRin.SelectedIndex = 0
         Else
             CodautosStaRin.SelectedIndex = 1
@@ -337,7 +337,7 @@ Partial Public Class menuonline
     End Sub
     Private Sub annCamb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles annCamb.Click
         txtcodf.Text = ""
-        txtProtocollo.Text = ""
+        txtmarca.Text = ""
         base.Enabled = True
         gbCambio.Visible = False
 
