@@ -53,12 +53,12 @@ Partial Public Class menuonline
                 CodautosStaRin.Focus()
                 CodautosStaRin.DroppedDown = True
                 Exit Sub
-            ElseIf iniz.MyDate.Text = "  /  /    " Or fine.MyDate.Text = "  /  /    " Then
+            ElseIf Not IsDate(iniz.MyDate.Text) Or Not IsDate(fine.MyDate.Text) Then
                 MsgBox("Digitare correttamente la 'Data Inizio' e la 'Data Fine' ricerca.")
-                If iniz.MyDate.Text = "  /  /    " Then
+                If Not IsDate(iniz.MyDate.Text) Then
                     iniz.Focus()
                 End If
-                If fine.MyDate.Text = "  /  /    " Then
+                If Not IsDate(fine.MyDate.Text) Then
                     fine.Focus()
                 End If
                 Exit Sub
