@@ -71,10 +71,18 @@ Partial Module modpagoPA
                                 Return ""
                                 GoTo uscita
                             End If
-                            ' fmchiamante is late-bound, so the caller's form must expose cmIdRich
-                            ' and cmpagopa. Otherwise this fails at run time.
-                            fmchiamante.cmIdRich.Text = ""
-                            fmchiamante.cmpagopa.Text = ""
+                            If InStr(strresp.ToUpper, "ESITO") Then
+                                xmlresp = JsonConvert.DeserializeXmlNode(strresp, "root")
+                                If xmlresp.GetElementsByTagName("codice").Count > 0 AndAlso xmlresp.GetElementsByTagName("codice").Item(0).InnerText = "KO" Then
+                                    stresito = "La richiesta non è andata a buon fine." + vbLf + "'" + xmlresp.GetElementsByTagName("descrizione").Item(0).InnerText + "'"
+                                End If
+                            End If
+                            If stresito = "" Then
+                                ' fmchiamante is late-bound, so the caller's form must expose cmIdRich
+                                ' and cmpagopa. Otherwise this fails at run time.
+                                fmchiamante.cmIdRich.Text = ""
+                                fmchiamante.cmpagopa.Text = ""
+                            End If
                         End If
                     End If
                 End If
@@ -246,7 +254,7 @@ uscita:
                 stmanc = stmanc + "Nome,"
                 nomanc = True
             End If
-            If IsNothing(datanc) Then
+            If datanc = Date.MinValue Then
                 stmanc = stmanc + "Data Nascita,"
                 nomanc = True
             End If
@@ -390,8 +398,8 @@ uscita:
         Try
             requestPost.Headers("content-type") = "application/json"
             requestPost.Headers(HttpRequestHeader.Authorization) = "Bearer " + pagoToken(nposAut)
-            Dim utf8 As Encoding = Encoding.Default
-            ' Encoding.Default is the system ANSI code page. The same encoding decodes the
+            Dim utf8 As Encoding = Encoding.UTF8
+            ' The body is encoded as UTF-8. The same encoding decodes the
             ' response.
             Dim arrayByte As Byte() = utf8.GetBytes(JsonConvert.SerializeObject(listari, Newtonsoft.Json.Formatting.None))
             responJson = utf8.GetString(arrayByte)
@@ -446,9 +454,9 @@ uscita:
                             End If
                         End If
                     End If
-                Else
-                    stmessaggio = "Il sistema di pagamento ha restituito un messaggio inaspettato." + vbLf + responJson
                 End If
+            Else
+                stmessaggio = "Il sistema di pagamento ha restituito un messaggio inaspettato." + vbLf + responJson
             End If
         End If
         If stmessaggio = "" Then
