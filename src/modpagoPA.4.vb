@@ -154,10 +154,10 @@ Partial Module modpagoPA
             CliIUV.Headers("content-type") = "application/json"
             CliIUV.Headers(HttpRequestHeader.Authorization) = "Bearer " & pagoToken(nposAut)
 
-            ' Encoding.Default is the machine's ANSI code page. Non-ASCII characters in names
-            ' depend on it, and the response is decoded the same way.
-            Dim requestData As Byte() = Encoding.Default.GetBytes(JsonConvert.SerializeObject(root, Newtonsoft.Json.Formatting.None))
-            jsonResponse = Encoding.Default.GetString(requestData)
+            ' The request body is encoded as UTF-8. The response is decoded with
+            ' Encoding.Default, the machine's ANSI code page.
+            Dim requestData As Byte() = Encoding.UTF8.GetBytes(JsonConvert.SerializeObject(root, Newtonsoft.Json.Formatting.None))
+            jsonResponse = Encoding.UTF8.GetString(requestData)
 
 
             ' WebClient throws on a non-success HTTP status, so such replies surface through the
