@@ -37,6 +37,8 @@ Partial Module modpagoPA
             Dim dsRes2 As XmlDocument
             ' An empty answer returns KO without showing a dialog.
             If stringa = "" Then
+                client.Dispose()
+                ihandler.Dispose()
                 Return "KO"
             End If
             dsRes2 = JsonConvert.DeserializeXmlNode(stringa, "root")
@@ -95,14 +97,16 @@ Partial Module modpagoPA
                                 serror = "Errore durante l'autenticazione di WelteVo nella piattaforma pagoPA."
                             Else
                                 Dim xmlt = JsonConvert.DeserializeXmlNode(rsTK.Content.ReadAsStringAsync().Result.ToString(), "root")
-                                ' Without an id_token the slot keeps the cleared values, yet the
-                                ' function still returns OK.
+                                ' Without an id_token the slot keeps the cleared values and the
+                                ' function reports an error.
                                 If xmlt.GetElementsByTagName("id_token").Count > 0 Then
                                     pagoToken(nposcodautos) = xmlt.GetElementsByTagName("id_token").Item(0).InnerText
                                     ' The expiry is set 300 seconds before the server's
                                     ' expires_in, so the token is renewed early: expires_in 3600
                                     ' makes it valid for 3300 seconds from now.
                                     scadtoken(nposcodautos) = Now.AddSeconds(xmlt.GetElementsByTagName("expires_in").Item(0).InnerText - 300)
+                                Else
+                                    serror = "Errore durante l'autenticazione di WelteVo nella piattaforma pagoPA."
                                 End If
                             End If
                         End Using
@@ -111,6 +115,7 @@ Partial Module modpagoPA
             End Using
         Catch ex As Exception
             serror = ex.Message
+            client.Dispose()
         End Try
         ihandler.Dispose()
         If serror <> "" Then
