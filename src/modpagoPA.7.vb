@@ -94,8 +94,8 @@ Partial Module modpagoPA
                                 satispay.siglaTributo.Text = sigtrib
 
                                 ' PAGATA, BRUCIATA and RIVITALIZZATA show RICEVUTA, and DA PAGARE
-                                ' shows AVVISO. Any other state leaves the button's visibility and
-                                ' text as a previous call left them.
+                                ' shows AVVISO. Any other state hides the button.
+                                satispay.btnStaAvv.Visible = False
                                 If ncust = "PAGATA" Or ncust = "BRUCIATA" Or ncust = "RIVITALIZZATA" Then
                                     satispay.btnStaAvv.Visible = True
                                     satispay.btnStaAvv.Text = "RICEVUTA"
@@ -182,9 +182,9 @@ Partial Module modpagoPA
                                     End If
                                 Next
                                 ' Strips the trailing " + ", e.g. "A + B + " becomes "A + B". A
-                                ' risultato with no importo leaves impstr empty, and Substring
-                                ' then throws outside any Try.
-                                impstr = impstr.Substring(0, impstr.Length - 3)
+                                ' risultato with no importo leaves impstr empty, and it stays
+                                ' empty.
+                                If impstr <> "" Then impstr = impstr.Substring(0, impstr.Length - 3)
 
                                 satispay.dgRich.Rows.Add()
                                 iz = satispay.dgRich.RowCount - 1
@@ -206,9 +206,8 @@ Partial Module modpagoPA
                                     satispay.dgRich.Item("dgrichstarich", iz).Value = vpag
                                 End If
 
-                                ' When the flag is absent from the whole response, every row
-                                ' defaults to "N".
-                                If xmlDoc.GetElementsByTagName("flagAbbinamentoAutomatico").Count > 0 Then satispay.dgRich.Item("dgRichAbb", iz).Value = xmlDoc.GetElementsByTagName("flagAbbinamentoAutomatico").Item(jr).InnerText Else satispay.dgRich.Item("dgRichAbb", iz).Value = "N"
+                                ' When there is no flag for this row, the row defaults to "N".
+                                If Not IsNothing(curisult.SelectSingleNode("flagAbbinamentoAutomatico")) Then satispay.dgRich.Item("dgRichAbb", iz).Value = curisult.SelectSingleNode("flagAbbinamentoAutomatico").InnerText Else satispay.dgRich.Item("dgRichAbb", iz).Value = "N"
                                 satispay.dgRich.Item("dgRichTrib", iz).Value = xmlDoc.GetElementsByTagName("causale").Item(jr).InnerText
                                 ' Item returns Nothing past the end of the list, so the cell stays
                                 ' empty when there are fewer estremoPagamento nodes than rows.
