@@ -23,9 +23,9 @@ Partial Module modpagoPA
     ''' <summary>
     ''' Reads the payment requests of cart stridCarrello from the portal and saves them to MySQL:
     ''' one iuvcarrelli row for the cart, one iuvrich row per result and one iuvpagam row per
-    ''' payment notice. It returns "KO" when the token refresh fails and "" for an empty reply or an
-    ''' esito code of KO. Everything else returns "OK", including replies with no esito and database
-    ''' errors.
+    ''' payment notice. It returns "KO" when the token refresh, the request or a database write
+    ''' fails, and "" for an empty reply or an esito code of KO. Everything else returns "OK",
+    ''' including replies with no esito.
     ''' </summary>
     Public Async Function recRichieste(ByVal stridCarrello As String, ByVal nposAut As Integer, formch As Object) As Task(Of String)
 
@@ -103,9 +103,11 @@ Partial Module modpagoPA
                                     Try
                                         cmd = myconnection.CreateCommand
                                         cmd.Connection = myconnection
-                                        ' Unlike the inserts for requests and notices, this one
-                                        ' has no ON DUPLICATE KEY clause.
-                                        sql = "INSERT INTO iuvcarrelli (idcarrello, costotot, costosati, cardata, matri) VALUES (?,?,?,?,?) "
+                                        ' Like the inserts for requests and notices, this one
+                                        ' has an ON DUPLICATE KEY clause. A cart already stored
+                                        ' keeps its date and school; only its totals change.
+                                        sql = "INSERT INTO iuvcarrelli (idcarrello, costotot, costosati, cardata, matri) VALUES (?,?,?,?,?) on duplicate key UPDATE "
+                                        sql = sql & "costotot=VALUES(costotot),costosati=VALUES(costosati)"
                                         cmd.CommandText = sql
                                         cmd.Parameters.Clear()
                                         cmd.Parameters.Add("@idcarrello", MySqlDbType.Int32)
@@ -167,10 +169,11 @@ Partial Module modpagoPA
                                                 End If
                                             Next
                                             ' Removes the trailing " + ". A result with no importo
-                                            ' under listaIuv leaves an empty string, so Substring
-                                            ' throws. The catch below then stops every remaining
-                                            ' result.
-                                            stringacausali = stringacausali.Substring(0, stringacausali.Length - 3)
+                                            ' under listaIuv leaves an empty string, which is kept
+                                            ' as it is.
+                                            If stringacausali <> "" Then
+                                                stringacausali = stringacausali.Substring(0, stringacausali.Length - 3)
+                                            End If
 
                                             ' The upsert means reloading the same cart overwrites
                                             ' existing requests instead of failing on their key.
@@ -313,9 +316,11 @@ Partial Module modpagoPA
                                             Next
                                         Next
                                     Catch ex As Exception
+                                        strTest = "Errore durante il salvataggio :" & ex.Message
                                     End Try
                                 End Using
                             Catch ex As Exception
+                                strTest = "Errore durante il salvataggio :" & ex.Message
                             End Try
                             ' The connection is already closed by the Using, and only the command
                             ' object is left to release.
@@ -325,6 +330,9 @@ Partial Module modpagoPA
                     End If
                 End If
             End If
+        End If
+        If strTest <> "" Then
+            Return "KO"
         End If
         Return "OK"
     End Function
@@ -426,15 +434,24 @@ Partial Module modpagoPA
                                             cmd.Parameters("@starich").Value = DBNull.Value
                                         End If
 
-                                        ' Each flag is taken by position across the whole
-                                        ' document. Every result must carry every one of these
-                                        ' tags, or later results read another result's values or
-                                        ' throw.
+                                        ' Except for the automatic-match flag and the practice
+                                        ' code, which are read from this result, each field is
+                                        ' taken by position across the whole document. Every
+                                        ' result must carry those tags, or later results read
+                                        ' another result's values or throw.
                                         cmd.Parameters("@ese").Value = xmlDocument.GetElementsByTagName("flagEsenzione").Item(i).InnerText
                                         cmd.Parameters("@urg").Value = xmlDocument.GetElementsByTagName("flagUrgenza").Item(i).InnerText
                                         cmd.Parameters("@cum").Value = xmlDocument.GetElementsByTagName("flagCumulativo").Item(i).InnerText
-                                        cmd.Parameters("@abb").Value = xmlDocument.GetElementsByTagName("flagAbbinamentoAutomatico").Item(i).InnerText
-                                        cmd.Parameters("@codpra").Value = xmlDocument.GetElementsByTagName("codiceTipoPratica").Item(i).InnerText
+                                        If Not IsNothing(listarisultato.SelectSingleNode("flagAbbinamentoAutomatico")) Then
+                                            cmd.Parameters("@abb").Value = listarisultato.SelectSingleNode("flagAbbinamentoAutomatico").InnerText
+                                        Else
+                                            cmd.Parameters("@abb").Value = "N"
+                                        End If
+                                        If Not IsNothing(listarisultato.SelectSingleNode("codiceTipoPratica")) Then
+                                            cmd.Parameters("@codpra").Value = listarisultato.SelectSingleNode("codiceTipoPratica").InnerText
+                                        Else
+                                            cmd.Parameters("@codpra").Value = DBNull.Value
+                                        End If
                                         cmd.Parameters("@descr").Value = xmlDocument.GetElementsByTagName("descrizioneTipoPratica").Item(i).InnerText
                                         cmd.Parameters("@imprich").Value = imp
 
