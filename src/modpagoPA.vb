@@ -339,7 +339,7 @@ Partial Module modpagoPA
                             End Try
                         End Using
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
                     End Try
                     cmdUpdate.Dispose()
                 End If
@@ -412,7 +412,7 @@ Partial Module modpagoPA
                             End Try
                         End Using
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
                     End Try
                     cmdUpdate.Dispose()
                 End If
