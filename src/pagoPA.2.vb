@@ -357,6 +357,9 @@ Partial Class pagoPA
         If txtEsamin.Text.Trim = "" Then
             MsgBox("Digitare la 'CAUSALE' da inserire nel pagamento.")
             txtEsamin.Focus()
+        ElseIf cbTrib.SelectedIndex <= 0 Then
+            MsgBox("Selezionare la 'TARIFFA' da inserire nel pagamento.")
+            cbTrib.Focus()
         Else
             Dim tariffario As String = ""
             Dim commento As String = txtEsamin.Text.Trim
@@ -437,11 +440,13 @@ Partial Class pagoPA
             e1 = dgRich.Item("dgRichEP", e.RowIndex).Value
             ' A filled dgRichEP shows the coloured info icon; a DBNull shows the plain one.
             If Not IsDBNull(e1) Then
-                Dim iconaBitmap2 As New Drawing.Bitmap(My.Resources.info22)
-                e.Graphics.DrawImage(iconaBitmap2, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
+                Using iconaSrc As Drawing.Image = My.Resources.info22, iconaBitmap2 As New Drawing.Bitmap(iconaSrc)
+                    e.Graphics.DrawImage(iconaBitmap2, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
+                End Using
             Else
-                Dim iconaBitmap2 As New Drawing.Bitmap(My.Resources.info22bn)
-                e.Graphics.DrawImage(iconaBitmap2, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
+                Using iconaSrc As Drawing.Image = My.Resources.info22bn, iconaBitmap2 As New Drawing.Bitmap(iconaSrc)
+                    e.Graphics.DrawImage(iconaBitmap2, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
+                End Using
 
             End If
 
