@@ -87,9 +87,11 @@ Partial Public Class preTeoria
             If Not IsNothing(eleCandidati("elelinkscheda", e.RowIndex).Value) Or Not IsNothing(eleCandidati("eledown", e.RowIndex).Value) Then
                 Dim pdfIcon As Bitmap = New Bitmap(My.Resources.pdfIconapiccola_25px)
                 e.Graphics.DrawImage(pdfIcon, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
+                pdfIcon.Dispose()
             Else
                 Dim pdfIconNero As Bitmap = New Bitmap(My.Resources.pdfIconapiccola_25pxBN)
                 e.Graphics.DrawImage(pdfIconNero, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
+                pdfIconNero.Dispose()
             End If
             e.Handled = True
         End If
@@ -317,7 +319,7 @@ Partial Public Class preTeoria
                 messagArch = "Errore Connessione Archivi :" & vbLf & ex.Message
             End Try
             rst.Dispose()
-            commgeca.Dispose()
+            If commgeca IsNot Nothing Then commgeca.Dispose()
             For i As Integer = 0 To eleCandidati.RowCount - 1
                 eleCandidati("eleNum", i).Value = i + 1
                 ' The header count is written on the last row, so it is left unchanged when there
@@ -394,10 +396,10 @@ Partial Public Class preTeoria
                                 Using reader = commgeca.ExecuteReader()
                                     rst.Load(reader)
                                 End Using
-                                ' A statino is updated only when at least one other passing
-                                ' session remains. If none remains, this loop leaves that statino
-                                ' row as it is.
-                                If rst.Rows.Count > 0 Then
+                                ' A statino is updated when another passing session remains,
+                                ' or when the candidate passed this theory session: then, with
+                                ' none remaining, its pink-sheet dates are set to NULL.
+                                If rst.Rows.Count > 0 OrElse (lTipo.Text = "T" AndAlso If(eleCandidati("eleesito", i).Value, "").ToString.StartsWith("I")) Then
                                     sql = "UPDATE statini set datafrosa=? , scadfrosa=? where iscritti_cod_ana = " & CInt(eleCandidati("codcand", i).Value.ToString) & " and idstatino = " & CInt(eleCandidati("eleidstatino", i).Value.ToString)
                                     commgeca.CommandText = sql
                                     ' The command object is reused for every candidate, so the
