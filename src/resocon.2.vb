@@ -478,6 +478,17 @@ Partial Public Class resocon
                 e.HasMorePages = False
             End If
 
+            fontintestazione.Dispose()
+            fontcontenuto.Dispose()
+            fontcontenuto2.Dispose()
+            fontcontenuto2no.Dispose()
+            fontcontenuto3.Dispose()
+            fontcontenuto3sotolineato.Dispose()
+            fontcontenuto3piccolo.Dispose()
+            fontcontenuto3sotolineatinclinato.Dispose()
+            fontintestazioneTot.Dispose()
+            brushPen.Dispose()
+
         End If
 
     End Sub
