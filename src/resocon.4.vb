@@ -177,7 +177,9 @@ Partial Public Class resocon
     Private Sub dgProspetto_SelectionChanged(sender As Object, e As EventArgs) Handles dgProspetto.SelectionChanged
         ' Only rows whose description is a number (a VAT rate) have VAT to show. Exemption codes
         ' and the unspecified row hide both labels.
-        If IsNumeric(dgProspetto.Item("dgPdescr", dgProspetto.CurrentRow.Index).Value) Then
+        If dgProspetto.CurrentRow Is Nothing Then Exit Sub
+        If IsNumeric(dgProspetto.Item("dgPdescr", dgProspetto.CurrentRow.Index).Value) _
+       AndAlso Not IsNothing(dgProspetto.Item("dgPtot", dgProspetto.CurrentRow.Index).Value) Then
             labTotIva.Text = ""
             Label11.Visible = True
             ' The VAT is backed out of a gross total: net = total / (1 + rate/100), rounded to
