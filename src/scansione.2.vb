@@ -100,15 +100,15 @@ Partial Public Class scansione
                     DragRect(indexRect).Rettangolo.Y = Math.Max(0, Math.Min(DragRect(indexRect).Rettangolo.Y, immagine.Height - 6 - DragRect(indexRect).Rettangolo.Height))
 
                     MousePos = New Point(e.X, e.Y)
-                    MousePos.X = Math.Max(0, Math.Min(MousePos.X, immagine.Width - 6))
-                    MousePos.Y = Math.Max(0, Math.Min(MousePos.Y, immagine.Height - 6))
+                    MousePos.X = Math.Max(0, Math.Min(MousePos.X, immagine.Width))
+                    MousePos.Y = Math.Max(0, Math.Min(MousePos.Y, immagine.Height))
                     MousePos = Me.PointToScreen(MousePos)
                     CalcAdornments(DragRect(indexRect).Rettangolo)
                     immagine.Invalidate()
                     ' No crop is taken until cofw is known.
                     If cofw = 0 Then Exit Sub
 
-                    If indexRect = 2 Then
+                    If indexRect = 2 And CInt((DragRect(2).Rettangolo.Width - 3) * cofw) > 0 And CInt((DragRect(2).Rettangolo.Height - 3) * cofw) > 0 Then
                         ' The frame is inset by 3 screen px on the top and left, and its size is
                         ' reduced by 3, before scaling. Example: cofw 2 and a frame at Left 100,
                         ' Top 50, 120 by 150 give a source at 206, 106, size 234 by 294. Assigning
@@ -117,8 +117,8 @@ Partial Public Class scansione
                         recleffo = ((DragRect(2).Rettangolo.Left + 3) * cofw)
                         recwidfo = ((DragRect(2).Rettangolo.Width - 3) * cofw)
                         recheifo = ((DragRect(2).Rettangolo.Height - 3) * cofw)
-                        ' A frame width or height of 3 px or less gives a size of 0 or below, and
-                        ' Bitmap throws. The error is swallowed and the following lines still run.
+                        ' A frame width or height of 3 px or less gives a size of 0 or below, so
+                        ' no crop is taken then and the previews are kept.
                         Dim Immagine2 As New Bitmap(recwidfo, recheifo)
                         Dim g As Graphics = Graphics.FromImage(Immagine2)
                         Using g
@@ -138,7 +138,7 @@ Partial Public Class scansione
                         FotoCQC2.Image = Immagine2
                         Immagine2 = Nothing
                     End If
-                    If indexRect = 1 Then
+                    If indexRect = 1 And CInt((DragRect(1).Rettangolo.Width - 3) * cofw) > 0 And CInt((DragRect(1).Rettangolo.Height - 3) * cofw) > 0 Then
                         rectopfo = ((DragRect(1).Rettangolo.Top + 3) * cofw)
                         recleffo = ((DragRect(1).Rettangolo.Left + 3) * cofw)
                         recwidfo = ((DragRect(1).Rettangolo.Width - 3) * cofw)
@@ -164,7 +164,7 @@ Partial Public Class scansione
                         mettidefault(1)
                         foto2 = Nothing
                     End If
-                    If indexRect = 0 Then
+                    If indexRect = 0 And CInt((DragRect(0).Rettangolo.Width - 3) * cofw) > 0 And CInt((DragRect(0).Rettangolo.Height - 3) * cofw) > 0 Then
                         rectopfi = ((DragRect(0).Rettangolo.Top + 3) * cofw)
                         recleffi = ((DragRect(0).Rettangolo.Left + 3) * cofw)
                         recwidfi = ((DragRect(0).Rettangolo.Width - 3) * cofw)
@@ -287,7 +287,7 @@ Partial Public Class scansione
                                     DragRect(indexRect).Rettangolo.Width = 20
                                 End If
                         End Select
-                        If indexRect = 2 And cofw <> 0 Then
+                        If indexRect = 2 And cofw <> 0 And CInt((DragRect(2).Rettangolo.Width - 3) * cofw) > 0 And CInt((DragRect(2).Rettangolo.Height - 3) * cofw) > 0 Then
                             rectopfo = ((DragRect(2).Rettangolo.Top + 3) * cofw)
                             recleffo = ((DragRect(2).Rettangolo.Left + 3) * cofw)
                             recwidfo = ((DragRect(2).Rettangolo.Width - 3) * cofw)
@@ -306,7 +306,7 @@ Partial Public Class scansione
                             Me.FotoCQC2.Image = Immagine2
                             Immagine2 = Nothing
                         End If
-                        If indexRect = 1 And cofw <> 0 Then
+                        If indexRect = 1 And cofw <> 0 And CInt((DragRect(1).Rettangolo.Width - 3) * cofw) > 0 And CInt((DragRect(1).Rettangolo.Height - 3) * cofw) > 0 Then
                             rectopfo = ((DragRect(1).Rettangolo.Top + 3) * cofw)
                             recleffo = ((DragRect(1).Rettangolo.Left + 3) * cofw)
                             recwidfo = ((DragRect(1).Rettangolo.Width - 3) * cofw)
@@ -328,7 +328,7 @@ Partial Public Class scansione
                             foto = Nothing
                             mettidefault(1)
                         End If
-                        If indexRect = 0 And cofw <> 0 Then
+                        If indexRect = 0 And cofw <> 0 And CInt((DragRect(0).Rettangolo.Width - 3) * cofw) > 0 And CInt((DragRect(0).Rettangolo.Height - 3) * cofw) > 0 Then
                             rectopfi = ((DragRect(0).Rettangolo.Top + 3) * cofw)
                             recleffi = ((DragRect(0).Rettangolo.Left + 3) * cofw)
                             recwidfi = ((DragRect(0).Rettangolo.Width - 3) * cofw)
@@ -365,6 +365,7 @@ Partial Public Class scansione
             MouseInRect = False
             ActiveAdornment = -1
             Index = 0
+            CalcAdornments(DragRect(indexRect).Rettangolo)
             ' Handles are tested before the frame body, so a handle that overlaps the frame takes
             ' priority.
             For Each r As RectangleF In Adornments
