@@ -281,12 +281,14 @@ errd:
         Dim baseImage As Bitmap
         baseImage = Image.FromFile(imgPath)
         getHeight = baseImage.Height
+        baseImage.Dispose()
     End Function
 
     Public Shared Function getWidth(ByVal imgPath As String) As Integer
         Dim baseImage As Bitmap
         baseImage = Image.FromFile(imgPath)
         getWidth = baseImage.Width
+        baseImage.Dispose()
     End Function
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnconf.Click
@@ -469,7 +471,9 @@ errd:
         'dall'immagine originale  e dalla scala di proporzione (proporzione)
         newSize = New Size(CType(srcImage.Width * proporzione, Integer), CType(srcImage.Height * proporzione, Integer))
         bmp = New Bitmap(srcImage, newSize)
+        Dim oldPreview As Image = immagine.Image
         immagine.Image = bmp
+        If oldPreview IsNot Nothing Then oldPreview.Dispose()
         proporw = bmp.Width
         proporh = bmp.Height
         If picDest.Height > picDest.Width Then
@@ -554,7 +558,9 @@ ziozeta:
         'dall'immagine originale  e dalla scala di proporzione (proporzione)
         newSize = New Size(CType(srcImage.Width * proporzione, Integer), CType(srcImage.Height * proporzione, Integer))
         bmp = New Bitmap(srcImage, newSize)
+        Dim oldPreview As Image = immagine.Image
         immagine.Image = bmp
+        If oldPreview IsNot Nothing Then oldPreview.Dispose()
         proporw = bmp.Width
         proporh = bmp.Height
         If picDest.Height > picDest.Width Then
