@@ -40,7 +40,7 @@ Partial Public Class scansione
         strReq = strReq & vbLf & "<passafoto xmlns=" & Chr(34) & "http://www.weltevo.example/fotonline/ws-foto/" & Chr(34) & ">"
         strReq = strReq & vbLf & "<appliname>" & Application.ProductName.ToString() & "</appliname>"
         strReq = strReq & vbLf & "<passws>PASSWORD_PLACEHOLDER</passws>"
-        strReq = strReq & vbLf & "<nomcand>" & Trim(fotoseek.Text) & "</nomcand>"
+        strReq = strReq & vbLf & "<nomcand>" & System.Security.SecurityElement.Escape(Trim(fotoseek.Text)) & "</nomcand>"
         strReq = strReq & vbLf & "</passafoto>"
         strReq = strReq & vbLf & "</soap12:Body>"
         strReq = strReq & vbLf & "</soap12:Envelope>"
@@ -51,8 +51,14 @@ Partial Public Class scansione
         xMLHttpfoto.setRequestHeader("Pragma", "no-cache")
         xMLHttpfoto.setRequestHeader("Cache-Control", "no-cache")
 
-        Call xMLHttpfoto.send(strReq)
-        strRespos = xMLHttpfoto.responseText
+        Try
+            Call xMLHttpfoto.send(strReq)
+            strRespos = xMLHttpfoto.responseText
+        Catch ex As Exception
+            Cursor = System.Windows.Forms.Cursors.Arrow
+            Err.Description = ex.Message
+            GoTo Errore
+        End Try
         Cursor = System.Windows.Forms.Cursors.Arrow
 
         If strRespos <> "" Then
@@ -371,8 +377,7 @@ Errore:
             myFD.Filter = "JPeg Image|*.jpg"
             myFD.Title = "Salva FIRMA in formato compatibile con Il Portale dell'Automobilista"
             myFD.FilterIndex = 1
-            myFD.ShowDialog()
-            If myFD.FileName <> "" Then
+            If myFD.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso myFD.FileName <> "" Then
 
                 Select Case myFD.FilterIndex
                     Case 1
