@@ -48,6 +48,8 @@ Partial Public Class scansione
                 ' The image is drawn at its own size from the top-left corner and is not scaled to
                 ' the page.
                 GfxPdf.DrawImage(XImg, 0, 0)
+                XImg.Dispose()
+                GfxPdf.Dispose()
 
             Catch ex As Exception
 
@@ -260,6 +262,7 @@ Partial Public Class scansione
             Dim im As System.Drawing.Image = Image.FromFile(fil)
             Dim imageConverter As ImageConverter = New ImageConverter()
             Dim imageByteArray As Byte() = CType(imageConverter.ConvertTo(im, GetType(Byte())), Byte())
+            im.Dispose()
 
             Me.msgattesa.Text = "Attesa esito convalida foto in corso ....."
             Dim giinvio As New Dictionary(Of String, String)
