@@ -214,6 +214,7 @@ Partial Public Class scansione
         Exit Sub
 Errori:
         ATTESA.Visible = False
+        ScansImage.Enabled = True
         MsgBox("Errore durante l'avvio della scansione : " & vbLf & Err.Description.ToString)
     End Sub
 
@@ -256,6 +257,8 @@ Errori:
 
         Else
             Me.Text = "Scansione Foto e Firma"
+            ' Entry 0 is the placeholder: the photo check refuses it and reads school row index - 1.
+            codautos.Items.Add("****")
             For riga As Integer = 0 To frmmenu.dAutoscuole.RowCount - 1
                 If frmmenu.dAutoscuole.Item("codaut", riga).Value IsNot Nothing Then
                     codautos.Items.Add(frmmenu.dAutoscuole.Item("codaut", riga).Value.ToString)
@@ -264,8 +267,8 @@ Errori:
             If codautos.Items.Count > 2 Then
                 codautos.SelectedIndex = 0
             Else
-                ' Index 1 needs at least two items in the list.
-                codautos.SelectedIndex = 1
+                ' The last item is selected: the only school, or the placeholder when there is none.
+                codautos.SelectedIndex = codautos.Items.Count - 1
 
             End If
             ' With CARD only rectangle 2, a 100x100 square, stays visible. Otherwise only
