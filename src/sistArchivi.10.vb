@@ -123,8 +123,8 @@ Partial Public Class sistArchivi
             Using sqlConn As MySqlConnection = New MySqlConnection(strMySqlConn)
                 sqlConn.Open()
                 commgecax.Connection = sqlConn
-                commgecax.Transaction = OleDbTranx
                 OleDbTranx = sqlConn.BeginTransaction
+                commgecax.Transaction = OleDbTranx
 
                 Try
                     ' The ? placeholders are positional. The order of the Add calls must follow
@@ -250,9 +250,8 @@ Partial Public Class sistArchivi
                     ' Every later row is linked to the person through this id.
                     commgecax.CommandText = "SELECT @@IDENTITY as IDrestituito"
                     idrestituito = CInt(commgecax.ExecuteScalar.ToString)
-                    ' This is a second row for the same person. Its birth date has no empty check:
-                    ' a missing dataNascita makes CDate throw, and the whole request is rolled
-                    ' back.
+                    ' This is a second row for the same person. A missing birth date is stored as
+                    ' NULL, as in the first insert.
                     sele = "INSERT INTO iscritnew (iscritti_cod_ana, cogn, nom, datan) VALUES (?,?,?,?)"
                     commgecax.CommandText = sele
                     commgecax.Parameters.Clear()
@@ -264,7 +263,7 @@ Partial Public Class sistArchivi
                     commgecax.Parameters("@iscritti_cod_ana").Value = idrestituito
                     commgecax.Parameters("@cogn").Value = cognome
                     commgecax.Parameters("@nom").Value = nome
-                    commgecax.Parameters("@datan").Value = Format(CDate(datanasc), "yyyy-MM-dd")
+                    If datanasc <> "" Then commgecax.Parameters("@datan").Value = Format(CDate(datanasc), "yyyy-MM-dd") Else commgecax.Parameters("@datan").Value = DBNull.Value
                     commgecax.ExecuteNonQuery()
 
 
@@ -671,11 +670,11 @@ Partial Public Class sistArchivi
                             commgecax.ExecuteNonQuery()
                         End If
                     End If
-                    ' These writes to the grid row come before Commit.
+                    OleDbTranx.Commit()
+
+                    ' These writes to the grid row come after Commit.
                     eleRicerca.Item("elesitorecupero", nrigoele).Value = "Richiesta salvata in archivio Ge.C.A."
                     eleRicerca.Item("elerec", nrigoele).Value = 1
-
-                    OleDbTranx.Commit()
                 Catch ex As Exception
                     ' Errors from Rollback are ignored so that the original error message is the
                     ' one reported.
