@@ -95,8 +95,8 @@ Partial Public Class sistArchivi
             Using connection As New MySqlConnection(strMySqlConn)
                 connection.Open()
                 commgecax.Connection = connection
-                commgecax.Transaction = OleDbTranx
                 OleDbTranx = connection.BeginTransaction()
+                commgecax.Transaction = OleDbTranx
                 Try
                     ' The placeholders are unnamed, so the parameters below are added in the same
                     ' order as the column list. Keep the two in step when adding or removing a
@@ -1097,12 +1097,12 @@ Partial Public Class sistArchivi
                     Dim cittavisited As String = ""
 
                     If docxml2.GetElementsByTagName("pren:luogoVisita").Count > 0 Then
-                        For j4 = 0 To docxml2.GetElementsByTagName("pren:luogoVisita").Count - 1
-                            If docxml2.GetElementsByTagName("pren:luogoVisita").Item(j4).Name = "provincia" Then
-                                provisiteD = docxml2.GetElementsByTagName("pren:luogoVisita").Item(j4).InnerText
+                        For j4 = 0 To docxml2.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Count - 1
+                            If docxml2.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Item(j4).LocalName = "provincia" Then
+                                provisiteD = docxml2.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Item(j4).InnerText
                             End If
-                            If docxml2.GetElementsByTagName("pren:luogoVisita").Item(j4).Name = "comune" Then
-                                cittavisited = docxml2.GetElementsByTagName("pren:luogoVisita").Item(j4).InnerText
+                            If docxml2.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Item(j4).LocalName = "comune" Then
+                                cittavisited = docxml2.GetElementsByTagName("pren:luogoVisita").Item(0).ChildNodes.Item(j4).InnerText
                             End If
                         Next
                     End If
