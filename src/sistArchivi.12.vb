@@ -73,6 +73,7 @@ Partial Public Class sistArchivi
         ' Results from any earlier search are cleared first, so that totals and numbering start
         ' again from 1.
         eleRicerca.Rows.Clear()
+        lRisultatiTOT.Text = "TOTALE CORRISPONDENZE TROVATE 0"
         ' The tab index picks the record type: 4 is renewals, 5 is duplicates and conversions, 6
         ' is CQC. Each type sets its own visible columns.
         If ListTipi.SelectedIndex = 4 Then ' RINNOVI
