@@ -83,10 +83,10 @@ Partial Public Class sistArchivi
         Dim lista As XmlNodeList
         Dim maxlista As Integer
         messaggio = ""
-        ' When pren:messaggio is present the whole error section is skipped, even if pren:errore
-        ' also appears.
+        ' The error section is skipped only when pren:messaggio is present and no pren:errore
+        ' appears.
         lista = radice.GetElementsByTagName("pren:messaggio")
-        If lista.Count = 0 Then
+        If lista.Count = 0 OrElse radice.GetElementsByTagName("pren:errore").Count > 0 Then
             ' la partizione <pren:messaggio> se presente include l'elemento <pren:errore> che a sua volta può contenere più partizioni <pren:descrizioneErrore> 
             lista = radice.GetElementsByTagName("pren:errore")
 
@@ -293,7 +293,7 @@ Partial Public Class sistArchivi
                     Next
                     ' The sort covers every row in the grid, including rows from earlier calls.
                     ' The numbering that follows gives 1..N in the sorted order.
-                    eleRicerca.Sort(eledatarec, ListSortDirection.Ascending)
+                    eleRicerca.Sort(New ConfrontaDataRec())
                     For br = 0 To eleRicerca.RowCount - 1
                         eleRicerca.Item("elenumero", br).Value = br + 1
                     Next
@@ -410,7 +410,7 @@ Partial Public Class sistArchivi
                             End If
                         Next
                     Next
-                    eleRicerca.Sort(eledatarec, ListSortDirection.Ascending)
+                    eleRicerca.Sort(New ConfrontaDataRec())
                     For br = 0 To eleRicerca.RowCount - 1
                         eleRicerca.Item("elenumero", br).Value = br + 1
                     Next
@@ -424,5 +424,17 @@ Partial Public Class sistArchivi
         ' Any reply not matched above ends here, including one whose XML could not be loaded.
         Return "ERRORE"
     End Function
+
+    Private Class ConfrontaDataRec
+        Implements System.Collections.IComparer
+        Public Function Compare(x As Object, y As Object) As Integer Implements System.Collections.IComparer.Compare
+            Return Date.Compare(leggiData(x), leggiData(y))
+        End Function
+        Private Shared Function leggiData(riga As Object) As Date
+            Dim d As Date
+            Date.TryParseExact(CStr(CType(riga, System.Windows.Forms.DataGridViewRow).Cells("eledatarec").Value), "dd/MM/yyyy", Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, d)
+            Return d
+        End Function
+    End Class
 
 End Class
