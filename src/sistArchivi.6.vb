@@ -153,8 +153,8 @@ Partial Public Class sistArchivi
             Using OleDbConnt As New MySqlConnection(strMySqlConn)
                 OleDbConnt.Open()
                 commgecax.Connection = OleDbConnt
-                commgecax.Transaction = OleDbTranx
                 OleDbTranx = OleDbConnt.BeginTransaction()
+                commgecax.Transaction = OleDbTranx
                 Try
                     ' Protocollo is always written, so a reply without marcaOperativa stores an
                     ' empty string. Every other column is appended only when its value is
@@ -363,7 +363,7 @@ Partial Public Class sistArchivi
                         ' The description takes the surname and name from the grid row, trimmed.
                         mDESCR = ("ARCHIVIARE DATI NUOVA PATENTE-CQC RILASCIATA DI " & eleIscritti.Rows(nrigogriglia).Cells("elecogn").Value.ToString.Trim & " " & eleIscritti.Rows(nrigogriglia).Cells("elenom").Value.ToString.Trim)
                         commgecax.Parameters("@descrizione").Value = mDESCR
-                        commgecax.Parameters("@dataattivazione").Value = Format(CDate(mdataecor).AddDays(6), "yyyy-MM-dd")
+                        commgecax.Parameters("@dataattivazione").Value = If(mdataecor <> "", CObj(Format(CDate(mdataecor).AddDays(6), "yyyy-MM-dd")), DBNull.Value)
                         commgecax.ExecuteNonQuery()
 
                     Else
