@@ -73,8 +73,8 @@ Partial Public Class sistArchivi
             Using OleDbConnT1 As New MySqlConnection(strMySqlConn)
                 OleDbConnT1.Open()
                 commgecax.Connection = OleDbConnT1
-                commgecax.Transaction = OleDbTranx
                 OleDbTranx = OleDbConnT1.BeginTransaction      ' richiedi inizio transazione
+                commgecax.Transaction = OleDbTranx
                 Try
                     ' The optional clauses and the Parameters.Add calls below use the same
                     ' conditions in the same order, so the number and order of placeholders always
@@ -519,10 +519,10 @@ Partial Public Class sistArchivi
         ' PRENOTAZIONE RINNOVO
         If sAzione = "RINNOVO" Then
             If sTiDup = "MEDICO" Then
-                leggiWsRisposta(sMessaggio, sAzione, "VISUALIZZA", nrigoelenco)
+                srisult = leggiWsRisposta(sMessaggio, sAzione, "VISUALIZZA", nrigoelenco)
             End If
             If sTiDup = "AGENZIA" Then
-                leggiWsRisposta(sMessaggio, sAzione, "VISUALIZZA", nrigoelenco)
+                srisult = leggiWsRisposta(sMessaggio, sAzione, "VISUALIZZA", nrigoelenco)
             End If
         End If
         ' ritorna messaggio lettura
