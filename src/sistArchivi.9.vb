@@ -139,8 +139,8 @@ Partial Public Class sistArchivi
             Using cogecax As New MySqlConnection(strMySqlConn)
                 cogecax.Open()
                 commgecax.Connection = cogecax
-                commgecax.Transaction = OleDbTranx
                 OleDbTranx = cogecax.BeginTransaction
+                commgecax.Transaction = OleDbTranx
 
 
                 ' Every insert from here to the commit shares one transaction. Any exception rolls
@@ -412,6 +412,13 @@ Partial Public Class sistArchivi
                         codaute = productsDoc.GetElementsByTagName("pren:codiceOperatore").Item(0).InnerText
                     End If
 
+                    If productsDoc.GetElementsByTagName("pren:tipologiaPagamento").Count > 0 Then
+                        tipologiaPagamento = productsDoc.GetElementsByTagName("pren:tipologiaPagamento").Item(0).InnerText
+                    End If
+                    If productsDoc.GetElementsByTagName("pren:codicePagamento").Count > 0 Then
+                        espagam = productsDoc.GetElementsByTagName("pren:codicePagamento").Item(0).InnerText
+                    End If
+
                     tippag = ""
                     If InStr(tipologiaPagamento, "DECURTA") Then
                         tippag = "D"
@@ -548,7 +555,7 @@ Partial Public Class sistArchivi
                                 ' treated as categories. The 14 characters of that prefix are cut
                                 ' off, so "pren:categoriaB" stores tipo "B" and "pren:categoriaCE"
                                 ' stores "CE".
-                                If r.ChildNodes.Item(riig).Name.Substring(0, 14) = "pren:categoria" Then
+                                If r.ChildNodes.Item(riig).Name.StartsWith("pren:categoria") Then
                                     sx = r.ChildNodes.Item(riig).Name.Substring(14)
                                     For rr As Integer = 0 To r.ChildNodes.Item(riig).ChildNodes.Count - 1
                                         If r.ChildNodes.Item(riig).ChildNodes.Item(rr).Name = "pren:elencoAnnotazioni" Then
