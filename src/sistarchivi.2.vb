@@ -424,10 +424,9 @@ Partial Public Class sistArchivi
         XMLRichieste = XMLRichieste & vbLf & "<dtt:statoEDateECodOperatore>"
         XMLRichieste = XMLRichieste & vbLf & "<dtt:codiceStato>" & sCosStatoRich & "</dtt:codiceStato>"
 
-        ' The date range is read from the dalpatcqc and alpatcqc text. CDate throws if either is
-        ' not a valid date.
-        XMLRichieste = XMLRichieste & vbLf & "<dtt:dataDecorrenzaStatoDa>" & Format(CDate(dalpatcqc.MyDate.Text), "yyyy-MM-dd") & "</dtt:dataDecorrenzaStatoDa>"
-        XMLRichieste = XMLRichieste & vbLf & "<dtt:dataDecorrenzaStatoA>" & Format(CDate(alpatcqc.MyDate.Text), "yyyy-MM-dd") & "</dtt:dataDecorrenzaStatoA>"
+        ' The date range comes from the dDataInizio and dDataFine parameters.
+        XMLRichieste = XMLRichieste & vbLf & "<dtt:dataDecorrenzaStatoDa>" & Format(dDataInizio, "yyyy-MM-dd") & "</dtt:dataDecorrenzaStatoDa>"
+        XMLRichieste = XMLRichieste & vbLf & "<dtt:dataDecorrenzaStatoA>" & Format(dDataFine, "yyyy-MM-dd") & "</dtt:dataDecorrenzaStatoA>"
         XMLRichieste = XMLRichieste & vbLf & "</dtt:statoEDateECodOperatore>"
 
         ' XMLBase holds the request without the page number and closing tag, so each page request
