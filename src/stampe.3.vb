@@ -180,11 +180,15 @@ Partial Public Class Stampe
         ' 11 pt font.
         If InStr(EleDocumenti.Items(e.Index), "**") <> 0 Then
             e.DrawBackground()
-            e.Graphics.DrawString(EleDocumenti.Items(e.Index), New Font("Times New Roman", 14, FontStyle.Bold), New SolidBrush(Color.Black), e.Bounds)
+            Using fontTitolo As New Font("Times New Roman", 14, FontStyle.Bold), pennello As New SolidBrush(Color.Black)
+                e.Graphics.DrawString(EleDocumenti.Items(e.Index), fontTitolo, pennello, e.Bounds)
+            End Using
             e.DrawFocusRectangle()
         Else
             e.DrawBackground()
-            e.Graphics.DrawString(EleDocumenti.Items(e.Index), New Font("Times New Roman", 11), New SolidBrush(Color.Black), e.Bounds)
+            Using fontVoce As New Font("Times New Roman", 11), pennello As New SolidBrush(Color.Black)
+                e.Graphics.DrawString(EleDocumenti.Items(e.Index), fontVoce, pennello, e.Bounds)
+            End Using
             e.DrawFocusRectangle()
         End If
     End Sub
