@@ -81,14 +81,14 @@ Partial Public Class visced
                     ricstatorich.Focus()
                     Exit Sub
                 End If
-                ' An empty masked date reads as the mask's literal separators and spaces, so the
-                ' test compares against that exact text. It has to change if the mask does.
-                If dalesami.MyDate.Text = "  /  /    " Then
+                ' An empty masked date reads as the mask's literal separators and spaces, and a
+                ' partly typed one is not a complete date, so each field must hold a valid date.
+                If Not IsDate(dalesami.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' da cui iniziare la ricerca.", MsgBoxStyle.OkOnly)
                     dalesami.Focus()
                     Exit Sub
                 End If
-                If alesami.MyDate.Text = "  /  /    " Then
+                If Not IsDate(alesami.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' di fine ricerca.", MsgBoxStyle.OkOnly)
                     alesami.Focus()
                     Exit Sub
