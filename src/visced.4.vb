@@ -132,19 +132,29 @@ Partial Public Class visced
                 ' table there.
                 If startrigo <> 36 Then e.Graphics.DrawLine(bordo, 20, rigo + 14, 790, rigo + 14)
                 rigo = rigo + 20
-                If startrigo = 36 Then Exit For
+                If startrigo = 36 Then
+                    linea = linea + 1
+                    Exit For
+                End If
             End If
         Next
         numeropagina = numeropagina + 1
         e.Graphics.DrawString("Stampa del " & Now & " Pagina " & numeropagina & " di " & numeropagine, Font, Brushes.Black, 500, 1060)
         ' The next page starts after the rows drawn on this one. The job ends only when this count
         ' equals RowCount exactly.
-        elementi = elementi + startrigo
+        elementi = linea
         If elementi = eleRicerca.RowCount Then
             e.HasMorePages = False
         Else
             e.HasMorePages = True
         End If
+        Font.Dispose()
+        Font1.Dispose()
+        Font2.Dispose()
+        Font3.Dispose()
+        Font5.Dispose()
+        Font6.Dispose()
+        bordo.Dispose()
     End Sub
 
     Private Sub documentodastampare_EndPrint(sender As Object, e As PrintEventArgs) Handles documentodastampare.EndPrint
@@ -212,8 +222,9 @@ Partial Public Class visced
                     End Using
                 End Using
             Catch en As Exception
+                MsgBox(en.Message)
             End Try
-            ' An error opening the local connection is caught and ignored, so the loop moves on to
+            ' An error opening the local connection is caught and shown, and the loop moves on to
             ' the next protocol.
             sqlservercomm.Dispose()
         Next
