@@ -220,7 +220,7 @@ Partial Module Mostampe
             If GeCorsi.eleIscritti.Rows(iCounter).Visible Then
                 iCt = iCt + 1
 
-                e.Graphics.DrawString(GeCorsi.eleIscritti("iscrNum", iCounter).Value.ToString.PadLeft(2 - Len(GeCorsi.eleIscritti("iscrNum", iCounter).Value.ToString), " "), fintest, Brushes.Black, 40, iriga)
+                e.Graphics.DrawString(GeCorsi.eleIscritti("iscrNum", iCounter).Value.ToString.PadLeft(2, " "), fintest, Brushes.Black, 40, iriga)
                 e.Graphics.DrawString(GeCorsi.eleIscritti("iscrCognome", iCounter).Value.ToString.Trim, fintest, Brushes.Black, 60, iriga)
                 e.Graphics.DrawString(GeCorsi.eleIscritti("iscrNome", iCounter).Value.ToString.Trim, fintest, Brushes.Black, 272, iriga)
                 e.Graphics.DrawString(GeCorsi.eleIscritti("iscrDocumento", iCounter).Value.ToString, fintest, Brushes.Black, 495, iriga)
