@@ -560,9 +560,9 @@ Partial Public Class MENUSTRUMENTI
             Exit Sub
         End If
 
-        ' Comparing OADate values checks calendar order, so a start date after the end date is
-        ' rejected.
-        If CDate(dataguiINI.MyDate.Text).ToOADate > CDate(dataguiFIN.MyDate.Text).ToOADate Then
+        ' A date that cannot be converted is rejected. Comparing OADate values checks calendar
+        ' order, so a start date after the end date is rejected too.
+        If Not IsDate(dataguiINI.MyDate.Text) OrElse Not IsDate(dataguiFIN.MyDate.Text) OrElse CDate(dataguiINI.MyDate.Text).ToOADate > CDate(dataguiFIN.MyDate.Text).ToOADate Then
             MsgBox("Le date digitate non sono valide.")
             dataguiINI.Focus()
             Exit Sub
