@@ -343,6 +343,21 @@ Public Class ArchiviAppTests
     End Sub
 
     <Fact>
+    Public Sub StrumentiVisiteMedicheDataImpossibile()
+        Dim f As New GarbeTo.MENUSTRUMENTI()
+        f.Show()
+        f.listStampe.SelectedIndex = 4
+        f.visdatini.MyDate.Text = "31/02/1999"
+        f.visdatfin.MyDate.Text = "31/05/1999"
+        Using w As New DialogWatcher
+            f.Button11.PerformClick()
+            Assert.Contains(w.Seen, Function(s) s.Contains("Le date digitate non sono valide"))
+        End Using
+        Assert.False(f.GroupVisite.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub StrumentiElencoPraticheConsegnate()
         Sql("DELETE statini, interno, iscritti FROM iscritti JOIN interno ON interno.iscritti_cod_ana = cod_ana JOIN statini ON statini.iscritti_cod_ana = cod_ana WHERE codfis = 'TSTPRA80A01L424A'")
         Sql("INSERT INTO iscritti (cogn, nom, codfis) VALUES ('PRATICA','CONSEGNATA','TSTPRA80A01L424A')")
