@@ -58,9 +58,9 @@ Partial Module Mostampe
 
         stringFormat.Alignment = StringAlignment.Far
         stringFormat.LineAlignment = StringAlignment.Near
-        ' For row 0 or a negative value, only the two generic office lines are printed, without
-        ' the uffcomp name.
-        If nRecord > 0 Then
+        ' For a negative value (no school chosen), only the two generic office lines are printed,
+        ' without the uffcomp name.
+        If nRecord >= 0 Then
             ' A "GO" prefix selects the three-line regional address in place of the provincial
             ' office.
             If frmmenu.dAutoscuole.Item("pref", nRecord).Value.ToString() = "GO" Then
