@@ -184,6 +184,17 @@ Partial Module Mostampe
         cor12.Dispose()
         cor12gis.Dispose()
         cor13gis.Dispose()
+        fontcorpo0.Dispose()
+        fontcorpo1.Dispose()
+        fontcorpo3.Dispose()
+        titolo.Dispose()
+        titolo1.Dispose()
+        cor11.Dispose()
+        cor11g.Dispose()
+        cor12g.Dispose()
+        cor13.Dispose()
+        mypen.Dispose()
+        stringFormat.Dispose()
         font1 = Nothing
         fontcopia = Nothing
         fontcorpo = Nothing
@@ -396,6 +407,19 @@ Partial Module Mostampe
         cor12.Dispose()
         cor12gis.Dispose()
         cor13gis.Dispose()
+        fontcorpo0.Dispose()
+        fontcorpo1.Dispose()
+        fontcorpo3.Dispose()
+        fontcorpo2.Dispose()
+        fontcorpo412.Dispose()
+        titolo.Dispose()
+        titolo1.Dispose()
+        cor11.Dispose()
+        cor11g.Dispose()
+        cor12g.Dispose()
+        cor13.Dispose()
+        mypen.Dispose()
+        stringFormat.Dispose()
         font1 = Nothing
         fontcopia = Nothing
         fontcorpo = Nothing
