@@ -44,6 +44,7 @@ Partial Module Mostampe
         e.Graphics.DrawString("Ge.C.A. Future by WelteVo", f7, Brushes.Black, 7, 7)
         e.Graphics.ResetTransform()
         e.HasMorePages = False
+        f7.Dispose() : f10.Dispose() : f10b.Dispose() : f14b.Dispose() : centro.Dispose()
         Return e
     End Function
 
