@@ -200,6 +200,28 @@ Public Class StampeTests
     End Sub
 
     <Fact>
+    Public Sub RichiestaModuliConLUfficioDellaPrimaScuola()
+        LoginAsOperator()
+        GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)
+        Dim f As New GarbeTo.MENUSTRUMENTI()
+        f.Show()
+        f.listStampe.SelectedIndex = 0
+        f.codautos.SelectedIndex = 1
+        f.nMod1561.Text = "25"
+        Dim pagine As New PreviewPrintController()
+        AddHandler f.documentodastampare.BeginPrint, Sub() f.documentodastampare.PrintController = pagine
+        Using w As New DialogWatcher(AddressOf Conferma)
+            f.btnStampa.PerformClick()
+        End Using
+        ' The school of row 0 is a real one: its office (uffcomp) is the third heading line, right-aligned at y 116.
+        Dim pagina = pagine.GetPreviewPageInfo()(0).Image
+        Using ufficio = New Bitmap(pagina).Clone(New Rectangle(400, 118, 380, 18), Imaging.PixelFormat.Format32bppArgb)
+            Assert.True(Inchiostro(ufficio) > 10)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub CertificatoMedicoConLeRigheDiTitolo()
         Dim c As New GarbeTo.iscrCerMed()
         c.cog.Text = "ZCMROSSI"
