@@ -236,6 +236,14 @@ Public Class NumberBox
             If _value <> value Then
                 valueSet = True
                 DisplayNumber(value, Not Me.Focused)
+                If valueSet Then
+                    ' The text did not change, so OnTextChanged did not run. Store the value here.
+                    valueSet = False
+                    _value = value
+                    _nullableValue = value
+                    OnValueChanged(EventArgs.Empty)
+                    OnNullableValueChanged(EventArgs.Empty)
+                End If
             End If
         End Set
     End Property
