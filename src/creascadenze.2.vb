@@ -1,4 +1,5 @@
 Imports MySql.Data.MySqlClient
+Imports System.Globalization
 
 Partial Public Class creascadenze
     Inherits System.Windows.Forms.Form
@@ -223,30 +224,30 @@ Partial Public Class creascadenze
 
             ' The #...# literal is written month-first, in the form DataView filter expressions
             ' expect for dates.
-            BsPat.Filter = String.Format("scadpat >= #{0:M/dd/yyyy}#",
-                                         datain) & " and " & String.Format("scadpat <= #{0:M/dd/yyyy}#", datafin)
+            BsPat.Filter = String.Format(CultureInfo.InvariantCulture, "scadpat >= #{0:M/dd/yyyy}#",
+                                         datain) & " and " & String.Format(CultureInfo.InvariantCulture, "scadpat <= #{0:M/dd/yyyy}#", datafin)
         End If
         If cmbTipodoc.SelectedIndex = 1 Then
             lPatentiFiltrate.Text = "Patenti C.Q.C. - Scadenze dal " & CStr(datain) & " al " & CStr(datafin)
 
             ' In DataView expressions AND binds tighter than OR. This filter therefore means
             ' (scadm in range) OR (scadp in range).
-            BsPat.Filter = String.Format("scadm >= #{0:M/dd/yyyy}#",
-                                         datain) & " and " & String.Format("scadm <= #{0:M/dd/yyyy}#", datafin) & " or " & String.Format("scadp >= #{0:M/dd/yyyy}#",
-                                         datain) & " and " & String.Format("scadp <= #{0:M/dd/yyyy}#", datafin)
+            BsPat.Filter = String.Format(CultureInfo.InvariantCulture, "scadm >= #{0:M/dd/yyyy}#",
+                                         datain) & " and " & String.Format(CultureInfo.InvariantCulture, "scadm <= #{0:M/dd/yyyy}#", datafin) & " or " & String.Format(CultureInfo.InvariantCulture, "scadp >= #{0:M/dd/yyyy}#",
+                                         datain) & " and " & String.Format(CultureInfo.InvariantCulture, "scadp <= #{0:M/dd/yyyy}#", datafin)
         End If
         If cmbTipodoc.SelectedIndex = 2 Then
             ' Adding the years back makes the label show birthdays, not birth dates.
             lPatentiFiltrate.Text = "Iscritti che compiranno 16 anni dal " & CStr(datain.AddYears(16)) & " al " & CStr(datafin.AddYears(16))
 
-            BsPat.Filter = String.Format("datan >= #{0:M/dd/yyyy}#",
-                                         datain) & " and " & String.Format("datan <= #{0:M/dd/yyyy}#", datafin)
+            BsPat.Filter = String.Format(CultureInfo.InvariantCulture, "datan >= #{0:M/dd/yyyy}#",
+                                         datain) & " and " & String.Format(CultureInfo.InvariantCulture, "datan <= #{0:M/dd/yyyy}#", datafin)
         End If
         If cmbTipodoc.SelectedIndex = 3 Then
             lPatentiFiltrate.Text = "Iscritti che compiranno 18 anni dal " & CStr(datain.AddYears(18)) & " al " & CStr(datafin.AddYears(18))
 
-            BsPat.Filter = String.Format("datan >= #{0:M/dd/yyyy}#",
-                                         datain) & " and " & String.Format("datan <= #{0:M/dd/yyyy}#", datafin)
+            BsPat.Filter = String.Format(CultureInfo.InvariantCulture, "datan >= #{0:M/dd/yyyy}#",
+                                         datain) & " and " & String.Format(CultureInfo.InvariantCulture, "datan <= #{0:M/dd/yyyy}#", datafin)
         End If
         If BsPat.Count > 0 Then
             nessunaseduta.Visible = False
