@@ -1061,7 +1061,7 @@ Partial Public Class Trasmiss
                         Exit Sub
                     Else
 
-                        If iscrdup.propat.Text.Length <> 10 Or (iscrdup.propat.Text.ToString.Substring(0, 2) <> "75") Then
+                        If iscrdup.propat.Text.Length <> 10 OrElse (iscrdup.propat.Text.ToString.Substring(0, 2) <> "75") Then
                             MsgBox("Il protocollo di questo iscritto non è valido per visualizzarne la richiesta.")
                             Exit Sub
                         End If
@@ -1098,7 +1098,7 @@ Partial Public Class Trasmiss
                         Exit Sub
                     Else
 
-                        If iscrPATCQC.propat.Text.Length <> 10 Or (iscrPATCQC.propat.Text.ToString.Substring(0, 2) <> "74") Then
+                        If iscrPATCQC.propat.Text.Length <> 10 OrElse (iscrPATCQC.propat.Text.ToString.Substring(0, 2) <> "74") Then
                             MsgBox("Il protocollo di questo iscritto non è valido per visualizzarne la richiesta.")
                             Exit Sub
                         End If
@@ -1123,7 +1123,7 @@ Partial Public Class Trasmiss
                         Exit Sub
                     Else
 
-                        If iscrPATCQC.propat.Text.Length <> 10 Or (iscrPATCQC.propat.Text.ToString.Substring(0, 2) <> "74") Then
+                        If iscrPATCQC.propat.Text.Length <> 10 OrElse (iscrPATCQC.propat.Text.ToString.Substring(0, 2) <> "74") Then
                             MsgBox("Il protocollo di questo iscritto non è valido per visualizzarne la richiesta.")
                             Exit Sub
                         End If
@@ -1160,7 +1160,7 @@ Partial Public Class Trasmiss
                         MsgBox("L'iscritto non possiede il protocollo, impossibile inviare una richiesta di 'MODIFICA FOTO e FIRMA' al C.E.D. .")
                         Exit Sub
                     End If
-                    If iscrEsame.PROTOCO.Text.Length <> 10 Or (iscrEsame.PROTOCO.Text.ToString.Substring(0, 2) <> "98") Then
+                    If iscrEsame.PROTOCO.Text.Length <> 10 OrElse (iscrEsame.PROTOCO.Text.ToString.Substring(0, 2) <> "98") Then
                         MsgBox("Il protocollo di questo iscritto non è valido per modifcare 'FOTO e FIRMA' al C.E.D..")
                         Exit Sub
                     End If
@@ -1667,7 +1667,7 @@ Partial Public Class Trasmiss
 
                     ' A renewal protocol must be ten characters long with "U1" in positions 3 and
                     ' 4.
-                    If iscrRinnovo.propat.Text.Length <> 10 Or (iscrRinnovo.propat.Text.ToString.Substring(2, 2) <> "U1") Then
+                    If iscrRinnovo.propat.Text.Length <> 10 OrElse (iscrRinnovo.propat.Text.ToString.Substring(2, 2) <> "U1") Then
                         MsgBox("Il protocollo di questo iscritto non è valido per visualizzarne la richiesta.")
                         Exit Sub
                     End If
