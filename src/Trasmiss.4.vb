@@ -417,6 +417,7 @@ Partial Public Class Trasmiss
                         connettiPortalenew.ShowDialog(Me)
 
                         Dim ddato As String = connettiPortalenew.DATO
+                        connettiPortalenew.Dispose()
 
                     End If
 
@@ -764,6 +765,7 @@ Partial Public Class Trasmiss
                         connettiPortalenew.ShowDialog(Me)
 
                         Dim ddato As String = connettiPortalenew.DATO
+                        connettiPortalenew.Dispose()
 
                     End If
 
@@ -1326,6 +1328,7 @@ Partial Public Class Trasmiss
                         connettiPortalenew.ShowDialog(Me)
 
                         Dim ddato As String = connettiPortalenew.DATO
+                        connettiPortalenew.Dispose()
                     End If
                     attesa.Visible = False
 
@@ -1472,6 +1475,7 @@ Partial Public Class Trasmiss
                         fallaEsame.ShowDialog(Me)
 
                         Dim ddato As String = fallaEsame.DATO
+                        fallaEsame.Dispose()
 
 
                     Else
