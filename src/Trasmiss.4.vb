@@ -691,7 +691,7 @@ Partial Public Class Trasmiss
                                                 iscrEsame.statorichiestacod.SelectedItem = prentsx.Rows(0).Item("stato").ToString
                                                 iscrEsame.statorichiesta.SelectedIndex = iscrEsame.statorichiestacod.SelectedIndex
                                             End If
-                                            If prentsx.Rows(0).Item("nreg") > 0 Then iscrEsame.nreg.Text = prentsx.Rows(0).Item("nreg").ToString
+                                            If Not IsDBNull(prentsx.Rows(0).Item("nreg")) AndAlso prentsx.Rows(0).Item("nreg") > 0 Then iscrEsame.nreg.Text = prentsx.Rows(0).Item("nreg").ToString
                                             If Not IsDBNull(prentsx.Rows(0).Item("STATO")) Then iscrEsame.statorichiestacod.Text = prentsx.Rows(0).Item("STATO").ToString
 
                                             If Not IsDBNull(prentsx.Rows(0).Item("datareg")) Then iscrEsame.datreg.MyDate.Text = prentsx.Rows(0).Item("datareg")
