@@ -11,7 +11,7 @@ Partial Public Class dettaglio
 
         ' Any runtime error skips to the next statement, so one bad field cannot stop the rest
         ' from loading. That field just stays unchanged. This covers a date CDate cannot parse
-        ' under the current culture and a category name shorter than 14 characters.
+        ' under the current culture.
         On Error Resume Next
 
         Dim doc As New XmlDocument
@@ -344,7 +344,7 @@ Partial Public Class dettaglio
                 For k As Integer = 0 To node.ChildNodes.Count - 1
                     ' "pren:categoria" is 14 characters. The rest of the name is the category
                     ' suffix; for example, "pren:categoriaB" gives "B".
-                    If node.ChildNodes.Item(k).Name.Substring(0, 14) = "pren:categoria" Then
+                    If node.ChildNodes.Item(k).Name.StartsWith("pren:categoria", StringComparison.Ordinal) Then
                         For j As Integer = 0 To vmatrPatR.Count - 1
                             ' The control's name minus its first three characters must equal that
                             ' suffix exactly. A control whose name does not follow this pattern is
