@@ -363,7 +363,7 @@ Partial Public Class dettaglio
             For Each s As XmlNode In xdoc.GetElementsByTagName("pren:datiAbilitazione")
                 For p = 0 To s.ChildNodes.Count - 1
 
-                    If s.ChildNodes.Item(p).Name.Substring(0, 14) = "pren:categoria" Then
+                    If s.ChildNodes.Item(p).Name.StartsWith("pren:categoria", StringComparison.Ordinal) Then
 
                         For u = 0 To vmatrPatR.Count - 1
 
