@@ -115,9 +115,11 @@ ESCI:
                 ' home page. An empty login-user element is ignored.
                 If htmlEle.Id = "login-user" And Not Trim(htmlEle.OuterText) = "" Then
                     If InStr(htmlEle.InnerHtml.ToString, My.Settings.urlministero & "web/portale-automobilista/homepage-professionista") Then
-                        TROVX1 = True
-                        cosa = "loggato"
-                        GoTo ESCI1
+                        TROVX1 = InStr(htmlEle.InnerHtml.ToString, My.Settings.urlministero & "web/portale-automobilista/homepage-professionista") > 0
+                        If TROVX1 Then
+                            cosa = "loggato"
+                            GoTo ESCI1
+                        End If
                     End If
                 End If
                 If InStr(htmlEle.GetAttribute("classname").ToString, "errore-desc") Or
@@ -150,9 +152,11 @@ ESCI1:
             End If
             If htmlEle.Id = "login-user" And Not Trim(htmlEle.OuterText) = "" Then
                 If InStr(htmlEle.InnerHtml.ToString, My.Settings.urlministero & "web/portale-automobilista/homepage-professionista") Then
-                    TROVX1 = True
-                    cosa = "loggato"
-                    Exit For
+                    TROVX1 = InStr(htmlEle.InnerHtml.ToString, My.Settings.urlministero & "web/portale-automobilista/homepage-professionista") > 0
+                    If TROVX1 Then
+                        cosa = "loggato"
+                        Exit For
+                    End If
                 End If
             End If
             If InStr(htmlEle.GetAttribute("classname").ToString, "errore-desc") Or
@@ -289,9 +293,11 @@ ESCI3:
                         Return ""
                     End If
                     If htmlEle.Id = "label.menu.cqc.pat.ita.pren" Then
-                        cosa = "aule"
-                        TROVX1 = True
-                        GoTo ESCI4
+                        TROVX1 = (htmlEle.Id = "label.menu.cqc.pat.ita.pren")
+                        If TROVX1 Then
+                            cosa = "aule"
+                            GoTo ESCI4
+                        End If
                     ElseIf InStr(htmlEle.GetAttribute("classname").ToString, "errore-desc") Or
                        InStr(htmlEle.GetAttribute("classname").ToString, "errori") Then
                         messag = htmlEle.OuterText
