@@ -220,6 +220,27 @@ Public Class AnagrafeTests
     End Sub
 
     <Fact>
+    Public Sub RiepilogoAddebitaGliEsamiPraticiOltreGliInclusi()
+        ' A statino not yet registered and two driving-test bookings, one of them included by the PP row.
+        Dim id = Candidato("ESAMIANA", "IN")
+        Sql("INSERT INTO statini (statino, iscritti_cod_ana, datains) VALUES ('FR779',@p0,CURDATE())", id)
+        Sql("INSERT INTO newprezzi (iscritti_cod_ana, descr, coddett, importo, escl) VALUES (@p0,'ESAME PRATICO','PP',40,1)", id)
+        For Each giorno In {"2026-01-10", "2026-02-10"}
+            Sql("INSERT INTO sedute (desame, tipo) VALUES (@p0,'G')", giorno)
+            Sql("INSERT INTO esacand (sedute_idseduta, iscritti_cod_ana) SELECT MAX(idseduta), @p0 FROM sedute", id)
+        Next
+        Dim r As New GarbeTo.frmRiepilogo()
+        r.codicecandidato.Text = id.ToString
+        Using w As New DialogWatcher
+            r.Show()
+            Application.DoEvents()
+            Assert.True(w.Seen.Count = 0, String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal(40D.ToString("c"), r.TOTCOSTIISCR.Text)
+        r.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub FogliRosaPatentiEsamiEScelta()
         Dim id = Candidato("SCHERMIANA", "IN")
         Sql("INSERT INTO statini (statino, iscritti_cod_ana, datains) VALUES ('FR777',@p0,CURDATE())", id)
