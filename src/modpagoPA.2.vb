@@ -118,7 +118,10 @@ uscita:
                     stresito = "Attenzione, la richiesta con Identificativo " + strIdRich + " risulta con stato 'PAGATA' e per tanto non verrà cancellata fino a quando non verrà bruciata."
                 Else
                     strresp = json.putDatapagopa("pagamenti/sh/v1/cassetto/cancellarichiesta/" + strIdRich, pagoToken(nposaut))
-                    If strresp <> "" Then
+                    If InStr(strresp.ToUpper, "ESITO") Then xmlresp = JsonConvert.DeserializeXmlNode(strresp, "root")
+                    If InStr(strresp.ToUpper, "ESITO") AndAlso xmlresp.GetElementsByTagName("codice").Count > 0 AndAlso xmlresp.GetElementsByTagName("codice").Item(0).InnerText = "KO" Then
+                        stresito = "La richiesta non è andata a buon fine." + vbLf + "'" + xmlresp.GetElementsByTagName("descrizione").Item(0).InnerText + "'"
+                    ElseIf strresp <> "" Then
                         If tipo = "21" Then fmchiamante.IdRichpaes.Text = "" Else fmchiamante.idRichPA.Text = ""
                     End If
                 End If
