@@ -154,8 +154,7 @@ Partial Module modpagoPA
             CliIUV.Headers("content-type") = "application/json"
             CliIUV.Headers(HttpRequestHeader.Authorization) = "Bearer " & pagoToken(nposAut)
 
-            ' The request body is encoded as UTF-8. The response is decoded with
-            ' Encoding.Default, the machine's ANSI code page.
+            ' The request body is encoded as UTF-8, and the response is decoded the same way.
             Dim requestData As Byte() = Encoding.UTF8.GetBytes(JsonConvert.SerializeObject(root, Newtonsoft.Json.Formatting.None))
             jsonResponse = Encoding.UTF8.GetString(requestData)
 
@@ -163,7 +162,7 @@ Partial Module modpagoPA
             ' WebClient throws on a non-success HTTP status, so such replies surface through the
             ' Catch as a message.
             Dim responseData As Byte() = CliIUV.UploadData(My.Settings.urlpagopa & "pagamenti/sh/v1/cassetto/inserimentospontaneosync", "post", requestData)
-            jsonResponse = Encoding.Default.GetString(responseData)
+            jsonResponse = Encoding.UTF8.GetString(responseData)
 
         Catch ex As Exception
             esito = "Errore durante l'invio della richiesta :" & vbLf & ex.Message
