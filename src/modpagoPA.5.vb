@@ -141,12 +141,11 @@ Partial Module modpagoPA
       objWebClient.Headers("content-type") = "application/json"
       objWebClient.Headers(HttpRequestHeader.Authorization) = "Bearer " & pagoToken(nposAut)
       Dim js As String = JsonConvert.SerializeObject(root, Newtonsoft.Json.Formatting.None)
-      ' Encoding.Default is the system ANSI code page, used both to encode the body and to decode
-      ' the reply.
-      Dim data() As Byte = Encoding.Default.GetBytes(js)
-      strrestituito = Encoding.Default.GetString(data)
+      ' UTF-8 is used both to encode the body and to decode the reply.
+      Dim data() As Byte = Encoding.UTF8.GetBytes(js)
+      strrestituito = Encoding.UTF8.GetString(data)
       result = objWebClient.UploadData(My.Settings.urlpagopa & "pagamenti/sh/v1/cassetto/inserimentospontaneosync", "post", data)
-      strrestituito = Encoding.Default.GetString(result)
+      strrestituito = Encoding.UTF8.GetString(result)
     Catch ex As Exception
       xMsg = "Errore durante l'invio della richiesta :" & Chr(10) & ex.Message
     End Try
