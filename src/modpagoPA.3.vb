@@ -132,14 +132,14 @@ Partial Module modpagoPA
             webClient.Headers("content-type") = "application/json"
             webClient.Headers(HttpRequestHeader.Authorization) = "Bearer " & pagoToken(nposAut)
             'Serialize the object to a Json string
-            Dim requestBytes As Byte() = Text.Encoding.Default.GetBytes(Newtonsoft.Json.JsonConvert.SerializeObject(cont, Newtonsoft.Json.Formatting.None))
+            Dim requestBytes As Byte() = Text.Encoding.UTF8.GetBytes(Newtonsoft.Json.JsonConvert.SerializeObject(cont, Newtonsoft.Json.Formatting.None))
 
-            requestJson = Text.Encoding.Default.GetString(requestBytes)
+            requestJson = Text.Encoding.UTF8.GetString(requestBytes)
 
             'Upload the JSON string with UploadData() method
             response = webClient.UploadData(My.Settings.urlpagopa & "pagamenti/sh/v1/cassetto/inserimentospontaneosync/contoterzi", "post", requestBytes)
 
-            textreply = System.Text.Encoding.Default.GetString(response)
+            textreply = System.Text.Encoding.UTF8.GetString(response)
 
         Catch ex As Exception
             SerStringa = "Errore durante l'invio della richiesta :" & vbLf & ex.Message
