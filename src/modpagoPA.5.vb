@@ -214,9 +214,9 @@ Partial Module modpagoPA
                 End If
               End If
             End If
-          Else
-            xMsg = "Il sistema di pagamento ha restituito un messaggio inaspettato." & Chr(10) & strrestituito
           End If
+        Else
+          xMsg = "Il sistema di pagamento ha restituito un messaggio inaspettato." & Chr(10) & strrestituito
         End If
       End If
 
