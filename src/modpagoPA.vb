@@ -191,10 +191,8 @@ Partial Module modpagoPA
                                         End If
                                     Next
                                     ' This strips the final " + ". If a request has no listaIuv
-                                    ' importo, ccliste is empty and Substring throws. The catch
-                                    ' below then shows the message, and the remaining requests are
-                                    ' not stored.
-                                    ccliste = ccliste.Substring(0, ccliste.Length - 3)
+                                    ' importo, ccliste stays empty.
+                                    If ccliste <> "" Then ccliste = ccliste.Substring(0, ccliste.Length - 3)
                                     ' The upsert lets the same cart be refreshed repeatedly,
                                     ' overwriting the stored request instead of failing on the
                                     ' key.
