@@ -20,9 +20,9 @@ Partial Public Class cassa
         elImp.Text = CDbl(eledettfree.Item("eledettfreeimpo", eledettfree.CurrentRow.Index).Value.ToString).ToString("C")
         For k = 0 To elIva.Items.Count - 1
             ' Each elIva item must begin with its VAT code in the first two characters. The
-            ' comparison trims that prefix, so a one-digit code padded with a space still matches
-            ' the grid value.
-            If eledettfree.Item("eledettfreeiva", eledettfree.CurrentRow.Index).Value.ToString = elIva.Items.Item(k).ToString.Substring(0, 2).Trim Then elIva.SelectedIndex = k : Exit For
+            ' comparison trims that prefix and the grid value, so a one-digit code padded with a
+            ' space still matches.
+            If eledettfree.Item("eledettfreeiva", eledettfree.CurrentRow.Index).Value.ToString.Trim = elIva.Items.Item(k).ToString.Substring(0, 2).Trim Then elIva.SelectedIndex = k : Exit For
         Next
         gbAddDett.Visible = True
         ' The list stays disabled while the edit panel is open, so the selected row cannot change
