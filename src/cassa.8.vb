@@ -274,7 +274,7 @@ Partial Public Class cassa
                 Await cli.GetAsync(url & "portale/web/guest")
                 Dim pagina As New HtmlDocument
                 pagina.LoadHtml(Await (Await cli.PostAsync(url & "portale/home?p_p_id=58&p_p_lifecycle=1&p_p_state=normal&p_p_mode=view&p_p_col_id=column-1&p_p_col_pos=3&p_p_col_count=4&_58_struts_action=%2Flogin%2Flogin",
-                    modulo("_58_login=" & dato("cfdc") & "&_58_password=" & DecryptData(dato("passdc")) & "&_58_pin=" & DecryptData(dato("pindc"))))).Content.ReadAsStringAsync())
+                    modulo("_58_login=" & dato("cfdc") & "&_58_password=" & WebUtility.UrlEncode(DecryptData(dato("passdc"))) & "&_58_pin=" & WebUtility.UrlEncode(DecryptData(dato("pindc")))))).Content.ReadAsStringAsync())
                 If pagina.GetElementbyId("utente") Is Nothing OrElse Not pagina.GetElementbyId("utente").InnerText.Contains(dato("cfdc")) Then
                     messag = "Impossibile procedere con l'operazione di invio." & vbLf & "I dati di accesso ai servizi dell'AdE per l'autoscuola selezionata non sono validi. Verificare e riprovare."
                     Return Nothing
