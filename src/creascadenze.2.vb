@@ -57,7 +57,7 @@ Partial Public Class creascadenze
                 commgeca.Connection = mycn
 
                 ' sTipo must match the cmbTipodoc item text exactly. If no branch matches, the
-                ' command text stays empty, the query fails, and only messag is set.
+                ' command text stays empty, the query fails, and its error is shown.
                 If sTipo = "COMPIMENTO 16 ANNI" Then
                     ' Birth year of those turning 16 in the chosen year. For example, 2026 gives
                     ' 2010.
@@ -86,8 +86,8 @@ Partial Public Class creascadenze
                 End If
                 commgeca.CommandText = sqlstring
 
-                ' If loading fails, the grid and BsPat keep their previous data source. The error
-                ' is only written to messag.
+                ' If loading fails, the grid and BsPat keep their previous data source, and the
+                ' error is shown at the end.
                 Try
                     Using myreader As MySqlDataReader = commgeca.ExecuteReader
                         mdb.Load(myreader)
@@ -103,6 +103,10 @@ Partial Public Class creascadenze
             messag = "Errore Connessione Archivi :" & vbLf & ex.Message
         End Try
         commgeca.Dispose()
+        If messag <> "" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+        End If
     End Sub
 
     Private Sub creascadenze_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
