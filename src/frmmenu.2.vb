@@ -294,12 +294,13 @@ Partial Public Class frmmenu
                 Dim uri As Uri = New Uri(uriString)
                 client.OpenRead(uri)
                 Dim Lines As String = New StreamReader(client.OpenRead(uri)).ReadToEnd
-                ' The online version is stripped of dots the same way as ProductVersion. A reply
-                ' that is not purely numeric fails IsNumeric and is ignored with no message.
+                ' The versions are compared part by part. The dots are stripped only for the
+                ' tests on the text: a reply that is not purely numeric fails IsNumeric and is
+                ' ignored with no message.
+                Dim pubblicata As String = Lines.Trim
                 Lines = Replace(Lines, ".", "")
-                Dim AppOtionalVersionNum As String = Replace(Application.ProductVersion.ToString, ".", "")
                 If IsNumeric(Lines) Then
-                    If CInt(Lines) > CInt(AppOtionalVersionNum) Then
+                    If New Version(pubblicata) > New Version(Application.ProductVersion) Then
 
                         ' A downloaded version ending in 9 sets Tag to "END" and uses the text
                         ' saying INDIETRO closes the program. Any other version keeps Tag empty
