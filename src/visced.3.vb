@@ -152,12 +152,12 @@ Partial Public Class visced
                     ricstatorichpat.Focus()
                     Exit Sub
                 End If
-                If dalPat.MyDate.Text = "  /  /    " Then
+                If Not IsDate(dalPat.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' da cui iniziare la ricerca.", MsgBoxStyle.OkOnly)
                     dalPat.Focus()
                     Exit Sub
                 End If
-                If AlPat.MyDate.Text = "  /  /    " Then
+                If Not IsDate(AlPat.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' di fine ricerca.", MsgBoxStyle.OkOnly)
                     AlPat.Focus()
                     Exit Sub
@@ -229,12 +229,12 @@ Partial Public Class visced
                     ricstatorichrinn.Focus()
                     Exit Sub
                 End If
-                If DalRinn.MyDate.Text = "  /  /    " Then
+                If Not IsDate(DalRinn.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' da cui iniziare la ricerca.", MsgBoxStyle.OkOnly)
                     DalRinn.Focus()
                     Exit Sub
                 End If
-                If AlRinn.MyDate.Text = "  /  /    " Then
+                If Not IsDate(AlRinn.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' di fine ricerca.", MsgBoxStyle.OkOnly)
                     AlRinn.Focus()
                     Exit Sub
@@ -306,7 +306,7 @@ Partial Public Class visced
                     ricstatorichpatcqc.Focus()
                     Exit Sub
                 End If
-                If dalpatcqc.MyDate.Text = "  /  /    " Then
+                If Not IsDate(dalpatcqc.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' da cui iniziare la ricerca.", MsgBoxStyle.OkOnly)
                     dalpatcqc.Focus()
                     Exit Sub
@@ -379,7 +379,7 @@ Partial Public Class visced
                     ricstatorichcqccard.Focus()
                     Exit Sub
                 End If
-                If dalpatcqccard.MyDate.Text = "  /  /    " Then
+                If Not IsDate(dalpatcqccard.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' da cui iniziare la ricerca.", MsgBoxStyle.OkOnly)
                     dalpatcqccard.Focus()
                     Exit Sub
@@ -419,12 +419,12 @@ Partial Public Class visced
             End If
 
             If cm3.Checked Then
-                If dalCM.MyDate.Text = "  /  /    " Then
+                If Not IsDate(dalCM.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' da cui iniziare la ricerca.", MsgBoxStyle.OkOnly)
                     dalCM.Focus()
                     Exit Sub
                 End If
-                If alCM.MyDate.Text = "  /  /    " Then
+                If Not IsDate(alCM.MyDate.Text) Then
                     MsgBox("Digitare la 'Data' di fine ricerca.", MsgBoxStyle.OkOnly)
                     alCM.Focus()
                     Exit Sub
