@@ -238,7 +238,7 @@ Public Class GuideTests
         g.Show()
         Assert.Equal("GIALLITEO", g.eleCandidati("elecognome", 0).Value)
         Assert.Equal("IDONEO", g.eleCandidati("eleesito", 0).Value)
-        ' Deleting the session: no other passed session is left, the foglio-rosa dates stay.
+        ' Deleting the session: no other passed session is left, the foglio-rosa dates are cleared.
         GarbeTo.modulo.livcooper = 1
         Using w As New DialogWatcher()
             g.Button5.PerformClick()
@@ -250,6 +250,7 @@ Public Class GuideTests
         End Using
         Assert.Equal(0, Sql("select * from sedute where idseduta = @p0", idsed).Rows.Count)
         Assert.Equal(0, Sql("select * from esacand where sedute_idseduta = @p0", idsed).Rows.Count)
+        Assert.True(IsDBNull(Sql("select scadfrosa from statini where iscritti_cod_ana = @p0", cod).Rows(0)(0)))
     End Sub
 
     <Fact>
