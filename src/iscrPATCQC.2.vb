@@ -189,9 +189,9 @@ Partial Public Class iscrPATCQC
                 If totrighe Then
                     ' Tells riccomuni which field is being looked up: 0 for Locn, 1 for Locr, 2
                     ' for LocSped.
-                    If sender.name = "Locn" Then riccomuni.posizione.Text = "0"
-                    If sender.name = "Locr" Then riccomuni.posizione.Text = "1"
-                    If sender.name = "LocSped" Then riccomuni.posizione.Text = "2"
+                    If sender.name = "Locn" Then riccomuni.posizione.Text = "0" : PROVN.SelectedIndex = 0
+                    If sender.name = "Locr" Then riccomuni.posizione.Text = "1" : PROVR.SelectedIndex = 0
+                    If sender.name = "LocSped" Then riccomuni.posizione.Text = "2" : ProvSped.SelectedIndex = 0
                     riccomuni.eleComuni.DataSource = tcitta
                     riccomuni.ShowDialog(Me)
                     If sender.name = "Locn" Then
