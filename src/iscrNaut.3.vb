@@ -150,8 +150,8 @@ Partial Public Class iscrNaut
                 If aggiu Then
                     ' The value tells riccomuni which caller opened it: "0" for birth, "1" for
                     ' residence.
-                    If sender.name = "Locn" Then riccomuni.posizione.Text = "0"
-                    If sender.name = "Locr" Then riccomuni.posizione.Text = "1"
+                    If sender.name = "Locn" Then riccomuni.posizione.Text = "0" : PROVN.SelectedIndex = 0
+                    If sender.name = "Locr" Then riccomuni.posizione.Text = "1" : PROVR.SelectedIndex = 0
                     riccomuni.eleComuni.DataSource = dataTables
                     riccomuni.ShowDialog(Me)
                     If sender.name = "Locn" Then
