@@ -348,8 +348,8 @@ Partial Public Class iscrNaut
             'controllo se corrisponde ai dati inseriti
             If Trim(cog.Text) = "" Then Exit Sub
             If Trim(Nom.Text) = "" Then Exit Sub
-            ' This is the text of an empty date mask.
-            If datn.MyDate.Text = "  /  /    " Then Exit Sub
+            ' "  /  /    " is the text of an empty date mask; a partly typed date is skipped too.
+            If datn.MyDate.Text = "  /  /    " Or Not IsDate(datn.MyDate.Text) Then Exit Sub
             If SEX = "" Then Exit Sub
             If CODCODF.Text = "" Then Exit Sub
             Dim codfiscres As String
