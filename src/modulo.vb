@@ -598,6 +598,7 @@ Public Module modulo
         End If
         If dt.Rows.Count > 1 Then
             riccomuni.posizione.Text = If(nome = "Locn", "0", If(nome = "Locr", "1", If(nome = "LocSped", "2", nome)))
+            prov.SelectedIndex = 0
             riccomuni.eleComuni.DataSource = dt
             riccomuni.ShowDialog(frm)
             Return prov.SelectedIndex > 0
