@@ -1031,7 +1031,7 @@ Public Module modulo
         End If
         If Not ValidCF(cf.Text) Then Return MsgBox("Il codice fiscale risulta errato, mantenerlo comunque ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes
         Dim datn = CType(ctlis(frm, "datn"), MiaData).MyDate.Text, codcat = ctlis(frm, "CODCODF").Text
-        If ctlis(frm, "cog").Text.Trim = "" Or ctlis(frm, "Nom").Text.Trim = "" Or datn = "  /  /    " Or sex = "" Or codcat = "" Then Return True
+        If ctlis(frm, "cog").Text.Trim = "" Or ctlis(frm, "Nom").Text.Trim = "" Or datn = "  /  /    " Or Not IsDate(datn) Or sex = "" Or codcat = "" Then Return True
         Dim calcolato As String = CalcCF(ctlis(frm, "cog").Text, ctlis(frm, "Nom").Text, CDate(datn), sex, codcat)
         If Len(Trim(calcolato)) = 16 AndAlso calcolato <> cf.Text AndAlso
             MsgBox("Il codice fiscale inserito risulta valido ma non coincide con quello risultante dai dati inseriti, lo correggo ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then cf.Text = calcolato
