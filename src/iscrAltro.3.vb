@@ -382,7 +382,7 @@ Partial Public Class iscrAltro
             Else
                 ' "  /  /    " is the date mask with nothing typed. The recheck runs only when
                 ' every input to CalcCF is present.
-                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And SEX <> "" And CODCODF.Text <> "" Then
+                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And IsDate(datn.MyDate.Text) And SEX <> "" And CODCODF.Text <> "" Then
                     Dim codca As String = CalcCF(cog.Text, Nom.Text, datn.MyDate.Text, SEX, CODCODF.Text)
 
                     'che comunque sia calcolabile
