@@ -417,7 +417,7 @@ Partial Public Class iscrEsame
             Else
                 ' The code is recomputed only when every input is present. The birth date counts
                 ' as empty when its text equals the blank mask "  /  /    ".
-                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And SEX <> "" And CODCODF.Text <> "" Then
+                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And IsDate(datn.MyDate.Text) And SEX <> "" And CODCODF.Text <> "" Then
 
                     coddig = CalcCF(cog.Text, Nom.Text, datn.MyDate.Text, SEX, CODCODF.Text)
 
