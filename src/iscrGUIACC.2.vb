@@ -180,7 +180,7 @@ Partial Public Class iscrGUIACC
             Else
                 ' The cross-check runs only when surname, name, birth date, sex and CODCODF are
                 ' all filled. "  /  /    " is the empty date mask.
-                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And SEX <> "" And CODCODF.Text <> "" Then
+                If Trim(cog.Text) <> "" And Trim(Nom.Text) <> "" And datn.MyDate.Text <> "  /  /    " And IsDate(datn.MyDate.Text) And SEX <> "" And CODCODF.Text <> "" Then
 
                     Dim cff2 As String = CalcCF(cog.Text, Nom.Text, datn.MyDate.Text, SEX, CODCODF.Text)
                     ' The comparison is exact and case-sensitive. The user is offered the
