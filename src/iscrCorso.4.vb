@@ -100,7 +100,7 @@ Partial Public Class iscrCorso
     Private Sub cog_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SESSO.Validating, datn.Validating, Nom.Validating, cog.Validating
         ' The handler is shared by four controls, but only leaving the birth date does anything.
         ' The age is worked out against today's date with the time part dropped.
-        If sender.Equals(datn) And datn.MyDate.Text <> "  /  /    " Then
+        If sender.Equals(datn) And datn.MyDate.Text <> "  /  /    " And IsDate(datn.MyDate.Text) Then
             Dim dateti As DateTime = CDate(datn.MyDate.Text)
             dateti = DateAdd("d", 1, dateti)
             eta = modulo.CalcolaEtascad(CDate(datn.MyDate.Text), CDate(Now.ToShortDateString))
