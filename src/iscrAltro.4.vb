@@ -78,8 +78,7 @@ Partial Public Class iscrAltro
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCF.Click
         ' An Italian birthplace takes precedence. The foreign state is used only when no province
-        ' is selected. CODCODF is not cleared first, so a lookup that finds no row keeps the
-        ' earlier value.
+        ' is selected. A lookup that finds no row leaves CODCODF empty.
         If Me.PROVN.SelectedIndex > 0 Then
             If Trim(Me.Locn.Text) <> "" Then
                 Dim aliascom = "SELECT cittaecod.comune, cittaecod.codf, province.sigla from cittaecod INNER JOIN province on cittaecod.codprov = province.codprov where cittaecod.comune = ? and province.sigla = ?"
@@ -104,8 +103,9 @@ Partial Public Class iscrAltro
                             tbl.Load(reader)
                         End Using
 
+                        ' No row or a null catasto code leaves CODCODF empty.
+                        Me.CODCODF.Text = ""
                         If tbl.Rows.Count > 0 Then
-                            ' A null catasto code leaves CODCODF unchanged.
                             If Not IsDBNull(tbl.Rows(0)("codf")) Then
                                 Me.CODCODF.Text = tbl.Rows(0)("codf").ToString
                             End If
