@@ -205,8 +205,8 @@ Public Function controlli()
                         Using Reader As OleDbDataReader = cmd.ExecuteReader()
                             table.Load(Reader)
                         End Using
-                        ' Only the first matching row is used. With no match, CODCODF keeps its
-                        ' previous value.
+                        ' Only the first matching row is used. With no match, CODCODF is cleared.
+                        CODCODF.Text = ""
                         If table.Rows.Count > 0 Then
                             If Not IsDBNull(table.Rows(0)("codf")) Then
                                 CODCODF.Text = table.Rows(0)("codf").ToString
