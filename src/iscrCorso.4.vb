@@ -133,7 +133,8 @@ Partial Public Class iscrCorso
                         Using Reader As OleDbDataReader = command.ExecuteReader
                             dati.Load(Reader)
                         End Using
-                        ' When no row matches, CODCODF keeps whatever it held before.
+                        ' When no row matches, CODCODF is cleared.
+                        CODCODF.Text = ""
                         If dati.Rows.Count > 0 Then
 
                             If Not IsDBNull(dati.Rows(0)("codf")) Then
