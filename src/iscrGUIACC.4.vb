@@ -286,8 +286,8 @@ Partial Public Class iscrGUIACC
                             mydatatablecodf.Load(mydatareadercodf)
 
                         End Using
-                        ' When no row or a null code comes back, CODCODF keeps whatever it showed
-                        ' before.
+                        ' When no row or a null code comes back, CODCODF is cleared.
+                        CODCODF.Text = ""
                         If mydatatablecodf.Rows.Count > 0 Then
                             If Not IsDBNull(mydatatablecodf.Rows(0)("codf")) Then
                                 CODCODF.Text = mydatatablecodf.Rows(0)("codf").ToString()
