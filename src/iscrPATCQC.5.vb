@@ -131,8 +131,9 @@ Partial Public Class iscrPATCQC
                         Using readerC As OleDbDataReader = cmdC.ExecuteReader()
                             res.Load(readerC)
                         End Using
-                        ' Only the first matching row is used. If nothing matches, CODCODF keeps
-                        ' whatever cadastral code it already held.
+                        ' Only the first matching row is used. If nothing matches, CODCODF is
+                        ' cleared.
+                        CODCODF.Text = ""
                         If res.Rows.Count > 0 Then 'salvo solo se ho trovato un solo record
 
                             If Not IsDBNull(res.Rows(0)("codf")) Then
