@@ -1506,7 +1506,7 @@ Public Module modulo
                     cmd.Parameters.AddWithValue("@sigla", CStr(c("PROVN").SelectedItem))
                     Dim dati As New DataTable
                     Using r = cmd.ExecuteReader : dati.Load(r) : End Using
-                    If dati.Rows.Count > 0 AndAlso Not IsDBNull(dati.Rows(0)("codf")) Then c("CODCODF").Text = dati.Rows(0)("codf").ToString
+                    c("CODCODF").Text = If(dati.Rows.Count > 0 AndAlso Not IsDBNull(dati.Rows(0)("codf")), dati.Rows(0)("codf").ToString, "")
                 End Using
             Catch ex As Exception
                 MessageBox.Show("Errore archivio 'CITTA' : " & vbLf & ex.Message)
