@@ -1305,7 +1305,7 @@ Partial Class sistArchivi
         Me.presteccod1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.presteccod1.Font = New System.Drawing.Font("Times New Roman", 12!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.presteccod1.FormattingEnabled = true
-        Me.presteccod1.Items.AddRange(New Object() {"99|99|", "00|00|", "00|01|", "01|00|", "01|01|", "02|01|", "03|01|", "04|01|", "05|01|", "06|01|", "07|01|", "00|02|", "01|02|", "02|02|", "00|03|", "01|03|", "02|03|", "01|P5|", "02|P5|", "03|P5|", "04|P5|", "05|P5|", "06|P5|", "07|P5|", "08|P5|", "00|61|", "00|62|", "00|63|", "00|64|", "00|65|", "00|66|", "00|67|", "00|68|", "00|69|"})
+        Me.presteccod1.Items.AddRange(New Object() {"99|99|", "00|00|", "01|00|", "00|01|", "01|01|", "02|01|", "03|01|", "04|01|", "05|01|", "06|01|", "07|01|", "00|02|", "01|02|", "02|02|", "00|03|", "01|03|", "02|03|", "01|P5|", "02|P5|", "03|P5|", "04|P5|", "05|P5|", "06|P5|", "07|P5|", "08|P5|", "00|61|", "00|62|", "00|63|", "00|64|", "00|65|", "00|66|", "00|67|", "00|68|", "00|69|"})
         Me.presteccod1.Location = New System.Drawing.Point(1181, 266)
         Me.presteccod1.Name = "presteccod1"
         Me.presteccod1.Size = New System.Drawing.Size(58, 27)
