@@ -557,6 +557,8 @@ Partial Class iscrEsame
                             ' editable and untouched; any other pref is copied in and locked.
                             If Not IsDBNull(dt.Rows(0).Item("mctc")) AndAlso Trim(dt.Rows(0).Item("mctc").ToString) <> "" Then
                                 prefprot.Text = dt.Rows(0).Item("mctc").ToString
+                            ElseIf codautos.SelectedIndex <= 0 Then
+                                ' No school is selected, so there is no pref to read.
                             ElseIf frmmenu.dAutoscuole.Item("pref", codautos.SelectedIndex - 1).Value.ToString = "RM" Then
                                 prefprot.Enabled = True
                             Else
