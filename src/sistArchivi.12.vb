@@ -201,7 +201,7 @@ Partial Public Class sistArchivi
                         Next
                         ' The numbering and the fetch order below follow this sort by the date
                         ' column.
-                        eleRicerca.Sort(eledatarec, ComponentModel.ListSortDirection.Ascending)
+                        eleRicerca.Sort(New ConfrontaDataRec())
                         For i As Integer = 0 To eleRicerca.RowCount - 1
                             ' Every row takes its login values from the selected school's row,
                             ' again at SelectedIndex - 1. Each fetch call below reads them back
@@ -334,7 +334,7 @@ Partial Public Class sistArchivi
                             If dt.Rows.Count > 0 Then eleRicerca.Rows.RemoveAt(ricrow)
                             dt.Dispose()
                         Next
-                        eleRicerca.Sort(eledatarec, ComponentModel.ListSortDirection.Ascending)
+                        eleRicerca.Sort(New ConfrontaDataRec())
                         For i As Integer = 0 To eleRicerca.RowCount - 1
                             eleRicerca.Item("eleutente", i).Value = frmmenu.dAutoscuole.Item("usport", codautos.SelectedIndex - 1).Value.ToString
                             eleRicerca.Item("elepassword", i).Value = frmmenu.dAutoscuole.Item("pasportdec", codautos.SelectedIndex - 1).Value.ToString
@@ -450,7 +450,7 @@ Partial Public Class sistArchivi
                             If dt.Rows.Count > 0 Then eleRicerca.Rows.RemoveAt(ricrow)
                             dt.Dispose()
                         Next
-                        eleRicerca.Sort(eledatarec, ComponentModel.ListSortDirection.Ascending)
+                        eleRicerca.Sort(New ConfrontaDataRec())
                         For i As Integer = 0 To eleRicerca.RowCount - 1
                             eleRicerca.Item("eleutente", i).Value = frmmenu.dAutoscuole.Item("usport", codautos.SelectedIndex - 1).Value.ToString
                             eleRicerca.Item("elepassword", i).Value = frmmenu.dAutoscuole.Item("pasportdec", codautos.SelectedIndex - 1).Value.ToString
