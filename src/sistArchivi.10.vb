@@ -665,8 +665,8 @@ Partial Public Class sistArchivi
                             commgecax.Parameters("@descrizione").Value = testoossu
                             ' The reminder becomes active 15 days after the effective date, so a
                             ' request effective on the 1st is due on the 16th. An empty effective
-                            ' date makes CDate throw and rolls back the whole request.
-                            commgecax.Parameters("@dataattivazione").Value = Format(CDate(dataeff).AddDays(15), "yyyy-MM-dd")
+                            ' date is stored as NULL, as in the other inserts.
+                            commgecax.Parameters("@dataattivazione").Value = If(dataeff <> "", CObj(Format(CDate(dataeff).AddDays(15), "yyyy-MM-dd")), DBNull.Value)
                             commgecax.ExecuteNonQuery()
                         End If
                     End If
