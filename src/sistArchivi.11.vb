@@ -545,10 +545,8 @@ Partial Public Class sistArchivi
                                 tannot3 = ""
                                 tannot4 = ""
                                 tannot5 = ""
-                                ' Each child of datiAbilitazione must have a name at least 14
-                                ' characters long, or Substring throws and the import rolls back.
                                 ' Only children named pren:categoria... produce a row.
-                                If dabil.ChildNodes.Item(i6).Name.Substring(0, 14) = "pren:categoria" Then
+                                If dabil.ChildNodes.Item(i6).Name.StartsWith("pren:categoria") Then
                                     ' The category is whatever follows the prefix:
                                     ' "pren:categoriaB" gives "B", and "pren:categoriaC1E" gives
                                     ' "C1E".
