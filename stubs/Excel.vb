@@ -1,5 +1,5 @@
 ' Stand-in for the Excel interop (Microsoft.Office.Interop.Excel, early-bound Excel.Application)
-' that preTeoria.2.vb uses to fill the exam office's spreadsheet. Excel is not to be had here:
+' that preTeoria.CandidatesExcelExport.vb uses to fill the exam office's spreadsheet. Excel is not to be had here:
 ' the workbook is opened, filled and saved as a real .xlsx file through EPPlus.
 ' Only the members the code calls: Application.Workbooks.Open, Workbook.Sheets(name),
 ' Worksheet.Cells(row, col) = value and Worksheet.SaveAs(path).
