@@ -9,7 +9,7 @@ GRANT ALL PRIVILEGES ON *.* TO 'garbeto'@'localhost';
 GRANT ALL PRIVILEGES ON *.* TO 'garbeto'@'127.0.0.1';
 USE db1001;
 
--- == start, menu, operators, highlights, log (issue 2) ==
+-- == start, menu, operators, highlights, log ==
 CREATE TABLE IF NOT EXISTS autoscuole (
   idautoscuole INT AUTO_INCREMENT PRIMARY KEY,
   codaut VARCHAR(20), denom VARCHAR(100), denom2 VARCHAR(100), toponimo VARCHAR(20), indi VARCHAR(100), ncivico VARCHAR(10),
@@ -36,8 +36,8 @@ INSERT IGNORE INTO autoscuole (idautoscuole, codaut, denom, denom2, toponimo, in
 INSERT IGNORE INTO operatori (idoperatori, nominativo, livello, codpin, cancellato) VALUES (1, 'AMMINISTRATORE', 3, '1234', 0);
 
 
--- == candidate register and enrolments (issues 3, 4) ==
--- enrolment forms (issue 4): the candidate and the tables of his enrolment, from the SQL of
+-- == candidate register and enrolments ==
+-- enrolment forms: the candidate and the tables of his enrolment, from the SQL of
 -- iscrAltro, iscrCorso, iscrCerMed, iscrNaut, iscrGUIACC and modulo's enrolment helpers.
 CREATE TABLE IF NOT EXISTS iscritti (
   cod_ana INT AUTO_INCREMENT PRIMARY KEY, cogn VARCHAR(80), nom VARCHAR(80), diacri VARCHAR(1), datan DATE,
@@ -101,9 +101,9 @@ CREATE TABLE IF NOT EXISTS presctecn (
   idprescrizione INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, prescrizione VARCHAR(10), velocita VARCHAR(10),
   distanza VARCHAR(10), KEY (iscritti_cod_ana));
 
--- candidate register (issue 3): the older price table, only joined (on iscritti_cod_ana) by frmRiepilogo.
+-- candidate register: the older price table, only joined (on iscritti_cod_ana) by frmRiepilogo.
 CREATE TABLE IF NOT EXISTS prezzi (iscritti_cod_ana INT PRIMARY KEY);
--- candidate register (issue 3): price lists of the schools, read by modulo.impostaprezzi.
+-- candidate register: price lists of the schools, read by modulo.impostaprezzi.
 CREATE TABLE IF NOT EXISTS listini (
   idlistino INT AUTO_INCREMENT PRIMARY KEY, codautos VARCHAR(10), tipoiscr VARCHAR(2), motivo VARCHAR(2), descr VARCHAR(200),
   importo DECIMAL(10,2), coddett VARCHAR(2), escl INT, KEY (codautos, tipoiscr, motivo));
@@ -117,7 +117,7 @@ CREATE TABLE IF NOT EXISTS cittaecod (
 CREATE TABLE IF NOT EXISTS esteri (statoestero VARCHAR(100), codsta VARCHAR(10), sigla VARCHAR(2), codf VARCHAR(4), KEY (statoestero));
 USE db1001;
 
--- == licence practices (issue 5) ==
+-- == licence practices ==
 -- renewal, duplicate/conversion, CQC licence/card and exam request data of a candidate (one row each)
 CREATE TABLE IF NOT EXISTS rinnovi (
   idrinnovo INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT NOT NULL UNIQUE,
@@ -167,7 +167,7 @@ CREATE TABLE IF NOT EXISTS aprotocolli.recuperi (
   idrecupero INT AUTO_INCREMENT PRIMARY KEY, nomdb VARCHAR(20), autos VARCHAR(20), protocollo VARCHAR(20)
 );
 
--- == lessons, exams, courses (issue 6) ==
+-- == lessons, exams, courses ==
 -- licences issued after the driving exam (preGuida): dates of issue and expiry
 ALTER TABLE rilasci ADD COLUMN IF NOT EXISTS datarilas DATE, ADD COLUMN IF NOT EXISTS datascad DATE;
 -- instructors, cars, the planner's days (dayguide) and booked slots (candguide), exam-day lessons
@@ -252,12 +252,12 @@ CREATE TABLE IF NOT EXISTS presenze (
   KEY (lezioni_idlezione), KEY (candidati_idcandidato)
 );
 
--- == prints (issue 7) ==
+-- == prints ==
 -- the candidate's summary card (frmRiepilogo): CQC type and expiries (people, goods) of the issued licence, expiry of the renewed licence
 ALTER TABLE rilasci ADD COLUMN IF NOT EXISTS tipocqc VARCHAR(4), ADD COLUMN IF NOT EXISTS scadpers DATE NULL, ADD COLUMN IF NOT EXISTS scadmerc DATE NULL;
 ALTER TABLE rinnovi ADD COLUMN IF NOT EXISTS scadpatente DATE NULL;
 
--- == cash desk and e-invoicing (issue 8) ==
+-- == cash desk and e-invoicing ==
 -- paid lessons and exams per operator and day, read by resocon.trovaguide
 CREATE TABLE IF NOT EXISTS guide (
   idguida INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT, data_guida DATE, operatori_idoperatori INT, soldi DECIMAL(10,2),
@@ -334,7 +334,7 @@ CREATE TABLE IF NOT EXISTS scontrini.dettfree (
 );
 USE db1001;
 
--- == payments (issue 9) ==
+-- == payments ==
 -- pagoPA carts, requests and notices (pagoPA, satispay, modpagoPA)
 CREATE TABLE IF NOT EXISTS iuvcarrelli (
   idcarrello INT PRIMARY KEY, cardata DATE, matri VARCHAR(20), costotot DOUBLE, costosati DOUBLE, stacarr VARCHAR(1), KEY (matri)
@@ -371,7 +371,7 @@ CREATE TABLE IF NOT EXISTS satispay.pagamenti (
 );
 USE db1001;
 
--- == ministry transmissions (issue 10) ==
+-- == ministry transmissions ==
 -- automatic exam booking (NAVIGATOREnew, creaelenchi): exam dates per school and the candidates to book on each
 CREATE TABLE IF NOT EXISTS dateesame (
   iddateesame INT AUTO_INCREMENT PRIMARY KEY, autosc VARCHAR(20), tipo VARCHAR(10), data DATE, aula VARCHAR(4), fo VARCHAR(4)
@@ -394,7 +394,7 @@ CREATE TABLE IF NOT EXISTS aprotocolli.recuperivecchi (
 ALTER TABLE aprotocolli.recuperi ADD COLUMN IF NOT EXISTS dataes DATE, ADD COLUMN IF NOT EXISTS fascia VARCHAR(4), ADD COLUMN IF NOT EXISTS esaminatore VARCHAR(100),
   ADD COLUMN IF NOT EXISTS esito VARCHAR(60), ADD COLUMN IF NOT EXISTS tipo VARCHAR(10), ADD COLUMN IF NOT EXISTS patente VARCHAR(20), ADD COLUMN IF NOT EXISTS sede VARCHAR(100);
 
--- == archives and tools (issue 11) ==
+-- == archives and tools ==
 -- licence archive built from the portal (creaarchivio, creascadenze)
 CREATE TABLE IF NOT EXISTS dbpatenti (
   iddbpatenti INT AUTO_INCREMENT PRIMARY KEY, iscritti_cod_ana INT NULL,
@@ -421,7 +421,7 @@ CREATE TABLE IF NOT EXISTS lettere.flussi (idflussi INT AUTO_INCREMENT PRIMARY K
 CREATE TABLE IF NOT EXISTS lettere.spediz (idspediz INT AUTO_INCREMENT PRIMARY KEY, flussi_idflussi INT, nlotto VARCHAR(30), dbpatenti_idDbPatenti INT, npatente VARCHAR(20), scadpat DATE NULL);
 USE db1001;
 
--- == app users and messages (issue 12) ==
+-- == app users and messages ==
 -- quiz app data (msgapp, userMobile): users of the school (db = serial), their quiz sheets and answers
 CREATE DATABASE IF NOT EXISTS quizmobile CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS quizmobile.utenti (db VARCHAR(20), cod_ana VARCHAR(20), codaut VARCHAR(20), nome VARCHAR(120), email VARCHAR(120),

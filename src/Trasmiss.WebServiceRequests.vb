@@ -1,6 +1,6 @@
 ﻿Imports MySql.Data.MySqlClient
 
-' The web-service operations of Trasmiss (issue 10): each sends the practice of the calling form
+' The web-service operations of Trasmiss: each sends the practice of the calling form
 ' to the ministry's PrenotaPatenteWS (modulo.inviows), shows the request/answer and returns "NO"
 ' on failure, "SI" on success after writing the returned protocol/state back to the form.
 Partial Public Class Trasmiss

@@ -1,4 +1,4 @@
-' InitializeComponentPart3 of arubafattura (issue 8): the template list, the withholding, linked-document
+' InitializeComponentPart3 of arubafattura: the template list, the withholding, linked-document
 ' and search panels, the school and VAT grids, written from the code that uses them.
 Partial Class arubafattura
     <System.Diagnostics.DebuggerStepThrough()>

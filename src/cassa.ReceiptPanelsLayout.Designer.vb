@@ -1,4 +1,4 @@
-' InitializeComponentPart2/3 of cassa (issue 8): properties and parents of the controls that the other
+' InitializeComponentPart2/3 of cassa: properties and parents of the controls that the other
 ' designer parts create and never set up, written from the handlers that use them.
 Partial Class cassa
     <System.Diagnostics.DebuggerStepThrough()>

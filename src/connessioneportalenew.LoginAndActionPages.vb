@@ -1,6 +1,6 @@
 Imports HtmlAgilityPack
 
-' The session and the portal actions of connessioneportalenew (issue 10): logging in with the
+' The session and the portal actions of connessioneportalenew: logging in with the
 ' school's user, password and PIN, and the pages each action (azione.Text) reads or sends.
 Partial Public Class connessioneportalenew
     Inherits System.Windows.Forms.Form

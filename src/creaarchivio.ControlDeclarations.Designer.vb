@@ -125,7 +125,7 @@ Partial Class creaarchivio
     Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents elencolELAB2 As System.Windows.Forms.DataGridViewTextBoxColumn
-    ' Fields the code of creaarchivio reads (issue 11)
+    ' Fields the code of creaarchivio reads
     Private messag As String = ""
     Private BsPat As New BindingSource
     Private filtrobsAna As String = ""

@@ -15,7 +15,7 @@ Partial Class datifisc
     Private components As System.ComponentModel.IContainer
 
     ' School fiscal data: the fields and layout of newfatturaz's "Dati Fatturazione Elettronica"
-    ' panel, plus the tax agency portal credentials read by cassa (issue 8).
+    ' panel, plus the tax agency portal credentials read by cassa.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label27 = New System.Windows.Forms.Label()

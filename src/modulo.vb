@@ -43,7 +43,7 @@ Public Module modulo
     Public dcToken(5) As String
     Public dcscadtoken(5) As Date
 
-#Region "common functions (issue 2)"
+#Region "common functions"
     ''' <summary>Opens the candidate register as a picker: its BtnSeleziona hands the chosen candidate to the screen named by the tag.</summary>
     Public Sub ScegliCandidato(titolo As String, destinazione As String)
         codicecandidatoricerca = 0
@@ -323,7 +323,7 @@ Public Module modulo
     End Function
 #End Region
 
-#Region "enrolment and candidate register (issues 3, 4)"
+#Region "enrolment and candidate register"
     ''' <summary>The control called nome on the form (in any of its containers), or Nothing.</summary>
     Public Function ctlis(frm As Form, nome As String) As Control
         Dim c = frm.Controls.Find(nome, True)
@@ -1064,7 +1064,7 @@ Public Module modulo
     End Sub
 #End Region
 
-#Region "licence practices (issue 5)"
+#Region "licence practices"
 
     ''' <summary>
     ''' A driving licence given as identity document (tipdoc "PATENTE DI GUIDA") is also the licence held,
@@ -1808,13 +1808,13 @@ Public Module modulo
     End Sub
 #End Region
 
-#Region "lessons, exams and courses (issue 6)"
+#Region "lessons, exams and courses"
 #End Region
 
-#Region "prints (issue 7)"
+#Region "prints"
 #End Region
 
-#Region "cash desk and payments (issues 8, 9)"
+#Region "cash desk and payments"
     ' OAuth client of the transport portal's sign-on (modpagoPA.generatokenpagopa), from the settings.
     Public pagoSH As String = My.Settings.pagopaclientid
     Public pagoPW As String = My.Settings.pagopaclientsecret
@@ -1846,7 +1846,7 @@ Public Module modulo
     End Sub
 #End Region
 
-#Region "ministry web services and portal (issue 10)"
+#Region "ministry web services and portal"
     ' Set by sistArchivi to stop a run of web-service calls.
     Public stoppaws As Boolean = False
 
@@ -2271,7 +2271,7 @@ Public Module modulo
     End Function
 #End Region
 
-#Region "archives, tools and app (issues 11, 12)"
+#Region "archives, tools and app"
     ' Set by scansione when the user stops the portal photo check.
     Public stopConnect As Boolean
 

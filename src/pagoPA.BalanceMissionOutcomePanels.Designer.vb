@@ -1,4 +1,4 @@
-' InitializeComponentPart4 of pagoPA (issue 9): the correspondence, balance, mission and exam-outcome
+' InitializeComponentPart4 of pagoPA: the correspondence, balance, mission and exam-outcome
 ' panels and the search result grid, which no other designer part sets up.
 Partial Class pagoPA
     <System.Diagnostics.DebuggerStepThrough()>

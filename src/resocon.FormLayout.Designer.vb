@@ -1,4 +1,4 @@
-' Designer of resocon (issue 8): the first commit has only the control declarations; this creates them,
+' Designer of resocon: the first commit has only the control declarations; this creates them,
 ' lays them out and binds the grid columns read by the code (eletotguidees0 is read and was never declared).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class resocon

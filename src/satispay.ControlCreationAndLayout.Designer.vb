@@ -1,4 +1,4 @@
-' InitializeComponent (creation of the controls) and InitializeComponentPart3 of satispay (issue 9): parents
+' InitializeComponent (creation of the controls) and InitializeComponentPart3 of satispay: parents
 ' and layout of the controls that Part2/4/5 set up, and those nothing sets up, from the captions and the code.
 Partial Class satispay
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Code of satispay (issue 9), which the first commit lacks entirely: written from the captions
+''' Code of satispay, which the first commit lacks entirely: written from the captions
 ''' and from what its callers set (cbTrib/cbCodTribSING tribute lists with tariff-book headers,
 ''' codautos.Tag = candidate, txtAutoscuola = index of the school in the caller's list).
 ''' </summary>

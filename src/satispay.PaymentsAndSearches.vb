@@ -1,5 +1,5 @@
 ''' <summary>
-''' Satispay payment of pagoPA notices (issue 9), written from the captions and tooltips: the free
+''' Satispay payment of pagoPA notices, written from the captions and tooltips: the free
 ''' payment panel (basefree/gbPagofree) recovers a notice by number and creditor or from the reader's
 ''' pagoPA code, pays it with Satispay (the QR the customer scans in gbcode, the timer t asking
 ''' through worker whether it is paid), saves it and prints its receipt; the cart and the

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Candidate register (issue 3): anagrafe opened as the menu opens it, driven through its buttons,
+''' Candidate register: anagrafe opened as the menu opens it, driven through its buttons,
 ''' and the dialogs it and the enrolment forms share, against db1001 and the cities database.
 ''' </summary>
 Public Class AnagrafeTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Archive synchronisation (issue 11, sistArchivi) against db1001 and the ministry stand-in
+''' Archive synchronisation (sistArchivi) against db1001 and the ministry stand-in
 ''' (stubs/services/MinisteroStub.vb, setting urlministero).
 ''' </summary>
 Public Class Archivi2Tests

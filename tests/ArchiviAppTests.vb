@@ -3,8 +3,8 @@ Imports System.IO
 Imports System.Net
 
 ''' <summary>
-''' Archives and tools (issue 11: creascadenze, scansione, QColorMatrix) and the quiz-app users
-''' (issue 12: msgapp, userMobile), against MariaDB (quizmobile, dbpatenti) and the stand-ins of
+''' Archives and tools (creascadenze, scansione, QColorMatrix) and the quiz-app users
+''' (msgapp, userMobile), against MariaDB (quizmobile, dbpatenti) and the stand-ins of
 ''' stubs/services on 127.0.0.1:8765.
 ''' </summary>
 Public Class ArchiviAppTests

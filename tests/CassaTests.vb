@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Reflection
 
 ''' <summary>
-''' Cash desk, accounting summary and e-invoicing (issue 8) and payments (issue 9): the forms driven
+''' Cash desk, accounting summary and e-invoicing and payments: the forms driven
 ''' through their own buttons against db1001, the scontrini database and the stand-in services.
 ''' </summary>
 Public Class CassaTests

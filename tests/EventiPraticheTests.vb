@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Events of the practice forms that no code handled (issue 18): the medical-certificate buttons of
+''' Events of the practice forms that no code handled: the medical-certificate buttons of
 ''' iscrdup through Trasmiss, the pagoPA credit balance (BtnSalCred), the school's price list
 ''' (btnImpPrezzi) and the checks joined to the fields' own events, raised as the user raises them.
 ''' </summary>

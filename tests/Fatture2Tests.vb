@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Issue 8, second round: the invoice editor's lines (arubafattura), the issued-invoice summary
+''' The invoice editor's lines (arubafattura), the issued-invoice summary
 ''' with its print (newfatturaz) and the void of a cash-desk sale (cassa).
 ''' </summary>
 Public Class Fatture2Tests

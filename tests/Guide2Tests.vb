@@ -1,5 +1,5 @@
 ''' <summary>
-''' Lessons and exams (issue 6), second round: the theory session's fogli rosa and portal outcomes
+''' Lessons and exams: the theory session's fogli rosa and portal outcomes
 ''' (preTeoria), the planner's WhatsApp notice (newguide).
 ''' </summary>
 Public Class Guide2Tests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Lessons, exams and courses (issue 6): the lesson planner (newguide), the certified lessons
+''' Lessons, exams and courses: the lesson planner (newguide), the certified lessons
 ''' (guiobb), the driving and theory exam sessions (preGuida, preTeoria), the quiz sheet
 ''' (schedaquiz), the courses (GeCorsi) and their attendance (PRESENZECORSI).
 ''' </summary>

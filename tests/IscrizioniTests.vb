@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Enrolment forms (issue 4): iscrCorso, iscrAltro, iscrCerMed, iscrNaut, iscrGUIACC opened as the
+''' Enrolment forms: iscrCorso, iscrAltro, iscrCerMed, iscrNaut, iscrGUIACC opened as the
 ''' candidate register opens them (codicecandidato "0" = new), driven through their buttons,
 ''' against db1001 and the cities database.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports System.Net
 
 ''' <summary>
-''' Payments (issue 9): satispay's cart to pay and pagoPA's credits, driven through their own
+''' Payments: satispay's cart to pay and pagoPA's credits, driven through their own
 ''' buttons against db1001, the satispay database and the pagoPA stand-ins.
 ''' </summary>
 Public Class PagamentiTests

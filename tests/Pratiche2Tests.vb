@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Payment buttons of the licence-practice and enrolment forms (issues 4 and 5): retry payment,
+''' Payment buttons of the licence-practice and enrolment forms: retry payment,
 ''' credit search and pagoPA IUV, through their handlers against db1001 and the local stand-ins.
 ''' </summary>
 Public Class Pratiche2Tests

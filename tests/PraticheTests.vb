@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Licence practices (issue 5): requests of the ministry portal (visced, dettaglio), the practice
+''' Licence practices: requests of the ministry portal (visced, dettaglio), the practice
 ''' forms iscrEsame, iscrRinnovo, iscrdup, iscrPATCQC, and the enrolment counts (conteggi), driven
 ''' through their own handlers against db1001 and the local stand-ins.
 ''' </summary>

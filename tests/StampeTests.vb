@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 Imports System.IO
 
 ''' <summary>
-''' Documents and prints (issue 7): Stampe opened by an enrolment form, its painters (Mostampe),
+''' Documents and prints: Stampe opened by an enrolment form, its painters (Mostampe),
 ''' the PDF forms (stampepdf) and the payment-slip margins. Needs a printer queue (.ci/run makes
 ''' one in CUPS) and MONO_IOMAP=all for the program's "\pdf\" paths.
 ''' </summary>

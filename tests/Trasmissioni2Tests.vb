@@ -1,5 +1,5 @@
 ''' <summary>
-''' Trasmiss on a request already sent (issue 10): modify, view, cancel, photo and signature,
+''' Trasmiss on a request already sent: modify, view, cancel, photo and signature,
 ''' C.I.A. data, against db1001 and the ministry stand-in (setting urlministero).
 ''' </summary>
 Public Class Trasmissioni2Tests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Ministry transmissions and portal (issue 10): the PrenotaPatenteWS calls of modulo, Trasmiss
+''' Ministry transmissions and portal: the PrenotaPatenteWS calls of modulo, Trasmiss
 ''' sending a practice, the portal session (connessioneportalenew), exam booking (NAVIGATOREnew),
 ''' the online services (menuonline) and the new forms, against db1001 and the ministry stand-in
 ''' (stubs/services/MinisteroStub.vb, setting urlministero).

@@ -80,7 +80,7 @@ Namespace My
             End Set
         End Property
 
-        ' Licence practices (issue 5): licence points balance of the drivers' portal (iscrdup, modConnPort)
+        ' Licence practices: licence points balance of the drivers' portal (iscrdup, modConnPort)
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/portaleautomobilista/")>
         Public Property urlportaleautomobilista() As String
             Get
@@ -91,7 +91,7 @@ Namespace My
             End Set
         End Property
 
-        ' Archives, tools and app (issues 11, 12): push notifications to the app users (msgapp)
+        ' Archives, tools and app: push notifications to the app users (msgapp)
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/notifiche/")>
         Public Property urlnotifiche() As String
             Get
@@ -102,7 +102,7 @@ Namespace My
             End Set
         End Property
 
-        ' Archives, tools and app (issues 11, 12): photographers' photo download (scansione)
+        ' Archives, tools and app: photographers' photo download (scansione)
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/fotonline/")>
         Public Property urlfotonline() As String
             Get
@@ -113,7 +113,7 @@ Namespace My
             End Set
         End Property
 
-        ' Archives, tools and app (issues 11, 12): files uploaded by the customers (scansione)
+        ' Archives, tools and app: files uploaded by the customers (scansione)
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/loaddati/")>
         Public Property urlloaddati() As String
             Get
@@ -124,7 +124,7 @@ Namespace My
             End Set
         End Property
 
-        ' Cash desk, e-invoicing, pagoPA and Satispay stand-ins, receipt mail (issues 8, 9)
+        ' Cash desk, e-invoicing, pagoPA and Satispay stand-ins, receipt mail
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/ade/")>
         Public Property urlade() As String
             Get
@@ -246,7 +246,7 @@ Namespace My
         End Property
 
 
-        ' Ministry web services (PrenotaPatenteWS) and portal pages (issue 10)
+        ' Ministry web services (PrenotaPatenteWS) and portal pages
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/ministero/")>
         Public Property urlministero() As String
             Get

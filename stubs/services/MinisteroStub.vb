@@ -1,4 +1,4 @@
-' Stand-in for the ministry's services used by the program (issue 10): the PrenotaPatenteWS web
+' Stand-in for the ministry's services used by the program: the PrenotaPatenteWS web
 ' services (SOAP, /ministero/PrenotaPatenteWS/services/<operation>), the pages of "Il Portale
 ' dell'Automobilista" (SSO login with PIN, requests, exam sessions and bookings), the password
 ' service (eai/sicurezza-ws-pass) and the ICAO photo check (verificafoto). What is sent is kept in
