@@ -787,7 +787,7 @@ Partial Class NAVIGATOREnew
         newpagam.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         newpagam.FormattingEnabled = True
         newpagam.Items.AddRange(New Object() {"NESSUNO", "PAGOPA"})
-        newpagam.Location = New System.Drawing.Point(128, WM_SYSCOMMAND)
+        newpagam.Location = New System.Drawing.Point(128, 274)
         newpagam.Name = "newpagam"
         newpagam.Size = New System.Drawing.Size(243, 25)
         newpagam.TabIndex = 5

@@ -117,7 +117,7 @@ Partial Class NAVIGATOREnew
         gbSituazione.Controls.Add(Panel4)
         gbSituazione.Font = New System.Drawing.Font("Times New Roman", 21.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         gbSituazione.ForeColor = System.Drawing.Color.Yellow
-        gbSituazione.Location = New System.Drawing.Point(WM_SETTEXT, 3)
+        gbSituazione.Location = New System.Drawing.Point(12, 3)
         gbSituazione.Name = "gbSituazione"
         gbSituazione.Size = New System.Drawing.Size(1144, 710)
         gbSituazione.TabIndex = 40
@@ -264,7 +264,7 @@ Partial Class NAVIGATOREnew
         btnSitback.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         btnSitback.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         btnSitback.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        btnSitback.Location = New System.Drawing.Point(WM_SETTEXT, 597)
+        btnSitback.Location = New System.Drawing.Point(12, 597)
         btnSitback.Margin = New System.Windows.Forms.Padding(0)
         btnSitback.Name = "btnSitback"
         btnSitback.Size = New System.Drawing.Size(67, 67)
@@ -290,7 +290,7 @@ Partial Class NAVIGATOREnew
         labTipEsaCan.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         labTipEsaCan.Font = New System.Drawing.Font("Times New Roman", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         labTipEsaCan.ForeColor = System.Drawing.Color.Black
-        labTipEsaCan.Location = New System.Drawing.Point(WM_SETTEXT, 113)
+        labTipEsaCan.Location = New System.Drawing.Point(12, 113)
         labTipEsaCan.Name = "labTipEsaCan"
         labTipEsaCan.Size = New System.Drawing.Size(328, 27)
         labTipEsaCan.TabIndex = 26
@@ -472,7 +472,7 @@ Partial Class NAVIGATOREnew
         dgvTipPatCan.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {tipCanPat, esaCanLink, tipEsamCan, totaleCan})
         dgvTipPatCan.EnableHeadersVisualStyles = False
         dgvTipPatCan.GridColor = System.Drawing.SystemColors.ControlDarkDark
-        dgvTipPatCan.Location = New System.Drawing.Point(WM_SETTEXT, 141)
+        dgvTipPatCan.Location = New System.Drawing.Point(12, 141)
         dgvTipPatCan.MultiSelect = False
         dgvTipPatCan.Name = "dgvTipPatCan"
         dgvTipPatCan.ReadOnly = True
@@ -627,7 +627,7 @@ Partial Class NAVIGATOREnew
         '
         txtdettaglioseduta.Location = New System.Drawing.Point(1180, 388)
         txtdettaglioseduta.Name = "txtdettaglioseduta"
-        txtdettaglioseduta.Size = New System.Drawing.Size(WM_SYSCOMMAND, 295)
+        txtdettaglioseduta.Size = New System.Drawing.Size(274, 295)
         txtdettaglioseduta.TabIndex = 42
         txtdettaglioseduta.Text = ""
         txtdettaglioseduta.Visible = False
@@ -636,7 +636,7 @@ Partial Class NAVIGATOREnew
         '
         richModifica.Location = New System.Drawing.Point(1225, 69)
         richModifica.Name = "richModifica"
-        richModifica.Size = New System.Drawing.Size(WM_SYSCOMMAND, 295)
+        richModifica.Size = New System.Drawing.Size(274, 295)
         richModifica.TabIndex = 41
         richModifica.Text = ""
         richModifica.Visible = False
@@ -681,7 +681,7 @@ Partial Class NAVIGATOREnew
         Panel6.Controls.Add(newDg)
         Panel6.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Panel6.ForeColor = System.Drawing.Color.Black
-        Panel6.Location = New System.Drawing.Point(WM_SETTEXT, 55)
+        Panel6.Location = New System.Drawing.Point(12, 55)
         Panel6.Name = "Panel6"
         Panel6.Size = New System.Drawing.Size(707, 519)
         Panel6.TabIndex = 52
@@ -852,7 +852,7 @@ Partial Class NAVIGATOREnew
         pictOp.Name = "pictOp"
         pictOp.Size = New System.Drawing.Size(113, 81)
         pictOp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        pictOp.TabIndex = WM_SETTEXT
+        pictOp.TabIndex = 12
         pictOp.TabStop = False
         '
         'labNominativo

@@ -21,8 +21,6 @@ Partial Public Class NAVIGATOREnew
     ' Exam type shown before the last change, and whether a change of type reloads the list.
     Private esameprima As String = ""
     Private cambia As Boolean
-    Private Const WM_SETTEXT As Integer = &HC
-    Private Const WM_SYSCOMMAND As Integer = &H112
 
     Private Async Sub btnBackNew_Click(sender As Object, e As EventArgs) Handles btnBackNew.Click
         ' Disabled so a second click cannot start another return while the await is pending.
