@@ -551,8 +551,7 @@ Partial Public Class NAVIGATOREnew
     End Sub
 
     Private Sub BtnPrenAut_Click(sender As Object, e As EventArgs) Handles BtnPrenAut.Click
-        Dim t = documHttp.GetElementbyId("listPrenotazioneCandidatoEP")
-        If t Is Nothing Then Exit Sub
+        If documHttp.GetElementbyId("listPrenotazioneCandidatoEP") Is Nothing Then Exit Sub
         stampalista("ELENCO COMPLETO PRENOTATI SEDUTA DEL " & lDataEsame.Text, righe("listPrenotazioneCandidatoEP").Select(Function(d) String.Join("  ", d.Values)))
     End Sub
 
