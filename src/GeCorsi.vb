@@ -199,7 +199,7 @@ Public Class GeCorsi
                     cmd.ExecuteNonQuery()
                     If idcorso = 0 Then idcorso = CInt(cmd.LastInsertedId)
                     For i As Integer = 0 To eleIscritti.RowCount - 1
-                        If IsDBNullOrEmpty(If(eleIscritti("iscrIdcand", i).Value, "").ToString) Then
+                        If IsDBNullOrEmpty(eleIscritti("iscrIdcand", i).Value) Then
                             cmd.Parameters.Clear()
                             cmd.CommandText = "insert into candidati (corsi_idcorso, iscritti_cod_ana) values (@id, @codana)"
                             cmd.Parameters.AddWithValue("@id", idcorso)
@@ -347,7 +347,7 @@ Public Class GeCorsi
         p.base2.Visible = (sender Is btnAssocia)
         p.base3.Visible = (sender Is btnPresSingolo)
         If sender Is btnPresSingolo Then
-            If eleIscritti.CurrentRow Is Nothing OrElse IsDBNullOrEmpty(If(eleIscritti("iscrIdcand", eleIscritti.CurrentRow.Index).Value, "").ToString) Then Exit Sub
+            If eleIscritti.CurrentRow Is Nothing OrElse IsDBNullOrEmpty(eleIscritti("iscrIdcand", eleIscritti.CurrentRow.Index).Value) Then Exit Sub
             Dim r As Integer = eleIscritti.CurrentRow.Index
             p.testaSingolo.Text = "ELENCO PRESENZE CANDIDATO : " & eleIscritti("iscrCognome", r).Value & " " & eleIscritti("iscrNome", r).Value
             For i As Integer = 0 To eleCalendario.RowCount - 1
@@ -379,7 +379,7 @@ Public Class GeCorsi
             p.praArgomento.Text = p.txtargomento.Text
             p.pradocente.Text = p.txtdocente.Text
             For i As Integer = 0 To eleIscritti.RowCount - 1
-                If IsDBNullOrEmpty(If(eleIscritti("iscrIdcand", i).Value, "").ToString) Then Continue For
+                If IsDBNullOrEmpty(eleIscritti("iscrIdcand", i).Value) Then Continue For
                 Dim n As Integer = p.elePresenze.Rows.Add()
                 p.elePresenze("lezIdcand", n).Value = eleIscritti("iscrIdcand", i).Value
                 p.elePresenze("lezCognome", n).Value = eleIscritti("iscrCognome", i).Value

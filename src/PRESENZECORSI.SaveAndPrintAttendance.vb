@@ -52,7 +52,7 @@ Partial Public Class PRESENZECORSI
     ''' </summary>
     Private Sub salvapresenza(cmd As MySqlCommand, idpres As Object, idcand As Object, idlez As Integer, pres As Boolean, ass As Boolean)
         cmd.Parameters.Clear()
-        If Not IsDBNullOrEmpty(If(idpres, "").ToString) Then
+        If Not IsDBNullOrEmpty(idpres) Then
             cmd.CommandText = "update presenze set presente=@pres, assente=@ass where idpresenza=@id"
             cmd.Parameters.AddWithValue("@id", CInt(idpres))
         Else
@@ -86,7 +86,7 @@ Partial Public Class PRESENZECORSI
                             If CBool(If(pPresenzePrat("pAssocia", i).Value, False)) Then
                                 salvapresenza(cmd, pPresenzePrat("pIdpresenza", i).Value, pPresenzePrat("pIdcand", i).Value, idlez,
                                               CBool(If(pPresenzePrat("pPresente", i).Value, False)), CBool(If(pPresenzePrat("pAssente", i).Value, False)))
-                            ElseIf Not IsDBNullOrEmpty(If(pPresenzePrat("pIdpresenza", i).Value, "").ToString) Then
+                            ElseIf Not IsDBNullOrEmpty(pPresenzePrat("pIdpresenza", i).Value) Then
                                 cmd.Parameters.Clear()
                                 cmd.CommandText = "delete from presenze where idpresenza=@id"
                                 cmd.Parameters.AddWithValue("@id", CInt(pPresenzePrat("pIdpresenza", i).Value))
