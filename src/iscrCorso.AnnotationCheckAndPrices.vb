@@ -22,7 +22,7 @@ Partial Public Class iscrCorso
     Private Sub ann1AM_lOSTFOCUS(sender As Object, e As EventArgs) Handles ann1A.LostFocus, ann1A1.LostFocus, ann1A2.LostFocus, ann1AM.LostFocus, ann1B.LostFocus, ann1B1.LostFocus, ann1BE.LostFocus, ann1C.LostFocus, ann1C1.LostFocus, ann1C1E.LostFocus, ann1CE.LostFocus, ann1D.LostFocus, ann1D1.LostFocus, ann1D1E.LostFocus, ann1DE.LostFocus, ann2A.LostFocus, ann2A1.LostFocus, ann2A2.LostFocus, ann2AM.LostFocus, ann2B.LostFocus, ann2B1.LostFocus, ann2BE.LostFocus, ann2C.LostFocus, ann2C1.LostFocus, ann2C1E.LostFocus, ann2CE.LostFocus, ann2D.LostFocus, ann2D1.LostFocus, ann2D1E.LostFocus, ann2DE.LostFocus, ann3A.LostFocus, ann3A1.LostFocus, ann3A2.LostFocus, ann3AM.LostFocus, ann3B.LostFocus, ann3B1.LostFocus, ann3BE.LostFocus, ann3C.LostFocus, ann3C1.LostFocus, ann3C1E.LostFocus, ann3CE.LostFocus, ann3D.LostFocus, ann3D1.LostFocus, ann3D1E.LostFocus, ann3DE.LostFocus, ann4A.LostFocus, ann4A1.LostFocus, ann4A2.LostFocus, ann4AM.LostFocus, ann4B.LostFocus, ann4B1.LostFocus, ann4BE.LostFocus, ann4C.LostFocus, ann4C1.LostFocus, ann4C1E.LostFocus, ann4CE.LostFocus, ann4D.LostFocus, ann4D1.LostFocus, ann4D1E.LostFocus, ann4DE.LostFocus, ann5A.LostFocus, ann5A1.LostFocus, ann5A2.LostFocus, ann5AM.LostFocus, ann5B.LostFocus, ann5B1.LostFocus, ann5BE.LostFocus, ann5C.LostFocus, ann5C1.LostFocus, ann5C1E.LostFocus, ann5CE.LostFocus, ann5D.LostFocus, ann5D1.LostFocus, ann5D1E.LostFocus, ann5DE.LostFocus
     End Sub
 
-    ' The first commit's handlers of these events are empty (iscrNaut's BASE_Paint and foto_Click).
+    ' Nothing to do on these events, as in iscrNaut's BASE_Paint and foto_Click.
     Private Sub BASE_Paint(sender As Object, e As EventArgs) Handles BASE.Paint, foto.Click
     End Sub
 

@@ -152,7 +152,7 @@ Partial Public Class iscrEsame
     End Sub
 
     ' These boxes check themselves (AutoCheck): the toggle that creascadenze's and frmRiepilogo's CBpAM_click
-    ' do on a click would undo the user's choice here. The first commit's handler of Abilitaz.Enter is empty (iscrGUIACC).
+    ' do on a click would undo the user's choice here. Abilitaz.Enter does nothing either, as in iscrGUIACC.
     Private Sub CBpAM_click(sender As Object, e As EventArgs) Handles Abilitaz.Enter, CBpA.Click, CBpA1.Click, CBpA2.Click, CBpAM.Click, CBpB.Click, CBpB1.Click, CBpBE.Click, CBpC.Click, CBpC1.Click, CBpC1E.Click, CBpCE.Click, CBpD.Click, CBpD1.Click, CBpD1E.Click, CBpDE.Click
     End Sub
 

@@ -128,7 +128,7 @@ Partial Public Class iscrRinnovo
         Await saldopuntipratica(Me, ToolTip1)
     End Sub
 
-    ' The first commit's handlers of these events are empty (iscrGUIACC's Abilitaz_Enter and PROVN_Validating).
+    ' Nothing to do on these events, as in iscrGUIACC's Abilitaz_Enter and PROVN_Validating.
     Private Sub Groupdocum_Enter(sender As Object, e As EventArgs) Handles Groupdocum.Enter, PROVN.Validating
     End Sub
 

@@ -186,7 +186,7 @@ Partial Public Class iscrdup
         Annoteadatt.ShowDialog()
     End Sub
 
-    ' Nothing to check on leaving these: the first commit's PROVN_Validating is empty (iscrGUIACC), the
+    ' Nothing to check on leaving these: PROVN_Validating does nothing in iscrGUIACC either, the
     ' age that cog_Validating works out elsewhere has no field here, the others have no check anywhere.
     Private Sub cog_Validating(sender As Object, e As EventArgs) Handles cog.Validating, Nom.Validating, SESSO.Validating, datn.Validating, PROVN.Validating, INDIEMAIL.Validated, Ntel1.Validated, Ntel2.Validated, idRichiesta.Validated, protmedico.Validated, newscad.Validating, datvis.Validating, cmdatid.Validating, scad.Validating, scaddoc.Validating
     End Sub

@@ -1,4 +1,4 @@
-' Loading, reset and the handlers menuonline lacked: the opening of the renewal-list
+' Loading, reset and the handlers of menuonline: the opening of the renewal-list
 ' and neopatentati panels, the licence/points/anomaly search, the browser's page-loaded event.
 Partial Public Class menuonline
     Inherits System.Windows.Forms.Form
