@@ -326,8 +326,8 @@ Public Module modulo
 #Region "enrolment and candidate register"
     ''' <summary>The control called nome on the form (in any of its containers), or Nothing.</summary>
     Public Function ctlis(frm As Form, nome As String) As Control
-        Dim c = frm.Controls.Find(nome, True)
-        If c.Length > 0 Then Return c(0)
+        Dim trovati = frm.Controls.Find(nome, True)
+        If trovati.Length > 0 Then Return trovati(0)
         Return Nothing
     End Function
 
@@ -1598,9 +1598,9 @@ Public Module modulo
     Public Sub confermaprotpratica(f As Form, etichetta As String, Optional registro As String = "INCARICHI")
         Dim propat As Control = ctlis(f, campiprotocollo(f)(0)(0).Split("|"c)(0)), nreg As Control = ctlis(f, "nreg"), datreg As MiaData = ctlis(f, "datreg"), codautos As ComboBox = ctlis(f, "codautos")
         If Trim(propat.Text) <> "" Then
-            Dim Rgx As New System.Text.RegularExpressions.Regex("74[A-Z]{2}[0-9]{6}")
-            Dim Rgx1 As New System.Text.RegularExpressions.Regex("[0-9]{2}[A-Z]{2}[0-9]{6}") 'solo per patente
-            If Rgx.IsMatch(propat.Text) AndAlso Not Rgx1.IsMatch(propat.Text) Then
+            Dim mascheraCQC As New System.Text.RegularExpressions.Regex("74[A-Z]{2}[0-9]{6}")
+            Dim mascheraPatente As New System.Text.RegularExpressions.Regex("[0-9]{2}[A-Z]{2}[0-9]{6}") 'solo per patente
+            If mascheraCQC.IsMatch(propat.Text) AndAlso Not mascheraPatente.IsMatch(propat.Text) Then
                 'solo maschera CQC e non maschera patente
                 MsgBox("Il protocollo digitato non è valido. Il formato accettato è di tipo '99AA999999'.")
                 propat.Focus()
