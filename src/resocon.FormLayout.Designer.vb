@@ -1,12 +1,10 @@
-' Designer of resocon: the first commit has only the control declarations; this creates them,
-' lays them out and binds the grid columns read by the code (eletotguidees0 is read and was never declared).
+' Designer of resocon: creates the controls, lays them out and binds the grid columns the code reads.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class resocon
 
     Private components As System.ComponentModel.IContainer
     ' Buttons of the VAT summary (Button1 opens it, Button2 prints, btnAnteProsp previews, Button3
-    ' closes), of the report preview and of the operator detail box: the handlers are in the first
-    ' commit, the controls were not.
+    ' closes), of the report preview and of the operator detail box.
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
