@@ -402,13 +402,13 @@ Partial Public Class preGuida
     ''' <summary>Outcomes and licences issued, fetched from the portal (action ESITIEPATENTI) with the school's credentials.</summary>
     Private Sub btnRecEsPat_Click(sender As Object, e As EventArgs) Handles btnRecEsPat.Click
         If eleCandidati.RowCount = 0 OrElse codautos.SelectedIndex < 1 Then Exit Sub
-        Dim conn As New connessioneportalenew
-        conn.userp.Text = frmmenu.dAutoscuole("usport", codautos.SelectedIndex - 1).Value.ToString
-        conn.passp.Text = frmmenu.dAutoscuole("pasportdec", codautos.SelectedIndex - 1).Value.ToString
-        conn.pinp.Text = frmmenu.dAutoscuole("pinportdec", codautos.SelectedIndex - 1).Value.ToString
-        conn.linkdestinazione.Text = My.Settings.urlministero & "RichiestaPatenti"
-        conn.azione.Text = "ESITIEPATENTI"
-        conn.ShowDialog(Me)
+        Dim portale As New connessioneportalenew
+        portale.userp.Text = frmmenu.dAutoscuole("usport", codautos.SelectedIndex - 1).Value.ToString
+        portale.passp.Text = frmmenu.dAutoscuole("pasportdec", codautos.SelectedIndex - 1).Value.ToString
+        portale.pinp.Text = frmmenu.dAutoscuole("pinportdec", codautos.SelectedIndex - 1).Value.ToString
+        portale.linkdestinazione.Text = My.Settings.urlministero & "RichiestaPatenti"
+        portale.azione.Text = "ESITIEPATENTI"
+        portale.ShowDialog(Me)
     End Sub
 
     ' ---- exam fee (groupBollettino): payment mode, pagoPA request and IUV, one candidate at a time ----

@@ -203,13 +203,13 @@ Partial Public Class preTeoria
     ''' </summary>
     Private Sub btnEsitiAutomatici_Click(sender As Object, e As EventArgs) Handles btnEsitiAutomatici.Click
         If eleCandidati.RowCount = 0 OrElse codautos.SelectedIndex < 0 Then Exit Sub
-        Dim conn As New connessioneportalenew
-        conn.userp.Text = frmmenu.dAutoscuole("usport", codautos.SelectedIndex).Value.ToString
-        conn.passp.Text = frmmenu.dAutoscuole("pasportdec", codautos.SelectedIndex).Value.ToString
-        conn.pinp.Text = frmmenu.dAutoscuole("pinportdec", codautos.SelectedIndex).Value.ToString
-        conn.linkdestinazione.Text = My.Settings.urlministero & "prenotazione"
-        conn.azione.Text = "ESITI"
-        conn.ShowDialog(Me)
+        Dim portale As New connessioneportalenew
+        portale.userp.Text = frmmenu.dAutoscuole("usport", codautos.SelectedIndex).Value.ToString
+        portale.passp.Text = frmmenu.dAutoscuole("pasportdec", codautos.SelectedIndex).Value.ToString
+        portale.pinp.Text = frmmenu.dAutoscuole("pinportdec", codautos.SelectedIndex).Value.ToString
+        portale.linkdestinazione.Text = My.Settings.urlministero & "prenotazione"
+        portale.azione.Text = "ESITI"
+        portale.ShowDialog(Me)
         For i As Integer = 0 To eleCandidati.RowCount - 1
             Dim esito As String = If(eleCandidati("eleesitoori", i).Value, "").ToString.ToUpper
             If eleesito.Items.Contains(esito) AndAlso Not esito.StartsWith("*") Then
