@@ -74,9 +74,9 @@ Partial Class pagoPA
             MsgBox("Selezionare l'autoscuola e la tariffa.")
             Exit Sub
         End If
-        Dim n = Await saldotributo(codautos.SelectedIndex - 1, cbCodTrib.Items(cbTrib.SelectedIndex).ToString, CodiceTariffario(cbTariffari.SelectedItem.ToString))
-        If n <> "" Then
-            msgeca.avviso.Text = "Crediti disponibili per il tributo " & cbCodTrib.Items(cbTrib.SelectedIndex).ToString & " : " & n
+        Dim crediti = Await saldotributo(codautos.SelectedIndex - 1, cbCodTrib.Items(cbTrib.SelectedIndex).ToString, CodiceTariffario(cbTariffari.SelectedItem.ToString))
+        If crediti <> "" Then
+            msgeca.avviso.Text = "Crediti disponibili per il tributo " & cbCodTrib.Items(cbTrib.SelectedIndex).ToString & " : " & crediti
             msgeca.ShowDialog()
         End If
     End Sub

@@ -371,10 +371,10 @@ Partial Public Class preGuida
 
     Private Sub documentodastampare_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage
         Dim f As New Font("Times New Roman", 10), fb As New Font("Times New Roman", 12, FontStyle.Bold)
-        Dim a As Integer = codautos.SelectedIndex - 1
-        If a >= 0 Then
-            e.Graphics.DrawString(frmmenu.dAutoscuole("denom", a).Value.ToString, fb, Brushes.Black, 40, 30)
-            e.Graphics.DrawString(frmmenu.dAutoscuole("citta", a).Value.ToString, f, Brushes.Black, 40, 50)
+        Dim rigaScuola As Integer = codautos.SelectedIndex - 1
+        If rigaScuola >= 0 Then
+            e.Graphics.DrawString(frmmenu.dAutoscuole("denom", rigaScuola).Value.ToString, fb, Brushes.Black, 40, 30)
+            e.Graphics.DrawString(frmmenu.dAutoscuole("citta", rigaScuola).Value.ToString, f, Brushes.Black, 40, 50)
         End If
         e.Graphics.DrawString(If(CheckVerbale.Checked, "VERBALE ESAME DI GUIDA", "RICHIESTA ESAME DI GUIDA") & " DEL " & dEsame.MyDate.Text & " " & Fascia.Text & " - " & sedeesame.Text, fb, Brushes.Black, 40, 90)
         Dim y As Integer = 130
