@@ -303,8 +303,7 @@ Partial Public Class preGuida
 
     Private Sub mostraesito()
         lCognoEsito.Text = eleCandidati("elecognome", rigoEsito).Value & " " & eleCandidati("elenome", rigoEsito).Value
-        Dim es As String = If(eleCandidati("eleesito", rigoEsito).Value, "").ToString
-        selEsito.SelectedIndex = Math.Max(0, selEsito.Items.IndexOf(es))
+        selEsito.SelectedIndex = Math.Max(0, selEsito.Items.IndexOf(If(eleCandidati("eleesito", rigoEsito).Value, "").ToString))
         npatRil.Text = If(eleCandidati("elenpatente", rigoEsito).Value, "").ToString
         emissRil.MyDate.Text = If(eleCandidati("eleemisspat", rigoEsito).Value, "").ToString
         scadRil.MyDate.Text = If(eleCandidati("elescadpat", rigoEsito).Value, "").ToString
