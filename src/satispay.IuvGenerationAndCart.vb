@@ -1,5 +1,5 @@
 ''' <summary>
-''' Code of satispay, which the first commit lacks entirely: written from the captions
+''' Code of satispay, written from the captions
 ''' and from what its callers set (cbTrib/cbCodTribSING tribute lists with tariff-book headers,
 ''' codautos.Tag = candidate, txtAutoscuola = index of the school in the caller's list).
 ''' </summary>
@@ -230,7 +230,7 @@ Partial Public Class satispay
     End Sub
 
     ''' <summary>
-    ''' Events the form gives no job, empty as the first commit's own: the panels' Paint and groups' Enter, the label,
+    ''' Events the form gives no job, left empty: the panels' Paint and groups' Enter, the label,
     ''' the tribute list's DrawItem (ComboBoxWrap draws its items), the print's start and end (one page, no counters),
     ''' the clicks of the grids whose buttons answer CellContentClick (dgRich's receipt answers its CellClick).
     ''' </summary>
