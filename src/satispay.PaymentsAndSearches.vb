@@ -21,8 +21,8 @@ Partial Public Class satispay
         Using wc As New Net.WebClient
             wc.Encoding = System.Text.Encoding.UTF8
             wc.Headers(Net.HttpRequestHeader.ContentType) = "application/json"
-            Dim x = If(richiesta Is Nothing, wc.DownloadString(My.Settings.urlsatispay & percorso), wc.UploadString(My.Settings.urlsatispay & percorso, Newtonsoft.Json.JsonConvert.SerializeObject(richiesta)))
-            Return Newtonsoft.Json.Linq.JObject.Parse(x)
+            Dim risposta = If(richiesta Is Nothing, wc.DownloadString(My.Settings.urlsatispay & percorso), wc.UploadString(My.Settings.urlsatispay & percorso, Newtonsoft.Json.JsonConvert.SerializeObject(richiesta)))
+            Return Newtonsoft.Json.Linq.JObject.Parse(risposta)
         End Using
     End Function
 
