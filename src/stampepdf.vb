@@ -63,7 +63,7 @@ Public Module stampepdf
     ''' document, by key. Paragraphs carry no data of the caller, so a blank form keeps them.
     ''' </summary>
     Friend Function testodoc(chiave As String, formcall As Object, Optional opzione As String = "") As List(Of String())
-        Dim a As String = If(campo(formcall, "SESSO") = "DONNA", "a", "o")
+        Dim desinenza As String = If(campo(formcall, "SESSO") = "DONNA", "a", "o")
         Dim dichiara As String = "consapevole delle sanzioni penali previste dall'art. 76 del D.P.R. 445/2000 per le ipotesi di falsità in atti e dichiarazioni mendaci, DICHIARA"
         Dim d As New List(Of String())
         Dim titolo = Sub(t As String) d.Add(New String() {t})
@@ -82,7 +82,7 @@ Public Module stampepdf
                 testo("Il titolare, in attesa del rilascio della Carta di Qualificazione del Conducente, è autorizzato alla guida ai sensi dell'art. 126 comma 8 del Codice della Strada, esibendo il presente permesso con la patente di guida.")
             Case "COVID"
                 titolo(If(opzione = "SANITA", "AUTODICHIARAZIONE SANITARIA COVID-19", "AUTODICHIARAZIONE COVID-19"))
-                testo(dichiara & " di non essere sottopost" & a & " alla misura della quarantena e di non essere risultat" & a & " positiv" & a & " al COVID-19.")
+                testo(dichiara & " di non essere sottopost" & desinenza & " alla misura della quarantena e di non essere risultat" & desinenza & " positiv" & desinenza & " al COVID-19.")
                 If opzione = "SANITA" Then testo("DICHIARA inoltre di non presentare sintomi riconducibili al COVID-19 (febbre oltre 37,5 °C, tosse, difficoltà respiratorie, perdita del gusto o dell'olfatto) e di non aver avuto contatti con persone positive negli ultimi 14 giorni.")
             Case "PROVVRINNOVO"
                 titolo("PERMESSO PROVVISORIO DI GUIDA - RINNOVO PATENTE")
@@ -95,10 +95,10 @@ Public Module stampepdf
                 titolo("DICHIARAZIONE SOSTITUTIVA DI CERTIFICAZIONE (art. 46 D.P.R. 445/2000)")
                 If opzione.StartsWith("residenzaecittadinanzamin") Then testo("Il sottoscritto genitore / tutore __________________________________ del minore di cui sopra, " & dichiara & " che il minore è residente all'indirizzo sopra indicato ed è cittadino della nazione sotto indicata.")
                 If opzione.StartsWith("residenzaecittadinanza") Or opzione = "cittadinanza" Then riga("Cittadinanza", campo(formcall, "Cittadi"))
-                If opzione = "nascita" Then testo(dichiara & " di essere nat" & a & " nel luogo e nella data sopra indicati.")
+                If opzione = "nascita" Then testo(dichiara & " di essere nat" & desinenza & " nel luogo e nella data sopra indicati.")
                 If opzione = "residenza" Then testo(dichiara & " di essere residente all'indirizzo sopra indicato.")
-                If opzione = "cittadinanza" Then testo(dichiara & " di essere cittadin" & a & " della nazione sopra indicata.")
-                If opzione = "residenzaecittadinanza" Then testo(dichiara & " di essere residente all'indirizzo e cittadin" & a & " della nazione sopra indicati.")
+                If opzione = "cittadinanza" Then testo(dichiara & " di essere cittadin" & desinenza & " della nazione sopra indicata.")
+                If opzione = "residenzaecittadinanza" Then testo(dichiara & " di essere residente all'indirizzo e cittadin" & desinenza & " della nazione sopra indicati.")
                 If opzione = "codfisc" Then testo(dichiara & " di essere in possesso del codice fiscale sopra indicato.")
             Case "FUORIPROV"
                 titolo("DICHIARAZIONE SOSTITUTIVA DELL'ATTO DI NOTORIETA' (art. 47 D.P.R. 445/2000)")
@@ -151,7 +151,7 @@ Public Module stampepdf
             Case "REVISIONE"
                 titolo("RICHIESTA PER SOTTOPORSI A REVISIONE DELLA PATENTE")
                 riga("Patente n.", campo(formcall, "npatposs"))
-                testo("CHIEDE di essere sottopost" & a & " all'esame di revisione della patente sopra indicata, disposto ai sensi dell'art. 128 del Codice della Strada con provvedimento n. ____________ del __________.")
+                testo("CHIEDE di essere sottopost" & desinenza & " all'esame di revisione della patente sopra indicata, disposto ai sensi dell'art. 128 del Codice della Strada con provvedimento n. ____________ del __________.")
             Case "VARIAZIONI"
                 titolo("DOMANDA PER INFORMAZIONI / VARIAZIONI PRATICHE")
                 riga("Tipo pratica", campo(formcall, "tipoiscr"))
