@@ -69,12 +69,12 @@ Partial Public Class schedaquiz
         LABPAGINA.Text = "PAGINA " & paginaattuale & "/" & totalpagine
         For i As Integer = 0 To 9
             Dim k As Integer = (paginaattuale - 1) * 10 + i
-            Dim c As Boolean = k < vista.Count
-            tuttiquesiti(i).Visible = c
-            tuttiimmagini(i).Visible = c
-            tuttiesitivero(i).Visible = c
-            tuttiesitifalso(i).Visible = c
-            If Not c Then Continue For
+            Dim presente As Boolean = k < vista.Count
+            tuttiquesiti(i).Visible = presente
+            tuttiimmagini(i).Visible = presente
+            tuttiesitivero(i).Visible = presente
+            tuttiesitifalso(i).Visible = presente
+            If Not presente Then Continue For
             Dim r As DataRowView = vista(k)
             tuttiquesiti(i).Text = r("numero").ToString & ") " & r("quesito").ToString
             tuttiimmagini(i).Image = If(IsDBNull(r("immagine")), Nothing, GetImageFromByteArray(CType(r("immagine"), Byte())))
