@@ -435,7 +435,6 @@ Public Class MinisteroStub
         End If
         ' every other page needs a session with the PIN validated
         If sess Is Nothing OrElse sess(1) <> "pin" Then Reply(ctx, PaginaLogin(""), "text/html") : Return
-        Dim utenteSess = sess(0)
 
         Dim pagina As String
         If percorso.StartsWith("prenotazione/disponibilitaSessioneEsameEP/") Then
@@ -445,7 +444,7 @@ Public Class MinisteroStub
         ElseIf percorso.StartsWith("RichiestaPatenti/") Then
             pagina = PagineRichieste(percorso.Substring("RichiestaPatenti/".Length), c)
         Else
-            pagina = PaginaHome(base, utenteSess)
+            pagina = PaginaHome(base, sess(0))
         End If
         Reply(ctx, pagina, "text/html")
     End Sub
