@@ -76,8 +76,7 @@ Public Class TrasmissioniTests
     Public Sub InviaNuovaRichiestaEsame()
         Dim f = Esame("VERDI", "VRDLCU90E12L219K")
         Using w As New DialogWatcher()
-            Dim t = Invia(f, "operaz1")
-            t.Dispose()
+            Invia(f, "operaz1").Dispose()
         End Using
         Assert.StartsWith("98", f.PROTOCO.Text)
         Dim log = Sql("SELECT azione, operazione FROM logope ORDER BY idlogope DESC LIMIT 1")
