@@ -1,5 +1,5 @@
 ' InitializeComponentPart3 of arubafattura: the template list, the withholding, linked-document
-' and search panels, the school and VAT grids, written from the code that uses them.
+' and search panels, the school and VAT grids.
 Partial Class arubafattura
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart3()

@@ -1,5 +1,5 @@
 ' InitializeComponentPart2/3 of cassa: properties and parents of the controls that the other
-' designer parts create and never set up, written from the handlers that use them.
+' designer parts create and never set up.
 Partial Class cassa
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart2()
