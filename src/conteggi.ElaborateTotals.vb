@@ -137,8 +137,7 @@ Partial Public Class conteggi
 
     ' The rows of one group, in their own table so each detail filter applies to that group only.
     Private Shared Function gruppo(dt As DataTable, filtro As String) As BindingSource
-        Dim v As New DataView(dt, filtro, "", DataViewRowState.CurrentRows)
-        Return New BindingSource With {.DataSource = v.ToTable()}
+        Return New BindingSource With {.DataSource = New DataView(dt, filtro, "", DataViewRowState.CurrentRows).ToTable()}
     End Function
 
     ' Count of the rows that match, with the additional exam statini among them in brackets, e.g. "12(3)".
@@ -210,8 +209,7 @@ Partial Public Class conteggi
             ' Renewal states of rinnovi: PF first phase, AT active (second phase), NR not renewable.
             filtri = {"", "statorinnovo = 'PF'", "statorinnovo = 'AT'", "statorinnovo = 'NR'"}
         End If
-        Dim bs As BindingSource = CType(eleiscrittiDup.DataSource, BindingSource)
-        bs.Filter = filtri(sender.SelectedIndex)
+        CType(eleiscrittiDup.DataSource, BindingSource).Filter = filtri(sender.SelectedIndex)
         contaebasta()
     End Sub
 
