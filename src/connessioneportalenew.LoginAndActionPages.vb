@@ -406,7 +406,7 @@ Partial Public Class connessioneportalenew
 
     ''' <summary>The licence's categories and dates for the record being filled (after recuperanpatente). "COMPLETO" when read.</summary>
     Private Async Function recuperaarchivioAsync() As Task(Of String)
-        Dim npat As String = formdariempirePORT.npatposs.Text.ToString.Trim
+        Dim npat As String = formdariempirePORT.npatposs.Text.Trim
         Dim pag = Await InviaGetRequest(url("RichiestaPatenti/patente/Read_abilitazioni.action?numeroPatente=" & Uri.EscapeDataString(npat)), "Abilitazioni Patente")
         If arresta Or pag = "" Then Return "FINE"
         Dim st = statopagina(pag)
