@@ -158,7 +158,7 @@ Partial Public Class iscrRinnovo
     End Sub
 
     ' On any tab, the retry-payment button follows the request's state, as in iscrPATCQC.
-    Private Sub schede_TabIndexChanged(sender As Object, e As EventArgs) Handles schede.SelectedIndexChanged
+    Private Sub schede_TabIndexChanged(sender As Object, e As EventArgs) Handles schede.TabIndexChanged, schede.SelectedIndexChanged
         RitPag.Visible = statorichiesta.Text = "PAGAMENTO DA RIPETERE"
     End Sub
 
