@@ -203,10 +203,6 @@ Partial Module Mostampe
                     e.Graphics.DrawString(GeCorsi.eleIscritti("iscrnreg", c).Value.ToString.PadLeft(Math.Max(0, 8 - Len(GeCorsi.eleIscritti("iscrnreg", c).Value.ToString)), " "c), h, Brushes.Black, 720, dimensione)
                 End If
 
-                If c > GeCorsi.eleIscritti.Rows.GetLastRow(DataGridViewElementStates.Visible) Then
-                    Exit For
-                End If
-
                 dimensione = dimensione + 20
 
                 ' The separator sits 5 above the next row's text, so a line is also drawn under
