@@ -44,20 +44,14 @@ Partial Public Class iscrGUIACC
     Private Sub timpo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cost11.LostFocus
         sender.backcolor = Color.White
         If sender.text.trim <> "" Then
-            Dim valore As Double
-            Try
-                valore = CDbl(sender.text)
-            Catch ex As InvalidCastException
-                valore = 0
-            End Try
             ' A zero amount, or text that is not a number, empties the field instead of showing a
             ' zero currency value.
-            If valore = 0 Then
+            If Not IsNumeric(sender.text) OrElse CDbl(sender.text) = 0 Then
                 sender.text = ""
             Else
                 ' Formats with the current culture's currency format; GotFocus converts it back
                 ' with CDbl for editing.
-                sender.text = valore.ToString("C")
+                sender.text = CDbl(sender.text).ToString("C")
             End If
         End If
     End Sub

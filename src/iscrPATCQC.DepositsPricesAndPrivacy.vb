@@ -229,9 +229,7 @@ Partial Public Class iscrPATCQC
         If sender.text.trim <> "" Then
             ' A zero amount or text that is not a number empties the box; any other value is
             ' rewritten as currency, so "12,5" shows as 12.50 in the current culture's format.
-            If Not IsNumeric(sender.text) Then
-                sender.text = ""
-            ElseIf CDbl(sender.text) = 0 Then
+            If Not IsNumeric(sender.text) OrElse CDbl(sender.text) = 0 Then
                 sender.text = ""
             Else
                 sender.text = CDbl(sender.text).ToString("C")
