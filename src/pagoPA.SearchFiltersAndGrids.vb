@@ -440,11 +440,11 @@ Partial Class pagoPA
             e1 = dgRich.Item("dgRichEP", e.RowIndex).Value
             ' A filled dgRichEP shows the coloured info icon; a DBNull shows the plain one.
             If Not IsDBNull(e1) Then
-                Using iconaSrc As Drawing.Image = My.Resources.info22, iconaBitmap2 As New Drawing.Bitmap(iconaSrc)
+                Using iconaBitmap2 As Drawing.Bitmap = My.Resources.info22
                     e.Graphics.DrawImage(iconaBitmap2, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
                 End Using
             Else
-                Using iconaSrc As Drawing.Image = My.Resources.info22bn, iconaBitmap2 As New Drawing.Bitmap(iconaSrc)
+                Using iconaBitmap2 As Drawing.Bitmap = My.Resources.info22bn
                     e.Graphics.DrawImage(iconaBitmap2, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
                 End Using
 

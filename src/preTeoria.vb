@@ -85,11 +85,11 @@ Partial Public Class preTeoria
             ' Or evaluates both cells. The coloured icon is drawn when either a scheda id or
             ' eledown is set, and the grey one otherwise.
             If Not IsNothing(eleCandidati("elelinkscheda", e.RowIndex).Value) Or Not IsNothing(eleCandidati("eledown", e.RowIndex).Value) Then
-                Dim pdfIcon As Bitmap = New Bitmap(My.Resources.pdfIconapiccola_25px)
+                Dim pdfIcon As Bitmap = My.Resources.pdfIconapiccola_25px
                 e.Graphics.DrawImage(pdfIcon, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
                 pdfIcon.Dispose()
             Else
-                Dim pdfIconNero As Bitmap = New Bitmap(My.Resources.pdfIconapiccola_25pxBN)
+                Dim pdfIconNero As Bitmap = My.Resources.pdfIconapiccola_25pxBN
                 e.Graphics.DrawImage(pdfIconNero, e.CellBounds.Left + 3, e.CellBounds.Top + 3)
                 pdfIconNero.Dispose()
             End If
