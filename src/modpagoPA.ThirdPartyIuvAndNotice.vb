@@ -73,6 +73,8 @@ Partial Module modpagoPA
                                 comn = dbrp(0).ToString
                             End While
                             dbrp.Close()
+                        Else
+                            SerStringa = "Attenzione il 'Comune Nascita' non è presente in archivio con la provincia selezionata."
                         End If
                     End Using
                 End If
@@ -81,8 +83,8 @@ Partial Module modpagoPA
             End Try
             dbc.Dispose()
         End Using
-        ' A database error is shown to the user and the call returns "" without contacting the
-        ' portal.
+        ' A database error, or a birth town missing from the chosen province, is shown to the user
+        ' and the call returns "" without contacting the portal.
         If SerStringa <> "" Then
             msgeca.avviso.Text = SerStringa
             msgeca.ShowDialog()

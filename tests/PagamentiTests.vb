@@ -394,6 +394,27 @@ Public Class PagamentiTests
         s.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Satispay_ThirdPartyBornInATownMissingFromItsProvinceIsToldSo()
+        Dim s = PagamentoLibero()
+        s.btnTerzi.PerformClick()
+        s.cog.Text = "VERDI" : s.Nom.Text = "MARCO" : s.SESSO.SelectedItem = "UOMO"
+        s.datn.MyDate.Text = "03/04/1985" : s.PROVN.SelectedItem = "TO" : s.Locn.Text = "TORINO NORD"
+        s.Codf.Text = "VRDMRC85D03L219X"
+        s.cbTariffari.SelectedItem = "NAZIONALE"
+        s.cbCategoria.SelectedItem = "PATENTI"
+        s.cbCatal0.SelectedItem = "CONSEGUIMENTO"
+        s.cbTribTerzi.SelectedItem = "N001 - DIRITTI MOTORIZZAZIONE PATENTE"
+        s.dgCT.Rows.Clear()
+        Using w As New DialogWatcher
+            s.btnConCarr.PerformClick()
+            Attendi(Function() s.btnConCarr.Enabled)
+            Assert.Contains("'Comune Nascita' non è presente", String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal(0, s.dgCT.Rows.Count)
+        s.Dispose()
+    End Sub
+
     ''' <summary>
     ''' Where a control draws: a caption, the line of its text, its font's height from its top (the box Windows
     ''' gives an AutoSize label, where Mono draws the letters too in a box 3 px taller); another control, its box.
