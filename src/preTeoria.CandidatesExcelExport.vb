@@ -15,10 +15,11 @@ Partial Public Class preTeoria
 
         ' copy file
         System.IO.File.Copy(modulo.posizione2 + "\base.xlsx", nomeLocaleTemp)
+        Dim excelapp As Excel.Application = Nothing
+        Dim myWB As Excel.Workbook = Nothing
+        Dim myWS As Excel.Worksheet = Nothing
         Try
-            Dim excelapp As New Excel.Application
-            Dim myWB As Excel.Workbook
-            Dim myWS As Excel.Worksheet
+            excelapp = New Excel.Application
             myWB = excelapp.Workbooks.Open(nomeLocaleTemp)
             myWS = myWB.Sheets("Sheet1")
 
@@ -63,9 +64,6 @@ Partial Public Class preTeoria
                 End If
                 myWS.SaveAs(path)
 
-                releaseObject(excelapp)
-                releaseObject(myWB)
-                releaseObject(myWS)
                 Cursor = DefaultCursor
                 Timer1.Stop()
             Else
@@ -76,6 +74,14 @@ Partial Public Class preTeoria
             Cursor = DefaultCursor
             Timer1.Stop()
             MsgBox("Errore durante l'elaborazione :" + vbLf + ex.Message)
+        Finally
+            ' Saved, cancelled or failed, the workbook is closed and Excel quits, or its hidden
+            ' process stays behind.
+            If myWB IsNot Nothing Then myWB.Close(False)
+            If excelapp IsNot Nothing Then excelapp.Quit()
+            releaseObject(excelapp)
+            releaseObject(myWB)
+            releaseObject(myWS)
         End Try
     End Sub
 

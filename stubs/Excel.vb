@@ -1,8 +1,8 @@
 ' Stand-in for the Excel interop (Microsoft.Office.Interop.Excel, early-bound Excel.Application)
 ' that preTeoria.CandidatesExcelExport.vb uses to fill the exam office's spreadsheet. Excel is not to be had here:
 ' the workbook is opened, filled and saved as a real .xlsx file through EPPlus.
-' Only the members the code calls: Application.Workbooks.Open, Workbook.Sheets(name),
-' Worksheet.Cells(row, col) = value and Worksheet.SaveAs(path).
+' Only the members the code calls: Application.Workbooks.Open, Application.Quit, Workbook.Sheets(name),
+' Workbook.Close, Worksheet.Cells(row, col) = value and Worksheet.SaveAs(path).
 Imports System.IO
 Imports OfficeOpenXml
 
@@ -10,6 +10,9 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks()
+        ''' <summary>No Excel process runs here, so nothing is left to end.</summary>
+        Public Sub Quit()
+        End Sub
     End Class
 
     Public Class Workbooks
@@ -31,6 +34,10 @@ Namespace Global.Microsoft.Office.Interop.Excel
                 Return New Worksheet(Me, ws)
             End Get
         End Property
+        ''' <summary>Closes the workbook without saving it again.</summary>
+        Public Sub Close(Optional saveChanges As Object = Nothing)
+            Pacchetto.Dispose()
+        End Sub
     End Class
 
     Public Class Worksheet
