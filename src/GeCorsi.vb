@@ -406,6 +406,8 @@ Public Class GeCorsi
     ''' <summary>The course document chosen in cmbStampe, drawn by Mostampe from this form.</summary>
     Private Sub documentodastampare_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles documentodastampare.PrintPage
         Dim tipo As String = codiciCorso(cmbTipocorso.SelectedIndex)
+        ' One page unless the document asks for another.
+        e.HasMorePages = False
         Select Case cmbStampe.SelectedItem.ToString
             Case "COMUNICAZIONE AVVIO CORSO" : newcorsoRP(e, tipo)
             Case "ELENCO PARTECIPANTI" : elencopartecipanti(e, 1, 1, tipo)
@@ -413,7 +415,6 @@ Public Class GeCorsi
             Case "COMUNICAZIONE FINE CORSO" : finecorsoRP(e, tipo)
             Case "VARIAZIONE LEZIONE" : cambiolezione(e, tipo)
         End Select
-        e.HasMorePages = False
     End Sub
 
     Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click

@@ -4,8 +4,11 @@ Imports System
 Imports System.Drawing.Printing
 
 Partial Module Mostampe
+    ' The grid row the next page of the completed-students list starts from; 0 once a list ends.
+    Private completatiDa As Integer
+
     ''' <summary>
-    ''' Draws the single-page list of students who completed the course named by sTipoCorso onto
+    ''' Draws one page of the list of students who completed the course named by sTipoCorso onto
     ''' e.Graphics. IO/IA mean initial training and E integrative training, with M (goods) or P
     ''' (persons). RPM, RPP, RPK, RPA and RPB mean points-recovery courses. All data is read from
     ''' the GeCorsi form and the frmMenu.dAutoscuole grid.
@@ -207,17 +210,23 @@ Partial Module Mostampe
         e.Graphics.DrawString("N° Iscr.", fintestNB, Brushes.Black, 717, 240)
         e.Graphics.DrawString("Registro", fintestNB, Brushes.Black, 717, 253)
 
-        ' Rows start at y 275 and step by 20. Inside the frame bottom of 970 that gives (970 -
-        ' 275) / 20 = 34 full rows.
+        ' Rows start at y 275 and step by 20. The 35th row's separator falls on the frame bottom of
+        ' 970, so a page holds 35 rows.
         Dim iriga As Integer = 275
         Dim ir As Integer = 0
         Dim iCt As Integer = 0
         Dim iCounter As Integer = 0
         Dim iRet As Integer = 0
-        For iCounter = 0 To GeCorsi.eleIscritti.RowCount - 1
+        For iCounter = completatiDa To GeCorsi.eleIscritti.RowCount - 1
             ' Only rows visible in the grid are printed, so hidden rows are left out. iCt counts
-            ' the printed rows for the attachments total.
+            ' the rows printed on this page.
             If GeCorsi.eleIscritti.Rows(iCounter).Visible Then
+                ' A full table ends the page; the next page goes on from this row.
+                If iriga > 955 Then
+                    e.HasMorePages = True
+                    completatiDa = iCounter
+                    Exit For
+                End If
                 iCt = iCt + 1
 
                 e.Graphics.DrawString(GeCorsi.eleIscritti("iscrNum", iCounter).Value.ToString.PadLeft(2, " "), fintest, Brushes.Black, 40, iriga)
@@ -281,17 +290,17 @@ Partial Module Mostampe
         Next
 
         e.Graphics.DrawString("Allegati N° ____ attestati di frequenza. ", fcarta, Brushes.Black, 30, 990)
-        ' The count is drawn over the "____" blank. With no printed rows the blank stays empty for
-        ' filling in by hand.
+        ' The count of the whole list is drawn over the "____" blank. With no printed rows the
+        ' blank stays empty for filling in by hand.
         If iCt > 0 Then
-            e.Graphics.DrawString(iCt, fintfatt, Brushes.Black, 110, 987)
+            e.Graphics.DrawString(GeCorsi.eleIscritti.Rows.GetRowCount(DataGridViewElementStates.Visible), fintfatt, Brushes.Black, 110, 987)
         End If
         e.Graphics.DrawString("Data ___________________________", fcarta, Brushes.Black, 35, 1100)
         e.Graphics.DrawString("___________________________________", fcarta, Brushes.Black, 490, 1100)
         e.Graphics.DrawString("Il Responsabile del Corso", fcarta, Brushes.Black, 545, 1040)
 
-        ' The document is always a single page, and no further PrintPage call follows.
-        e.HasMorePages = False
+        ' The last page starts the next print from the first row again.
+        If Not e.HasMorePages Then completatiDa = 0
 
         fstampante.Dispose()
         fiscriz.Dispose()

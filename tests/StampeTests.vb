@@ -175,6 +175,43 @@ Public Class StampeTests
         Return n
     End Function
 
+    ''' <summary>The course form that Mostampe draws from (its default instance), with a school, a type and the given students; the first nascosti are filtered out of the grid.</summary>
+    Private Shared Function Corso(studenti As Integer, Optional nascosti As Integer = 0) As GarbeTo.GeCorsi
+        LoginAsOperator()
+        GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)
+        Dim c = GarbeTo.My.MyProject.Forms.GeCorsi
+        c.Show()
+        c.codautos.SelectedIndex = 1
+        c.cmbTipocorso.SelectedIndex = 2
+        c.tPunti.Text = "6"
+        c.eleIscritti.Rows.Clear()
+        For i = 1 To studenti
+            Dim n = c.eleIscritti.Rows.Add()
+            For Each col In {"iscrNum", "iscrCognome", "iscrNome", "iscrDocumento", "iscrCatPat", "iscrnreg", "iscrdatn", "iscrlocn"}
+                c.eleIscritti(col, n).Value = If(col = "iscrNum", i.ToString, "ZSE" & col.Substring(4, 3).ToUpper & i)
+            Next
+            c.eleIscritti.Rows(n).Visible = i > nascosti
+        Next
+        Return c
+    End Function
+
+    <Fact>
+    Public Sub ElenchiDelCorsoOltreLaTabellaContinuanoSullaPaginaSeguente()
+        For Each documento In {"ELENCO COMPLETATI"}
+            Dim c = Corso(40)
+            c.cmbStampe.SelectedItem = documento
+            Dim pagine As New PreviewPrintController()
+            AddHandler c.documentodastampare.BeginPrint, Sub() c.documentodastampare.PrintController = pagine
+            c.btnStampa.PerformClick()
+            ' The table ends at y 970: the students after it go on a second page, none below the table.
+            Assert.Equal(2, pagine.GetPreviewPageInfo().Length)
+            Using sotto = New Bitmap(pagine.GetPreviewPageInfo()(0).Image).Clone(New Rectangle(272, 973, 190, 12), Imaging.PixelFormat.Format32bppArgb)
+                Assert.Equal(0, Inchiostro(sotto))
+            End Using
+            c.Close()
+        Next
+    End Sub
+
     <Fact>
     Public Sub StrumentiRichiestaModuliEVidimazioneLibretti()
         LoginAsOperator()
