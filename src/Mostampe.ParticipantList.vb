@@ -4,6 +4,8 @@ Imports System.Data.Odbc
 Imports Newtonsoft.Json.Linq
 
 Partial Module Mostampe
+    ' The grid row the next page of the participant list starts from; 0 once a list ends.
+    Private partecipantiDa As Integer
 
     Public Function elencopartecipanti(ByVal e As PrintPageEventArgs, ByVal numeropagina As Integer, ByVal numeropagine As Integer, ByVal STIPOCORSO As String) As System.Drawing.Printing.PrintPageEventArgs
         ' Under On Error Resume Next any statement that throws is skipped and drawing goes on, so
@@ -143,14 +145,19 @@ Partial Module Mostampe
         e.Graphics.DrawString("N° Iscr.", m, Brushes.Black, 717, 240)
         e.Graphics.DrawString("Registro", m, Brushes.Black, 717, 253)
 
-        ' Rows start at y 275 and take 20 each. The table ends at 970, so it holds about 35 rows;
-        ' all visible rows go on this one page with no break.
+        ' Rows start at y 275 and take 20 each. The table ends at 970, so it holds 35 rows; the
+        ' rows after them go on the next page.
         Dim dimensione As Integer = 275
 
-        For c As Integer = 0 To GeCorsi.eleIscritti.RowCount - 1
+        For c As Integer = partecipantiDa To GeCorsi.eleIscritti.RowCount - 1
 
             ' Hidden rows are skipped without moving y, so they leave no gap in the table.
             If GeCorsi.eleIscritti.Rows(c).Visible = True Then
+                If dimensione > 955 Then
+                    e.HasMorePages = True
+                    partecipantiDa = c
+                    Exit For
+                End If
 
                 e.Graphics.DrawString(GeCorsi.eleIscritti("iscrNum", c).Value.ToString.PadLeft(2, " "c), h, Brushes.Black, 40, dimensione)
 
@@ -222,8 +229,8 @@ Partial Module Mostampe
         e.Graphics.DrawString(GeCorsi.txtRespCorso.Text, m, Brushes.Black, 160, 1045)
         e.Graphics.DrawString(GeCorsi.txtTelef.Text, m, Brushes.Black, 665, 1045)
 
-        ' The list is always a single page, so printing ends after this one.
-        e.HasMorePages = False
+        ' The last page starts the next print from the first row again.
+        If Not e.HasMorePages Then partecipantiDa = 0
 
         f.Dispose()
         g.Dispose()

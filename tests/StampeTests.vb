@@ -197,7 +197,7 @@ Public Class StampeTests
 
     <Fact>
     Public Sub ElenchiDelCorsoOltreLaTabellaContinuanoSullaPaginaSeguente()
-        For Each documento In {"ELENCO COMPLETATI"}
+        For Each documento In {"ELENCO COMPLETATI", "ELENCO PARTECIPANTI"}
             Dim c = Corso(40)
             c.cmbStampe.SelectedItem = documento
             Dim pagine As New PreviewPrintController()
