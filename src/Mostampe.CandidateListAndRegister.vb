@@ -131,10 +131,10 @@ Partial Module Mostampe
         Dim nRiga As Integer = 410
         ' Numbering continues across pages. Page 2 (numeropagina 1) starts at 26.
         Dim nRiga1 As Integer = numeropagina * 25
-        Dim nRecord1 As Integer = numrec
+        Dim nRecord1 As Integer = GeCorsi.eleIscritti.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible).Select(Function(r) r.Index).Skip(numrec).DefaultIfEmpty(GeCorsi.eleIscritti.RowCount).First()
 
-        ' Page N starts at grid row 25*N, and that count includes hidden rows. The printed numbers
-        ' continue from 25*N, but they count only visible rows.
+        ' Page N starts at the grid row after the first 25*N visible rows, so hidden rows are not
+        ' counted, and the printed numbers continue from 25*N.
         For i As Integer = nRecord1 To GeCorsi.eleIscritti.RowCount - 1
             If GeCorsi.eleIscritti.Rows(i).Visible Then
                 nRiga1 += 1

@@ -213,6 +213,25 @@ Public Class StampeTests
     End Sub
 
     <Fact>
+    Public Sub ElencoCandidatiSecondaPaginaDopoIlVenticinquesimoVisibile()
+        ' 27 students shown, 5 filtered out before them: page 2 holds the last two only.
+        Dim c = Corso(32, 5)
+        Using b As New Bitmap(850, 1169), g = Graphics.FromImage(b)
+            g.Clear(Color.White)
+            Dim e = GarbeTo.Mostampe.elencoCandcqc(New PrintPageEventArgs(g, New Rectangle(0, 0, 850, 1169), New Rectangle(0, 0, 850, 1169), New PageSettings()), 1, 2)
+            Assert.False(e.HasMorePages)
+            ' Rows at y 410, 430, 450: the surname column of the second row written, of the third empty.
+            Using riga = b.Clone(New Rectangle(47, 430, 180, 14), Imaging.PixelFormat.Format32bppArgb)
+                Assert.True(Inchiostro(riga) > 5)
+            End Using
+            Using riga = b.Clone(New Rectangle(47, 450, 180, 14), Imaging.PixelFormat.Format32bppArgb)
+                Assert.Equal(0, Inchiostro(riga))
+            End Using
+        End Using
+        c.Close()
+    End Sub
+
+    <Fact>
     Public Sub StrumentiRichiestaModuliEVidimazioneLibretti()
         LoginAsOperator()
         GarbeTo.modulo.caricaautoscuole(GarbeTo.My.MyProject.Forms.frmmenu)
