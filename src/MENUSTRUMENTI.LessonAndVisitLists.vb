@@ -363,16 +363,18 @@ Partial Public Class MENUSTRUMENTI
             datavis = CDate(gridVisite.Item("medData", rig).Value.ToString)
             e.Graphics.DrawString(Format(datavis, "dd/MM/yyyy"), carattere4, Brushes.Black, 26, rigodo)
 
+            ' With an enrolment code filter the code is left out and the values move under the
+            ' headers drawn above for that layout.
             'SECONDA COLONNA CONTRATTO STRING - DA STAMPARE
-            e.Graphics.DrawString(gridVisite.Item("MedCod", rig).Value.ToString, carattere4, Brushes.Black, 94, rigodo)
+            If codmed.Text.Trim = "" Then e.Graphics.DrawString(gridVisite.Item("MedCod", rig).Value.ToString, carattere4, Brushes.Black, 94, rigodo)
 
             'TERZA COLONNA CONTRATTO STRING - DA STAMPARE
-            e.Graphics.DrawString(gridVisite.Item("medcf", rig).Value.ToString, carattere4, Brushes.Black, 156, rigodo)
+            e.Graphics.DrawString(gridVisite.Item("medcf", rig).Value.ToString, carattere4, Brushes.Black, If(codmed.Text.Trim = "", 156, 224), rigodo)
 
             'QUARTA COLONNA CONTRATTO STRING - DA STAMPARE
-            e.Graphics.DrawString(gridVisite.Item("medIscrizione", rig).FormattedValue.ToString, carattere4, Brushes.Black, 292, rigodo)
+            e.Graphics.DrawString(gridVisite.Item("medIscrizione", rig).FormattedValue.ToString, carattere4, Brushes.Black, If(codmed.Text.Trim = "", 292, 94), rigodo)
 
-            e.Graphics.DrawString(gridVisite.Item("mediscritto", rig).Value.ToString, carattere4, Brushes.Black, 452, rigodo)
+            e.Graphics.DrawString(gridVisite.Item("mediscritto", rig).Value.ToString, carattere4, Brushes.Black, If(codmed.Text.Trim = "", 452, 494), rigodo)
 
             startrigo = startrigo + 1
 

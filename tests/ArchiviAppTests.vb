@@ -343,6 +343,30 @@ Public Class ArchiviAppTests
     End Sub
 
     <Fact>
+    Public Sub StrumentiVisiteDiUnMedicoStampateSottoLeSueTestate()
+        Sql("DELETE visite, interno, iscritti FROM iscritti JOIN interno ON interno.iscritti_cod_ana = cod_ana JOIN visite ON visite.iscritti_cod_ana = cod_ana WHERE codfis = 'TSTVMD80A01L424A'")
+        Sql("INSERT INTO iscritti (cogn, nom, codfis) VALUES ('ZV','A','TSTVMD80A01L424A')")
+        Sql("INSERT INTO interno (iscritti_cod_ana, codautos, tipoiscrn) SELECT cod_ana, 'TO0001', 'IN' FROM iscritti WHERE codfis = 'TSTVMD80A01L424A'")
+        Sql("INSERT INTO visite (iscritti_cod_ana, datvis, codmed) SELECT cod_ana, '1999-07-10', 'MEDZV' FROM iscritti WHERE codfis = 'TSTVMD80A01L424A'")
+        Dim f As New GarbeTo.MENUSTRUMENTI()
+        f.Show()
+        f.listStampe.SelectedIndex = 4
+        f.visdatini.MyDate.Text = "01/07/1999"
+        f.visdatfin.MyDate.Text = "31/07/1999"
+        f.codmed.Text = "MEDZV"
+        f.Button11.PerformClick()
+        Dim pagine As New PreviewPrintController()
+        f.documentodastampare.PrintController = pagine
+        f.documentodastampare.Print()
+        Dim pagina As New Bitmap(pagine.GetPreviewPageInfo()(0).Image)
+        Dim scuro = Function(x0 As Integer, x1 As Integer) Enumerable.Range(134, 10).Any(Function(y) Enumerable.Range(x0, x1 - x0).Any(Function(x) pagina.GetPixel(x, y).GetBrightness < 0.5))
+        ' With a doctor's code the columns are Tipo Iscrizione (93), Codice Fiscale (223) and Candidato (493).
+        Assert.False(scuro(140, 220))
+        Assert.True(scuro(495, 600))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub StrumentiVisiteMedicheDataImpossibile()
         Dim f As New GarbeTo.MENUSTRUMENTI()
         f.Show()
