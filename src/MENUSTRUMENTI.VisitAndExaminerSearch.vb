@@ -363,7 +363,14 @@ Partial Public Class MENUSTRUMENTI
             messag = "Errore Connessione Archivi :" & vbLf & ex.Message
         End Try
 
-        ' The panel is shown even when a query failed, with whatever rows were added.
+        ' A connection or query error is shown in msgeca, as the other searches do, and the results
+        ' panel stays closed with the print group given back.
+        If messag <> "" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+            groupStampe.Enabled = True
+            Exit Sub
+        End If
         gbEsaminat.BringToFront()
         gbEsaminat.Visible = True
     End Sub

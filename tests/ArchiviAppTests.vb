@@ -459,6 +459,29 @@ Public Class ArchiviAppTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub StrumentiEsaminatoriArchivioNonRaggiungibile()
+        Dim f As New GarbeTo.MENUSTRUMENTI()
+        f.Show()
+        f.listStampe.SelectedIndex = 9
+        f.dalEsamin.MyDate.Text = "01/06/1999"
+        f.alEsamin.MyDate.Text = "30/06/1999"
+        f.cbNominativi.SelectedIndex = 1
+        GarbeTo.modulo.strMySqlConn = ConnString.Replace("database=db1001", "database=dbassente")
+        Try
+            Using w As New DialogWatcher
+                f.btnEsamin.PerformClick()
+                Assert.Contains(w.Seen, Function(s) s.Contains("Errore Connessione Archivi"))
+            End Using
+        Finally
+            GarbeTo.modulo.strMySqlConn = ConnString
+        End Try
+        ' No empty result panel as if the search had worked; the prints stay usable.
+        Assert.False(f.gbEsaminat.Visible)
+        Assert.True(f.groupStampe.Enabled)
+        f.Close()
+    End Sub
+
     ''' <summary>scansione opened by an enrolment form, as its photo button does.</summary>
     Private Shared Function Scansione() As GarbeTo.scansione
         Dim iscr As New Iscrizione()
