@@ -51,6 +51,10 @@ Partial Public Class MENUSTRUMENTI
             messag = "Errore Connessione Archivi :" & vbLf & ex.Message
         End Try
         elencoProgrammati.Dispose()
+        If messag <> "" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+        End If
     End Sub
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
 

@@ -480,6 +480,18 @@ Public Class ArchiviAppTests
         Assert.False(f.gbEsaminat.Visible)
         Assert.True(f.groupStampe.Enabled)
         f.Close()
+        ' The examiners' list read on opening says so too, instead of an empty list.
+        f = New GarbeTo.MENUSTRUMENTI()
+        GarbeTo.modulo.strMySqlConn = ConnString.Replace("database=db1001", "database=dbassente")
+        Try
+            Using w As New DialogWatcher
+                f.Show()
+                Assert.Contains(w.Seen, Function(s) s.Contains("Errore Connessione Archivi"))
+            End Using
+        Finally
+            GarbeTo.modulo.strMySqlConn = ConnString
+        End Try
+        f.Close()
     End Sub
 
     ''' <summary>scansione opened by an enrolment form, as its photo button does.</summary>
