@@ -176,8 +176,8 @@ Partial Module modpagoPA
 
                 Return ""
             End If
-            ' Only a reply containing "ESITO", in any case, is parsed. Any other reply returns ""
-            ' silently.
+            ' Only a reply containing "ESITO", in any case, is parsed. Any other reply is shown as
+            ' unexpected.
             If InStr(jsonResponse.ToUpper, "ESITO") <> 0 Then
                 ' The "root" wrapper turns the JSON into a single XML document. The first "codice"
                 ' element in document order decides the outcome.
@@ -255,6 +255,8 @@ Partial Module modpagoPA
                         esito = "Il sistema di pagamento ha restituito un messaggio inaspettato." & vbLf & jsonResponse
                     End If
                 End If
+            Else
+                esito = "Il sistema di pagamento ha restituito un messaggio inaspettato." & vbLf & jsonResponse
             End If
         End If
 
