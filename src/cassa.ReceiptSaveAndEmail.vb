@@ -67,6 +67,7 @@ Partial Public Class cassa
     ''' txtidscontrino. "ELIMINA" deletes that header. All of this runs in one transaction.
     ''' </summary>
     Private Function salvadati(ByVal sAzio As String) As Boolean
+        messag = ""
         Dim sqlCmd As New MySqlCommand
         Try
             Using conn As New MySqlConnection(strMySqlConnS)
@@ -217,13 +218,20 @@ Partial Public Class cassa
                         tran.Rollback()
                     Catch
                     End Try
+                    messag = "Archivio Documenti, operazione di salvataggio annullata." & vbLf & ex.Message
                 End Try
 
             End Using
 
         Catch ex As Exception
+            messag = "Errore Connessione Archivi :" & vbLf & ex.Message
         End Try
         sqlCmd.Dispose()
+        If messag <> "" Then
+            msgeca.avviso.Text = messag
+            msgeca.ShowDialog()
+            Return False
+        End If
         Return True
 
     End Function

@@ -640,6 +640,22 @@ Public Class CassaTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Cassa_DocumentSentButNotSavedSaysSo()
+        Dim descrizione = "NON SALVATO " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim f = Scontrino(descrizione)
+        ' The archive's database cannot be reached when the sent document is saved.
+        Dim archivio = GetType(GarbeTo.cassa).GetField("strMySqlConnS", BindingFlags.Instance Or BindingFlags.NonPublic)
+        archivio.SetValue(f, New MySqlConnectionStringBuilder(CStr(archivio.GetValue(f))) With {.Database = "scontrini_assente"}.ConnectionString)
+        Using w As New DialogWatcher
+            Emetti(f, w)
+            Attendi(Function() w.Seen.Count > 0, 5)
+            Assert.Contains("Errore Connessione Archivi", String.Join(" / ", w.Seen))
+        End Using
+        Assert.Equal(0, Sql("SELECT * FROM scontrini.dettscontrino WHERE descr = @p0", descrizione).Rows.Count)
+        f.Dispose()
+    End Sub
+
     ''' <summary>Today's receipts of school TO0001 searched in the local archive, as the user does.</summary>
     Private Shared Sub Archivio(f As GarbeTo.cassa)
         f.Button9.PerformClick()
