@@ -97,19 +97,19 @@ Partial Public Class NAVIGATOREnew
 
         Try
             Using cn As New MySqlConnection(strMySqlConn)
-                commgeca = New MySqlCommand
+                commgeca = New MySqlCommand("", cn)
                 cn.Open()
 
                 Try
 
-                    strsql = "INSERT INTO pagamesami (iscritti_cod_ana, modpagam, idpagamento) VALUES (?,?,?) on duplicate key update "
+                    strsql = "INSERT INTO pagamesami (iscritti_cod_ana, modpagam, idpagamento) VALUES (@iscritti_cod_ana,@modpagam,@idpagamento) on duplicate key update "
                     strsql = strsql & " iscritti_cod_ana=VALUES(iscritti_cod_ana), modpagam=VALUES(modpagam), idpagamento=VALUES(idpagamento)"
 
-                    strsql = " richesami Set modpagam =?, idpagamento=? WHERE iscritti_cod_ana = @iscritti_cod_ana"
+                    strsql = strsql & "; UPDATE richesami Set modpagam =@modpagam, idpagamento=@idpagamento WHERE iscritti_cod_ana = @iscritti_cod_ana"
 
                     commgeca.Parameters.Add("@iscritti_cod_ana", MySqlDbType.Int32)
-                    commgeca.Parameters.Add("@modpages", MySqlDbType.VarString)
-                    commgeca.Parameters.Add("@idpagames", MySqlDbType.VarString)
+                    commgeca.Parameters.Add("@modpagam", MySqlDbType.VarString)
+                    commgeca.Parameters.Add("@idpagamento", MySqlDbType.VarString)
                     commgeca.CommandText = strsql
                     commgeca.Parameters("@iscritti_cod_ana").Value = CInt(EleCandidati("codicecandidatogeca", nposizi).Value.ToString)
                     If Not IsNothing(EleCandidati("modpagamento", nposizi).Value) Then
