@@ -125,13 +125,17 @@ Partial Public Class NAVIGATOREnew
 
                     commgeca.ExecuteNonQuery()
                 Catch ex As Exception
-
+                    messagArch = "Errore durante il salvataggio del pagamento :" & vbLf & ex.Message
                 End Try
                 commgeca.Dispose()
             End Using
         Catch ex As Exception
-
+            messagArch = "Errore Connessione Archivi :" & vbLf & ex.Message
         End Try
+        If messagArch <> "" Then
+            msgeca.avviso.Text = messagArch
+            msgeca.ShowDialog()
+        End If
 
     End Sub
 
