@@ -284,6 +284,11 @@ Partial Public Class creascadenze
             MsgBox("Per procedere con l'aggiornamento dei dati è necessario creare prima l'archivio patenti da 'GESTIONE ARCHIVIO PATENTI'")
             Exit Sub
         End If
+        If codautos.SelectedIndex < 1 Then
+            MsgBox("Selezionare il 'Codice Autoscuola' con cui effettuare la connessione al Portale.")
+            codautos.Focus()
+            Exit Sub
+        End If
         svuotatutto()
         radicex1 = My.Settings.urlministero & "RichiestaPatenti"
         Dim oPat As New connessioneportalenew

@@ -154,6 +154,17 @@ Public Class ScadenzeTests
     End Sub
 
     <Fact>
+    Public Sub AggiornaDaPortaleChiedeLAutoscuola()
+        Dim f = Elenco(3, ("MARZO", 3, "1"))
+        f.codautos.SelectedIndex = 0
+        Using w As New DialogWatcher
+            f.BtnAvvia.PerformClick()
+            Assert.Contains("Codice Autoscuola", Assert.Single(w.Seen))
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub EtichetteStampateConIlTesto()
         Dim f = Elenco(4, ("ETICHETTA", 9, "3"))
         Dim pagine As New Printing.PreviewPrintController()
