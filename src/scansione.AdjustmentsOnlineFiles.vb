@@ -230,7 +230,7 @@ merror2:
     Private Sub eleIscritti_SelectionChanged(sender As Object, e As EventArgs) Handles eleIscritti.SelectionChanged
         lnkfoto.Image = Nothing
         b64str.Text = ""
-        If eleIscritti.Rows.Count = 0 Or IsNothing(eleIscritti.Item("linkimage", eleIscritti.CurrentRow.Index).Value) = True Then Exit Sub
+        If eleIscritti.Rows.Count = 0 OrElse IsNothing(eleIscritti.Item("linkimage", eleIscritti.CurrentRow.Index).Value) = True Then Exit Sub
         Cursor = Cursors.WaitCursor
         attesa2.BringToFront()
         attesa2.Visible = True

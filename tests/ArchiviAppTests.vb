@@ -573,6 +573,14 @@ Public Class ArchiviAppTests
     End Sub
 
     <Fact>
+    Public Sub FileCaricatiElencoVuoto()
+        Dim s = Scansione()
+        Dim m = GetType(DataGridView).GetMethod("OnSelectionChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        m.Invoke(s.eleIscritti, {EventArgs.Empty})
+        Assert.Null(s.lnkfoto.Image)
+    End Sub
+
+    <Fact>
     Public Sub FotoDalFotografo()
         Using c As New WebClient
             Using ms As New MemoryStream
