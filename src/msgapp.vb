@@ -76,7 +76,7 @@ Partial Public Class msgapp
 
     ''' <summary>
     ''' The nmsg and eleonline branches both set the whole row's BackColor, so whichever column is
-    ''' formatted last decides the colour.
+    ''' formatted last decides the colour; a row with a new message is left to the nmsg branch.
     ''' </summary>
     Private Sub eleIscritti_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles eleIscritti.CellFormatting
         If eleIscritti.Columns(e.ColumnIndex).Name.Equals("nmsg") Then
@@ -175,7 +175,7 @@ Partial Public Class msgapp
 
             End Select
         End If
-        If eleIscritti.Columns(e.ColumnIndex).Name.Equals("eleonline") Then
+        If eleIscritti.Columns(e.ColumnIndex).Name.Equals("eleonline") AndAlso TryCast(eleIscritti("nmsg", e.RowIndex).Value, String) <> "SI" Then
 
             ' A DBNull value converts to an empty string, so such rows are painted white.
             If eleIscritti("eleonline", e.RowIndex).Value.ToString.ToUpper = "ONLINE" Then

@@ -67,6 +67,21 @@ Public Class ArchiviAppTests
     End Sub
 
     <Fact>
+    Public Sub NuovoMessaggioRestaEvidenziato()
+        AppUtenti().Close()
+        Quiz("UPDATE utenti SET nmsg = 'SI' WHERE db = @p0 AND cod_ana = '902'", Seriale)
+        Dim f As New GarbeTo.msgapp()
+        f.Show()
+        f.eleIscritti.Refresh()
+        ' The state cell formatted on its own, as when only it is repainted: online (ROSSI) or not (VERDI).
+        For Each r As DataGridViewRow In f.eleIscritti.Rows
+            Assert.NotNull(r.Cells("eleonline").FormattedValue)
+            Assert.Equal(Color.Yellow, r.DefaultCellStyle.BackColor)
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub NotificaPushUnaChiamataPerToken()
         Dim f = AppUtenti()
         Using w As New DialogWatcher
