@@ -241,6 +241,9 @@ Partial Public Class iscrRinnovo
         LOCN_Validaloca = ok_leggo
     End Function
     Private Sub locn_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Locn.Validating, Locv.Validating, Locr.Validating, LocSped.Validating
+        ' Locv, the visit's place, is read-only and filled from the request; riccomuni has no group
+        ' for it, so it is not looked up.
+        If sender.NAME = "Locv" Then Exit Sub
         If sender.text = "" Then
             If sender.NAME = "Locn" Then
                 PROVN.SelectedIndex = 0

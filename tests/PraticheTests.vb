@@ -224,6 +224,31 @@ Public Class PraticheTests
     End Sub
 
     <Fact>
+    Public Sub RinnovoLuogoDellaVisitaNonRiempieAltriIndirizzi()
+        ' The visit's place comes from the request (dettaglio) and matches several towns.
+        Dim r As New GarbeTo.iscrRinnovo()
+        r.Show()
+        r.Locv.Text = "SAN MAU"
+        Dim aperto As Boolean = False
+        Using w As New DialogWatcher(Function(f)
+                                         If TypeOf f IsNot GarbeTo.riccomuni Then Return False
+                                         aperto = True
+                                         CType(f, GarbeTo.riccomuni).btmconf.PerformClick()
+                                         Return True
+                                     End Function)
+            Dim e As New System.ComponentModel.CancelEventArgs
+            GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(r.Locv, {e})
+            Assert.False(e.Cancel)
+        End Using
+        Assert.False(aperto)
+        Assert.Equal("SAN MAU", r.Locv.Text)
+        Assert.Equal("", r.Locn.Text)
+        Assert.Equal("", r.Locr.Text)
+        Assert.Equal("", r.LocSped.Text)
+        r.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub RinnovoSalvaStatoEProtocollo()
         Dim id = Candidato("RINNOVOSALVA", "CV")
         Dim r As New GarbeTo.iscrRinnovo()
