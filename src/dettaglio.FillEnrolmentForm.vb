@@ -39,10 +39,10 @@ Partial Public Class dettaglio
             outBmp.Save(imageFilename, jgpgEncoder, myEncoderParameters)
             Dim img2 As New FileInfo(imageFilename)
             ' The photo file must stay under 34900 bytes. Each pass lowers the JPEG quality by 2
-            ' and re-saves over the same file until it fits: a file at 100 that is still too large
-            ' is re-saved at 98, then 96, and so on.
+            ' and re-saves over the same file until it fits or quality reaches 0: a file at 100
+            ' that is still too large is re-saved at 98, then 96, and so on.
             If img2.Length >= 34900 Then
-                Do
+                Do While quality > 0
                     ' A fresh FileInfo is created on each pass because FileInfo caches Length on
                     ' first read and would keep reporting the size from before the re-save.
                     Dim img3 As New FileInfo(imageFilename)
@@ -81,7 +81,7 @@ Partial Public Class dettaglio
             Dim img2 As New FileInfo(imageFilename)
             ' The signature uses its own 19900-byte limit and the same step of 2 per re-save.
             If img2.Length >= 19900 Then
-                Do
+                Do While quality > 0
                     Dim img3 As New FileInfo(imageFilename)
                     If img3.Length >= 19900 Then
                         quality = quality - 2
@@ -458,10 +458,9 @@ Partial Public Class dettaglio
         If vAzione.Text = "ESAME" Then formdaaprire.patrich.selecteditem = patrich.Text
         If vAzione.Text = "ESAME" Then
             iscrEsame.checkpatente()
-            ' The date comes from the row currently selected in visced.eleRicerca, so that grid
-            ' must have a current row when an exam is filled. An empty format string gives the
-            ' general date format.
-            dateefogliorosa("NUOVO", Format(CDate(visced.eleRicerca.Item("eledata", visced.eleRicerca.CurrentRow.Index).Value.ToString()), ""))
+            ' The date is the request's, which leggiESAME put in emissione (from the reply or from
+            ' the row chosen in visced), so it holds also when visced has no current row.
+            dateefogliorosa("NUOVO", emissione.Text)
             etichette("RE")
         End If
         ' The C/D qualification checkboxes are copied for every action that contains CQC, after

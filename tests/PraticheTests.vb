@@ -129,6 +129,29 @@ Public Class PraticheTests
     End Sub
 
     <Fact>
+    Public Sub AcquisizioneDaTrasmissDataDellEsameDalDettaglio()
+        ' Opened from Trasmiss: visced's list has no current row, the date is the detail's own.
+        GarbeTo.My.MyProject.Forms.visced.Dispose()
+        Dim d = GarbeTo.My.MyProject.Forms.dettaglio
+        d.vAzione.Text = "ESAME"
+        d.RichTextBox1.Text = XmlEsame
+        d.emissione.Text = "10/12/2026"
+        d.Show()
+        d.BtnAcquisisci.Visible = True
+        Dim visto As GarbeTo.iscrEsame = Nothing
+        Using w As New DialogWatcher(Function(f)
+                                         If TypeOf f Is GarbeTo.iscrEsame Then visto = f : f.BeginInvoke(New Action(AddressOf f.Close)) : Return True
+                                         Return False
+                                     End Function)
+            d.BtnAcquisisci.PerformClick()
+        End Using
+        Assert.NotNull(visto)
+        Assert.Equal("10/12/2026", visto.datemi.MyDate.Text)
+        Assert.Equal("10/06/2027", visto.scadins.MyDate.Text)
+        visto.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub PrelevaProtocolloNelRinnovoAperto()
         Dim d = GarbeTo.My.MyProject.Forms.dettaglio
         d.vAzione.Text = "RINNOVO"
