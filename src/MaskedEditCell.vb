@@ -13,8 +13,8 @@ Public Class MaskedEditCell
     End Sub
 
     ''' <summary>
-    ''' Loads the cell value into the editor, then applies the owning column's mask, prompt
-    ''' character and validating type.
+    ''' Applies the owning column's mask, prompt character and validating type to the editor, then
+    ''' loads the cell value through that mask.
     ''' </summary>
     Public Overrides Sub InitializeEditingControl(rowIndex As Integer,
                                                   initialFormattedValue As Object, dataGridViewCellStyle As DataGridViewCellStyle)
@@ -25,6 +25,9 @@ Public Class MaskedEditCell
 
         Dim control = CType(DataGridView.EditingControl,
                             MaskedEditingControl)
+        control.Mask = column.Mask
+        control.PromptChar = column.PromptChar
+        control.ValidatingType = column.ValidatingType
         ' A cell whose Value is Nothing throws on ToString, which is caught here, and the editor
         ' opens empty.
         Try
@@ -32,9 +35,6 @@ Public Class MaskedEditCell
         Catch ex As Exception
             control.Text = ""
         End Try
-        control.Mask = column.Mask
-        control.PromptChar = column.PromptChar
-        control.ValidatingType = column.ValidatingType
 
     End Sub
 
