@@ -98,6 +98,20 @@ Public Class PraticheTests
         d.Dispose()
     End Sub
 
+    ''' <summary>The detail's Acquisisci button clicked: the iscrEsame it opens, closed again.</summary>
+    Private Shared Function Acquisisci(d As GarbeTo.dettaglio) As GarbeTo.iscrEsame
+        d.BtnAcquisisci.Visible = True
+        Dim visto As GarbeTo.iscrEsame = Nothing
+        Using w As New DialogWatcher(Function(f)
+                                         If TypeOf f Is GarbeTo.iscrEsame Then visto = f : f.BeginInvoke(New Action(AddressOf f.Close)) : Return True
+                                         Return False
+                                     End Function)
+            d.BtnAcquisisci.PerformClick()
+        End Using
+        Assert.NotNull(visto)
+        Return visto
+    End Function
+
     <Fact>
     Public Sub AcquisizioneApreIscrEsameCompilato()
         Dim d = GarbeTo.My.MyProject.Forms.dettaglio
@@ -110,15 +124,7 @@ Public Class PraticheTests
         v.eleRicerca("eledata", 0).Value = "10/12/2026"
         v.eleRicerca.CurrentCell = v.eleRicerca("eledata", 0)
         d.Show()
-        d.BtnAcquisisci.Visible = True
-        Dim visto As GarbeTo.iscrEsame = Nothing
-        Using w As New DialogWatcher(Function(f)
-                                         If TypeOf f Is GarbeTo.iscrEsame Then visto = f : f.BeginInvoke(New Action(AddressOf f.Close)) : Return True
-                                         Return False
-                                     End Function)
-            d.BtnAcquisisci.PerformClick()
-        End Using
-        Assert.NotNull(visto)
+        Dim visto = Acquisisci(d)
         Assert.Equal("ROSSI", visto.cog.Text)
         Assert.Equal("MARIA", visto.Nom.Text)
         Assert.Equal("75TO123456", visto.PROTOCO.Text)
@@ -137,15 +143,7 @@ Public Class PraticheTests
         d.RichTextBox1.Text = XmlEsame
         d.emissione.Text = "10/12/2026"
         d.Show()
-        d.BtnAcquisisci.Visible = True
-        Dim visto As GarbeTo.iscrEsame = Nothing
-        Using w As New DialogWatcher(Function(f)
-                                         If TypeOf f Is GarbeTo.iscrEsame Then visto = f : f.BeginInvoke(New Action(AddressOf f.Close)) : Return True
-                                         Return False
-                                     End Function)
-            d.BtnAcquisisci.PerformClick()
-        End Using
-        Assert.NotNull(visto)
+        Dim visto = Acquisisci(d)
         Assert.Equal("10/12/2026", visto.datemi.MyDate.Text)
         Assert.Equal("10/06/2027", visto.scadins.MyDate.Text)
         visto.Dispose()
