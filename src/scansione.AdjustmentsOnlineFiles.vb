@@ -144,6 +144,7 @@ Partial Public Class scansione
         attesa2.BringToFront()
         attesa2.Visible = True
         Application.DoEvents()
+        On Error GoTo merror2
         Dim objXMLHTTP2 As Object
         objXMLHTTP2 = CreateObject("WinHttp.WinHttpRequest.5.1")
         objXMLHTTP2.open("POST", My.Settings.urlloaddati & "loadfile/loadfile.asmx", False)
@@ -210,6 +211,7 @@ Partial Public Class scansione
 merror2:
         attesa2.Visible = False
         objXMLHTTP2.abort()
+        Cursor = Cursors.Arrow
         MsgBox("Errore durante l'invio della richiesta :" & vbNewLine & Err.Description)
         Exit Sub
     End Sub
@@ -235,6 +237,7 @@ merror2:
         attesa2.BringToFront()
         attesa2.Visible = True
         Application.DoEvents()
+        On Error GoTo merror
         Dim objXMLHTTP2 As Object
         objXMLHTTP2 = CreateObject("WinHttp.WinHttpRequest.5.1")
         objXMLHTTP2.open("POST", My.Settings.urlloaddati & "loadfile/loadfile.asmx", False)

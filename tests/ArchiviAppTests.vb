@@ -580,6 +580,19 @@ Public Class ArchiviAppTests
             Assert.Single(w.Seen)
         End Using
         s.txtcodf.Text = "TSTLOA80A01L424A"
+        ' With the service out of reach the error is shown and the wait is over.
+        Dim servizio = GarbeTo.My.Settings.urlloaddati
+        GarbeTo.My.Settings.urlloaddati = "http://localhost:1/"
+        Try
+            Using w As New DialogWatcher
+                s.Button13.PerformClick()
+                Assert.Contains(w.Seen, Function(m) m.Contains("Errore durante l'invio della richiesta"))
+            End Using
+        Finally
+            GarbeTo.My.Settings.urlloaddati = servizio
+        End Try
+        Assert.False(s.attesa2.Visible)
+        Assert.NotEqual(Cursors.WaitCursor, s.Cursor)
         s.Button13.PerformClick()
         Assert.True(s.fraiscr.Visible)
         Assert.Equal("TSTLOA80A01L424A|FO", s.eleIscritti("eleCodf", 0).Value & "|" & s.eleIscritti("eleTipo", 0).Value)
