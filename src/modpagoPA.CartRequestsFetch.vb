@@ -338,7 +338,8 @@ Partial Module modpagoPA
     End Function
     ''' <summary>
     ''' Fetches the same cart but writes only request summaries, into the satispay database. It
-    ''' returns "KO" on a failed token refresh and "" in every other case.
+    ''' returns "KO" on a failed token refresh and "" in every other case; a failed write is shown,
+    ''' as AggiornaCarrelloSati shows its own.
     ''' </summary>
     Public Async Function recRichiestesati(ByVal stridCarrello As String, ByVal nposAut As Integer) As Task(Of String)
         If scadtoken(nposAut) < Now Then
@@ -408,10 +409,10 @@ Partial Module modpagoPA
 
                                         Next
 
-                                        ' There is no ON DUPLICATE KEY clause here. Any insert
-                                        ' that fails ends the loop through the empty catch, and
-                                        ' later results are not written.
-                                        sql = "INSERT iuvrich (idrichiesta,carrello_idcarrello,starich,ese,urg,cum,abb,codpra,descr, imprich) VALUES (?,?,?,?,?,?,?,?,?,?)"
+                                        ' As in recRichieste, the upsert means refreshing the same
+                                        ' cart overwrites the requests already stored.
+                                        sql = "INSERT iuvrich (idrichiesta,carrello_idcarrello,starich,ese,urg,cum,abb,codpra,descr, imprich) VALUES (?,?,?,?,?,?,?,?,?,?) on duplicate key UPDATE "
+                                        sql = sql & "carrello_idcarrello=VALUES(carrello_idcarrello),starich=VALUES(starich),ese=VALUES(ese),urg=VALUES(urg),cum=VALUES(cum),abb=VALUES(abb),codpra=VALUES(codpra),descr=VALUES(descr),imprich=VALUES(imprich)"
 
                                         cmd.CommandText = sql
                                         cmd.Parameters.Clear()
@@ -458,9 +459,11 @@ Partial Module modpagoPA
                                         cmd.ExecuteNonQuery()
                                     Next
                                 Catch ex As Exception
+                                    MsgBox(ex.Message)
                                 End Try
                             End Using
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                         cmd.Dispose()
                     End If

@@ -97,6 +97,10 @@ Public Class PagamentiTests
             Assert.Equal("16,5|0,5|" & s.txtIdoperazione.Text, String.Join("|", Sql("SELECT imptot, fee, operid FROM satispay.pagamenti WHERE niuv = @p0", s.txtniuv.Text).Rows(0).ItemArray))
             s.btnbackfree.PerformClick()
             Attendi(Function() s.residuo.Text = 0D.ToString("C"))
+            ' the request already in the satispay archive takes its new state
+            Dim stato As Func(Of Object) = Function() Sql("SELECT starich FROM satispay.iuvrich WHERE carrello_idcarrello = @p0", carrello).Rows(0)(0)
+            Attendi(Function() "P".Equals(stato()))
+            Assert.Equal("P", stato())
             Assert.True(s.base.Visible)
             Assert.Equal(16D, Decimal.Parse(s.costo.Text, Globalization.NumberStyles.Currency))
             s.Dispose()
